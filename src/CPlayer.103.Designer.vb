@@ -1,0 +1,57 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PicChngeSel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel3 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel4 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel5 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel6 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel7 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel8 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicSelSave1 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave2 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave3 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave4 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave5 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave6 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave7 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSave8 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd1 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd2 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd3 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd4 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd5 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd6 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd7 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd8 As System.Windows.Forms.Button
+    Friend WithEvents PictureListBox8 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox7 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox6 As System.Windows.Forms.ListBox
+    Friend WithEvents savePiclist1 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist2 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist3 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist4 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist6 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist5 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist7 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist8 As System.Windows.Forms.Button
+    Friend WithEvents CloseWPTPnlMnu As System.Windows.Forms.PictureBox
+    Friend WithEvents PicListSaved1 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved2 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved3 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved4 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved5 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved6 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved7 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListSaved8 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListFont1 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont2 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont3 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont4 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont5 As System.Windows.Forms.Button
+End Class

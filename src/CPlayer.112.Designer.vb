@@ -1,0 +1,57 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ExternPicSelect6 As System.Windows.Forms.CheckBox
+    Friend WithEvents FrontSelect8 As System.Windows.Forms.CheckBox
+    Friend WithEvents FrontSelect7 As System.Windows.Forms.CheckBox
+    Friend WithEvents FrontSelect6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label775 As System.Windows.Forms.Label
+    Friend WithEvents Label893 As System.Windows.Forms.Label
+    Friend WithEvents FrontSelect5 As System.Windows.Forms.CheckBox
+    Friend WithEvents ExternPicSelect5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer305 As System.Windows.Forms.Timer
+    Friend WithEvents ResetPicCol1 As System.Windows.Forms.Button
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar9 As System.Windows.Forms.ProgressBar
+    Friend WithEvents SavedPicList8 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList7 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList6 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList5 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList4 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList3 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList2 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList1 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList16 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList15 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList14 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList13 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList12 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList11 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList10 As System.Windows.Forms.Button
+    Friend WithEvents SavedPicList9 As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog30 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog31 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog32 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog33 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog34 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog35 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog36 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog37 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog38 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog39 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog40 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog41 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog42 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog43 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog44 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog45 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog46 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog47 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog48 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog49 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog50 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog51 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog52 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog53 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TableLayoutPanel12 As System.Windows.Forms.TableLayoutPanel
+End Class

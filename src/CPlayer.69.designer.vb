@@ -1,0 +1,64 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SearchPicfiles6 As System.Windows.Forms.Button
+    Friend WithEvents SearchFiles6 As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolB As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolC As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolD As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolE As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolF As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolG As System.Windows.Forms.Button
+    Friend WithEvents viewlinecontrolH As System.Windows.Forms.Button
+
+    Friend WithEvents PlaySimultaneous As System.Windows.Forms.PictureBox
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents MovingIcons As System.Windows.Forms.PictureBox
+    Friend WithEvents PicContrlsIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents ViewAllFrontPictures As System.Windows.Forms.PictureBox
+    Friend WithEvents VolumeAll As System.Windows.Forms.PictureBox
+    Friend WithEvents VolumeOffAll As System.Windows.Forms.PictureBox
+    Friend WithEvents TransOn As System.Windows.Forms.PictureBox
+    Friend WithEvents TransOff As System.Windows.Forms.PictureBox
+    Friend WithEvents CloseAllPlysApps As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer25 As System.Windows.Forms.Timer
+    Friend WithEvents SongMaxSeconds As System.Windows.Forms.Label
+    Friend WithEvents SongsCurrentStatus As System.Windows.Forms.Label
+    Friend WithEvents FadeOutInScnds As System.Windows.Forms.CheckBox
+    Friend WithEvents UserInputSeconds As System.Windows.Forms.TextBox
+    Friend WithEvents SongsMinutes As System.Windows.Forms.Label
+    Friend WithEvents SongsTimeLeft As System.Windows.Forms.Label
+    Friend WithEvents Pattern1 As System.Windows.Forms.Button
+    Friend WithEvents volumeminzer1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents GotoWebPage8 As System.Windows.Forms.Button
+    Friend WithEvents ViewWebBrw8 As System.Windows.Forms.Button
+    Friend WithEvents HideWebPgBrw8 As System.Windows.Forms.Button
+    Friend WithEvents playerView8 As System.Windows.Forms.Button
+    Friend WithEvents SearchPicfiles8 As System.Windows.Forms.Button
+    Friend WithEvents webpage8zoom8 As System.Windows.Forms.Button
+    Friend WithEvents Timer26 As System.Windows.Forms.Timer
+    Friend WithEvents Timer27 As System.Windows.Forms.Timer
+    Friend WithEvents Timer28 As System.Windows.Forms.Timer
+    Friend WithEvents Timer29 As System.Windows.Forms.Timer
+    Friend WithEvents Timer30 As System.Windows.Forms.Timer
+    Friend WithEvents Timer31 As System.Windows.Forms.Timer
+    Friend WithEvents Timer32 As System.Windows.Forms.Timer
+    Friend WithEvents Timer33 As System.Windows.Forms.Timer
+    Friend WithEvents Timer34 As System.Windows.Forms.Timer
+    Friend WithEvents Timer35 As System.Windows.Forms.Timer
+    Friend WithEvents Timer36 As System.Windows.Forms.Timer
+    Friend WithEvents backselec2 As System.Windows.Forms.PictureBox
+    Friend WithEvents fowardselec2 As System.Windows.Forms.PictureBox
+    Friend WithEvents backselec3 As System.Windows.Forms.PictureBox
+    Friend WithEvents fowardselec3 As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer2 As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer3 As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer6 As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer7 As System.Windows.Forms.PictureBox
+    Friend WithEvents backselec6 As System.Windows.Forms.PictureBox
+    Friend WithEvents fowardselec6 As System.Windows.Forms.PictureBox
+    Friend WithEvents backselec7 As System.Windows.Forms.PictureBox
+    Friend WithEvents fowardselec7 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,65 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents fowardselec4 As System.Windows.Forms.PictureBox
+    Friend WithEvents backselec4 As System.Windows.Forms.PictureBox
+    Friend WithEvents fowardselec8 As System.Windows.Forms.PictureBox
+    Friend WithEvents backselec8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PlayYourNamePanel As System.Windows.Forms.Panel
+    Friend WithEvents PictureHoverPanel As System.Windows.Forms.Panel
+    Friend WithEvents GlobalfunctionsPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConfigOff As System.Windows.Forms.Label
+    Friend WithEvents ChordsDJList8 As System.Windows.Forms.ListBox
+    Friend WithEvents cmplayer4 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents Functions As System.Windows.Forms.PictureBox
+    Friend WithEvents TrackAtransnNotp8 As System.Windows.Forms.TextBox
+    Friend WithEvents TrackAtransnNotp7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents cmplayer1pno As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents trackPlayer8Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer7Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer4Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer1Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer2Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer3Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer5Played As System.Windows.Forms.TextBox
+    Friend WithEvents trackPlayer6Played As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxVolumeControl As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPly1AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPly2AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPly5AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPly6AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxPly7AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents volumeminzer8 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxPly8AutVol As System.Windows.Forms.CheckBox
+    Friend WithEvents volumeminzer4 As System.Windows.Forms.PictureBox
+    Friend WithEvents StopAllPlayers As System.Windows.Forms.PictureBox
+    Friend WithEvents SecurityVolControl As System.Windows.Forms.CheckBox
+    Friend WithEvents HideShadowOff As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer37 As System.Windows.Forms.Timer
+    Friend WithEvents Timer38 As System.Windows.Forms.Timer
+    Friend WithEvents Timer39 As System.Windows.Forms.Timer
+    Friend WithEvents Timer40 As System.Windows.Forms.Timer
+    Friend WithEvents OpenAllPlysApps As System.Windows.Forms.PictureBox
+    Friend WithEvents VolumePlayersOn As System.Windows.Forms.PictureBox
+    Friend WithEvents VolumePlayersOff As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer1raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer2raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer3raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer6raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer7raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer8raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents volumeminzer4raiser As System.Windows.Forms.PictureBox
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents saveplaylist1 As System.Windows.Forms.PictureBox
+    Friend WithEvents openplaylist1 As System.Windows.Forms.PictureBox
+    Friend WithEvents randomItems As System.Windows.Forms.CheckBox
+    Friend WithEvents randomnum As System.Windows.Forms.TextBox
+    Friend WithEvents OpenFileDialog7 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog9 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog8 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents playselec4 As System.Windows.Forms.PictureBox
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ListBoxX As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxW As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxV As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxU As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxT As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxS As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxR As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxQ As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxP As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxO As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxN As System.Windows.Forms.ListBox
+    Friend WithEvents listboxbtnS As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnR As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnQ As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnP As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnO As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnN As System.Windows.Forms.Button
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+    Friend WithEvents SoundsResetNZ As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnZ As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnY As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnX As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnW As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnV As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnU As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnT As System.Windows.Forms.Button
+    Friend WithEvents Label312 As System.Windows.Forms.Label
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents Label315 As System.Windows.Forms.Label
+    Friend WithEvents Label316 As System.Windows.Forms.Label
+    Friend WithEvents Label317 As System.Windows.Forms.Label
+    Friend WithEvents Label318 As System.Windows.Forms.Label
+    Friend WithEvents Label319 As System.Windows.Forms.Label
+    Friend WithEvents Label320 As System.Windows.Forms.Label
+    Friend WithEvents Label321 As System.Windows.Forms.Label
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents Label323 As System.Windows.Forms.Label
+    Friend WithEvents Label324 As System.Windows.Forms.Label
+    Friend WithEvents Label313 As System.Windows.Forms.Label
+    Friend WithEvents ListBoxZ3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxY3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxX3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxW3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxV3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxU3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxT3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxS3 As System.Windows.Forms.ListBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ListBoxR3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxQ3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxP3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxO3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxN3 As System.Windows.Forms.ListBox
+    Friend WithEvents listboxbtnS3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnR3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnQ3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnP3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnO3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnN3 As System.Windows.Forms.Button
+    Friend WithEvents Label356 As System.Windows.Forms.Label
+    Friend WithEvents SoundsResetNZ3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnZ3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnY3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnX3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnW3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnV3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnU3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnT3 As System.Windows.Forms.Button
+    Friend WithEvents ListBoxM3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxL3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxK3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxJ3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxI3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxH3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxG3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxF3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxE3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxD3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxC3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxB3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxA3 As System.Windows.Forms.ListBox
+    Friend WithEvents listboxbtnF3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnE3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnD3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnC3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnB3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnA3 As System.Windows.Forms.Button
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents SoundsResetAM3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnM3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnL3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnK3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnJ3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnI3 As System.Windows.Forms.Button
+    Friend WithEvents listboxbtnH3 As System.Windows.Forms.Button
+End Class

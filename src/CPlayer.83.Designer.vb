@@ -1,0 +1,51 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TimeBox As System.Windows.Forms.PictureBox
+    Friend WithEvents PicQuick1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents DesignSoundPanel As System.Windows.Forms.Panel
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents MutePlayer1 As System.Windows.Forms.CheckBox
+    Friend WithEvents StartAllCreatePlayers As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop1 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay1 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox8 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop8 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay8 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox7 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop7 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay7 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox6 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop6 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay6 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop5 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay5 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop4 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay4 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop3 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay3 As System.Windows.Forms.PictureBox
+    Friend WithEvents CreateListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents SoundMediaStop2 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaPlay2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ProgressBar16 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar17 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar18 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar19 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar20 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar21 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar22 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar23 As System.Windows.Forms.ProgressBar
+    Friend WithEvents MutePlayer8 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer7 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer6 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer5 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer4 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer3 As System.Windows.Forms.CheckBox
+    Friend WithEvents MutePlayer2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SoundMediaSubtr8 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,66 @@
+Partial Class CPlayer
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SoundMediaSubtr7 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr6 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr5 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr4 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr3 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr2 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaSubtr1 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd8 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd7 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd6 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd5 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd4 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd3 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd2 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaAdd1 As System.Windows.Forms.PictureBox
+    Friend WithEvents SoundMediaTrackBar8 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar7 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar6 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar5 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar4 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar3 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents SoundMediaTrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents SelQty8 As System.Windows.Forms.Label
+    Friend WithEvents SelQty7 As System.Windows.Forms.Label
+    Friend WithEvents SelQty6 As System.Windows.Forms.Label
+    Friend WithEvents SelQty5 As System.Windows.Forms.Label
+    Friend WithEvents SelQty4 As System.Windows.Forms.Label
+    Friend WithEvents SelQty3 As System.Windows.Forms.Label
+    Friend WithEvents SelQty2 As System.Windows.Forms.Label
+    Friend WithEvents SelQty1 As System.Windows.Forms.Label
+    Friend WithEvents DownForTimeFuntions As PictureBox
+    Friend WithEvents UpForTimeFuntions As PictureBox
+    Friend WithEvents MenuStrip2Close As System.Windows.Forms.PictureBox
+    Friend WithEvents OptionsFpanelreOpen As System.Windows.Forms.PictureBox
+    Friend WithEvents OptionsFpanelreducer As System.Windows.Forms.PictureBox
+    Friend WithEvents OptionsFillClosebtn As System.Windows.Forms.PictureBox
+    Friend WithEvents OptionsFillClosebtn2 As System.Windows.Forms.PictureBox
+    Friend WithEvents SongFPanelClosebtn As System.Windows.Forms.PictureBox
+    Friend WithEvents GlobalFClosebtn As System.Windows.Forms.PictureBox
+    Friend WithEvents ActionsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PhotoFindListBox As System.Windows.Forms.ListBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents FunctionsSchedule As System.Windows.Forms.TabPage
+    Friend WithEvents FunctionsSchedule2 As System.Windows.Forms.TabPage
+    Friend WithEvents InstantSearch As System.Windows.Forms.TabPage
+    Friend WithEvents TimeActions As System.Windows.Forms.TabPage
+    Friend WithEvents picturesearchbtn1 As PictureBox
+    Friend WithEvents indexsearchbtn1 As PictureBox
+    Friend WithEvents InstIndexBox As TextBox
+    Friend WithEvents InstPictBox As TextBox
+    Friend WithEvents InstSongBox As TextBox
+    Friend WithEvents indexsearchbtn8 As PictureBox
+    Friend WithEvents indexsearchbtn7 As PictureBox
+    Friend WithEvents indexsearchbtn6 As PictureBox
+    Friend WithEvents indexsearchbtn5 As PictureBox
+    Friend WithEvents indexsearchbtn4 As PictureBox
+    Friend WithEvents indexsearchbtn2 As PictureBox
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CollagesSavedTexts
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class CreatePic5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents CreatePictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents AxAcroPDF1 As AxAcroPDFLib.AxAcroPDF
+    Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents cmplayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents WebBrowser3 As System.Windows.Forms.WebBrowser
+    Friend WithEvents PelneliaFileExplorer As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GoBack As System.Windows.Forms.Button
+    Friend WithEvents GoFoward As System.Windows.Forms.Button
+    Friend WithEvents FileExlporerTxt As System.Windows.Forms.TextBox
+    Friend WithEvents SpeechModule As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents NewsReadertxt As System.Windows.Forms.TextBox
+    Friend WithEvents ReadTextInReader As System.Windows.Forms.Button
+    Friend WithEvents TextReaderClear As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents WebPreviewDisplay As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CurrentWebPageDisp As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents WebGoBackWard As System.Windows.Forms.Button
+    Friend WithEvents WebGoFoward As System.Windows.Forms.Button
+    Friend WithEvents PelneliaGo As System.Windows.Forms.Button
+    Friend WithEvents WebGoHome As System.Windows.Forms.Button
+    Friend WithEvents CategorySelection As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LoadCategory As System.Windows.Forms.Button
+    Friend WithEvents SiteRefreshCat As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents HomeCat As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents NextCat As System.Windows.Forms.Button
+    Friend WithEvents CategoryLbl As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+End Class

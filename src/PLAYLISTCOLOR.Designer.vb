@@ -1,0 +1,198 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PLAYLISTCOLOR
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PLAYLISTCOLOR))
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.CreatePictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.cmplayer1 = New AxWMPLib.AxWindowsMediaPlayer()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
+        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.Timer5 = New System.Windows.Forms.Timer(Me.components)
+        CType(Me.CreatePictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cmplayer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'CreatePictureBox1
+        '
+        Me.CreatePictureBox1.BackgroundImage = Global.PELNELIA.My.Resources.Resources.bgroundBlack
+        Me.CreatePictureBox1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.CreatePictureBox1.Cursor = System.Windows.Forms.Cursors.Cross
+        Me.CreatePictureBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CreatePictureBox1.ErrorImage = Global.PELNELIA.My.Resources.Resources.bgroundBlack
+        Me.CreatePictureBox1.Image = Global.PELNELIA.My.Resources.Resources.FontColor1
+        Me.CreatePictureBox1.Location = New System.Drawing.Point(0, 0)
+        Me.CreatePictureBox1.Name = "CreatePictureBox1"
+        Me.CreatePictureBox1.Size = New System.Drawing.Size(23, 23)
+        Me.CreatePictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.CreatePictureBox1.TabIndex = 1
+        Me.CreatePictureBox1.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.CreatePictureBox1, "Change the Playlist Color." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cambiar el Color del Listado de S" & _
+                "elecciones." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
+        '
+        'Panel4
+        '
+        Me.Panel4.AllowDrop = True
+        Me.Panel4.BackColor = System.Drawing.Color.DimGray
+        Me.Panel4.Cursor = System.Windows.Forms.Cursors.Cross
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel4.Location = New System.Drawing.Point(0, 0)
+        Me.Panel4.MinimumSize = New System.Drawing.Size(256, 5)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(256, 5)
+        Me.Panel4.TabIndex = 4
+        Me.ToolTip1.SetToolTip(Me.Panel4, "Drag to desired location." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Arrastrar a la localidad deseada." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Double Click" & _
+                " to change the Frame Color." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Hacer Pelnelia 2 veces para cambiar el Color del Marco." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
+        Me.Panel4.Visible = False
+        '
+        'Panel1
+        '
+        Me.Panel1.AllowDrop = True
+        Me.Panel1.BackColor = System.Drawing.Color.DimGray
+        Me.Panel1.Cursor = System.Windows.Forms.Cursors.SizeWE
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Panel1.Location = New System.Drawing.Point(18, 5)
+        Me.Panel1.MinimumSize = New System.Drawing.Size(5, 190)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(5, 190)
+        Me.Panel1.TabIndex = 5
+        Me.ToolTip1.SetToolTip(Me.Panel1, "Resize." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cambiar el Tama" & Global.Microsoft.VisualBasic.ChrW(241) & "o.")
+        Me.Panel1.Visible = False
+        '
+        'Panel2
+        '
+        Me.Panel2.AllowDrop = True
+        Me.Panel2.BackColor = System.Drawing.Color.DimGray
+        Me.Panel2.Cursor = System.Windows.Forms.Cursors.SizeNS
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel2.Location = New System.Drawing.Point(0, 18)
+        Me.Panel2.MinimumSize = New System.Drawing.Size(263, 5)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(263, 5)
+        Me.Panel2.TabIndex = 6
+        Me.ToolTip1.SetToolTip(Me.Panel2, "Resize." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cambiar el Tama" & Global.Microsoft.VisualBasic.ChrW(241) & "o.")
+        Me.Panel2.Visible = False
+        '
+        'Panel3
+        '
+        Me.Panel3.AllowDrop = True
+        Me.Panel3.BackColor = System.Drawing.Color.DimGray
+        Me.Panel3.Cursor = System.Windows.Forms.Cursors.Cross
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panel3.Location = New System.Drawing.Point(0, 5)
+        Me.Panel3.MinimumSize = New System.Drawing.Size(5, 183)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(5, 183)
+        Me.Panel3.TabIndex = 7
+        Me.ToolTip1.SetToolTip(Me.Panel3, resources.GetString("Panel3.ToolTip"))
+        Me.Panel3.Visible = False
+        '
+        'AxWindowsMediaPlayer1
+        '
+        Me.AxWindowsMediaPlayer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.AxWindowsMediaPlayer1.Enabled = True
+        Me.AxWindowsMediaPlayer1.Location = New System.Drawing.Point(0, 0)
+        Me.AxWindowsMediaPlayer1.Name = "AxWindowsMediaPlayer1"
+        Me.AxWindowsMediaPlayer1.OcxState = CType(resources.GetObject("AxWindowsMediaPlayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxWindowsMediaPlayer1.Size = New System.Drawing.Size(23, 23)
+        Me.AxWindowsMediaPlayer1.TabIndex = 1570
+        Me.ToolTip1.SetToolTip(Me.AxWindowsMediaPlayer1, "Video Screen using Picture Frame 10." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Pantal" & _
+                "la de Video utilizando el Marco de" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "la fotograf" & Global.Microsoft.VisualBasic.ChrW(237) & "a 10." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
+        Me.AxWindowsMediaPlayer1.Visible = False
+        '
+        'cmplayer1
+        '
+        Me.cmplayer1.Enabled = True
+        Me.cmplayer1.Location = New System.Drawing.Point(0, 0)
+        Me.cmplayer1.Name = "cmplayer1"
+        Me.cmplayer1.OcxState = CType(resources.GetObject("cmplayer1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.cmplayer1.Size = New System.Drawing.Size(0, 0)
+        Me.cmplayer1.TabIndex = 1596
+        Me.ToolTip1.SetToolTip(Me.cmplayer1, "Selection Video Screen." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Pantalla de Video de la Selecci" & Global.Microsoft.VisualBasic.ChrW(243) & "n.")
+        Me.cmplayer1.Visible = False
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'Timer5
+        '
+        Me.Timer5.Interval = 1000
+        '
+        'PLAYLISTCOLOR
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Black
+        Me.BackgroundImage = Global.PELNELIA.My.Resources.Resources.bgroundBlack
+        Me.ClientSize = New System.Drawing.Size(23, 23)
+        Me.Controls.Add(Me.cmplayer1)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.CreatePictureBox1)
+        Me.Controls.Add(Me.AxWindowsMediaPlayer1)
+        Me.Cursor = System.Windows.Forms.Cursors.Cross
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.Location = New System.Drawing.Point(661, 351)
+        Me.Name = "PLAYLISTCOLOR"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "PLAYLIST COLOR"
+        Me.ToolTip1.SetToolTip(Me, "Change the Playlist Color." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cambiar el Color del Listado de Selecciones.")
+        Me.TransparencyKey = System.Drawing.Color.Black
+        CType(Me.CreatePictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxWindowsMediaPlayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cmplayer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents CreatePictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents cmplayer1 As AxWMPLib.AxWindowsMediaPlayer
+End Class

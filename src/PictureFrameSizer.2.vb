@@ -1,0 +1,378 @@
+Option Compare Text
+
+Imports System.Math
+Imports System.Drawing.Drawing2D
+Imports System.Security.Cryptography
+Imports System.Media
+
+Partial Public Class PictureFrameSizer
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Recolours at most one of CreateText1 to CreateText16 per call, chosen at random, and only if
+    ''' that item is visible.
+    ''' </summary>
+    Public Sub automcolortxtchange1()
+        ' Any exception from here on is caught and ignored. A failure leaves the colours as they
+        ' were, and the caller gets no sign of it.
+        Try
+
+            ' A new Random on each call is seeded from the system tick count, so calls made within
+            ' the same tick get the same number and pick the same item.
+            Dim rd1 As New Random
+            ' Random.Next(1, 26) excludes its upper bound, so the pick is 1 to 25. It is stored as
+            ' text on rlab1 and every branch below compares that text, so the branches must stay
+            ' in step with this range. A pick with no matching branch changes nothing.
+            My.Forms.Menu.rlab1.Text = rd1.Next(1, 26)
+
+            ' With Option Compare Text, this = compares strings, not numbers. The value written to
+            ' rlab1 must therefore read back as plain digits that match these literals.
+            If My.Forms.Menu.rlab1.Text = "1" Then
+                ' A hidden item is skipped and no other item is tried, so a call can end with no
+                ' colour changed. The fewer items shown, the more calls do nothing.
+                If CreateText1.Visible = True Then
+                    CreateText1.Text1.ForeColor = Color.Black
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "2" Then
+                If CreateText2.Visible = True Then
+                    CreateText2.Text1.ForeColor = Color.MidnightBlue
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "3" Then
+                If CreateText3.Visible = True Then
+                    CreateText3.Text1.ForeColor = Color.DimGray
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "4" Then
+                If CreateText4.Visible = True Then
+                    CreateText4.Text1.ForeColor = Color.Olive
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "5" Then
+                If CreateText5.Visible = True Then
+                    CreateText5.Text1.ForeColor = Color.MediumVioletRed
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "6" Then
+                If CreateText6.Visible = True Then
+                    CreateText6.Text1.ForeColor = Color.Turquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "7" Then
+                If CreateText7.Visible = True Then
+                    CreateText7.Text1.ForeColor = Color.MediumTurquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "8" Then
+                If CreateText8.Visible = True Then
+                    CreateText8.Text1.ForeColor = Color.PeachPuff
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "9" Then
+                If CreateText9.Visible = True Then
+                    CreateText9.Text1.ForeColor = Color.Tan
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "10" Then
+                If CreateText10.Visible = True Then
+                    CreateText10.Text1.ForeColor = Color.Silver
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "11" Then
+                If CreateText11.Visible = True Then
+                    CreateText11.Text1.ForeColor = Color.Navy
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "12" Then
+                If CreateText12.Visible = True Then
+                    CreateText12.Text1.ForeColor = Color.Pink
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "13" Then
+                If CreateText13.Visible = True Then
+                    CreateText13.Text1.ForeColor = Color.Orange
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "14" Then
+                If CreateText14.Visible = True Then
+                    CreateText14.Text1.ForeColor = Color.Green
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "15" Then
+                If CreateText15.Visible = True Then
+                    CreateText15.Text1.ForeColor = Color.Violet
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "16" Then
+                If CreateText16.Visible = True Then
+                    CreateText16.Text1.ForeColor = Color.Yellow
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "17" Then
+                ' Picks 17 to 25 go back to CreateText1 through CreateText9 with a second colour.
+                ' Those nine items are twice as likely to be chosen (2 in 25 each) as CreateText10
+                ' to CreateText16 (1 in 25 each). They also switch between two colours, while the
+                ' others only ever get one.
+                If CreateText1.Visible = True Then
+                    CreateText1.Text1.ForeColor = Color.Red
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "18" Then
+                If CreateText2.Visible = True Then
+                    CreateText2.Text1.ForeColor = Color.White
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "19" Then
+                If CreateText3.Visible = True Then
+                    CreateText3.Text1.ForeColor = Color.Coral
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "20" Then
+                If CreateText4.Visible = True Then
+                    CreateText4.Text1.ForeColor = Color.Brown
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "21" Then
+                If CreateText5.Visible = True Then
+                    CreateText5.Text1.ForeColor = Color.Blue
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "22" Then
+                If CreateText6.Visible = True Then
+                    CreateText6.Text1.ForeColor = Color.Maroon
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "23" Then
+                If CreateText7.Visible = True Then
+                    CreateText7.Text1.ForeColor = Color.Aqua
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "24" Then
+                If CreateText8.Visible = True Then
+                    CreateText8.Text1.ForeColor = Color.DarkKhaki
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "25" Then
+                If CreateText9.Visible = True Then
+                    CreateText9.Text1.ForeColor = Color.Lavender
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' Recolours at most one of MovingText1 to MovingText50 on CreatePic1 per call, chosen at
+    ''' random, and only if that item is visible.
+    ''' </summary>
+    Public Sub automcolortxtchange2()
+        ' As in automcolortxtchange1, any exception is swallowed and the colours stay as they
+        ' were.
+        Try
+
+            ' The seeding is the same as in automcolortxtchange1, so calls within one tick repeat
+            ' the same pick.
+            Dim rd1 As New Random
+
+            ' Next(1, 51) gives 1 to 50, one value for each MovingText, so each item has a 1 in 50
+            ' chance per call. rlab1 is also written by automcolortxtchange1, so it holds the last
+            ' pick of whichever method ran last.
+            My.Forms.Menu.rlab1.Text = rd1.Next(1, 51)
+
+            If My.Forms.Menu.rlab1.Text = "1" Then
+                ' As in automcolortxtchange1, a hidden item is not replaced by another pick, so
+                ' this call changes nothing.
+                If CreatePic1.MovingText1.Visible = True Then
+                    CreatePic1.MovingText1.ForeColor = Color.Black
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "2" Then
+                If CreatePic1.MovingText2.Visible = True Then
+                    CreatePic1.MovingText2.ForeColor = Color.Lavender
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "3" Then
+                If CreatePic1.MovingText3.Visible = True Then
+                    CreatePic1.MovingText3.ForeColor = Color.DarkKhaki
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "4" Then
+                If CreatePic1.MovingText4.Visible = True Then
+                    CreatePic1.MovingText4.ForeColor = Color.Aqua
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "5" Then
+                If CreatePic1.MovingText5.Visible = True Then
+                    CreatePic1.MovingText5.ForeColor = Color.Maroon
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "6" Then
+                If CreatePic1.MovingText6.Visible = True Then
+                    CreatePic1.MovingText6.ForeColor = Color.Blue
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "7" Then
+                If CreatePic1.MovingText7.Visible = True Then
+                    CreatePic1.MovingText7.ForeColor = Color.Brown
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "8" Then
+                If CreatePic1.MovingText8.Visible = True Then
+                    CreatePic1.MovingText8.ForeColor = Color.Coral
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "9" Then
+                If CreatePic1.MovingText9.Visible = True Then
+                    CreatePic1.MovingText9.ForeColor = Color.White
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "10" Then
+                If CreatePic1.MovingText10.Visible = True Then
+                    CreatePic1.MovingText10.ForeColor = Color.Red
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "11" Then
+                If CreatePic1.MovingText11.Visible = True Then
+                    CreatePic1.MovingText11.ForeColor = Color.Yellow
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "12" Then
+                If CreatePic1.MovingText12.Visible = True Then
+                    CreatePic1.MovingText12.ForeColor = Color.Violet
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "13" Then
+                If CreatePic1.MovingText13.Visible = True Then
+                    CreatePic1.MovingText13.ForeColor = Color.Green
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "14" Then
+                If CreatePic1.MovingText14.Visible = True Then
+                    CreatePic1.MovingText14.ForeColor = Color.Orange
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "15" Then
+                If CreatePic1.MovingText15.Visible = True Then
+                    CreatePic1.MovingText15.ForeColor = Color.Pink
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "16" Then
+                If CreatePic1.MovingText16.Visible = True Then
+                    CreatePic1.MovingText16.ForeColor = Color.Navy
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "17" Then
+                If CreatePic1.MovingText17.Visible = True Then
+                    CreatePic1.MovingText17.ForeColor = Color.Silver
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "18" Then
+                If CreatePic1.MovingText18.Visible = True Then
+                    CreatePic1.MovingText18.ForeColor = Color.Tan
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "19" Then
+                If CreatePic1.MovingText19.Visible = True Then
+                    CreatePic1.MovingText19.ForeColor = Color.PeachPuff
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "20" Then
+                If CreatePic1.MovingText20.Visible = True Then
+                    CreatePic1.MovingText20.ForeColor = Color.MediumTurquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "21" Then
+                If CreatePic1.MovingText21.Visible = True Then
+                    CreatePic1.MovingText21.ForeColor = Color.Turquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "22" Then
+                If CreatePic1.MovingText22.Visible = True Then
+                    CreatePic1.MovingText22.ForeColor = Color.MediumVioletRed
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "23" Then
+                If CreatePic1.MovingText23.Visible = True Then
+                    CreatePic1.MovingText23.ForeColor = Color.Olive
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "24" Then
+                If CreatePic1.MovingText24.Visible = True Then
+                    CreatePic1.MovingText24.ForeColor = Color.DimGray
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "25" Then
+                If CreatePic1.MovingText25.Visible = True Then
+                    CreatePic1.MovingText25.ForeColor = Color.MidnightBlue
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "26" Then
+                ' Each MovingText has exactly one colour in this method. Picking the same item
+                ' again sets the colour it already has, unless something else changed it in
+                ' between.
+                If CreatePic1.MovingText26.Visible = True Then
+                    CreatePic1.MovingText26.ForeColor = Color.Black
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "27" Then
+                If CreatePic1.MovingText27.Visible = True Then
+                    CreatePic1.MovingText27.ForeColor = Color.DimGray
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "28" Then
+                If CreatePic1.MovingText28.Visible = True Then
+                    CreatePic1.MovingText28.ForeColor = Color.Olive
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "29" Then
+                If CreatePic1.MovingText29.Visible = True Then
+                    CreatePic1.MovingText29.ForeColor = Color.MediumVioletRed
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "30" Then
+                If CreatePic1.MovingText30.Visible = True Then
+                    CreatePic1.MovingText30.ForeColor = Color.Turquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "31" Then
+                If CreatePic1.MovingText31.Visible = True Then
+                    CreatePic1.MovingText31.ForeColor = Color.MediumTurquoise
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "32" Then
+                If CreatePic1.MovingText32.Visible = True Then
+                    CreatePic1.MovingText32.ForeColor = Color.PeachPuff
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "33" Then
+                If CreatePic1.MovingText33.Visible = True Then
+                    CreatePic1.MovingText33.ForeColor = Color.Tan
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "34" Then
+                If CreatePic1.MovingText34.Visible = True Then
+                    CreatePic1.MovingText34.ForeColor = Color.Silver
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "35" Then
+                If CreatePic1.MovingText35.Visible = True Then
+                    CreatePic1.MovingText35.ForeColor = Color.Navy
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "36" Then
+                If CreatePic1.MovingText36.Visible = True Then
+                    CreatePic1.MovingText36.ForeColor = Color.Pink
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "37" Then
+                If CreatePic1.MovingText37.Visible = True Then
+                    CreatePic1.MovingText37.ForeColor = Color.Orange
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "38" Then
+                If CreatePic1.MovingText38.Visible = True Then
+                    CreatePic1.MovingText38.ForeColor = Color.Green
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "39" Then
+                If CreatePic1.MovingText39.Visible = True Then
+                    CreatePic1.MovingText39.ForeColor = Color.Violet
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "40" Then
+                If CreatePic1.MovingText40.Visible = True Then
+                    CreatePic1.MovingText40.ForeColor = Color.Yellow
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "41" Then
+                If CreatePic1.MovingText41.Visible = True Then
+                    CreatePic1.MovingText41.ForeColor = Color.Red
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "42" Then
+                If CreatePic1.MovingText42.Visible = True Then
+                    CreatePic1.MovingText42.ForeColor = Color.White
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "43" Then
+                If CreatePic1.MovingText43.Visible = True Then
+                    CreatePic1.MovingText43.ForeColor = Color.Coral
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "44" Then
+                If CreatePic1.MovingText44.Visible = True Then
+                    CreatePic1.MovingText44.ForeColor = Color.Brown
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "45" Then
+                If CreatePic1.MovingText45.Visible = True Then
+                    CreatePic1.MovingText45.ForeColor = Color.Blue
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "46" Then
+                If CreatePic1.MovingText46.Visible = True Then
+                    CreatePic1.MovingText46.ForeColor = Color.Maroon
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "47" Then
+                If CreatePic1.MovingText47.Visible = True Then
+                    CreatePic1.MovingText47.ForeColor = Color.Aqua
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "48" Then
+                If CreatePic1.MovingText48.Visible = True Then
+                    CreatePic1.MovingText48.ForeColor = Color.DarkKhaki
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "49" Then
+                If CreatePic1.MovingText49.Visible = True Then
+                    CreatePic1.MovingText49.ForeColor = Color.Lavender
+                End If
+            ElseIf My.Forms.Menu.rlab1.Text = "50" Then
+                ' LightGoldenrodYellow is the only colour here that automcolortxtchange1 does not
+                ' use.
+                If CreatePic1.MovingText50.Visible = True Then
+                    CreatePic1.MovingText50.ForeColor = Color.LightGoldenrodYellow
+                End If
+
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class

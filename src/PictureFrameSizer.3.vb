@@ -1,0 +1,132 @@
+Option Compare Text
+
+Partial Public Class PictureFrameSizer
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Picks a number from 1 to 50 and sets the scrolling caption's colour from it. The number is
+    ''' kept on the menu label, which is written before the colour.
+    ''' </summary>
+    Public Sub automcolortxt1()
+        ' Any exception is swallowed. If it happens after the label is written, the label shows
+        ' the new number while the caption keeps its old colour.
+        Try
+            ' A new Random is seeded from the system clock. Two calls within the same clock tick
+            ' can therefore draw the same number.
+            Dim randGen As System.Random = New System.Random
+            ' The upper bound of Next is exclusive, so values run 1 to 50 and each one has a
+            ' branch below. The Integer is converted to its string form, such as 7 becoming "7".
+            My.Forms.Menu.rlab1.Text = randGen.Next(1, 51)
+
+            ' The branches compare against the label text, not the drawn Integer. Whatever is
+            ' stored in rlab1 must stay in the plain digit form the branches expect.
+            If My.Forms.Menu.rlab1.Text = "1" Then
+                CreatePic1.MovingText1.ForeColor = Color.Black
+            ElseIf My.Forms.Menu.rlab1.Text = "2" Then
+                CreatePic1.MovingText1.ForeColor = Color.Lavender
+            ElseIf My.Forms.Menu.rlab1.Text = "3" Then
+                CreatePic1.MovingText1.ForeColor = Color.DarkKhaki
+            ElseIf My.Forms.Menu.rlab1.Text = "4" Then
+                CreatePic1.MovingText1.ForeColor = Color.Aqua
+            ElseIf My.Forms.Menu.rlab1.Text = "5" Then
+                CreatePic1.MovingText1.ForeColor = Color.Maroon
+            ElseIf My.Forms.Menu.rlab1.Text = "6" Then
+                CreatePic1.MovingText1.ForeColor = Color.Blue
+            ElseIf My.Forms.Menu.rlab1.Text = "7" Then
+                CreatePic1.MovingText1.ForeColor = Color.Brown
+            ElseIf My.Forms.Menu.rlab1.Text = "8" Then
+                CreatePic1.MovingText1.ForeColor = Color.Coral
+            ElseIf My.Forms.Menu.rlab1.Text = "9" Then
+                CreatePic1.MovingText1.ForeColor = Color.White
+            ElseIf My.Forms.Menu.rlab1.Text = "10" Then
+                CreatePic1.MovingText1.ForeColor = Color.Red
+            ElseIf My.Forms.Menu.rlab1.Text = "11" Then
+                CreatePic1.MovingText1.ForeColor = Color.Yellow
+            ElseIf My.Forms.Menu.rlab1.Text = "12" Then
+                CreatePic1.MovingText1.ForeColor = Color.Violet
+            ElseIf My.Forms.Menu.rlab1.Text = "13" Then
+                CreatePic1.MovingText1.ForeColor = Color.Green
+            ElseIf My.Forms.Menu.rlab1.Text = "14" Then
+                CreatePic1.MovingText1.ForeColor = Color.Orange
+            ElseIf My.Forms.Menu.rlab1.Text = "15" Then
+                CreatePic1.MovingText1.ForeColor = Color.Pink
+            ElseIf My.Forms.Menu.rlab1.Text = "16" Then
+                CreatePic1.MovingText1.ForeColor = Color.Navy
+            ElseIf My.Forms.Menu.rlab1.Text = "17" Then
+                CreatePic1.MovingText1.ForeColor = Color.Silver
+            ElseIf My.Forms.Menu.rlab1.Text = "18" Then
+                CreatePic1.MovingText1.ForeColor = Color.Tan
+            ElseIf My.Forms.Menu.rlab1.Text = "19" Then
+                CreatePic1.MovingText1.ForeColor = Color.PeachPuff
+            ElseIf My.Forms.Menu.rlab1.Text = "20" Then
+                CreatePic1.MovingText1.ForeColor = Color.MediumTurquoise
+            ElseIf My.Forms.Menu.rlab1.Text = "21" Then
+                CreatePic1.MovingText1.ForeColor = Color.Turquoise
+            ElseIf My.Forms.Menu.rlab1.Text = "22" Then
+                CreatePic1.MovingText1.ForeColor = Color.MediumVioletRed
+            ElseIf My.Forms.Menu.rlab1.Text = "23" Then
+                CreatePic1.MovingText1.ForeColor = Color.Olive
+            ElseIf My.Forms.Menu.rlab1.Text = "24" Then
+                CreatePic1.MovingText1.ForeColor = Color.DimGray
+            ElseIf My.Forms.Menu.rlab1.Text = "25" Then
+                CreatePic1.MovingText1.ForeColor = Color.MidnightBlue
+            ElseIf My.Forms.Menu.rlab1.Text = "26" Then
+                ' From 26 to 49 the palette repeats. 26 is Black again, and 27 to 49 run back
+                ' through the colours of 24 down to 2. Each of those 24 colours has a 2 in 50
+                ' chance.
+                CreatePic1.MovingText1.ForeColor = Color.Black
+            ElseIf My.Forms.Menu.rlab1.Text = "27" Then
+                CreatePic1.MovingText1.ForeColor = Color.DimGray
+            ElseIf My.Forms.Menu.rlab1.Text = "28" Then
+                CreatePic1.MovingText1.ForeColor = Color.Olive
+            ElseIf My.Forms.Menu.rlab1.Text = "29" Then
+                CreatePic1.MovingText1.ForeColor = Color.MediumVioletRed
+            ElseIf My.Forms.Menu.rlab1.Text = "30" Then
+                CreatePic1.MovingText1.ForeColor = Color.Turquoise
+            ElseIf My.Forms.Menu.rlab1.Text = "31" Then
+                CreatePic1.MovingText1.ForeColor = Color.MediumTurquoise
+            ElseIf My.Forms.Menu.rlab1.Text = "32" Then
+                CreatePic1.MovingText1.ForeColor = Color.PeachPuff
+            ElseIf My.Forms.Menu.rlab1.Text = "33" Then
+                CreatePic1.MovingText1.ForeColor = Color.Tan
+            ElseIf My.Forms.Menu.rlab1.Text = "34" Then
+                CreatePic1.MovingText1.ForeColor = Color.Silver
+            ElseIf My.Forms.Menu.rlab1.Text = "35" Then
+                CreatePic1.MovingText1.ForeColor = Color.Navy
+            ElseIf My.Forms.Menu.rlab1.Text = "36" Then
+                CreatePic1.MovingText1.ForeColor = Color.Pink
+            ElseIf My.Forms.Menu.rlab1.Text = "37" Then
+                CreatePic1.MovingText1.ForeColor = Color.Orange
+            ElseIf My.Forms.Menu.rlab1.Text = "38" Then
+                CreatePic1.MovingText1.ForeColor = Color.Green
+            ElseIf My.Forms.Menu.rlab1.Text = "39" Then
+                CreatePic1.MovingText1.ForeColor = Color.Violet
+            ElseIf My.Forms.Menu.rlab1.Text = "40" Then
+                CreatePic1.MovingText1.ForeColor = Color.Yellow
+            ElseIf My.Forms.Menu.rlab1.Text = "41" Then
+                CreatePic1.MovingText1.ForeColor = Color.Red
+            ElseIf My.Forms.Menu.rlab1.Text = "42" Then
+                CreatePic1.MovingText1.ForeColor = Color.White
+            ElseIf My.Forms.Menu.rlab1.Text = "43" Then
+                CreatePic1.MovingText1.ForeColor = Color.Coral
+            ElseIf My.Forms.Menu.rlab1.Text = "44" Then
+                CreatePic1.MovingText1.ForeColor = Color.Brown
+            ElseIf My.Forms.Menu.rlab1.Text = "45" Then
+                CreatePic1.MovingText1.ForeColor = Color.Blue
+            ElseIf My.Forms.Menu.rlab1.Text = "46" Then
+                CreatePic1.MovingText1.ForeColor = Color.Maroon
+            ElseIf My.Forms.Menu.rlab1.Text = "47" Then
+                CreatePic1.MovingText1.ForeColor = Color.Aqua
+            ElseIf My.Forms.Menu.rlab1.Text = "48" Then
+                CreatePic1.MovingText1.ForeColor = Color.DarkKhaki
+            ElseIf My.Forms.Menu.rlab1.Text = "49" Then
+                CreatePic1.MovingText1.ForeColor = Color.Lavender
+            ElseIf My.Forms.Menu.rlab1.Text = "50" Then
+                ' Only 50 gives this colour, and only 25 gives MidnightBlue, so each of these has
+                ' a 1 in 50 chance.
+                CreatePic1.MovingText1.ForeColor = Color.LightGoldenrodYellow
+            End If
+        Catch
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,80 @@
+Option Compare Text
+
+Partial Public Class PictureFrameSizer
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Draws a number from 1 to 50, shows it on the main menu and gives MovingText35 the colour
+    ''' paired with that number.
+    ''' </summary>
+    Sub automcolortxt35()
+        'Creating the color for the text
+        Try
+            ' A new Random is seeded from the clock, so calls made within the same tick draw the
+            ' same number.
+            Dim rand As New Random
+            ' The upper bound of Next is exclusive, so this yields 1 to 50; the integer is stored
+            ' as text and read back below, so the shown number and the colour always agree.
+            My.Forms.Menu.rlab1.Text = rand.Next(1, 51)
+            ' Exactly one of these tests matches, since the label holds a single number from 1 to
+            ' 50.
+            If My.Forms.Menu.rlab1.Text = "1" Then CreatePic1.MovingText35.ForeColor = Color.Black
+            If My.Forms.Menu.rlab1.Text = "2" Then CreatePic1.MovingText35.ForeColor = Color.Lavender
+            If My.Forms.Menu.rlab1.Text = "3" Then CreatePic1.MovingText35.ForeColor = Color.DarkKhaki
+            If My.Forms.Menu.rlab1.Text = "4" Then CreatePic1.MovingText35.ForeColor = Color.Aqua
+            If My.Forms.Menu.rlab1.Text = "5" Then CreatePic1.MovingText35.ForeColor = Color.Maroon
+            If My.Forms.Menu.rlab1.Text = "6" Then CreatePic1.MovingText35.ForeColor = Color.Blue
+            If My.Forms.Menu.rlab1.Text = "7" Then CreatePic1.MovingText35.ForeColor = Color.Brown
+            If My.Forms.Menu.rlab1.Text = "8" Then CreatePic1.MovingText35.ForeColor = Color.Coral
+            If My.Forms.Menu.rlab1.Text = "9" Then CreatePic1.MovingText35.ForeColor = Color.White
+            If My.Forms.Menu.rlab1.Text = "10" Then CreatePic1.MovingText35.ForeColor = Color.Red
+            If My.Forms.Menu.rlab1.Text = "11" Then CreatePic1.MovingText35.ForeColor = Color.Yellow
+            If My.Forms.Menu.rlab1.Text = "12" Then CreatePic1.MovingText35.ForeColor = Color.Violet
+            If My.Forms.Menu.rlab1.Text = "13" Then CreatePic1.MovingText35.ForeColor = Color.Green
+            If My.Forms.Menu.rlab1.Text = "14" Then CreatePic1.MovingText35.ForeColor = Color.Orange
+            If My.Forms.Menu.rlab1.Text = "15" Then CreatePic1.MovingText35.ForeColor = Color.Pink
+            If My.Forms.Menu.rlab1.Text = "16" Then CreatePic1.MovingText35.ForeColor = Color.Navy
+            If My.Forms.Menu.rlab1.Text = "17" Then CreatePic1.MovingText35.ForeColor = Color.Silver
+            If My.Forms.Menu.rlab1.Text = "18" Then CreatePic1.MovingText35.ForeColor = Color.Tan
+            If My.Forms.Menu.rlab1.Text = "19" Then CreatePic1.MovingText35.ForeColor = Color.PeachPuff
+            If My.Forms.Menu.rlab1.Text = "20" Then CreatePic1.MovingText35.ForeColor = Color.MediumTurquoise
+            If My.Forms.Menu.rlab1.Text = "21" Then CreatePic1.MovingText35.ForeColor = Color.Turquoise
+            If My.Forms.Menu.rlab1.Text = "22" Then CreatePic1.MovingText35.ForeColor = Color.MediumVioletRed
+            If My.Forms.Menu.rlab1.Text = "23" Then CreatePic1.MovingText35.ForeColor = Color.Olive
+            If My.Forms.Menu.rlab1.Text = "24" Then CreatePic1.MovingText35.ForeColor = Color.DimGray
+            ' MidnightBlue appears only here, so it has a 1-in-50 (2%) chance.
+            If My.Forms.Menu.rlab1.Text = "25" Then CreatePic1.MovingText35.ForeColor = Color.MidnightBlue
+            ' Numbers 26 to 49 repeat 1 to 24 in reverse order, so those colours each have a
+            ' 2-in-50 (4%) chance.
+            If My.Forms.Menu.rlab1.Text = "26" Then CreatePic1.MovingText35.ForeColor = Color.Black
+            If My.Forms.Menu.rlab1.Text = "27" Then CreatePic1.MovingText35.ForeColor = Color.DimGray
+            If My.Forms.Menu.rlab1.Text = "28" Then CreatePic1.MovingText35.ForeColor = Color.Olive
+            If My.Forms.Menu.rlab1.Text = "29" Then CreatePic1.MovingText35.ForeColor = Color.MediumVioletRed
+            If My.Forms.Menu.rlab1.Text = "30" Then CreatePic1.MovingText35.ForeColor = Color.Turquoise
+            If My.Forms.Menu.rlab1.Text = "31" Then CreatePic1.MovingText35.ForeColor = Color.MediumTurquoise
+            If My.Forms.Menu.rlab1.Text = "32" Then CreatePic1.MovingText35.ForeColor = Color.PeachPuff
+            If My.Forms.Menu.rlab1.Text = "33" Then CreatePic1.MovingText35.ForeColor = Color.Tan
+            If My.Forms.Menu.rlab1.Text = "34" Then CreatePic1.MovingText35.ForeColor = Color.Silver
+            If My.Forms.Menu.rlab1.Text = "35" Then CreatePic1.MovingText35.ForeColor = Color.Navy
+            If My.Forms.Menu.rlab1.Text = "36" Then CreatePic1.MovingText35.ForeColor = Color.Pink
+            If My.Forms.Menu.rlab1.Text = "37" Then CreatePic1.MovingText35.ForeColor = Color.Orange
+            If My.Forms.Menu.rlab1.Text = "38" Then CreatePic1.MovingText35.ForeColor = Color.Green
+            If My.Forms.Menu.rlab1.Text = "39" Then CreatePic1.MovingText35.ForeColor = Color.Violet
+            If My.Forms.Menu.rlab1.Text = "40" Then CreatePic1.MovingText35.ForeColor = Color.Yellow
+            If My.Forms.Menu.rlab1.Text = "41" Then CreatePic1.MovingText35.ForeColor = Color.Red
+            If My.Forms.Menu.rlab1.Text = "42" Then CreatePic1.MovingText35.ForeColor = Color.White
+            If My.Forms.Menu.rlab1.Text = "43" Then CreatePic1.MovingText35.ForeColor = Color.Coral
+            If My.Forms.Menu.rlab1.Text = "44" Then CreatePic1.MovingText35.ForeColor = Color.Brown
+            If My.Forms.Menu.rlab1.Text = "45" Then CreatePic1.MovingText35.ForeColor = Color.Blue
+            If My.Forms.Menu.rlab1.Text = "46" Then CreatePic1.MovingText35.ForeColor = Color.Maroon
+            If My.Forms.Menu.rlab1.Text = "47" Then CreatePic1.MovingText35.ForeColor = Color.Aqua
+            If My.Forms.Menu.rlab1.Text = "48" Then CreatePic1.MovingText35.ForeColor = Color.DarkKhaki
+            If My.Forms.Menu.rlab1.Text = "49" Then CreatePic1.MovingText35.ForeColor = Color.Lavender
+            ' LightGoldenrodYellow appears only here, so it also has a 2% chance.
+            If My.Forms.Menu.rlab1.Text = "50" Then CreatePic1.MovingText35.ForeColor = Color.LightGoldenrodYellow
+        Catch
+        End Try
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Screener
+    Inherits System.Windows.Forms.Form
+
+End Class

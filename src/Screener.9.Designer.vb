@@ -1,0 +1,6 @@
+Option Compare Text
+
+Partial Class Screener
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,724 @@
+Option Compare Text
+
+Imports WMPLib
+
+Partial Public Class Screener
+  Inherits System.Windows.Forms.Form
+
+  Private Sub Widget5_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+    Try
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.Programming.CheckState = CheckState.Checked Then
+        If CPlayer.PictureCollage5.CheckState = CheckState.Checked Then
+          If CPlayer.TAtextOptInput5.Text <> "" Then
+            CPlayer.TactCodePlay5()
+          End If
+        End If
+      End If
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.ActivateDSound.Checked = True Then
+        Try
+          ' With no sound selected for this widget the handler exits, so nothing plays and no
+          ' timers start.
+          If CPlayer.CreateListBox5.SelectedIndex < 0 Then
+            Exit Sub
+          End If
+
+          ' Widget5 plays through CreatePic13, Widget6 through CreatePic14 and Widget7 through
+          ' CreatePic15. The volume is set before the URL so playback starts at that level.
+          CreatePic13.AxWindowsMediaPlayer1.settings.volume = CPlayer.SoundMediaTrackBar5.Value
+          CreatePic13.AxWindowsMediaPlayer1.URL = CPlayer.CreateListBox5.SelectedItem
+          CPlayer.Timer114.Start()
+          CPlayer.Timer122.Start()
+
+        Catch
+
+        End Try
+      End If
+
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+
+  Private Sub Widget5_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        _mouseDown = True
+        Widget5.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Widget5_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+
+    Try
+      ' When WidgetPicRbtn is checked the widget is resized instead of moved, and the drag code
+      ' below is skipped.
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        If _mouseDown Then
+          ' e.X and e.Y are in the widget's own coordinates, so the right and bottom edges follow
+          ' the cursor.
+          Widget5.Width = e.X
+        ElseIf e.X >= Widget5.Width - 3 Then
+          Widget5.Cursor = Cursors.VSplit
+        Else
+          Widget5.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Widget5.Height = e.Y
+        ElseIf e.Y >= Widget5.Height - 3 Then
+          Widget5.Cursor = Cursors.HSplit
+        Else
+          Widget5.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+
+        ' Moving the control also shifts the cursor's position relative to it. Subtracting the
+        ' offset keeps the grab point fixed: with a grab at (10,10) and the mouse at (15,12), the
+        ' widget moves by (5,2) and mPrevPos stays (10,10).
+        Widget5.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        ' Without the left button the grab point just tracks the cursor, so a drag starts from
+        ' where the press happened.
+        mPrevPos = e.Location
+      End If
+
+    Catch
+
+
+    End Try
+  End Sub
+
+  Private Sub Widget6_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Try
+
+      ' Only file drops are handled, and only the first dropped file is shown.
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Dim myFiles0 As String = myFiles(0)
+        Widget6.ImageLocation = myFiles0
+
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Widget6_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Try
+
+      ' DragDrop only fires if DragEnter sets an effect other than None.
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Widget6_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Try
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.Programming.CheckState = CheckState.Checked Then
+        If CPlayer.PictureCollage6.CheckState = CheckState.Checked Then
+          If CPlayer.TAtextOptInput6.Text <> "" Then
+            CPlayer.TactCodePlay6()
+          End If
+        End If
+      End If
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.ActivateDSound.Checked = True Then
+        Try
+          If CPlayer.CreateListBox6.SelectedIndex < 0 Then
+            Exit Sub
+          End If
+
+          CreatePic14.AxWindowsMediaPlayer1.settings.volume = CPlayer.SoundMediaTrackBar6.Value
+          CreatePic14.AxWindowsMediaPlayer1.URL = CPlayer.CreateListBox6.SelectedItem
+          CPlayer.Timer115.Start()
+          CPlayer.Timer123.Start()
+
+        Catch
+
+        End Try
+      End If
+
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+  Private Sub Widget6_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        _mouseDown = True
+        Widget6.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+  Private Sub Widget6_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Widget6.Width = e.X
+        ElseIf e.X >= Widget6.Width - 3 Then
+          Widget6.Cursor = Cursors.VSplit
+        Else
+          Widget6.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Widget6.Height = e.Y
+        ElseIf e.Y >= Widget6.Height - 3 Then
+          Widget6.Cursor = Cursors.HSplit
+        Else
+          Widget6.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+
+        Widget6.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+
+    Catch
+
+
+    End Try
+  End Sub
+
+  Private Sub Widget7_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+
+    Try
+
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Dim myFiles0 As String = myFiles(0)
+        Widget7.ImageLocation = myFiles0
+
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Widget7_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Widget7_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Try
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.Programming.CheckState = CheckState.Checked Then
+        If CPlayer.PictureCollage7.CheckState = CheckState.Checked Then
+          If CPlayer.TAtextOptInput7.Text <> "" Then
+            CPlayer.TactCodePlay7()
+          End If
+        End If
+      End If
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.ActivateDSound.Checked = True Then
+        Try
+          If CPlayer.CreateListBox7.SelectedIndex < 0 Then
+            Exit Sub
+          End If
+
+          CreatePic15.AxWindowsMediaPlayer1.settings.volume = CPlayer.SoundMediaTrackBar7.Value
+          CreatePic15.AxWindowsMediaPlayer1.URL = CPlayer.CreateListBox7.SelectedItem
+          CPlayer.Timer116.Start()
+          CPlayer.Timer124.Start()
+
+        Catch
+
+        End Try
+      End If
+
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+  Private Sub Widget7_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        _mouseDown = True
+        Widget7.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+  Private Sub Widget7_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Widget7.Width = e.X
+        ElseIf e.X >= Widget7.Width - 3 Then
+          Widget7.Cursor = Cursors.VSplit
+        Else
+          Widget7.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Widget7.Height = e.Y
+        ElseIf e.Y >= Widget7.Height - 3 Then
+          Widget7.Cursor = Cursors.HSplit
+        Else
+          Widget7.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+
+        Widget7.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+
+    Catch
+
+
+    End Try
+  End Sub
+
+  Private Sub Widget8_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+
+    Try
+
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Dim myFiles0 As String = myFiles(0)
+        Widget8.ImageLocation = myFiles0
+
+      End If
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+  Private Sub Widget8_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+
+  End Sub
+  Private Sub Widget8_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Try
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.Programming.CheckState = CheckState.Checked Then
+        If CPlayer.PictureCollage8.CheckState = CheckState.Checked Then
+          If CPlayer.TAtextOptInput8.Text <> "" Then
+            CPlayer.TactCodePlay8()
+          End If
+        End If
+      End If
+      '############################ACTIVATE TAC CODE##############################################################
+      If CPlayer.ActivateDSound.Checked = True Then
+        Try
+          If CPlayer.CreateListBox8.SelectedIndex < 0 Then
+            Exit Sub
+          End If
+          ' Unlike Widgets 5 to 7, no URL or volume is set here; only the timers start.
+          CPlayer.Timer117.Start()
+          CPlayer.Timer125.Start()
+
+        Catch
+
+        End Try
+      End If
+
+    Catch ex As Exception
+
+    End Try
+
+  End Sub
+
+  Private Sub Widget8_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        _mouseDown = True
+        Widget8.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Widget8_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+
+        If _mouseDown Then
+          Widget8.Width = e.X
+        ElseIf e.X >= Widget8.Width - 3 Then
+          Widget8.Cursor = Cursors.VSplit
+        Else
+          Widget8.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Widget8.Height = e.Y
+        ElseIf e.Y >= Widget8.Height - 3 Then
+          Widget8.Cursor = Cursors.HSplit
+        Else
+          Widget8.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+
+        Widget8.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+
+    Catch
+
+
+    End Try
+  End Sub
+
+  Private Sub ConfigPanel_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ConfigPanel.MouseMove
+    Try
+
+      Dim vOffset As Size
+      ' This drags the panel the same way the widgets are dragged.
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+
+        ConfigPanel.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+
+    End Try
+
+  End Sub
+
+  Private Sub ScreenPic_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) _
+    Handles ScreenPic.MouseDoubleClick
+    Try
+      ' Double-clicking the screen image brings the player controls back.
+      PlayerPanel.Visible = True
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainPlay_Click(sender As Object, e As System.EventArgs) Handles MainPlay.Click
+    '##########################PLAY*Cmdbutton*PRESSED############################################
+
+    Try
+      MainCmMediaPlayer.Dock = DockStyle.Fill
+      MainCmMediaPlayer.Visible = True
+      ScreenPic.Dock = DockStyle.None
+      ScreenPic.Visible = False
+      WebBrowser1.Dock = DockStyle.None
+      WebBrowser1.Visible = False
+
+      Dim selector As Integer
+      selector = MainListBox1.SelectedIndex
+
+      ' Unpause2 on the Menu form is enabled as soon as Play is pressed, before any track loads.
+      My.Forms.Menu.Unpause2.Enabled = True
+
+      If RandmMPSelChk.CheckState = CheckState.Checked Then
+        Dim rand As New Random
+        ' Shuffle only picks the index here; the Repeat/else block below loads that SelectedItem
+        ' into the player.
+        Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
+        MainListBox1.SelectedIndex = randselectm
+        ScreenPic.Dock = DockStyle.None
+        ScreenPic.Visible = False
+        MainCmMediaPlayer.Dock = DockStyle.Fill
+        MainCmMediaPlayer.Visible = True
+        Timer154.Start()
+        Timer155.Start()
+      End If
+
+      If MainListRepeat.Checked = True Then
+        ScreenPic.Dock = DockStyle.None
+        ScreenPic.Visible = False
+        MainCmMediaPlayer.Dock = DockStyle.Fill
+        MainCmMediaPlayer.Visible = True
+        ' Volume is set before the URL so playback starts at the slider level.
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer154.Start()
+        Timer155.Start()
+      Else
+        MainCmMediaPlayer.Dock = DockStyle.Fill
+        MainCmMediaPlayer.Visible = True
+
+        ScreenPic.Dock = DockStyle.None
+        ScreenPic.Visible = False
+
+        WebBrowser1.Dock = DockStyle.None
+        WebBrowser1.Visible = False
+
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer154.Start()
+        Timer155.Start()
+      End If
+    Catch
+
+      ' If anything above fails, a random index is chosen and the timers are restarted, leaving
+      ' Timer154 to decide what plays next.
+      Dim AutoPlayNext1 As Integer
+      Dim rbidx1 As New Random
+
+      ScreenPic.Dock = DockStyle.None
+      ScreenPic.Visible = False
+
+      MainCmMediaPlayer.Dock = DockStyle.Fill
+      MainCmMediaPlayer.Visible = True
+      AutoPlayNext1 = rbidx1.Next(0, MainListBoxQty.Text)
+      MainListBox1.SelectedIndex = AutoPlayNext1
+      Timer154.Start()
+      Timer155.Start()
+
+
+    End Try
+  End Sub
+
+  Private Sub Timer154_Tick(sender As Object, e As System.EventArgs) Handles Timer154.Tick
+    'TC(Timer Check)-Repeat list check timer,check list index number to calculate remaining,stop timer when list = 0
+    Try
+      Dim TCidx As Integer
+      TCidx = MainListBox1.SelectedIndex
+
+      ' Timer154 polls the player and acts only once playback has stopped, after a track ends or
+      ' the URL is cleared. Repeat is checked first, so it wins over shuffle, and shuffle wins
+      ' over playing the list in order.
+      If MainCmMediaPlayer.playState = WMPPlayState.wmppsStopped Then
+        Dim PLSn As Integer = MainListBox1.Items.Count - (TCidx + 1)
+        MainListBoxQty.Text = MainListBox1.Items.Count
+        ' Repeat reloads the same SelectedItem without moving the selection, so one track loops
+        ' rather than the whole list.
+        If MainListRepeat.CheckState = CheckState.Checked Then
+          MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+          MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+          MainListBoxQty.Text = MainListBox1.Items.Count
+          Timer155.Start()
+        ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
+          Dim rand As New Random
+          ' The label text is converted to an integer and the upper bound of Next is exclusive. A
+          ' label of "5" yields an index from 0 to 4, so the label must hold the current item
+          ' count.
+          Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
+          MainListBox1.SelectedIndex = randselectm
+          MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+          MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+          Timer155.Start()
+        ElseIf TCidx + 1 < MainListBoxQty.Text Then
+          MainListBox1.SelectedIndex = TCidx + 1
+          MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+          MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+          Timer155.Start()
+
+        Else
+          Timer154.Stop()
+          Timer155.Stop()
+        End If
+
+      End If
+    Catch
+
+      ' On any exception in the Try, this repeats the same branch choice without the stopped-state
+      ' check, so a failure still moves the playlist on.
+      Dim TCidx As Integer
+      TCidx = MainListBox1.SelectedIndex
+
+      If MainListRepeat.Checked = True Then
+
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        MainListBoxQty.Text = MainListBox1.Items.Count
+        Timer155.Start()
+      ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
+
+        Dim rand As New Random
+        Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
+        MainListBox1.SelectedIndex = randselectm
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer155.Start()
+      ElseIf TCidx + 1 < MainListBoxQty.Text Then
+
+        MainListBox1.SelectedIndex = TCidx + 1
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer155.Start()
+      Else
+        Timer154.Stop()
+        Timer155.Stop()
+      End If
+
+    End Try
+
+  End Sub
+
+
+  Private Sub Timer155_Tick(sender As Object, e As System.EventArgs) Handles Timer155.Tick
+    Try
+      Dim tsec As Integer
+
+      ' Progress is in whole seconds. The Double position and duration are converted to Integer,
+      ' so a 183.6 s track gives a Maximum of 184.
+      ProgressBar15.Increment(1)
+      Dim toti As Integer = MainCmMediaPlayer.currentMedia.duration
+      tsec = MainCmMediaPlayer.Ctlcontrols.currentPosition
+      ProgressBar15.Value = MainCmMediaPlayer.Ctlcontrols.currentPosition
+      ProgressBar15.Maximum = MainCmMediaPlayer.currentMedia.duration
+    Catch
+
+    End Try
+  End Sub
+  Private Sub Timer368_Tick(sender As Object, e As System.EventArgs) Handles Timer368.Tick
+
+    Try
+      ' The interval is forced to 1 ms and reused as the step, so each tick raises the volume by
+      ' 1. The real tick rate is bounded by the Windows Forms timer resolution, not by 1 ms.
+      Timer368.Interval = 1
+
+      MainTrackBar.Value = MainTrackBar.Value + Timer368.Interval
+      MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+      ' The fade ends at 100. Starting from 40 it takes 60 ticks.
+      If MainTrackBar.Value >= 100 Then
+        Timer368.Stop()
+      End If
+    Catch
+
+    End Try
+
+  End Sub
+
+  Private Sub MainStop_Click(sender As Object, e As System.EventArgs) Handles MainStop.Click
+    Try
+      ' Both timers stop before the URL is cleared; otherwise Timer154 would see the stopped state
+      ' and load the next track.
+      Timer154.Stop()
+      Timer155.Stop()
+
+      ProgressBar15.Value = 0
+      MainCmMediaPlayer.URL = ""
+
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainFoward_Click(sender As Object, e As System.EventArgs) Handles MainFoward.Click
+    'FORWARD BUTTON-Skip forward in playlist,send command to playlist timer and start from the next index
+    Try
+      ' The timers stop before the URL is cleared so Timer154 cannot advance the list on the stop
+      ' this causes.
+      Timer154.Stop()
+      Timer155.Stop()
+
+
+      ProgressBar15.Value = 0
+      MainCmMediaPlayer.URL = ""
+
+      ' Skipping needs at least two items. At the last item the index assignment throws and the
+      ' Catch swallows it, after the timers have already restarted.
+      If MainListBox1.Items.Count > 1 Then
+        Timer154.Start()
+        Timer155.Start()
+
+        MainListBox1.SelectedIndex = MainListBox1.SelectedIndex + 1
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainBackward_Click(sender As Object, e As System.EventArgs) Handles MainBackward.Click
+    Try
+      Timer154.Stop()
+      Timer155.Stop()
+
+
+      ProgressBar15.Value = 0
+      MainCmMediaPlayer.URL = ""
+
+      If MainListBox1.Items.Count > 1 Then
+        Timer154.Start()
+        Timer155.Start()
+
+        ' At index 0 this assigns -1, which clears the ListBox selection.
+        MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainRemoveSelect_Click(sender As Object, e As System.EventArgs) Handles MainRemoveSelect.Click
+    'Remove item button- Remove selected item and update list count 
+    Try
+      ' Removing the item also drops the selection, so the next Timer154 pass reads whatever index
+      ' the ListBox reports afterwards.
+      MainListBox1.Items.Remove(MainListBox1.SelectedItem)
+      ' The count label must follow every removal, because the shuffle range and the end-of-list
+      ' test read it.
+      MainListBoxQty.Text = MainListBox1.Items.Count
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+End Class

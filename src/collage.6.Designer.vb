@@ -1,0 +1,55 @@
+Partial Class collage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SavedPicList1 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr8 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr7 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr6 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr5 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr4 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr3 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr2 As System.Windows.Forms.Button
+    Friend WithEvents PicSelSubtr1 As System.Windows.Forms.Button
+    Friend WithEvents ActivarSelectores1 As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureListBox8 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox7 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents PictureListBox6 As System.Windows.Forms.ListBox
+    Friend WithEvents PicChngeSel1 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel2 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel3 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel4 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel5 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel6 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel7 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicChngeSel8 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicSeladd1 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd2 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd3 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd4 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd5 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd6 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd7 As System.Windows.Forms.Button
+    Friend WithEvents PicSeladd8 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist1 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist2 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist3 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist4 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist6 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist5 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist7 As System.Windows.Forms.Button
+    Friend WithEvents savePiclist8 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont1 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont2 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont3 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont4 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont5 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont6 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont7 As System.Windows.Forms.Button
+    Friend WithEvents PicListFont8 As System.Windows.Forms.Button
+    Friend WithEvents PicListTime1 As System.Windows.Forms.TextBox
+    Friend WithEvents PicListTime2 As System.Windows.Forms.TextBox
+End Class

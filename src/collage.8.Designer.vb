@@ -1,0 +1,57 @@
+Partial Class collage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ActvCollageChk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer188 As System.Windows.Forms.Timer
+    Friend WithEvents Timer189 As System.Windows.Forms.Timer
+    Friend WithEvents Timer190 As System.Windows.Forms.Timer
+    Friend WithEvents Timer191 As System.Windows.Forms.Timer
+    Friend WithEvents Timer192 As System.Windows.Forms.Timer
+    Friend WithEvents Timer193 As System.Windows.Forms.Timer
+    Friend WithEvents Timer194 As System.Windows.Forms.Timer
+    Friend WithEvents Timer195 As System.Windows.Forms.Timer
+    Friend WithEvents SaveFileDialog18 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog19 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog20 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog21 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog22 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog23 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog24 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog25 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog9 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog10 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog11 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog12 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog13 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog14 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog15 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog16 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog17 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog26 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog27 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialog3 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog30 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog31 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog45 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog32 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog33 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog34 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog35 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog36 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog37 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog38 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog39 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog40 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog41 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog42 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog43 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenFileDialog44 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Timer323 As System.Windows.Forms.Timer
+    Friend WithEvents Timer324 As System.Windows.Forms.Timer
+    Friend WithEvents Timer325 As System.Windows.Forms.Timer
+    Friend WithEvents Timer326 As System.Windows.Forms.Timer
+    Friend WithEvents Timer327 As System.Windows.Forms.Timer
+    Friend WithEvents Timer328 As System.Windows.Forms.Timer
+    Friend WithEvents Timer329 As System.Windows.Forms.Timer
+    Friend WithEvents Timer330 As System.Windows.Forms.Timer
+End Class
