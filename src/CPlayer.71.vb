@@ -12,6 +12,7 @@ Partial Public Class CPlayer
 
 #Region "Mouse"
     Public Const MOUSEEVENTF_MIDDLEDOWN As Integer = &H20
+    Public Const MOUSEEVENTF_MIDDLEUP As Integer = &H40
 #End Region
 #Region "Playerview 3"
     ''' <summary>

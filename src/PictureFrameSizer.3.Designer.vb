@@ -64,4 +64,33 @@ Partial Class PictureFrameSizer
     Friend WithEvents Timer11 As System.Windows.Forms.Timer
     Friend WithEvents Timer12 As System.Windows.Forms.Timer
     Friend WithEvents Timer13 As System.Windows.Forms.Timer
+    Friend WithEvents FrmCloser As System.Windows.Forms.PictureBox
+    Friend WithEvents MinimzwWidg As System.Windows.Forms.PictureBox
+    Friend WithEvents moreoptions2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CPanelsOFF As System.Windows.Forms.PictureBox
+    Friend WithEvents CPanelsOn As System.Windows.Forms.PictureBox
+    Friend WithEvents FrmChangerLoader As System.Windows.Forms.PictureBox
+    Friend WithEvents ResizeIFramesAll As System.Windows.Forms.CheckBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Timer23 As System.Windows.Forms.Timer
+    Friend WithEvents Timer24 As System.Windows.Forms.Timer
+    Friend WithEvents Timer25 As System.Windows.Forms.Timer
+    Friend WithEvents Timer26 As System.Windows.Forms.Timer
+    Friend WithEvents Timer27 As System.Windows.Forms.Timer
+    Friend WithEvents Timer28 As System.Windows.Forms.Timer
+    Friend WithEvents Timer29 As System.Windows.Forms.Timer
+    Friend WithEvents Timer30 As System.Windows.Forms.Timer
+    Friend WithEvents Timer31 As System.Windows.Forms.Timer
+    Friend WithEvents Timer32 As System.Windows.Forms.Timer
+    Friend WithEvents Timer33 As System.Windows.Forms.Timer
+    Friend WithEvents Timer34 As System.Windows.Forms.Timer
+    Friend WithEvents Timer35 As System.Windows.Forms.Timer
+    Friend WithEvents Timer36 As System.Windows.Forms.Timer
+    Friend WithEvents Timer37 As System.Windows.Forms.Timer
 End Class
