@@ -1,0 +1,64 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+' Runs every test body on one UI thread, as the program runs on one, so that the forms'
+' default instances (My.Forms, kept per thread) are shared between tests as in the program.
+' The working folder is a scratch folder: the program writes C:\CmMusic, C:\CmFiles... there.
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+    Public ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "pelnelia-tests-" & Process.GetCurrentProcess().Id)
+
+    Public Sub Run(ByVal body As Action)
+        SyncLock Work
+            If UiThread Is Nothing Then
+                Directory.CreateDirectory(Scratch)
+                Environment.CurrentDirectory = Scratch
+                UiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
+                UiThread.SetApartmentState(ApartmentState.STA)
+                UiThread.Start()
+            End If
+        End SyncLock
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            Work.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         done.Set()
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure)
+    End Sub
+
+    Private Sub Loop_()
+        For Each item In Work.GetConsumingEnumerable()
+            item()
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' Raises an event of a control or component the way Windows Forms does, through its
+    ' protected On<Event> method (OnClick, OnTick, OnFileOk, OnDoubleClick...).
+    Public Sub Raise(ByVal target As Object, ByVal eventName As String, Optional ByVal e As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        If e Is Nothing Then
+            Dim pt = m.GetParameters()(0).ParameterType
+            e = If(pt Is GetType(EventArgs), EventArgs.Empty, CType(Activator.CreateInstance(pt, True), EventArgs))
+        End If
+        m.Invoke(target, New Object() {e})
+        Application.DoEvents()
+    End Sub
+
+    ' A scratch file with the given lines, under the scratch folder.
+    Public Function MakeFile(ByVal name As String, Optional ByVal content As String = "x") As String
+        Dim p = Path.Combine(Scratch, name)
+        Directory.CreateDirectory(Path.GetDirectoryName(p))
+        File.WriteAllText(p, content)
+        Return p
+    End Function
+End Module

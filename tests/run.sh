@@ -1,0 +1,13 @@
+#!/bin/bash
+# Builds the program, the stand-ins and the tests, then runs the tests under Xvfb with Mono.
+# The tests run in a scratch folder with a harmless `shutdown` first on the PATH and their own
+# user settings folder, so no try or test reaches the real machine's shutdown or settings.
+set -e
+cd "$(dirname "$0")/.."
+dotnet build tests/PELNELIA.Tests.vbproj -v q -nologo
+safe=$(mktemp -d)
+printf '#!/bin/sh\necho "shutdown $*" >> "%s/shutdown.log"\n' "$safe" > "$safe/shutdown"
+chmod +x "$safe/shutdown"
+runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' | head -1)
+PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" \
+  xvfb-run -a mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -parallel none "$@"
