@@ -9,6 +9,259 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont1() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont1"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont1") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont2() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont2"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont3() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont3"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont3") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont4() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont4"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont4") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont5() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont5"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont5") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont6() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont6"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont6") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont7() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont7"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont7") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont8() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont8"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont8") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont9() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont9"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont9") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont10() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont10"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont10") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont11() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont11"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont11") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont12() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont12"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont12") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont13() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont13"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont13") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont14() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont14"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont14") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont15() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont15"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont15") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont16() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont16"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont16") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont17() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont17"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont17") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont18() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont18"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont18") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont19() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont19"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont19") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont20() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont20"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont20") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont21() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont21"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont21") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont22() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont22"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont22") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PlnamSfont23() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("PlnamSfont23"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("PlnamSfont23") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PlnamSfont24() As Global.System.Drawing.Font
             Get
                 Return CType(Me("PlnamSfont24"),Global.System.Drawing.Font)
@@ -705,6 +958,102 @@ Namespace My
             End Get
             Set
                 Me("CollageCP8") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP9() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP9"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP9") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP10() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP10"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP10") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP11() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP11"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP11") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP12() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP12"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP12") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP13() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP13"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP13") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP14() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP14"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP14") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP15() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP15"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP15") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCP16() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageCP16"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageCP16") = value
             End Set
         End Property
         

@@ -822,5 +822,101 @@ Namespace My
                 Me("CollageCSP8") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP9() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP9"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP9") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP10() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP10"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP10") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP11() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP11"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP11") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP12() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP12"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP12") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP13() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP13"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP13") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP14() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP14"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP14") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP15() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP15"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP15") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageCSP16() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CollageCSP16"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CollageCSP16") = value
+            End Set
+        End Property
     End Class
 End Namespace

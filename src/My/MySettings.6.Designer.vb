@@ -11,6 +11,54 @@ Namespace My
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtC8P1() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtC8P1"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtC8P1") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtC8P2() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtC8P2"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtC8P2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtC8P3() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtC8P3"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtC8P3") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtC8P4() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtC8P4"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtC8P4") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
         Public Property CollageTxtC8P5() As Global.System.Drawing.Point
             Get
                 Return CType(Me("CollageTxtC8P5"),Global.System.Drawing.Point)
@@ -893,6 +941,30 @@ Namespace My
             End Get
             Set
                 Me("CollageTxtC7T6") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CollageTxtC7T7() As String
+            Get
+                Return CType(Me("CollageTxtC7T7"),String)
+            End Get
+            Set
+                Me("CollageTxtC7T7") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CollageTxtC7T8() As String
+            Get
+                Return CType(Me("CollageTxtC7T8"),String)
+            End Get
+            Set
+                Me("CollageTxtC7T8") = value
             End Set
         End Property
     End Class

@@ -23,6 +23,196 @@ Namespace My
     Partial Public NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
         
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
+        
+#Region "My.Settings Auto-Save Functionality"
+#If _MyType = "WindowsForms" Then
+    Private Shared addedHandler As Boolean
+
+    Private Shared addedHandlerLockObject As New Object
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
+        If My.Application.SaveMySettingsOnExit Then
+            My.Settings.Save()
+        End If
+    End Sub
+#End If
+#End Region
+        
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                
+#If _MyType = "WindowsForms" Then
+               If Not addedHandler Then
+                    SyncLock addedHandlerLockObject
+                        If Not addedHandler Then
+                            AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                            addedHandler = True
+                        End If
+                    End SyncLock
+                End If
+#End If
+                Return defaultInstance
+            End Get
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP1() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP1"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP1") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP2() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP2"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP3() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP3"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP3") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP4() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP4"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP4") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP5() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP5"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP5") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP6() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP6"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP6") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP7() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP7"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP7") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP8() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP8"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP8") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP9() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP9"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP9") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP10() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP10"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP10") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP11() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP11"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP11") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP12() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP12"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP12") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CreateP13() As Global.System.Drawing.Size
+            Get
+                Return CType(Me("CreateP13"),Global.System.Drawing.Size)
+            End Get
+            Set
+                Me("CreateP13") = value
+            End Set
+        End Property
+        
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
@@ -356,6 +546,102 @@ Namespace My
             End Get
             Set
                 Me("CollageTxtCT16") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP1() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP1"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP1") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP2() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP2"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP2") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP3() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP3"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP3") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP4() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP4"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP4") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP5() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP5"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP5") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP6() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP6"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP6") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP7() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP7"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP7") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property CollageTxtCP8() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("CollageTxtCP8"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("CollageTxtCP8") = value
             End Set
         End Property
         
