@@ -6,6 +6,8 @@ Imports System.Drawing.Drawing2D
 Partial Public Class PlayerControl
     Inherits System.Windows.Forms.Form
 
+    Public mPrevPos As New Point
+
     ''' <summary>
     ''' Each matching item overwrites the selection, so after the loop the last match in list order
     ''' stays selected. IndexOf returns the first item with equal text, so duplicate titles always

@@ -28,6 +28,16 @@ Partial Class PlayerControl
     Friend WithEvents PiclistboxLbQtyg As System.Windows.Forms.Label
     Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
     Friend WithEvents PiclistboxLbQtyf As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyj As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyk As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyl As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtym As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyn As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyo As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyp As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyq As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtyr As System.Windows.Forms.Label
+    Friend WithEvents PiclistboxLbQtys As System.Windows.Forms.Label
     Friend WithEvents Timer367 As System.Windows.Forms.Timer
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
@@ -39,6 +49,7 @@ Partial Class PlayerControl
     Friend WithEvents ExtendToControllerTxts As System.Windows.Forms.CheckBox
     Friend WithEvents CompactSender As System.Windows.Forms.PictureBox
     Friend WithEvents ExtendToTPopOuts As System.Windows.Forms.CheckBox
+    Friend WithEvents ExtendToPicPopOuts As System.Windows.Forms.CheckBox
     Friend WithEvents Timer368 As System.Windows.Forms.Timer
     Friend WithEvents AddMovToTxtPopOuts As System.Windows.Forms.CheckBox
     Friend WithEvents PlayRandomly As System.Windows.Forms.CheckBox
@@ -60,4 +71,13 @@ Partial Class PlayerControl
     Friend WithEvents LoadPage As System.Windows.Forms.TextBox
     Friend WithEvents addtoSenderList As System.Windows.Forms.Button
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBLabel2 As System.Windows.Forms.Label
+    Friend WithEvents ListBLabel3 As System.Windows.Forms.Label
+    Friend WithEvents ListBLabel4 As System.Windows.Forms.Label
+    Friend WithEvents ListBLabel5 As System.Windows.Forms.Label
 End Class
