@@ -14,8 +14,8 @@ Namespace WMPLib
     End Enum
 
     Public Class IWMPSettings
-        Public volume As Integer = 50
-        Public mute As Boolean
+        Public Property volume() As Integer = 50
+        Public Property mute() As Boolean
     End Class
 
     Public Class IWMPMedia
@@ -41,7 +41,7 @@ Namespace WMPLib
         Friend Sub New(ByVal player As AxWMPLib.AxWindowsMediaPlayer)
             _player = player
         End Sub
-        Public currentPosition As Double
+        Public Property currentPosition() As Double
         Public Sub play()
             If _player.URL <> "" Then _player.SetState(WMPPlayState.wmppsPlaying)
         End Sub
