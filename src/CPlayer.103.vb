@@ -482,7 +482,7 @@ Partial Public Class CPlayer
             Me.Cursor = New Cursor(Cursor.Current.Handle)
             Dim nPos As New Point(x, y)
             Cursor.Position = nPos
-            GenRightDown2()
+            GenRigthDown()
 
             If doMsearch.CheckState = CheckState.Checked Then
                 ' This is the same pattern as mouseOutGo, but with a 10 second blocking wait

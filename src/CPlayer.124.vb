@@ -3,6 +3,8 @@ Option Compare Text
 Partial Public Class CPlayer
     Inherits System.Windows.Forms.Form
 
+    Private resizedImage, resizedImage2, resizedImage3, resizedImage4 As Bitmap
+
 #Region "ListBoxes"
 #Region "List Box 2"
 

@@ -382,10 +382,10 @@ Partial Public Class CPlayer
 
             ' The volume is read from CreatePic15's TrackBar1, not from this form's TrackBar1.
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
-            If Player1.Visible = True Then
-                Player1.MainTrackBar.Value = TrackBar1.Value
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
                 ' The label shows one less than the bar; a value of 51 reads "50%".
-                Player1.LabelOpacity.Text = (Player1.MainTrackBar.Value - 1) & "%"
+                My.Forms.Player1.LabelOpacity.Text = (My.Forms.Player1.MainTrackBar.Value - 1) & "%"
             End If
 
                 ' Start the next stage before stopping this one, so the chain always has a live
@@ -410,9 +410,9 @@ Partial Public Class CPlayer
             TrackBar2.Value = TrackBar2.Value - Timer342.Interval
 
             cmplayer2.settings.volume = TrackBar2.Value
-            If Player2.Visible = True Then
-                Player2.MainTrackBar.Value = TrackBar2.Value
-                Player2.LabelOpacity.Text = (Player2.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player2.Visible = True Then
+                My.Forms.Player2.MainTrackBar.Value = TrackBar2.Value
+                My.Forms.Player2.LabelOpacity.Text = (My.Forms.Player2.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar2.Value <= 0 Then
@@ -431,9 +431,9 @@ Partial Public Class CPlayer
             TrackBar3.Value = TrackBar3.Value - Timer343.Interval
 
             cmplayer3.settings.volume = TrackBar3.Value
-            If Player3.Visible = True Then
-                Player3.MainTrackBar.Value = TrackBar3.Value
-                Player3.LabelOpacity.Text = (Player3.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player3.Visible = True Then
+                My.Forms.Player3.MainTrackBar.Value = TrackBar3.Value
+                My.Forms.Player3.LabelOpacity.Text = (My.Forms.Player3.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar3.Value <= 0 Then
@@ -452,9 +452,9 @@ Partial Public Class CPlayer
             TrackBar4.Value = TrackBar4.Value - Timer344.Interval
 
             cmplayer4.settings.volume = TrackBar4.Value
-            If Player4.Visible = True Then
-                Player4.MainTrackBar.Value = TrackBar4.Value
-                Player4.LabelOpacity.Text = (Player4.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player4.Visible = True Then
+                My.Forms.Player4.MainTrackBar.Value = TrackBar4.Value
+                My.Forms.Player4.LabelOpacity.Text = (My.Forms.Player4.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar4.Value <= 0 Then
@@ -473,9 +473,9 @@ Partial Public Class CPlayer
             TrackBar5.Value = TrackBar5.Value - Timer345.Interval
 
             cmplayer5.settings.volume = TrackBar5.Value
-            If Player5.Visible = True Then
-                Player5.MainTrackBar.Value = TrackBar5.Value
-                Player5.LabelOpacity.Text = (Player5.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player5.Visible = True Then
+                My.Forms.Player5.MainTrackBar.Value = TrackBar5.Value
+                My.Forms.Player5.LabelOpacity.Text = (My.Forms.Player5.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar5.Value <= 0 Then
@@ -495,9 +495,9 @@ Partial Public Class CPlayer
             TrackBar6.Value = TrackBar6.Value - Timer346.Interval
 
             cmplayer6.settings.volume = TrackBar6.Value
-            If Player6.Visible = True Then
-                Player6.MainTrackBar.Value = TrackBar6.Value
-                Player6.LabelOpacity.Text = (Player6.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player6.Visible = True Then
+                My.Forms.Player6.MainTrackBar.Value = TrackBar6.Value
+                My.Forms.Player6.LabelOpacity.Text = (My.Forms.Player6.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar6.Value <= 0 Then
@@ -516,9 +516,9 @@ Partial Public Class CPlayer
             TrackBar7.Value = TrackBar7.Value - Timer347.Interval
 
             cmplayer7.settings.volume = TrackBar7.Value
-            If Player7.Visible = True Then
-                Player7.MainTrackBar.Value = TrackBar7.Value
-                Player7.LabelOpacity.Text = (Player7.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player7.Visible = True Then
+                My.Forms.Player7.MainTrackBar.Value = TrackBar7.Value
+                My.Forms.Player7.LabelOpacity.Text = (My.Forms.Player7.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar7.Value <= 0 Then
@@ -572,9 +572,9 @@ Partial Public Class CPlayer
             TrackBar1.Value = TrackBar1.Value - Timer349.Interval
 
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
-            If Player1.Visible = True Then
-                Player1.MainTrackBar.Value = TrackBar1.Value
-                Player1.LabelOpacity.Text = (Player1.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
+                My.Forms.Player1.LabelOpacity.Text = (My.Forms.Player1.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar1.Value <= 0 Then
@@ -598,9 +598,9 @@ Partial Public Class CPlayer
             TrackBar2.Value = TrackBar2.Value - Timer350.Interval
 
             cmplayer2.settings.volume = TrackBar2.Value
-            If Player2.Visible = True Then
-                Player2.MainTrackBar.Value = TrackBar2.Value
-                Player2.LabelOpacity.Text = (Player2.MainTrackBar.Value - 1) & "%"
+            If My.Forms.Player2.Visible = True Then
+                My.Forms.Player2.MainTrackBar.Value = TrackBar2.Value
+                My.Forms.Player2.LabelOpacity.Text = (My.Forms.Player2.MainTrackBar.Value - 1) & "%"
             End If
 
                 If TrackBar2.Value <= 0 Then

@@ -279,9 +279,9 @@ Partial Public Class CPlayer
                     ' ends its playback.
                     cmplayer1.URL = ""
                     ' MainPlay and MainRepeat are only shown again when Player1 is visible.
-                    If Player1.Visible Then
-                        Player1.MainPlay.Visible = True
-                        Player1.MainRepeat.Visible = True
+                    If My.Forms.Player1.Visible Then
+                        My.Forms.Player1.MainPlay.Visible = True
+                        My.Forms.Player1.MainRepeat.Visible = True
                     End If
                 Catch
                 End Try
@@ -322,9 +322,9 @@ Partial Public Class CPlayer
                     Timer8.Stop()
                     ProgressBar2.Value = 0
                     cmplayer2.URL = ""
-                    If Player2.Visible Then
-                        Player2.MainPlay.Visible = True
-                        Player2.MainRepeat.Visible = True
+                    If My.Forms.Player2.Visible Then
+                        My.Forms.Player2.MainPlay.Visible = True
+                        My.Forms.Player2.MainRepeat.Visible = True
                     End If
                 Catch
                 End Try
@@ -366,9 +366,9 @@ Partial Public Class CPlayer
                     Timer9.Stop()
                     ProgressBar3.Value = 0
                     cmplayer3.URL = ""
-                    If Player3.Visible Then
-                        Player3.MainPlay.Visible = True
-                        Player3.MainRepeat.Visible = True
+                    If My.Forms.Player3.Visible Then
+                        My.Forms.Player3.MainPlay.Visible = True
+                        My.Forms.Player3.MainRepeat.Visible = True
                     End If
                 Catch
                 End Try
@@ -410,9 +410,9 @@ Partial Public Class CPlayer
                     Timer10.Stop()
                     ProgressBar4.Value = 0
                     cmplayer4.URL = ""
-                    If Player4.Visible Then
-                        Player4.MainPlay.Visible = True
-                        Player4.MainRepeat.Visible = True
+                    If My.Forms.Player4.Visible Then
+                        My.Forms.Player4.MainPlay.Visible = True
+                        My.Forms.Player4.MainRepeat.Visible = True
                     End If
                 Catch ex As Exception
                 End Try
@@ -454,9 +454,9 @@ Partial Public Class CPlayer
                     Timer11.Stop()
                     ProgressBar5.Value = 0
                     cmplayer5.URL = ""
-                    If Player5.Visible Then
-                        Player5.MainPlay.Visible = True
-                        Player5.MainRepeat.Visible = True
+                    If My.Forms.Player5.Visible Then
+                        My.Forms.Player5.MainPlay.Visible = True
+                        My.Forms.Player5.MainRepeat.Visible = True
                     End If
                 Catch ex As Exception
                 End Try
@@ -498,9 +498,9 @@ Partial Public Class CPlayer
                     Timer12.Stop()
                     ProgressBar6.Value = 0
                     cmplayer6.URL = ""
-                    If Player6.Visible Then
-                        Player6.MainPlay.Visible = True
-                        Player6.MainRepeat.Visible = True
+                    If My.Forms.Player6.Visible Then
+                        My.Forms.Player6.MainPlay.Visible = True
+                        My.Forms.Player6.MainRepeat.Visible = True
                     End If
                 Catch ex As Exception
                 End Try
@@ -545,9 +545,9 @@ Partial Public Class CPlayer
                     Timer19.Stop()
                     ProgressBar7.Value = 0
                     cmplayer7.URL = ""
-                    If Player7.Visible Then
-                        Player7.MainPlay.Visible = True
-                        Player7.MainRepeat.Visible = True
+                    If My.Forms.Player7.Visible Then
+                        My.Forms.Player7.MainPlay.Visible = True
+                        My.Forms.Player7.MainRepeat.Visible = True
                     End If
                 Catch
                 End Try

@@ -246,9 +246,9 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub RepeatCB2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB2.CheckedChanged
         Try
-            If Player2.Visible = True Then
-                Player2.MainRepeat.Visible = True
-                Player2.MainUnRepeater.Visible = False
+            If My.Forms.Player2.Visible = True Then
+                My.Forms.Player2.MainRepeat.Visible = True
+                My.Forms.Player2.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 
@@ -256,9 +256,9 @@ Partial Public Class CPlayer
     End Sub
     Private Sub RepeatCB3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB3.CheckedChanged
         Try
-            If Player3.Visible = True Then
-                Player3.MainRepeat.Visible = True
-                Player3.MainUnRepeater.Visible = False
+            If My.Forms.Player3.Visible = True Then
+                My.Forms.Player3.MainRepeat.Visible = True
+                My.Forms.Player3.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 
@@ -266,9 +266,9 @@ Partial Public Class CPlayer
     End Sub
     Private Sub RepeatCB4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB4.CheckedChanged
         Try
-            If Player4.Visible = True Then
-                Player4.MainRepeat.Visible = True
-                Player4.MainUnRepeater.Visible = False
+            If My.Forms.Player4.Visible = True Then
+                My.Forms.Player4.MainRepeat.Visible = True
+                My.Forms.Player4.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 
@@ -276,9 +276,9 @@ Partial Public Class CPlayer
     End Sub
     Private Sub RepeatCB5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB5.CheckedChanged
         Try
-            If Player5.Visible = True Then
-                Player5.MainRepeat.Visible = True
-                Player5.MainUnRepeater.Visible = False
+            If My.Forms.Player5.Visible = True Then
+                My.Forms.Player5.MainRepeat.Visible = True
+                My.Forms.Player5.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 
@@ -286,9 +286,9 @@ Partial Public Class CPlayer
     End Sub
     Private Sub RepeatCB6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB6.CheckedChanged
         Try
-            If Player6.Visible = True Then
-                Player6.MainRepeat.Visible = True
-                Player6.MainUnRepeater.Visible = False
+            If My.Forms.Player6.Visible = True Then
+                My.Forms.Player6.MainRepeat.Visible = True
+                My.Forms.Player6.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 
@@ -296,9 +296,9 @@ Partial Public Class CPlayer
     End Sub
     Private Sub RepeatCB7_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RepeatCB7.CheckedChanged
         Try
-            If Player7.Visible = True Then
-                Player7.MainRepeat.Visible = True
-                Player7.MainUnRepeater.Visible = False
+            If My.Forms.Player7.Visible = True Then
+                My.Forms.Player7.MainRepeat.Visible = True
+                My.Forms.Player7.MainUnRepeater.Visible = False
             End If
         Catch ex As Exception
 

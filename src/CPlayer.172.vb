@@ -144,43 +144,43 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub LoadPlayerAplc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc1.Click
         Try
-            Player1.Show()
+            My.Forms.Player1.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc2.Click
         Try
-            Player2.Show()
+            My.Forms.Player2.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc3.Click
         Try
-            Player3.Show()
+            My.Forms.Player3.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc4.Click
         Try
-            Player4.Show()
+            My.Forms.Player4.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc5.Click
         Try
-            Player5.Show()
+            My.Forms.Player5.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc6.Click
         Try
-            Player6.Show()
+            My.Forms.Player6.Show()
         Catch
         End Try
     End Sub
     Private Sub LoadPlayerAplc7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadPlayerAplc7.Click
         Try
-            Player7.Show()
+            My.Forms.Player7.Show()
         Catch
         End Try
     End Sub
@@ -195,43 +195,43 @@ Partial Public Class CPlayer
     End Sub
     Private Sub ClosePlayerAppl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl1.Click
         Try
-            Player1.Close()
+            My.Forms.Player1.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl2.Click
         Try
-            Player2.Close()
+            My.Forms.Player2.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl3.Click
         Try
-            Player3.Close()
+            My.Forms.Player3.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl4.Click
         Try
-            Player4.Close()
+            My.Forms.Player4.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl5.Click
         Try
-            Player5.Close()
+            My.Forms.Player5.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl6.Click
         Try
-            Player6.Close()
+            My.Forms.Player6.Close()
         Catch
         End Try
     End Sub
     Private Sub ClosePlayerAppl7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePlayerAppl7.Click
         Try
-            Player7.Close()
+            My.Forms.Player7.Close()
         Catch
         End Try
     End Sub
@@ -247,15 +247,15 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub lplayApp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lplayApp1.Click
         Try
-            Player1.Show()
-            Player2.Show()
+            My.Forms.Player1.Show()
+            My.Forms.Player2.Show()
         Catch
         End Try
     End Sub
     Private Sub lplayApp1Off_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lplayApp1Off.Click
         Try
-            Player1.Close()
-            Player2.Close()
+            My.Forms.Player1.Close()
+            My.Forms.Player2.Close()
         Catch
         End Try
     End Sub

@@ -390,26 +390,26 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub LplayerAppl1_Click(sender As Object, e As EventArgs) Handles LplayerAppl1.Click
         Try
-            Player1.Show()
+            My.Forms.Player1.Show()
         Catch
         End Try
     End Sub
     Private Sub LplayerAppl2_Click(sender As Object, e As EventArgs) Handles LplayerAppl2.Click
         Try
-            Player2.Show()
+            My.Forms.Player2.Show()
         Catch
         End Try
     End Sub
 
     Private Sub UnLplayerAppl1_Click(sender As Object, e As EventArgs) Handles UnLplayerAppl1.Click
         Try
-            Player1.Close()
+            My.Forms.Player1.Close()
         Catch
         End Try
     End Sub
     Private Sub UnLplayerAppl2_Click(sender As Object, e As EventArgs) Handles UnLplayerAppl2.Click
         Try
-            Player2.Close()
+            My.Forms.Player2.Close()
         Catch
         End Try
     End Sub

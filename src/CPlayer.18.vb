@@ -58,6 +58,66 @@ Partial Public Class CPlayer
         ' Callers can only tell the two apart by Nothing.
         Return file
     End Function
+    ''' <summary>
+    ''' Shows the count of each of the twenty link lists and starts each list at a random line, as
+    ''' the start from a saved list does. The pop-out texts 1 to 8 then take the chosen lines of the
+    ''' first eight lists.
+    ''' </summary>
+    Public Sub LinksStartPosition()
+        Try
+            Dim rand1 As New System.Random
+            PlayerControl.PiclistboxLbQty1.Text = PlayerControl.SenderListBox.Items.Count
+            PlayerControl.PiclistboxLbQtyA.Text = PlayerControl.SenderGroupBoxA.Items.Count
+            PlayerControl.PiclistboxLbQtyb.Text = PlayerControl.SenderGroupBoxb.Items.Count
+            PlayerControl.PiclistboxLbQtyc.Text = PlayerControl.SenderGroupBoxc.Items.Count
+            PlayerControl.PiclistboxLbQtyd.Text = PlayerControl.SenderGroupBoxd.Items.Count
+            PlayerControl.PiclistboxLbQtye.Text = PlayerControl.SenderGroupBoxE.Items.Count
+            PlayerControl.PiclistboxLbQtyf.Text = PlayerControl.SenderGroupBoxF.Items.Count
+            PlayerControl.PiclistboxLbQtyg.Text = PlayerControl.SenderGroupBoxG.Items.Count
+            PlayerControl.PiclistboxLbQtyh.Text = PlayerControl.SenderGroupBoxH.Items.Count
+            PlayerControl.PiclistboxLbQtyi.Text = PlayerControl.SenderGroupBoxi.Items.Count
+            PlayerControl.PiclistboxLbQtyj.Text = PlayerControl.SenderGroupBoxj.Items.Count
+            PlayerControl.PiclistboxLbQtyk.Text = PlayerControl.SenderGroupBoxk.Items.Count
+            PlayerControl.PiclistboxLbQtyl.Text = PlayerControl.SenderGroupBoxl.Items.Count
+            PlayerControl.PiclistboxLbQtym.Text = PlayerControl.SenderGroupBoxm.Items.Count
+            PlayerControl.PiclistboxLbQtyn.Text = PlayerControl.SenderGroupBoxn.Items.Count
+            PlayerControl.PiclistboxLbQtyo.Text = PlayerControl.SenderGroupBoxo.Items.Count
+            PlayerControl.PiclistboxLbQtyp.Text = PlayerControl.SenderGroupBoxp.Items.Count
+            PlayerControl.PiclistboxLbQtyq.Text = PlayerControl.SenderGroupBoxq.Items.Count
+            PlayerControl.PiclistboxLbQtyr.Text = PlayerControl.SenderGroupBoxr.Items.Count
+            PlayerControl.PiclistboxLbQtys.Text = PlayerControl.SenderGroupBoxs.Items.Count
+            PlayerControl.SenderListBox.SelectedIndex = rand1.Next(0, PlayerControl.SenderListBox.Items.Count)
+            PlayerControl.SenderGroupBoxA.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxA.Items.Count)
+            PlayerControl.SenderGroupBoxb.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxb.Items.Count)
+            PlayerControl.SenderGroupBoxc.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxc.Items.Count)
+            PlayerControl.SenderGroupBoxd.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxd.Items.Count)
+            PlayerControl.SenderGroupBoxE.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxE.Items.Count)
+            PlayerControl.SenderGroupBoxF.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxF.Items.Count)
+            PlayerControl.SenderGroupBoxG.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxG.Items.Count)
+            PlayerControl.SenderGroupBoxH.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxH.Items.Count)
+            PlayerControl.SenderGroupBoxi.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxi.Items.Count)
+            PlayerControl.SenderGroupBoxj.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxj.Items.Count)
+            PlayerControl.SenderGroupBoxk.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxk.Items.Count)
+            PlayerControl.SenderGroupBoxl.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxl.Items.Count)
+            PlayerControl.SenderGroupBoxm.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxm.Items.Count)
+            PlayerControl.SenderGroupBoxn.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxn.Items.Count)
+            PlayerControl.SenderGroupBoxo.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxo.Items.Count)
+            PlayerControl.SenderGroupBoxp.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxp.Items.Count)
+            PlayerControl.SenderGroupBoxq.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxq.Items.Count)
+            PlayerControl.SenderGroupBoxr.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxr.Items.Count)
+            PlayerControl.SenderGroupBoxs.SelectedIndex = rand1.Next(0, PlayerControl.SenderGroupBoxs.Items.Count)
+            CreateText1.Text1.Text = PlayerControl.SenderListBox.SelectedItem.ToString
+            CreateText2.Text1.Text = PlayerControl.SenderGroupBoxA.SelectedItem.ToString
+            CreateText3.Text1.Text = PlayerControl.SenderGroupBoxb.SelectedItem.ToString
+            CreateText4.Text1.Text = PlayerControl.SenderGroupBoxc.SelectedItem.ToString
+            CreateText5.Text1.Text = PlayerControl.SenderGroupBoxd.SelectedItem.ToString
+            CreateText6.Text1.Text = PlayerControl.SenderGroupBoxE.SelectedItem.ToString
+            CreateText7.Text1.Text = PlayerControl.SenderGroupBoxF.SelectedItem.ToString
+            CreateText8.Text1.Text = PlayerControl.SenderGroupBoxG.SelectedItem.ToString
+        Catch
+        End Try
+    End Sub
+
     Public Sub weblinks()
         Try
             Dim search_engine = InputBox("Enter Searcher." & Chr(13) & "Examples [Google - Bing - Yahoo - You Tube - Ask]" & Chr(13) & Chr(13) & "Entrar el Buscador." & Chr(13) & "Ejemplos [Google - Bing - Yahoo - You Tube - Ask]", "SEARCH LINKS", "")
@@ -151,10 +211,10 @@ Partial Public Class CPlayer
             DesignSoundPanel.BackColor = ColorDialog1.Color
             DesignSoundPanel.BackgroundImage = My.Resources.bgroundBlack
 
-            Player1.BackColor = Color.Black
-            Player1.AllowTransparency = True
-            Player2.BackColor = Color.Black
-            Player2.AllowTransparency = True
+            My.Forms.Player1.BackColor = Color.Black
+            My.Forms.Player1.AllowTransparency = True
+            My.Forms.Player2.BackColor = Color.Black
+            My.Forms.Player2.AllowTransparency = True
             PlayerControl.BackColor = Color.Black
             PlayerControl.AllowTransparency = True
 
@@ -208,10 +268,10 @@ Partial Public Class CPlayer
             ChordsDJList7.BorderStyle = BorderStyle.FixedSingle
             ChordsDJList8.BorderStyle = BorderStyle.FixedSingle
 
-            Player1.BackColor = Color.Black
-            Player1.AllowTransparency = False
-            Player2.BackColor = Color.Black
-            Player2.AllowTransparency = False
+            My.Forms.Player1.BackColor = Color.Black
+            My.Forms.Player1.AllowTransparency = False
+            My.Forms.Player2.BackColor = Color.Black
+            My.Forms.Player2.AllowTransparency = False
             PlayerControl.BackColor = Color.Black
             PlayerControl.AllowTransparency = False
 
@@ -360,194 +420,194 @@ Partial Public Class CPlayer
     ''' here, so a failure reaches the caller.
     ''' </summary>
     Public Sub matchPlayersIcons()
-        If Player1.Visible = True Then
+        If My.Forms.Player1.Visible = True Then
             If playselec1.Visible = True Then
-                Player1.MainPlay.Visible = True
+                My.Forms.Player1.MainPlay.Visible = True
             Else
-                Player1.MainPlay.Visible = False
+                My.Forms.Player1.MainPlay.Visible = False
             End If
 
             If Pause1.Visible = True Then
-                Player1.MainPause.Visible = True
+                My.Forms.Player1.MainPause.Visible = True
             Else
-                Player1.MainPause.Visible = False
+                My.Forms.Player1.MainPause.Visible = False
             End If
 
             If Unpause1.Visible = True Then
-                Player1.MainUnpause.Visible = True
+                My.Forms.Player1.MainUnpause.Visible = True
             Else
-                Player1.MainUnpause.Visible = False
+                My.Forms.Player1.MainUnpause.Visible = False
             End If
 
             ' Checked is also True when the box is Indeterminate. Players 2 to 8 compare
             ' CheckState instead, so only player 1 treats an indeterminate box as repeat.
             If RepeatCB1.Checked = True Then
-                Player1.MainRepeat.Visible = False
-                Player1.MainUnRepeater.Visible = True
+                My.Forms.Player1.MainRepeat.Visible = False
+                My.Forms.Player1.MainUnRepeater.Visible = True
             Else
-                Player1.MainRepeat.Visible = True
+                My.Forms.Player1.MainRepeat.Visible = True
             End If
         End If
 
-        If Player2.Visible = True Then
+        If My.Forms.Player2.Visible = True Then
             If playselec2.Visible = True Then
-                Player2.MainPlay.Visible = True
+                My.Forms.Player2.MainPlay.Visible = True
             Else
-                Player2.MainPlay.Visible = False
+                My.Forms.Player2.MainPlay.Visible = False
             End If
 
             If Pause2.Visible = True Then
-                Player2.MainPause.Visible = True
+                My.Forms.Player2.MainPause.Visible = True
             Else
-                Player2.MainPause.Visible = False
+                My.Forms.Player2.MainPause.Visible = False
             End If
 
             If Unpause2.Visible = True Then
-                Player2.MainUnpause.Visible = True
+                My.Forms.Player2.MainUnpause.Visible = True
             Else
-                Player2.MainUnpause.Visible = False
+                My.Forms.Player2.MainUnpause.Visible = False
             End If
 
             If RepeatCB2.CheckState = CheckState.Checked Then
-                Player2.MainRepeat.Visible = False
-                Player2.MainUnRepeater.Visible = True
+                My.Forms.Player2.MainRepeat.Visible = False
+                My.Forms.Player2.MainUnRepeater.Visible = True
             Else
-                Player2.MainRepeat.Visible = True
+                My.Forms.Player2.MainRepeat.Visible = True
             End If
         End If
 
-        If Player3.Visible = True Then
+        If My.Forms.Player3.Visible = True Then
             If playselec3.Visible = True Then
-                Player3.MainPlay.Visible = True
+                My.Forms.Player3.MainPlay.Visible = True
             Else
-                Player3.MainPlay.Visible = False
+                My.Forms.Player3.MainPlay.Visible = False
             End If
 
             If Pause3.Visible = True Then
-                Player3.MainPause.Visible = True
+                My.Forms.Player3.MainPause.Visible = True
             Else
-                Player3.MainPause.Visible = False
+                My.Forms.Player3.MainPause.Visible = False
             End If
 
             If Unpause3.Visible = True Then
-                Player3.MainUnpause.Visible = True
+                My.Forms.Player3.MainUnpause.Visible = True
             Else
-                Player3.MainUnpause.Visible = False
+                My.Forms.Player3.MainUnpause.Visible = False
             End If
 
             If RepeatCB3.CheckState = CheckState.Checked Then
-                Player3.MainRepeat.Visible = False
-                Player3.MainUnRepeater.Visible = True
+                My.Forms.Player3.MainRepeat.Visible = False
+                My.Forms.Player3.MainUnRepeater.Visible = True
             Else
-                Player3.MainRepeat.Visible = True
+                My.Forms.Player3.MainRepeat.Visible = True
             End If
         End If
 
-        If Player4.Visible = True Then
+        If My.Forms.Player4.Visible = True Then
             If playselec4.Visible = True Then
-                Player4.MainPlay.Visible = True
+                My.Forms.Player4.MainPlay.Visible = True
             Else
-                Player4.MainPlay.Visible = False
+                My.Forms.Player4.MainPlay.Visible = False
             End If
 
             If Pause4.Visible = True Then
-                Player4.MainPause.Visible = True
+                My.Forms.Player4.MainPause.Visible = True
             Else
-                Player4.MainPause.Visible = False
+                My.Forms.Player4.MainPause.Visible = False
             End If
 
             If Unpause4.Visible = True Then
-                Player4.MainUnpause.Visible = True
+                My.Forms.Player4.MainUnpause.Visible = True
             Else
-                Player4.MainUnpause.Visible = False
+                My.Forms.Player4.MainUnpause.Visible = False
             End If
 
             If RepeatCB4.CheckState = CheckState.Checked Then
-                Player4.MainRepeat.Visible = False
-                Player4.MainUnRepeater.Visible = True
+                My.Forms.Player4.MainRepeat.Visible = False
+                My.Forms.Player4.MainUnRepeater.Visible = True
             Else
-                Player4.MainRepeat.Visible = True
+                My.Forms.Player4.MainRepeat.Visible = True
             End If
         End If
 
-        If Player5.Visible = True Then
+        If My.Forms.Player5.Visible = True Then
             If playselec5.Visible = True Then
-                Player5.MainPlay.Visible = True
+                My.Forms.Player5.MainPlay.Visible = True
             Else
-                Player5.MainPlay.Visible = False
+                My.Forms.Player5.MainPlay.Visible = False
             End If
 
             If Pause5.Visible = True Then
-                Player5.MainPause.Visible = True
+                My.Forms.Player5.MainPause.Visible = True
             Else
-                Player5.MainPause.Visible = False
+                My.Forms.Player5.MainPause.Visible = False
             End If
 
             If Unpause5.Visible = True Then
-                Player5.MainUnpause.Visible = True
+                My.Forms.Player5.MainUnpause.Visible = True
             Else
-                Player5.MainUnpause.Visible = False
+                My.Forms.Player5.MainUnpause.Visible = False
             End If
 
             If RepeatCB5.CheckState = CheckState.Checked Then
-                Player5.MainRepeat.Visible = False
-                Player5.MainUnRepeater.Visible = True
+                My.Forms.Player5.MainRepeat.Visible = False
+                My.Forms.Player5.MainUnRepeater.Visible = True
             Else
-                Player5.MainRepeat.Visible = True
+                My.Forms.Player5.MainRepeat.Visible = True
             End If
         End If
 
-        If Player6.Visible = True Then
+        If My.Forms.Player6.Visible = True Then
             If playselec6.Visible = True Then
-                Player6.MainPlay.Visible = True
+                My.Forms.Player6.MainPlay.Visible = True
             Else
-                Player6.MainPlay.Visible = False
+                My.Forms.Player6.MainPlay.Visible = False
             End If
 
             If Pause6.Visible = True Then
-                Player6.MainPause.Visible = True
+                My.Forms.Player6.MainPause.Visible = True
             Else
-                Player6.MainPause.Visible = False
+                My.Forms.Player6.MainPause.Visible = False
             End If
 
             If Unpause6.Visible = True Then
-                Player6.MainUnpause.Visible = True
+                My.Forms.Player6.MainUnpause.Visible = True
             Else
-                Player6.MainUnpause.Visible = False
+                My.Forms.Player6.MainUnpause.Visible = False
             End If
 
             If RepeatCB6.CheckState = CheckState.Checked Then
-                Player6.MainRepeat.Visible = False
-                Player6.MainUnRepeater.Visible = True
+                My.Forms.Player6.MainRepeat.Visible = False
+                My.Forms.Player6.MainUnRepeater.Visible = True
             Else
-                Player6.MainRepeat.Visible = True
+                My.Forms.Player6.MainRepeat.Visible = True
             End If
         End If
 
-        If Player7.Visible = True Then
+        If My.Forms.Player7.Visible = True Then
             If playselec7.Visible = True Then
-                Player7.MainPlay.Visible = True
+                My.Forms.Player7.MainPlay.Visible = True
             Else
-                Player7.MainPlay.Visible = False
+                My.Forms.Player7.MainPlay.Visible = False
             End If
 
             If Pause7.Visible = True Then
-                Player7.MainPause.Visible = True
+                My.Forms.Player7.MainPause.Visible = True
             Else
-                Player7.MainPause.Visible = False
+                My.Forms.Player7.MainPause.Visible = False
             End If
 
             If Unpause7.Visible = True Then
-                Player7.MainUnpause.Visible = True
+                My.Forms.Player7.MainUnpause.Visible = True
             Else
-                Player7.MainUnpause.Visible = False
+                My.Forms.Player7.MainUnpause.Visible = False
             End If
 
             If RepeatCB7.CheckState = CheckState.Checked Then
-                Player7.MainRepeat.Visible = False
-                Player7.MainUnRepeater.Visible = True
+                My.Forms.Player7.MainRepeat.Visible = False
+                My.Forms.Player7.MainUnRepeater.Visible = True
             Else
-                Player7.MainRepeat.Visible = True
+                My.Forms.Player7.MainRepeat.Visible = True
             End If
         End If
 

@@ -374,4 +374,32 @@ Partial Public Class CPlayer
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Restores at start what was saved for the next start and is read nowhere else: the eight
+    ''' front pictures with their saved locations and sizes, and the choice to hide playlist 1.
+    ''' </summary>
+    Public Sub loadDifferentSavedSettings()
+        loadFrontPictures()
+        Try
+            If My.Settings.HidingPlist = "Hide" Then ChordsDJList1.Visible = False
+            If My.Settings.FrontPicX1 <> "" Then DjPicbox1.Location = New Point(My.Settings.FrontPicX1, My.Settings.FrontPicY1)
+            If My.Settings.FrontPicZa1 <> "" Then DjPicbox1.Size = New Size(My.Settings.FrontPicZa1, My.Settings.FrontPicZb1)
+            If My.Settings.FrontPicX2 <> "" Then DjPicbox2.Location = New Point(My.Settings.FrontPicX2, My.Settings.FrontPicY2)
+            If My.Settings.FrontPicZa2 <> "" Then DjPicbox2.Size = New Size(My.Settings.FrontPicZa2, My.Settings.FrontPicZb2)
+            If My.Settings.FrontPicX3 <> "" Then DjPicbox3.Location = New Point(My.Settings.FrontPicX3, My.Settings.FrontPicY3)
+            If My.Settings.FrontPicZa3 <> "" Then DjPicbox3.Size = New Size(My.Settings.FrontPicZa3, My.Settings.FrontPicZb3)
+            If My.Settings.FrontPicX4 <> "" Then DjPicbox4.Location = New Point(My.Settings.FrontPicX4, My.Settings.FrontPicY4)
+            If My.Settings.FrontPicZa4 <> "" Then DjPicbox4.Size = New Size(My.Settings.FrontPicZa4, My.Settings.FrontPicZb4)
+            If My.Settings.FrontPicX5 <> "" Then DjPicbox5.Location = New Point(My.Settings.FrontPicX5, My.Settings.FrontPicY5)
+            If My.Settings.FrontPicZa5 <> "" Then DjPicbox5.Size = New Size(My.Settings.FrontPicZa5, My.Settings.FrontPicZb5)
+            If My.Settings.FrontPicX6 <> "" Then DjPicbox6.Location = New Point(My.Settings.FrontPicX6, My.Settings.FrontPicY6)
+            If My.Settings.FrontPicZa6 <> "" Then DjPicbox6.Size = New Size(My.Settings.FrontPicZa6, My.Settings.FrontPicZb6)
+            If My.Settings.FrontPicX7 <> "" Then DjPicbox7.Location = New Point(My.Settings.FrontPicX7, My.Settings.FrontPicY7)
+            If My.Settings.FrontPicZa7 <> "" Then DjPicbox7.Size = New Size(My.Settings.FrontPicZa7, My.Settings.FrontPicZb7)
+            If My.Settings.FrontPicX8 <> "" Then DjPicbox8.Location = New Point(My.Settings.FrontPicX8, My.Settings.FrontPicY8)
+            If My.Settings.FrontPicZa8 <> "" Then DjPicbox8.Size = New Size(My.Settings.FrontPicZa8, My.Settings.FrontPicZb8)
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class

@@ -187,6 +187,22 @@ Partial Public Class CPlayer
 
     End Sub
     ''' <summary>
+    ''' Gives the window back its normal size and lays the players and their lists out again in the
+    ''' saved view: the two-pane view when ConfPlayView2 holds "Active", the grid otherwise. Only
+    ''' players whose ViewReprod box is checked are placed.
+    ''' </summary>
+    Public Sub loadDifPlayersAndListsSizeSettings2()
+        Try
+            Me.Size = New System.Drawing.Size(874, 656)
+            If My.Settings.ConfPlayView2 = "Active" Then
+                twoplayerreprod()
+            Else
+                arranger()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
     ''' Applies the saved caption colours and fonts to MovingText1 to 8. Setting n always goes to
     ''' label n. No location is changed here.
     ''' </summary>

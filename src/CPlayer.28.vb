@@ -396,4 +396,311 @@ Partial Public Class CPlayer
 
 
     End Sub
+
+    ''' <summary>
+    ''' The same command set as TactCodePlay5 and TactCodePlay6, read from TAtextOptInput7 and
+    ''' answered into mTextInput7.
+    ''' </summary>
+    Sub TactCodePlay7()
+        Try
+            If TAPlayerOptInput1.Text = 1 Then
+                If TAtextOptInput7.Text = "1" = True Then
+                    Try
+                        player1()
+                        My.Forms.Menu.Unpause.Enabled = True
+                        cmplayer1.Visible = True
+                        Pause1.Visible = True
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "2" = True Then
+                    Try
+                        playselec1.Visible = True
+                        Timer1.Stop()
+                        Timer7.Stop()
+                        ProgressBar1.Value = 0
+                        PicQuick1.BackgroundImage = My.Resources.photo
+                        cmplayer1.URL = ""
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "3" = True Then
+                    Try
+                        If ChordsDJList1.Items.Count > 1 Then
+                            Try
+                                ChordsDJList1.SelectedIndex = +1 + ChordsDJList1.SelectedIndex
+                                cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
+                                cmplayer1.URL = ChordsDJList1.SelectedItem
+                                CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
+                                SelectionRunning.Text = ChordsDJList1.SelectedItem
+                                indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                            Catch
+                            End Try
+                        End If
+                    Catch ex As Exception
+                    End Try
+                ElseIf TAtextOptInput7.Text = "4" = True Then
+                    Try
+                        ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
+                        cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
+                        cmplayer1.URL = ChordsDJList1.SelectedItem
+                        CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
+                        SelectionRunning.Text = ChordsDJList1.SelectedItem
+                        indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "5" = True Then
+                    Try
+                        Timer25.Start()
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "6" = True Then
+                    Try
+                        Timer33.Start()
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "7" = True Then
+                    Try
+                        If cmplayer1.playState = WMPLib.WMPPlayState.wmppsStopped Then
+                        Else
+                            Unpause1.Visible = True
+                            cmplayer1.Ctlcontrols.pause()
+                        End If
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "8" = True Then
+                    Try
+                        TransitionList.Items.Clear()
+                        If ChordsDJList1.Items.Count = 0 Then
+                            Try
+                                OpenFileDialog1.Multiselect = True
+                                If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                                    OpenFileDialog1.Reset()
+                                    Exit Sub
+                                End If
+                                For Each mylist As String In OpenFileDialog1.FileNames
+                                    ChordsDJList1.Items.Add(mylist)
+                                Next mylist
+                                trackPlayer1Notplay.Text = ChordsDJList1.Items.Count
+                                trackPlayer1.Text = ChordsDJList1.Items.Count
+                                trackPlayer1Played.Text = 0
+                                TCount.Text = FormatNumber(ChordsDJList1.Items.Count, 0)
+                            Catch ex As Exception
+                            End Try
+                        Else
+                            TransitionList.Items.Clear()
+                            Try
+                                OpenFileDialog1.Multiselect = True
+                                If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                                    OpenFileDialog1.Reset()
+                                    Exit Sub
+                                End If
+                                For Each mylist As String In OpenFileDialog1.FileNames
+                                    ChordsDJList1.Items.Add(mylist)
+                                    TransitionList.Items.Add(mylist)
+                                Next mylist
+                                TCount.Text = FormatNumber(ChordsDJList1.Items.Count, 0)
+                                trackPlayer1Notplay.Text = (trackPlayer1Notplay.Text + TransitionList.Items.Count)
+                                trackPlayer1.Text = (trackPlayer1.Text + TransitionList.Items.Count)
+                            Catch ex As Exception
+                            End Try
+                        End If
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "9" = True Then
+                    Try
+                        mTextInput7.Text = SelectionRunning.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "10" = True Then
+                    Try
+                        mTextInput7.Text = indexingNum1.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "11" = True Then
+                    Try
+                        mTextInput7.Text = songMinleft1.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "12" = True Then
+                    Try
+                        mTextInput7.Text = fintimetxt.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "13" = True Then
+                    Try
+                        mTextInput7.Text = STimeLabel.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "14" = True Then
+                    Try
+                        mTextInput7.Text = DaTeLabel.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "15" = True Then
+                    Try
+                        mTextInput7.Text = TCount.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput7.Text = "16" = True Then
+                    Try
+                        mTextInput7.Text = Me.Text
+                    Catch
+                    End Try
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The same command set again, read from TAtextOptInput8 and answered into mTextInput8.
+    ''' </summary>
+    Sub TactCodePlay8()
+        Try
+            If TAPlayerOptInput1.Text = 1 Then
+                If TAtextOptInput8.Text = "1" = True Then
+                    Try
+                        player1()
+                        My.Forms.Menu.Unpause.Enabled = True
+                        cmplayer1.Visible = True
+                        Pause1.Visible = True
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "2" = True Then
+                    Try
+                        playselec1.Visible = True
+                        Timer1.Stop()
+                        Timer7.Stop()
+                        ProgressBar1.Value = 0
+                        PicQuick1.BackgroundImage = My.Resources.photo
+                        cmplayer1.URL = ""
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "3" = True Then
+                    Try
+                        If ChordsDJList1.Items.Count > 1 Then
+                            Try
+                                ChordsDJList1.SelectedIndex = +1 + ChordsDJList1.SelectedIndex
+                                cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
+                                cmplayer1.URL = ChordsDJList1.SelectedItem
+                                CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
+                                SelectionRunning.Text = ChordsDJList1.SelectedItem
+                                indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                            Catch
+                            End Try
+                        End If
+                    Catch ex As Exception
+                    End Try
+                ElseIf TAtextOptInput8.Text = "4" = True Then
+                    Try
+                        ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
+                        cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
+                        cmplayer1.URL = ChordsDJList1.SelectedItem
+                        CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
+                        SelectionRunning.Text = ChordsDJList1.SelectedItem
+                        indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "5" = True Then
+                    Try
+                        Timer25.Start()
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "6" = True Then
+                    Try
+                        Timer33.Start()
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "7" = True Then
+                    Try
+                        If cmplayer1.playState = WMPLib.WMPPlayState.wmppsStopped Then
+                        Else
+                            Unpause1.Visible = True
+                            cmplayer1.Ctlcontrols.pause()
+                        End If
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "8" = True Then
+                    Try
+                        TransitionList.Items.Clear()
+                        If ChordsDJList1.Items.Count = 0 Then
+                            Try
+                                OpenFileDialog1.Multiselect = True
+                                If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                                    OpenFileDialog1.Reset()
+                                    Exit Sub
+                                End If
+                                For Each mylist As String In OpenFileDialog1.FileNames
+                                    ChordsDJList1.Items.Add(mylist)
+                                Next mylist
+                                trackPlayer1Notplay.Text = ChordsDJList1.Items.Count
+                                trackPlayer1.Text = ChordsDJList1.Items.Count
+                                trackPlayer1Played.Text = 0
+                                TCount.Text = FormatNumber(ChordsDJList1.Items.Count, 0)
+                            Catch ex As Exception
+                            End Try
+                        Else
+                            TransitionList.Items.Clear()
+                            Try
+                                OpenFileDialog1.Multiselect = True
+                                If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                                    OpenFileDialog1.Reset()
+                                    Exit Sub
+                                End If
+                                For Each mylist As String In OpenFileDialog1.FileNames
+                                    ChordsDJList1.Items.Add(mylist)
+                                    TransitionList.Items.Add(mylist)
+                                Next mylist
+                                TCount.Text = FormatNumber(ChordsDJList1.Items.Count, 0)
+                                trackPlayer1Notplay.Text = (trackPlayer1Notplay.Text + TransitionList.Items.Count)
+                                trackPlayer1.Text = (trackPlayer1.Text + TransitionList.Items.Count)
+                            Catch ex As Exception
+                            End Try
+                        End If
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "9" = True Then
+                    Try
+                        mTextInput8.Text = SelectionRunning.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "10" = True Then
+                    Try
+                        mTextInput8.Text = indexingNum1.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "11" = True Then
+                    Try
+                        mTextInput8.Text = songMinleft1.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "12" = True Then
+                    Try
+                        mTextInput8.Text = fintimetxt.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "13" = True Then
+                    Try
+                        mTextInput8.Text = STimeLabel.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "14" = True Then
+                    Try
+                        mTextInput8.Text = DaTeLabel.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "15" = True Then
+                    Try
+                        mTextInput8.Text = TCount.Text
+                    Catch
+                    End Try
+                ElseIf TAtextOptInput8.Text = "16" = True Then
+                    Try
+                        mTextInput8.Text = Me.Text
+                    Catch
+                    End Try
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

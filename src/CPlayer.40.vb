@@ -62,7 +62,7 @@ Partial Public Class CPlayer
                 Pause1.Visible = True
 
 
-                If Player1.Visible = True Then
+                If My.Forms.Player1.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -96,7 +96,7 @@ Partial Public Class CPlayer
                             Pause1.Visible = True
 
 
-                            If Player1.Visible = True Then
+                            If My.Forms.Player1.Visible = True Then
                                 matchPlayersIcons()
                             End If
 
@@ -157,7 +157,7 @@ Partial Public Class CPlayer
                 playselec2.Visible = False
 
 
-                If Player2.Visible = True Then
+                If My.Forms.Player2.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -179,7 +179,7 @@ Partial Public Class CPlayer
                             playselec2.Visible = False
 
 
-                            If Player2.Visible = True Then
+                            If My.Forms.Player2.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             ' From deck 2 on, the volume comes from the deck's own TrackBar. As
@@ -220,7 +220,7 @@ Partial Public Class CPlayer
                 playselec3.Visible = False
 
 
-                If Player3.Visible = True Then
+                If My.Forms.Player3.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -243,7 +243,7 @@ Partial Public Class CPlayer
                             playselec3.Visible = False
 
 
-                            If Player3.Visible = True Then
+                            If My.Forms.Player3.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             cmplayer3.settings.volume = TrackBar3.Value
@@ -283,7 +283,7 @@ Partial Public Class CPlayer
                 playselec4.Visible = False
 
 
-                If Player4.Visible = True Then
+                If My.Forms.Player4.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -306,7 +306,7 @@ Partial Public Class CPlayer
                             playselec4.Visible = False
 
 
-                            If Player4.Visible = True Then
+                            If My.Forms.Player4.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             cmplayer4.settings.volume = TrackBar4.Value
@@ -345,7 +345,7 @@ Partial Public Class CPlayer
                 playselec5.Visible = False
 
 
-                If Player5.Visible = True Then
+                If My.Forms.Player5.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -368,7 +368,7 @@ Partial Public Class CPlayer
                             playselec5.Visible = False
 
 
-                            If Player5.Visible = True Then
+                            If My.Forms.Player5.Visible = True Then
                                 matchPlayersIcons()
                             End If
 
@@ -407,7 +407,7 @@ Partial Public Class CPlayer
                 playselec6.Visible = False
 
 
-                If Player6.Visible = True Then
+                If My.Forms.Player6.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -430,7 +430,7 @@ Partial Public Class CPlayer
                             playselec6.Visible = False
 
 
-                            If Player6.Visible = True Then
+                            If My.Forms.Player6.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             cmplayer6.settings.volume = TrackBar6.Value
@@ -468,7 +468,7 @@ Partial Public Class CPlayer
                 playselec7.Visible = False
 
 
-                If Player7.Visible = True Then
+                If My.Forms.Player7.Visible = True Then
                     matchPlayersIcons()
                 End If
 
@@ -491,7 +491,7 @@ Partial Public Class CPlayer
                             playselec7.Visible = False
 
 
-                            If Player7.Visible = True Then
+                            If My.Forms.Player7.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             cmplayer7.settings.volume = TrackBar7.Value

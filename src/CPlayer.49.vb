@@ -14,7 +14,7 @@ Partial Public Class CPlayer
         ' leaves the later sections and the playback check running on this tick.
         Try
             ' Icons are only synced while Player6 is visible.
-            If Player6.Visible = True Then
+            If My.Forms.Player6.Visible = True Then
                 matchPlayersIcons()
             End If
 
@@ -338,7 +338,7 @@ Partial Public Class CPlayer
                         player6()
                         Pause6.Visible = True
                         playselec6.Visible = False
-                        If Player6.Visible = True Then
+                        If My.Forms.Player6.Visible = True Then
                             matchPlayersIcons()
                         End If
                     End If
@@ -358,7 +358,7 @@ Partial Public Class CPlayer
                         If TCount6.Text > "0" Then
                             Pause6.Visible = True
                             playselec6.Visible = False
-                            If Player6.Visible = True Then
+                            If My.Forms.Player6.Visible = True Then
                                 matchPlayersIcons()
                             End If
                             ' Volume is set before the URL so the loaded track takes the slider
@@ -383,7 +383,7 @@ Partial Public Class CPlayer
                         player6()
                         Pause6.Visible = True
                         playselec6.Visible = False
-                        If Player6.Visible = True Then
+                        If My.Forms.Player6.Visible = True Then
                             matchPlayersIcons()
                         End If
                     Else
@@ -410,7 +410,7 @@ Partial Public Class CPlayer
                                             SoundFindCheckBox.CheckState = CheckState.Unchecked
                                             Pause6.Visible = True
                                             playselec6.Visible = False
-                                            If Player6.Visible = True Then
+                                            If My.Forms.Player6.Visible = True Then
                                                 matchPlayersIcons()
                                             End If
                                         Else
@@ -422,7 +422,7 @@ Partial Public Class CPlayer
                                             SoundFindCheckBox.CheckState = CheckState.Unchecked
                                             Pause6.Visible = True
                                             playselec6.Visible = False
-                                            If Player6.Visible = True Then
+                                            If My.Forms.Player6.Visible = True Then
                                                 matchPlayersIcons()
                                             End If
                                         End If
@@ -439,7 +439,7 @@ Partial Public Class CPlayer
                                 indexingNum1.Text = ChordsDJList6.SelectedIndex + 1
                                 Pause6.Visible = True
                                 playselec6.Visible = False
-                                If Player6.Visible = True Then
+                                If My.Forms.Player6.Visible = True Then
                                     matchPlayersIcons()
                                 End If
                             End If
@@ -455,7 +455,7 @@ Partial Public Class CPlayer
                                     Timer12.Start()
                                     Pause6.Visible = True
                                     playselec6.Visible = False
-                                    If Player6.Visible = True Then
+                                    If My.Forms.Player6.Visible = True Then
                                         matchPlayersIcons()
                                     End If
                                 End If
@@ -473,7 +473,7 @@ Partial Public Class CPlayer
                                 indexingNum1.Text = ChordsDJList6.SelectedIndex + 1
                                 Pause6.Visible = True
                                 playselec6.Visible = False
-                                If Player6.Visible = True Then
+                                If My.Forms.Player6.Visible = True Then
                                     matchPlayersIcons()
                                 End If
                             End If
@@ -497,7 +497,7 @@ Partial Public Class CPlayer
                     Timer12.Start()
                     Pause6.Visible = True
                     playselec6.Visible = False
-                    If Player6.Visible = True Then
+                    If My.Forms.Player6.Visible = True Then
                         matchPlayersIcons()
                     End If
                 End If
@@ -522,7 +522,7 @@ Partial Public Class CPlayer
                             player6()
                             Pause6.Visible = True
                             playselec6.Visible = False
-                            If Player6.Visible = True Then
+                            If My.Forms.Player6.Visible = True Then
                                 matchPlayersIcons()
                             End If
                         Else
@@ -536,7 +536,7 @@ Partial Public Class CPlayer
                                 Timer12.Start()
                                 Pause6.Visible = True
                                 playselec6.Visible = False
-                                If Player6.Visible = True Then
+                                If My.Forms.Player6.Visible = True Then
                                     matchPlayersIcons()
                                 End If
                             Else
@@ -544,7 +544,7 @@ Partial Public Class CPlayer
                                 ' restarts Timer6.
                                 Timer6.Stop()
                                 Timer12.Stop()
-                                If Player6.Visible = True Then
+                                If My.Forms.Player6.Visible = True Then
                                     matchPlayersIcons()
                                 End If
                             End If

@@ -36,7 +36,7 @@ Partial Public Class CPlayer
             ProgressBar1.Maximum = cmplayer1.currentMedia.duration
 
             If Scan.Visible = True Then Scan.NowPlayingDj.Text = ChordsDJList1.SelectedItem
-            If Player1.Visible = True Then matchPlayersIcons()
+            If My.Forms.Player1.Visible = True Then matchPlayersIcons()
 
             Try
 
@@ -151,11 +151,11 @@ Partial Public Class CPlayer
 
         Try
             cmplayer2.settings.volume = TrackBar2.Value
-            If Player2.Visible = True Then
+            If My.Forms.Player2.Visible = True Then
                 ' A value outside MainTrackBar's range throws and is swallowed, which leaves the
                 ' percent label unchanged.
-                Player2.MainTrackBar.Value = TrackBar2.Value
-                Player2.LabelOpacity.Text = "" & TrackBar2.Value & "%"
+                My.Forms.Player2.MainTrackBar.Value = TrackBar2.Value
+                My.Forms.Player2.LabelOpacity.Text = "" & TrackBar2.Value & "%"
             End If
 
         Catch
@@ -168,9 +168,9 @@ Partial Public Class CPlayer
     Public Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar3.Scroll
         Try
             cmplayer3.settings.volume = TrackBar3.Value
-            If Player3.Visible = True Then
-                Player3.MainTrackBar.Value = TrackBar3.Value
-                Player3.LabelOpacity.Text = "" & TrackBar3.Value & "%"
+            If My.Forms.Player3.Visible = True Then
+                My.Forms.Player3.MainTrackBar.Value = TrackBar3.Value
+                My.Forms.Player3.LabelOpacity.Text = "" & TrackBar3.Value & "%"
             End If
         Catch
         End Try
@@ -256,7 +256,7 @@ Partial Public Class CPlayer
             StiMe = cmplayer2.Ctlcontrols.currentPosition
             ProgressBar2.Value = cmplayer2.Ctlcontrols.currentPosition
             ProgressBar2.Maximum = cmplayer2.currentMedia.duration
-            If Player2.Visible = True Then matchPlayersIcons()
+            If My.Forms.Player2.Visible = True Then matchPlayersIcons()
 
             SongMaxSeconds2.Text = SmaxSeconds
             SongsCurrentStatus2.Text = StiMe
@@ -395,7 +395,7 @@ Partial Public Class CPlayer
             StiMe = cmplayer3.Ctlcontrols.currentPosition
             ProgressBar3.Value = cmplayer3.Ctlcontrols.currentPosition
             ProgressBar3.Maximum = cmplayer3.currentMedia.duration
-            If Player3.Visible = True Then matchPlayersIcons()
+            If My.Forms.Player3.Visible = True Then matchPlayersIcons()
 
             SongMaxSeconds3.Text = SmaxSeconds
             SongsCurrentStatus3.Text = StiMe

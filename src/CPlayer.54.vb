@@ -31,7 +31,7 @@ Partial Public Class CPlayer
             ProgressBar4.Maximum = cmplayer4.currentMedia.duration
 
             ' Icons are re-matched only while the deck 4 window is open.
-            If Player4.Visible = True Then
+            If My.Forms.Player4.Visible = True Then
 
                 matchPlayersIcons()
 
@@ -224,7 +224,7 @@ Partial Public Class CPlayer
             ProgressBar5.Maximum = cmplayer5.currentMedia.duration
 
 
-            If Player5.Visible = True Then
+            If My.Forms.Player5.Visible = True Then
 
                 matchPlayersIcons()
 
@@ -415,7 +415,7 @@ Partial Public Class CPlayer
             ProgressBar6.Maximum = cmplayer6.currentMedia.duration
 
 
-            If Player6.Visible = True Then
+            If My.Forms.Player6.Visible = True Then
 
                 matchPlayersIcons()
 
@@ -638,9 +638,9 @@ Partial Public Class CPlayer
 
             ' The open deck window mirrors the slider. A value outside MainTrackBar's range
             ' throws, and the Catch leaves the player volume already set.
-            If Player6.Visible = True Then
-                Player6.MainTrackBar.Value = TrackBar6.Value
-                Player6.LabelOpacity.Text = CStr(TrackBar6.Value) + "%"
+            If My.Forms.Player6.Visible = True Then
+                My.Forms.Player6.MainTrackBar.Value = TrackBar6.Value
+                My.Forms.Player6.LabelOpacity.Text = CStr(TrackBar6.Value) + "%"
             End If
 
 
@@ -657,9 +657,9 @@ Partial Public Class CPlayer
             ' The slider value goes straight to the Media Player volume, which takes 0 to 100.
             cmplayer7.settings.volume = TrackBar7.Value
 
-            If Player7.Visible = True Then
-                Player7.MainTrackBar.Value = TrackBar7.Value
-                Player7.LabelOpacity.Text = CStr(TrackBar7.Value) + "%"
+            If My.Forms.Player7.Visible = True Then
+                My.Forms.Player7.MainTrackBar.Value = TrackBar7.Value
+                My.Forms.Player7.LabelOpacity.Text = CStr(TrackBar7.Value) + "%"
             End If
 
         Catch ex As Exception

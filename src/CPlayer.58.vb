@@ -34,10 +34,10 @@ Partial Public Class CPlayer
             cmplayer4.URL = ""
             ' The main controls on Player4 are reset only while that form is visible. A hidden
             ' Player4 keeps its previous button state.
-            If Player4.Visible = True Then
-                Player4.MainUnpause.Visible = False
-                Player4.MainPause.Visible = False
-                Player4.MainPlay.Visible = True
+            If My.Forms.Player4.Visible = True Then
+                My.Forms.Player4.MainUnpause.Visible = False
+                My.Forms.Player4.MainPause.Visible = False
+                My.Forms.Player4.MainPlay.Visible = True
             Else : End If
         Catch : End Try
     End Sub

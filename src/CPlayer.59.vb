@@ -430,10 +430,10 @@ Partial Public Class CPlayer
             Me.DesignSoundPanel.BackgroundImage = My.Resources.bgroundBlack
 
 
-            Player1.BackColor = ColorDialog1.Color
-            Player1.AllowTransparency = True
-            Player2.BackColor = ColorDialog1.Color
-            Player2.AllowTransparency = True
+            My.Forms.Player1.BackColor = ColorDialog1.Color
+            My.Forms.Player1.AllowTransparency = True
+            My.Forms.Player2.BackColor = ColorDialog1.Color
+            My.Forms.Player2.AllowTransparency = True
             PlayerControl.BackColor = ColorDialog1.Color
             PlayerControl.AllowTransparency = True
             Me.GlobalfunctionsPanel.BackColor = ColorDialog1.Color
@@ -489,10 +489,10 @@ Partial Public Class CPlayer
             ChordsDJList7.BorderStyle = BorderStyle.FixedSingle
             ChordsDJList8.BorderStyle = BorderStyle.FixedSingle
 
-            Player1.BackColor = Color.Black
-            Player1.AllowTransparency = False
-            Player2.BackColor = Color.Black
-            Player2.AllowTransparency = False
+            My.Forms.Player1.BackColor = Color.Black
+            My.Forms.Player1.AllowTransparency = False
+            My.Forms.Player2.BackColor = Color.Black
+            My.Forms.Player2.AllowTransparency = False
             PlayerControl.BackColor = Color.Black
             PlayerControl.AllowTransparency = False
             Me.DesignSoundPanel.BackColor = Color.Black
@@ -549,10 +549,10 @@ Partial Public Class CPlayer
             CreatePic15.TrackBar1.Value -= Timer25.Interval
             ' The player volume follows the track bar value, so the bar's range bounds the volume.
             cmplayer1.settings.volume = (CreatePic15.TrackBar1.Value)
-            If Player1.Visible = True Then
-                Player1.MainTrackBar.Value = TrackBar1.Value()
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value()
                 ' The label shows one less than the bar value, so a value of 50 reads "49%".
-                Player1.LabelOpacity.Text = Player1.MainTrackBar.Value - 1 & "%"
+                My.Forms.Player1.LabelOpacity.Text = My.Forms.Player1.MainTrackBar.Value - 1 & "%"
 
             End If
             ' The fade ends here once the value reaches zero or less. Nothing else in these

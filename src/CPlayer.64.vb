@@ -15,12 +15,12 @@ Partial Public Class CPlayer
             Timer36.Interval = 1
             TrackBar4.Value += Timer36.Interval
             cmplayer4.settings.volume = TrackBar4.Value
-            If Player4.Visible = True Then
+            If My.Forms.Player4.Visible = True Then
                 ' Player4 follows the deck only while it is visible. A hidden window keeps its old
                 ' value until a tick runs after it is shown.
-                Player4.MainTrackBar.Value = TrackBar4.Value
+                My.Forms.Player4.MainTrackBar.Value = TrackBar4.Value
                 ' The label reads one above the track bar, so a value of 99 shows "100%".
-                Player4.LabelOpacity.Text = (Player4.MainTrackBar.Value + 1) & "%"
+                My.Forms.Player4.LabelOpacity.Text = (My.Forms.Player4.MainTrackBar.Value + 1) & "%"
             End If
             ' Stopping at 100 ends the fade. Without this the timer would keep ticking.
             If TrackBar4.Value >= 100 Then
@@ -39,9 +39,9 @@ Partial Public Class CPlayer
             Timer37.Interval = 1
             TrackBar5.Value += Timer37.Interval
             cmplayer5.settings.volume = TrackBar5.Value
-            If Player5.Visible = True Then
-                Player5.MainTrackBar.Value = TrackBar5.Value
-                Player5.LabelOpacity.Text = (Player5.MainTrackBar.Value + 1) & "%"
+            If My.Forms.Player5.Visible = True Then
+                My.Forms.Player5.MainTrackBar.Value = TrackBar5.Value
+                My.Forms.Player5.LabelOpacity.Text = (My.Forms.Player5.MainTrackBar.Value + 1) & "%"
             End If
             If TrackBar5.Value >= 100 Then
                 Timer37.Stop()
@@ -57,9 +57,9 @@ Partial Public Class CPlayer
             Timer38.Interval = 1
             TrackBar6.Value += Timer38.Interval
             cmplayer6.settings.volume = TrackBar6.Value
-            If Player6.Visible = True Then
-                Player6.MainTrackBar.Value = TrackBar6.Value
-                Player6.LabelOpacity.Text = (Player6.MainTrackBar.Value + 1) & "%"
+            If My.Forms.Player6.Visible = True Then
+                My.Forms.Player6.MainTrackBar.Value = TrackBar6.Value
+                My.Forms.Player6.LabelOpacity.Text = (My.Forms.Player6.MainTrackBar.Value + 1) & "%"
             End If
             If TrackBar6.Value >= 100 Then
                 Timer38.Stop()
@@ -75,9 +75,9 @@ Partial Public Class CPlayer
             Timer39.Interval = 1
             TrackBar7.Value += Timer39.Interval
             cmplayer7.settings.volume = TrackBar7.Value
-            If Player7.Visible = True Then
-                Player7.MainTrackBar.Value = TrackBar7.Value
-                Player7.LabelOpacity.Text = (Player7.MainTrackBar.Value + 1) & "%"
+            If My.Forms.Player7.Visible = True Then
+                My.Forms.Player7.MainTrackBar.Value = TrackBar7.Value
+                My.Forms.Player7.LabelOpacity.Text = (My.Forms.Player7.MainTrackBar.Value + 1) & "%"
             End If
             If TrackBar7.Value >= 100 Then
                 Timer39.Stop()

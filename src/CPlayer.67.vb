@@ -694,10 +694,10 @@ Partial Public Class CPlayer
             Pause2.Visible = True
             My.Forms.Menu.Unpause.Enabled = True
 
-            If Player2.Visible = True Then
-                Player2.MainUnpause.Visible = False
-                Player2.MainPlay.Visible = False
-                Player2.MainPause.Visible = True
+            If My.Forms.Player2.Visible = True Then
+                My.Forms.Player2.MainUnpause.Visible = False
+                My.Forms.Player2.MainPlay.Visible = False
+                My.Forms.Player2.MainPause.Visible = True
             End If
         Catch
 
@@ -708,10 +708,10 @@ Partial Public Class CPlayer
         Unpause3.Visible = False
         Pause3.Visible = True
 
-        If Player3.Visible = True Then
-            Player3.MainUnpause.Visible = False
-            Player3.MainPlay.Visible = False
-            Player3.MainPause.Visible = True
+        If My.Forms.Player3.Visible = True Then
+            My.Forms.Player3.MainUnpause.Visible = False
+            My.Forms.Player3.MainPlay.Visible = False
+            My.Forms.Player3.MainPause.Visible = True
         End If
     End Sub
     Sub Unpause4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unpause4.Click
@@ -719,10 +719,10 @@ Partial Public Class CPlayer
         Unpause4.Visible = False
         Pause4.Visible = True
 
-        If Player4.Visible = True Then
-            Player4.MainUnpause.Visible = False
-            Player4.MainPlay.Visible = False
-            Player4.MainPause.Visible = True
+        If My.Forms.Player4.Visible = True Then
+            My.Forms.Player4.MainUnpause.Visible = False
+            My.Forms.Player4.MainPlay.Visible = False
+            My.Forms.Player4.MainPause.Visible = True
         End If
     End Sub
     Sub Unpause5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unpause5.Click
@@ -730,30 +730,30 @@ Partial Public Class CPlayer
         Unpause5.Visible = False
         Pause5.Visible = True
 
-        If Player5.Visible = True Then
-            Player5.MainUnpause.Visible = False
-            Player5.MainPlay.Visible = False
-            Player5.MainPause.Visible = True
+        If My.Forms.Player5.Visible = True Then
+            My.Forms.Player5.MainUnpause.Visible = False
+            My.Forms.Player5.MainPlay.Visible = False
+            My.Forms.Player5.MainPause.Visible = True
         End If
     End Sub
     Sub Unpause6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unpause6.Click
         cmplayer6.Ctlcontrols.play()
         Unpause6.Visible = False
         Pause6.Visible = True
-        If Player6.Visible = True Then
-            Player6.MainUnpause.Visible = False
-            Player6.MainPlay.Visible = False
-            Player6.MainPause.Visible = True
+        If My.Forms.Player6.Visible = True Then
+            My.Forms.Player6.MainUnpause.Visible = False
+            My.Forms.Player6.MainPlay.Visible = False
+            My.Forms.Player6.MainPause.Visible = True
         End If
     End Sub
     Sub Unpause7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unpause7.Click
         cmplayer7.Ctlcontrols.play()
         Unpause7.Visible = False
         Pause7.Visible = True
-        If Player7.Visible = True Then
-            Player7.MainUnpause.Visible = False
-            Player7.MainPlay.Visible = False
-            Player7.MainPause.Visible = True
+        If My.Forms.Player7.Visible = True Then
+            My.Forms.Player7.MainUnpause.Visible = False
+            My.Forms.Player7.MainPlay.Visible = False
+            My.Forms.Player7.MainPause.Visible = True
         End If
     End Sub
     Sub Unpause8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Unpause8.Click
@@ -779,10 +779,10 @@ Partial Public Class CPlayer
             End If
             Unpause2.Visible = True
             cmplayer2.Ctlcontrols.pause()
-            If Player2.Visible = True Then
-                Player2.MainUnpause.Visible = True
-                Player2.MainPlay.Visible = False
-                Player2.MainPause.Visible = False
+            If My.Forms.Player2.Visible = True Then
+                My.Forms.Player2.MainUnpause.Visible = True
+                My.Forms.Player2.MainPlay.Visible = False
+                My.Forms.Player2.MainPause.Visible = False
             End If
         Catch
 
@@ -795,10 +795,10 @@ Partial Public Class CPlayer
             End If
             Unpause3.Visible = True
             cmplayer3.Ctlcontrols.pause()
-            If Player3.Visible = True Then
-                Player3.MainUnpause.Visible = True
-                Player3.MainPlay.Visible = False
-                Player3.MainPause.Visible = False
+            If My.Forms.Player3.Visible = True Then
+                My.Forms.Player3.MainUnpause.Visible = True
+                My.Forms.Player3.MainPlay.Visible = False
+                My.Forms.Player3.MainPause.Visible = False
             End If
         Catch
 
@@ -811,10 +811,10 @@ Partial Public Class CPlayer
             End If
             Unpause4.Visible = True
             cmplayer4.Ctlcontrols.pause()
-            If Player4.Visible = True Then
-                Player4.MainUnpause.Visible = True
-                Player4.MainPlay.Visible = False
-                Player4.MainPause.Visible = False
+            If My.Forms.Player4.Visible = True Then
+                My.Forms.Player4.MainUnpause.Visible = True
+                My.Forms.Player4.MainPlay.Visible = False
+                My.Forms.Player4.MainPause.Visible = False
             End If
         Catch
 

@@ -20,11 +20,11 @@ Partial Public Class CPlayer
             cmplayer5.Ctlcontrols.pause()
             ' The main player window's buttons are switched only while that window is visible; a
             ' hidden window keeps its buttons unchanged.
-            If Player5.Visible = True Then
+            If My.Forms.Player5.Visible = True Then
 
-                Player5.MainUnpause.Visible = True
-                Player5.MainPlay.Visible = False
-                Player5.MainPause.Visible = False
+                My.Forms.Player5.MainUnpause.Visible = True
+                My.Forms.Player5.MainPlay.Visible = False
+                My.Forms.Player5.MainPause.Visible = False
 
             End If
         Catch
@@ -39,11 +39,11 @@ Partial Public Class CPlayer
             End If
             Unpause6.Visible = True
             cmplayer6.Ctlcontrols.pause()
-            If Player6.Visible = True Then
+            If My.Forms.Player6.Visible = True Then
 
-                Player6.MainUnpause.Visible = True
-                Player6.MainPlay.Visible = False
-                Player6.MainPause.Visible = False
+                My.Forms.Player6.MainUnpause.Visible = True
+                My.Forms.Player6.MainPlay.Visible = False
+                My.Forms.Player6.MainPause.Visible = False
 
             End If
         Catch
@@ -58,11 +58,11 @@ Partial Public Class CPlayer
             End If
             Unpause7.Visible = True
             cmplayer7.Ctlcontrols.pause()
-            If Player7.Visible = True Then
+            If My.Forms.Player7.Visible = True Then
 
-                Player7.MainUnpause.Visible = True
-                Player7.MainPlay.Visible = False
-                Player7.MainPause.Visible = False
+                My.Forms.Player7.MainUnpause.Visible = True
+                My.Forms.Player7.MainPlay.Visible = False
+                My.Forms.Player7.MainPause.Visible = False
 
             End If
         Catch

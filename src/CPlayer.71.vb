@@ -13,6 +13,25 @@ Partial Public Class CPlayer
 #Region "Mouse"
     Public Const MOUSEEVENTF_MIDDLEDOWN As Integer = &H20
     Public Const MOUSEEVENTF_MIDDLEUP As Integer = &H40
+    Public Const MOUSEEVENTF_LEFTDOWN As Integer = &H2
+    Public Const MOUSEEVENTF_LEFTUP As Integer = &H4
+    Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer)
+
+    ''' <summary>
+    ''' One left click (down and up) where the cursor stands.
+    ''' </summary>
+    Sub RightDown()
+        mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
+        mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Two left clicks where the cursor stands.
+    ''' </summary>
+    Sub GenRigthDown()
+        RightDown()
+        RightDown()
+    End Sub
 #End Region
 #Region "Playerview 3"
     ''' <summary>

@@ -318,7 +318,7 @@ Public Class CreatePic18
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         cplayer.Unpause1.Enabled = True
                         cplayer.player1()
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         cplayer.Unpause1.Enabled = True
                         cplayer.Unpause1.Visible = False
                         cplayer.backselec1.Enabled = True

@@ -585,4 +585,32 @@ Partial Public Class CreatePic5
 
     End Sub
 
+    ''' <summary>
+    ''' Loads category B3 into the twenty link lists, one file per list, through Scan's numbered
+    ''' readers; each reader also shows its list's count. The first file is the url given.
+    ''' </summary>
+    Public Sub ReturnTextFromURLCatB3(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
+        Scan.ReturnTextFromURL(url, skipBlankLines)
+        Scan.ReturnTextFromURL2("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3bLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL3("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3cLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL4("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3dLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL5("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3eLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL6("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3fLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL7("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3gLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL8("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3hLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL9("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3iLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL10("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3jLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL11("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3kLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL12("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3lLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL13("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3mLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL14("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3nLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL15("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3oLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL16("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3pLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL17("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3qLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL18("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3rLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL19("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3sLINKS.txt", skipBlankLines)
+        Scan.ReturnTextFromURL20("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3tLINKS.txt", skipBlankLines)
+        Scan.TransferPiclistboxLbQty.Text = Scan.TransferGroupBox.Items.Count
+    End Sub
+
 End Class

@@ -486,6 +486,77 @@ Partial Public Class CreatePic5
     End Sub
 
     ''' <summary>
+    ''' Buttons 1 to 30 and 31 to 60 sit in two panels, and checking a button clears only the
+    ''' others in its own panel. radioOff clears the second panel after a choice in the first, and
+    ''' radioOff2 clears the first panel after a choice in the second.
+    ''' </summary>
+    Sub radioOff()
+        RadioButton31.Checked = False
+        RadioButton32.Checked = False
+        RadioButton33.Checked = False
+        RadioButton34.Checked = False
+        RadioButton35.Checked = False
+        RadioButton36.Checked = False
+        RadioButton37.Checked = False
+        RadioButton38.Checked = False
+        RadioButton39.Checked = False
+        RadioButton40.Checked = False
+        RadioButton41.Checked = False
+        RadioButton42.Checked = False
+        RadioButton43.Checked = False
+        RadioButton44.Checked = False
+        RadioButton45.Checked = False
+        RadioButton46.Checked = False
+        RadioButton47.Checked = False
+        RadioButton48.Checked = False
+        RadioButton49.Checked = False
+        RadioButton50.Checked = False
+        RadioButton51.Checked = False
+        RadioButton52.Checked = False
+        RadioButton53.Checked = False
+        RadioButton54.Checked = False
+        RadioButton55.Checked = False
+        RadioButton56.Checked = False
+        RadioButton57.Checked = False
+        RadioButton58.Checked = False
+        RadioButton59.Checked = False
+        RadioButton60.Checked = False
+    End Sub
+
+    Sub radioOff2()
+        RadioButton1.Checked = False
+        RadioButton2.Checked = False
+        RadioButton3.Checked = False
+        RadioButton4.Checked = False
+        RadioButton5.Checked = False
+        RadioButton6.Checked = False
+        RadioButton7.Checked = False
+        RadioButton8.Checked = False
+        RadioButton9.Checked = False
+        RadioButton10.Checked = False
+        RadioButton11.Checked = False
+        RadioButton12.Checked = False
+        RadioButton13.Checked = False
+        RadioButton14.Checked = False
+        RadioButton15.Checked = False
+        RadioButton16.Checked = False
+        RadioButton17.Checked = False
+        RadioButton18.Checked = False
+        RadioButton19.Checked = False
+        RadioButton20.Checked = False
+        RadioButton21.Checked = False
+        RadioButton22.Checked = False
+        RadioButton23.Checked = False
+        RadioButton24.Checked = False
+        RadioButton25.Checked = False
+        RadioButton26.Checked = False
+        RadioButton27.Checked = False
+        RadioButton28.Checked = False
+        RadioButton29.Checked = False
+        RadioButton30.Checked = False
+    End Sub
+
+    ''' <summary>
     ''' Restores the tools window to normal size. This does not show it if it is hidden;
     ''' OpenTools_Click does both.
     ''' </summary>

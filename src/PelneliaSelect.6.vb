@@ -22,7 +22,7 @@ Partial Public Class PelneliaSelect
                     ' The setting is cleared but not saved here.
                     My.Settings.LoadScreen = Nothing
                     CPlayer.Close()
-                    Menu.Close()
+                    My.Forms.Menu.Close()
                 Catch
                 End Try
             End If
@@ -66,7 +66,7 @@ Partial Public Class PelneliaSelect
                             CPlayer.Unpause1.Visible = False
                             CPlayer.backselec1.Enabled = True
                             CPlayer.fowardselec1.Enabled = True
-                            Menu.Unpause.Enabled = True
+                            My.Forms.Menu.Unpause.Enabled = True
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
@@ -94,7 +94,7 @@ Partial Public Class PelneliaSelect
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
                         CPlayer.fowardselec1.Enabled = True
-                        Menu.Unpause.Enabled = True
+                        My.Forms.Menu.Unpause.Enabled = True
                         CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                         CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                         CPlayer.TCount.Text = CPlayer.ChordsDJList1.Items.Count
@@ -117,7 +117,7 @@ Partial Public Class PelneliaSelect
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
                         CPlayer.fowardselec1.Enabled = True
-                        Menu.Unpause.Enabled = True
+                        My.Forms.Menu.Unpause.Enabled = True
                         CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                         CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                         CPlayer.TCount.Text = FormatNumber(CStr(CPlayer.ChordsDJList1.Items.Count), 0)
@@ -151,7 +151,7 @@ Partial Public Class PelneliaSelect
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
                         CPlayer.fowardselec1.Enabled = True
-                        Menu.Unpause.Enabled = True
+                        My.Forms.Menu.Unpause.Enabled = True
                     End If
                 Catch
                 End Try
@@ -180,12 +180,12 @@ Partial Public Class PelneliaSelect
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
                         CPlayer.fowardselec1.Enabled = True
-                        Menu.Unpause.Enabled = True
+                        My.Forms.Menu.Unpause.Enabled = True
                         CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                         CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                     Catch
@@ -224,7 +224,7 @@ Partial Public Class PelneliaSelect
                     CPlayer.Unpause1.Visible = False
                     CPlayer.backselec1.Enabled = True
                     CPlayer.fowardselec1.Enabled = True
-                    Menu.Unpause.Enabled = True
+                    My.Forms.Menu.Unpause.Enabled = True
 
                 Catch
                 End Try
@@ -247,7 +247,7 @@ Partial Public Class PelneliaSelect
                                 CPlayer.Unpause1.Visible = False
                                 CPlayer.backselec1.Enabled = True
                                 CPlayer.fowardselec1.Enabled = True
-                                Menu.Unpause.Enabled = True
+                                My.Forms.Menu.Unpause.Enabled = True
                                 CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                                 CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                             Catch

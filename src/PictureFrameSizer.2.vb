@@ -375,4 +375,62 @@ Partial Public Class PictureFrameSizer
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Gives the four inner panels of the frame window numbered in PicOptionColor one new random
+    ''' colour. The timers of the automatic frame colour pick that number from the visible windows.
+    ''' CreatePic25 has no inner panels and is left as it is.
+    ''' </summary>
+    Public Sub automcolorchng()
+        Try
+            Dim rnd As New Random
+            Dim clr As Color = Color.FromArgb(rnd.Next(256), rnd.Next(256), rnd.Next(256))
+            If PicOptionColor.Text = "1" Then CreatePic1.Panel1.BackColor = clr : CreatePic1.Panel2.BackColor = clr : CreatePic1.Panel3.BackColor = clr : CreatePic1.Panel4.BackColor = clr
+            If PicOptionColor.Text = "2" Then CreatePic2.Panel1.BackColor = clr : CreatePic2.Panel2.BackColor = clr : CreatePic2.Panel3.BackColor = clr : CreatePic2.Panel4.BackColor = clr
+            If PicOptionColor.Text = "3" Then CreatePic3.Panel1.BackColor = clr : CreatePic3.Panel2.BackColor = clr : CreatePic3.Panel3.BackColor = clr : CreatePic3.Panel4.BackColor = clr
+            If PicOptionColor.Text = "4" Then CreatePic4.Panel1.BackColor = clr : CreatePic4.Panel2.BackColor = clr : CreatePic4.Panel3.BackColor = clr : CreatePic4.Panel4.BackColor = clr
+            If PicOptionColor.Text = "5" Then CreatePic5.Panel1.BackColor = clr : CreatePic5.Panel2.BackColor = clr : CreatePic5.Panel3.BackColor = clr : CreatePic5.Panel4.BackColor = clr
+            If PicOptionColor.Text = "6" Then CreatePic6.Panel1.BackColor = clr : CreatePic6.Panel2.BackColor = clr : CreatePic6.Panel3.BackColor = clr : CreatePic6.Panel4.BackColor = clr
+            If PicOptionColor.Text = "7" Then CreatePic7.Panel1.BackColor = clr : CreatePic7.Panel2.BackColor = clr : CreatePic7.Panel3.BackColor = clr : CreatePic7.Panel4.BackColor = clr
+            If PicOptionColor.Text = "8" Then CreatePic8.Panel1.BackColor = clr : CreatePic8.Panel2.BackColor = clr : CreatePic8.Panel3.BackColor = clr : CreatePic8.Panel4.BackColor = clr
+            If PicOptionColor.Text = "9" Then CreatePic9.Panel1.BackColor = clr : CreatePic9.Panel2.BackColor = clr : CreatePic9.Panel3.BackColor = clr : CreatePic9.Panel4.BackColor = clr
+            If PicOptionColor.Text = "10" Then PLAYLISTCOLOR.Panel1.BackColor = clr : PLAYLISTCOLOR.Panel2.BackColor = clr : PLAYLISTCOLOR.Panel3.BackColor = clr : PLAYLISTCOLOR.Panel4.BackColor = clr
+            If PicOptionColor.Text = "11" Then CreatePic11.Panel1.BackColor = clr : CreatePic11.Panel2.BackColor = clr : CreatePic11.Panel3.BackColor = clr : CreatePic11.Panel4.BackColor = clr
+            If PicOptionColor.Text = "12" Then CreatePic12.Panel1.BackColor = clr : CreatePic12.Panel2.BackColor = clr : CreatePic12.Panel3.BackColor = clr : CreatePic12.Panel4.BackColor = clr
+            If PicOptionColor.Text = "13" Then CreatePic13.Panel1.BackColor = clr : CreatePic13.Panel2.BackColor = clr : CreatePic13.Panel3.BackColor = clr : CreatePic13.Panel4.BackColor = clr
+            If PicOptionColor.Text = "14" Then CreatePic14.Panel1.BackColor = clr : CreatePic14.Panel2.BackColor = clr : CreatePic14.Panel3.BackColor = clr : CreatePic14.Panel4.BackColor = clr
+            If PicOptionColor.Text = "15" Then CreatePic15.Panel1.BackColor = clr : CreatePic15.Panel2.BackColor = clr : CreatePic15.Panel3.BackColor = clr : CreatePic15.Panel4.BackColor = clr
+            If PicOptionColor.Text = "16" Then CreatePic16.Panel1.BackColor = clr : CreatePic16.Panel2.BackColor = clr : CreatePic16.Panel3.BackColor = clr : CreatePic16.Panel4.BackColor = clr
+            If PicOptionColor.Text = "17" Then CreatePic17.Panel1.BackColor = clr : CreatePic17.Panel2.BackColor = clr : CreatePic17.Panel3.BackColor = clr : CreatePic17.Panel4.BackColor = clr
+            If PicOptionColor.Text = "18" Then CreatePic18.Panel1.BackColor = clr : CreatePic18.Panel2.BackColor = clr : CreatePic18.Panel3.BackColor = clr : CreatePic18.Panel4.BackColor = clr
+            If PicOptionColor.Text = "19" Then CreatePic19.Panel1.BackColor = clr : CreatePic19.Panel2.BackColor = clr : CreatePic19.Panel3.BackColor = clr : CreatePic19.Panel4.BackColor = clr
+            If PicOptionColor.Text = "20" Then CreatePic20.Panel1.BackColor = clr : CreatePic20.Panel2.BackColor = clr : CreatePic20.Panel3.BackColor = clr : CreatePic20.Panel4.BackColor = clr
+            If PicOptionColor.Text = "21" Then CreatePic21.Panel1.BackColor = clr : CreatePic21.Panel2.BackColor = clr : CreatePic21.Panel3.BackColor = clr : CreatePic21.Panel4.BackColor = clr
+            If PicOptionColor.Text = "22" Then CreatePic22.Panel1.BackColor = clr : CreatePic22.Panel2.BackColor = clr : CreatePic22.Panel3.BackColor = clr : CreatePic22.Panel4.BackColor = clr
+            If PicOptionColor.Text = "23" Then CreatePic23.Panel1.BackColor = clr : CreatePic23.Panel2.BackColor = clr : CreatePic23.Panel3.BackColor = clr : CreatePic23.Panel4.BackColor = clr
+            If PicOptionColor.Text = "24" Then CreatePic24.Panel1.BackColor = clr : CreatePic24.Panel2.BackColor = clr : CreatePic24.Panel3.BackColor = clr : CreatePic24.Panel4.BackColor = clr
+            If PicOptionColor.Text = "26" Then CreatePic26.Panel1.BackColor = clr : CreatePic26.Panel2.BackColor = clr : CreatePic26.Panel3.BackColor = clr : CreatePic26.Panel4.BackColor = clr
+            If PicOptionColor.Text = "27" Then FOOD.Panel1.BackColor = clr : FOOD.Panel2.BackColor = clr : FOOD.Panel3.BackColor = clr : FOOD.Panel4.BackColor = clr
+            If PicOptionColor.Text = "28" Then NEWS.Panel1.BackColor = clr : NEWS.Panel2.BackColor = clr : NEWS.Panel3.BackColor = clr : NEWS.Panel4.BackColor = clr
+            If PicOptionColor.Text = "29" Then ANIMALS.Panel1.BackColor = clr : ANIMALS.Panel2.BackColor = clr : ANIMALS.Panel3.BackColor = clr : ANIMALS.Panel4.BackColor = clr
+            If PicOptionColor.Text = "30" Then Msg.Panel1.BackColor = clr : Msg.Panel2.BackColor = clr : Msg.Panel3.BackColor = clr : Msg.Panel4.BackColor = clr
+            If PicOptionColor.Text = "31" Then ViewSelector.Panel1.BackColor = clr : ViewSelector.Panel2.BackColor = clr : ViewSelector.Panel3.BackColor = clr : ViewSelector.Panel4.BackColor = clr
+            If PicOptionColor.Text = "32" Then BIBLE.Panel1.BackColor = clr : BIBLE.Panel2.BackColor = clr : BIBLE.Panel3.BackColor = clr : BIBLE.Panel4.BackColor = clr
+            If PicOptionColor.Text = "33" Then TimeConfig.Panel1.BackColor = clr : TimeConfig.Panel2.BackColor = clr : TimeConfig.Panel3.BackColor = clr : TimeConfig.Panel4.BackColor = clr
+            If PicOptionColor.Text = "34" Then EDUCATION.Panel1.BackColor = clr : EDUCATION.Panel2.BackColor = clr : EDUCATION.Panel3.BackColor = clr : EDUCATION.Panel4.BackColor = clr
+            If PicOptionColor.Text = "35" Then SPORTS.Panel1.BackColor = clr : SPORTS.Panel2.BackColor = clr : SPORTS.Panel3.BackColor = clr : SPORTS.Panel4.BackColor = clr
+            If PicOptionColor.Text = "36" Then REVERSEPLAYER.Panel1.BackColor = clr : REVERSEPLAYER.Panel2.BackColor = clr : REVERSEPLAYER.Panel3.BackColor = clr : REVERSEPLAYER.Panel4.BackColor = clr
+            If PicOptionColor.Text = "37" Then FOWARDPLAYER.Panel1.BackColor = clr : FOWARDPLAYER.Panel2.BackColor = clr : FOWARDPLAYER.Panel3.BackColor = clr : FOWARDPLAYER.Panel4.BackColor = clr
+            If PicOptionColor.Text = "38" Then STOPLAYER.Panel1.BackColor = clr : STOPLAYER.Panel2.BackColor = clr : STOPLAYER.Panel3.BackColor = clr : STOPLAYER.Panel4.BackColor = clr
+            If PicOptionColor.Text = "39" Then PLAY.Panel1.BackColor = clr : PLAY.Panel2.BackColor = clr : PLAY.Panel3.BackColor = clr : PLAY.Panel4.BackColor = clr
+            If PicOptionColor.Text = "40" Then PelneliaRunner.Panel1.BackColor = clr : PelneliaRunner.Panel2.BackColor = clr : PelneliaRunner.Panel3.BackColor = clr : PelneliaRunner.Panel4.BackColor = clr
+            If PicOptionColor.Text = "41" Then SocialMedias.Panel1.BackColor = clr : SocialMedias.Panel2.BackColor = clr : SocialMedias.Panel3.BackColor = clr : SocialMedias.Panel4.BackColor = clr
+            If PicOptionColor.Text = "42" Then VoiceWidget.Panel1.BackColor = clr : VoiceWidget.Panel2.BackColor = clr : VoiceWidget.Panel3.BackColor = clr : VoiceWidget.Panel4.BackColor = clr
+            If PicOptionColor.Text = "43" Then MediaLinksLogo.Panel1.BackColor = clr : MediaLinksLogo.Panel2.BackColor = clr : MediaLinksLogo.Panel3.BackColor = clr : MediaLinksLogo.Panel4.BackColor = clr
+            If PicOptionColor.Text = "44" Then AlronexLogo.Panel1.BackColor = clr : AlronexLogo.Panel2.BackColor = clr : AlronexLogo.Panel3.BackColor = clr : AlronexLogo.Panel4.BackColor = clr
+            If PicOptionColor.Text = "45" Then LornerixLogo.Panel1.BackColor = clr : LornerixLogo.Panel2.BackColor = clr : LornerixLogo.Panel3.BackColor = clr : LornerixLogo.Panel4.BackColor = clr
+            If PicOptionColor.Text = "46" Then FaceCMLogo.Panel1.BackColor = clr : FaceCMLogo.Panel2.BackColor = clr : FaceCMLogo.Panel3.BackColor = clr : FaceCMLogo.Panel4.BackColor = clr
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class

@@ -235,7 +235,7 @@ Partial Public Class Scan
 
 
                         CPlayer.player1()
-                        My.Forms.cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
 
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False

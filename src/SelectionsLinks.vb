@@ -380,7 +380,7 @@ Public Class SelectionsLinks
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
 
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
