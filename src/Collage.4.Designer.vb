@@ -136,7 +136,7 @@ Partial Class collage
         Me.PictureListBox12.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox12.Name = "PictureListBox12"
         Me.PictureListBox12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox12.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox12.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox12.TabIndex = 11
         Me.ToolTip1.SetToolTip(Me.PictureListBox12, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewe" & _
                 "d on Picture Frame 4." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 4.")
@@ -395,7 +395,7 @@ Partial Class collage
         Me.PictureListBox13.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox13.Name = "PictureListBox13"
         Me.PictureListBox13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox13.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox13.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox13.TabIndex = 14
         Me.ToolTip1.SetToolTip(Me.PictureListBox13, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewe" & _
                 "d on Picture Frame 5." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 5.")
@@ -656,7 +656,7 @@ Partial Class collage
         Me.PictureListBox14.Location = New System.Drawing.Point(175, 15)
         Me.PictureListBox14.Name = "PictureListBox14"
         Me.PictureListBox14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox14.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox14.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox14.TabIndex = 0
         Me.ToolTip1.SetToolTip(Me.PictureListBox14, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewe" & _
                 "d on Picture Frame 6." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 6.")
@@ -917,7 +917,7 @@ Partial Class collage
         Me.PictureListBox15.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox15.Name = "PictureListBox15"
         Me.PictureListBox15.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox15.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox15.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox15.TabIndex = 19
         Me.ToolTip1.SetToolTip(Me.PictureListBox15, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewe" & _
                 "d on Picture Frame 7." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 7.")

@@ -123,7 +123,7 @@ Partial Class collage
         Me.PictureListBox6.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox6.Name = "PictureListBox6"
         Me.PictureListBox6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox6.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox6.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox6.TabIndex = 0
         Me.ToolTip1.SetToolTip(Me.PictureListBox6, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "View" & _
                 "ed on Picture Frame 6." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 6.")
@@ -381,7 +381,7 @@ Partial Class collage
         Me.PictureListBox7.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox7.Name = "PictureListBox7"
         Me.PictureListBox7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox7.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox7.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox7.TabIndex = 19
         Me.ToolTip1.SetToolTip(Me.PictureListBox7, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "View" & _
                 "ed on Picture Frame 7." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 7.")
@@ -639,7 +639,7 @@ Partial Class collage
         Me.PictureListBox8.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox8.Name = "PictureListBox8"
         Me.PictureListBox8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox8.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox8.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox8.TabIndex = 22
         Me.ToolTip1.SetToolTip(Me.PictureListBox8, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "View" & _
                 "ed on Picture Frame 8." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 8.")

@@ -282,7 +282,7 @@ Partial Class collage
         Me.PictureListBox9.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox9.Name = "PictureListBox9"
         Me.PictureListBox9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox9.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox9.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox9.TabIndex = 2
         Me.ToolTip1.SetToolTip(Me.PictureListBox9, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed on Pictur" & _
                 "e Frame 1." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 1.")
@@ -553,7 +553,7 @@ Partial Class collage
         Me.PictureListBox10.Location = New System.Drawing.Point(175, 15)
         Me.PictureListBox10.Name = "PictureListBox10"
         Me.PictureListBox10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox10.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox10.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox10.TabIndex = 5
         Me.ToolTip1.SetToolTip(Me.PictureListBox10, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed on Pictur" & _
                 "e Frame 2." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 2.")
@@ -826,7 +826,7 @@ Partial Class collage
         Me.PictureListBox11.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox11.Name = "PictureListBox11"
         Me.PictureListBox11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox11.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox11.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox11.TabIndex = 8
         Me.ToolTip1.SetToolTip(Me.PictureListBox11, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed on Pictur" & _
                 "e Frame 3." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía 3.")

@@ -177,7 +177,7 @@ Partial Class collage
         Me.PictureListBox16.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox16.Name = "PictureListBox16"
         Me.PictureListBox16.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox16.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox16.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox16.TabIndex = 22
         Me.ToolTip1.SetToolTip(Me.PictureListBox16, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografia" & _
                 "s." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed" & _
@@ -1120,7 +1120,7 @@ Partial Class collage
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
-        Me.ClientSize = New System.Drawing.Size(244, 0)
+        Me.ClientSize = New System.Drawing.Size(1284, 664)
         Me.Controls.Add(Me.ConfigPanel)
         Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Panel4)

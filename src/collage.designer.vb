@@ -111,7 +111,7 @@ Partial Class collage
         Me.PictureListBox2.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox2.Name = "PictureListBox2"
         Me.PictureListBox2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox2.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox2.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox2.TabIndex = 5
         Me.ToolTip1.SetToolTip(Me.PictureListBox2, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed o" & _
                 "n Picture Frame 2." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía " & _
@@ -376,7 +376,7 @@ Partial Class collage
         Me.PictureListBox3.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox3.Name = "PictureListBox3"
         Me.PictureListBox3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox3.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox3.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox3.TabIndex = 8
         Me.ToolTip1.SetToolTip(Me.PictureListBox3, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed o" & _
                 "n Picture Frame 3." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía " & _
@@ -641,7 +641,7 @@ Partial Class collage
         Me.PictureListBox4.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox4.Name = "PictureListBox4"
         Me.PictureListBox4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox4.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox4.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox4.TabIndex = 11
         Me.ToolTip1.SetToolTip(Me.PictureListBox4, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed o" & _
                 "n Picture Frame 4." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía " & _
@@ -906,7 +906,7 @@ Partial Class collage
         Me.PictureListBox5.Location = New System.Drawing.Point(176, 15)
         Me.PictureListBox5.Name = "PictureListBox5"
         Me.PictureListBox5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.PictureListBox5.Size = New System.Drawing.Size(616, 41)
+        Me.PictureListBox5.Size = New System.Drawing.Size(330, 41)
         Me.PictureListBox5.TabIndex = 14
         Me.ToolTip1.SetToolTip(Me.PictureListBox5, "Enter Picture Selections." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Entrar Selecciones de Fotografias." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Viewed o" & _
                 "n Picture Frame 5." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Se visualizarán en el Cuadro de Fotografía " & _
