@@ -10,4 +10,4 @@ printf '#!/bin/sh\necho "shutdown $*" >> "%s/shutdown.log"\n' "$safe" > "$safe/s
 chmod +x "$safe/shutdown"
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' | head -1)
 PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" \
-  xvfb-run -a mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -parallel none "$@"
+  xvfb-run -a mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -noappdomain -parallel none "$@"
