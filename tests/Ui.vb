@@ -35,7 +35,25 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New TargetInvocationException(failure)
     End Sub
 
+    ' Modal windows of Windows Forms itself (message boxes, file, colour and font dialogs) are
+    ' answered by a timer that runs inside their modal loop: each gets Answer and its texts are
+    ' kept in Shown, so a test can see what the program said.
+    Public Answer As DialogResult = DialogResult.OK
+    Public ReadOnly Shown As New List(Of String)
+
+    Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Shown.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
     Private Sub Loop_()
+        Dim answerer As New System.Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
+        AddHandler answerer.Tick, AddressOf Answerer_Tick
         For Each item In Work.GetConsumingEnumerable()
             item()
             Application.DoEvents()
