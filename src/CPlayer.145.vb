@@ -279,7 +279,7 @@ Partial Public Class CPlayer
 
 
     Private Sub ElimNateAllSelec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
-        ElimNateAllSelec.Click
+        ElimNateAllSelec.Click, ClearPlaylist.Click
         Try
             ChordsDJList1.Items.Clear()
 

@@ -603,5 +603,100 @@ Partial Public Class CPlayer
         Catch ex As Exception
         End Try
     End Sub
-
+    Private Sub PlayerGroup1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup1.MouseMove, playergrpcontrls.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup1.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup2.MouseMove, playergrpcontrls2.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup2.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup3.MouseMove, playergrpcontrls3.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup3.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup4.MouseMove, playergrpcontrls4.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup4.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup5.MouseMove, playergrpcontrls5.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup5.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup6.MouseMove, playergrpcontrls6.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup6.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup7.MouseMove, playergrpcontrls7.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup7.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
+    Private Sub PlayerGroup8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup8.MouseMove, playergrpcontrls8.MouseMove
+        Try
+            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                PlayerGroup8.Location += delta
+                mPrevPos = e.Location - delta
+            Else
+                mPrevPos = e.Location
+            End If
+        Catch
+        End Try
+    End Sub
 End Class

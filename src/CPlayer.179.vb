@@ -570,6 +570,29 @@ Partial Public Class CPlayer
 
     End Sub
 
+    Private Sub LoadSelecFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadSelecFiles.Click
+
+        Try
+
+            Try
+                If OpenFileDialog62.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    OpenFileDialog62.Reset()
+                End If
+
+                If TextListBox1.SelectedIndex = ("-1") Then
+                    TextListBox1.SelectedIndex = ("0")
+                End If
+
+                TextQtyBox1.Text = (TextListBox1.Items.Count)
+            Catch
+            End Try
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
     Private Sub LoadSelecFiles2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadSelecFiles2.Click
 
         Try

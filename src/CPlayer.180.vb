@@ -668,7 +668,7 @@ Partial Public Class CPlayer
 
     End Sub
 
-    Private Sub fowardselec1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles fowardselec1.MouseClick
+    Private Sub fowardselec1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles fowardselec1.MouseClick, fowardselec1.MouseDoubleClick
 
         Try
 
@@ -703,6 +703,151 @@ Partial Public Class CPlayer
         Catch ex As Exception
 
 
+
+        End Try
+
+    End Sub
+
+
+    Private Sub backselec1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles backselec1.MouseClick, backselec1.MouseDoubleClick
+
+        Try
+
+            If randomplayers.CheckState = CheckState.Checked Then
+                Try
+                    playselec1.Visible = True
+                    Timer1.Stop()
+                    Timer7.Stop()
+                    PicQuick1.BackgroundImage = My.Resources.photo
+                    ProgressBar1.Value = 0
+                    cmplayer1.URL = ""
+                    If My.Forms.Player1.Visible = True Then My.Forms.Player1.MainUnpause.Visible = False : My.Forms.Player1.MainPause.Visible = False : My.Forms.Player1.MainPlay.Visible = True
+
+                Catch
+                End Try
+            End If
+            If ChordsDJList1.Items.Count <= 1 Then Exit Sub
+            Try
+                ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
+                player1()
+                Me.cmplayer1.Visible = True
+                SelectionRunning.Text = ChordsDJList1.SelectedItem : indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+            Catch
+            End Try
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub stopselec_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles stopselec.MouseClick, stopselec.MouseDoubleClick
+
+        Try
+            playselec1.Visible = True
+            Pause1.Visible = False
+            Unpause1.Visible = False
+            Timer1.Stop()
+            Timer7.Stop()
+            PicQuick1.BackgroundImage = My.Resources.photo
+            ProgressBar1.Value = 0
+            cmplayer1.URL = ""
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainUnpause.Visible = False
+                My.Forms.Player1.MainPause.Visible = False
+                My.Forms.Player1.MainPlay.Visible = True
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub Pause1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pause1.MouseClick, Pause1.MouseDoubleClick
+
+        Try
+            If cmplayer1.playState = WMPLib.WMPPlayState.wmppsStopped Then
+                Exit Sub
+            End If
+            Unpause1.Enabled = True
+            Unpause1.Visible = True
+            cmplayer1.Ctlcontrols.pause()
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainUnpause.Visible = True
+                My.Forms.Player1.MainPlay.Visible = False
+                My.Forms.Player1.MainPause.Visible = False
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub Unpause1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Unpause1.MouseClick, Unpause1.MouseDoubleClick
+
+        Try
+            cmplayer1.Ctlcontrols.play()
+            Unpause1.Visible = False
+            Pause1.Visible = True
+            My.Forms.Menu.Unpause.Enabled = True
+
+            If My.Forms.Player1.Visible = True Then
+                My.Forms.Player1.MainUnpause.Visible = False
+                My.Forms.Player1.MainPlay.Visible = False
+                My.Forms.Player1.MainPause.Visible = True
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub RemoveAllSelec_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RemoveAllSelec.MouseClick, RemoveAllSelec.MouseDoubleClick
+
+        Try
+
+            Timer333.Enabled = True
+
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub CueSong_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CueSong.Click
+
+        Try
+            If randomItems.CheckState = CheckState.Checked Or randomplayers.CheckState = CheckState.Checked Or FadeOutInScnds.CheckState = CheckState.Checked Then
+                If MessageBox.Show("Your Player mode will be set to normal upon this action." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "El modo de Reproducir regresará al estado normal en la ejecución de esta acción." & vbCr & vbCr & "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                    randomItems.CheckState = CheckState.Unchecked
+                    randomplayers.CheckState = CheckState.Unchecked
+                    FadeOutInScnds.CheckState = CheckState.Unchecked
+                Else
+                    Exit Sub
+                End If
+            End If
+            Dim item As String
+            Dim L As Integer
+            Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Pelnelia")
+            search.Text = find.ToString
+            For L = 0 To ChordsDJList1.Items.Count - 1
+                item = ChordsDJList1.Items.Item(L)
+                If InStr(item.ToLower, search.Text.ToLower, CompareMethod.Text) Then
+                    ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(item)
+                End If
+                srchnum.Text = ChordsDJList1.SelectedIndex + 1
+            Next L
+            Try
+                If srchnum.Text = "-1" Or srchnum.Text = "1" Then
+                    ChordsDJList1.SelectedIndex = "0"
+                ElseIf (srchnum.Text > (ChordsDJList1.Items.Count) Or srchnum.Text < "-1") Then
+                    ChordsDJList1.SelectedIndex = "0"
+                Else
+                    ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
+                End If
+            Catch
+            End Try
+        Catch ex As Exception
 
         End Try
 

@@ -233,8 +233,7 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Despite its name this handler serves ChordsDJList5. It loads the selection into cmplayer4
-    ''' and uses Timer4 and Timer10, not cmplayer5.
+    ''' Despite its name this handler serves ChordsDJList5.
     ''' </summary>
     Public Sub ChordsDJ4List_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChordsDJList5.MouseDoubleClick
         Try
@@ -248,9 +247,9 @@ Partial Public Class CPlayer
                     Me.trackPlayer4Notplay.Text = ChordsDJList2.Items.Count
                     Me.trackPlayer5Notplay.Text = ChordsDJList2.Items.Count
                     Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
-                    Me.cmplayer4.URL = Me.ChordsDJList5.SelectedItem
-                    Me.Timer4.Start()
-                    Timer10.Enabled = True
+                    Me.cmplayer5.URL = Me.ChordsDJList5.SelectedItem
+                    Me.Timer5.Start()
+                    Timer11.Enabled = True
                 Catch ex As Exception
                     MsgBox("Please try again." & vbCr & vbCr & "Favor intentar de nuevo.", MsgBoxStyle.Exclamation, "Pelnelia")
                 End Try
@@ -301,8 +300,7 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Despite its name this handler serves ChordsDJList6, and it drives cmplayer6 with Timer5 and
-    ''' Timer11.
+    ''' Despite its name this handler serves ChordsDJList6, and it drives cmplayer6.
     ''' </summary>
     Public Sub ChordsDJ5List_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ChordsDJList6.MouseDoubleClick
         Try
@@ -318,8 +316,8 @@ Partial Public Class CPlayer
                     Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
 
                     Me.cmplayer6.URL = Me.ChordsDJList6.SelectedItem
-                    Me.Timer5.Start()
-                    Timer11.Enabled = True
+                    Me.Timer6.Start()
+                    Timer12.Enabled = True
                 Catch ex As Exception
                     MsgBox("Please try again." & vbCr & vbCr & "Favor intentar de nuevo.", MsgBoxStyle.Exclamation, "Pelnelia")
                 End Try
@@ -355,6 +353,20 @@ Partial Public Class CPlayer
         If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
             e.Effect = DragDropEffects.All
         End If
+    End Sub
+
+    Public Sub ChordsDJ7List_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ChordsDJList7.KeyPress
+        Try
+            If Asc(e.KeyChar) = 13 Then
+                Try ' to catch error during playing operations
+                    player7()
+                    Me.cmplayer7.Visible = True
+                Catch
+
+                End Try
+            End If
+        Catch
+        End Try
     End Sub
 
     Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecordButton.Click

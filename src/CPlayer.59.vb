@@ -546,7 +546,7 @@ Partial Public Class CPlayer
             ' The interval doubles as the step size: each tick subtracts the interval's value, 5,
             ' from the track bar. From 100 the fade takes 20 ticks to reach 0.
             Timer25.Interval = 5
-            CreatePic15.TrackBar1.Value -= Timer25.Interval
+            CreatePic15.TrackBar1.Value = Math.Max(0, CreatePic15.TrackBar1.Value - Timer25.Interval)
             ' The player volume follows the track bar value, so the bar's range bounds the volume.
             cmplayer1.settings.volume = (CreatePic15.TrackBar1.Value)
             If My.Forms.Player1.Visible = True Then

@@ -10,7 +10,7 @@ Partial Public Class CPlayer
     Public Sub Timer26_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer26.Tick
         Try
             Me.Timer26.Interval = 5
-            Me.TrackBar2.Value -= Me.Timer26.Interval
+            Me.TrackBar2.Value = Math.Max(0, Me.TrackBar2.Value - Me.Timer26.Interval)
             cmplayer2.settings.volume = TrackBar2.Value
             If My.Forms.Player2.Visible = True Then
                 My.Forms.Player2.MainTrackBar.Value = Me.TrackBar2.Value
@@ -31,7 +31,7 @@ Partial Public Class CPlayer
     Public Sub Timer27_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer27.Tick
         Try
             Me.Timer27.Interval = 5
-            Me.TrackBar3.Value -= Me.Timer27.Interval
+            Me.TrackBar3.Value = Math.Max(0, Me.TrackBar3.Value - Me.Timer27.Interval)
             cmplayer3.settings.volume = TrackBar3.Value
             If My.Forms.Player3.Visible = True Then
                 My.Forms.Player3.MainTrackBar.Value = Me.TrackBar3.Value
@@ -50,7 +50,7 @@ Partial Public Class CPlayer
     Public Sub Timer28_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer28.Tick
         Try
             Me.Timer28.Interval = 5
-            Me.TrackBar4.Value -= Me.Timer28.Interval
+            Me.TrackBar4.Value = Math.Max(0, Me.TrackBar4.Value - Me.Timer28.Interval)
             cmplayer4.settings.volume = TrackBar4.Value
             If My.Forms.Player4.Visible = True Then
                 My.Forms.Player4.MainTrackBar.Value = Me.TrackBar4.Value
@@ -69,7 +69,7 @@ Partial Public Class CPlayer
     Public Sub Timer29_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer29.Tick
         Try
             Me.Timer29.Interval = 5
-            Me.TrackBar5.Value -= Me.Timer29.Interval
+            Me.TrackBar5.Value = Math.Max(0, Me.TrackBar5.Value - Me.Timer29.Interval)
             cmplayer5.settings.volume = TrackBar5.Value
             If My.Forms.Player5.Visible = True Then
                 My.Forms.Player5.MainTrackBar.Value = Me.TrackBar5.Value
@@ -88,7 +88,7 @@ Partial Public Class CPlayer
     Public Sub Timer30_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer30.Tick
         Try
             Me.Timer30.Interval = 5
-            Me.TrackBar6.Value -= Me.Timer30.Interval
+            Me.TrackBar6.Value = Math.Max(0, Me.TrackBar6.Value - Me.Timer30.Interval)
             cmplayer6.settings.volume = TrackBar6.Value
             If My.Forms.Player6.Visible = True Then
                 My.Forms.Player6.MainTrackBar.Value = Me.TrackBar6.Value
@@ -240,7 +240,7 @@ Partial Public Class CPlayer
     Public Sub Timer31_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer31.Tick
         Try
             Me.Timer31.Interval = 5
-            Me.TrackBar7.Value -= Me.Timer31.Interval ' this allows us to decrement the tracker bar
+            Me.TrackBar7.Value = Math.Max(0, Me.TrackBar7.Value - Me.Timer31.Interval) ' this allows us to decrement the tracker bar
             cmplayer7.settings.volume = TrackBar7.Value
             If My.Forms.Player7.Visible = True Then
                 My.Forms.Player7.MainTrackBar.Value = Me.TrackBar7.Value

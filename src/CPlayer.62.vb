@@ -171,7 +171,7 @@ Partial Public Class CPlayer
             ' The interval also serves as the volume step, so changing it changes both the tick
             ' rate and the step size. Example: volume 80 reaches 0 after 16 ticks.
             Timer32.Interval = 5
-            TrackBar8.Value = TrackBar8.Value - Timer32.Interval
+            TrackBar8.Value = Math.Max(0, TrackBar8.Value - Timer32.Interval)
             cmplayer8.settings.volume = TrackBar8.Value
             If PlayerOcho.Visible = True Then
                 PlayerOcho.MainTrackBar.Value = TrackBar8.Value

@@ -291,7 +291,7 @@ Partial Public Class CPlayer
         Try
             Dim z As New System.IO.StreamReader(OpenFileDialog9.FileName)
             Dim zz As String = z.ReadToEnd
-            Dim carac As Char() = New Char() {vbCr}
+            Dim carac As Char() = New Char() {vbCr, vbLf}
             Dim hola() As String = zz.Split(carac)
             ChordsDJList1.Items.AddRange(hola)
             Dim Ima As String = ""
@@ -315,7 +315,7 @@ Partial Public Class CPlayer
         Try
             Dim z As New System.IO.StreamReader(OpenFileDialog10.FileName)
             Dim zz As String = z.ReadToEnd
-            Dim carac As Char() = New Char() {vbCr}
+            Dim carac As Char() = New Char() {vbCr, vbLf}
             Dim hola() As String = zz.Split(carac)
             ChordsDJList2.Items.AddRange(hola)
             Dim Ima As String = ""

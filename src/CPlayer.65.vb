@@ -265,7 +265,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog12.FileName)
             Dim x As String = s.ReadToEnd
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList4.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer
@@ -289,7 +289,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog11.FileName)
             Dim x As String = s.ReadToEnd
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList3.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer
@@ -318,9 +318,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog13.FileName)
             Dim x As String = s.ReadToEnd
-            ' Splitting on CR alone leaves the LF of a CRLF file at the start of the next entry.
-            ' Trim is only used for the blank-line test, so the stored text keeps that LF.
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList5.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer
@@ -346,7 +344,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog14.FileName)
             Dim x As String = s.ReadToEnd
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList6.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer
@@ -370,7 +368,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog15.FileName)
             Dim x As String = s.ReadToEnd
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList7.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer
@@ -395,7 +393,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog16.FileName)
             Dim x As String = s.ReadToEnd
-            Dim y As String() = x.Split(New Char() {ControlChars.Cr})
+            Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList8.Items.AddRange(y)
             Dim filterExt As String = ""
             Dim i As Integer

@@ -402,6 +402,19 @@ Partial Public Class CPlayer
             e.Effect = DragDropEffects.All
         End If
     End Sub
+    Public Sub ChordsDJ4List_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ChordsDJList4.KeyPress
+        Try
+            If Asc(e.KeyChar) = 13 Then
+                Try ' to catch error during playing operations
+                    player4()
+                    Me.cmplayer4.Visible = True
+                Catch
+
+                End Try
+            End If
+        Catch
+        End Try
+    End Sub
     ''' <summary>
     ''' If player8 throws, the deck is not made visible and the error is swallowed.
     ''' </summary>
@@ -430,6 +443,19 @@ Partial Public Class CPlayer
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+    End Sub
+    Public Sub ChordsDJ8List_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ChordsDJList8.KeyPress
+        Try
+            If Asc(e.KeyChar) = 13 Then
+                Try ' to catch error during playing operations
+                    player8()
+                    Me.cmplayer8.Visible = True
+                Catch
+
+                End Try
             End If
         Catch
         End Try

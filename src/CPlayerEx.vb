@@ -283,6 +283,13 @@ Partial Public Class CPlayer
             Exit Sub
         End Try
     End Sub
+    Private Sub Label560_Click(sender As System.Object, e As System.EventArgs) Handles Label560.Click
+        Try
+            TabControl6.SelectedTab = TabPage15
+        Catch ex As Exception
+            Exit Sub
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Keeps at most one of PlayerSF1b to PlayerSF8b ticked. Ticking this box clears the other

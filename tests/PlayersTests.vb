@@ -1,0 +1,480 @@
+Imports System.ComponentModel
+
+' CPlayer's players and playlists (jobs 9-23 of section 2), driven from the program's start
+' (Menu, DoorUnlock) through CPlayer's own handlers, on the media-player stand-in.
+Public Class PlayersTests
+
+    ' Menu is the start form; its DoorUnlock opens CPlayer (done once per process).
+    Private Shared Function Open() As Global.PELNELIA.CPlayer
+        Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
+        If Not menu.Visible Then menu.Show()
+        If Not Global.PELNELIA.My.MyProject.Forms.CPlayer.Visible Then Ui.Raise(menu.DoorUnlock, "Click")
+        Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
+        cp.randomItems.Checked = False
+        cp.randomplayers.Checked = False
+        cp.AutomaticDJ.Checked = False
+        Return cp
+    End Function
+
+    Private Shared Function Tracks(ByVal prefix As String, ByVal count As Integer) As String()
+        Return Enumerable.Range(1, count).Select(Function(i) Ui.MakeFile(Path.Combine("m", prefix & i & ".mp3"))).ToArray()
+    End Function
+
+    ' Files dropped from the file manager onto a list, as the user builds a playlist.
+    Private Shared Sub Drop(ByVal target As Control, ByVal files As String())
+        Ui.Raise(target, "DragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+    End Sub
+
+    Private Shared Sub Click(ByVal target As Control)
+        Ui.Raise(target, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+    End Sub
+
+    Private Shared Function Playing(ByVal player As AxWMPLib.AxWindowsMediaPlayer) As Boolean
+        Return player.playState = WMPLib.WMPPlayState.wmppsPlaying
+    End Function
+
+    Private Shared Function Settings() As Global.PELNELIA.My.MySettings
+        Return Global.PELNELIA.My.MySettings.Default
+    End Function
+
+    ' ---------------------------------------------------------------- one test a job
+
+    <Fact>
+    Public Sub J09_PlaysTheListOnItsPlayer()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j9-", 2)
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   Click(cp.playselec1)
+                   Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Assert.True(Playing(cp.cmplayer1))
+
+                   cp.ViewReprod8.Checked = True
+                   cp.ChordsDJList8.Items.Clear()
+                   Drop(cp.ChordsDJList8, t)
+                   cp.ChordsDJList8.SelectedIndex = 1
+                   Ui.Raise(cp.ChordsDJList8, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+                   Assert.Equal(t(1), cp.cmplayer8.URL)
+                   Assert.True(Playing(cp.cmplayer8))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J10_PauseResumeSkipAndStopPlayer1()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j10-", 3)
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   Click(cp.playselec1)
+                   Click(cp.Pause1)
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, cp.cmplayer1.playState)
+                   Click(cp.Unpause1)
+                   Assert.True(Playing(cp.cmplayer1))
+                   Click(cp.fowardselec1)
+                   Assert.Equal(t(1), cp.cmplayer1.URL)
+                   Click(cp.backselec1)
+                   Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Click(cp.stopselec)
+                   Assert.Equal("", cp.cmplayer1.URL)
+                   Assert.True(cp.playselec1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J11_DroppedFilesBuildTheListAndRemoveTakesTheSelection()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j11-", 3)
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   Assert.Equal("3", cp.TCount5.Text)
+                   cp.ChordsDJList5.SelectedIndex = 1
+                   Ui.Raise(cp.removeselec5, "Click")
+                   Assert.Equal(New Object() {t(0), t(2)}, cp.ChordsDJList5.Items.Cast(Of Object)().ToArray())
+
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   Ui.Raise(cp.ClearPlaylist, "Click")
+                   Assert.Equal(0, cp.ChordsDJList1.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J12_SavedPlaylistLoadsBackAppended()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j12-", 3)
+                   cp.ChordsDJList3.Items.Clear()
+                   cp.ChordsDJList3.Items.AddRange(t)
+                   Dim listFile = Path.Combine(Ui.Scratch, "j12.txt")
+                   cp.SaveFileDialog3.FileName = listFile
+                   Ui.Raise(cp.SaveFileDialog3, "FileOk", New CancelEventArgs())
+                   Assert.Equal(t, File.ReadAllLines(listFile))
+
+                   cp.ChordsDJList3.Items.Clear()
+                   cp.ChordsDJList3.Items.Add("kept.mp3")
+                   cp.OpenFileDialog11.FileName = listFile
+                   Ui.Raise(cp.OpenFileDialog11, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {"kept.mp3", t(0), t(1), t(2)}, cp.ChordsDJList3.Items.Cast(Of Object)().ToArray())
+                   Assert.Equal("4", cp.TCount3.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_SoundSearchFillsTheChosenLists()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   ' The user's Music and Desktop folders, here in the scratch folder.
+                   Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Path.GetDirectoryName(Ui.MakeFile(Path.Combine("home", "Music", "a.mp3"))))
+                   Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Path.GetDirectoryName(Ui.MakeFile(Path.Combine("home", "Desktop", "b.wav"))))
+                   Ui.MakeFile(Path.Combine("C:\CmMusic", "c.wma"))
+                   Ui.MakeFile(Path.Combine("home", "Music", "notes.txt"))
+                   cp.ViewReprod3.Checked = True
+                   cp.SoptionP3.Checked = True
+                   cp.ChordsDJList3.Items.Clear()
+                   cp.ChordsDJList3.Items.Add("old.mp3")
+                   Ui.Raise(cp.soundsearch, "Click")
+                   Dim names = cp.ChordsDJList3.Items.Cast(Of Object)().Select(Function(x) Path.GetFileName(CStr(x))).ToList()
+                   Assert.Equal("a.mp3", names.First())
+                   Assert.Equal("b.wav", names.Last())
+                   Assert.Contains("c.wma", names)
+                   Assert.DoesNotContain("old.mp3", names)
+                   Assert.DoesNotContain("notes.txt", names)
+                   Assert.Equal(CStr(names.Count), cp.TCount3.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J14_SearchByNameAndJumpByNumber()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j14-", 3)
+                   cp.ChordsDJList4.Items.Clear()
+                   cp.ChordsDJList4.Items.AddRange(t)
+                   cp.search4.Text = "J14-2"
+                   Ui.Raise(cp.search4, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+                   Assert.Equal(1, cp.ChordsDJList4.SelectedIndex)
+                   Assert.Equal("2", cp.srchnum4.Text)
+                   cp.InstIndexBox.Text = "3"
+                   Ui.Raise(cp.indexsearchbtn4, "Click")
+                   Assert.Equal(2, cp.ChordsDJList4.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J15_SliderMuteAndFadeSetTheVolume()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ViewReprod6.Checked = True
+                   cp.TrackBar6.Value = 40
+                   Ui.Raise(cp.TrackBar6, "Scroll")
+                   Assert.Equal(40, cp.cmplayer6.settings.volume)
+                   cp.MuteCB6.Checked = False
+                   Ui.Raise(cp.MuteCB6, "Click")
+                   Assert.True(cp.cmplayer6.settings.mute)
+                   Ui.Raise(cp.MuteCB6, "Click")
+                   Assert.False(cp.cmplayer6.settings.mute)
+                   Ui.Raise(cp.volumeminzer6, "Click")
+                   For i = 1 To 8 : Ui.Raise(cp.Timer30, "Tick") : Next
+                   Assert.Equal(0, cp.cmplayer6.settings.volume)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J16_PlayAllStartsEveryActivePlayerAndStopAllStopsThem()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j16-", 1)
+                   Dim lists = New ListBox() {cp.ChordsDJList1, cp.ChordsDJList2, cp.ChordsDJList3, cp.ChordsDJList4, cp.ChordsDJList5, cp.ChordsDJList6, cp.ChordsDJList7, cp.ChordsDJList8}
+                   Dim players = New AxWMPLib.AxWindowsMediaPlayer() {cp.cmplayer1, cp.cmplayer2, cp.cmplayer3, cp.cmplayer4, cp.cmplayer5, cp.cmplayer6, cp.cmplayer7, cp.cmplayer8}
+                   Dim active = New CheckBox() {cp.ViewReprod1, cp.ViewReprod2, cp.ViewReprod3, cp.ViewReprod4, cp.ViewReprod5, cp.ViewReprod6, cp.ViewReprod7, cp.ViewReprod8}
+                   For i = 0 To 7
+                       active(i).Checked = (i <> 4)
+                       lists(i).Items.Clear()
+                       lists(i).Items.AddRange(t)
+                       lists(i).SelectedIndex = 0
+                   Next
+                   Ui.Raise(cp.PlaySimultaneous, "Click")
+                   Assert.Equal(New Boolean() {True, True, True, True, False, True, True, True}, players.Select(Function(p) Playing(p)).ToArray())
+                   Ui.Raise(cp.StopAllPlayers, "Click")
+                   Assert.DoesNotContain(players, Function(p) Playing(p))
+                   cp.ViewReprod5.Checked = True
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J17_EightPlayerViewPutsTheActivePlayersInAGrid()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim active = New CheckBox() {cp.ViewReprod1, cp.ViewReprod2, cp.ViewReprod3, cp.ViewReprod4, cp.ViewReprod5, cp.ViewReprod6, cp.ViewReprod7, cp.ViewReprod8}
+                   Dim groups = New GroupBox() {cp.PlayerGroup1, cp.PlayerGroup2, cp.PlayerGroup3, cp.PlayerGroup4, cp.PlayerGroup5, cp.PlayerGroup6, cp.PlayerGroup7, cp.PlayerGroup8}
+                   cp.ViewReprod7.Checked = False
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.eightplayerview, "Click")
+                   Assert.Contains(Ui.Shown, Function(s) s.StartsWith("Pelnelia"))
+                   For Each c In active : c.Checked = True : Next
+                   Ui.Raise(cp.eightplayerview, "Click")
+                   For i = 0 To 7
+                       Assert.True(groups(i).Visible)
+                       For j = i + 1 To 7
+                           Dim overlap = Drawing.Rectangle.Intersect(groups(i).Bounds, groups(j).Bounds)
+                           Assert.True(overlap.Width * overlap.Height < groups(j).Width * groups(j).Height \ 50, groups(i).Name & " covers " & groups(j).Name)
+                       Next
+                   Next
+                   Ui.Raise(cp.SaveAllChngs, "Click")
+                   Assert.Equal("Active", Settings().ViewRPlayer8)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J18_ListColourIsRememberedInSettings()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ViewReprod2.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   cp.ColorDialog1.Color = Drawing.Color.Teal
+                   Ui.Raise(cp.playerColorSave2, "Click")
+                   Assert.Equal(Drawing.Color.Teal.ToArgb(), cp.ChordsDJList2.BackColor.ToArgb())
+                   cp.ChordsDJList2.BackColor = Drawing.Color.White
+                   Settings().Reload()
+                   Ui.Raise(cp.RecallSvdLClr, "Click")
+                   Assert.Equal(Drawing.Color.Teal.ToArgb(), cp.ChordsDJList2.BackColor.ToArgb())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J19_DetachedPlayerWindowDrivesItsPlayer()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j19-", 2)
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   Ui.Raise(cp.LoadPlayerAplc1, "Click")
+                   Dim p1 = Global.PELNELIA.My.MyProject.Forms.Player1
+                   Assert.True(p1.Visible)
+                   Ui.Raise(p1.MainPlay, "Click")
+                   Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Ui.Raise(p1.MainPause, "Click")
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, cp.cmplayer1.playState)
+                   Ui.Raise(cp.ClosePlayerAppl1, "Click")
+                   Assert.False(Global.PELNELIA.My.MyProject.Forms.Player1.Visible)
+
+                   Ui.Raise(cp.LoadPlayerAplc8, "Click")
+                   Assert.True(Global.PELNELIA.My.MyProject.Forms.PlayerOcho.Visible)
+                   Ui.Raise(cp.ClosePlayerAppl8, "Click")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J20_MainPlayerPlaysStepsAndStopsItsList()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j20-", 2)
+                   cp.MainListBox1.Items.Clear()
+                   Drop(cp.MainListBox1, t)
+                   Ui.Raise(cp.MainPlay, "Click")
+                   Assert.Equal(t(0), cp.MainMediaPlayer.URL)
+                   Ui.Raise(cp.MainFoward, "Click")
+                   Assert.Equal(t(1), cp.MainMediaPlayer.URL)
+                   Ui.Raise(cp.MainBackward, "Click")
+                   Assert.Equal(t(0), cp.MainMediaPlayer.URL)
+                   Ui.Raise(cp.MainStop, "Click")
+                   Assert.False(Playing(cp.MainMediaPlayer))
+                   Ui.Raise(cp.MainRemoveSelect, "Click")
+                   Assert.Equal(1, cp.MainListBox1.Items.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J21_BouncingPlayerMovesAndCaptionIsSaved()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ViewReprod3.Checked = True
+                   cp.playerbounce3.Checked = True
+                   Assert.True(cp.Timer158.Enabled)
+                   Dim before = cp.PlayerGroup3.Location
+                   Ui.Raise(cp.Timer158, "Tick")
+                   cp.playerbounce3.Checked = False
+                   Assert.NotEqual(before, cp.PlayerGroup3.Location)
+
+                   cp.mTextInput3.Text = "Tonight"
+                   Ui.Raise(cp.MtSave3, "Click")
+                   Assert.Equal("Tonight", cp.MovingText3.Text)
+                   Assert.Equal("Tonight", Settings().BmovText3)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J22_WebAddressIsSavedAndThePlayerMakesWay()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.PlayerWebPg2.Text = "www.example.com"
+                   Ui.Raise(cp.WebSelSave2, "Click")
+                   Assert.Equal("www.example.com", Settings().webdjbrow2)
+                   Ui.Raise(cp.GotoWebPage2, "Click")
+                   Assert.False(cp.cmplayer2.Visible)
+                   Ui.Raise(cp.HideWebPgBrw2, "Click")
+                   Assert.True(cp.cmplayer2.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J23_DroppedFrontPictureIsShownAndItsSizeSaved()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim img = Path.Combine(Ui.Scratch, "front.png")
+                   Using b As New Drawing.Bitmap(4, 4) : b.Save(img, Drawing.Imaging.ImageFormat.Png) : End Using
+                   Drop(cp.DjPicbox4, New String() {img})
+                   Assert.Equal(img, cp.DjPicbox4.ImageLocation)
+                   cp.FrontSelect4.Checked = Not cp.FrontSelect4.Checked
+                   Assert.True(cp.DjPicbox4.Visible)
+                   cp.FrntPicZoom4.Checked = True
+                   cp.FrontPicW4.Text = "120"
+                   cp.FrontPicH4.Text = "90"
+                   Ui.Raise(cp.FrntPicSZSv4, "Click")
+                   Assert.Equal(New Drawing.Size(120, 90), cp.DjPicbox4.Size)
+                   Assert.Equal("120", Settings().FrontPicZa4)
+                   Assert.Equal("90", Settings().FrontPicZb4)
+               End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------- rules the jobs rest on
+
+    <Fact>
+    Public Sub SkippingStaysInsideTheList()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("ends-", 2)
+                   cp.ChordsDJList2.Items.Clear()
+                   Drop(cp.ChordsDJList2, t)
+                   Ui.Raise(cp.playselec2, "Click")
+                   Ui.Raise(cp.fowardselec2, "Click")
+                   Ui.Raise(cp.fowardselec2, "Click")
+                   Assert.Equal(1, cp.ChordsDJList2.SelectedIndex)
+                   Assert.Equal(t(1), cp.cmplayer2.URL)
+                   Ui.Raise(cp.backselec2, "Click")
+                   Ui.Raise(cp.backselec2, "Click")
+                   Assert.Equal(0, cp.ChordsDJList2.SelectedIndex)
+                   Assert.Equal(t(0), cp.cmplayer2.URL)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TrackEndPlaysTheNextUntilTheListEnds()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("next-", 2)
+                   cp.RepeatCB5.Checked = False
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   Ui.Raise(cp.playselec5, "Click")
+                   cp.cmplayer5.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer5, "Tick")
+                   Assert.Equal(t(1), cp.cmplayer5.URL)
+                   Assert.True(Playing(cp.cmplayer5))
+                   cp.cmplayer5.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer5, "Tick")
+                   Assert.Equal(1, cp.ChordsDJList5.SelectedIndex)
+                   Assert.False(Playing(cp.cmplayer5))
+                   Assert.False(cp.Timer5.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RepeatReplaysTheSameTrack()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("rep-", 2)
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   cp.RepeatCB5.Checked = True
+                   Ui.Raise(cp.playselec5, "Click")
+                   cp.cmplayer5.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer5, "Tick")
+                   cp.RepeatCB5.Checked = False
+                   Assert.Equal(t(0), cp.cmplayer5.URL)
+                   Assert.True(Playing(cp.cmplayer5))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RandomPicksStayWithinTheList()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("rnd-", 3)
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   cp.randomItems.Checked = True
+                   For i = 1 To 20
+                       Click(cp.playselec1)
+                       Assert.InRange(cp.ChordsDJList1.SelectedIndex, 0, 2)
+                       Assert.Equal(CStr(cp.ChordsDJList1.SelectedItem), cp.cmplayer1.URL)
+                   Next
+                   cp.randomItems.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AutoDJHandsOverToTheNextPlayerAtTheListEnd()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("adj-", 1)
+                   cp.ChordsDJList5.Items.Clear()
+                   cp.ChordsDJList6.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   Drop(cp.ChordsDJList6, Tracks("adj6-", 1))
+                   cp.cmplayer6.URL = ""
+                   cp.AutomaticDJ.Checked = True
+                   Ui.Raise(cp.playselec5, "Click")
+                   cp.cmplayer5.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer5, "Tick")
+                   cp.AutomaticDJ.Checked = False
+                   Assert.True(Playing(cp.cmplayer6))
+                   Assert.Equal(CStr(cp.ChordsDJList6.Items(0)), cp.cmplayer6.URL)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FadesStopAtSilenceAndAtFullVolume()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.TrackBar3.Value = 52
+                   Ui.Raise(cp.volumeminzer3, "Click")
+                   For i = 1 To 30 : Ui.Raise(cp.Timer27, "Tick") : Next
+                   Assert.Equal(0, cp.cmplayer3.settings.volume)
+                   Assert.False(cp.Timer27.Enabled)
+                   Ui.Raise(cp.volumeminzer3raiser, "Click")
+                   For i = 1 To 120 : Ui.Raise(cp.Timer35, "Tick") : Next
+                   Assert.Equal(100, cp.cmplayer3.settings.volume)
+                   Assert.False(cp.Timer35.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlaylistWithWindowsLineEndsLoadsOnePathPerItem()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim listFile = Ui.MakeFile("crlf.txt", "C:\CmMusic\a.mp3" & vbCrLf & vbCrLf & "C:\CmMusic\b.mp3" & vbCrLf)
+                   cp.ChordsDJList7.Items.Clear()
+                   cp.OpenFileDialog15.FileName = listFile
+                   Ui.Raise(cp.OpenFileDialog15, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {"C:\CmMusic\a.mp3", "C:\CmMusic\b.mp3"}, cp.ChordsDJList7.Items.Cast(Of Object)().ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickInAListPlaysOnlyItsOwnPlayer()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("dbl-", 1)
+                   cp.cmplayer4.URL = ""
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   Ui.Raise(cp.ChordsDJList5, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 2, 2, 0))
+                   Assert.Equal(t(0), cp.cmplayer5.URL)
+                   Assert.Equal("", cp.cmplayer4.URL)
+               End Sub)
+    End Sub
+End Class
