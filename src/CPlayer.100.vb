@@ -772,5 +772,106 @@ Partial Public Class CPlayer
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A task is due once the date and time in its boxes, as typed or put there by the putters,
+    ''' are not later than now. Text that is not a date or a time never falls due.
+    ''' </summary>
+    Function TaskDue(ByVal dateBox As TextBox, ByVal timeBox As TextBox) As Boolean
+        Try
+            Return DateValue(dateBox.Text).Add(TimeValue(timeBox.Text).TimeOfDay) <= Now
+        Catch
+            Return False
+        End Try
+    End Function
 
+    ''' <summary>
+    ''' The date and time clock. Each task whose date and time boxes are ticked runs its action
+    ''' code through songsearching3 once it falls due; songsearching3 unticks the task's time box,
+    ''' and so its date box, so the task runs once.
+    ''' </summary>
+    Private Sub Timer98_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer98.Tick
+        Try
+            STimeLabel.Text = TimeOfDay
+            DaTeLabel.Text = Today
+            If TimechkActivatebox1.Checked = True And DatechkActbox1.Checked = True And TaskDue(dateBox1, TimeBox1) Then
+                songsearching3(TimechkActivatebox1, OPTTimeBox1)
+                funtionlabel.Visible = True
+                functionNum.Text = OPTTimeBox1.Text
+                functionNum.Visible = True
+            End If
+            If TaDtChckBox1.Checked = True And TaTmeChckBox1.Checked = True And TaskDue(TAdateBox1, TAtimeBox1) Then
+                songsearching3(TaTmeChckBox1, TAOpTtimeBox1)
+                funtionlabel.Visible = True
+                functionNum1.Text = TAOpTtimeBox1.Text
+                functionNum1.Visible = True
+            End If
+            If TaDtChckBox2.Checked = True And TaTmeChckBox2.Checked = True And TaskDue(TAdateBox2, TAtimeBox2) Then
+                songsearching3(TaTmeChckBox2, TAOpTtimeBox2)
+                funtionlabel.Visible = True
+                functionNum2.Text = TAOpTtimeBox2.Text
+                functionNum2.Visible = True
+            End If
+            If TaDtChckBox3.Checked = True And TaTmeChckBox3.Checked = True And TaskDue(TAdateBox3, TAtimeBox3) Then
+                songsearching3(TaTmeChckBox3, TAOpTtimeBox3)
+                funtionlabel.Visible = True
+                functionNum3.Text = TAOpTtimeBox3.Text
+                functionNum3.Visible = True
+            End If
+            If TaDtChckBox4.Checked = True And TaTmeChckBox4.Checked = True And TaskDue(TAdateBox4, TAtimeBox4) Then
+                songsearching3(TaTmeChckBox4, TAOpTtimeBox4)
+                funtionlabel.Visible = True
+                functionNum4.Text = TAOpTtimeBox4.Text
+                functionNum4.Visible = True
+            End If
+            If TaDtChckBox5.Checked = True And TaTmeChckBox5.Checked = True And TaskDue(TAdateBox5, TAtimeBox5) Then
+                songsearching3(TaTmeChckBox5, TAOpTtimeBox5)
+                funtionlabel.Visible = True
+                functionNum5.Text = TAOpTtimeBox5.Text
+                functionNum5.Visible = True
+            End If
+            If TaDtChckBox6.Checked = True And TaTmeChckBox6.Checked = True And TaskDue(TAdateBox6, TAtimeBox6) Then
+                songsearching3(TaTmeChckBox6, TAOpTtimeBox6)
+                funtionlabel.Visible = True
+                functionNum6.Text = TAOpTtimeBox6.Text
+                functionNum6.Visible = True
+            End If
+            If TaDtChckBox7.Checked = True And TaTmeChckBox7.Checked = True And TaskDue(TAdateBox7, TAtimeBox7) Then
+                songsearching3(TaTmeChckBox7, TAOpTtimeBox7)
+                funtionlabel.Visible = True
+                functionNum7.Text = TAOpTtimeBox7.Text
+                functionNum7.Visible = True
+            End If
+            If TaDtChckBox8.Checked = True And TaTmeChckBox8.Checked = True And TaskDue(TAdateBox8, TAtimeBox8) Then
+                songsearching3(TaTmeChckBox8, TAOpTtimeBox8)
+                funtionlabel.Visible = True
+                functionNum8.Text = TAOpTtimeBox8.Text
+                functionNum8.Visible = True
+            End If
+            If TaDtChckBox9.Checked = True And TaTmeChckBox9.Checked = True And TaskDue(TAdateBox9, TAtimeBox9) Then
+                songsearching3(TaTmeChckBox9, TAOpTtimeBox9)
+                funtionlabel.Visible = True
+                functionNum9.Text = TAOpTtimeBox9.Text
+                functionNum9.Visible = True
+            End If
+            If TaDtChckBox10.Checked = True And TaTmeChckBox10.Checked = True And TaskDue(TAdateBox10, TAtimeBox10) Then
+                songsearching3(TaTmeChckBox10, TAOpTtimeBox10)
+                funtionlabel.Visible = True
+                functionNum10.Text = TAOpTtimeBox10.Text
+                functionNum10.Visible = True
+            End If
+            If TaDtChckBox11.Checked = True And TaTmeChckBox11.Checked = True And TaskDue(TAdateBox11, TAtimeBox11) Then
+                songsearching3(TaTmeChckBox11, TAOpTtimeBox11)
+                funtionlabel.Visible = True
+                functionNum11.Text = TAOpTtimeBox11.Text
+                functionNum11.Visible = True
+            End If
+            If TaDtChckBox12.Checked = True And TaTmeChckBox12.Checked = True And TaskDue(TAdateBox12, TAtimeBox12) Then
+                songsearching3(TaTmeChckBox12, TAOpTtimeBox12)
+                funtionlabel.Visible = True
+                functionNum12.Text = TAOpTtimeBox12.Text
+                functionNum12.Visible = True
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class

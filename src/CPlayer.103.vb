@@ -129,9 +129,9 @@ Partial Public Class CPlayer
     Public Sub Timer142_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer142.Tick
         Try
             ' This runs on every tick while Timer142 is enabled and shows the live screen position
-            ' of the pointer in PelneliaSelect.
-            PelneliaSelect.MfuncXLb.Text = Control.MousePosition.X
-            PelneliaSelect.MfuncYlb.Text = Control.MousePosition.Y
+            ' of the pointer beside the Location Search buttons.
+            MfuncXLb.Text = Control.MousePosition.X
+            MfuncYlb.Text = Control.MousePosition.Y
 
 
         Catch
@@ -183,6 +183,68 @@ Partial Public Class CPlayer
         Catch
         End Try
 
+    End Sub
+    Sub MsFSingleGoEjec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MsFSingleGoEjec.Click
+        Try
+            mouseSingleprogActions()
+        Catch
+        End Try
+    End Sub
+    Sub MsFmultiGoEjec1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MsFmultiGoEjec1.Click
+        Try
+            mouseMultiprogActions()
+            mouseMultiprogActions2()
+            mouseMultiprogActions3()
+            mouseMultiprogActions4()
+            mouseMultiprogActions5()
+        Catch
+        End Try
+    End Sub
+    Sub MsFmultiGoEjec2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MsFmultiGoEjec2.Click
+        Try
+            mouseMultiprogActions6()
+        Catch
+        End Try
+    End Sub
+    Sub mseSelectIT1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mseSelectIT1.Click
+        Try
+            doMmultiSearch1.CheckState = CheckState.Checked
+            doMmultiSearch2.CheckState = CheckState.Checked
+            doMmultiSearch3.CheckState = CheckState.Checked
+            doMmultiSearch4.CheckState = CheckState.Checked
+            doMmultiSearch5.CheckState = CheckState.Checked
+        Catch
+        End Try
+    End Sub
+    Sub mseSelectAllActive1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mseSelectAllActive1.Click
+        Try
+            mseMultiProChk1.CheckState = CheckState.Checked
+            mseMultiProChk2.CheckState = CheckState.Checked
+            mseMultiProChk3.CheckState = CheckState.Checked
+            mseMultiProChk4.CheckState = CheckState.Checked
+            mseMultiProChk5.CheckState = CheckState.Checked
+        Catch
+        End Try
+    End Sub
+    Sub mseSelectIT2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mseSelectIT2.Click
+        Try
+            doMmultiSearch6.CheckState = CheckState.Checked
+            doMmultiSearch7.CheckState = CheckState.Checked
+            doMmultiSearch8.CheckState = CheckState.Checked
+            doMmultiSearch9.CheckState = CheckState.Checked
+            doMmultiSearch10.CheckState = CheckState.Checked
+        Catch
+        End Try
+    End Sub
+    Sub mseSelectAllActive2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mseSelectAllActive2.Click
+        Try
+            mseMultiProChk6.CheckState = CheckState.Checked
+            mseMultiProChk7.CheckState = CheckState.Checked
+            mseMultiProChk8.CheckState = CheckState.Checked
+            mseMultiProChk9.CheckState = CheckState.Checked
+            mseMultiProChk10.CheckState = CheckState.Checked
+        Catch
+        End Try
     End Sub
     Sub UserInputSeconds_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserInputSeconds.TextChanged
         Try
@@ -251,7 +313,7 @@ Partial Public Class CPlayer
             ' With Option Strict off, the box text is converted to a number for these comparisons.
             ' Text that doesn't parse throws, and the empty Catch then hides both messages. Valid
             ' actions are 0 to 15, so 15 passes while 16 or -1 shows the notice.
-            If OPTTimeBox1.Text < 0 Or OPTTimeBox1.Text >= 16 Then
+            If TAOpTtimeBox1.Text < 0 Or TAOpTtimeBox1.Text >= 16 Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 

@@ -491,7 +491,7 @@ Partial Public Class CPlayer
             End If
         End Try
     End Sub
-    Public Sub SoundMediaPlay8_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub SoundMediaPlay8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SoundMediaPlay8.Click
         Try
             If CreateListBox8.SelectedIndex < 0 Then
                 Exit Sub

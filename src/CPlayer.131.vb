@@ -609,9 +609,9 @@ Partial Public Class CPlayer
             ' The whole file is read at once, so the list appears in a single step.
             s = sr.ReadToEnd()
             sr.Close()
-            ' Lines are split on carriage return alone. A trailing carriage return leaves an empty
-            ' last piece, which the blank check below removes.
-            myarrayonfolder = s.Split(Chr(13))
+            ' Lines are split on carriage return and on line feed. The empty pieces this leaves
+            ' are removed by the blank check below.
+            myarrayonfolder = s.Split(Chr(13), Chr(10))
 
 
             ' AddRange appends to whatever is already listed, so the cleanup loop below also scans

@@ -289,10 +289,9 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            ' Splits on carriage return only. For the CRLF text "a.jpg", CR, LF, "b.jpg", CR, LF,
-            ' the pieces are "a.jpg", then a line feed followed by "b.jpg", then a lone line feed.
-            ' The line feed stays at the start of each later item.
-            Dim BIt() As Char = {Chr(13)}
+            ' Splits on carriage return and on line feed. For the CRLF text "a.jpg", CR, LF,
+            ' "b.jpg", CR, LF, the pieces are "a.jpg", "", "b.jpg", "" and "".
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             ' An empty file gives one empty piece, which the loop below removes, leaving a count
             ' of 0.
             itemarray = gg.Split(BIt)
@@ -301,8 +300,7 @@ Partial Public Class CPlayer
             ' remove empty items
             For f = (PictureListBox2.Items.Count - 1) To 0 Step -1
                 ' Counting down keeps RemoveAt from shifting items not yet visited. Trim makes a
-                ' lone line feed or a whitespace-only line count as blank, so the example above
-                ' keeps 2 items. The whole list is scanned, so blanks that were already present
+                ' whitespace-only line count as blank, so the example above keeps 2 items. The whole list is scanned, so blanks that were already present
                 ' are removed as well.
                 If PictureListBox2.Items(f).ToString.Trim().Length = 0 Then
                     PictureListBox2.Items.RemoveAt(f)
@@ -328,7 +326,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox3.Items.AddRange(itemarray)
             spl = ""
@@ -357,7 +355,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox4.Items.AddRange(itemarray)
             spl = ""
@@ -386,7 +384,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox5.Items.AddRange(itemarray)
             spl = ""
@@ -415,7 +413,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox6.Items.AddRange(itemarray)
             spl = ""
@@ -444,7 +442,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox7.Items.AddRange(itemarray)
             spl = ""
@@ -473,7 +471,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox8.Items.AddRange(itemarray)
             spl = ""
@@ -502,7 +500,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox9.Items.AddRange(itemarray)
             spl = ""
@@ -531,7 +529,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox10.Items.AddRange(itemarray)
             spl = ""
@@ -560,7 +558,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox11.Items.AddRange(itemarray)
             spl = ""
@@ -589,7 +587,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox12.Items.AddRange(itemarray)
             spl = ""
@@ -618,7 +616,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox13.Items.AddRange(itemarray)
             spl = ""
@@ -647,7 +645,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox14.Items.AddRange(itemarray)
             spl = ""
@@ -676,7 +674,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox15.Items.AddRange(itemarray)
             spl = ""
@@ -705,7 +703,7 @@ Partial Public Class CPlayer
             Dim gg As String = sr.ReadToEnd()
             Dim spl As String
             Dim f As Integer
-            Dim BIt() As Char = {Chr(13)}
+            Dim BIt() As Char = {Chr(13), Chr(10)}
             itemarray = gg.Split(BIt)
             PictureListBox16.Items.AddRange(itemarray)
             spl = ""

@@ -285,8 +285,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSave1_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSave1.Click
 		Try
-			' SelectedItem is used as the image path as it stands. With a list loaded from a CR LF
-			' file, it can start with a line feed.
+			' SelectedItem is used as the image path as it stands.
 			Me.WidgtPicPrev1.ImageLocation = Me.WidgListBox1.SelectedItem
 			' The setting is read back from the picture box, so it holds the same path the preview
 			' shows. Save writes it to the user's settings.
@@ -367,18 +366,145 @@ Partial Public Class CPlayer
 		Catch
 		End Try
 	End Sub
+	Private Sub WidgPicAdd1_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd1.Click
+		Try
+			' The list is read in OpenFileDialog54_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog54.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog54.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr1_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr1.Click
+		Try
+			Me.WidgListBox1.Items.Remove(Me.WidgListBox1.SelectedItem)
+			Me.WidgCount1.Text = Me.WidgListBox1.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd2_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd2.Click
+		Try
+			' The list is read in OpenFileDialog55_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog55.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog55.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr2_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr2.Click
+		Try
+			Me.WidgListBox2.Items.Remove(Me.WidgListBox2.SelectedItem)
+			Me.WidgCount2.Text = Me.WidgListBox2.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd3_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd3.Click
+		Try
+			' The list is read in OpenFileDialog56_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog56.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog56.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr3_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr3.Click
+		Try
+			Me.WidgListBox3.Items.Remove(Me.WidgListBox3.SelectedItem)
+			Me.WidgCount3.Text = Me.WidgListBox3.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd4_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd4.Click
+		Try
+			' The list is read in OpenFileDialog57_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog57.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog57.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr4_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr4.Click
+		Try
+			Me.WidgListBox4.Items.Remove(Me.WidgListBox4.SelectedItem)
+			Me.WidgCount4.Text = Me.WidgListBox4.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd5_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd5.Click
+		Try
+			' The list is read in OpenFileDialog58_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog58.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog58.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr5_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr5.Click
+		Try
+			Me.WidgListBox5.Items.Remove(Me.WidgListBox5.SelectedItem)
+			Me.WidgCount5.Text = Me.WidgListBox5.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd6_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd6.Click
+		Try
+			' The list is read in OpenFileDialog59_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog59.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog59.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr6_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr6.Click
+		Try
+			Me.WidgListBox6.Items.Remove(Me.WidgListBox6.SelectedItem)
+			Me.WidgCount6.Text = Me.WidgListBox6.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd7_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd7.Click
+		Try
+			' The list is read in OpenFileDialog60_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog60.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog60.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr7_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr7.Click
+		Try
+			Me.WidgListBox7.Items.Remove(Me.WidgListBox7.SelectedItem)
+			Me.WidgCount7.Text = Me.WidgListBox7.Items.Count
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicAdd8_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd8.Click
+		Try
+			' The list is read in OpenFileDialog61_FileOk, which runs before ShowDialog returns.
+			If Me.OpenFileDialog61.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+				Me.OpenFileDialog61.Reset()
+			End If
+		Catch
+		End Try
+	End Sub
+	Private Sub WidgPicSubtr8_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr8.Click
+		Try
+			Me.WidgListBox8.Items.Remove(Me.WidgListBox8.SelectedItem)
+			Me.WidgCount8.Text = Me.WidgListBox8.Items.Count
+		Catch
+		End Try
+	End Sub
 	Private Sub OpenFileDialog54_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog54.FileOk
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog54.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
 
-			' Splits on CR only. For "a" CR LF "b" CR LF this gives "a", LF + "b", and a lone LF.
-			' The lone LF is removed below as blank. LF + "b" is kept with its leading line feed,
-			' because Trim is used only for the test.
+			' Splits on CR and on LF, so a CR LF file and an LF file both give one item a line. The
+			' empty pieces between CR and LF are removed below as blank.
 			itemsArray4 = line.Split(Delimeter4)
 			' Items are added to what the list already holds, so loading a second file appends to
 			' the first.
@@ -412,7 +538,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog55.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
@@ -442,7 +568,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog56.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
@@ -472,7 +598,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog57.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
@@ -502,7 +628,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog58.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
@@ -532,7 +658,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog59.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer
@@ -562,7 +688,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog60.FileName)
 			Dim line As String = SR.ReadToEnd()
-			Dim Delimeter4() As Char = {CChar(vbCr)}
+			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
 			Dim n4 As Integer

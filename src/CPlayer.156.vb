@@ -366,7 +366,7 @@ Partial Public Class CPlayer
         Catch
         End Try
     End Sub
-    Private Sub WebAndPicturesPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WebAndPicturesPanel.MouseMove
+    Private Sub WebAndPicturesPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WebAndPicturesPanel.MouseMove, TabPage26.MouseMove, TabPage30.MouseMove, TabPage40.MouseMove
         Try
             Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
 
@@ -451,7 +451,7 @@ Partial Public Class CPlayer
         Catch
         End Try
     End Sub
-    Private Sub GlobalfunctionsPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GlobalfunctionsPanel.MouseMove
+    Private Sub GlobalfunctionsPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GlobalfunctionsPanel.MouseMove, TextActionsPanel.MouseMove
         Try
             Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
 

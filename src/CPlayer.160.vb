@@ -352,6 +352,31 @@ Partial Public Class CPlayer
         End Try
     End Sub
 
+    Private Sub SelectionsCollage_Click(sender As Object, e As System.EventArgs) Handles SelectionsCollage.Click
+        Try
+            MusicSelectionsCollage()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub CollageSenderOn_Click(sender As Object, e As System.EventArgs) Handles CollageSenderOn.Click
+        Try
+            PlayerControl.Show()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub CollageSenderOff_Click(sender As Object, e As System.EventArgs) Handles CollageSenderOff.Click
+        Try
+            PlayerControl.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub PicPopOutsCollage_Click(sender As Object, e As System.EventArgs) Handles PicPopOutsCollage.Click
+        Try
+            crlocations()
+        Catch ex As Exception
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The PlayerControl options are unchecked first, then all eight text pop-ups are closed. All
     ''' of this is in one Try, so a failing Close skips the pop-ups after it.

@@ -151,6 +151,57 @@ Partial Public Class CPlayer
         Catch
         End Try
     End Sub
+    Private Sub VideoPOutsTransp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoPOutsTransp.CheckedChanged
+        Try
+            If VideoPOutsTransp.CheckState = CheckState.Checked Then
+                If ColorDialog1.ShowDialog = DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                End If
+                CreatePic9.AllowTransparency = True
+                CreatePic9.TransparencyKey = ColorDialog1.Color
+                CreatePic9.BackColor = ColorDialog1.Color
+                PLAYLISTCOLOR.AllowTransparency = True
+                PLAYLISTCOLOR.TransparencyKey = ColorDialog1.Color
+                PLAYLISTCOLOR.BackColor = ColorDialog1.Color
+                CreatePic11.AllowTransparency = True
+                CreatePic11.TransparencyKey = ColorDialog1.Color
+                CreatePic11.BackColor = ColorDialog1.Color
+                CreatePic12.AllowTransparency = True
+                CreatePic12.TransparencyKey = ColorDialog1.Color
+                CreatePic12.BackColor = ColorDialog1.Color
+                CreatePic13.AllowTransparency = True
+                CreatePic13.TransparencyKey = ColorDialog1.Color
+                CreatePic13.BackColor = ColorDialog1.Color
+                CreatePic14.AllowTransparency = True
+                CreatePic14.TransparencyKey = ColorDialog1.Color
+                CreatePic14.BackColor = ColorDialog1.Color
+                CreatePic15.AllowTransparency = True
+                CreatePic15.TransparencyKey = ColorDialog1.Color
+                CreatePic15.BackColor = ColorDialog1.Color
+                CreatePic16.AllowTransparency = True
+                CreatePic16.TransparencyKey = ColorDialog1.Color
+                CreatePic16.BackColor = ColorDialog1.Color
+            Else
+                CreatePic9.AllowTransparency = False
+                CreatePic9.BackColor = Color.Black
+                PLAYLISTCOLOR.AllowTransparency = False
+                PLAYLISTCOLOR.BackColor = Color.Black
+                CreatePic11.AllowTransparency = False
+                CreatePic11.BackColor = Color.Black
+                CreatePic12.AllowTransparency = False
+                CreatePic12.BackColor = Color.Black
+                CreatePic13.AllowTransparency = False
+                CreatePic13.BackColor = Color.Black
+                CreatePic14.AllowTransparency = False
+                CreatePic14.BackColor = Color.Black
+                CreatePic15.AllowTransparency = False
+                CreatePic15.BackColor = Color.Black
+                CreatePic16.AllowTransparency = False
+                CreatePic16.BackColor = Color.Black
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub CreatPicTrans1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreatPicTrans1.CheckedChanged
         Try
             If CreatPicTrans1.CheckState = CheckState.Checked Then

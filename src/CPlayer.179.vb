@@ -7,6 +7,106 @@ Imports System.Drawing.Drawing2D
 Partial Public Class CPlayer
     Inherits System.Windows.Forms.Form
 
+    Private Sub TextTrans1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans1.CheckedChanged
+        Try
+            If (TextTrans1.CheckState = CheckState.Checked) Then
+                CreateText1.AllowTransparency = True
+                If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                Else
+                    CreateText1.BackColor = ColorDialog1.Color
+                End If
+                CreateText1.TransparencyKey = ColorDialog1.Color
+                CreateText1.BackColor = ColorDialog1.Color
+                CreateText1.Text1.BorderStyle = BorderStyle.None
+            Else
+                CreateText1.AllowTransparency = False
+                CreateText1.BackColor = Color.Black
+                CreateText1.Text1.BorderStyle = BorderStyle.Fixed3D
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub TextTrans2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans2.CheckedChanged
+        Try
+            If (TextTrans2.CheckState = CheckState.Checked) Then
+                CreateText2.AllowTransparency = True
+                If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                Else
+                    CreateText2.BackColor = ColorDialog1.Color
+                End If
+                CreateText2.TransparencyKey = ColorDialog1.Color
+                CreateText2.BackColor = ColorDialog1.Color
+                CreateText2.Text1.BorderStyle = BorderStyle.None
+            Else
+                CreateText2.AllowTransparency = False
+                CreateText2.BackColor = Color.Black
+                CreateText2.Text1.BorderStyle = BorderStyle.Fixed3D
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub TextTrans3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans3.CheckedChanged
+        Try
+            If (TextTrans3.CheckState = CheckState.Checked) Then
+                CreateText3.AllowTransparency = True
+                If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                Else
+                    CreateText3.BackColor = ColorDialog1.Color
+                End If
+                CreateText3.TransparencyKey = ColorDialog1.Color
+                CreateText3.BackColor = ColorDialog1.Color
+                CreateText3.Text1.BorderStyle = BorderStyle.None
+            Else
+                CreateText3.AllowTransparency = False
+                CreateText3.BackColor = Color.Black
+                CreateText3.Text1.BorderStyle = BorderStyle.Fixed3D
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub TextTrans4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans4.CheckedChanged
+        Try
+            If (TextTrans4.CheckState = CheckState.Checked) Then
+                CreateText4.AllowTransparency = True
+                If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                Else
+                    CreateText4.BackColor = ColorDialog1.Color
+                End If
+                CreateText4.TransparencyKey = ColorDialog1.Color
+                CreateText4.BackColor = ColorDialog1.Color
+                CreateText4.Text1.BorderStyle = BorderStyle.None
+            Else
+                CreateText4.AllowTransparency = False
+                CreateText4.BackColor = Color.Black
+                CreateText4.Text1.BorderStyle = BorderStyle.Fixed3D
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub TextTrans5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans5.CheckedChanged
+        Try
+            If (TextTrans5.CheckState = CheckState.Checked) Then
+                CreateText5.AllowTransparency = True
+                If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+                    ColorDialog1.Reset()
+                Else
+                    CreateText5.BackColor = ColorDialog1.Color
+                End If
+                CreateText5.TransparencyKey = ColorDialog1.Color
+                CreateText5.BackColor = ColorDialog1.Color
+                CreateText5.Text1.BorderStyle = BorderStyle.None
+            Else
+                CreateText5.AllowTransparency = False
+                CreateText5.BackColor = Color.Black
+                CreateText5.Text1.BorderStyle = BorderStyle.Fixed3D
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub TextTrans6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTrans6.CheckedChanged
 
         Try
@@ -339,6 +439,36 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub OpenFileDialog62_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog62.FileOk
+
+        Try
+            Dim _File1 As New System.IO.StreamReader(OpenFileDialog62.FileName)
+            Dim _Lines() As String = _File1.ReadToEnd.Split
+            _File1.Close()
+            TextListBox1.Items.AddRange(_Lines)
+
+            Dim _itemToRemove As String = ""
+            For i As Integer = TextListBox1.Items.Count - 1 To 0 Step -1
+
+                If TextListBox1.Items(i).ToString.Trim.Length = 0 Then
+                    TextListBox1.Items.RemoveAt(i)
+
+                ElseIf TextListBox1.Items(i).ToString.IndexOf(_itemToRemove) > -1 Then
+
+                Else
+                    TextListBox1.Items.RemoveAt(i)
+                End If
+
+            Next
+
+            TextQtyBox1.Text = (TextListBox1.Items.Count)
 
         Catch ex As Exception
 
@@ -704,6 +834,77 @@ Partial Public Class CPlayer
 
         Catch ex As Exception
 
+        End Try
+
+    End Sub
+
+    Private Sub saveTxtList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList.Click
+        Try
+            SaveFileDialog44.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList2.Click
+        Try
+            SaveFileDialog45.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList3.Click
+        Try
+            SaveFileDialog46.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList4.Click
+        Try
+            SaveFileDialog47.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList5.Click
+        Try
+            SaveFileDialog48.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList6.Click
+        Try
+            SaveFileDialog49.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList7.Click
+        Try
+            SaveFileDialog50.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub saveTxtList8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveTxtList8.Click
+        Try
+            SaveFileDialog51.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub SaveFileDialog44_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog44.FileOk
+
+        Try
+            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog44.FileName)
+            For i As Integer = (0) To (TextListBox1.Items.Count - 1)
+                _Writefile.WriteLine(TextListBox1.Items.Item(i))
+            Next
+            _Writefile.Close()
+            _Writefile.Dispose()
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
+        Catch ex As Exception
         End Try
 
     End Sub

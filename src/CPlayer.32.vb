@@ -15,6 +15,13 @@ Partial Public Class CPlayer
 
 
     Public Sub songsearching3()
+        songsearching3(schkActivatebox1, OPTSearchBox1)
+    End Sub
+    ''' <summary>
+    ''' Runs the action whose code is in OPTSearchBox1 once, when schkActivatebox1 is ticked. The
+    ''' scheduled tasks of Timer98 pass their own tick box and action box.
+    ''' </summary>
+    Public Sub songsearching3(ByVal schkActivatebox1 As CheckBox, ByVal OPTSearchBox1 As TextBox)
         Try
             If schkActivatebox1.CheckState = Windows.Forms.CheckState.Checked Then
                 schkActivatebox1.CheckState = Windows.Forms.CheckState.Unchecked

@@ -280,7 +280,7 @@ Partial Public Class CPlayer
     Public Sub SaveFileDialog10_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog10.FileOk
         Try
             ' The file at this path is overwritten. Each item is written with ToString on its own
-            ' CR+LF line, which is the format the open handler expects.
+            ' line, which is the format the open handler expects.
             Dim sw As New System.IO.StreamWriter(SaveFileDialog10.FileName)
             Dim i As Integer
             For i = 0 To PictureListBox1.Items.Count - 1
