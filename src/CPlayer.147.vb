@@ -458,6 +458,9 @@ Partial Public Class CPlayer
             ' Cancel resets the dialog, which clears its file name, filter and title.
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
                 OpenFileDialog1.Reset()
+            Else
+                BackGPictureListbox.Items.Add(OpenFileDialog1.FileName)
+                BAckGMainPicLbQty.Text = BackGPictureListbox.Items.Count
             End If
             Try
                 My.Settings.SelectionSLink = SelectionLink.Text

@@ -105,7 +105,7 @@ Partial Public Class CPlayer
                     End If 'playall
                 ElseIf OPTSearchBox1.Text = 1 Then 'shutdown option 1
                     If ShutDownOpt.CheckState = Windows.Forms.CheckState.Checked Then
-                        Shell("Shutdown -s -t 60")
+                        Shell("shutdown -s -t 60")
                     End If
                 ElseIf OPTSearchBox1.Text = 2 Then 'restart option 2
                     If RestartOpt.CheckState = Windows.Forms.CheckState.Checked Then
@@ -879,7 +879,7 @@ Partial Public Class CPlayer
                 If OPTSearchBox2.Text = 0 Then
                 ElseIf OPTSearchBox2.Text = 1 Then 'shutdown option 1
                     If ShutDownOpt.CheckState = Windows.Forms.CheckState.Checked Then
-                        Shell("Shutdown -s -t 60")
+                        Shell("shutdown -s -t 60")
                     End If
                 ElseIf OPTSearchBox2.Text = 2 Then 'restart option 2
                     If RestartOpt.CheckState = Windows.Forms.CheckState.Checked Then

@@ -112,7 +112,7 @@ Partial Public Class CPlayer
                         ' Shell returns as soon as shutdown.exe starts, and the system shuts down
                         ' 60 seconds later unless "shutdown -a" is run in that time. With photo
                         ' functions on, the second block issues the same command again for code 1.
-                        Shell("Shutdown -s -t 60", AppWinStyle.MinimizedFocus)
+                        Shell("shutdown -s -t 60", AppWinStyle.MinimizedFocus)
                     End If
 
                 ElseIf OPTPicBox2.Text = 2 Then
@@ -1294,7 +1294,7 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
             ElseIf OPTPicBox2.Text = 1 Then
 
                 If ShutDownOpt.CheckState = CheckState.Checked Then
-                    Shell("Shutdown -s -t 60", AppWinStyle.MinimizedFocus)
+                    Shell("shutdown -s -t 60", AppWinStyle.MinimizedFocus)
                     ' Shell does not wait, so the 60 second countdown is already running while
                     ' this box is open. The code 1 path of the first block shows no such message.
                     MsgBox("Your Computer will shut down in 60 seconds." + vbCr + vbCr +

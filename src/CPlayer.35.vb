@@ -130,7 +130,7 @@ Partial Public Class CPlayer
                             ' command with -s -t 60 schedules power-off after 60 seconds, and
                             ' "shutdown -a" cancels it within that window. Either activation box
                             ' is enough to trigger it.
-                            Shell("Shutdown -s -t 60")
+                            Shell("shutdown -s -t 60")
                             MsgBox("Your Computer will shut down in 60 seconds." + vbCr + vbCr +
                                    "Su Computadora se apagará en 60 segundos.")
                         End If
@@ -930,7 +930,7 @@ Partial Public Class CPlayer
                     ' holds for restart below.
                     If IndexChkActivateBox1.CheckState = CheckState.Checked Or
                         PchkActivatebox1.CheckState = CheckState.Checked Then
-                        Shell("Shutdown -s -t 60")
+                        Shell("shutdown -s -t 60")
                         MsgBox("Your Computer will shut down in 60 seconds." + vbCr + vbCr +
                                "Su Computadora se apagará en 60 segundos.")
                     End If

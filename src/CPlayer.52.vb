@@ -400,9 +400,10 @@ Partial Public Class CPlayer
 
     Sub Button3_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayButton.Click
         Try
-            ' Play returns at once and plays in the background. A missing file throws, which leads
-            ' to the message naming the expected path.
-            My.Computer.Audio.Play("c:\recsound.wav")
+            ' Play returns at once and plays in the background. The file is read first, so a
+            ' missing file throws here, which leads to the message naming the expected path (Mono's
+            ' Play with a path would fail later on another thread and end the program).
+            My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes("c:\recsound.wav"), AudioPlayMode.Background)
         Catch ex As Exception
             MsgBox("Location and filename is: c:\recsound.wav" & vbCr & "Localización y el nombre del archivo es: c:\recsound.wav")
         End Try

@@ -1,0 +1,348 @@
+Imports System.ComponentModel
+Imports System.Net.Sockets
+
+' CPlayer's automation (jobs 33 to 45): action codes, the date and time tasks of Timer98,
+' e-mail, shutdown, reminders, mouse programs, recording, sounds and the user guide.
+Public Class AutomationTests
+    ' The harmless `shutdown` of tests/run.sh logs its arguments here; Shell() does not wait.
+    Private Shared Function ShutdownLogHas(ByVal line As String) As Boolean
+        Dim log = Path.Combine(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0), "shutdown.log")
+        For i = 1 To 30
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Contains(line) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    ' A task of the date and time grid, slot 1, set for the given moment with the given code.
+    Private Shared Sub SetTask1(ByVal cp As Global.PELNELIA.CPlayer, ByVal moment As Date, ByVal code As String)
+        cp.TaTmeChckBox1.Checked = False
+        cp.TAOpTtimeBox1.Text = code
+        cp.TAdateBox1.Text = moment.Date.ToString("d")
+        cp.TAtimeBox1.Text = moment.ToString("T")
+        cp.TaTmeChckBox1.Checked = True
+    End Sub
+
+    ' J33: when the chosen song comes up on player 1, its action runs once (code 6: reminder).
+    <Fact>
+    Public Sub SongActionRunsWhenTheChosenSongComesUp()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim song = Ui.MakeFile("j33/song.mp3")
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList1.Items.Add(song)
+                   cp.ChordsDJList1.SelectedIndex = 0
+                   cp.SongTransitSaver.Text = song
+                   cp.OPTSearchBox1.Text = "6"
+                   cp.SongFunctionsCheckBox.Checked = True
+                   Global.PELNELIA.My.MyProject.Forms.MessageBoard.Hide()
+                   cp.RemindMeTBox.Text = "Song reminder"
+                   cp.PlayerSs1.Checked = True
+                   cp.AutomaticSProgRepeat.Checked = False
+                   cp.schkActivatebox1.Checked = True
+                   Ui.Raise(cp.Timer1, "Tick")
+                   Dim board = Global.PELNELIA.My.MyProject.Forms.MessageBoard
+                   Assert.True(board.Visible)
+                   Assert.Equal("Song reminder", board.RemindMeTBox.Text)
+                   Assert.False(cp.schkActivatebox1.Checked)
+                   Assert.True(cp.SongFunctionsCheckBox.Checked)
+               End Sub)
+    End Sub
+
+    ' J34: a task set a moment ahead runs its action when Timer98 ticks after that moment
+    ' (code 1: shutdown in 60 s), once.
+    <Fact>
+    Public Sub DateTimeTaskRunsItsActionWhenItsMomentComes()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.ShutDownOpt.Checked = True
+                   SetTask1(cp, Now.AddSeconds(2), "1")
+                   Assert.True(cp.Timer98.Enabled)
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.True(cp.TaTmeChckBox1.Checked)
+                   Threading.Thread.Sleep(2500)
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.True(ShutdownLogHas("shutdown -s -t 60"))
+                   Assert.False(cp.TaTmeChckBox1.Checked)
+                   Assert.False(cp.TaDtChckBox1.Checked)
+                   Assert.Equal("1", cp.functionNum1.Text)
+                   cp.ShutDownOpt.Checked = False
+               End Sub)
+    End Sub
+
+    ' J34 rule: a task falls due when its date and time are not later than now, whatever the
+    ' date's day; text that is no date or time never falls due.
+    <Fact>
+    Public Sub TasksFallDueOnlyOnceTheirDateAndTimeHaveCome()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PlayAllPlayrsSimult.Checked = False
+                   cp.TaTmeChckBox2.Checked = False
+                   cp.TAOpTtimeBox2.Text = "0"
+                   cp.TAdateBox2.Text = Today.AddDays(-1).ToString("d")
+                   cp.TAtimeBox2.Text = "23:59"
+                   cp.TaTmeChckBox2.Checked = True
+                   cp.TaTmeChckBox3.Checked = False
+                   cp.TAOpTtimeBox3.Text = "0"
+                   cp.TAdateBox3.Text = Today.AddDays(1).ToString("d")
+                   cp.TAtimeBox3.Text = "00:00"
+                   cp.TaTmeChckBox3.Checked = True
+                   cp.TaTmeChckBox4.Checked = False
+                   cp.TAOpTtimeBox4.Text = "0"
+                   cp.TAdateBox4.Text = "00-00-0000"
+                   cp.TAtimeBox4.Text = "0:00:00"
+                   cp.TaTmeChckBox4.Checked = True
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.False(cp.TaTmeChckBox2.Checked)
+                   Assert.True(cp.TaTmeChckBox3.Checked)
+                   Assert.True(cp.TaTmeChckBox4.Checked)
+                   cp.TaTmeChckBox3.Checked = False
+                   cp.TaTmeChckBox4.Checked = False
+               End Sub)
+    End Sub
+
+    ' J33/J34 rule: the shutdown codes run only with their option ticked (code 2: restart).
+    <Fact>
+    Public Sub ShutdownCodesRunOnlyWithTheirOptionTicked()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.RestartOpt.Checked = False
+                   SetTask1(cp, Now.AddMinutes(-1), "2")
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.False(cp.TaTmeChckBox1.Checked)
+                   Assert.False(ShutdownLogHas("shutdown -r -t 60"))
+                   cp.RestartOpt.Checked = True
+                   SetTask1(cp, Now.AddMinutes(-1), "2")
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.True(ShutdownLogHas("shutdown -r -t 60"))
+                   cp.RestartOpt.Checked = False
+               End Sub)
+    End Sub
+
+    ' J34 rule: an action code outside 0-15 typed into a task is refused with a notice.
+    <Fact>
+    Public Sub TaskActionCodeOutsideTheTableIsRefused()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Shown.Clear()
+                   cp.TAOpTtimeBox1.Text = "16"
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Enter an Action from: 0 - 15."))
+                   Ui.Shown.Clear()
+                   cp.DateTimeFunctionsCheckBox.Checked = True
+                   cp.TAOpTtimeBox1.Text = "15"
+                   Assert.DoesNotContain(Ui.Shown, Function(s) s.Contains("Enter an Action from"))
+               End Sub)
+    End Sub
+
+    ' J35: a task with code 3 sends the e-mail through the server the user typed, with STARTTLS
+    ' and the user's login. The server is Debian's python3-aiosmtpd on this machine, started and
+    ' stopped here, with a certificate made here and trusted by Mono for this test's user.
+    <Fact>
+    Public Sub EmailTaskSendsTheMessageThroughTheTypedServer()
+        Dim dir = Path.Combine(Ui.Scratch, "j35")
+        Directory.CreateDirectory(dir)
+        Assert.False(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")))
+        Dim cert = Path.Combine(dir, "cert.pem"), key = Path.Combine(dir, "key.pem")
+        RunTool("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=localhost -addext subjectAltName=DNS:localhost -keyout " & key & " -out " & cert)
+        RunTool("cert-sync", "--user " & cert)
+        Dim free As New TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        Dim script = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(AutomationTests).Assembly.Location), "..", "..", "..", "smtp_server.py"))
+        Dim server = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Join(" ", script, cert, key, port, dir)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            Assert.Equal("ready", server.StandardOutput.ReadLine())
+            Ui.Run(Sub()
+                       Dim cp = CPlayerStart.Open()
+                       cp.txtFrom.Text = "dj@pelnelia.test"
+                       cp.txtUsername.Text = "friend@pelnelia.test"
+                       cp.txtPassword.Text = "secret"
+                       cp.txtServer.Text = "localhost"
+                       cp.puerto.Text = CStr(port)
+                       cp.txtSubject.Text = "Tonight"
+                       cp.rtbMessage.Text = "The collage starts at nine."
+                       cp.statistics.Checked = False
+                       cp.emailOption.Checked = True
+                       Ui.Shown.Clear()
+                       SetTask1(cp, Now.AddMinutes(-1), "3")
+                       Ui.Raise(cp.Timer98, "Tick")
+                       Assert.Contains(Ui.Shown, Function(s) s.Contains("Message sent successfully!"))
+                       Assert.False(cp.emailOption.Checked)
+                   End Sub)
+            Dim mail = File.ReadAllText(Path.Combine(dir, "1.eml"))
+            Assert.StartsWith("login dj@pelnelia.test secret", mail)
+            Assert.Contains("Subject: Tonight", mail)
+            Assert.Contains("To: friend@pelnelia.test", mail)
+            Assert.Contains("The collage starts at nine.", mail)
+        Finally
+            server.Kill()
+            server.WaitForExit()
+        End Try
+    End Sub
+
+    Private Shared Sub RunTool(ByVal tool As String, ByVal args As String)
+        Using p = Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+        End Using
+    End Sub
+
+    ' J36: the cancel button aborts a pending shutdown through `shutdown -a`.
+    <Fact>
+    Public Sub CancelShutdownRunsShutdownAbort()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Raise(cp.PictureBox42, "Click")
+                   Assert.True(ShutdownLogHas("shutdown -a"))
+               End Sub)
+    End Sub
+
+    ' J37: the typed reminder is shown on the message board.
+    <Fact>
+    Public Sub ReminderIsShownOnTheMessageBoard()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Global.PELNELIA.My.MyProject.Forms.MessageBoard.Hide()
+                   cp.RemindMeTBox.Text = "Call the DJ"
+                   Ui.Raise(cp.showMessage, "Click")
+                   Dim board = Global.PELNELIA.My.MyProject.Forms.MessageBoard
+                   Assert.True(board.Visible)
+                   Assert.Equal("Call the DJ", board.RemindMeTBox.Text)
+               End Sub)
+    End Sub
+
+    ' J38: the mouse is sent to X,Y (the click itself is a Windows call, absent here), and the
+    ' live readout shows the pointer beside the buttons.
+    <Fact>
+    Public Sub MouseGoesToTheTypedPositionAndTheReadoutFollows()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Raise(cp.FetchMousePos, "Click")
+                   Assert.True(cp.LocationFuntionsPanel.Visible)
+                   cp.mousePosX.Text = "120"
+                   cp.mousePosY.Text = "140"
+                   Ui.Raise(cp.mouseGo, "Click")
+                   Assert.Equal(New System.Drawing.Point(120, 140), Cursor.Position)
+                   Ui.Raise(cp.srtMfuncTimer, "Click")
+                   Ui.Raise(cp.Timer142, "Tick")
+                   Assert.Equal("120", cp.MfuncXLb.Text)
+                   Assert.Equal("140", cp.MfuncYlb.Text)
+                   Ui.Raise(cp.stopMfuctimer, "Click")
+                   Assert.False(cp.Timer142.Enabled)
+               End Sub)
+    End Sub
+
+    ' J38: "Activate all" ticks the five steps of page II and "Execute" runs each once (code 1:
+    ' move the mouse to the step's X,Y).
+    <Fact>
+    Public Sub MouseProgramStepsRunOnceWhenExecuted()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   For Each box In New TextBox() {cp.mouseActionOpt1, cp.mouseActionOpt2, cp.mouseActionOpt3, cp.mouseActionOpt4, cp.mousePosXMult1, cp.mousePosYMult1, cp.mousePosXMult2, cp.mousePosYMult2, cp.mousePosXMult3, cp.mousePosYMult3, cp.mousePosXMult4, cp.mousePosYMult4}
+                       box.Text = "1"
+                   Next
+                   cp.mouseActionOpt5.Text = "1"
+                   cp.mousePosXMult5.Text = "33"
+                   cp.mousePosYMult5.Text = "44"
+                   Ui.Raise(cp.mseSelectAllActive1, "Click")
+                   Assert.True(cp.mseMultiProChk5.Checked)
+                   Ui.Raise(cp.MsFmultiGoEjec1, "Click")
+                   Assert.Equal(New System.Drawing.Point(33, 44), Cursor.Position)
+                   Assert.False(cp.mseMultiProChk1.Checked)
+                   Assert.False(cp.mseMultiProChk5.Checked)
+               End Sub)
+    End Sub
+
+    ' J39: recording swaps the buttons (the Windows recorder is absent here) and playing back a
+    ' missing recording tells where it is looked for.
+    <Fact>
+    Public Sub RecorderButtonsSwapAndPlaybackTellsTheFile()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Raise(cp.RecordButton, "Click")
+                   Assert.False(cp.RecordButton.Enabled)
+                   Assert.True(cp.StopButton.Enabled)
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.PlayButton, "Click")
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("c:\recsound.wav"))
+               End Sub)
+    End Sub
+
+    ' J40 and J41: a sound dropped on letter A becomes favourite 1, which a double-click adds to
+    ' the chosen player; the assignment list is saved to a text file.
+    <Fact>
+    Public Sub SoundOnLetterABecomesAFavouriteAndTheListIsSaved()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim song = Ui.MakeFile("j40/a.mp3")
+                   cp.SoundAssignListBox.Items.Clear()
+                   Ui.Raise(cp.ListBoxA, "DragDrop", CPlayerStart.Drop(song))
+                   Assert.Equal(song, Global.PELNELIA.My.MySettings.Default.soundsel1)
+                   cp.SelectionsCollageChk.Checked = True
+                   Assert.True(cp.favoriteS1.Visible)
+                   Dim pc = Global.PELNELIA.My.MyProject.Forms.PlayerControl
+                   pc.SelectPlayer2.Checked = True
+                   cp.ChordsDJList2.Items.Clear()
+                   Ui.Raise(cp.favoriteS1, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                   Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.ChordsDJList2))
+                   pc.SelectPlayer2.Checked = False
+                   cp.SelectionsCollageChk.Checked = False
+                   Dim list = Path.Combine(Ui.Scratch, "j40", "sounds.txt")
+                   cp.SaveFileDialog18.FileName = list
+                   Ui.Raise(cp.SaveFileDialog18, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New String() {song}, File.ReadAllLines(list))
+               End Sub)
+    End Sub
+
+    ' J42: a programmed picture runs its text action on double-click (code 9: the running
+    ' selection into caption 1).
+    <Fact>
+    Public Sub ProgrammedPictureRunsItsActionOnDoubleClick()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.SelectionRunning.Text = "Now playing"
+                   cp.mTextInput1.Text = ""
+                   cp.TAPlayerOptInput1.Text = "1"
+                   cp.TAtextOptInput1.Text = "9"
+                   cp.Programming.Checked = True
+                   cp.PictureProg1.Checked = True
+                   Ui.Raise(cp.DjPicbox1, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                   Assert.Equal("Now playing", cp.mTextInput1.Text)
+                   cp.Programming.Checked = False
+               End Sub)
+    End Sub
+
+    ' J43: transparency on and off, borders off and on.
+    <Fact>
+    Public Sub TransparencyAndBordersOfCPlayerToggle()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim border = cp.FormBorderStyle
+                   Ui.Raise(cp.TransOn, "Click")
+                   Assert.True(cp.AllowTransparency)
+                   Assert.Equal(FormBorderStyle.None, cp.FormBorderStyle)
+                   Ui.Raise(cp.TransOff, "Click")
+                   Assert.False(cp.AllowTransparency)
+                   Ui.Raise(cp.VolumeAll, "Click")
+                   Assert.Equal(FormBorderStyle.Sizable, cp.FormBorderStyle)
+                   cp.FormBorderStyle = border
+                   Ui.Raise(cp.ViewShadowOn, "Click")
+                   Assert.True(Global.PELNELIA.My.MyProject.Forms.FormOpacity.Visible)
+               End Sub)
+    End Sub
+
+    ' J45: F1 writes the user guide to C:\CmFiles and tries to open it (no viewer here).
+    <Fact>
+    Public Sub F1WritesTheUserGuide()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim guide = "C:\CmFiles\PelneliaUserGuide.pdf"
+                   If File.Exists(guide) Then File.Delete(guide)
+                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
+                   Assert.Equal(Global.PELNELIA.My.Resources.PelneliaUsersGuide, File.ReadAllBytes(guide))
+               End Sub)
+    End Sub
+End Class

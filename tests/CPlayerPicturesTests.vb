@@ -1,0 +1,273 @@
+Imports System.ComponentModel
+
+' CPlayer's pictures, texts and windows (jobs 24 to 32), from the program's start: Menu's
+' DoorUnlock opens CPlayer, then each test drives CPlayer's own handlers.
+Friend Module CPlayerStart
+    Private Opened As Boolean
+
+    ' CPlayer opened as the program opens it, through Menu's DoorUnlock, once per process.
+    Friend Function Open() As Global.PELNELIA.CPlayer
+        If Not Opened Then
+            Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
+            menu.Show()
+            Ui.Raise(menu.DoorUnlock, "Click")
+            Opened = True
+        End If
+        Return Global.PELNELIA.My.MyProject.Forms.CPlayer
+    End Function
+
+    ' A small real picture file under the scratch folder.
+    Friend Function MakePng(ByVal name As String) As String
+        Dim p = Ui.MakeFile(name)
+        Using b As New System.Drawing.Bitmap(4, 4)
+            b.Save(p, System.Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return p
+    End Function
+
+    ' The arguments of a drop of files from the file manager.
+    Friend Function Drop(ParamArray files() As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+    End Function
+
+    ' Time for a picture box to finish loading its ImageLocation, which it does in the background,
+    ' as the seconds between the program's timer ticks give it.
+    Friend Sub Settle()
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+    End Sub
+
+    Friend Function Items(ByVal list As ListBox) As Object()
+        Return list.Items.Cast(Of Object)().ToArray()
+    End Function
+End Module
+
+Public Class CPlayerPicturesTests
+    ' J24: pictures dropped on list 1 are shown in DjPicbox1, and the timed change moves on.
+    <Fact>
+    Public Sub PictureListSlideshowShowsTheNextPictureOnEachTick()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j24/a.png"), b = CPlayerStart.MakePng("j24/b.png")
+                   cp.PictureListBox1.Items.Clear()
+                   Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b))
+                   CPlayerStart.Settle()
+                   Assert.Equal("2", cp.PiclistboxLbQty1.Text)
+                   Assert.Equal(a, cp.CurrentFotoDisplaying.Text)
+                   Assert.NotNull(cp.DjPicbox1.Image)
+                   cp.PicListTime1.Text = "5"
+                   cp.PicChngeSel1.Checked = True
+                   Assert.True(cp.Timer188.Enabled)
+                   Ui.Raise(cp.Timer188, "Tick")
+                   Assert.Equal(1, cp.PictureListBox1.SelectedIndex)
+                   Assert.Equal(b, cp.CurrentFotoDisplaying.Text)
+                   cp.PicChngeSel1.Checked = False
+               End Sub)
+    End Sub
+
+    ' J24 rule: past the last picture the list starts over only with repeat on; else it stops.
+    <Fact>
+    Public Sub SlideshowPastTheLastPictureWrapsOnlyWithRepeat()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j24r/a.png"), b = CPlayerStart.MakePng("j24r/b.png")
+                   cp.PictureListBox1.Items.Clear()
+                   Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b))
+                   cp.PicListTime1.Text = "5"
+                   cp.PicChngeSel1.Checked = True
+                   cp.PicListRepeat1.Checked = True
+                   cp.PictureListBox1.SelectedIndex = 1
+                   Ui.Raise(cp.Timer188, "Tick")
+                   Assert.Equal(0, cp.PictureListBox1.SelectedIndex)
+                   Assert.True(cp.Timer188.Enabled)
+                   cp.PicListRepeat1.Checked = False
+                   cp.PictureListBox1.SelectedIndex = 1
+                   Ui.Raise(cp.Timer188, "Tick")
+                   Assert.Equal(1, cp.PictureListBox1.SelectedIndex)
+                   Assert.False(cp.Timer188.Enabled)
+                   cp.PicChngeSel1.Checked = False
+               End Sub)
+    End Sub
+
+    ' J25: a picture list written through the save dialog's FileOk and read back through the
+    ' open dialog's FileOk.
+    <Fact>
+    Public Sub PictureListIsSavedToATextFileAndLoadedBack()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j25/a.png"), b = CPlayerStart.MakePng("j25/b.png")
+                   Dim list = Path.Combine(Ui.Scratch, "j25", "list2.txt")
+                   cp.PictureListBox2.Items.Clear()
+                   cp.PictureListBox2.Items.AddRange(New Object() {a, b})
+                   cp.SaveFileDialog11.FileName = list
+                   Ui.Raise(cp.SaveFileDialog11, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New String() {a, b}, File.ReadAllLines(list))
+                   cp.PictureListBox2.Items.Clear()
+                   cp.OpenFileDialog31.FileName = list
+                   Ui.Raise(cp.OpenFileDialog31, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.PictureListBox2))
+                   Assert.Equal("2", cp.PiclistboxLbQty2.Text)
+               End Sub)
+    End Sub
+
+    ' J25 rule: a list written on Windows (CR LF) or here (LF) loads one clean path a line.
+    <Fact>
+    Public Sub PictureListLoadsCrLfAndLfFilesOneItemALine()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim crlf = Ui.MakeFile("j25r/crlf.txt", "p1.png" & vbCrLf & "p2.png" & vbCrLf & vbCrLf)
+                   Dim lf = Ui.MakeFile("j25r/lf.txt", "p3.png" & vbLf & "p4.png" & vbLf)
+                   cp.PictureListBox1.Items.Clear()
+                   cp.OpenFileDialog30.FileName = crlf
+                   Ui.Raise(cp.OpenFileDialog30, "FileOk", New CancelEventArgs())
+                   cp.OpenFileDialog30.FileName = lf
+                   Ui.Raise(cp.OpenFileDialog30, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {"p1.png", "p2.png", "p3.png", "p4.png"}, CPlayerStart.Items(cp.PictureListBox1))
+                   Assert.Equal("4", cp.PiclistboxLbQty1.Text)
+                   cp.PictureListBox1.Items.Clear()
+               End Sub)
+    End Sub
+
+    ' J26: text list 1 saved through saveTxtList's dialog, loaded through its open dialog, and the
+    ' chosen text shown on pop-out text frame 1.
+    <Fact>
+    Public Sub TextListIsSavedLoadedAndShownOnTheTextFrame()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim list = Path.Combine(Ui.Scratch, "j26", "texts1.txt")
+                   Directory.CreateDirectory(Path.GetDirectoryName(list))
+                   cp.TextListBox1.Items.Clear()
+                   cp.TextInputBox1.Text = "Hello"
+                   Ui.Raise(cp.TextAddBox1, "Click")
+                   cp.TextInputBox1.Text = "World"
+                   Ui.Raise(cp.TextAddBox1, "Click")
+                   cp.SaveFileDialog44.FileName = list
+                   Ui.Raise(cp.SaveFileDialog44, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New String() {"Hello", "World"}, File.ReadAllLines(list))
+                   cp.TextListBox1.Items.Clear()
+                   cp.OpenFileDialog62.FileName = list
+                   Ui.Raise(cp.OpenFileDialog62, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {"Hello", "World"}, CPlayerStart.Items(cp.TextListBox1))
+                   Assert.Equal("2", cp.TextQtyBox1.Text)
+                   cp.ExtendTextsToPopOuts.CheckState = CheckState.Unchecked
+                   cp.ExtendTextsToPopOuts.CheckState = CheckState.Checked
+                   cp.TextListBox1.SelectedIndex = 1
+                   Assert.True(Global.PELNELIA.My.MyProject.Forms.CreateText1.Visible)
+                   Assert.Equal("World", Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1.Text)
+               End Sub)
+    End Sub
+
+    ' J27: the background list's timed change moves to the next picture on web preview frame 5.
+    <Fact>
+    Public Sub BackgroundGalleryShowsTheNextPictureOnEachTick()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j27/a.png"), b = CPlayerStart.MakePng("j27/b.png")
+                   cp.BackGPictureListbox.Items.Clear()
+                   Ui.Raise(cp.BackGPictureListbox, "DragDrop", CPlayerStart.Drop(a, b))
+                   CPlayerStart.Settle()
+                   Assert.Equal("2", cp.BAckGMainPicLbQty.Text)
+                   cp.MainPicTimmingTxt.Text = "8"
+                   cp.MainPicTimmingSel.Checked = True
+                   Ui.Raise(cp.Timer365, "Tick")
+                   Assert.Equal(1, cp.BackGPictureListbox.SelectedIndex)
+                   Assert.Equal(b, Global.PELNELIA.My.MyProject.Forms.CreatePic5.CreatePictureBox1.ImageLocation)
+                   cp.MainPicTimmingSel.Checked = False
+               End Sub)
+    End Sub
+
+    ' J28: widget list 1 loaded through WidgPicAdd1's dialog, one item removed, one saved.
+    <Fact>
+    Public Sub WidgetListIsLoadedTrimmedAndItsPictureSaved()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j28/a.png"), b = CPlayerStart.MakePng("j28/b.png")
+                   Dim list = Ui.MakeFile("j28/widgets.txt", a & vbLf & b & vbLf)
+                   cp.WidgListBox1.Items.Clear()
+                   cp.OpenFileDialog54.FileName = list
+                   Ui.Raise(cp.OpenFileDialog54, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.WidgListBox1))
+                   cp.WidgListBox1.SelectedIndex = 0
+                   Ui.Raise(cp.WidgPicSubtr1, "Click")
+                   Assert.Equal(New Object() {b}, CPlayerStart.Items(cp.WidgListBox1))
+                   Assert.Equal("1", cp.WidgCount1.Text)
+                   cp.WidgListBox1.SelectedIndex = 0
+                   Ui.Raise(cp.WidgPicSave1, "Click")
+                   Assert.Equal(b, Global.PELNELIA.My.MySettings.Default.WidgPicSav1)
+                   Assert.Equal(b, cp.WidgSavedP1.Text)
+               End Sub)
+    End Sub
+
+    ' J29: pop-out picture and text frames open from CPlayer; frame 8's list plays on its player;
+    ' a text frame takes the transparency colour.
+    <Fact>
+    Public Sub PopOutFramesOpenPlayAndTurnTransparent()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim forms = Global.PELNELIA.My.MyProject.Forms
+                   Ui.Raise(cp.CollageFrame1, "Click")
+                   Assert.True(forms.CreatePic1.Visible)
+                   Ui.Raise(cp.CollageTxtFrame2, "Click")
+                   Assert.True(forms.CreateText2.Visible)
+                   Dim song = Ui.MakeFile("j29/song.mp3")
+                   cp.CreateListBox8.Items.Clear()
+                   cp.CreateListBox8.Items.Add(song)
+                   cp.CreateListBox8.SelectedIndex = 0
+                   cp.PlayInRndmMode.Checked = False
+                   Ui.Raise(cp.SoundMediaPlay8, "Click")
+                   Assert.Equal(song, forms.CreatePic16.cmplayer1.URL)
+                   cp.TextTrans2.Checked = True
+                   Assert.True(forms.CreateText2.AllowTransparency)
+                   Assert.Equal(forms.CreateText2.BackColor, forms.CreateText2.TransparencyKey)
+                   cp.TextTrans2.Checked = False
+                   Assert.False(forms.CreateText2.AllowTransparency)
+               End Sub)
+    End Sub
+
+    ' J30 and J44: the collage windows open from CPlayer.
+    <Fact>
+    Public Sub CollageWindowsOpenFromCPlayer()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim forms = Global.PELNELIA.My.MyProject.Forms
+                   Ui.Raise(cp.YouCreateCollage, "Click")
+                   Assert.True(forms.CollagesSaved.Visible)
+                   Assert.True(forms.CollagesSavedTexts.Visible)
+                   Assert.True(forms.PictureFrameSizer.Visible)
+                   Ui.Raise(cp.AccessExtCollageI, "Click")
+                   Assert.True(forms.collage.Visible)
+                   Ui.Raise(cp.CollageSenderOn, "Click")
+                   Assert.True(forms.PlayerControl.Visible)
+               End Sub)
+    End Sub
+
+    ' J31: the external screen window shows its picture full size.
+    <Fact>
+    Public Sub ExternalScreenOpensWithItsPicture()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Raise(cp.AccessOutSideMon, "Click")
+                   Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
+                   Assert.True(screener.Visible)
+                   Assert.Equal(DockStyle.Fill, screener.ScreenPic.Dock)
+                   Assert.False(screener.MainCmMediaPlayer.Visible)
+               End Sub)
+    End Sub
+
+    ' J32: movies dropped on the flash list are counted and one is removed again.
+    <Fact>
+    Public Sub FlashListTakesDroppedMoviesAndRemovesOne()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = Ui.MakeFile("j32/a.swf"), b = Ui.MakeFile("j32/b.swf")
+                   cp.FlashListBox.Items.Clear()
+                   Ui.Raise(cp.FlashListBox, "DragDrop", CPlayerStart.Drop(a, b))
+                   Assert.Equal("2", cp.FlsQty.Text)
+                   Ui.Raise(cp.flshEliminatebtn, "Click")
+                   Assert.Equal(New Object() {b}, CPlayerStart.Items(cp.FlashListBox))
+                   Assert.Equal("1", cp.FlsQty.Text)
+               End Sub)
+    End Sub
+End Class
