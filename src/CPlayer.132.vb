@@ -300,8 +300,8 @@ Partial Public Class CPlayer
             ' remove empty items
             For f = (PictureListBox2.Items.Count - 1) To 0 Step -1
                 ' Counting down keeps RemoveAt from shifting items not yet visited. Trim makes a
-                ' whitespace-only line count as blank, so the example above keeps 2 items. The whole list is scanned, so blanks that were already present
-                ' are removed as well.
+                ' whitespace-only line count as blank, so the example above keeps 2 items. The
+                ' whole list is scanned, so blanks that were already present are removed as well.
                 If PictureListBox2.Items(f).ToString.Trim().Length = 0 Then
                     PictureListBox2.Items.RemoveAt(f)
                 ElseIf PictureListBox2.Items(f).ToString.IndexOf(spl) <= -1 Then
