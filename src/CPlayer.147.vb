@@ -9,9 +9,8 @@ Partial Public Class CPlayer
         Try
             Dim LoadTheFile As New System.IO.StreamReader(OpenFileDialog61.FileName)
             Dim srclist As String = LoadTheFile.ReadToEnd()
-            ' Lines are split on CR only. In a CRLF file, every item after the first begins with
-            ' an LF, and the LF stays in the item text.
-            Dim words As String() = srclist.Split(New [Char]() {ControlChars.Cr})
+            ' Lines are split on CR and on LF, so CR LF and LF files both give one item a line.
+            Dim words As String() = srclist.Split(New [Char]() {ControlChars.Cr, ControlChars.Lf})
             ' The new items are appended to any items already in the list. The list is not cleared
             ' first.
             WidgListBox8.Items.AddRange(words)
@@ -459,6 +458,9 @@ Partial Public Class CPlayer
             ' Cancel resets the dialog, which clears its file name, filter and title.
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
                 OpenFileDialog1.Reset()
+            Else
+                BackGPictureListbox.Items.Add(OpenFileDialog1.FileName)
+                BAckGMainPicLbQty.Text = BackGPictureListbox.Items.Count
             End If
             Try
                 My.Settings.SelectionSLink = SelectionLink.Text

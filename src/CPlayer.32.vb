@@ -15,6 +15,13 @@ Partial Public Class CPlayer
 
 
     Public Sub songsearching3()
+        songsearching3(schkActivatebox1, OPTSearchBox1)
+    End Sub
+    ''' <summary>
+    ''' Runs the action whose code is in OPTSearchBox1 once, when schkActivatebox1 is ticked. The
+    ''' scheduled tasks of Timer98 pass their own tick box and action box.
+    ''' </summary>
+    Public Sub songsearching3(ByVal schkActivatebox1 As CheckBox, ByVal OPTSearchBox1 As TextBox)
         Try
             If schkActivatebox1.CheckState = Windows.Forms.CheckState.Checked Then
                 schkActivatebox1.CheckState = Windows.Forms.CheckState.Unchecked
@@ -98,7 +105,7 @@ Partial Public Class CPlayer
                     End If 'playall
                 ElseIf OPTSearchBox1.Text = 1 Then 'shutdown option 1
                     If ShutDownOpt.CheckState = Windows.Forms.CheckState.Checked Then
-                        Shell("Shutdown -s -t 60")
+                        Shell("shutdown -s -t 60")
                     End If
                 ElseIf OPTSearchBox1.Text = 2 Then 'restart option 2
                     If RestartOpt.CheckState = Windows.Forms.CheckState.Checked Then
@@ -872,7 +879,7 @@ Partial Public Class CPlayer
                 If OPTSearchBox2.Text = 0 Then
                 ElseIf OPTSearchBox2.Text = 1 Then 'shutdown option 1
                     If ShutDownOpt.CheckState = Windows.Forms.CheckState.Checked Then
-                        Shell("Shutdown -s -t 60")
+                        Shell("shutdown -s -t 60")
                     End If
                 ElseIf OPTSearchBox2.Text = 2 Then 'restart option 2
                     If RestartOpt.CheckState = Windows.Forms.CheckState.Checked Then
