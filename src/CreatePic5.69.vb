@@ -49,6 +49,57 @@ Partial Public Class CreatePic5
 
     End Sub
 
+    Private Sub WebGoHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebGoHome.Click
+        Try
+            WebBrowser1.GoHome()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub WebGoBackWard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebGoBackWard.Click
+        Try
+            WebBrowser1.GoBack()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub WebGoFoward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebGoFoward.Click
+        Try
+            WebBrowser1.GoForward()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub WebBrowser1_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser1.NewWindow
+        Try
+            e.Cancel = True
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub FileExlporerTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FileExlporerTxt.KeyPress
+        Try
+            If Asc(e.KeyChar) = Keys.Enter Then
+                WebBrowser3.Navigate(FileExlporerTxt.Text)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub GoBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoBack.Click
+        Try
+            WebBrowser3.GoBack()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub GoFoward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoFoward.Click
+        Try
+            WebBrowser3.GoForward()
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub NextPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPic.Click
         Try
             ' This moves the selection forward by two entries, for example from 3 to 5. An index

@@ -202,6 +202,38 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
+    Private Sub ReadTextInReader_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadTextInReader.Click
+        Try
+            If (MessageBox.Show("Voice Reader" & vbCr & _
+                                     "This may take a couple of minutes and will Pause everything until the Lecture is Complete.  Would you like to continue?" & vbCr & vbCr & _
+                                     "Lector de Voz" & vbCr & _
+                                     "Esto podría tardar unos minutos y Pausará Todo hasta Terminado la Lectura.  ¿Desea Continuar?", _
+                                     "Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = _
+                                     Windows.Forms.DialogResult.Yes) Then
+                Dim SPeech
+                Dim textToRead As String
+                If NewsReadertxt.Text = "" Then
+                    MsgBox("Enter Text to Read")
+                    Exit Sub
+                End If
+                Try
+                    textToRead = NewsReadertxt.Text.ToLower
+                    SPeech = CreateObject("SAPI.spvoice")
+                    SPeech.Speak(textToRead)
+                Catch ex As Exception
+                End Try
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub TextReaderClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextReaderClear.Click
+        Try
+            NewsReadertxt.Text = ""
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub SpeechModule_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles SpeechModule.MouseDoubleClick
         Try
             ' Setting CheckState raises the change events of MaxWebPreviewSrn only when the state
@@ -524,7 +556,7 @@ Partial Public Class CreatePic5
     ''' <summary>
     ''' Switches pages with no fade. CategorySelection fills the form once the network check passes.
     ''' </summary>
-    Private Sub PreviousCat_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub PreviousCat_Click_1(sender As System.Object, e As System.EventArgs) Handles PreviousCat.Click
         Try
 
             If NetworkInterface.GetIsNetworkAvailable() Then

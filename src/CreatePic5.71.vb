@@ -15,7 +15,7 @@ Partial Public Class CreatePic5
     ''' passes, every caption is replaced: either by the whole file body, or by an empty string when
     ''' the body is empty or its download throws. No button keeps its previous text after a refresh.
     ''' </summary>
-    Private Sub SiteRefreshCat2_Click_1(sender As Object, e As EventArgs)
+    Private Sub SiteRefreshCat2_Click_1(sender As Object, e As EventArgs) Handles SiteRefreshCat2.Click
         ' An exception that escapes the inner blocks ends the handler here, with no further
         ' caption changes and no message shown. The inner blocks catch everything they raise
         ' themselves, so this mainly covers the availability check.

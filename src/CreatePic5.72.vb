@@ -3,10 +3,7 @@ Imports System.Drawing.Printing
 Partial Public Class CreatePic5
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This has no Handles clause, so it runs only when attached with AddHandler.
-    ''' </summary>
-    Private Sub LoadCategory2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadCategory2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadCategory.Click, LoadCategory2.Click
         Try
             ' GetIsNetworkAvailable is true when any network interface is up. It does not prove
             ' the Internet can be reached.

@@ -298,6 +298,47 @@ Partial Public Class Scan
     ''' the form moves 5 right and 2 down, and mPrevPos stays (10,10), so the point stays under the
     ''' cursor.
     ''' </summary>
+    Private Sub StopScanBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopScanBtn.Click
+        Try
+            CPlayer.VolumeSliderActv.CheckState = CheckState.Unchecked
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ScanClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScanClose.Click
+        Try
+            Me.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Scan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Try
+            Me.AllowTransparency = True
+            Dim i As Double = 0
+            While i <= 1.1
+                Me.Opacity = i
+                Me.Refresh()
+                Threading.Thread.Sleep(50)
+                i = i + 0.1
+            End While
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Scan_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            Dim Op As Integer = 90
+            While Op >= 10
+                Me.Opacity = Op / 100
+                Me.Refresh()
+                Threading.Thread.Sleep(50)
+                Op = Op - 10
+            End While
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub MesgFont_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MesgFont.MouseMove
 
         Try
