@@ -1,0 +1,111 @@
+' Jobs 70-71: Scan keeps a list of web links as a text file and fades the chosen players.
+Public Class ScanTests
+
+    <Fact>
+    Public Sub J70_TheLinksAreSavedToATextFileAndLoadedBack()
+        Dim file = Path.Combine(Ui.Scratch, "links/mylinks.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   f.TransferGroupBox.Items.Clear()
+                   f.TransferGroupBox.Items.AddRange({"news-one.example", "news-two.example"})
+                   f.SaveFileDialog2.FileName = file
+                   Ui.Raise(f.SaveFileDialog2, "FileOk", New ComponentModel.CancelEventArgs())
+                   Assert.Equal({"news-one.example", "news-two.example"}, IO.File.ReadAllLines(file))
+                   Assert.Equal(file, f.SavedLinks.Text)
+
+                   IO.File.AppendAllText(file, vbCrLf & "   " & vbCrLf & "news-three.example")
+                   f.TransferGroupBox.Items.Clear()
+                   f.OpenFileDialog10.FileName = file
+                   Ui.Raise(f.OpenFileDialog10, "FileOk", New ComponentModel.CancelEventArgs())
+                   Assert.Equal({"news-one.example", "news-two.example", "news-three.example"}, f.TransferGroupBox.Items.Cast(Of String)())
+                   Assert.Equal("3", f.TransferPiclistboxLbQty.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J70_TheSavedFileIsKeptForStartupOnlyWithAYes()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   f.DefaultLoadList.Checked = False
+                   f.SavedLinks.Text = "C:\CmFiles\links.txt"
+                   Ui.Answer = DialogResult.Yes
+                   f.DefaultLoadList.Checked = True
+                   Assert.Equal("C:\CmFiles\links.txt", Global.PELNELIA.My.MySettings.Default.LoadList)
+                   f.DefaultLoadList.Checked = False
+                   Ui.Answer = DialogResult.No
+                   f.DefaultLoadList.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.Equal("", Global.PELNELIA.My.MySettings.Default.LoadList)
+                   Assert.False(f.DefaultLoadList.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J70_ThePaidVersionButtonsOnlyShowTheirNotice()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   f.TransferGroupBox.Items.Clear()
+                   f.TransferGroupBox.Items.Add("kept.example")
+                   For Each b In New Control() {f.SaveLinks, f.OpenLinks, f.AddLinks, f.ToAddWebLinks, f.AddDifferentLnks, f.EliminarLosEnlaces, f.ToLoadPelneliaSel}
+                       Ui.Shown.Clear()
+                       Ui.Raise(b, "Click")
+                       Assert.Contains(Ui.Shown, Function(s) s.Contains("Paid Version"))
+                   Next
+                   Assert.Equal({"kept.example"}, f.TransferGroupBox.Items.Cast(Of String)())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J71_ScanFadesTheChosenPlayersAndStopScanEndsIt()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
+                   cp.VolumeSlidTwoP.Checked = False
+                   cp.VolumeSlidMainP.Checked = False
+                   cp.VolumeSlidEightP.Checked = True
+                   cp.TrackBar1.Value = 100
+                   Ui.Raise(f.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Assert.True(cp.Timer352.Enabled)
+                   Assert.False(f.ScanBtn.Visible)
+                   Ui.Raise(cp.Timer352, "Tick")
+                   Ui.Raise(cp.Timer341, "Tick")
+                   Ui.Raise(cp.Timer34, "Tick")
+                   Assert.True(cp.TrackBar1.Value < 100)
+                   Assert.True(cp.TrackBar2.Value > 0)
+                   Assert.Equal(cp.TrackBar2.Value, cp.cmplayer2.settings.volume)
+
+                   Ui.Raise(f.StopScanBtn, "Click")
+                   Assert.False(cp.Timer341.Enabled)
+                   Assert.False(cp.Timer352.Enabled)
+                   Assert.True(f.ScanBtn.Visible)
+                   Assert.False(f.StopScanBtn.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J71_WithNoPlayersChosenTheScanAsksForThem()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
+                   cp.VolumeSlidTwoP.Checked = False
+                   cp.VolumeSlidEightP.Checked = False
+                   cp.VolumeSlidMainP.Checked = False
+                   Ui.Shown.Clear()
+                   Ui.Raise(f.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Select the Players"))
+                   Assert.True(f.ScanBtn.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScanCloseClosesTheWindow()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
+                   f.Show()
+                   Assert.True(f.Visible)
+                   Ui.Raise(f.ScanClose, "Click")
+                   Assert.False(f.Visible)
+               End Sub)
+    End Sub
+End Class
