@@ -110,10 +110,15 @@ class Handler(http.server.BaseHTTPRequestHandler):
             data = f.read()
         self.send_response(200)
         self.send_header("Content-Type", mimetypes.guess_type(path)[0] or "application/octet-stream")
-        self.send_header("Content-Length", str(len(data)))
+        # An empty file goes as one empty chunk: Mono 6.8 keeps the connection of an empty
+        # Content-Length body busy until the response is closed, which the program never does.
+        if data:
+            self.send_header("Content-Length", str(len(data)))
+        else:
+            self.send_header("Transfer-Encoding", "chunked")
         self.end_headers()
         if body:
-            self.wfile.write(data)
+            self.wfile.write(data if data else b"0\r\n\r\n")
 
     def do_HEAD(self):
         self.do_GET(body=False)
