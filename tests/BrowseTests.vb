@@ -18,9 +18,9 @@ Public Class ContentServerFixture
         Loop
         Dim ca = Path.Combine(Ui.Scratch, "content-ca")
         Directory.CreateDirectory(Root)
-        Server = Process.Start(New ProcessStartInfo("python3", String.Format("""{0}"" ""{1}"" ""{2}"" 0",
+        Server = Process.Start(New ProcessStartInfo("python3", String.Format("""{0}"" ""{1}"" ""{2}"" 0 --stdin",
             Path.Combine(dir, "stubs/content-server/content_server.py"), Root, ca)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True})
         Server.BeginErrorReadLine()
         Dim port = Integer.Parse(Server.StandardOutput.ReadLine().Split(" "c)(1))
         Process.Start(New ProcessStartInfo("cert-sync", "--user """ & ca & "/ca.crt""") With {

@@ -10,8 +10,9 @@ proxy ends the TLS itself with a certificate for that host, signed by its own lo
 HttpWebRequest/WebClient send both http and https through the proxy named in `http_proxy`,
 and trust the CA once `cert-sync --user CADIR/ca.crt` has put it in the run's user store.
 
-    content_server.py ROOT CADIR [PORT]
-prints "PORT <n>" when it listens (PORT 0 or none: a free port).
+    content_server.py ROOT CADIR [PORT] [--stdin]
+prints "PORT <n>" when it listens (PORT 0 or none: a free port); with --stdin it stops when its
+standard input closes (so it ends with the test process that started it).
 Python standard library and the openssl command only.
 """
 import http.server
@@ -26,6 +27,7 @@ import urllib.parse
 
 ROOT, CADIR = sys.argv[1], sys.argv[2]
 PORT = int(sys.argv[3]) if len(sys.argv) > 3 else 0
+WATCH_STDIN = "--stdin" in sys.argv[4:]
 _lock = threading.Lock()
 _contexts = {}
 
@@ -132,4 +134,6 @@ if __name__ == "__main__":
     make_ca()
     server = Server(("127.0.0.1", PORT), Handler)
     print("PORT %d" % server.server_address[1], flush=True)
+    if WATCH_STDIN:
+        threading.Thread(target=lambda: (sys.stdin.read(), os._exit(0)), daemon=True).start()
     server.serve_forever()
