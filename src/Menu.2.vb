@@ -596,6 +596,98 @@ Partial Public Class Menu
         End Try
     End Sub
 
+    Private Sub CollageIII_CheckedChanged(ByVal sender As System.Object, _
+                ByVal e As System.EventArgs) Handles CollageIII.CheckedChanged
+        Try
+            ' This box belongs to the collage choices that the handlers above clear, so checking
+            ' it clears the others in turn and only one choice stays checked.
+            If CollageIII.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub YouCreateCol_CheckedChanged(ByVal sender As System.Object, _
+                ByVal e As System.EventArgs) Handles YouCreateCol.CheckedChanged
+        Try
+            If YouCreateCol.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub SelecMusicCol_CheckedChanged(ByVal sender As System.Object, _
+                ByVal e As System.EventArgs) Handles SelecMusicCol.CheckedChanged
+        Try
+            If SelecMusicCol.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RdomPresentations_CheckedChanged(ByVal sender As System.Object, _
+                ByVal e As System.EventArgs) Handles RdomPresentations.CheckedChanged
+        Try
+            If RdomPresentations.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub FilesCollage_CheckedChanged(ByVal sender As System.Object, _
+                ByVal e As System.EventArgs) Handles FilesCollage.CheckedChanged
+        Try
+            If FilesCollage.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
     Private Sub FadeOutOpt_CheckedChanged(ByVal sender As System.Object, _
                   ByVal e As System.EventArgs) Handles FadeOutOpt.CheckedChanged
         Try

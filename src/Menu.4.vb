@@ -303,7 +303,7 @@ Partial Public Class Menu
 
             Else
 
-                CPlayer.Visible = False
+                CPlayer.playselec1.Visible = False
                 CPlayer.Pause1.Visible = True
                 CPlayer.player1()
                 CPlayer.cmplayer1.Visible = True

@@ -501,6 +501,79 @@ Partial Public Class Menu
         End Try
     End Sub
 
+    Private Sub TwoPScanActv_CheckedChanged(sender As Object, e As EventArgs) Handles TwoPScanActv.CheckedChanged
+        Try
+            ' The scan boxes follow CPlayer's own (its handlers set these), and only while CPlayer
+            ' is visible, like the browser boxes below.
+            If CPlayer.Visible = True Then
+                If TwoPScanActv.CheckState = CheckState.Checked Then
+                    CPlayer.VolumeSlidTwoP.CheckState = CheckState.Checked
+                Else
+                    TwoPScanActv.CheckState = CheckState.Unchecked
+                    CPlayer.VolumeSlidTwoP.CheckState = CheckState.Unchecked
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub EightPScanActv_CheckedChanged(sender As Object, e As EventArgs) Handles EightPScanActv.CheckedChanged
+        Try
+            If CPlayer.Visible = True Then
+                If EightPScanActv.CheckState = CheckState.Checked Then
+                    CPlayer.VolumeSlidEightP.CheckState = CheckState.Checked
+                Else
+                    EightPScanActv.CheckState = CheckState.Unchecked
+                    CPlayer.VolumeSlidEightP.CheckState = CheckState.Unchecked
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub MainPScanActv_CheckedChanged(sender As Object, e As EventArgs) Handles MainPScanActv.CheckedChanged
+        Try
+            If CPlayer.Visible = True Then
+                If MainPScanActv.CheckState = CheckState.Checked Then
+                    CPlayer.VolumeSlidMainP.CheckState = CheckState.Checked
+                Else
+                    MainPScanActv.CheckState = CheckState.Unchecked
+                    CPlayer.VolumeSlidMainP.CheckState = CheckState.Unchecked
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub ScanActv_CheckedChanged(sender As Object, e As EventArgs) Handles ScanActv.CheckedChanged
+        Try
+            If CPlayer.Visible = True Then
+                If ScanActv.CheckState = CheckState.Checked Then
+                    CPlayer.VolumeSliderActv.CheckState = CheckState.Checked
+                Else
+                    ScanActv.CheckState = CheckState.Unchecked
+                    CPlayer.VolumeSliderActv.CheckState = CheckState.Unchecked
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub ScanTiming_TextChanged(sender As Object, e As EventArgs) Handles ScanTiming.TextChanged
+        Try
+            ' CPlayer's VolumeSliderTime copies its text here, and this copies it back.
+            If CPlayer.Visible = True Then
+                CPlayer.VolumeSliderTime.Text = ScanTiming.Text
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub ViewHideMainNav_CheckedChanged(sender As Object, e As EventArgs) Handles ViewHideMainNav.CheckedChanged
         Try
             ' Changes are mirrored only while CPlayer is visible. A change made while it is hidden

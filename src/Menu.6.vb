@@ -80,6 +80,59 @@ Partial Public Class Menu
         End Try
     End Sub
 
+    Private Sub ResetPlysViewers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetPlysViewers.Click
+        Try
+            If CPlayer.Visible = True Then
+
+                ' The eight video screens go back to the one slot CPlayer's single-player views use,
+                ' above the lists' slot at (32, 375), so they end up stacked on one another.
+                CPlayer.cmplayer1.Location = New Point(32, 59)
+                CPlayer.cmplayer2.Location = New Point(32, 59)
+                CPlayer.cmplayer3.Location = New Point(32, 59)
+                CPlayer.cmplayer4.Location = New Point(32, 59)
+                CPlayer.cmplayer5.Location = New Point(32, 59)
+                CPlayer.cmplayer6.Location = New Point(32, 59)
+                CPlayer.cmplayer7.Location = New Point(32, 59)
+                CPlayer.cmplayer8.Location = New Point(32, 59)
+            End If
+
+        Catch
+        End Try
+    End Sub
+
+    Private Sub CompactView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompactView.Click
+        Try
+            ' Puts the main controller in Collage III mode, as CPlayer's own CollageIII button does,
+            ' and the menu is minimized the same way.
+            If CPlayer.Visible = True Then
+                ControlReset.Show()
+                CPlayer.MainContInMovmnt.CheckState = CheckState.Checked
+                CPlayer.movingP1.CheckState = CheckState.Checked
+                CPlayer.PicContrlsIcon.Visible = True
+                CPlayer.ViewAllFrontPictures.Visible = True
+                CPlayer.PicWebPanel.Visible = True
+                CPlayer.Functions.Visible = True
+                CPlayer.tracksInf.Visible = True
+                CPlayer.OpenMixingIcon.Visible = True
+                CPlayer.SongFunctionAccessMnu.Visible = True
+                CPlayer.AccessLocationSrc.Visible = True
+                CPlayer.LoadAllWebPages.Visible = True
+                CPlayer.ViewPlayNamesPnl.Visible = True
+                CPlayer.PlayNamePanelAccess.Visible = True
+                CPlayer.MovingIcons.Visible = True
+                CPlayer.StopIconMoving.Visible = True
+                CPlayer.CloseCollageM.Visible = True
+                CPlayer.IconProfSelect.Visible = True
+                CPlayer.IconSimpSelect.Visible = True
+                CPlayer.cmChangeSz.Visible = True
+                CPlayer.cmChangeSz2.Visible = True
+                CPlayer.Timer367.Start()
+                Me.WindowState = FormWindowState.Minimized
+            End If
+        Catch
+        End Try
+    End Sub
+
     Private Sub ResetControlsIL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetControlsIL.Click
         ' An exception part way through leaves the earlier icons shown or moved and skips the
         ' rest, including the timer stop.

@@ -388,6 +388,41 @@ Partial Public Class Menu
         Catch ex As Exception
         End Try
     End Sub
+    Private Sub oneplayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles oneplayer.Click
+        Try
+            ' Opens the media centre as AccessCMdia does, which also locks the layout buttons, and
+            ' then shows CPlayer's one-player view.
+            AccessCMdia_Click(sender, e)
+            CPlayer.ViewReprod1.CheckState = CheckState.Checked
+            CPlayer.PictureBox1_Click_6(sender, e)
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub twoplayers1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles twoplayers1.Click, twoplayers2.Click
+        Try
+            ' The same for two players: CPlayer's two-player view needs players 1 and 2 active.
+            AccessCMdia_Click(sender, e)
+            CPlayer.ViewReprod1.CheckState = CheckState.Checked
+            CPlayer.ViewReprod2.CheckState = CheckState.Checked
+            CPlayer.PictureBox2_Click_7(sender, e)
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub HelpInstBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpInstBox.Click, HelpLoad.Click
+        Try
+            ' The user guide is written out from the resources and opened, as F1 does in CPlayer.
+            SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
+            System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+        Catch ex As Exception
+        End Try
+    End Sub
+    Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
+        Try
+            Dim Files() As Byte = DirectCast(file, Byte())
+            My.Computer.FileSystem.WriteAllBytes(filepath, Files, True)
+        Catch
+        End Try
+    End Sub
     Private Sub AccessCMdia_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccessCMdia.MouseHover
         Try
             If rstextInp.Text <> "" Then
