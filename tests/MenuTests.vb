@@ -15,8 +15,8 @@ Public Class MenuTests
         End Get
     End Property
 
-    ' My Music and Desktop of the user are taken from the XDG user dirs: they point into the
-    ' scratch folder, so the scans see only the files a test makes.
+    ' My Music and Desktop are taken from the XDG user dirs: they point into the scratch
+    ' folder, so the scans see only the files a test makes.
     Private Shared Sub UserFolders()
         Dim cfg = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
         If String.IsNullOrEmpty(cfg) Then
@@ -31,48 +31,272 @@ Public Class MenuTests
                           "XDG_DESKTOP_DIR=""" & Path.Combine(Ui.Scratch, "Desktop") & """" & vbLf)
     End Sub
 
+    ' A real picture of the given size. Its name has no picture extension: Mono's file dialog
+    ' can hang when it is closed while it still makes thumbnails of the pictures it lists.
+    Private Shared Function MakePicture(ByVal name As String, ByVal w As Integer, ByVal h As Integer) As String
+        Dim p = Path.Combine(Ui.Scratch, "pictures", name)
+        Directory.CreateDirectory(Path.GetDirectoryName(p))
+        Using b As New Bitmap(w, h)
+            b.SetPixel(1, 1, Color.Red)
+            b.Save(p, Imaging.ImageFormat.Png)
+        End Using
+        Return p
+    End Function
+
+    ' Mono's file dialogs answer Cancel when their window is only closed, so the file name is
+    ' typed into the dialog and its own Open button pressed, as a user does, before the
+    ' answerer of Ui closes it.
+    Private Shared Sub AcceptFile(ByVal dialog As FileDialog, ByVal file As String)
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim typer As New Timer With {.Interval = 20}
+        AddHandler typer.Tick, Sub(s, e)
+                                   Dim form = CType(GetType(FileDialog).GetField("form", flags).GetValue(dialog), Form)
+                                   If form Is Nothing OrElse Not form.Visible Then Return
+                                   typer.Dispose()
+                                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
+                                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                               End Sub
+        typer.Start()
+    End Sub
+
+    ' CPlayer open and shown, as the menu leaves it.
+    Private Shared Sub OpenCPlayer()
+        Menu.Show()
+        If Not CPlayer.Visible Then Ui.Raise(Menu.DoorUnlock, "Click")
+    End Sub
+
     <Fact>
-    Public Sub J1_DoorUnlockShowsLoadScreenAndCPlayer()
+    Public Sub J1_AccessCMdiaShowsLoadScreenAndCPlayerAndLocksTheLayoutButtons()
         Ui.Run(Sub()
                    Menu.Show()
                    Ui.Raise(Menu.AccessCMdia, "Click")
+                   Dim load = Global.PELNELIA.My.MyProject.Forms.LoadScreen
+                   Assert.True(load.Visible)
                    Assert.True(CPlayer.Visible)
-                   Assert.False(Menu.eightplayers1.Enabled)
-                   Assert.False(Menu.AccessCMdia.Enabled)
                    Assert.Equal(1.0, Menu.Opacity)
+                   For Each b As Control In {Menu.AccessCMdia, Menu.DJWizard, Menu.oneplayer, Menu.twoplayers1, Menu.twoplayers2,
+                                             Menu.eightplayers1, Menu.eightplayers2, Menu.eightplayers3, Menu.eightplayers4}
+                       Assert.False(b.Enabled, b.Name)
+                   Next
+                   ' CPlayer's Load marks the setting "Loaded"; the next tick closes the load screen.
+                   Ui.Raise(load.Timer1, "Tick")
+                   Assert.False(load.Visible)
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub J2_EightPlayersFillsTheListsAndStartsPlayer1()
+    Public Sub J2_EightPlayersFillsAllEightListsFromTheThreeFoldersAndStartsPlayer1()
         Ui.Run(Sub()
                    UserFolders()
-                   Dim a = Ui.MakeFile("Music/a.mp3")
-                   Dim b = Ui.MakeFile("Desktop/b.wav")
-                   Dim c = Path.Combine("C:\CmMusic", "c.wmv")
                    Directory.CreateDirectory("C:\CmMusic")
+                   Dim c = Path.GetFullPath(Path.Combine("C:\CmMusic", "c.wmv"))
                    File.WriteAllText(c, "x")
+                   Dim media = {Ui.MakeFile("Music/a.mp3"), Ui.MakeFile("Music/album/d.wma"), Ui.MakeFile("Desktop/b.wav"), c}
                    Ui.MakeFile("Music/notes.txt")
+                   Ui.MakeFile("Desktop/photo.jpg")
                    Menu.Show()
-                   Ui.Answer = DialogResult.Yes
-                   For Each bt In {Menu.eightplayers1, Menu.eightplayers2, Menu.eightplayers3, Menu.eightplayers4}
-                   For Each l In {CPlayer.ChordsDJList1, CPlayer.ChordsDJList2, CPlayer.ChordsDJList3, CPlayer.ChordsDJList4,
-                                CPlayer.ChordsDJList5, CPlayer.ChordsDJList6, CPlayer.ChordsDJList7, CPlayer.ChordsDJList8}
-                       l.Items.Clear()
-                   Next
-                   CPlayer.cmplayer1.URL = ""
+                   Menu.FadeOutOpt.Checked = False
+                   Menu.SelectionsTiming.Checked = False
                    CPlayer.randomplayers.Checked = False
-                   Menu.FadeOutOpt.Checked = (bt IsNot Menu.eightplayers1)
-                   Ui.Raise(bt, "Click")
-                   Console.WriteLine("=== " & bt.Name)
+                   CPlayer.randomItems.Checked = False
+                   CPlayer.RepeatCB1.Checked = False
+                   CPlayer.cmplayer1.URL = ""
+                   Ui.Answer = DialogResult.Yes
+                   Ui.Raise(Menu.eightplayers1, "Click")
+                   Ui.Answer = DialogResult.OK
                    Dim lists = {CPlayer.ChordsDJList1, CPlayer.ChordsDJList2, CPlayer.ChordsDJList3, CPlayer.ChordsDJList4,
                                 CPlayer.ChordsDJList5, CPlayer.ChordsDJList6, CPlayer.ChordsDJList7, CPlayer.ChordsDJList8}
                    For Each l In lists
-                       Console.WriteLine(String.Join(";", l.Items.Cast(Of Object)()))
+                       Assert.Equal(media.OrderBy(Function(f) f), l.Items.Cast(Of String)().OrderBy(Function(f) f))
                    Next
-                   Console.WriteLine(CPlayer.cmplayer1.URL & " " & CPlayer.cmplayer1.playState.ToString() & " tcount " & CPlayer.TCount.Text & " " & CPlayer.TCount8.Text)
-                   Next
+                   Assert.Equal("4", CPlayer.TCount8.Text)
+                   Assert.Contains(CPlayer.cmplayer1.URL, media)
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, CPlayer.cmplayer1.playState)
+                   Assert.True(CPlayer.randomplayers.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J3_CollageIIShowsCPlayerWithTheSelectionsTimerRunning()
+        Ui.Run(Sub()
+                   Menu.Show()
+                   Menu.SelectionsTiming.Checked = True
+                   Menu.SelTimeInput.Text = "30"
+                   Ui.Answer = DialogResult.Yes
+                   Menu.CollageII.Checked = True
                    Ui.Answer = DialogResult.OK
+                   Assert.True(CPlayer.Visible)
+                   Assert.True(Menu.Timer2.Enabled)
+                   Assert.False(Menu.eightplayers1.Enabled)
+                   Menu.Timer2.Stop()
+                   Menu.CollageII.Checked = False
+                   Menu.SelectionsTiming.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSelectionsTimerStopsPlayer1WhenTheTimeIsUp()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   ' A limit of one second is reached at the next tick, which also resets the count.
+                   Menu.SelTimeInput.Text = "1"
+                   Menu.Timer2.Start()
+                   Ui.Raise(Menu.Timer2, "Tick")
+                   Assert.False(Menu.Timer2.Enabled)
+                   CPlayer.cmplayer1.URL = Ui.MakeFile("limit.mp3")
+                   Menu.SelTimeInput.Text = "2"
+                   Menu.Timer2.Start()
+                   Ui.Raise(Menu.Timer2, "Tick")
+                   Assert.True(Menu.Timer2.Enabled)
+                   Assert.NotEqual("", CPlayer.cmplayer1.URL)
+                   Ui.Raise(Menu.Timer2, "Tick")
+                   Assert.False(Menu.Timer2.Enabled)
+                   Assert.Equal("", CPlayer.cmplayer1.URL)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CollageChoicesExcludeEachOther()
+        Ui.Run(Sub()
+                   Menu.Show()
+                   Menu.YouCreateCol.Checked = True
+                   Menu.CollageIII.Checked = True
+                   Assert.False(Menu.YouCreateCol.Checked)
+                   Assert.True(Menu.CollageIII.Checked)
+                   ' Declining the wizard's question starts nothing but keeps the choice.
+                   Ui.Answer = DialogResult.No
+                   Menu.CollageI.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.False(Menu.CollageIII.Checked)
+                   Assert.True(Menu.CollageI.Checked)
+                   Menu.CollageI.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J4_OpenFrontPresentationShowsThePictureOnABorderlessScreener()
+        Ui.Run(Sub()
+                   Dim pic = MakePicture("front.pic", 40, 30)
+                   Menu.Show()
+                   AcceptFile(Menu.OpenFileDialog1, pic)
+                   Ui.Raise(Menu.OpenFrontPresentation, "Click")
+                   Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
+                   Assert.True(screener.Visible)
+                   Assert.Equal(FormBorderStyle.None, screener.FormBorderStyle)
+                   Assert.True(screener.ScreenPic.Visible)
+                   Assert.Equal(New Size(40, 30), screener.ScreenPic.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J5_TheMenuRemotePlaysSkipsPausesAndStopsCPlayersPlayers()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   CPlayer.randomplayers.Checked = False
+                   CPlayer.randomItems.Checked = False
+                   CPlayer.RepeatCB1.Checked = False
+                   CPlayer.ChordsDJList1.Dock = DockStyle.None
+                   CPlayer.ChordsDJList1.Items.Clear()
+                   Dim one = Ui.MakeFile("one.mp3"), two = Ui.MakeFile("two.mp3")
+                   CPlayer.ChordsDJList1.Items.AddRange({one, two})
+                   CPlayer.ChordsDJList1.SelectedIndex = 0
+                   Menu.Unpause.Enabled = True
+                   Ui.Raise(Menu.playselec, "Click")
+                   Assert.True(CPlayer.Visible)
+                   Assert.Equal(one, CPlayer.cmplayer1.URL)
+                   Ui.Raise(Menu.fowardselec1, "Click")
+                   Assert.Equal(two, CPlayer.cmplayer1.URL)
+                   Ui.Raise(Menu.Unpause, "Click")
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, CPlayer.cmplayer1.playState)
+                   Ui.Raise(Menu.playselec, "Click")
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, CPlayer.cmplayer1.playState)
+                   Ui.Raise(Menu.stopselec, "Click")
+                   Assert.Equal("", CPlayer.cmplayer1.URL)
+                   ' The main player.
+                   CPlayer.RandmMPSelChk.Checked = False
+                   CPlayer.MainListBox1.Items.Clear()
+                   CPlayer.MainListBox1.Items.Add("main.mp3")
+                   CPlayer.MainListBox1.SelectedIndex = 0
+                   Menu.Unpause2.Enabled = True
+                   Ui.Raise(Menu.playselec2, "Click")
+                   Assert.Equal("main.mp3", CPlayer.MainMediaPlayer.URL)
+                   Ui.Raise(Menu.stopselec2, "Click")
+                   Assert.Equal("", CPlayer.MainMediaPlayer.URL)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J6_TheMenuHidesShowsAndResetsCPlayerParts()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   Ui.Raise(Menu.HideAllControls, "Click")
+                   Assert.False(CPlayer.PicContrlsIcon.Visible)
+                   Ui.Raise(Menu.ViewAllControls, "Click")
+                   Assert.True(CPlayer.PicContrlsIcon.Visible)
+                   Assert.Equal(New Point(843, 4), CPlayer.CloseCollageM.Location)
+                   CPlayer.ChordsDJList2.Dock = DockStyle.None
+                   Ui.Raise(Menu.ResetPlaylistsIL, "Click")
+                   Assert.Equal(New Point(32, 375), CPlayer.ChordsDJList2.Location)
+                   Ui.Raise(Menu.ResetPlysViewers, "Click")
+                   Assert.Equal(New Point(32, 59), CPlayer.cmplayer3.Location)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J7_GotoWebPageOpensTheAddressInCPlayersMainBrowser()
+        Ui.Run(Sub()
+                   Dim page = Ui.MakeFile("page.html", "<html><body>Pelnelia</body></html>")
+                   OpenCPlayer()
+                   Menu.mainWebNavtxt.Text = "file://" & page
+                   Ui.Raise(Menu.GotoWebPage, "Click")
+                   Assert.True(CPlayer.MainWebrowser.Visible)
+                   Assert.Equal(DockStyle.Fill, CPlayer.MainWebrowser.Dock)
+                   Assert.False(CPlayer.DjPicbox1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J8_TheMenuCaptionsAndPicturesTakeTheChosenFontColourAndImage()
+        Ui.Run(Sub()
+                   Dim pic = MakePicture("left.pic", 24, 12)
+                   OpenCPlayer()
+                   Menu.lsbox.Font = New Font(FontFamily.GenericMonospace, 30)
+                   Menu.rsbox.Font = Menu.lsbox.Font
+                   Menu.FontDialog1.Font = New Font(FontFamily.GenericSerif, 15)
+                   Ui.Raise(Menu.ShowInfo, "Click")
+                   Assert.Equal(Menu.FontDialog1.Font, Menu.lsbox.Font)
+                   Assert.Equal(Menu.FontDialog1.Font, Menu.rsbox.Font)
+                   Assert.NotEqual(30.0F, Menu.lsbox.Font.Size)
+                   Menu.ColorDialog1.Color = Color.Red
+                   Ui.Raise(Menu.CtextColor3, "Click")
+                   Assert.Equal(Color.Red.ToArgb(), Menu.Ctext3.ForeColor.ToArgb())
+                   AcceptFile(Menu.OpenFileDialog1, pic)
+                   Ui.Raise(Menu.ChangelfMpicture, "Click")
+                   Assert.Equal(New Size(24, 12), Menu.lsbox.BackgroundImage.Size)
+                   Assert.Equal(New Size(24, 12), CPlayer.IconSimpSelect.BackgroundImage.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheMenusScanBoxesAndTimeFollowToCPlayer()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   Menu.TwoPScanActv.Checked = True
+                   Assert.True(CPlayer.VolumeSlidTwoP.Checked)
+                   Menu.TwoPScanActv.Checked = False
+                   Assert.False(CPlayer.VolumeSlidTwoP.Checked)
+                   Menu.ScanTiming.Text = "12"
+                   Assert.Equal("12", CPlayer.VolumeSliderTime.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpWritesTheUserGuideToCmFiles()
+        Ui.Run(Sub()
+                   Menu.Show()
+                   File.Delete("C:\CmFiles\PelneliaUserGuide.pdf")
+                   Ui.Raise(Menu.HelpLoad, "Click")
+                   Assert.True(File.Exists("C:\CmFiles\PelneliaUserGuide.pdf"))
                End Sub)
     End Sub
 End Class
