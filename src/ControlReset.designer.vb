@@ -123,6 +123,7 @@ Partial Class ControlReset
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'MaximizeMenu
         '

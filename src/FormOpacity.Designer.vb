@@ -143,6 +143,7 @@ Partial Class FormOpacity
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'PopOutPicsRbtn
         '

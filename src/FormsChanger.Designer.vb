@@ -157,6 +157,7 @@ Partial Class FormsChanger
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'FormsChanger
         '

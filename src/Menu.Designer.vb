@@ -655,6 +655,7 @@ Partial Class Menu
         Me.HelpLoad.TabStop = False
         Me.ToolTip1.SetToolTip(Me.HelpLoad, "Load the help manual." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cargar el manual de ayuda.")
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         'PlayerCntrl1Load
         Me.PlayerCntrl1Load.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PlayerCntrl1Load.BackColor = System.Drawing.Color.Transparent

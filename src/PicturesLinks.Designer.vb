@@ -87,6 +87,7 @@ Partial Class PicturesLinks
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'EraseAllLists
         '

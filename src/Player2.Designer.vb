@@ -63,6 +63,7 @@ Partial Class Player2
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'MainRepeat
         '

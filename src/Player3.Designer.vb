@@ -59,6 +59,7 @@ Partial Class Player3
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'RaiseVolumeTimer
         '

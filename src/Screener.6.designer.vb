@@ -497,13 +497,13 @@ Partial Class Screener
         Me.PlayerPanel.Controls.Add(Me.RmveAllSelGroupBx)
         Me.PlayerPanel.Location = New System.Drawing.Point(5, 8)
         Me.PlayerPanel.Name = "PlayerPanel"
-        Me.PlayerPanel.Size = New System.Drawing.Size(0, 114)
+        Me.PlayerPanel.Size = New System.Drawing.Size(889, 114)
         Me.PlayerPanel.TabIndex = 1697
         Me.PlayerPanel.Visible = False
         Me.AllowDrop = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        Me.AutoSize = False
         Me.AutoValidate = System.Windows.Forms.AutoValidate.EnableAllowFocusChange
         Me.BackColor = System.Drawing.Color.Black
         Me.BackgroundImage = Global.PELNELIA.My.Resources.Resources.bgroundBlack

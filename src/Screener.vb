@@ -5,7 +5,7 @@ Imports WMPLib
 Partial Public Class Screener
   Inherits System.Windows.Forms.Form
 
-  Private Sub Widget5_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget5_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Widget5.MouseDoubleClick
 
     Try
       '############################ACTIVATE TAC CODE##############################################################
@@ -44,7 +44,7 @@ Partial Public Class Screener
   End Sub
 
 
-  Private Sub Widget5_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget5_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget5.MouseDown
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         _mouseDown = True
@@ -55,7 +55,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget5_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget5_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget5.MouseMove
 
     Try
       ' When WidgetPicRbtn is checked the widget is resized instead of moved, and the drag code
@@ -102,7 +102,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget6_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget6_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragDrop
     Try
 
       ' Only file drops are handled, and only the first dropped file is shown.
@@ -118,7 +118,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget6_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget6_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragEnter
     Try
 
       ' DragDrop only fires if DragEnter sets an effect other than None.
@@ -130,7 +130,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget6_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget6_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Widget6.MouseDoubleClick
     Try
       '############################ACTIVATE TAC CODE##############################################################
       If CPlayer.Programming.CheckState = CheckState.Checked Then
@@ -163,7 +163,7 @@ Partial Public Class Screener
 
   End Sub
 
-  Private Sub Widget6_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget6_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget6.MouseDown
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         _mouseDown = True
@@ -173,7 +173,7 @@ Partial Public Class Screener
 
     End Try
   End Sub
-  Private Sub Widget6_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget6_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget6.MouseMove
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         If _mouseDown Then
@@ -210,7 +210,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget7_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget7_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget7.DragDrop
 
     Try
 
@@ -226,7 +226,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget7_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget7_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget7.DragEnter
     Try
       If e.Data.GetDataPresent(DataFormats.FileDrop) Then
         e.Effect = DragDropEffects.All
@@ -236,7 +236,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget7_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget7_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Widget7.MouseDoubleClick
     Try
       '############################ACTIVATE TAC CODE##############################################################
       If CPlayer.Programming.CheckState = CheckState.Checked Then
@@ -269,7 +269,7 @@ Partial Public Class Screener
 
   End Sub
 
-  Private Sub Widget7_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget7_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget7.MouseDown
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         _mouseDown = True
@@ -279,7 +279,7 @@ Partial Public Class Screener
 
     End Try
   End Sub
-  Private Sub Widget7_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget7_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget7.MouseMove
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         If _mouseDown Then
@@ -316,7 +316,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget8_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget8_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget8.DragDrop
 
     Try
 
@@ -333,7 +333,7 @@ Partial Public Class Screener
 
   End Sub
 
-  Private Sub Widget8_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+  Private Sub Widget8_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget8.DragEnter
     Try
       If e.Data.GetDataPresent(DataFormats.FileDrop) Then
         e.Effect = DragDropEffects.All
@@ -343,7 +343,7 @@ Partial Public Class Screener
     End Try
 
   End Sub
-  Private Sub Widget8_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget8_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Widget8.MouseDoubleClick
     Try
       '############################ACTIVATE TAC CODE##############################################################
       If CPlayer.Programming.CheckState = CheckState.Checked Then
@@ -374,7 +374,7 @@ Partial Public Class Screener
 
   End Sub
 
-  Private Sub Widget8_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget8_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget8.MouseDown
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
         _mouseDown = True
@@ -385,7 +385,7 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget8_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+  Private Sub Widget8_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget8.MouseMove
     Try
       If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
 
@@ -717,6 +717,1123 @@ Partial Public Class Screener
       ' test read it.
       MainListBoxQty.Text = MainListBox1.Items.Count
     Catch ex As Exception
+
+    End Try
+  End Sub
+
+
+  Private Sub Screener_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Try
+      ' PictureBox hides AllowDrop from the designer, so drag-and-drop is switched on here for the
+      ' boxes whose DragDrop is handled.
+      Pic1.AllowDrop = True
+      Pic2.AllowDrop = True
+      Pic3.AllowDrop = True
+      Pic4.AllowDrop = True
+      Pic5.AllowDrop = True
+      Pic6.AllowDrop = True
+      Pic7.AllowDrop = True
+      Pic8.AllowDrop = True
+      ScreenPic.AllowDrop = True
+      ScrnMovPicGadget.AllowDrop = True
+      Widget6.AllowDrop = True
+      Widget7.AllowDrop = True
+      Widget8.AllowDrop = True
+      ' The count label shows the list's count from the start. Left empty it has no width, and
+      ' under Mono the controls after it are then stacked above the player buttons.
+      MainListBoxQty.Text = MainListBox1.Items.Count
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainAddSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainAddSelect.Click
+    Try
+      ' Multiselect is set before every ShowDialog because Reset on cancel restores the dialog
+      ' defaults.
+      OpenFileDialog1.Multiselect = True
+      If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+        OpenFileDialog1.Reset()
+        Exit Sub
+      End If
+
+      For Each fileoneMain As String In OpenFileDialog1.FileNames
+        MainListBox1.Items.Add((fileoneMain))
+      Next
+      MainListBoxQty.Text = (MainListBox1.Items.Count)
+      ' Selecting the first item gives Play and Timer154 a SelectedItem.
+      If MainListBox1.SelectedIndex = "-1" Then MainListBox1.SelectedIndex = "0"
+
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainListBox1.DoubleClick
+    Try
+      ' With random on, the index is re-picked before the selection is played.
+      If RandmMPSelChk.CheckState = CheckState.Checked Then
+        Dim random As New Random()
+        Dim mynum As Integer
+        mynum = random.Next(0, (MainListBoxQty.Text))
+        MainListBox1.SelectedIndex = mynum
+      End If
+
+      ScreenPic.Dock = DockStyle.None
+      ScreenPic.Visible = False
+      WebBrowser1.Dock = DockStyle.None
+      WebBrowser1.Visible = False
+      MainCmMediaPlayer.Dock = DockStyle.Fill
+      MainCmMediaPlayer.Visible = True
+      MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+      MainCmMediaPlayer.URL = (MainListBox1.SelectedItem)
+      Timer154.Start()
+      Timer155.Start()
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainListBox1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MainListBox1.DragDrop
+    Try
+      ' Every dropped path is added as it is.
+      Dim s() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+      Dim oneStr As String
+      For Each oneStr In s
+        MainListBox1.Items.Add(oneStr)
+      Next
+
+      If MainListBox1.SelectedIndex = "-1" Then MainListBox1.SelectedIndex = "0"
+      MainListBoxQty.Text = (MainListBox1.Items.Count)
+
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainListBox1_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MainListBox1.DragOver
+    Try
+      ' Only file drops get an effect; other data is refused.
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainTrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainTrackBar.Scroll
+    Try
+      MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainListPause_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainListPause.CheckedChanged
+    Try
+      If MainListPause.CheckState = CheckState.Checked Then
+        MainCmMediaPlayer.Ctlcontrols.pause()
+      Else
+        MainCmMediaPlayer.Ctlcontrols.play()
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainListRepeat_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainListRepeat.CheckedChanged
+    Try
+      ' Repeat and random exclude each other.
+      If MainListRepeat.CheckState = CheckState.Checked Then
+        RandmMPSelChk.CheckState = CheckState.Unchecked
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub RandmMPSelChk_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RandmMPSelChk.CheckedChanged
+    Try
+      If RandmMPSelChk.CheckState = CheckState.Checked Then
+        MainListRepeat.CheckState = CheckState.Unchecked
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub EliminatePlayAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminatePlayAll.Click
+    Try
+      MainListBox1.Items.Clear()
+      MainListBoxQty.Text = MainListBox1.Items.Count
+      RandmMPSelChk.CheckState = CheckState.Unchecked
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainListFontSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainListFontSize.Click
+    Try
+      ' Cancel resets the dialog, and the list keeps its font.
+      If FontDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
+        FontDialog1.Reset()
+      Else
+        MainListBox1.Font = FontDialog1.Font
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub PlayerExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayerExit.Click
+    Try
+      ' "Hide Control": double-clicking the screen picture brings the panel back.
+      PlayerPanel.Visible = False
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub MainCmMediaPlayer_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainCmMediaPlayer.ErrorEvent
+    Try
+      ' A selection that fails to play moves the list on as Timer154 does: repeat wins, then a
+      ' random pick, then the next item.
+      Dim CmpIndex As Integer = MainListBox1.SelectedIndex
+      If MainListRepeat.Checked = True Then
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        MainListBoxQty.Text = MainListBox1.Items.Count
+        Timer154.Start()
+        Timer155.Start()
+        Exit Sub
+      End If
+      If RandmMPSelChk.CheckState = CheckState.Checked Then
+        Dim selrandmp As Integer
+        Dim getrand As New Random
+        selrandmp = getrand.Next(0, MainListBoxQty.Text)
+        MainListBox1.SelectedIndex = selrandmp
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer154.Start()
+        Timer155.Start()
+      ElseIf CmpIndex + 1 < MainListBoxQty.Text Then
+        MainListBox1.SelectedIndex = CmpIndex + 1
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer155.Start()
+        Exit Sub
+      Else
+        Timer154.Stop()
+        Timer155.Stop()
+        Exit Sub
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub MainCmMediaPlayer_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles MainCmMediaPlayer.MediaError
+    Try
+      ' A selection that fails to play moves the list on as Timer154 does: repeat wins, then a
+      ' random pick, then the next item.
+      Dim CmpIndex As Integer = MainListBox1.SelectedIndex
+      If MainListRepeat.Checked = True Then
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        MainListBoxQty.Text = MainListBox1.Items.Count
+        Timer154.Start()
+        Timer155.Start()
+        Exit Sub
+      End If
+      If RandmMPSelChk.CheckState = CheckState.Checked Then
+        Dim selrandmp As Integer
+        Dim getrand As New Random
+        selrandmp = getrand.Next(0, MainListBoxQty.Text)
+        MainListBox1.SelectedIndex = selrandmp
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer154.Start()
+        Timer155.Start()
+      ElseIf CmpIndex + 1 < MainListBoxQty.Text Then
+        MainListBox1.SelectedIndex = CmpIndex + 1
+        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
+        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
+        Timer155.Start()
+        Exit Sub
+      Else
+        Timer154.Stop()
+        Timer155.Stop()
+        Exit Sub
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub PlayerPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerPanel.MouseMove
+    Try
+      ' Drags the player panel the same way ConfigPanel is dragged.
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        PlayerPanel.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub GroupBox16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GroupBox16.MouseMove
+    Try
+      ' Drags the player panel the same way ConfigPanel is dragged.
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        PlayerPanel.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub RmveAllSelGroupBx_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RmveAllSelGroupBx.MouseMove
+    Try
+      ' Drags the player panel the same way ConfigPanel is dragged.
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        PlayerPanel.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub scrnMovText_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles scrnMovText.MouseMove
+    Try
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        scrnMovText.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScreenPic_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScreenPic.DragDrop
+    Try
+      ' Only the first dropped file is shown.
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        ScreenPic.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub ScreenPic_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScreenPic.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScreenPic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScreenPic.MouseDown
+    Try
+      If PictureFrameSizer.ChangeFrameSize.Checked = True Then
+        _mouseDown = True
+        Me.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScreenPic_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScreenPic.MouseMove
+    Try
+      ' The picture fills the window, so with ChangeFrameSize checked the window is resized, and
+      ' otherwise it is dragged, as the pop-out frames are.
+      If PictureFrameSizer.ChangeFrameSize.Checked = True Then
+        If _mouseDown Then
+          Me.Width = e.X
+        ElseIf e.X >= Me.Width - 3 Then
+          Me.Cursor = Cursors.VSplit
+        Else
+          Me.Cursor = Me.Cursor
+        End If
+
+        If _mouseDown Then
+          Me.Height = e.Y
+        ElseIf e.Y >= Me.Height - 3 Then
+          Me.Cursor = Cursors.HSplit
+        Else
+          Me.Cursor = Me.Cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Me.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScreenPic_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScreenPic.MouseUp
+    Try
+      If PictureFrameSizer.ChangeFrameSize.Checked = True Then
+        _mouseDown = False
+        Me.Cursor = Cursors.Cross
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScrnMovPicGadget_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseDoubleClick
+    Try
+      ' Toggles the screen between the pictures and the video player.
+      If ScreenPic.Visible = True Then
+        ScreenPic.Dock = DockStyle.None
+        ScreenPic.Visible = False
+        MainCmMediaPlayer.Dock = DockStyle.Fill
+        MainCmMediaPlayer.Visible = True
+      Else
+        MainCmMediaPlayer.Dock = DockStyle.None
+        MainCmMediaPlayer.Visible = False
+        ScreenPic.Dock = DockStyle.Fill
+        ScreenPic.Visible = True
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  ' The moving picture gadget and the external pictures Pic1-8 are dropped on, dragged, and
+  ' resized with the mouse while PictureFrameSizer's "External Pictures" (ExtPicRbtn) is checked.
+  Private Sub ScrnMovPicGadget_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScrnMovPicGadget.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        ScrnMovPicGadget.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub ScrnMovPicGadget_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScrnMovPicGadget.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScrnMovPicGadget_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        ScrnMovPicGadget.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScrnMovPicGadget_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          ScrnMovPicGadget.Width = e.X
+        ElseIf e.X >= ScrnMovPicGadget.Width - 3 Then
+          ScrnMovPicGadget.Cursor = Cursors.VSplit
+        Else
+          ScrnMovPicGadget.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          ScrnMovPicGadget.Height = e.Y
+        ElseIf e.Y >= ScrnMovPicGadget.Height - 3 Then
+          ScrnMovPicGadget.Cursor = Cursors.HSplit
+        Else
+          ScrnMovPicGadget.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        ScrnMovPicGadget.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub ScrnMovPicGadget_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        ScrnMovPicGadget.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic1.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic1.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic1.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic1.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic1.Width = e.X
+        ElseIf e.X >= Pic1.Width - 3 Then
+          Pic1.Cursor = Cursors.VSplit
+        Else
+          Pic1.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic1.Height = e.Y
+        ElseIf e.Y >= Pic1.Height - 3 Then
+          Pic1.Cursor = Cursors.HSplit
+        Else
+          Pic1.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic1.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic1.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic2.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic2.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic2.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic2.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic2.Width = e.X
+        ElseIf e.X >= Pic2.Width - 3 Then
+          Pic2.Cursor = Cursors.VSplit
+        Else
+          Pic2.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic2.Height = e.Y
+        ElseIf e.Y >= Pic2.Height - 3 Then
+          Pic2.Cursor = Cursors.HSplit
+        Else
+          Pic2.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic2.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic2.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic3.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic3.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic3.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic3.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic3.Width = e.X
+        ElseIf e.X >= Pic3.Width - 3 Then
+          Pic3.Cursor = Cursors.VSplit
+        Else
+          Pic3.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic3.Height = e.Y
+        ElseIf e.Y >= Pic3.Height - 3 Then
+          Pic3.Cursor = Cursors.HSplit
+        Else
+          Pic3.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic3.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic3.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic4.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic4.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic4.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic4.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic4.Width = e.X
+        ElseIf e.X >= Pic4.Width - 3 Then
+          Pic4.Cursor = Cursors.VSplit
+        Else
+          Pic4.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic4.Height = e.Y
+        ElseIf e.Y >= Pic4.Height - 3 Then
+          Pic4.Cursor = Cursors.HSplit
+        Else
+          Pic4.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic4.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic4.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic5.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic5.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic5_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic5.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic5.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic5.Width = e.X
+        ElseIf e.X >= Pic5.Width - 3 Then
+          Pic5.Cursor = Cursors.VSplit
+        Else
+          Pic5.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic5.Height = e.Y
+        ElseIf e.Y >= Pic5.Height - 3 Then
+          Pic5.Cursor = Cursors.HSplit
+        Else
+          Pic5.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic5.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic5.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic6_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic6.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic6.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic6_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic6.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic6.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic6.Width = e.X
+        ElseIf e.X >= Pic6.Width - 3 Then
+          Pic6.Cursor = Cursors.VSplit
+        Else
+          Pic6.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic6.Height = e.Y
+        ElseIf e.Y >= Pic6.Height - 3 Then
+          Pic6.Cursor = Cursors.HSplit
+        Else
+          Pic6.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic6.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic6_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic6.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic7_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic7.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic7.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic7_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic7.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic7.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic7.Width = e.X
+        ElseIf e.X >= Pic7.Width - 3 Then
+          Pic7.Cursor = Cursors.VSplit
+        Else
+          Pic7.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic7.Height = e.Y
+        ElseIf e.Y >= Pic7.Height - 3 Then
+          Pic7.Cursor = Cursors.HSplit
+        Else
+          Pic7.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic7.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic7_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic7.Cursor = cursor
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic8_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic8.DragDrop
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        Dim myFiles() As String
+        myFiles = e.Data.GetData(DataFormats.FileDrop)
+        Pic8.ImageLocation = myFiles(0)
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
+  Private Sub Pic8_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic8.DragEnter
+    Try
+      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+        e.Effect = DragDropEffects.All
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseDown
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = True
+        Pic8.Cursor = Cursors.HSplit
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseMove
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        If _mouseDown Then
+          Pic8.Width = e.X
+        ElseIf e.X >= Pic8.Width - 3 Then
+          Pic8.Cursor = Cursors.VSplit
+        Else
+          Pic8.Cursor = cursor
+        End If
+
+        If _mouseDown Then
+          Pic8.Height = e.Y
+        ElseIf e.Y >= Pic8.Height - 3 Then
+          Pic8.Cursor = Cursors.HSplit
+        Else
+          Pic8.Cursor = cursor
+        End If
+
+        Exit Sub
+      End If
+      Dim vOffset As Size
+      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
+      If e.Button = Windows.Forms.MouseButtons.Left Then
+        Pic8.Location += vOffset
+        mPrevPos = e.Location - vOffset
+      Else
+        mPrevPos = e.Location
+      End If
+    Catch
+
+    End Try
+  End Sub
+
+  Private Sub Pic8_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseUp
+    Try
+      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
+        _mouseDown = False
+        Pic8.Cursor = cursor
+      End If
+    Catch
 
     End Try
   End Sub

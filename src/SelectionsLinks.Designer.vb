@@ -846,6 +846,7 @@ Partial Class SelectionsLinks
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'CloseSelector
         '

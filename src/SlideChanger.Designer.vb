@@ -416,6 +416,7 @@ Partial Class SlideChanger
         'ToolTip1
         '
         Me.ToolTip1.AutomaticDelay = 0
+        Me.ToolTip1.AutoPopDelay = 5000
         '
         'SlideChanger
         '
