@@ -1,0 +1,216 @@
+Imports System.Drawing
+
+' Screener, the external screen: the front presentation (J4, Screener's side) and J31's parts on
+' the screen itself (its main player list, the pictures Pic1-8, the moving picture gadget),
+' through the handlers of the program's own forms.
+Public Class ScreenerTests
+    Private Shared ReadOnly Property Screener As Global.PELNELIA.Screener
+        Get
+            Return Global.PELNELIA.My.MyProject.Forms.Screener
+        End Get
+    End Property
+
+    Private Shared Function FileDrop(ByVal ParamArray paths() As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, paths), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+    End Function
+
+    Private Shared Function Picture(ByVal name As String) As String
+        Dim p = Path.Combine(Ui.Scratch, name)
+        Using b As New Bitmap(8, 6)
+            b.Save(p, Imaging.ImageFormat.Png)
+        End Using
+        Return p
+    End Function
+
+    ' Chooses a file in the next file dialog as a person does: types its name in the dialog's
+    ' file name box and presses its Open button (before Ui's answerer closes the dialog: a tick
+    ' of the answerer that is overdue is let through first).
+    Friend Shared Sub ChooseInNextFileDialog(ByVal fileName As String)
+        Application.DoEvents()
+        Dim t As New Timer With {.Interval = 20}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+                                       Dim all = Descendants(f)
+                                       Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Width > 100 AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                                       Dim open = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+                                       If box IsNot Nothing AndAlso open IsNot Nothing Then
+                                           t.Stop()
+                                           box.Text = fileName
+                                           open.PerformClick()
+                                       End If
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function Descendants(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each ch As Control In c.Controls
+            l.Add(ch)
+            l.AddRange(Descendants(ch))
+        Next
+        Return l
+    End Function
+
+    ' The screen as CPlayer's ViewExtPlayerContr leaves it: shown, its list empty, the picture view on.
+    Private Shared Sub FreshScreen()
+        Screener.Show()
+        Screener.MainListBox1.Items.Clear()
+        Screener.MainListRepeat.Checked = False
+        Screener.RandmMPSelChk.Checked = False
+        Screener.MainCmMediaPlayer.URL = ""
+        Screener.ScreenPic.Dock = DockStyle.Fill
+        Screener.ScreenPic.Visible = True
+        Screener.MainCmMediaPlayer.Dock = DockStyle.None
+        Screener.MainCmMediaPlayer.Visible = False
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub J4_FrontPresentationFillsTheScreenWithThePicture()
+        Ui.Run(Sub()
+                   Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
+                   menu.Show()
+                   ChooseInNextFileDialog(Picture("front.png"))
+                   Ui.Raise(menu.OpenFrontPresentation, "Click")
+                   Assert.True(Screener.Visible)
+                   Assert.Equal(FormBorderStyle.None, Screener.FormBorderStyle)
+                   Assert.NotNull(Screener.ScreenPic.Image)
+                   Assert.Equal(Screener.ClientRectangle, Screener.ScreenPic.Bounds)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J31_MainListFromTheDialogPlaysOnTheScreen()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Ui.Raise(Screener.ScreenPic, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+                   Assert.True(Screener.PlayerPanel.Visible)
+                   Assert.True(Screener.PlayerPanel.Width > Screener.GroupBox16.Right)
+                   Dim a = Ui.MakeFile("screen/a.mp3")
+                   ChooseInNextFileDialog(a)
+                   Ui.Raise(Screener.MainAddSelect, "Click")
+                   Assert.Equal(New Object() {a}, Screener.MainListBox1.Items.Cast(Of Object).ToArray())
+                   Assert.Equal("1", Screener.MainListBoxQty.Text)
+                   Ui.Raise(Screener.MainListBox1, "DoubleClick")
+                   Assert.Equal(a, Screener.MainCmMediaPlayer.URL)
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, Screener.MainCmMediaPlayer.playState)
+                   Assert.True(Screener.MainCmMediaPlayer.Visible)
+                   Assert.False(Screener.ScreenPic.Visible)
+                   Screener.Timer154.Stop()
+                   Screener.Timer155.Stop()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J31_PicturesAreDroppedOnAndDraggedAcrossTheScreen()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Screener.Pic3.Visible = True
+                   Screener.Pic3.Bounds = New Rectangle(10, 10, 120, 90)
+                   Dim red = Picture("pic3.png")
+                   Ui.Raise(Screener.Pic3, "DragDrop", FileDrop(red, Picture("other.png")))
+                   Assert.Equal(red, Screener.Pic3.ImageLocation)
+                   Ui.Raise(Screener.Pic3, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 20, 20, 0))
+                   Ui.Raise(Screener.Pic3, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 50, 35, 0))
+                   Assert.Equal(New Point(40, 25), Screener.Pic3.Location)
+                   Assert.Equal(New Size(120, 90), Screener.Pic3.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J31_GadgetDoubleClickSwapsPicturesAndVideo()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Dim click = New MouseEventArgs(MouseButtons.Left, 2, 3, 3, 0)
+                   Ui.Raise(Screener.ScrnMovPicGadget, "MouseDoubleClick", click)
+                   Assert.True(Screener.MainCmMediaPlayer.Visible)
+                   Assert.Equal(DockStyle.Fill, Screener.MainCmMediaPlayer.Dock)
+                   Assert.False(Screener.ScreenPic.Visible)
+                   Ui.Raise(Screener.ScrnMovPicGadget, "MouseDoubleClick", click)
+                   Assert.True(Screener.ScreenPic.Visible)
+                   Assert.Equal(DockStyle.Fill, Screener.ScreenPic.Dock)
+                   Assert.False(Screener.MainCmMediaPlayer.Visible)
+               End Sub)
+    End Sub
+
+    ' With PictureFrameSizer's "External Pictures" chosen, a press and move resize the picture to
+    ' the pointer; once released, moving does not resize or move it.
+    <Fact>
+    Public Sub PictureIsResizedOnlyWhileExternalPicturesIsChosenAndPressed()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Dim pic = Screener.Pic5
+                   pic.Visible = True
+                   pic.Bounds = New Rectangle(30, 30, 100, 80)
+                   Global.PELNELIA.My.MyProject.Forms.PictureFrameSizer.ExtPicRbtn.Checked = True
+                   Try
+                       Ui.Raise(pic, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 98, 78, 0))
+                       Ui.Raise(pic, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 150, 120, 0))
+                       Assert.Equal(New Rectangle(30, 30, 150, 120), pic.Bounds)
+                       Ui.Raise(pic, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 150, 120, 0))
+                       Ui.Raise(pic, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 60, 60, 0))
+                       Assert.Equal(New Rectangle(30, 30, 150, 120), pic.Bounds)
+                   Finally
+                       Global.PELNELIA.My.MyProject.Forms.PictureFrameSizer.ExtPicRbtn.Checked = False
+                   End Try
+               End Sub)
+    End Sub
+
+    ' Drops of anything but files are refused by the screen's drop targets, and a refused drop
+    ' changes nothing.
+    <Fact>
+    Public Sub OnlyFileDropsAreTaken()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Dim text = New DragEventArgs(New DataObject(DataFormats.Text, "x"), 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+                   Ui.Raise(Screener.Pic1, "DragEnter", text)
+                   Assert.Equal(DragDropEffects.None, text.Effect)
+                   Ui.Raise(Screener.MainListBox1, "DragOver", text)
+                   Assert.Equal(DragDropEffects.None, text.Effect)
+                   Dim files = FileDrop(Picture("screen.png"))
+                   Ui.Raise(Screener.ScreenPic, "DragEnter", files)
+                   Assert.Equal(DragDropEffects.All, files.Effect)
+                   Dim before = Screener.ScrnMovPicGadget.ImageLocation
+                   Ui.Raise(Screener.ScrnMovPicGadget, "DragDrop", text)
+                   Assert.Equal(before, Screener.ScrnMovPicGadget.ImageLocation)
+               End Sub)
+    End Sub
+
+    ' A selection that fails to play moves the list on to the next one.
+    <Fact>
+    Public Sub FailedSelectionMovesOnToTheNext()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Dim good = Ui.MakeFile("screen/good.mp3")
+                   Ui.Raise(Screener.MainListBox1, "DragDrop", FileDrop(Path.Combine(Ui.Scratch, "screen/missing.mp3"), good))
+                   Assert.Equal(0, Screener.MainListBox1.SelectedIndex)
+                   Ui.Raise(Screener.MainListBox1, "DoubleClick")
+                   Assert.Equal(1, Screener.MainListBox1.SelectedIndex)
+                   Assert.Equal(good, Screener.MainCmMediaPlayer.URL)
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, Screener.MainCmMediaPlayer.playState)
+                   Screener.Timer154.Stop()
+                   Screener.Timer155.Stop()
+               End Sub)
+    End Sub
+
+    ' Repeat and random play exclude each other; removing all selections also turns random off.
+    <Fact>
+    Public Sub RepeatAndRandomExcludeEachOther()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Screener.RandmMPSelChk.Checked = True
+                   Screener.MainListRepeat.Checked = True
+                   Assert.False(Screener.RandmMPSelChk.Checked)
+                   Screener.RandmMPSelChk.Checked = True
+                   Assert.False(Screener.MainListRepeat.Checked)
+                   Screener.MainListBox1.Items.Add("x.mp3")
+                   Ui.Raise(Screener.EliminatePlayAll, "Click")
+                   Assert.Equal(0, Screener.MainListBox1.Items.Count)
+                   Assert.Equal("0", Screener.MainListBoxQty.Text)
+                   Assert.False(Screener.RandmMPSelChk.Checked)
+               End Sub)
+    End Sub
+End Class

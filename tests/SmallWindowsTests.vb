@@ -1,0 +1,110 @@
+' The small windows: widgets (J72), FormOpacity (J73), ControlReset's compact collage (J74) and
+' the selection lists of SelectionsLinks (J75), through the program's own handlers.
+Public Class SmallWindowsTests
+    Private Shared ReadOnly Property Forms As Global.PELNELIA.My.MyProject.MyForms
+        Get
+            Return Global.PELNELIA.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' A double-click fades the widget and queues its link for Timer1 (about a second later).
+    ' Timer1 is stopped here: under Mono a shell-opened link raises Win32Exception, so it is not
+    ' let tick in the test's message loop.
+    <Fact>
+    Public Sub J72_WidgetDoubleClickFadesAndQueuesItsLink()
+        Ui.Run(Sub()
+                   Dim w = Forms.ANIMALS
+                   w.Show()
+                   Try
+                       Assert.False(w.Timer1.Enabled)
+                       Ui.Raise(w.CreatePictureBox1, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+                       Assert.True(w.Timer1.Enabled)
+                       Assert.Equal(1.0, w.Opacity)
+                   Finally
+                       w.Timer1.Stop()
+                   End Try
+               End Sub)
+    End Sub
+
+    ' Opacity = (Maximum - Value + 1) / 100 on the window chosen by the radio buttons.
+    <Fact>
+    Public Sub J73_SliderSetsTheChosenWindowsOpacity()
+        Ui.Run(Sub()
+                   Dim f = Forms.FormOpacity
+                   f.Show()
+                   f.ExtMonControlRbtn.Checked = True
+                   f.MainTrackBar.Value = 40
+                   Ui.Raise(f.MainTrackBar, "Scroll")
+                   Assert.Equal("61%", f.LabelOpacity.Text)
+                   Assert.Equal(0.61, Forms.Screener.Opacity, 2)
+                   f.MainTrackBar.Value = f.MainTrackBar.Maximum
+                   Ui.Raise(f.MainTrackBar, "Scroll")
+                   Assert.Equal("0%", f.LabelOpacity.Text)
+                   Forms.Screener.Opacity = 1
+               End Sub)
+    End Sub
+
+    ' Pop-out frames are picked by number, 1 to 16; a number out of range is refused with a message.
+    <Fact>
+    Public Sub PopOutFrameOpacityTakesOnlyFrames1To16()
+        Ui.Run(Sub()
+                   Dim f = Forms.FormOpacity
+                   f.Show()
+                   f.PopOutPicsRbtn.Checked = True
+                   f.MainTrackBar.Value = 50
+                   f.PicOption.Text = "17"
+                   Ui.Shown.Clear()
+                   Ui.Raise(f.MainTrackBar, "Scroll")
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Enter Pop Out Picture from: 1 - 16"))
+                   f.PicOption.Text = "2"
+                   Ui.Raise(f.MainTrackBar, "Scroll")
+                   Assert.Equal(0.51, Forms.CreatePic2.Opacity, 2)
+                   Forms.CreatePic2.Opacity = 1
+               End Sub)
+    End Sub
+
+    ' Stop lays CPlayer out in its compact row and stops the icon movement; Start sets it moving.
+    <Fact>
+    Public Sub J74_ControlResetStopsAndStartsTheCompactCollage()
+        Ui.Run(Sub()
+                   Dim c = Forms.ControlReset
+                   Dim p = Forms.CPlayer
+                   c.Show()
+                   Ui.Raise(c.StopCollagebtn, "Click")
+                   Assert.True(c.StartCollageBtn.Visible)
+                   Assert.False(c.StopCollagebtn.Visible)
+                   Assert.Equal(CheckState.Unchecked, p.MainContInMovmnt.CheckState)
+                   Assert.Equal(New Drawing.Point(10, 10), p.Location)
+                   Assert.False(p.Timer367.Enabled)
+                   Ui.Raise(c.StartCollageBtn, "Click")
+                   Assert.True(c.StopCollagebtn.Visible)
+                   Assert.Equal(CheckState.Checked, p.MainContInMovmnt.CheckState)
+                   Assert.True(p.Timer367.Enabled)
+                   Ui.Raise(c.StopCollagebtn, "Click")
+                   p.movingP1.Checked = False
+               End Sub)
+    End Sub
+
+    ' A saved selection list is written one path per line, marked as the startup list, and read
+    ' into CPlayer's list 1 when the window opens again.
+    <Fact>
+    Public Sub J75_SavedSelectionListIsLoadedAtTheNextOpening()
+        Ui.Run(Sub()
+                   Dim s = Forms.SelectionsLinks
+                   s.Show()
+                   s.SenderListBox.Items.Clear()
+                   s.SenderListBox.Items.AddRange(New Object() {"C:\CmMusic\a.mp3", "C:\CmMusic\b.mp3"})
+                   Dim saved = Path.Combine(Ui.Scratch, "selections1.txt")
+                   s.SaveFileDialog1.FileName = saved
+                   Ui.Raise(s.SaveFileDialog1, "FileOk", New ComponentModel.CancelEventArgs())
+                   Assert.Equal(New String() {"C:\CmMusic\a.mp3", "C:\CmMusic\b.mp3"}, File.ReadAllLines(saved))
+                   Assert.Equal(saved, Global.PELNELIA.My.MySettings.Default.SelectionList1)
+                   s.Close()
+                   Forms.CPlayer.ChordsDJList1.Items.Clear()
+                   Forms.SelectionsLinks.Show()
+                   Assert.Equal(New Object() {"C:\CmMusic\a.mp3", "C:\CmMusic\b.mp3"}, Forms.CPlayer.ChordsDJList1.Items.Cast(Of Object).ToArray())
+                   Forms.SelectionsLinks.DefaultLoadList.Checked = False
+                   Forms.SelectionsLinks.Close()
+               End Sub)
+    End Sub
+End Class
