@@ -23,10 +23,10 @@ Public Class ScreenerTests
     End Function
 
     ' Chooses a file in the next file dialog as a person does: types its name in the dialog's
-    ' file name box and presses its Open button (before Ui's answerer closes the dialog: a tick
-    ' of the answerer that is overdue is let through first).
+    ' file name box and presses its Open button. Ui's answerer leaves the dialog open meanwhile
+    ' (an answer of None closes nothing).
     Friend Shared Sub ChooseInNextFileDialog(ByVal fileName As String)
-        Application.DoEvents()
+        Ui.Answer = DialogResult.None
         Dim t As New Timer With {.Interval = 20}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -36,6 +36,7 @@ Public Class ScreenerTests
                                        Dim open = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
                                        If box IsNot Nothing AndAlso open IsNot Nothing Then
                                            t.Stop()
+                                           Ui.Answer = DialogResult.OK
                                            box.Text = fileName
                                            open.PerformClick()
                                        End If
