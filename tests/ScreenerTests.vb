@@ -22,11 +22,10 @@ Public Class ScreenerTests
         Return p
     End Function
 
-    ' Chooses a file in the next file dialog as a person does: types its name in the dialog's
-    ' file name box and presses its Open button. Ui's answerer leaves the dialog open meanwhile
-    ' (an answer of None closes nothing).
-    Friend Shared Sub ChooseInNextFileDialog(ByVal fileName As String)
-        Ui.Answer = DialogResult.None
+    ' Raises the event of a control whose handler opens a file dialog, and chooses the file in
+    ' it as a person does: types its name in the dialog's file name box and presses its Open
+    ' button. Ui's answerer leaves the dialog open meanwhile (an answer of None closes nothing).
+    Friend Shared Sub RaiseChoosing(ByVal target As Object, ByVal eventName As String, ByVal fileName As String)
         Dim t As New Timer With {.Interval = 20}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -36,14 +35,20 @@ Public Class ScreenerTests
                                        Dim open = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
                                        If box IsNot Nothing AndAlso open IsNot Nothing Then
                                            t.Stop()
-                                           Ui.Answer = DialogResult.OK
                                            box.Text = fileName
                                            open.PerformClick()
                                        End If
                                    End If
                                Next
                            End Sub
+        Ui.Answer = DialogResult.None
         t.Start()
+        Try
+            Ui.Raise(target, eventName)
+        Finally
+            t.Stop()
+            Ui.Answer = DialogResult.OK
+        End Try
     End Sub
 
     Private Shared Function Descendants(ByVal c As Control) As List(Of Control)
@@ -74,8 +79,7 @@ Public Class ScreenerTests
         Ui.Run(Sub()
                    Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
                    menu.Show()
-                   ChooseInNextFileDialog(Picture("front.png"))
-                   Ui.Raise(menu.OpenFrontPresentation, "Click")
+                   RaiseChoosing(menu.OpenFrontPresentation, "Click", Picture("front.png"))
                    Assert.True(Screener.Visible)
                    Assert.Equal(FormBorderStyle.None, Screener.FormBorderStyle)
                    Assert.NotNull(Screener.ScreenPic.Image)
@@ -91,8 +95,7 @@ Public Class ScreenerTests
                    Assert.True(Screener.PlayerPanel.Visible)
                    Assert.True(Screener.PlayerPanel.Width > Screener.GroupBox16.Right)
                    Dim a = Ui.MakeFile("screen/a.mp3")
-                   ChooseInNextFileDialog(a)
-                   Ui.Raise(Screener.MainAddSelect, "Click")
+                   RaiseChoosing(Screener.MainAddSelect, "Click", a)
                    Assert.Equal(New Object() {a}, Screener.MainListBox1.Items.Cast(Of Object).ToArray())
                    Assert.Equal("1", Screener.MainListBoxQty.Text)
                    Ui.Raise(Screener.MainListBox1, "DoubleClick")
