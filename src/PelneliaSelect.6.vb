@@ -389,7 +389,7 @@ Partial Public Class PelneliaSelect
         End Try
     End Sub
 
-    Private Sub Label14_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label14_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label14.MouseMove
         Try
             ' While the left button is held, the new mPrevPos equals the old one, so the grab
             ' point stays fixed and the form follows the pointer. For example, grabbing at (10,10)
@@ -407,7 +407,7 @@ Partial Public Class PelneliaSelect
         End Try
     End Sub
 
-    Private Sub Label3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseMove
         Try
             ' The drag logic is the same as in Label14_MouseMove, and both share mPrevPos.
             Dim deltaPos As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)

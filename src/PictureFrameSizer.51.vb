@@ -331,8 +331,7 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only when attached with AddHandler. The same
-    ''' applies to the FormClosing and KeyDown handlers below.
+    ''' There is no Handles clause, so this runs only when attached with AddHandler.
     ''' </summary>
     Private Sub Panel1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
@@ -358,7 +357,7 @@ Partial Public Class PictureFrameSizer
     ''' The fade blocks the UI thread for nine steps of 50 ms, about 450 ms, before the close goes
     ''' ahead. Cancel is never set, so the form always closes.
     ''' </summary>
-    Private Sub PictureFrameSizer_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub PictureFrameSizer_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' VB's / is floating-point division, so 90 / 100 gives 0.9. Integer division with \
             ' would give 0.
@@ -377,7 +376,7 @@ Partial Public Class PictureFrameSizer
         End Try
     End Sub
 
-    Private Sub PictureFrameSizer_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub PictureFrameSizer_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' Key presses on this window are handed to CPlayer's shared key routine. Any error it
             ' raises is ignored here.

@@ -10,7 +10,7 @@ Partial Public Class PictureFrameSizer
     ''' Fades the window in, then makes pop-out pictures the default target. The fade runs on the UI
     ''' thread and blocks it for about 12 steps of 50 ms, roughly 0.6 s in all.
     ''' </summary>
-    Private Sub PictureFrameSizer_Load(sender As Object, e As EventArgs)
+    Private Sub PictureFrameSizer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.AllowTransparency = True
             ' Black pixels in the form become see-through and click-through, so any black used in
@@ -44,7 +44,7 @@ Partial Public Class PictureFrameSizer
     ''' Moves the window while the left button is held, keeping the same client point under the
     ''' cursor.
     ''' </summary>
-    Private Sub PictureFrameSizer_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub PictureFrameSizer_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         Try
             Dim vSplit As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
             If e.Button = MouseButtons.Left Then

@@ -6,7 +6,7 @@ Imports System.Drawing
 Partial Public Class PictureFrameSizer
     Inherits System.Windows.Forms.Form
 
-    Private Sub MinimzwWidg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MinimzwWidg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimzwWidg.Click
         Try
             Me.WindowState = FormWindowState.Minimized
         Catch

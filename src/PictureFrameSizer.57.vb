@@ -2,9 +2,9 @@ Partial Public Class PictureFrameSizer
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' On release, Timer2 is stopped for the control panel and for every in-range number, but
-    ''' started for the Flash picture. An out-of-range number only shows the message and leaves
-    ''' Timer2 running or stopped as it was.
+    ''' On release, Timer2 is stopped for the control panel, the Flash picture and every in-range
+    ''' number. An out-of-range number only shows the message and leaves Timer2 running or stopped
+    ''' as it was.
     ''' </summary>
     Private Sub FrameTopChange_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FrameTopChange.MouseUp
 
@@ -21,12 +21,11 @@ Partial Public Class PictureFrameSizer
 
             End If
 
-            ' The Flash choice is the only one that starts Timer2 on release, and it also ignores
-            ' both number boxes.
+            ' The Flash choice also ignores both number boxes.
             If FlashPicRbtn.Checked = True Then
 
 
-                Timer2.Start()
+                Timer2.Stop()
             End If
 
 

@@ -221,9 +221,8 @@ Partial Public Class PictureFrameSizer
             If MainControlRbtn.Checked = True Then
                 Timer4.Stop()
             End If
-            ' With the Flash option, releasing the mouse starts Timer4 instead of stopping it.
             If FlashPicRbtn.Checked = True Then
-                Timer4.Start()
+                Timer4.Stop()
             End If
             ' Every branch in range does the same Stop. The per-number tests only decide whether
             ' the number is a whole value in range. A fractional or out-of-range number leaves the

@@ -173,10 +173,9 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if it is attached to an event with
-    ''' AddHandler.
+    ''' Closes this window.
     ''' </summary>
-    Private Sub FrmCloser_Click(sender As Object, e As EventArgs)
+    Private Sub FrmCloser_Click(sender As Object, e As EventArgs) Handles FrmCloser.Click
         Try
             Me.Close()
         Catch ex As Exception

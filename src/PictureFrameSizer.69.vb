@@ -114,7 +114,7 @@ Partial Public Class PictureFrameSizer
    ''' Switches to the wider 294-pixel layout and hides both picture boxes. Height stays 616 in both
    ''' layouts, so only the width changes.
    ''' </summary>
-   Private Sub moreoptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub moreoptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moreoptions.Click
       Try
          moreoptions.Visible = False
          MinimVideoScreen.Visible = False
@@ -128,7 +128,7 @@ Partial Public Class PictureFrameSizer
    ''' Returns to the compact 150-pixel layout and shows both picture boxes again, undoing
    ''' moreoptions_Click.
    ''' </summary>
-   Private Sub moreoptions2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub moreoptions2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moreoptions2.Click
       Try
          moreoptions.Visible = True
          Me.Size = New Size(150, 616)

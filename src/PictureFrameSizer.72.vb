@@ -471,12 +471,13 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' CheckedChanged fires both when None becomes checked and when it becomes unchecked, so the
-    ''' three options are cleared on either change. Clearing an option that is already clear raises
-    ''' no further CheckedChanged.
+    ''' CheckedChanged fires both when None becomes checked and when it becomes unchecked. Only
+    ''' checking clears the three options: clearing them when None is unchecked would undo a click
+    ''' on one of them. Clearing an option that is already clear raises no further CheckedChanged.
     ''' </summary>
     Private Sub None_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles None.CheckedChanged
         Try
+            If None.Checked = False Then Exit Sub
 
 
             MainPlayersViewRbtn.Checked = False
@@ -489,10 +490,11 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' This clears the same options as None_CheckedChanged, on both transitions of MainControlRbtn.
+    ''' This clears the same options as None_CheckedChanged, when MainControlRbtn is checked.
     ''' </summary>
     Private Sub MainControlRbtn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainControlRbtn.CheckedChanged
         Try
+            If MainControlRbtn.Checked = False Then Exit Sub
             Try
                 MainPlayersViewRbtn.Checked = False
                 MoveVideoScrn.Checked = False
@@ -507,11 +509,11 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' This clears the same options as None_CheckedChanged, on both transitions of
-    ''' MainPlayListsRbtn.
+    ''' This clears the same options as None_CheckedChanged, when MainPlayListsRbtn is checked.
     ''' </summary>
     Private Sub MainPlayListsRbtn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainPlayListsRbtn.CheckedChanged
         Try
+            If MainPlayListsRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False

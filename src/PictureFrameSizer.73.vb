@@ -4,14 +4,15 @@ Partial Public Class PictureFrameSizer
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Clears the second group when a first-group button changes. CheckedChanged fires on clearing
-    ''' as well as checking, and this handler does not test Checked, so it also runs when this
-    ''' button is cleared.
+    ''' Clears the second group when a first-group button is checked. CheckedChanged fires on
+    ''' clearing as well as checking; clearing does nothing here, or it would undo the click that
+    ''' checked a second-group button.
     ''' </summary>
     Private Sub MainPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MainPicRbtn.CheckedChanged
         ' The empty Catch swallows any exception, so a failure leaves the other group partly
         ' cleared and shows no message.
         Try
+            If MainPicRbtn.Checked = False Then Exit Sub
             ' Setting Checked to False raises that button's CheckedChanged only if it was checked.
             ' The chain of handlers therefore stops once the other group is clear.
             MainPlayersViewRbtn.Checked = False
@@ -27,6 +28,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub PopOutPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PopOutPicRbtn.CheckedChanged
         Try
+            If PopOutPicRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False
@@ -40,6 +42,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub PopOutTxtRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PopOutTxtRbtn.CheckedChanged
         Try
+            If PopOutTxtRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False
@@ -53,6 +56,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub ExtPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ExtPicRbtn.CheckedChanged
         Try
+            If ExtPicRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False
@@ -66,6 +70,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub CollageTPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CollageTPicRbtn.CheckedChanged
         Try
+            If CollageTPicRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False
@@ -79,6 +84,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub WidgetPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles WidgetPicRbtn.CheckedChanged
         Try
+            If WidgetPicRbtn.Checked = False Then Exit Sub
             MainPlayersViewRbtn.Checked = False
             MoveVideoScrn.Checked = False
             FlashPicRbtn.Checked = False
@@ -88,11 +94,12 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' Clears the whole first group, None included, when a second-group button changes. Like the
-    ''' first-group handlers, it also runs when this button is cleared.
+    ''' Clears the whole first group, None included, when a second-group button is checked. Like the
+    ''' first-group handlers, it does nothing when this button is cleared.
     ''' </summary>
     Private Sub MainPlayersViewRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MainPlayersViewRbtn.CheckedChanged
         Try
+            If MainPlayersViewRbtn.Checked = False Then Exit Sub
             None.Checked = False
             MainControlRbtn.Checked = False
             MainPlayListsRbtn.Checked = False
@@ -112,6 +119,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub MoveVideoScrn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MoveVideoScrn.CheckedChanged
         Try
+            If MoveVideoScrn.Checked = False Then Exit Sub
             None.Checked = False
             MainControlRbtn.Checked = False
             MainPlayListsRbtn.Checked = False
@@ -131,6 +139,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub FlashPicRbtn_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FlashPicRbtn.CheckedChanged
         Try
+            If FlashPicRbtn.Checked = False Then Exit Sub
             None.Checked = False
             MainControlRbtn.Checked = False
             MainPlayListsRbtn.Checked = False

@@ -12,7 +12,7 @@ Partial Public Class PictureFrameSizer
     ''' recolours and passes to Timer20. Any exception skips the rest of the tick, including the
     ''' handoff, and the timer keeps running.
     ''' </summary>
-    Private Sub Timer19_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer19_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer19.Tick
         Try
             ' The interval is forced to one second on every tick, so only the first tick can
             ' follow the designer interval.
@@ -112,7 +112,7 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Second stage, the same as Timer19. Its handoff goes to Timer21 and also calls framechange.
     ''' </summary>
-    Private Sub Timer20_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer20_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer20.Tick
         Try
             Timer20.Interval = 1000
             tval = tval + 1000
@@ -203,7 +203,7 @@ Partial Public Class PictureFrameSizer
     ''' Third stage, the same as Timer20. Its handoff goes to Timer6, which closes the chain as far
     ''' as this file shows.
     ''' </summary>
-    Private Sub Timer21_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer21_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer21.Tick
         Try
             Timer21.Interval = 1000
             tval = tval + 1000
@@ -293,7 +293,7 @@ Partial Public Class PictureFrameSizer
     ''' Text-panel counterpart of the picture timers. It sets TxtOption instead of PicOptionColor
     ''' and is governed by AllSimultaneousFrmClr3 rather than AutomfrmColor.
     ''' </summary>
-    Private Sub Timer22_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer22_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer22.Tick
         Try
             Timer22.Interval = 1000
             tval = tval + 1000

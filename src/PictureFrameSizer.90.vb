@@ -15,7 +15,7 @@ Partial Public Class PictureFrameSizer
     ''' visible. When the shared count reaches 10000 it also runs automcolortxt2, but only while
     ''' AllSimultaneousFrmClr2 is checked.
     ''' </summary>
-    Private Sub Timer38_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer38_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer38.Tick
         ' Any exception ends the tick silently. The timer keeps running and the next tick starts
         ' again from the top.
         Try
@@ -253,7 +253,7 @@ Partial Public Class PictureFrameSizer
     ''' Timer39 runs only while AllSimultaneousFrmClr2 is checked, so the same check inside
     ''' Timer39_Tick passes whenever that timer ticks.
     ''' </summary>
-    Private Sub AllSimultaneousFrmClr2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AllSimultaneousFrmClr2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles AllSimultaneousFrmClr2.CheckedChanged
         Try
             If AllSimultaneousFrmClr2.CheckState = CheckState.Checked Then
                 Timer39.Start()
@@ -267,7 +267,7 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Timer22 follows the state of AllSimultaneousFrmClr3 in the same way.
     ''' </summary>
-    Private Sub AllSimultaneousFrmClr3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllSimultaneousFrmClr3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllSimultaneousFrmClr3.CheckedChanged
         Try
             If AllSimultaneousFrmClr3.CheckState = CheckState.Checked Then
                 Timer22.Start()
@@ -281,7 +281,7 @@ Partial Public Class PictureFrameSizer
     ''' Recolours one of fifty captions at random once the shared count reaches 10000. When Timer39
     ''' runs alone this is the tenth tick, 10 × 1000 = 10000.
     ''' </summary>
-    Private Sub Timer39_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer39_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer39.Tick
         Try
             Timer39.Interval = 1000
             tval = tval + 1000
@@ -406,7 +406,7 @@ Partial Public Class PictureFrameSizer
     ''' Only the window state changes. The timers are not stopped here, so ticks continue while the
     ''' window is minimised.
     ''' </summary>
-    Private Sub MinimVideoScreen_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MinimVideoScreen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MinimVideoScreen.Click
         Try
             Me.WindowState = FormWindowState.Minimized
         Catch ex As Exception

@@ -6,7 +6,7 @@ Partial Public Class PictureFrameSizer
     ''' PicOptionColor. It only hides panels and never shows them again. The empty Catch swallows
     ''' every error, so a failure part way leaves the earlier panels hidden and gives no notice.
     ''' </summary>
-    Private Sub CPanelsOFF_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CPanelsOFF_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CPanelsOFF.Click
         Try
             ' When this box is checked, PicOptionColor is never read, so a bad number in it gives
             ' no notice on this path.

@@ -8,7 +8,7 @@ Partial Public Class PictureFrameSizer
     ''' Shows Panel1 to Panel4 on the picture windows. Panels are only ever switched on here, never
     ''' hidden. A window that is not visible is skipped, so its panels keep whatever state they had.
     ''' </summary>
-    Private Sub CPanelsOn_Click(sender As Object, e As EventArgs)
+    Private Sub CPanelsOn_Click(sender As Object, e As EventArgs) Handles CPanelsOn.Click
 
         Try
 
@@ -637,7 +637,7 @@ Partial Public Class PictureFrameSizer
     ''' Opens the frame-changing screen. Any exception from showing it is discarded, so a failure
     ''' leaves the user with no feedback.
     ''' </summary>
-    Private Sub FrmChangerLoader_Click(sender As Object, e As EventArgs)
+    Private Sub FrmChangerLoader_Click(sender As Object, e As EventArgs) Handles FrmChangerLoader.Click
         Try
             FormsChanger.Show()
         Catch ex As Exception

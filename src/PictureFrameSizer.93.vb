@@ -12,7 +12,7 @@ Partial Public Class PictureFrameSizer
     ''' Keeps the picture slots on CreatePic1 and the CreatPicTrans1 option on CPlayer in step with
     ''' AllwTransp, so that both places always show the same choice.
     ''' </summary>
-    Private Sub AllwTransp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllwTransp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllwTransp.CheckedChanged
         Try
             ' Only Checked counts as on. An Indeterminate state takes the Else branch and gives
             ' the dark grey backdrop.
@@ -366,7 +366,7 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Same drag logic as Label1_MouseMove, written for Label7.
     ''' </summary>
-    Private Sub Label7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
         Try
             Dim offset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' The moved offset
 
