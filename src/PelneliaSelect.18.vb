@@ -13,7 +13,7 @@ Partial Public Class PelneliaSelect
                 ' "Shutdown /a" aborts a shutdown already scheduled with Windows, so declining
                 ' also cancels a countdown started earlier. Shell returns without waiting, and
                 ' when nothing is scheduled the command's failure is not checked.
-                Call Shell("Shutdown /a", AppWinStyle.MinimizedFocus)
+                Call Shell("shutdown /a", AppWinStyle.MinimizedFocus)
             End If
         Catch ex As Exception
         End Try

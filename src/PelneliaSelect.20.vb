@@ -408,4 +408,112 @@ Partial Public Class PelneliaSelect
     End Sub
 
 
+    ''' <summary>
+    ''' Adds the picked videos to PlayerControl.ListBox1, the list VidPlay_Click plays from, and shows
+    ''' their number in VideosQty.
+    ''' </summary>
+    Private Sub AddVideosArt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVideosArt.Click
+        Try
+            OpenFileDialog1.Title = "Pelnelia"
+            OpenFileDialog1.Filter = "All Files |*.*"
+            OpenFileDialog1.Multiselect = True
+            If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                OpenFileDialog1.Reset()
+            Else
+                PlayerControl.ListBox1.Items.AddRange(OpenFileDialog1.FileNames)
+                VideosQty.Text = PlayerControl.ListBox1.Items.Count
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ClearPlayLst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearPlayLst.Click
+        Try
+            PlayerControl.ListBox1.Items.Clear()
+            VideosQty.Text = PlayerControl.ListBox1.Items.Count
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the picked videos to PlayerControl.ListBox2, the list VidPlay2_Click plays from, and shows
+    ''' their number in VideosQty2.
+    ''' </summary>
+    Private Sub AddVideosArt2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVideosArt2.Click
+        Try
+            OpenFileDialog1.Title = "Pelnelia"
+            OpenFileDialog1.Filter = "All Files |*.*"
+            OpenFileDialog1.Multiselect = True
+            If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                OpenFileDialog1.Reset()
+            Else
+                PlayerControl.ListBox2.Items.AddRange(OpenFileDialog1.FileNames)
+                VideosQty2.Text = PlayerControl.ListBox2.Items.Count
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ClearPlayLst2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearPlayLst2.Click
+        Try
+            PlayerControl.ListBox2.Items.Clear()
+            VideosQty2.Text = PlayerControl.ListBox2.Items.Count
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the picked videos to PlayerControl.ListBox3, the list VidPlay3_Click plays from, and shows
+    ''' their number in VideosQty3.
+    ''' </summary>
+    Private Sub AddVideosArt3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVideosArt3.Click
+        Try
+            OpenFileDialog1.Title = "Pelnelia"
+            OpenFileDialog1.Filter = "All Files |*.*"
+            OpenFileDialog1.Multiselect = True
+            If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                OpenFileDialog1.Reset()
+            Else
+                PlayerControl.ListBox3.Items.AddRange(OpenFileDialog1.FileNames)
+                VideosQty3.Text = PlayerControl.ListBox3.Items.Count
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ClearPlayLst3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearPlayLst3.Click
+        Try
+            PlayerControl.ListBox3.Items.Clear()
+            VideosQty3.Text = PlayerControl.ListBox3.Items.Count
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the picked videos to PlayerControl.ListBox4, the list VidPlay4_Click plays from, and shows
+    ''' their number in VideosQty4.
+    ''' </summary>
+    Private Sub AddVideosArt4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVideosArt4.Click
+        Try
+            OpenFileDialog1.Title = "Pelnelia"
+            OpenFileDialog1.Filter = "All Files |*.*"
+            OpenFileDialog1.Multiselect = True
+            If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
+                OpenFileDialog1.Reset()
+            Else
+                PlayerControl.ListBox4.Items.AddRange(OpenFileDialog1.FileNames)
+                VideosQty4.Text = PlayerControl.ListBox4.Items.Count
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ClearPlayLst4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearPlayLst4.Click
+        Try
+            PlayerControl.ListBox4.Items.Clear()
+            VideosQty4.Text = PlayerControl.ListBox4.Items.Count
+        Catch ex As Exception
+        End Try
+    End Sub
+
 End Class

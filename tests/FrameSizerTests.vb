@@ -5,8 +5,17 @@ Imports PELNELIA
 Public Class FrameSizerTests
     Private Shared ReadOnly Press As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
 
+    ' The program's start: Menu's DoorUnlock opens CPlayer and its frames (once per process).
+    Friend Shared Sub Start()
+        Dim f = Global.PELNELIA.My.MyProject.Forms
+        If f.CPlayer.Visible Then Return
+        f.Menu.Show()
+        Ui.Raise(f.Menu.DoorUnlock, "Click")
+    End Sub
+
     ' Opens the frame control window as CPlayer does (a new one when fresh) with no resize running.
     Private Shared Function Sizer(Optional ByVal fresh As Boolean = False) As PictureFrameSizer
+        Start()
         Dim f = Global.PELNELIA.My.MyProject.Forms
         If fresh Then f.PictureFrameSizer.Close()
         Ui.Raise(f.CPlayer.PicFrameLoad, "Click")
@@ -111,6 +120,130 @@ Public Class FrameSizerTests
                    Ui.Raise(s.FrameBottomChange, "MouseUp", Press)
                    Assert.False(s.Timer4.Enabled)
                    s.PopOutPicRbtn.Checked = True
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J53_ColourStyleAndBorderGoToTheNumberedFramesPanels()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   s.AllSimultaneousFrmClr.Checked = False
+                   s.PicOptionColor.Text = "2"
+                   Dim other = f.CreatePic3.Panel1.BackColor
+                   s.ColorDialog1.Color = Color.Red
+                   Ui.Answer = DialogResult.OK
+                   Ui.Raise(s.ChngInnerFrmClrs, "Click")
+                   Assert.Equal(Color.Red.ToArgb(), f.CreatePic2.Panel1.BackColor.ToArgb())
+                   Assert.Equal(Color.Red.ToArgb(), f.CreatePic2.Panel4.BackColor.ToArgb())
+                   Assert.Equal(other, f.CreatePic3.Panel1.BackColor)
+                   Ui.Raise(s.PicStyle1, "Click")
+                   Assert.Equal(ImageLayout.Stretch, f.CreatePic2.Panel1.BackgroundImageLayout)
+                   Ui.Raise(s.BorderStyle1, "Click")
+                   Assert.Equal(BorderStyle.Fixed3D, f.CreatePic2.Panel3.BorderStyle)
+                   Ui.Raise(s.BorderStyleNone, "Click")
+                   Assert.Equal(BorderStyle.None, f.CreatePic2.Panel3.BorderStyle)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J53_AutomaticFrameColourRecoloursTheDrawnFrameEveryTenTicks()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   s.AutomfrmColor.Checked = True
+                   Assert.True(s.Timer6.Enabled)
+                   s.PicOptionColor.Text = "7"
+                   f.CreatePic7.Panel2.BackColor = Color.Empty
+                   Dim stage = s.Timer6
+                   For i = 1 To 10
+                       Ui.Raise(stage, "Tick")
+                   Next
+                   Assert.NotEqual(Color.Empty, f.CreatePic7.Panel2.BackColor)
+                   Assert.False(s.Timer6.Enabled)
+                   Assert.True(s.Timer7.Enabled)                  ' hands over to the next stage
+                   s.AutomfrmColor.Checked = False
+                   Assert.False(s.Timer7.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J54_RandomCreateTemplatePlacesTheFrames()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   Ui.Raise(s.LoadRandCreate, "Click")
+                   Assert.True(f.RandomCreate.Visible)
+                   f.CreatePic2.Size = New Size(123, 77)
+                   Ui.Raise(f.RandomCreate.ScanBtn, "Click")
+                   Assert.Contains(f.CreatePic2.Size, {New Size(270, 190), New Size(239, 443)})
+                   Ui.Raise(s.RandLocation, "Click")
+                   Assert.Equal(0, f.CreatePic1.Location.Y)          ' frame 1 keeps to the top edge
+                   Assert.InRange(f.CreatePic1.Location.X, 0, 599)
+                   f.RandomCreate.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J55_PopOutTextIsShownWrittenColouredAndHidden()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   s.PopOutPicRbtn.Checked = True
+                   s.TxtOption.Text = "5"
+                   Ui.Raise(s.TxtCloser, "Click")
+                   Assert.True(f.CreateText5.Visible)
+                   s.PopOutTxtRbtn.Checked = True
+                   s.ChngPoPoutTxt.Text = "Hola"
+                   Assert.Equal("Hola", f.CreateText5.Text1.Text)
+                   s.ColorDialog1.Color = Color.Navy
+                   Ui.Raise(s.chngPopTextBckgColor, "Click")
+                   Assert.Equal(Color.Navy.ToArgb(), f.CreateText5.BackColor.ToArgb())
+                   s.PopOutPicRbtn.Checked = True
+                   Ui.Raise(s.TxtViewer, "Click")
+                   Assert.False(f.CreateText5.Visible)
+                   s.TxtOption.Text = "17"
+                   Ui.Shown.Clear()
+                   Ui.Raise(s.TxtCloser, "Click")
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 16"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J55_InsideTextsAndPicturesOfTheMainFrameAreShownAndHidden()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   s.TxtOption2.Text = "7"
+                   f.CreatePic1.MovingText7.Hide()
+                   Ui.Raise(s.InsideTxtViewer, "Click")
+                   Assert.True(f.CreatePic1.MovingText7.Visible)
+                   Ui.Raise(s.InsideTxtCloser, "Click")
+                   Assert.False(f.CreatePic1.MovingText7.Visible)
+                   s.PicClos.Text = "12"
+                   Ui.Raise(s.PictureBoxViewing, "Click")
+                   Assert.True(f.CreatePic1.picpanel12.Visible)
+                   Ui.Raise(s.PictureBoxHider, "Click")
+                   Assert.False(f.CreatePic1.picpanel12.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J56_FadeOutKeepsTheShownFramesSizesAndPutsThemBack()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   f.CreatePic3.Show()
+                   f.CreatePic3.Size = New Size(321, 210)
+                   s.LineEffects.Checked = True
+                   s.FadeOutEffect.Checked = True
+                   Assert.False(s.LineEffects.Checked)            ' the two effects exclude each other
+                   Assert.Equal(New Size(321, 210), Global.PELNELIA.My.MySettings.Default.CreateP3)
+                   f.CreatePic3.Size = New Size(400, 300)
+                   f.CreatePic3.Opacity = 0.3
+                   s.FadeOutEffect.Checked = False
+                   Assert.Equal(New Size(321, 210), f.CreatePic3.Size)
+                   Assert.Equal(1.0, f.CreatePic3.Opacity)
                End Sub)
     End Sub
 End Class

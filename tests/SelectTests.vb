@@ -1,0 +1,187 @@
+Imports System.Drawing
+Imports PELNELIA
+
+' PelneliaSelect, the control panel CPlayer opens with Ctrl+T: jobs 57-62.
+Public Class SelectTests
+    ' Shows the control panel as CPlayer's Ctrl+T does, after the program's start.
+    Private Shared Function Panel() As PelneliaSelect
+        FrameSizerTests.Start()
+        Dim p = Global.PELNELIA.My.MyProject.Forms.PelneliaSelect
+        p.Show()
+        p.WindowState = FormWindowState.Normal
+        Return p
+    End Function
+
+    ' The harmless `shutdown` of tests/run.sh logs its arguments; Shell() does not wait for it.
+    Private Shared Function ShutdownLogHas(ByVal line As String) As Boolean
+        Dim log = Path.Combine(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0), "shutdown.log")
+        For i = 1 To 30
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Contains(line) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub J57_LinksViewArrangesTheFramesAndMaxiModeFramesTheMainPicture()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   p.LinksView.Checked = False
+                   f.CreatePic1.Location = New Point(300, 300)
+                   p.LinksView.Checked = True
+                   Assert.Equal(New Point(43, 46), f.CreatePic1.Location)
+                   Assert.Equal(New Size(667, 486), f.CreatePic5.Size)
+                   Assert.True(f.CPlayer.Visible)
+                   Assert.True(f.CreateText5.Visible)
+                   Assert.True(p.Visible)
+                   p.MaxiMode.Checked = True
+                   Assert.True(f.CreatePic1.Panel3.Visible)
+                   Assert.Equal(Color.DarkGray, f.CreatePic1.Panel3.BackColor)
+                   p.MaxiMode.Checked = False
+                   Assert.False(f.CreatePic1.Panel3.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J57_TimedViewTogglesBetweenLinksAndFacelinks()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   p.LinksView.Checked = True
+                   p.ToggleTime.Text = ""
+                   p.TimedView.Checked = True
+                   Assert.Equal("5", p.ToggleTime.Text)
+                   Assert.True(p.Timer1.Enabled)
+                   Ui.Raise(p.Timer1, "Tick")
+                   Assert.True(p.FacelinksView.Checked)
+                   Assert.False(p.LinksView.Checked)
+                   Assert.Equal(5 * 60000, p.Timer1.Interval)
+                   Ui.Raise(p.Timer1, "Tick")
+                   Assert.True(p.LinksView.Checked)
+                   Assert.True(f.CPlayer.Visible)
+                   p.TimedView.Checked = False
+                   Assert.False(p.Timer1.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J58_ScreenOnePlaysItsListAndStops()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   Ui.Raise(p.ClearPlayLst, "Click")
+                   Assert.Equal(0, f.PlayerControl.ListBox1.Items.Count)
+                   Assert.Equal("0", p.VideosQty.Text)
+                   Ui.Shown.Clear()
+                   Ui.Raise(p.VidPlay, "Click")
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Add Selections to the Playlist"))
+                   Dim video = Ui.MakeFile("j58\clip.avi")
+                   f.PlayerControl.ListBox1.Items.Add(video)     ' as AddVideosArt's file dialog adds it
+                   p.VideosQty.Text = "1"
+                   p.RepeatVid.Checked = False
+                   p.TrackBar1.Value = 40
+                   Ui.Raise(p.VidPlay, "Click")
+                   Dim screen = f.CreatePic2
+                   Assert.True(screen.Visible)
+                   Assert.Equal(video, screen.cmplayer1.URL)
+                   Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, screen.cmplayer1.playState)
+                   Assert.Equal(40, screen.cmplayer1.settings.volume)
+                   Assert.True(screen.Timer5.Enabled)
+                   Ui.Raise(p.VidStop, "Click")
+                   Assert.Equal("", screen.cmplayer1.URL)
+                   Assert.False(screen.Timer5.Enabled)
+                   Ui.Raise(p.ClearPlayLst, "Click")
+                   Assert.Equal("0", p.VideosQty.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J59_OneColourAndBorderGoToAllWindows()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   f.PictureFrameSizer.AutomfrmColor.Checked = True
+                   p.ColorDialog1.Color = Color.Teal
+                   Ui.Answer = DialogResult.OK
+                   Ui.Raise(p.ChngInnerFrmClrs, "Click")
+                   Assert.False(f.PictureFrameSizer.AutomfrmColor.Checked)
+                   Assert.Equal(Color.Teal.ToArgb(), f.CreatePic1.Panel1.BackColor.ToArgb())
+                   Assert.Equal(Color.Teal.ToArgb(), f.CreatePic16.Panel4.BackColor.ToArgb())
+                   Assert.Equal(Color.Teal.ToArgb(), f.FaceCMLogo.Panel2.BackColor.ToArgb())
+                   Ui.Raise(p.BorderStyle1, "Click")
+                   Assert.Equal(BorderStyle.Fixed3D, f.CreatePic7.Panel1.BorderStyle)
+                   Ui.Raise(p.BorderStyleNone, "Click")
+                   Assert.Equal(BorderStyle.None, f.CreatePic7.Panel1.BorderStyle)
+                   f.CreatePic9.Panel2.Visible = False
+                   Ui.Raise(p.CPanelsOn, "Click")
+                   Assert.True(f.CreatePic9.Panel2.Visible)
+                   Ui.Raise(p.CPanelsOFF, "Click")
+                   Assert.False(f.CreatePic9.Panel2.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J60_TextWindowIsShownWrittenAndHidden()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   p.TxtOption.Text = "12"
+                   Ui.Raise(p.TxtCloser, "Click")
+                   Assert.True(f.CreateText12.Visible)
+                   p.ChngPoPoutTxt.Text = "Buenos dias"
+                   Assert.Equal("Buenos dias", f.CreateText12.Text1.Text)
+                   Ui.Raise(p.TxtViewer, "Click")
+                   Assert.False(f.CreateText12.Visible)
+                   p.TxtOption.Text = "16"
+                   Ui.Shown.Clear()
+                   Ui.Raise(p.TxtCloser, "Click")
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 15"))
+                   p.ViewAllTxts.Checked = True
+                   Assert.True(f.CreateText15.Visible)
+                   p.ViewAllTxts.Checked = False
+                   Assert.False(f.CreateText15.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J61_FacelinksShowTheWidgetsAndHideTheMediaCentreUntilLinksView()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   p.FacelinksView.Checked = False
+                   p.LinksView.Checked = True
+                   p.FacelinksView.Checked = True                ' speaks its hint, then hides the panel
+                   Assert.False(p.LinksView.Checked)
+                   Assert.True(f.CreatePic21.Visible)
+                   Assert.True(f.VoiceWidget.Visible)
+                   Assert.False(f.CPlayer.Visible)
+                   Assert.False(p.Visible)
+                   p.LinksView.Checked = True
+                   Assert.True(f.CPlayer.Visible)
+                   Assert.True(p.Visible)
+                   Assert.False(f.CreatePic21.Visible)
+                   Ui.Raise(p.VoicePic, "Click")
+                   Assert.True(p.VoiceActive.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J62_DecliningTheShutdownCancelsItWithShutdownSlashA()
+        Ui.Run(Sub()
+                   Dim p = Panel()
+                   p.UserTime.Text = "90"
+                   Assert.Equal("90", p.TimerVal.Text)
+                   Ui.Answer = DialogResult.No
+                   Ui.Raise(p.ComputerShutdown, "Click")
+                   Ui.Answer = DialogResult.OK
+                   Assert.False(p.ComputerShutdown.Checked)
+                   Assert.True(ShutdownLogHas("shutdown /a"))
+                   Ui.Answer = DialogResult.Yes
+                   Ui.Raise(p.ComputerShutdown, "Click")
+                   Ui.Answer = DialogResult.OK
+                   Assert.True(p.ComputerShutdown.Checked)
+                   p.ComputerShutdown.Checked = False
+               End Sub)
+    End Sub
+End Class
