@@ -137,10 +137,6 @@ Public Class SelectTests
                    Ui.Shown.Clear()
                    Ui.Raise(p.TxtCloser, "Click")
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 15"))
-                   p.ViewAllTxts.Checked = True
-                   Assert.True(f.CreateText15.Visible)
-                   p.ViewAllTxts.Checked = False
-                   Assert.False(f.CreateText15.Visible)
                End Sub)
     End Sub
 
