@@ -199,6 +199,52 @@ Partial Public Class PlayerControl
     End Sub
 
     ''' <summary>
+    ''' Moving texts run on Timer368, which the other windows start and stop together with this box.
+    ''' </summary>
+    Private Sub AddMovToTxtPopOuts_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddMovToTxtPopOuts.CheckedChanged
+        Try
+            If AddMovToTxtPopOuts.CheckState = CheckState.Checked Then
+                Me.Timer368.Start()
+            Else
+                Me.Timer368.Stop()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Moves the eight text pop-outs to random places, as CreatePic18.Timer1 moves the widgets it is
+    ''' started with. Stopping puts the texts back in their column (CreatePic15 LinksStop).
+    ''' </summary>
+    Private Sub Timer368_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer368.Tick
+        Try
+            Me.Timer368.Interval = 7000
+
+            Dim intcontrolx As New Random
+            Dim intcontroly As New Random
+
+            Dim x As Integer = intcontrolx.Next(0, 900)
+            Dim y As Integer = intcontroly.Next(0, 900)
+            Dim z As Integer = intcontrolx.Next(0, 900)
+            Dim h As Integer = intcontroly.Next(0, 900)
+            Dim j As Integer = intcontrolx.Next(0, 900)
+            Dim k As Integer = intcontroly.Next(0, 900)
+            Dim w As Integer = intcontroly.Next(0, 800)
+            Dim l As Integer = intcontroly.Next(0, 700)
+
+            CreateText1.Location = New Point(y + z - j, x - h + k)
+            CreateText2.Location = New Point(z + x - h, y - j + k)
+            CreateText3.Location = New Point(k + w - j, y - h + x)
+            CreateText4.Location = New Point(l + j - y, z - h + k)
+            CreateText5.Location = New Point(y + z - h, k - x + j)
+            CreateText6.Location = New Point(x + z - j, l - k + w)
+            CreateText7.Location = New Point(w + h - z, y - l + k)
+            CreateText8.Location = New Point(l + k - j, y - x + z)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Any state other than Checked, including Indeterminate, forces both this box and the main
     ''' form's box to Unchecked.
     ''' </summary>
@@ -647,9 +693,162 @@ Partial Public Class PlayerControl
 
     End Sub
 
+    ''' <summary>
+    ''' Adds the chosen files to the main sender list.
+    ''' </summary>
+    Private Sub PicSeladd1_Click(sender As System.Object, e As System.EventArgs) Handles PicSeladd1.Click, LoadSelecFiles.Click
+        Try
+            OpenFileDialog1.Title = "Pelnelia"
+            OpenFileDialog1.Filter = "All Files |*.*"
+            OpenFileDialog1.Multiselect = True
+
+            If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                OpenFileDialog1.Reset()
+                Exit Sub
+            End If
+
+            For Each file As String In OpenFileDialog1.FileNames
+                SenderListBox.Items.Add(file)
+            Next
+            If SenderListBox.SelectedIndex = "-1" Then
+                SenderListBox.SelectedIndex = "0"
+            End If
+            Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub PicSelSubtr1_Click(sender As System.Object, e As System.EventArgs) Handles PicSelSubtr1.Click
+        Try
+            SenderListBox.Items.Remove(SenderListBox.SelectedItem)
+            Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SenderListFont_Click(sender As System.Object, e As System.EventArgs) Handles SenderListFont.Click
+        Try
+            If FontDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                FontDialog1.Reset()
+                Exit Sub
+            Else
+                SenderListBox.Font = FontDialog1.Font
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each save button only opens its dialog; the list is written in that dialog's FileOk.
+    ''' </summary>
+    Private Sub savePiclist1_Click(sender As System.Object, e As System.EventArgs) Handles savePiclist1.Click
+        Try
+            SaveFileDialog1.ShowDialog()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub saveTxtList_Click(sender As System.Object, e As System.EventArgs) Handles saveTxtList.Click
+        Try
+            SaveFileDialog2.ShowDialog()
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the main sender list, one entry per line.
+    ''' </summary>
+    Private Sub SaveFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
+        Try
+            Dim mysave As New StreamWriter(SaveFileDialog1.FileName)
+            For i = 0 To (SenderListBox.Items.Count - 1)
+                mysave.WriteLine(SenderListBox.Items(i))
+            Next
+            mysave.Close()
+            mysave.Dispose()
+
+            MsgBox("Saved" + vbCr + "Guardado", vbInformation, "Pelnelia")
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SaveFileDialog2_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
+        Try
+            Dim mysave As New StreamWriter(SaveFileDialog2.FileName)
+            For i = 0 To (SenderListBox.Items.Count - 1)
+                mysave.WriteLine(SenderListBox.Items(i))
+            Next
+            mysave.Close()
+            mysave.Dispose()
+
+            MsgBox("Saved" + vbCr + "Guardado", vbInformation, "Pelnelia")
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SavedPicList1_Click(sender As System.Object, e As System.EventArgs) Handles SavedPicList1.Click
+        Try
+            If OpenFileDialog2.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                OpenFileDialog2.Reset()
+            End If
+
+            If SenderListBox.SelectedIndex = "-1" Then
+                SenderListBox.SelectedIndex = "0"
+            End If
+            Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Appends the lines of a saved list to the main sender list, leaving out blank lines.
+    ''' </summary>
+    Private Sub OpenFileDialog2_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog2.FileOk
+        Try
+            Dim strIn As New StreamReader(OpenFileDialog2.FileName)
+            Dim strRead As String = strIn.ReadToEnd()
+            strIn.Close()
+
+            For Each line As String In strRead.Split(vbCrLf.ToCharArray)
+                If line.Trim.Length > 0 Then
+                    SenderListBox.Items.Add(line.Trim)
+                End If
+            Next
+            Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub CollageSenderClose_Click(sender As System.Object, e As System.EventArgs) Handles CollageSenderClose.Click
         Try
             Me.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub MinimizePC_Click(sender As System.Object, e As System.EventArgs) Handles MinimizePC.Click
+        Try
+            Me.WindowState = FormWindowState.Minimized
+
         Catch ex As Exception
 
         End Try
@@ -662,6 +861,19 @@ Partial Public Class PlayerControl
         Try
             Me.GFDown.Visible = False
             Me.Size = New Drawing.Size(874, 314)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Brings the window back to the 874x657 it has after loading, undoing GFDown.
+    ''' </summary>
+    Private Sub SendZoom_Click(sender As System.Object, e As System.EventArgs) Handles SendZoom.Click
+        Try
+            Me.Size = New Drawing.Size(874, 657)
+            Me.GFDown.Visible = True
 
         Catch ex As Exception
 

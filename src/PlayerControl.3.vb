@@ -91,6 +91,194 @@ Partial Public Class PlayerControl
 
     End Sub
 
+    ''' <summary>
+    ''' Same rules as the A list drop handler, for the main list.
+    ''' </summary>
+    Private Sub SenderListBox_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderListBox.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderListBox.Items.Add(file)
+            Next
+            PiclistboxLbQty1.Text = SenderListBox.Items.Count
+            If SenderListBox.SelectedIndex = "-1" Then
+                SenderListBox.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxb_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxb.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxb.Items.Add(file)
+            Next
+            PiclistboxLbQtyb.Text = SenderGroupBoxb.Items.Count
+            If SenderGroupBoxb.SelectedIndex = "-1" Then
+                SenderGroupBoxb.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxb_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxb.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxc_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxc.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxc.Items.Add(file)
+            Next
+            PiclistboxLbQtyc.Text = SenderGroupBoxc.Items.Count
+            If SenderGroupBoxc.SelectedIndex = "-1" Then
+                SenderGroupBoxc.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxc_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxc.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxd_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxd.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxd.Items.Add(file)
+            Next
+            PiclistboxLbQtyd.Text = SenderGroupBoxd.Items.Count
+            If SenderGroupBoxd.SelectedIndex = "-1" Then
+                SenderGroupBoxd.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxd_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxd.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxE_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxE.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxE.Items.Add(file)
+            Next
+            PiclistboxLbQtye.Text = SenderGroupBoxE.Items.Count
+            If SenderGroupBoxE.SelectedIndex = "-1" Then
+                SenderGroupBoxE.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxE_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxE.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxF_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxF.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxF.Items.Add(file)
+            Next
+            PiclistboxLbQtyf.Text = SenderGroupBoxF.Items.Count
+            If SenderGroupBoxF.SelectedIndex = "-1" Then
+                SenderGroupBoxF.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxF_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxF.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxG_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxG.DragDrop
+
+        Try
+            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
+            For Each file As String In files
+                Me.SenderGroupBoxG.Items.Add(file)
+            Next
+            PiclistboxLbQtyg.Text = SenderGroupBoxG.Items.Count
+            If SenderGroupBoxG.SelectedIndex = "-1" Then
+                SenderGroupBoxG.SelectedIndex = "0"
+            End If
+        Catch
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxG_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxG.DragOver
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+                e.Effect = DragDropEffects.All
+            End If
+        Catch
+        End Try
+
+    End Sub
+
 #End Region
 
 
@@ -121,7 +309,7 @@ Partial Public Class PlayerControl
             ' Each checked box adds its own entry, so one double-click can queue the item in
             ' several lists at once. Nothing prevents duplicates.
             If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxA.SelectedItem)
                 ' SelectedIndex is an Integer and the string is converted, so this compares with
                 ' -1. The first entry is selected only when nothing is selected, so an existing
                 ' selection in that list is left alone.
@@ -131,56 +319,56 @@ Partial Public Class PlayerControl
             End If
 
             If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
 
             If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxA.SelectedItem)
                 If CPlayer.MainListBox1.SelectedIndex = "-1" Then
                     CPlayer.MainListBox1.SelectedIndex = "0"
                 End If
@@ -190,7 +378,7 @@ Partial Public Class PlayerControl
             ' the item is not queued there and no message is shown.
             If MonitorMainPlayer.CheckState = CheckState.Checked Then
                 If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderListBox.SelectedItem)
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxA.SelectedItem)
                     If Screener.MainListBox1.SelectedIndex = "-1" Then
                         Screener.MainListBox1.SelectedIndex = "0"
                     End If
@@ -227,54 +415,147 @@ skip:
             End If
 
             If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList1.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderListBox.SelectedItem)
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxH.SelectedItem)
                 If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
                 End If
             End If
 
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxH.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxH.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxH.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Same flow as the A list double-click, for the main list.
+    ''' </summary>
+    Private Sub SenderListBox_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderListBox.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderListBox.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderListBox.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
             If SelectPlayer8.CheckState = CheckState.Checked Then
                 CPlayer.ChordsDJList8.Items.Add(SenderListBox.SelectedItem)
                 If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
@@ -292,6 +573,546 @@ skip:
             If MonitorMainPlayer.CheckState = CheckState.Checked Then
                 If Screener.Visible = True Then
                     Screener.MainListBox1.Items.Add(SenderListBox.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxb_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxb.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxb.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxb.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxb.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxc_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxc.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxc.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxc.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxc.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxd_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxd.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxd.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxd.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxd.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxE_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxE.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxE.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxE.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxE.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxF_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxF.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxF.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxF.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxF.SelectedItem)
+                    If Screener.MainListBox1.SelectedIndex = "-1" Then
+                        Screener.MainListBox1.SelectedIndex = "0"
+                    End If
+                End If
+            End If
+
+skip:
+
+            Exit Sub
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub SenderGroupBoxG_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxG.MouseDoubleClick
+        Try
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                Try
+                    Process.Start(SenderGroupBoxG.SelectedItem)
+                Catch ex As Exception
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                End Try
+            End If
+
+            If theprocessor.CheckState = CheckState.Checked Then
+                GoTo skip
+            End If
+
+            If SelectPlayer1.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList1.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer2.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList2.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer3.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList3.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer4.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList4.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer5.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList5.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer6.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList6.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer7.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList7.SelectedIndex = "0"
+                End If
+            End If
+            If SelectPlayer8.CheckState = CheckState.Checked Then
+                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                    CPlayer.ChordsDJList8.SelectedIndex = "0"
+                End If
+            End If
+
+            If SelectMainPlayer.CheckState = CheckState.Checked Then
+                CPlayer.MainListBox1.Items.Add(SenderGroupBoxG.SelectedItem)
+                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
+                    CPlayer.MainListBox1.SelectedIndex = "0"
+                End If
+            End If
+
+            If MonitorMainPlayer.CheckState = CheckState.Checked Then
+                If Screener.Visible = True Then
+                    Screener.MainListBox1.Items.Add(SenderGroupBoxG.SelectedItem)
                     If Screener.MainListBox1.SelectedIndex = "-1" Then
                         Screener.MainListBox1.SelectedIndex = "0"
                     End If

@@ -355,7 +355,7 @@ Partial Class PlayerControl
         '
         'GroupBoxA
         '
-        Me.GroupBoxA.Controls.Add(Me.SenderGroupBoxA)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxA)
         Me.GroupBoxA.ForeColor = System.Drawing.Color.White
         Me.GroupBoxA.Location = New System.Drawing.Point(4, 12)
         Me.GroupBoxA.Name = "GroupBoxA"
@@ -369,10 +369,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxA.AllowDrop = True
         Me.SenderGroupBoxA.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxA.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxA.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxA.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxA.FormattingEnabled = True
-        Me.SenderGroupBoxA.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxA.Location = New System.Drawing.Point(7, 28)
         Me.SenderGroupBoxA.Name = "SenderGroupBoxA"
         Me.SenderGroupBoxA.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxA.Size = New System.Drawing.Size(73, 67)
@@ -401,7 +400,7 @@ Partial Class PlayerControl
         '
         'GroupBoxb
         '
-        Me.GroupBoxb.Controls.Add(Me.SenderGroupBoxb)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxb)
         Me.GroupBoxb.ForeColor = System.Drawing.Color.White
         Me.GroupBoxb.Location = New System.Drawing.Point(85, 12)
         Me.GroupBoxb.Name = "GroupBoxb"
@@ -415,10 +414,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxb.AllowDrop = True
         Me.SenderGroupBoxb.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxb.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxb.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxb.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxb.FormattingEnabled = True
-        Me.SenderGroupBoxb.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxb.Location = New System.Drawing.Point(88, 28)
         Me.SenderGroupBoxb.Name = "SenderGroupBoxb"
         Me.SenderGroupBoxb.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxb.Size = New System.Drawing.Size(73, 67)
@@ -448,7 +446,7 @@ Partial Class PlayerControl
         '
         'GroupBoxc
         '
-        Me.GroupBoxc.Controls.Add(Me.SenderGroupBoxc)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxc)
         Me.GroupBoxc.ForeColor = System.Drawing.Color.White
         Me.GroupBoxc.Location = New System.Drawing.Point(166, 12)
         Me.GroupBoxc.Name = "GroupBoxc"
@@ -462,10 +460,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxc.AllowDrop = True
         Me.SenderGroupBoxc.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxc.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxc.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxc.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxc.FormattingEnabled = True
-        Me.SenderGroupBoxc.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxc.Location = New System.Drawing.Point(169, 28)
         Me.SenderGroupBoxc.Name = "SenderGroupBoxc"
         Me.SenderGroupBoxc.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxc.Size = New System.Drawing.Size(73, 67)
@@ -495,7 +492,7 @@ Partial Class PlayerControl
         '
         'GroupBoxd
         '
-        Me.GroupBoxd.Controls.Add(Me.SenderGroupBoxd)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxd)
         Me.GroupBoxd.ForeColor = System.Drawing.Color.White
         Me.GroupBoxd.Location = New System.Drawing.Point(247, 12)
         Me.GroupBoxd.Name = "GroupBoxd"
@@ -509,10 +506,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxd.AllowDrop = True
         Me.SenderGroupBoxd.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxd.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxd.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxd.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxd.FormattingEnabled = True
-        Me.SenderGroupBoxd.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxd.Location = New System.Drawing.Point(250, 28)
         Me.SenderGroupBoxd.Name = "SenderGroupBoxd"
         Me.SenderGroupBoxd.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxd.Size = New System.Drawing.Size(73, 67)
@@ -542,7 +538,7 @@ Partial Class PlayerControl
         '
         'GroupBoxe
         '
-        Me.GroupBoxe.Controls.Add(Me.SenderGroupBoxE)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxE)
         Me.GroupBoxe.ForeColor = System.Drawing.Color.White
         Me.GroupBoxe.Location = New System.Drawing.Point(328, 12)
         Me.GroupBoxe.Name = "GroupBoxe"
@@ -556,10 +552,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxE.AllowDrop = True
         Me.SenderGroupBoxE.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxE.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxE.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxE.FormattingEnabled = True
-        Me.SenderGroupBoxE.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxE.Location = New System.Drawing.Point(331, 28)
         Me.SenderGroupBoxE.Name = "SenderGroupBoxE"
         Me.SenderGroupBoxE.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxE.Size = New System.Drawing.Size(73, 67)
@@ -589,7 +584,7 @@ Partial Class PlayerControl
         '
         'GroupBoxf
         '
-        Me.GroupBoxf.Controls.Add(Me.SenderGroupBoxF)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxF)
         Me.GroupBoxf.ForeColor = System.Drawing.Color.White
         Me.GroupBoxf.Location = New System.Drawing.Point(409, 12)
         Me.GroupBoxf.Name = "GroupBoxf"
@@ -603,10 +598,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxF.AllowDrop = True
         Me.SenderGroupBoxF.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxF.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxF.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxF.FormattingEnabled = True
-        Me.SenderGroupBoxF.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxF.Location = New System.Drawing.Point(412, 28)
         Me.SenderGroupBoxF.Name = "SenderGroupBoxF"
         Me.SenderGroupBoxF.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxF.Size = New System.Drawing.Size(73, 67)
@@ -636,7 +630,7 @@ Partial Class PlayerControl
         '
         'GroupBoxg
         '
-        Me.GroupBoxg.Controls.Add(Me.SenderGroupBoxG)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxG)
         Me.GroupBoxg.ForeColor = System.Drawing.Color.White
         Me.GroupBoxg.Location = New System.Drawing.Point(490, 12)
         Me.GroupBoxg.Name = "GroupBoxg"
@@ -650,10 +644,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxG.AllowDrop = True
         Me.SenderGroupBoxG.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxG.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxG.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxG.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxG.FormattingEnabled = True
-        Me.SenderGroupBoxG.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxG.Location = New System.Drawing.Point(493, 28)
         Me.SenderGroupBoxG.Name = "SenderGroupBoxG"
         Me.SenderGroupBoxG.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxG.Size = New System.Drawing.Size(73, 67)
@@ -683,7 +676,7 @@ Partial Class PlayerControl
         '
         'GroupBoxh
         '
-        Me.GroupBoxh.Controls.Add(Me.SenderGroupBoxH)
+        Me.GroupBox1.Controls.Add(Me.SenderGroupBoxH)
         Me.GroupBoxh.ForeColor = System.Drawing.Color.White
         Me.GroupBoxh.Location = New System.Drawing.Point(571, 12)
         Me.GroupBoxh.Name = "GroupBoxh"
@@ -697,10 +690,9 @@ Partial Class PlayerControl
         Me.SenderGroupBoxH.AllowDrop = True
         Me.SenderGroupBoxH.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.SenderGroupBoxH.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SenderGroupBoxH.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SenderGroupBoxH.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SenderGroupBoxH.FormattingEnabled = True
-        Me.SenderGroupBoxH.Location = New System.Drawing.Point(3, 16)
+        Me.SenderGroupBoxH.Location = New System.Drawing.Point(574, 28)
         Me.SenderGroupBoxH.Name = "SenderGroupBoxH"
         Me.SenderGroupBoxH.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SenderGroupBoxH.Size = New System.Drawing.Size(73, 67)

@@ -14,7 +14,7 @@ Partial Public Class PlayerControl
     Friend WithEvents SenderGroupBoxr As System.Windows.Forms.ListBox
     Friend WithEvents SenderGroupBoxs As System.Windows.Forms.ListBox
 
-    Sub pelnelia()
+    Sub pelnelia() Handles Timer365.Tick, SenderListBox.SelectedIndexChanged, SenderGroupBoxA.SelectedIndexChanged, SenderGroupBoxb.SelectedIndexChanged, SenderGroupBoxc.SelectedIndexChanged, SenderGroupBoxd.SelectedIndexChanged, SenderGroupBoxE.SelectedIndexChanged, SenderGroupBoxF.SelectedIndexChanged, SenderGroupBoxG.SelectedIndexChanged, SenderGroupBoxH.SelectedIndexChanged, SenderGroupBoxi.SelectedIndexChanged
       Try
         ' Random.Next excludes its upper bound, so tv is always 1 to 20. A new Random is seeded
         ' from the clock, so calls made in quick succession can draw the same value.

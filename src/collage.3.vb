@@ -6,6 +6,177 @@ Partial Public Class collage
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Lists 1 to 4 tick the same way as list 5 below.
+    ''' </summary>
+    Sub Timer188_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer188.Tick
+        Try
+            If PicChngeSel1.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts1.CheckState = CheckState.Checked Then
+                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty1.Text)
+                    PictureListBox1.SelectedIndex = num
+                    TimesMoved1.Text = TimesMoved1.Text + 1
+
+                Else
+
+                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    PictureListBox1.SelectedIndex = PictureListBox1.SelectedIndex + 1
+                    TimesMoved1.Text = TimesMoved1.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty1.Text > 0 Then
+                    If PicListRepeat1.Checked Then
+                        PictureListBox1.SelectedIndex = "0"
+
+                        PiclistboxLbQty1.Text = PictureListBox1.Items.Count
+                        Timer188.Start()
+                    Else
+                        Timer188.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer189_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer189.Tick
+        Try
+            If PicChngeSel2.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts1.CheckState = CheckState.Checked Then
+                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty2.Text)
+                    PictureListBox2.SelectedIndex = num
+                    TimesMoved2.Text = TimesMoved2.Text + 1
+
+                Else
+
+                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    PictureListBox2.SelectedIndex = PictureListBox2.SelectedIndex + 1
+                    TimesMoved2.Text = TimesMoved2.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty2.Text > 0 Then
+                    If PicListRepeat1.Checked Then
+                        PictureListBox2.SelectedIndex = "0"
+
+                        PiclistboxLbQty2.Text = PictureListBox2.Items.Count
+                        Timer189.Start()
+                    Else
+                        Timer189.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer190_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer190.Tick
+        Try
+            If PicChngeSel3.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts1.CheckState = CheckState.Checked Then
+                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty3.Text)
+                    PictureListBox3.SelectedIndex = num
+                    TimesMoved3.Text = TimesMoved3.Text + 1
+
+                Else
+
+                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    PictureListBox3.SelectedIndex = PictureListBox3.SelectedIndex + 1
+                    TimesMoved3.Text = TimesMoved3.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty3.Text > 0 Then
+                    If PicListRepeat1.Checked Then
+                        PictureListBox3.SelectedIndex = "0"
+
+                        PiclistboxLbQty3.Text = PictureListBox3.Items.Count
+                        Timer190.Start()
+                    Else
+                        Timer190.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer191_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer191.Tick
+        Try
+            If PicChngeSel4.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts1.CheckState = CheckState.Checked Then
+                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty4.Text)
+                    PictureListBox4.SelectedIndex = num
+                    TimesMoved4.Text = TimesMoved4.Text + 1
+
+                Else
+
+                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    PictureListBox4.SelectedIndex = PictureListBox4.SelectedIndex + 1
+                    TimesMoved4.Text = TimesMoved4.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty4.Text > 0 Then
+                    If PicListRepeat1.Checked Then
+                        PictureListBox4.SelectedIndex = "0"
+
+                        PiclistboxLbQty4.Text = PictureListBox4.Items.Count
+                        Timer191.Start()
+                    Else
+                        Timer191.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    ''' <summary>
     ''' Drives list 5. It mirrors the ticks for lists 6 to 8, which share the same random and repeat
     ''' check boxes.
     ''' </summary>
@@ -205,6 +376,345 @@ Partial Public Class collage
     End Sub
 
     ''' <summary>
+    ''' Lists 9 to 16 tick like lists 1 to 8, with the random and repeat boxes of the second set.
+    ''' </summary>
+    Sub Timer197_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer197.Tick
+        Try
+            If PicChngeSel9.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty9.Text)
+                    PictureListBox9.SelectedIndex = num
+                    TimesMovedb1.Text = TimesMovedb1.Text + 1
+
+                Else
+
+                    Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    PictureListBox9.SelectedIndex = PictureListBox9.SelectedIndex + 1
+                    TimesMovedb1.Text = TimesMovedb1.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty9.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox9.SelectedIndex = "0"
+
+                        PiclistboxLbQty9.Text = PictureListBox9.Items.Count
+                        Timer197.Start()
+                    Else
+                        Timer197.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer198_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer198.Tick
+        Try
+            If PicChngeSel10.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty10.Text)
+                    PictureListBox10.SelectedIndex = num
+                    TimesMovedb2.Text = TimesMovedb2.Text + 1
+
+                Else
+
+                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    PictureListBox10.SelectedIndex = PictureListBox10.SelectedIndex + 1
+                    TimesMovedb2.Text = TimesMovedb2.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty10.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox10.SelectedIndex = "0"
+
+                        PiclistboxLbQty10.Text = PictureListBox10.Items.Count
+                        Timer198.Start()
+                    Else
+                        Timer198.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer199_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer199.Tick
+        Try
+            If PicChngeSel11.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty11.Text)
+                    PictureListBox11.SelectedIndex = num
+                    TimesMovedb3.Text = TimesMovedb3.Text + 1
+
+                Else
+
+                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    PictureListBox11.SelectedIndex = PictureListBox11.SelectedIndex + 1
+                    TimesMovedb3.Text = TimesMovedb3.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty11.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox11.SelectedIndex = "0"
+
+                        PiclistboxLbQty11.Text = PictureListBox11.Items.Count
+                        Timer199.Start()
+                    Else
+                        Timer199.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer200_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer200.Tick
+        Try
+            If PicChngeSel12.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty12.Text)
+                    PictureListBox12.SelectedIndex = num
+                    TimesMovedb4.Text = TimesMovedb4.Text + 1
+
+                Else
+
+                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    PictureListBox12.SelectedIndex = PictureListBox12.SelectedIndex + 1
+                    TimesMovedb4.Text = TimesMovedb4.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty12.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox12.SelectedIndex = "0"
+
+                        PiclistboxLbQty12.Text = PictureListBox12.Items.Count
+                        Timer200.Start()
+                    Else
+                        Timer200.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer201_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer201.Tick
+        Try
+            If PicChngeSel13.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty13.Text)
+                    PictureListBox13.SelectedIndex = num
+                    TimesMovedb5.Text = TimesMovedb5.Text + 1
+
+                Else
+
+                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    PictureListBox13.SelectedIndex = PictureListBox13.SelectedIndex + 1
+                    TimesMovedb5.Text = TimesMovedb5.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty13.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox13.SelectedIndex = "0"
+
+                        PiclistboxLbQty13.Text = PictureListBox13.Items.Count
+                        Timer201.Start()
+                    Else
+                        Timer201.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer202_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer202.Tick
+        Try
+            If PicChngeSel14.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty14.Text)
+                    PictureListBox14.SelectedIndex = num
+                    TimesMovedb6.Text = TimesMovedb6.Text + 1
+
+                Else
+
+                    Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    PictureListBox14.SelectedIndex = PictureListBox14.SelectedIndex + 1
+                    TimesMovedb6.Text = TimesMovedb6.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty14.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox14.SelectedIndex = "0"
+
+                        PiclistboxLbQty14.Text = PictureListBox14.Items.Count
+                        Timer202.Start()
+                    Else
+                        Timer202.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer203_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer203.Tick
+        Try
+            If PicChngeSel15.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty15.Text)
+                    PictureListBox15.SelectedIndex = num
+                    TimesMovedb7.Text = TimesMovedb7.Text + 1
+
+                Else
+
+                    Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    PictureListBox15.SelectedIndex = PictureListBox15.SelectedIndex + 1
+                    TimesMovedb7.Text = TimesMovedb7.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty15.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox15.SelectedIndex = "0"
+
+                        PiclistboxLbQty15.Text = PictureListBox15.Items.Count
+                        Timer203.Start()
+                    Else
+                        Timer203.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    Sub Timer204_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer204.Tick
+        Try
+            If PicChngeSel16.CheckState = CheckState.Checked Then
+                If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                    Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    Dim num As Int32
+                    Dim myObject As New Random() 'Declaring the object
+                    num = myObject.Next(0, PiclistboxLbQty16.Text)
+                    PictureListBox16.SelectedIndex = num
+                    TimesMovedb8.Text = TimesMovedb8.Text + 1
+
+                Else
+
+                    Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    PictureListBox16.SelectedIndex = PictureListBox16.SelectedIndex + 1
+                    TimesMovedb8.Text = TimesMovedb8.Text + 1
+                End If
+            End If
+
+        Catch
+            Try
+                If PiclistboxLbQty16.Text > 0 Then
+                    If PicListRepeat2.Checked Then
+                        PictureListBox16.SelectedIndex = "0"
+
+                        PiclistboxLbQty16.Text = PictureListBox16.Items.Count
+                        Timer204.Start()
+                    Else
+                        Timer204.Stop()
+
+                    End If
+                End If
+            Catch
+
+
+            End Try
+
+        End Try
+
+
+    End Sub
+
+    ''' <summary>
     ''' Random and repeat exclude each other. Checking one clears the other. The handler this raises
     ''' acts only on a checked state, so the two never bounce.
     ''' </summary>
@@ -225,6 +735,24 @@ Partial Public Class collage
         Try
             If PicListRepeat1.CheckState = CheckState.Checked Then
                 RandomPicMvmnts1.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub RandomPicMvmnts2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RandomPicMvmnts2.CheckedChanged
+        Try
+            If RandomPicMvmnts2.CheckState = CheckState.Checked Then
+                PicListRepeat2.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub PicListRepeat2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicListRepeat2.CheckedChanged
+        Try
+            If PicListRepeat2.CheckState = CheckState.Checked Then
+                RandomPicMvmnts2.CheckState = CheckState.Unchecked
             End If
         Catch ex As Exception
         End Try
@@ -369,6 +897,142 @@ Partial Public Class collage
                 PiclistboxLbQty8.Text = PictureListBox8.Items.Count
 
                 PicChngeSel8.CheckState = CheckState.Unchecked
+            End If
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same as EraseAllPicBxs for lists 9 to 16.
+    ''' </summary>
+    Private Sub EraseAllPicBxs2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EraseAllPicBxs2.Click
+        Try
+            If PicChngeSel9.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox9.Items.Count - 1 To 0 Step -1
+                    If PictureListBox9.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox9.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox9.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox9.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty9.Text = PictureListBox9.Items.Count
+
+                PicChngeSel9.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel10.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox10.Items.Count - 1 To 0 Step -1
+                    If PictureListBox10.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox10.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox10.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox10.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty10.Text = PictureListBox10.Items.Count
+
+                PicChngeSel10.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel11.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox11.Items.Count - 1 To 0 Step -1
+                    If PictureListBox11.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox11.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox11.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox11.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty11.Text = PictureListBox11.Items.Count
+
+                PicChngeSel11.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel12.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox12.Items.Count - 1 To 0 Step -1
+                    If PictureListBox12.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox12.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox12.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox12.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty12.Text = PictureListBox12.Items.Count
+
+                PicChngeSel12.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel13.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox13.Items.Count - 1 To 0 Step -1
+                    If PictureListBox13.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox13.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox13.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox13.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty13.Text = PictureListBox13.Items.Count
+
+                PicChngeSel13.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel14.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox14.Items.Count - 1 To 0 Step -1
+                    If PictureListBox14.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox14.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox14.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox14.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty14.Text = PictureListBox14.Items.Count
+
+                PicChngeSel14.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel15.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox15.Items.Count - 1 To 0 Step -1
+                    If PictureListBox15.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox15.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox15.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox15.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty15.Text = PictureListBox15.Items.Count
+
+                PicChngeSel15.CheckState = CheckState.Unchecked
+            End If
+
+            If PicChngeSel16.CheckState = CheckState.Checked Then
+                Dim strRemoveItemName As String = ""
+                For lstIdx As Integer = PictureListBox16.Items.Count - 1 To 0 Step -1
+                    If PictureListBox16.Items(lstIdx).ToString.Trim.Length = 0 Then
+                        PictureListBox16.Items.RemoveAt(lstIdx)
+                    Else
+                        If PictureListBox16.Items(lstIdx).ToString.IndexOf(strRemoveItemName) <> -1 Then
+                            PictureListBox16.Items.RemoveAt(lstIdx)
+                        End If
+                    End If
+                Next
+                PiclistboxLbQty16.Text = PictureListBox16.Items.Count
+
+                PicChngeSel16.CheckState = CheckState.Unchecked
             End If
         Catch
         End Try
@@ -586,6 +1250,218 @@ Partial Public Class collage
                 Else
 
                     Timer195.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists 9 to 16 switch Timer197 to Timer204 the same way; their default times are those of
+    ''' the same lists in CPlayer.
+    ''' </summary>
+    Private Sub PicChngeSel9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel9.CheckedChanged
+        Try
+            If PicListTime9.Text = "" Then
+                PicListTime9.Text = "7"
+                If PicChngeSel9.CheckState = CheckState.Checked Then
+
+                    Timer197.Start()
+                Else
+
+                    Timer197.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel9.CheckState = CheckState.Checked Then
+
+                    Timer197.Start()
+                Else
+
+                    Timer197.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel10.CheckedChanged
+        Try
+            If PicListTime10.Text = "" Then
+                PicListTime10.Text = "6"
+                If PicChngeSel10.CheckState = CheckState.Checked Then
+
+                    Timer198.Start()
+                Else
+
+                    Timer198.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel10.CheckState = CheckState.Checked Then
+
+                    Timer198.Start()
+                Else
+
+                    Timer198.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel11_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel11.CheckedChanged
+        Try
+            If PicListTime11.Text = "" Then
+                PicListTime11.Text = "7"
+                If PicChngeSel11.CheckState = CheckState.Checked Then
+
+                    Timer199.Start()
+                Else
+
+                    Timer199.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel11.CheckState = CheckState.Checked Then
+
+                    Timer199.Start()
+                Else
+
+                    Timer199.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel12_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel12.CheckedChanged
+        Try
+            If PicListTime12.Text = "" Then
+                PicListTime12.Text = "8"
+                If PicChngeSel12.CheckState = CheckState.Checked Then
+
+                    Timer200.Start()
+                Else
+
+                    Timer200.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel12.CheckState = CheckState.Checked Then
+
+                    Timer200.Start()
+                Else
+
+                    Timer200.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel13_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel13.CheckedChanged
+        Try
+            If PicListTime13.Text = "" Then
+                PicListTime13.Text = "9"
+                If PicChngeSel13.CheckState = CheckState.Checked Then
+
+                    Timer201.Start()
+                Else
+
+                    Timer201.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel13.CheckState = CheckState.Checked Then
+
+                    Timer201.Start()
+                Else
+
+                    Timer201.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel14_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel14.CheckedChanged
+        Try
+            If PicListTime14.Text = "" Then
+                PicListTime14.Text = "10"
+                If PicChngeSel14.CheckState = CheckState.Checked Then
+
+                    Timer202.Start()
+                Else
+
+                    Timer202.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel14.CheckState = CheckState.Checked Then
+
+                    Timer202.Start()
+                Else
+
+                    Timer202.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel15_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel15.CheckedChanged
+        Try
+            If PicListTime15.Text = "" Then
+                PicListTime15.Text = "11"
+                If PicChngeSel15.CheckState = CheckState.Checked Then
+
+                    Timer203.Start()
+                Else
+
+                    Timer203.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel15.CheckState = CheckState.Checked Then
+
+                    Timer203.Start()
+                Else
+
+                    Timer203.Stop()
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub PicChngeSel16_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel16.CheckedChanged
+        Try
+            If PicListTime16.Text = "" Then
+                PicListTime16.Text = "12"
+                If PicChngeSel16.CheckState = CheckState.Checked Then
+
+                    Timer204.Start()
+                Else
+
+                    Timer204.Stop()
+                End If
+
+
+            Else
+                If PicChngeSel16.CheckState = CheckState.Checked Then
+
+                    Timer204.Start()
+                Else
+
+                    Timer204.Stop()
                 End If
             End If
         Catch

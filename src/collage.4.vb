@@ -305,7 +305,7 @@ Partial Public Class collage
             ' A line break at the end of the file leaves a last piece that is empty or whitespace
             ' only. The blank test below drops it, so a list saved by a save handler loads back
             ' without an extra row.
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             ' AddRange appends to whatever the list already holds. Loading the same file twice
             ' doubles its entries, and duplicate lines in the file stay as separate items.
             PictureListBox1.Items.AddRange(temp)
@@ -349,7 +349,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox2.Items.AddRange(temp)
 
             strTest = ""
@@ -380,7 +380,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox3.Items.AddRange(temp)
 
             strTest = ""
@@ -411,7 +411,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox4.Items.AddRange(temp)
 
             strTest = ""
@@ -439,7 +439,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox5.Items.AddRange(temp)
 
             strTest = ""
@@ -467,7 +467,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox6.Items.AddRange(temp)
 
             strTest = ""
@@ -495,7 +495,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox7.Items.AddRange(temp)
 
             strTest = ""
@@ -523,7 +523,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox8.Items.AddRange(temp)
 
             strTest = ""
@@ -556,7 +556,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox9.Items.AddRange(temp)
 
             strTest = ""
@@ -587,7 +587,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox10.Items.AddRange(temp)
 
             strTest = ""
@@ -617,7 +617,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox11.Items.AddRange(temp)
 
             strTest = ""
@@ -648,7 +648,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox12.Items.AddRange(temp)
 
             strTest = ""
@@ -676,7 +676,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox13.Items.AddRange(temp)
 
             strTest = ""
@@ -707,7 +707,7 @@ Partial Public Class collage
 
             strRead = strIn.ReadToEnd()
             strIn.Close()
-            temp = strRead.Split(vbCrLf)
+            temp = strRead.Split(vbCrLf.ToCharArray)
             PictureListBox14.Items.AddRange(temp)
 
             strTest = ""
@@ -719,6 +719,62 @@ Partial Public Class collage
                 End If
             Next
             PiclistboxLbQty14.Text = PictureListBox14.Items.Count
+            MessageBox.Show("Done" & vbCr & "Finalizado")
+        Catch
+        End Try
+    End Sub
+
+    Private Sub OpenFileDialog44_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog44.FileOk
+        Try
+
+            Dim temp() As String
+            Dim strIn As New IO.StreamReader(OpenFileDialog44.FileName)
+            Dim strRead As String
+            Dim i As Integer
+            Dim strTest As String
+
+            strRead = strIn.ReadToEnd()
+            strIn.Close()
+            temp = strRead.Split(vbCrLf.ToCharArray)
+            PictureListBox15.Items.AddRange(temp)
+
+            strTest = ""
+            For i = PictureListBox15.Items.Count - 1 To 0 Step -1
+                If PictureListBox15.Items(i).ToString.Trim.Length = 0 Then
+                    PictureListBox15.Items.RemoveAt(i)
+                ElseIf PictureListBox15.Items(i).ToString.IndexOf(strTest) <= -1 Then
+                    PictureListBox15.Items.RemoveAt(i)
+                End If
+            Next
+            PiclistboxLbQty15.Text = PictureListBox15.Items.Count
+            MessageBox.Show("Done" & vbCr & "Finalizado")
+        Catch
+        End Try
+    End Sub
+
+    Private Sub OpenFileDialog45_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog45.FileOk
+        Try
+
+            Dim temp() As String
+            Dim strIn As New IO.StreamReader(OpenFileDialog45.FileName)
+            Dim strRead As String
+            Dim i As Integer
+            Dim strTest As String
+
+            strRead = strIn.ReadToEnd()
+            strIn.Close()
+            temp = strRead.Split(vbCrLf.ToCharArray)
+            PictureListBox16.Items.AddRange(temp)
+
+            strTest = ""
+            For i = PictureListBox16.Items.Count - 1 To 0 Step -1
+                If PictureListBox16.Items(i).ToString.Trim.Length = 0 Then
+                    PictureListBox16.Items.RemoveAt(i)
+                ElseIf PictureListBox16.Items(i).ToString.IndexOf(strTest) <= -1 Then
+                    PictureListBox16.Items.RemoveAt(i)
+                End If
+            Next
+            PiclistboxLbQty16.Text = PictureListBox16.Items.Count
             MessageBox.Show("Done" & vbCr & "Finalizado")
         Catch
         End Try
