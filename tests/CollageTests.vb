@@ -142,6 +142,10 @@ Public Class CollageTests
                    Ui.Raise(Forms.CPlayer.TextsScenesOn, "Click")
                    Dim s = Forms.CollagesSavedTexts
                    Assert.True(s.Visible)
+                   ' The moving texts and the web links in the texts (on at CPlayer's start) are
+                   ' switched off, so that only the slot moves and writes the texts.
+                   Forms.PlayerControl.AddMovToTxtPopOuts.Checked = False
+                   Forms.PlayerControl.Timer365.Stop()
                    Dim texts As Form() = {Forms.CreateText1, Forms.CreateText2, Forms.CreateText3, Forms.CreateText4,
                                           Forms.CreateText5, Forms.CreateText6, Forms.CreateText7, Forms.CreateText8}
                    Dim boxes = {Forms.CreateText1.Text1, Forms.CreateText2.Text1, Forms.CreateText3.Text1, Forms.CreateText4.Text1,
