@@ -508,7 +508,7 @@ Partial Class Screener
         Me.BackColor = System.Drawing.Color.Black
         Me.BackgroundImage = Global.PELNELIA.My.Resources.Resources.bgroundBlack
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.ClientSize = New System.Drawing.Size(260, 0)
+        Me.ClientSize = New System.Drawing.Size(303, 41)
         Me.Controls.Add(Me.Widget2)
         Me.Controls.Add(Me.Widget3)
         Me.Controls.Add(Me.Widget4)
