@@ -6,7 +6,7 @@ Imports System.Net.Sockets
 Public Class AutomationTests
     ' The harmless `shutdown` of tests/run.sh logs its arguments here; Shell() does not wait.
     Private Shared Function ShutdownLogHas(ByVal line As String) As Boolean
-        Dim log = Path.Combine(Environment.GetEnvironmentVariable("PATH").Split(":"c)(0), "shutdown.log")
+        Dim log = Environment.GetEnvironmentVariable("SHUTDOWN_LOG")
         For i = 1 To 30
             If File.Exists(log) AndAlso File.ReadAllLines(log).Contains(line) Then Return True
             Threading.Thread.Sleep(100)

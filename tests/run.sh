@@ -9,7 +9,7 @@ safe=$(mktemp -d)
 printf '#!/bin/sh\necho "shutdown $*" >> "%s/shutdown.log"\n' "$safe" > "$safe/shutdown"
 chmod +x "$safe/shutdown"
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' | head -1)
-PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" XDG_DATA_HOME="$safe/data" \
+SHUTDOWN_LOG="$safe/shutdown.log" PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" XDG_DATA_HOME="$safe/data" \
   xvfb-run -a mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -noappdomain -parallel none "$@" \
   | tee "$safe/out"
 # A run that dies before its summary (a crash of Mono's Windows Forms) fails too.
