@@ -485,7 +485,7 @@ Partial Public Class CPlayer
     ''' Same append-only behaviour as the picture lists. TextSavedBox1 to TextSavedBox8 each feed
     ''' the TextListBox with the same number.
     ''' </summary>
-    Public Sub TextSvedSelect1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub TextSvedSelect1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextSvedSelect1.Click
         Try
             TextListBox1.Items.Add(TextSavedBox1.Text)
             TextListBox2.Items.Add(TextSavedBox2.Text)

@@ -557,10 +557,9 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Same pattern for text lists 1 to 8. There is no Handles clause, so it runs only where a
-    ''' handler is attached with AddHandler.
+    ''' Same pattern for text lists 1 to 8.
     ''' </summary>
-    Public Sub EraseAllTexts_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub EraseAllTexts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EraseAllTexts.Click
         Try
             If TextSelectBox1.CheckState = CheckState.Checked Then
 

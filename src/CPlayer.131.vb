@@ -508,7 +508,7 @@ Partial Public Class CPlayer
         End Try
 
     End Sub
-    Sub ResetSvedTexts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ResetSvedTexts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetSvedTexts.Click
 
         Try
             ' Slots 17 to 24 are set to Nothing but not saved here, so the change lasts only for

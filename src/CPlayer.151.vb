@@ -362,10 +362,7 @@ Partial Public Class CPlayer
         Catch : End Try
     End Sub
 
-    ''' <summary>
-    ''' This has no Handles clause, so it runs only if attached with AddHandler.
-    ''' </summary>
-    Private Sub RepeatCB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RepeatCB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatCB1.CheckedChanged
         Try
             If RepeatCB1.Checked Then
                 My.Forms.Menu.RepeatCMPlayer.Enabled = True
@@ -444,10 +441,10 @@ Partial Public Class CPlayer
 
 
     ''' <summary>
-    ''' No Handles clause. e is relative to the control that raised the event, while PlayerGroup1 is
+    ''' e is relative to the control that raised the event, while PlayerGroup1 is
     ''' the control that moves.
     ''' </summary>
-    Private Sub ProgressBar1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ProgressBar1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar1.MouseMove
         Try
 
             Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)

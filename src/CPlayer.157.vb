@@ -107,7 +107,7 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' Moves PlayerGroup1 with the same offset scheme, keeping the grab point in mPrevPos.
     ''' </summary>
-    Private Sub RemoveAllSelec_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub RemoveAllSelec_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RemoveAllSelec.MouseMove
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
             If e.Button = System.Windows.Forms.MouseButtons.Left Then

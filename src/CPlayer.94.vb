@@ -155,7 +155,7 @@ Partial Public Class CPlayer
 		End Try
 	End Sub
 
-	Public Sub PhotoFindListBox_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+	Public Sub PhotoFindListBox_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles PhotoFindListBox.DragDrop
 		Try
 			' With autoConvert True, the FileDrop data arrives as an array of full paths. They are
 			' appended in drop order, and duplicates of paths already in the list are still added.
@@ -167,7 +167,7 @@ Partial Public Class CPlayer
 		Catch
 		End Try
 	End Sub
-	Public Sub PhotoFindListBox_DragOver(sender As Object, e As System.Windows.Forms.DragEventArgs)
+	Public Sub PhotoFindListBox_DragOver(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles PhotoFindListBox.DragOver
 		Try
 			' Effect is set only for file drops. Any other data keeps the default None, so the
 			' drop is refused.

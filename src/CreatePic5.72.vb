@@ -443,39 +443,35 @@ Partial Public Class CreatePic5
         End Try
     End Sub
 
-    ''' <summary>
-    ''' RadioButton56 through RadioButton60 have no Handles clause. They run only when wired with
-    ''' AddHandler.
-    ''' </summary>
-    Private Sub RadioButton56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton56.Click
         Try
             radioOff2()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RadioButton57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton57.Click
         Try
             radioOff2()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RadioButton58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton58.Click
         Try
             radioOff2()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RadioButton59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton59.Click
         Try
             radioOff2()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub RadioButton60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton60.Click
         Try
             radioOff2()
         Catch ex As Exception
