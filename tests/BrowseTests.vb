@@ -160,29 +160,11 @@ Public Class BrowseTests
                    f.Show()
                    Ui.Raise(Global.PELNELIA.My.MyProject.Forms.CreatePic12.ToOpenPDF, "Click")
                    Assert.True(f.PDFdocumentViewer.Visible)
-                   Dim picker As New Timer With {.Interval = 50, .Enabled = True}
-                   AddHandler picker.Tick, Sub() ChooseInFileDialog(pdf)
+                   Ui.Files.Enqueue(pdf)
                    Ui.Raise(f.PdfFileOpen, "Click")
-                   picker.Dispose()
                    Assert.Equal(pdf, f.AxAcroPDF1.src)
                    Assert.Equal(pdf, f.pdfCurrentfile.Text)
                End Sub)
-    End Sub
-
-    ' Types the file name into the open file dialog of Windows Forms and presses its Open button.
-    Private Shared Sub ChooseInFileDialog(ByVal file As String)
-        For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If d.Modal AndAlso d.GetType().Assembly Is GetType(Form).Assembly Then
-                Dim all = New List(Of Control)
-                Dim walk As Action(Of Control) = Sub(c)
-                                                     all.Add(c)
-                                                     For Each k As Control In c.Controls : walk(k) : Next
-                                                 End Sub
-                walk(d)
-                all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                all.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
-            End If
-        Next
     End Sub
 
     <Fact>

@@ -43,22 +43,6 @@ Public Class MenuTests
         Return p
     End Function
 
-    ' Mono's file dialogs answer Cancel when their window is only closed, so the file name is
-    ' typed into the dialog and its own Open button pressed, as a user does, before the
-    ' answerer of Ui closes it.
-    Private Shared Sub AcceptFile(ByVal dialog As FileDialog, ByVal file As String)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim typer As New Timer With {.Interval = 20}
-        AddHandler typer.Tick, Sub(s, e)
-                                   Dim form = CType(GetType(FileDialog).GetField("form", flags).GetValue(dialog), Form)
-                                   If form Is Nothing OrElse Not form.Visible Then Return
-                                   typer.Dispose()
-                                   CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-                                   CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                               End Sub
-        typer.Start()
-    End Sub
-
     ' CPlayer open and shown, as the menu leaves it.
     Private Shared Sub OpenCPlayer()
         Menu.Show()
@@ -178,7 +162,7 @@ Public Class MenuTests
         Ui.Run(Sub()
                    Dim pic = MakePicture("front.pic", 40, 30)
                    Menu.Show()
-                   AcceptFile(Menu.OpenFileDialog1, pic)
+                   Ui.Files.Enqueue(pic)
                    Ui.Raise(Menu.OpenFrontPresentation, "Click")
                    Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
                    Assert.True(screener.Visible)
@@ -270,7 +254,7 @@ Public Class MenuTests
                    Menu.ColorDialog1.Color = Color.Red
                    Ui.Raise(Menu.CtextColor3, "Click")
                    Assert.Equal(Color.Red.ToArgb(), Menu.Ctext3.ForeColor.ToArgb())
-                   AcceptFile(Menu.OpenFileDialog1, pic)
+                   Ui.Files.Enqueue(pic)
                    Ui.Raise(Menu.ChangelfMpicture, "Click")
                    Assert.Equal(New Size(24, 12), Menu.lsbox.BackgroundImage.Size)
                    Assert.Equal(New Size(24, 12), CPlayer.IconSimpSelect.BackgroundImage.Size)

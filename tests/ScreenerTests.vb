@@ -22,43 +22,11 @@ Public Class ScreenerTests
         Return p
     End Function
 
-    ' Raises the event of a control whose handler opens a file dialog, and chooses the file in
-    ' it as a person does: types its name in the dialog's file name box and presses its Open
-    ' button. Ui's answerer leaves the dialog open meanwhile (an answer of None closes nothing).
+    ' Raises the event of a control whose handler opens a file dialog, and chooses the file in it.
     Friend Shared Sub RaiseChoosing(ByVal target As Object, ByVal eventName As String, ByVal fileName As String)
-        Dim t As New Timer With {.Interval = 20}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
-                                       Dim all = Descendants(f)
-                                       Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Width > 100 AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                                       Dim open = all.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open" OrElse b.Text = "Save")
-                                       If box IsNot Nothing AndAlso open IsNot Nothing Then
-                                           t.Stop()
-                                           box.Text = fileName
-                                           open.PerformClick()
-                                       End If
-                                   End If
-                               Next
-                           End Sub
-        Ui.Answer = DialogResult.None
-        t.Start()
-        Try
-            Ui.Raise(target, eventName)
-        Finally
-            t.Stop()
-            Ui.Answer = DialogResult.OK
-        End Try
+        Ui.Files.Enqueue(fileName)
+        Ui.Raise(target, eventName)
     End Sub
-
-    Private Shared Function Descendants(ByVal c As Control) As List(Of Control)
-        Dim l As New List(Of Control)
-        For Each ch As Control In c.Controls
-            l.Add(ch)
-            l.AddRange(Descendants(ch))
-        Next
-        Return l
-    End Function
 
     ' The screen as CPlayer's ViewExtPlayerContr leaves it: shown, its list empty, the picture view on.
     Private Shared Sub FreshScreen()

@@ -41,12 +41,25 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.OK
     Public ReadOnly Shown As New List(Of String)
 
+    ' A file dialog takes the next name queued here (several files as "a" "b") as a person does:
+    ' typed in its file name box and its Open/Save button pressed. Closed with a result, Mono's
+    ' file dialog answers Cancel.
+    Public ReadOnly Files As New Queue(Of String)
+
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        Const Hidden = BindingFlags.Instance Or BindingFlags.NonPublic
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Dim text = f.GetType().GetField("msgbox_text", Hidden)
+                Dim owner = f.GetType().GetField("owner", Hidden)
+                Dim dialog = TryCast(owner?.GetValue(f), FileDialog)
                 Shown.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
-                f.DialogResult = Answer
+                If dialog IsNot Nothing AndAlso Files.Count > 0 Then
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = Files.Dequeue()
+                    CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
+                Else
+                    f.DialogResult = Answer
+                End If
             End If
         Next
     End Sub
