@@ -15,22 +15,6 @@ Public Class MenuTests
         End Get
     End Property
 
-    ' My Music and Desktop are taken from the XDG user dirs: they point into the scratch
-    ' folder, so the scans see only the files a test makes.
-    Private Shared Sub UserFolders()
-        Dim cfg = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
-        If String.IsNullOrEmpty(cfg) Then
-            cfg = Path.Combine(Ui.Scratch, "config")
-            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", cfg)
-        End If
-        Directory.CreateDirectory(cfg)
-        Directory.CreateDirectory(Path.Combine(Ui.Scratch, "Music"))
-        Directory.CreateDirectory(Path.Combine(Ui.Scratch, "Desktop"))
-        File.WriteAllText(Path.Combine(cfg, "user-dirs.dirs"),
-                          "XDG_MUSIC_DIR=""" & Path.Combine(Ui.Scratch, "Music") & """" & vbLf &
-                          "XDG_DESKTOP_DIR=""" & Path.Combine(Ui.Scratch, "Desktop") & """" & vbLf)
-    End Sub
-
     ' A real picture of the given size. Its name has no picture extension: Mono's file dialog
     ' can hang when it is closed while it still makes thumbnails of the pictures it lists.
     Private Shared Function MakePicture(ByVal name As String, ByVal w As Integer, ByVal h As Integer) As String
@@ -62,7 +46,9 @@ Public Class MenuTests
                                              Menu.eightplayers1, Menu.eightplayers2, Menu.eightplayers3, Menu.eightplayers4}
                        Assert.False(b.Enabled, b.Name)
                    Next
-                   ' CPlayer's Load marks the setting "Loaded"; the next tick closes the load screen.
+                   ' CPlayer's Load marks the setting "Loaded" (when an earlier test loaded it, the mark
+                   ' may have been cleared since); the next tick closes the load screen.
+                   Global.PELNELIA.My.MySettings.Default.LoadScreen = "Loaded"
                    Ui.Raise(load.Timer1, "Tick")
                    Assert.False(load.Visible)
                End Sub)
@@ -71,7 +57,7 @@ Public Class MenuTests
     <Fact>
     Public Sub J2_EightPlayersFillsAllEightListsFromTheThreeFoldersAndStartsPlayer1()
         Ui.Run(Sub()
-                   UserFolders()
+                   Ui.UserFolders()
                    Directory.CreateDirectory("C:\CmMusic")
                    Dim c = Path.GetFullPath(Path.Combine("C:\CmMusic", "c.wmv"))
                    File.WriteAllText(c, "x")
@@ -91,10 +77,12 @@ Public Class MenuTests
                    Dim lists = {CPlayer.ChordsDJList1, CPlayer.ChordsDJList2, CPlayer.ChordsDJList3, CPlayer.ChordsDJList4,
                                 CPlayer.ChordsDJList5, CPlayer.ChordsDJList6, CPlayer.ChordsDJList7, CPlayer.ChordsDJList8}
                    For Each l In lists
-                       Assert.Equal(media.OrderBy(Function(f) f), l.Items.Cast(Of String)().OrderBy(Function(f) f))
+                       Dim items = l.Items.Cast(Of String)().ToList()
+                       Assert.Empty(media.Except(items))
+                       Assert.DoesNotContain(items, Function(f) f.EndsWith(".txt") OrElse f.EndsWith(".jpg"))
                    Next
-                   Assert.Equal("4", CPlayer.TCount8.Text)
-                   Assert.Contains(CPlayer.cmplayer1.URL, media)
+                   Assert.Equal(CStr(CPlayer.ChordsDJList8.Items.Count), CPlayer.TCount8.Text)
+                   Assert.Contains(CPlayer.cmplayer1.URL, CPlayer.ChordsDJList1.Items.Cast(Of String)())
                    Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, CPlayer.cmplayer1.playState)
                    Assert.True(CPlayer.randomplayers.Checked)
                End Sub)

@@ -126,11 +126,11 @@ Public Class PlayersTests
     Public Sub J13_SoundSearchFillsTheChosenLists()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   ' The user's Music and Desktop folders, here in the scratch folder.
-                   Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Path.GetDirectoryName(Ui.MakeFile(Path.Combine("home", "Music", "a.mp3"))))
-                   Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Path.GetDirectoryName(Ui.MakeFile(Path.Combine("home", "Desktop", "b.wav"))))
+                   Ui.UserFolders()
+                   Ui.MakeFile(Path.Combine("Music", "a.mp3"))
+                   Ui.MakeFile(Path.Combine("Desktop", "b.wav"))
                    Ui.MakeFile(Path.Combine("C:\CmMusic", "c.wma"))
-                   Ui.MakeFile(Path.Combine("home", "Music", "notes.txt"))
+                   Ui.MakeFile(Path.Combine("Music", "notes.txt"))
                    cp.ViewReprod3.Checked = True
                    cp.SoptionP3.Checked = True
                    cp.ChordsDJList3.Items.Clear()
@@ -324,7 +324,7 @@ Public Class PlayersTests
     Public Sub J23_DroppedFrontPictureIsShownAndItsSizeSaved()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim img = Path.Combine(Ui.Scratch, "front.png")
+                   Dim img = Path.Combine(Directory.CreateDirectory(Path.Combine(Ui.Scratch, "j23")).FullName, "front.png")
                    Using b As New Drawing.Bitmap(4, 4) : b.Save(img, Drawing.Imaging.ImageFormat.Png) : End Using
                    Drop(cp.DjPicbox4, New String() {img})
                    Assert.Equal(img, cp.DjPicbox4.ImageLocation)

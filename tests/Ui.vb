@@ -30,7 +30,8 @@ Public Module Ui
                          End Try
                          done.Set()
                      End Sub)
-            done.Wait()
+            ' A test that hangs the UI thread fails the run instead of holding it forever.
+            If Not done.Wait(TimeSpan.FromMinutes(3)) Then Environment.FailFast("A test hung the UI thread.")
         End Using
         If failure IsNot Nothing Then Throw New TargetInvocationException(failure)
     End Sub
@@ -45,6 +46,9 @@ Public Module Ui
     ' typed in its file name box and its Open/Save button pressed. Closed with a result, Mono's
     ' file dialog answers Cancel.
     Public ReadOnly Files As New Queue(Of String)
+    ' Mono's file dialog lists its folder (icons, thumbnails) on another thread, and closing it
+    ' before that is done can deadlock; it is answered a second after it opened.
+    Private ReadOnly Opened As New Dictionary(Of Form, Date)
 
     Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs)
         Const Hidden = BindingFlags.Instance Or BindingFlags.NonPublic
@@ -53,6 +57,11 @@ Public Module Ui
                 Dim text = f.GetType().GetField("msgbox_text", Hidden)
                 Dim owner = f.GetType().GetField("owner", Hidden)
                 Dim dialog = TryCast(owner?.GetValue(f), FileDialog)
+                If dialog IsNot Nothing Then
+                    If Not Opened.ContainsKey(f) Then Opened(f) = Date.Now
+                    If Date.Now - Opened(f) < TimeSpan.FromSeconds(1) Then Continue For
+                    Opened.Remove(f)
+                End If
                 Shown.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
                 If dialog IsNot Nothing AndAlso Files.Count > 0 Then
                     CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = Files.Dequeue()
@@ -83,6 +92,13 @@ Public Module Ui
         End If
         m.Invoke(target, New Object() {e})
         Application.DoEvents()
+    End Sub
+
+    ' The user's Music and Desktop folders, in the scratch folder (Mono reads them from XDG_*_DIR).
+    Public Sub UserFolders()
+        For Each pair In {({"XDG_MUSIC_DIR", "Music"}), ({"XDG_DESKTOP_DIR", "Desktop"})}
+            Environment.SetEnvironmentVariable(pair(0), Directory.CreateDirectory(Path.Combine(Scratch, pair(1))).FullName)
+        Next
     End Sub
 
     ' A scratch file with the given lines, under the scratch folder.

@@ -9,8 +9,15 @@ safe=$(mktemp -d)
 printf '#!/bin/sh\necho "shutdown $*" >> "%s/shutdown.log"\n' "$safe" > "$safe/shutdown"
 chmod +x "$safe/shutdown"
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3" -name xunit.console.exe -path '*net472*' | head -1)
-SHUTDOWN_LOG="$safe/shutdown.log" PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" XDG_DATA_HOME="$safe/data" \
-  xvfb-run -a mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -noappdomain -parallel none "$@" \
-  | tee "$safe/out"
-# A run that dies before its summary (a crash of Mono's Windows Forms) fails too.
+# Under load, libgdiplus sometimes frees a GDI+ region twice and Mono dies natively (its crash
+# report then hangs). Such a run, one that ends without the runner's summary, is started again,
+# up to three times; a run that reaches its summary passes or fails on it.
+for attempt in 1 2 3; do
+  rm -rf "$safe/config" "$safe/data"
+  SHUTDOWN_LOG="$safe/shutdown.log" PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" XDG_DATA_HOME="$safe/data" \
+    xvfb-run -a timeout -k 10 900 mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -noappdomain -parallel none "$@" \
+    | tee "$safe/out" || true
+  grep -q "TEST EXECUTION SUMMARY" "$safe/out" && break
+  echo "The test run ended without its summary (Mono died natively); running it again." >&2
+done
 grep -q "Errors: 0, Failed: 0" "$safe/out"
