@@ -4,7 +4,6 @@ Namespace IWshRuntimeLibrary
 
     Public Interface IWshShortcut
         Property TargetPath() As String
-        Property Arguments() As String
         Property WorkingDirectory() As String
         Property Description() As String
         Property IconLocation() As String
@@ -24,15 +23,13 @@ Namespace IWshRuntimeLibrary
                 _path = path
             End Sub
             Public Property TargetPath() As String = "" Implements IWshShortcut.TargetPath
-            Public Property Arguments() As String = "" Implements IWshShortcut.Arguments
             Public Property WorkingDirectory() As String = "" Implements IWshShortcut.WorkingDirectory
             Public Property Description() As String = "" Implements IWshShortcut.Description
             Public Property IconLocation() As String = "" Implements IWshShortcut.IconLocation
             Public Property WindowStyle() As Integer = 1 Implements IWshShortcut.WindowStyle
             Public Sub Save() Implements IWshShortcut.Save
-                IO.File.WriteAllLines(_path, New String() {"Target=" & TargetPath, "Arguments=" & Arguments, _
-                    "WorkingDirectory=" & WorkingDirectory, "Description=" & Description, _
-                    "IconLocation=" & IconLocation, "WindowStyle=" & WindowStyle})
+                IO.File.WriteAllLines(_path, New String() {"Target=" & TargetPath, "WorkingDirectory=" & WorkingDirectory, _
+                    "Description=" & Description, "IconLocation=" & IconLocation, "WindowStyle=" & WindowStyle})
             End Sub
         End Class
     End Class

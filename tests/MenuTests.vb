@@ -157,6 +157,7 @@ Public Class MenuTests
                    Assert.Equal(FormBorderStyle.None, screener.FormBorderStyle)
                    Assert.True(screener.ScreenPic.Visible)
                    Assert.Equal(New Size(40, 30), screener.ScreenPic.Image.Size)
+                   Assert.Equal(screener.ClientRectangle, screener.ScreenPic.Bounds)
                End Sub)
     End Sub
 

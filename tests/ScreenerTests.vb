@@ -1,8 +1,8 @@
 Imports System.Drawing
 
-' Screener, the external screen: the front presentation (J4, Screener's side) and J31's parts on
-' the screen itself (its main player list, the pictures Pic1-8, the moving picture gadget),
-' through the handlers of the program's own forms.
+' Screener, the external screen: J31's parts on the screen itself (its main player list, the
+' pictures Pic1-8, the moving picture gadget), through the handlers of the program's own forms.
+' The front presentation (J4) is MenuTests' test.
 Public Class ScreenerTests
     Private Shared ReadOnly Property Screener As Global.PELNELIA.Screener
         Get
@@ -40,19 +40,6 @@ Public Class ScreenerTests
         Screener.MainCmMediaPlayer.Dock = DockStyle.None
         Screener.MainCmMediaPlayer.Visible = False
         Application.DoEvents()
-    End Sub
-
-    <Fact>
-    Public Sub J4_FrontPresentationFillsTheScreenWithThePicture()
-        Ui.Run(Sub()
-                   Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
-                   menu.Show()
-                   RaiseChoosing(menu.OpenFrontPresentation, "Click", Picture("front.png"))
-                   Assert.True(Screener.Visible)
-                   Assert.Equal(FormBorderStyle.None, Screener.FormBorderStyle)
-                   Assert.NotNull(Screener.ScreenPic.Image)
-                   Assert.Equal(Screener.ClientRectangle, Screener.ScreenPic.Bounds)
-               End Sub)
     End Sub
 
     <Fact>
