@@ -766,27 +766,11 @@ Partial Public Class PlayerControl
     End Sub
 
     ''' <summary>
-    ''' Writes the main sender list, one entry per line.
+    ''' Writes the main sender list, one entry per line, to the file chosen in either save dialog.
     ''' </summary>
-    Private Sub SaveFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
+    Private Sub SaveFileDialog1_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk, SaveFileDialog2.FileOk
         Try
-            Dim mysave As New StreamWriter(SaveFileDialog1.FileName)
-            For i = 0 To (SenderListBox.Items.Count - 1)
-                mysave.WriteLine(SenderListBox.Items(i))
-            Next
-            mysave.Close()
-            mysave.Dispose()
-
-            MsgBox("Saved" + vbCr + "Guardado", vbInformation, "Pelnelia")
-
-        Catch ex As Exception
-
-        End Try
-    End Sub
-
-    Private Sub SaveFileDialog2_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
-        Try
-            Dim mysave As New StreamWriter(SaveFileDialog2.FileName)
+            Dim mysave As New StreamWriter(CStr(sender.FileName))
             For i = 0 To (SenderListBox.Items.Count - 1)
                 mysave.WriteLine(SenderListBox.Items(i))
             Next

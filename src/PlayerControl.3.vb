@@ -19,7 +19,7 @@ Partial Public Class PlayerControl
 
 #Region "Drag and Drop - Arrastrar y Soltar"
 
-    Private Sub SenderGroupBoxA_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxA.DragDrop
+    Private Sub SenderGroupBoxA_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxA.DragDrop, SenderListBox.DragDrop, SenderGroupBoxb.DragDrop, SenderGroupBoxc.DragDrop, SenderGroupBoxd.DragDrop, SenderGroupBoxE.DragDrop, SenderGroupBoxF.DragDrop, SenderGroupBoxG.DragDrop
 
         Try
             ' The True argument lets the data be converted to FileDrop. Data that yields no file
@@ -29,14 +29,31 @@ Partial Public Class PlayerControl
             ' Full paths are added as dropped, duplicates included. Double-click later passes the
             ' selected one straight to Process.Start.
             For Each file As String In files
-                Me.SenderGroupBoxA.Items.Add(file)
+                sender.Items.Add(file)
             Next
-            PiclistboxLbQtyA.Text = SenderGroupBoxA.Items.Count
+            ' Each list has its own count label.
+            If sender Is SenderGroupBoxA Then
+                PiclistboxLbQtyA.Text = SenderGroupBoxA.Items.Count
+            ElseIf sender Is SenderListBox Then
+                PiclistboxLbQty1.Text = SenderListBox.Items.Count
+            ElseIf sender Is SenderGroupBoxb Then
+                PiclistboxLbQtyb.Text = SenderGroupBoxb.Items.Count
+            ElseIf sender Is SenderGroupBoxc Then
+                PiclistboxLbQtyc.Text = SenderGroupBoxc.Items.Count
+            ElseIf sender Is SenderGroupBoxd Then
+                PiclistboxLbQtyd.Text = SenderGroupBoxd.Items.Count
+            ElseIf sender Is SenderGroupBoxE Then
+                PiclistboxLbQtye.Text = SenderGroupBoxE.Items.Count
+            ElseIf sender Is SenderGroupBoxF Then
+                PiclistboxLbQtyf.Text = SenderGroupBoxF.Items.Count
+            ElseIf sender Is SenderGroupBoxG Then
+                PiclistboxLbQtyg.Text = SenderGroupBoxG.Items.Count
+            End If
             ' The first entry is selected only when the list had no selection, so a double-click
             ' right after a drop has an item to act on. If the drop held no files, selecting index
             ' 0 of an empty list throws and is ignored.
-            If SenderGroupBoxA.SelectedIndex = "-1" Then
-                SenderGroupBoxA.SelectedIndex = "0"
+            If sender.SelectedIndex = "-1" Then
+                sender.SelectedIndex = "0"
             End If
         Catch
 
@@ -64,7 +81,7 @@ Partial Public Class PlayerControl
 
     End Sub
 
-    Private Sub SenderGroupBoxA_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxA.DragOver
+    Private Sub SenderGroupBoxA_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxA.DragOver, SenderGroupBoxb.DragOver, SenderGroupBoxc.DragOver, SenderGroupBoxd.DragOver, SenderGroupBoxE.DragOver, SenderGroupBoxF.DragOver, SenderGroupBoxG.DragOver
 
         Try
             ' Only file drops get a drop effect here. Other data gets none, so they are not
@@ -91,208 +108,20 @@ Partial Public Class PlayerControl
 
     End Sub
 
-    ''' <summary>
-    ''' Same rules as the A list drop handler, for the main list.
-    ''' </summary>
-    Private Sub SenderListBox_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderListBox.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderListBox.Items.Add(file)
-            Next
-            PiclistboxLbQty1.Text = SenderListBox.Items.Count
-            If SenderListBox.SelectedIndex = "-1" Then
-                SenderListBox.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxb_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxb.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxb.Items.Add(file)
-            Next
-            PiclistboxLbQtyb.Text = SenderGroupBoxb.Items.Count
-            If SenderGroupBoxb.SelectedIndex = "-1" Then
-                SenderGroupBoxb.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxb_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxb.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxc_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxc.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxc.Items.Add(file)
-            Next
-            PiclistboxLbQtyc.Text = SenderGroupBoxc.Items.Count
-            If SenderGroupBoxc.SelectedIndex = "-1" Then
-                SenderGroupBoxc.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxc_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxc.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxd_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxd.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxd.Items.Add(file)
-            Next
-            PiclistboxLbQtyd.Text = SenderGroupBoxd.Items.Count
-            If SenderGroupBoxd.SelectedIndex = "-1" Then
-                SenderGroupBoxd.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxd_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxd.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxE_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxE.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxE.Items.Add(file)
-            Next
-            PiclistboxLbQtye.Text = SenderGroupBoxE.Items.Count
-            If SenderGroupBoxE.SelectedIndex = "-1" Then
-                SenderGroupBoxE.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxE_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxE.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxF_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxF.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxF.Items.Add(file)
-            Next
-            PiclistboxLbQtyf.Text = SenderGroupBoxF.Items.Count
-            If SenderGroupBoxF.SelectedIndex = "-1" Then
-                SenderGroupBoxF.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxF_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxF.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxG_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxG.DragDrop
-
-        Try
-            Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
-            For Each file As String In files
-                Me.SenderGroupBoxG.Items.Add(file)
-            Next
-            PiclistboxLbQtyg.Text = SenderGroupBoxG.Items.Count
-            If SenderGroupBoxG.SelectedIndex = "-1" Then
-                SenderGroupBoxG.SelectedIndex = "0"
-            End If
-        Catch
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxG_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles SenderGroupBoxG.DragOver
-
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-
-    End Sub
-
 #End Region
 
 
 #Region "Double Click Send Maximized - Doble Click en Enviar Maximizado"
 
 
-    Private Sub SenderGroupBoxA_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxA.MouseDoubleClick
+    Private Sub SenderGroupBoxA_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxA.MouseDoubleClick, SenderListBox.MouseDoubleClick, SenderGroupBoxb.MouseDoubleClick, SenderGroupBoxc.MouseDoubleClick, SenderGroupBoxd.MouseDoubleClick, SenderGroupBoxE.MouseDoubleClick, SenderGroupBoxF.MouseDoubleClick, SenderGroupBoxG.MouseDoubleClick
         Try
            ' Process.Start opens the item with the program Windows associates with it. Any
            ' failure, including no selection, ends in the message below rather than in the outer
            ' silent Catch.
            If theprocessor.CheckState = CheckState.Checked Then
                 Try
-                    Process.Start(SenderGroupBoxA.SelectedItem)
+                    Process.Start(sender.SelectedItem)
                 Catch ex As Exception
                     ' 64 is MsgBoxStyle.Information, an OK box with the information icon.
                     MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
@@ -309,7 +138,7 @@ Partial Public Class PlayerControl
             ' Each checked box adds its own entry, so one double-click can queue the item in
             ' several lists at once. Nothing prevents duplicates.
             If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList1.Items.Add(sender.SelectedItem)
                 ' SelectedIndex is an Integer and the string is converted, so this compares with
                 ' -1. The first entry is selected only when nothing is selected, so an existing
                 ' selection in that list is left alone.
@@ -319,56 +148,56 @@ Partial Public Class PlayerControl
             End If
 
             If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList2.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList3.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList4.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList5.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList6.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList7.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
                 End If
             End If
 
             If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.ChordsDJList8.Items.Add(sender.SelectedItem)
                 If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
 
             If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxA.SelectedItem)
+                CPlayer.MainListBox1.Items.Add(sender.SelectedItem)
                 If CPlayer.MainListBox1.SelectedIndex = "-1" Then
                     CPlayer.MainListBox1.SelectedIndex = "0"
                 End If
@@ -378,7 +207,7 @@ Partial Public Class PlayerControl
             ' the item is not queued there and no message is shown.
             If MonitorMainPlayer.CheckState = CheckState.Checked Then
                 If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxA.SelectedItem)
+                    Screener.MainListBox1.Items.Add(sender.SelectedItem)
                     If Screener.MainListBox1.SelectedIndex = "-1" Then
                         Screener.MainListBox1.SelectedIndex = "0"
                     End If
@@ -480,639 +309,6 @@ skip:
             If MonitorMainPlayer.CheckState = CheckState.Checked Then
                 If Screener.Visible = True Then
                     Screener.MainListBox1.Items.Add(SenderGroupBoxH.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    ''' <summary>
-    ''' Same flow as the A list double-click, for the main list.
-    ''' </summary>
-    Private Sub SenderListBox_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderListBox.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderListBox.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderListBox.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderListBox.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxb_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxb.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxb.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxb.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxb.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxc_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxc.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxc.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxc.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxc.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxd_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxd.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxd.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxd.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxd.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxE_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxE.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxE.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxE.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxE.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxF_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxF.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxF.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxF.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxF.SelectedItem)
-                    If Screener.MainListBox1.SelectedIndex = "-1" Then
-                        Screener.MainListBox1.SelectedIndex = "0"
-                    End If
-                End If
-            End If
-
-skip:
-
-            Exit Sub
-
-        Catch ex As Exception
-
-        End Try
-
-    End Sub
-
-    Private Sub SenderGroupBoxG_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SenderGroupBoxG.MouseDoubleClick
-        Try
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                Try
-                    Process.Start(SenderGroupBoxG.SelectedItem)
-                Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
-                End Try
-            End If
-
-            If theprocessor.CheckState = CheckState.Checked Then
-                GoTo skip
-            End If
-
-            If SelectPlayer1.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList1.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList1.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer2.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList2.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList2.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer3.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList3.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList3.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer4.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList4.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList4.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer5.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList5.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList5.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer6.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList6.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList6.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer7.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList7.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList7.SelectedIndex = "0"
-                End If
-            End If
-            If SelectPlayer8.CheckState = CheckState.Checked Then
-                CPlayer.ChordsDJList8.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    CPlayer.ChordsDJList8.SelectedIndex = "0"
-                End If
-            End If
-
-            If SelectMainPlayer.CheckState = CheckState.Checked Then
-                CPlayer.MainListBox1.Items.Add(SenderGroupBoxG.SelectedItem)
-                If CPlayer.MainListBox1.SelectedIndex = "-1" Then
-                    CPlayer.MainListBox1.SelectedIndex = "0"
-                End If
-            End If
-
-            If MonitorMainPlayer.CheckState = CheckState.Checked Then
-                If Screener.Visible = True Then
-                    Screener.MainListBox1.Items.Add(SenderGroupBoxG.SelectedItem)
                     If Screener.MainListBox1.SelectedIndex = "-1" Then
                         Screener.MainListBox1.SelectedIndex = "0"
                     End If
