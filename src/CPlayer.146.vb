@@ -368,7 +368,8 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd1_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd1.Click
 		Try
-			' The list is read in OpenFileDialog54_FileOk, which runs before ShowDialog returns.
+			' The list is read in OpenFileDialog54_FileOk (55 to 61 for widgets 2 to 8), which runs
+			' before ShowDialog returns.
 			If Me.OpenFileDialog54.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog54.Reset()
 			End If
@@ -384,7 +385,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd2_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd2.Click
 		Try
-			' The list is read in OpenFileDialog55_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog55.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog55.Reset()
 			End If
@@ -400,7 +400,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd3_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd3.Click
 		Try
-			' The list is read in OpenFileDialog56_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog56.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog56.Reset()
 			End If
@@ -416,7 +415,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd4_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd4.Click
 		Try
-			' The list is read in OpenFileDialog57_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog57.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog57.Reset()
 			End If
@@ -432,7 +430,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd5_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd5.Click
 		Try
-			' The list is read in OpenFileDialog58_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog58.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog58.Reset()
 			End If
@@ -448,7 +445,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd6_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd6.Click
 		Try
-			' The list is read in OpenFileDialog59_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog59.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog59.Reset()
 			End If
@@ -464,7 +460,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd7_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd7.Click
 		Try
-			' The list is read in OpenFileDialog60_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog60.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog60.Reset()
 			End If
@@ -480,7 +475,6 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicAdd8_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicAdd8.Click
 		Try
-			' The list is read in OpenFileDialog61_FileOk, which runs before ShowDialog returns.
 			If Me.OpenFileDialog61.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 				Me.OpenFileDialog61.Reset()
 			End If

@@ -444,7 +444,7 @@ Partial Public Class CPlayer
     ''' e is relative to the control that raised the event, while PlayerGroup1 is
     ''' the control that moves.
     ''' </summary>
-    Private Sub ProgressBar1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar1.MouseMove
+    Private Sub ProgressBar1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar1.MouseMove, PlayerGroup1.MouseMove, playergrpcontrls.MouseMove
         Try
 
             Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)

@@ -575,7 +575,7 @@ Partial Public Class CPlayer
     ''' Dragging the progress bar moves PlayerGroup2, not the bar, so the bar acts as the handle for
     ''' that group.
     ''' </summary>
-    Private Sub ProgressBar2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar2.MouseMove
+    Private Sub ProgressBar2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar2.MouseMove, PlayerGroup2.MouseMove, playergrpcontrls2.MouseMove
 
         Try
 

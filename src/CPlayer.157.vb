@@ -9,7 +9,7 @@ Partial Public Class CPlayer
     ''' so it only holds a meaningful value in the coordinates of the control that last raised a
     ''' move.
     ''' </summary>
-    Private Sub ProgressBar3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar3.MouseMove
+    Private Sub ProgressBar3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar3.MouseMove, PlayerGroup3.MouseMove, playergrpcontrls3.MouseMove
         Try
             ' The offset is in this bar's client coordinates. It equals the group's movement only
             ' while the bar keeps the same place inside PlayerGroup3.
@@ -32,7 +32,7 @@ Partial Public Class CPlayer
         End Try
     End Sub
     '----------------------------------------------------------------------------------------------------
-    Private Sub ProgressBar4_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar4.MouseMove
+    Private Sub ProgressBar4_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar4.MouseMove, PlayerGroup4.MouseMove, playergrpcontrls4.MouseMove
         ' Same drag scheme as ProgressBar3, moving PlayerGroup4.
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
@@ -48,7 +48,7 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' Same drag scheme, moving PlayerGroup5.
     ''' </summary>
-    Private Sub ProgressBar5_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar5.MouseMove
+    Private Sub ProgressBar5_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar5.MouseMove, PlayerGroup5.MouseMove, playergrpcontrls5.MouseMove
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
@@ -61,7 +61,7 @@ Partial Public Class CPlayer
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------
-    Private Sub ProgressBar6_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar6.MouseMove
+    Private Sub ProgressBar6_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar6.MouseMove, PlayerGroup6.MouseMove, playergrpcontrls6.MouseMove
         ' Same drag scheme, moving PlayerGroup6.
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
@@ -75,7 +75,7 @@ Partial Public Class CPlayer
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------
-    Private Sub ProgressBar7_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar7.MouseMove
+    Private Sub ProgressBar7_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar7.MouseMove, PlayerGroup7.MouseMove, playergrpcontrls7.MouseMove
         ' Same drag scheme, moving PlayerGroup7.
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
@@ -89,7 +89,7 @@ Partial Public Class CPlayer
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------
-    Private Sub ProgressBar8_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar8.MouseMove
+    Private Sub ProgressBar8_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgressBar8.MouseMove, PlayerGroup8.MouseMove, playergrpcontrls8.MouseMove
         ' Same drag scheme, moving PlayerGroup8.
         Try
             Dim MouseOffset As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y) ' offset: wydzielenie swiadomych ruchw
@@ -603,100 +603,5 @@ Partial Public Class CPlayer
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub PlayerGroup1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup1.MouseMove, playergrpcontrls.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup1.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup2.MouseMove, playergrpcontrls2.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup2.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup3.MouseMove, playergrpcontrls3.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup3.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup4.MouseMove, playergrpcontrls4.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup4.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup5.MouseMove, playergrpcontrls5.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup5.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup6.MouseMove, playergrpcontrls6.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup6.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup7.MouseMove, playergrpcontrls7.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup7.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-    Private Sub PlayerGroup8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerGroup8.MouseMove, playergrpcontrls8.MouseMove
-        Try
-            Dim delta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                PlayerGroup8.Location += delta
-                mPrevPos = e.Location - delta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
+
 End Class

@@ -358,12 +358,6 @@ Partial Public Class CPlayer
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub CollageSenderOn_Click(sender As Object, e As System.EventArgs) Handles CollageSenderOn.Click
-        Try
-            PlayerControl.Show()
-        Catch ex As Exception
-        End Try
-    End Sub
     Private Sub CollageSenderOff_Click(sender As Object, e As System.EventArgs) Handles CollageSenderOff.Click
         Try
             PlayerControl.Close()

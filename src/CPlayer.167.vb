@@ -347,7 +347,7 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' Reopens the deck selection form on its own. It does not touch the shortcuts or Timer373.
     ''' </summary>
-    Private Sub SelectPlayerToSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectPlayerToSend.Click
+    Private Sub SelectPlayerToSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectPlayerToSend.Click, CollageSenderOn.Click
         Try
             ' Any failure to show the form is swallowed silently.
             PlayerControl.Show()

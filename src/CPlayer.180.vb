@@ -802,18 +802,6 @@ Partial Public Class CPlayer
 
     End Sub
 
-    Private Sub RemoveAllSelec_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RemoveAllSelec.MouseClick, RemoveAllSelec.MouseDoubleClick
-
-        Try
-
-            Timer333.Enabled = True
-
-        Catch
-
-        End Try
-
-    End Sub
-
     Private Sub CueSong_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CueSong.Click
 
         Try

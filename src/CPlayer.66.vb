@@ -40,7 +40,7 @@ Partial Public Class CPlayer
         Catch
         End Try
     End Sub
-    Public Sub PictureBox1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub PictureBox1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAllSelec.MouseClick, RemoveAllSelec.MouseDoubleClick
         Try
             ' Setting Enabled to True has the same effect as calling Start on Timer333.
             Timer333.Enabled = True
