@@ -1205,7 +1205,9 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox1_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox1.DragOver
+    Sub PictureListBox1_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles _
+        PictureListBox1.DragOver, PictureListBox2.DragOver, PictureListBox3.DragOver, PictureListBox4.DragOver, PictureListBox5.DragOver, PictureListBox6.DragOver, PictureListBox7.DragOver, PictureListBox8.DragOver, _
+        PictureListBox9.DragOver, PictureListBox10.DragOver, PictureListBox11.DragOver, PictureListBox12.DragOver, PictureListBox13.DragOver, PictureListBox14.DragOver, PictureListBox15.DragOver, PictureListBox16.DragOver
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
                 e.Effect = DragDropEffects.All
@@ -1229,15 +1231,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox2_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox2.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox3_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox3.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1249,15 +1242,6 @@ Partial Public Class collage
                 PictureListBox3.SelectedIndex = "0"
             End If
             PiclistboxLbQty3.Text = PictureListBox3.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox3_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox3.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1277,15 +1261,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox4_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox4.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox5_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox5.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1297,15 +1272,6 @@ Partial Public Class collage
                 PictureListBox5.SelectedIndex = "0"
             End If
             PiclistboxLbQty5.Text = PictureListBox5.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox5_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox5.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1325,15 +1291,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox6_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox6.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox7_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox7.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1345,15 +1302,6 @@ Partial Public Class collage
                 PictureListBox7.SelectedIndex = "0"
             End If
             PiclistboxLbQty7.Text = PictureListBox7.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox7_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox7.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1373,15 +1321,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox8_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox8.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox9_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox9.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1393,15 +1332,6 @@ Partial Public Class collage
                 PictureListBox9.SelectedIndex = "0"
             End If
             PiclistboxLbQty9.Text = PictureListBox9.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox9_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox9.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1421,15 +1351,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox10_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox10.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox11_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox11.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1441,15 +1362,6 @@ Partial Public Class collage
                 PictureListBox11.SelectedIndex = "0"
             End If
             PiclistboxLbQty11.Text = PictureListBox11.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox11_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox11.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1469,15 +1381,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox12_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox12.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox13_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox13.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1489,15 +1392,6 @@ Partial Public Class collage
                 PictureListBox13.SelectedIndex = "0"
             End If
             PiclistboxLbQty13.Text = PictureListBox13.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox13_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox13.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1517,15 +1411,6 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox14_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox14.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch
-        End Try
-    End Sub
-
     Sub PictureListBox15_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox15.DragDrop
         Try
             Dim str As String() = CType(e.Data.GetData(DataFormats.FileDrop, True), String())
@@ -1537,15 +1422,6 @@ Partial Public Class collage
                 PictureListBox15.SelectedIndex = "0"
             End If
             PiclistboxLbQty15.Text = PictureListBox15.Items.Count
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox15_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox15.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
         Catch
         End Try
     End Sub
@@ -1565,123 +1441,58 @@ Partial Public Class collage
         End Try
     End Sub
 
-    Sub PictureListBox16_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureListBox16.DragOver
+    Sub PictureListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox1.SelectedIndexChanged, PictureListBox9.SelectedIndexChanged
         Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) = True Then
-                e.Effect = DragDropEffects.All
-            End If
+            PictureBox1.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox1.SelectedIndexChanged
+    Sub PictureListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox2.SelectedIndexChanged, PictureListBox10.SelectedIndexChanged
         Try
-            PictureBox1.Image = Image.FromFile(PictureListBox1.SelectedItem)
+            PictureBox2.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox2.SelectedIndexChanged
+    Sub PictureListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox3.SelectedIndexChanged, PictureListBox11.SelectedIndexChanged
         Try
-            PictureBox2.Image = Image.FromFile(PictureListBox2.SelectedItem)
+            PictureBox3.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox3.SelectedIndexChanged
+    Sub PictureListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox4.SelectedIndexChanged, PictureListBox12.SelectedIndexChanged
         Try
-            PictureBox3.Image = Image.FromFile(PictureListBox3.SelectedItem)
+            PictureBox4.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox4.SelectedIndexChanged
+    Sub PictureListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox5.SelectedIndexChanged, PictureListBox13.SelectedIndexChanged
         Try
-            PictureBox4.Image = Image.FromFile(PictureListBox4.SelectedItem)
+            PictureBox5.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox5.SelectedIndexChanged
+    Sub PictureListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox6.SelectedIndexChanged, PictureListBox14.SelectedIndexChanged
         Try
-            PictureBox5.Image = Image.FromFile(PictureListBox5.SelectedItem)
+            PictureBox6.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox6.SelectedIndexChanged
+    Sub PictureListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox7.SelectedIndexChanged, PictureListBox15.SelectedIndexChanged
         Try
-            PictureBox6.Image = Image.FromFile(PictureListBox6.SelectedItem)
+            PictureBox7.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub
 
-    Sub PictureListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox7.SelectedIndexChanged
+    Sub PictureListBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox8.SelectedIndexChanged, PictureListBox16.SelectedIndexChanged
         Try
-            PictureBox7.Image = Image.FromFile(PictureListBox7.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox8.SelectedIndexChanged
-        Try
-            PictureBox8.Image = Image.FromFile(PictureListBox8.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox9.SelectedIndexChanged
-        Try
-            PictureBox1.Image = Image.FromFile(PictureListBox9.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox10.SelectedIndexChanged
-        Try
-            PictureBox2.Image = Image.FromFile(PictureListBox10.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox11.SelectedIndexChanged
-        Try
-            PictureBox3.Image = Image.FromFile(PictureListBox11.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox12.SelectedIndexChanged
-        Try
-            PictureBox4.Image = Image.FromFile(PictureListBox12.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox13.SelectedIndexChanged
-        Try
-            PictureBox5.Image = Image.FromFile(PictureListBox13.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox14.SelectedIndexChanged
-        Try
-            PictureBox6.Image = Image.FromFile(PictureListBox14.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox15.SelectedIndexChanged
-        Try
-            PictureBox7.Image = Image.FromFile(PictureListBox15.SelectedItem)
-        Catch
-        End Try
-    End Sub
-
-    Sub PictureListBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox16.SelectedIndexChanged
-        Try
-            PictureBox8.Image = Image.FromFile(PictureListBox16.SelectedItem)
+            PictureBox8.Image = Image.FromFile(sender.SelectedItem)
         Catch
         End Try
     End Sub

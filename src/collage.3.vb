@@ -1257,8 +1257,7 @@ Partial Public Class collage
     End Sub
 
     ''' <summary>
-    ''' Lists 9 to 16 switch Timer197 to Timer204 the same way; their default times are those of
-    ''' the same lists in CPlayer.
+    ''' Lists 9 to 16 switch Timer197 to Timer204 the same way. Their defaults are 7, then 6 to 12.
     ''' </summary>
     Private Sub PicChngeSel9_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicChngeSel9.CheckedChanged
         Try
