@@ -82,7 +82,7 @@ Public Class ControlReset
     ''' Start and Stop sit at the same point (1,1). Swapping their visibility makes them act as one
     ''' toggle.
     ''' </summary>
-    Private Sub ScanBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartCollageBtn.Click
+    Friend Sub ScanBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartCollageBtn.Click
         Try
             StopCollagebtn.Visible = True
             StartCollageBtn.Visible = False

@@ -597,92 +597,23 @@ Partial Public Class Menu
     End Sub
 
     Private Sub CollageIII_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs) Handles CollageIII.CheckedChanged
+                ByVal e As System.EventArgs) Handles CollageIII.CheckedChanged, YouCreateCol.CheckedChanged, _
+                SelecMusicCol.CheckedChanged, RdomPresentations.CheckedChanged, FilesCollage.CheckedChanged
         Try
-            ' This box belongs to the collage choices that the handlers above clear, so checking
-            ' it clears the others in turn and only one choice stays checked.
-            If CollageIII.CheckState = CheckState.Checked Then
+            ' These boxes belong to the collage choices that the handlers above clear, so checking
+            ' one clears the others in turn and only one choice stays checked.
+            Dim chosen As CheckBox = sender
+            If chosen.CheckState = CheckState.Checked Then
                 CollageI.CheckState = CheckState.Unchecked
                 CollageII.CheckState = CheckState.Unchecked
                 CollageWtext.CheckState = CheckState.Unchecked
                 CollageWVideo.CheckState = CheckState.Unchecked
                 CollageWweb.CheckState = CheckState.Unchecked
-                YouCreateCol.CheckState = CheckState.Unchecked
-                SelecMusicCol.CheckState = CheckState.Unchecked
-                RdomPresentations.CheckState = CheckState.Unchecked
-                FilesCollage.CheckState = CheckState.Unchecked
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub YouCreateCol_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs) Handles YouCreateCol.CheckedChanged
-        Try
-            If YouCreateCol.CheckState = CheckState.Checked Then
-                CollageI.CheckState = CheckState.Unchecked
-                CollageII.CheckState = CheckState.Unchecked
-                CollageWtext.CheckState = CheckState.Unchecked
-                CollageWVideo.CheckState = CheckState.Unchecked
-                CollageWweb.CheckState = CheckState.Unchecked
-                CollageIII.CheckState = CheckState.Unchecked
-                SelecMusicCol.CheckState = CheckState.Unchecked
-                RdomPresentations.CheckState = CheckState.Unchecked
-                FilesCollage.CheckState = CheckState.Unchecked
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub SelecMusicCol_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs) Handles SelecMusicCol.CheckedChanged
-        Try
-            If SelecMusicCol.CheckState = CheckState.Checked Then
-                CollageI.CheckState = CheckState.Unchecked
-                CollageII.CheckState = CheckState.Unchecked
-                CollageWtext.CheckState = CheckState.Unchecked
-                CollageWVideo.CheckState = CheckState.Unchecked
-                CollageWweb.CheckState = CheckState.Unchecked
-                CollageIII.CheckState = CheckState.Unchecked
-                YouCreateCol.CheckState = CheckState.Unchecked
-                RdomPresentations.CheckState = CheckState.Unchecked
-                FilesCollage.CheckState = CheckState.Unchecked
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub RdomPresentations_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs) Handles RdomPresentations.CheckedChanged
-        Try
-            If RdomPresentations.CheckState = CheckState.Checked Then
-                CollageI.CheckState = CheckState.Unchecked
-                CollageII.CheckState = CheckState.Unchecked
-                CollageWtext.CheckState = CheckState.Unchecked
-                CollageWVideo.CheckState = CheckState.Unchecked
-                CollageWweb.CheckState = CheckState.Unchecked
-                CollageIII.CheckState = CheckState.Unchecked
-                YouCreateCol.CheckState = CheckState.Unchecked
-                SelecMusicCol.CheckState = CheckState.Unchecked
-                FilesCollage.CheckState = CheckState.Unchecked
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub FilesCollage_CheckedChanged(ByVal sender As System.Object, _
-                ByVal e As System.EventArgs) Handles FilesCollage.CheckedChanged
-        Try
-            If FilesCollage.CheckState = CheckState.Checked Then
-                CollageI.CheckState = CheckState.Unchecked
-                CollageII.CheckState = CheckState.Unchecked
-                CollageWtext.CheckState = CheckState.Unchecked
-                CollageWVideo.CheckState = CheckState.Unchecked
-                CollageWweb.CheckState = CheckState.Unchecked
-                CollageIII.CheckState = CheckState.Unchecked
-                YouCreateCol.CheckState = CheckState.Unchecked
-                SelecMusicCol.CheckState = CheckState.Unchecked
-                RdomPresentations.CheckState = CheckState.Unchecked
+                If chosen IsNot CollageIII Then CollageIII.CheckState = CheckState.Unchecked
+                If chosen IsNot YouCreateCol Then YouCreateCol.CheckState = CheckState.Unchecked
+                If chosen IsNot SelecMusicCol Then SelecMusicCol.CheckState = CheckState.Unchecked
+                If chosen IsNot RdomPresentations Then RdomPresentations.CheckState = CheckState.Unchecked
+                If chosen IsNot FilesCollage Then FilesCollage.CheckState = CheckState.Unchecked
             End If
         Catch ex As Exception
         End Try

@@ -102,31 +102,11 @@ Partial Public Class Menu
 
     Private Sub CompactView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompactView.Click
         Try
-            ' Puts the main controller in Collage III mode, as CPlayer's own CollageIII button does,
-            ' and the menu is minimized the same way.
+            ' Puts the main controller in Collage III mode with ControlReset's Start button, and the
+            ' menu is minimized.
             If CPlayer.Visible = True Then
                 ControlReset.Show()
-                CPlayer.MainContInMovmnt.CheckState = CheckState.Checked
-                CPlayer.movingP1.CheckState = CheckState.Checked
-                CPlayer.PicContrlsIcon.Visible = True
-                CPlayer.ViewAllFrontPictures.Visible = True
-                CPlayer.PicWebPanel.Visible = True
-                CPlayer.Functions.Visible = True
-                CPlayer.tracksInf.Visible = True
-                CPlayer.OpenMixingIcon.Visible = True
-                CPlayer.SongFunctionAccessMnu.Visible = True
-                CPlayer.AccessLocationSrc.Visible = True
-                CPlayer.LoadAllWebPages.Visible = True
-                CPlayer.ViewPlayNamesPnl.Visible = True
-                CPlayer.PlayNamePanelAccess.Visible = True
-                CPlayer.MovingIcons.Visible = True
-                CPlayer.StopIconMoving.Visible = True
-                CPlayer.CloseCollageM.Visible = True
-                CPlayer.IconProfSelect.Visible = True
-                CPlayer.IconSimpSelect.Visible = True
-                CPlayer.cmChangeSz.Visible = True
-                CPlayer.cmChangeSz2.Visible = True
-                CPlayer.Timer367.Start()
+                ControlReset.ScanBtn_Click(sender, e)
                 Me.WindowState = FormWindowState.Minimized
             End If
         Catch

@@ -27,284 +27,98 @@ Partial Class Scan
     ''' appended; with skipBlankLines, empty lines are left out. A failed download adds one fallback
     ''' entry instead.
     ''' </summary>
-    Public Sub ReturnTextFromURL(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
+    Private Sub ReturnTextToList(ByVal url As String, ByVal skipBlankLines As Boolean, ByVal linkList As ListBox, ByVal linkQty As Label)
         Try
             Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
                 Do While reader.Peek() >= 0
                     Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderListBox.Items.Add(line)
+                    If line <> "" Or Not skipBlankLines Then linkList.Items.Add(line)
                 Loop
             End Using
         Catch ex As Exception
-            PlayerControl.SenderListBox.Items.Add("newslinks.example")
+            linkList.Items.Add("newslinks.example")
         End Try
-        PlayerControl.PiclistboxLbQty1.Text = PlayerControl.SenderListBox.Items.Count
+        linkQty.Text = linkList.Items.Count
+    End Sub
+
+    Public Sub ReturnTextFromURL(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderListBox, PlayerControl.PiclistboxLbQty1)
     End Sub
 
     Public Sub ReturnTextFromURL2(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxA.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxA.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyA.Text = PlayerControl.SenderGroupBoxA.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxA, PlayerControl.PiclistboxLbQtyA)
     End Sub
 
     Public Sub ReturnTextFromURL3(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxb.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxb.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyb.Text = PlayerControl.SenderGroupBoxb.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxb, PlayerControl.PiclistboxLbQtyb)
     End Sub
 
     Public Sub ReturnTextFromURL4(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxc.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxc.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyc.Text = PlayerControl.SenderGroupBoxc.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxc, PlayerControl.PiclistboxLbQtyc)
     End Sub
 
     Public Sub ReturnTextFromURL5(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxd.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxd.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyd.Text = PlayerControl.SenderGroupBoxd.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxd, PlayerControl.PiclistboxLbQtyd)
     End Sub
 
     Public Sub ReturnTextFromURL6(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxE.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxE.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtye.Text = PlayerControl.SenderGroupBoxE.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxE, PlayerControl.PiclistboxLbQtye)
     End Sub
 
     Public Sub ReturnTextFromURL7(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxF.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxF.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyf.Text = PlayerControl.SenderGroupBoxF.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxF, PlayerControl.PiclistboxLbQtyf)
     End Sub
 
     Public Sub ReturnTextFromURL8(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxG.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxG.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyg.Text = PlayerControl.SenderGroupBoxG.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxG, PlayerControl.PiclistboxLbQtyg)
     End Sub
 
     Public Sub ReturnTextFromURL9(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxH.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxH.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyh.Text = PlayerControl.SenderGroupBoxH.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxH, PlayerControl.PiclistboxLbQtyh)
     End Sub
 
     Public Sub ReturnTextFromURL10(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxi.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxi.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyi.Text = PlayerControl.SenderGroupBoxi.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxi, PlayerControl.PiclistboxLbQtyi)
     End Sub
 
     Public Sub ReturnTextFromURL11(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxj.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxj.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyj.Text = PlayerControl.SenderGroupBoxj.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxj, PlayerControl.PiclistboxLbQtyj)
     End Sub
 
     Public Sub ReturnTextFromURL12(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxk.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxk.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyk.Text = PlayerControl.SenderGroupBoxk.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxk, PlayerControl.PiclistboxLbQtyk)
     End Sub
 
     Public Sub ReturnTextFromURL13(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxl.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxl.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyl.Text = PlayerControl.SenderGroupBoxl.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxl, PlayerControl.PiclistboxLbQtyl)
     End Sub
 
     Public Sub ReturnTextFromURL14(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxm.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxm.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtym.Text = PlayerControl.SenderGroupBoxm.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxm, PlayerControl.PiclistboxLbQtym)
     End Sub
 
     Public Sub ReturnTextFromURL15(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxn.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxn.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyn.Text = PlayerControl.SenderGroupBoxn.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxn, PlayerControl.PiclistboxLbQtyn)
     End Sub
 
     Public Sub ReturnTextFromURL16(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxo.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxo.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyo.Text = PlayerControl.SenderGroupBoxo.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxo, PlayerControl.PiclistboxLbQtyo)
     End Sub
 
     Public Sub ReturnTextFromURL17(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxp.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxp.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyp.Text = PlayerControl.SenderGroupBoxp.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxp, PlayerControl.PiclistboxLbQtyp)
     End Sub
 
     Public Sub ReturnTextFromURL18(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxq.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxq.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyq.Text = PlayerControl.SenderGroupBoxq.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxq, PlayerControl.PiclistboxLbQtyq)
     End Sub
 
     Public Sub ReturnTextFromURL19(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxr.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxr.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtyr.Text = PlayerControl.SenderGroupBoxr.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxr, PlayerControl.PiclistboxLbQtyr)
     End Sub
 
     Public Sub ReturnTextFromURL20(ByVal url As String, Optional ByVal skipBlankLines As Boolean = False)
-        Try
-            Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
-                    Dim line = reader.ReadLine().Trim()
-                    If line <> "" Or Not skipBlankLines Then PlayerControl.SenderGroupBoxs.Items.Add(line)
-                Loop
-            End Using
-        Catch ex As Exception
-            PlayerControl.SenderGroupBoxs.Items.Add("newslinks.example")
-        End Try
-        PlayerControl.PiclistboxLbQtys.Text = PlayerControl.SenderGroupBoxs.Items.Count
+        ReturnTextToList(url, skipBlankLines, PlayerControl.SenderGroupBoxs, PlayerControl.PiclistboxLbQtys)
     End Sub
 
     ''' <summary>

@@ -292,12 +292,6 @@ Partial Public Class Scan
 
     End Sub
 
-    ''' <summary>
-    ''' Drag handler. When the form moves by the delta, the grab point shifts by the same amount in
-    ''' client coordinates. For example, grab at (10,10) and move to (15,12): the delta is (5,2),
-    ''' the form moves 5 right and 2 down, and mPrevPos stays (10,10), so the point stays under the
-    ''' cursor.
-    ''' </summary>
     Private Sub StopScanBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopScanBtn.Click
         Try
             CPlayer.VolumeSliderActv.CheckState = CheckState.Unchecked
@@ -339,6 +333,12 @@ Partial Public Class Scan
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Drag handler. When the form moves by the delta, the grab point shifts by the same amount in
+    ''' client coordinates. For example, grab at (10,10) and move to (15,12): the delta is (5,2),
+    ''' the form moves 5 right and 2 down, and mPrevPos stays (10,10), so the point stays under the
+    ''' cursor.
+    ''' </summary>
     Private Sub MesgFont_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MesgFont.MouseMove
 
         Try

@@ -102,7 +102,9 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget6_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragDrop
+  Private Sub Widget6_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragDrop, _
+    ScreenPic.DragDrop, ScrnMovPicGadget.DragDrop, Pic1.DragDrop, Pic2.DragDrop, Pic3.DragDrop, Pic4.DragDrop, _
+    Pic5.DragDrop, Pic6.DragDrop, Pic7.DragDrop, Pic8.DragDrop
     Try
 
       ' Only file drops are handled, and only the first dropped file is shown.
@@ -110,7 +112,7 @@ Partial Public Class Screener
         Dim myFiles() As String
         myFiles = e.Data.GetData(DataFormats.FileDrop)
         Dim myFiles0 As String = myFiles(0)
-        Widget6.ImageLocation = myFiles0
+        sender.ImageLocation = myFiles0
 
       End If
     Catch ex As Exception
@@ -118,7 +120,9 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub Widget6_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragEnter
+  Private Sub Widget6_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles Widget6.DragEnter, _
+    ScreenPic.DragEnter, ScrnMovPicGadget.DragEnter, Pic1.DragEnter, Pic2.DragEnter, Pic3.DragEnter, Pic4.DragEnter, _
+    Pic5.DragEnter, Pic6.DragEnter, Pic7.DragEnter, Pic8.DragEnter
     Try
 
       ' DragDrop only fires if DragEnter sets an effect other than None.
@@ -935,75 +939,14 @@ Partial Public Class Screener
 
   Private Sub MainCmMediaPlayer_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles MainCmMediaPlayer.MediaError
     Try
-      ' A selection that fails to play moves the list on as Timer154 does: repeat wins, then a
-      ' random pick, then the next item.
-      Dim CmpIndex As Integer = MainListBox1.SelectedIndex
-      If MainListRepeat.Checked = True Then
-        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
-        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
-        MainListBoxQty.Text = MainListBox1.Items.Count
-        Timer154.Start()
-        Timer155.Start()
-        Exit Sub
-      End If
-      If RandmMPSelChk.CheckState = CheckState.Checked Then
-        Dim selrandmp As Integer
-        Dim getrand As New Random
-        selrandmp = getrand.Next(0, MainListBoxQty.Text)
-        MainListBox1.SelectedIndex = selrandmp
-        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
-        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
-        Timer154.Start()
-        Timer155.Start()
-      ElseIf CmpIndex + 1 < MainListBoxQty.Text Then
-        MainListBox1.SelectedIndex = CmpIndex + 1
-        MainCmMediaPlayer.settings.volume = MainTrackBar.Value
-        MainCmMediaPlayer.URL = MainListBox1.SelectedItem
-        Timer155.Start()
-        Exit Sub
-      Else
-        Timer154.Stop()
-        Timer155.Stop()
-        Exit Sub
-      End If
+      MainCmMediaPlayer_ErrorEvent(sender, EventArgs.Empty)
     Catch
 
     End Try
   End Sub
 
-  Private Sub PlayerPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerPanel.MouseMove
-    Try
-      ' Drags the player panel the same way ConfigPanel is dragged.
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        PlayerPanel.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub GroupBox16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GroupBox16.MouseMove
-    Try
-      ' Drags the player panel the same way ConfigPanel is dragged.
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        PlayerPanel.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub RmveAllSelGroupBx_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RmveAllSelGroupBx.MouseMove
+  Private Sub PlayerPanel_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlayerPanel.MouseMove, _
+    GroupBox16.MouseMove, RmveAllSelGroupBx.MouseMove
     Try
       ' Drags the player panel the same way ConfigPanel is dragged.
       Dim vOffset As Size
@@ -1028,29 +971,6 @@ Partial Public Class Screener
         mPrevPos = e.Location - vOffset
       Else
         mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub ScreenPic_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScreenPic.DragDrop
-    Try
-      ' Only the first dropped file is shown.
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        ScreenPic.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub ScreenPic_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScreenPic.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
       End If
     Catch
 
@@ -1134,58 +1054,40 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  ' The moving picture gadget and the external pictures Pic1-8 are dropped on, dragged, and
-  ' resized with the mouse while PictureFrameSizer's "External Pictures" (ExtPicRbtn) is checked.
-  Private Sub ScrnMovPicGadget_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScrnMovPicGadget.DragDrop
+  ' The moving picture gadget and the external pictures Pic1-8 are dragged, and resized with the
+  ' mouse while PictureFrameSizer's "External Pictures" (ExtPicRbtn) is checked.
+  Private Sub ScrnMovPicGadget_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseDown, _
+    Pic1.MouseDown, Pic2.MouseDown, Pic3.MouseDown, Pic4.MouseDown, Pic5.MouseDown, Pic6.MouseDown, Pic7.MouseDown, Pic8.MouseDown
     Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        ScrnMovPicGadget.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub ScrnMovPicGadget_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ScrnMovPicGadget.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub ScrnMovPicGadget_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseDown
-    Try
+      Dim ExtPic As PictureBox = sender
       If PictureFrameSizer.ExtPicRbtn.Checked = True Then
         _mouseDown = True
-        ScrnMovPicGadget.Cursor = Cursors.HSplit
+        ExtPic.Cursor = Cursors.HSplit
       End If
     Catch
 
     End Try
   End Sub
 
-  Private Sub ScrnMovPicGadget_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseMove
+  Private Sub ScrnMovPicGadget_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseMove, _
+    Pic1.MouseMove, Pic2.MouseMove, Pic3.MouseMove, Pic4.MouseMove, Pic5.MouseMove, Pic6.MouseMove, Pic7.MouseMove, Pic8.MouseMove
     Try
+      Dim ExtPic As PictureBox = sender
       If PictureFrameSizer.ExtPicRbtn.Checked = True Then
         If _mouseDown Then
-          ScrnMovPicGadget.Width = e.X
-        ElseIf e.X >= ScrnMovPicGadget.Width - 3 Then
-          ScrnMovPicGadget.Cursor = Cursors.VSplit
+          ExtPic.Width = e.X
+        ElseIf e.X >= ExtPic.Width - 3 Then
+          ExtPic.Cursor = Cursors.VSplit
         Else
-          ScrnMovPicGadget.Cursor = cursor
+          ExtPic.Cursor = cursor
         End If
 
         If _mouseDown Then
-          ScrnMovPicGadget.Height = e.Y
-        ElseIf e.Y >= ScrnMovPicGadget.Height - 3 Then
-          ScrnMovPicGadget.Cursor = Cursors.HSplit
+          ExtPic.Height = e.Y
+        ElseIf e.Y >= ExtPic.Height - 3 Then
+          ExtPic.Cursor = Cursors.HSplit
         Else
-          ScrnMovPicGadget.Cursor = cursor
+          ExtPic.Cursor = cursor
         End If
 
         Exit Sub
@@ -1193,7 +1095,7 @@ Partial Public Class Screener
       Dim vOffset As Size
       vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
       If e.Button = Windows.Forms.MouseButtons.Left Then
-        ScrnMovPicGadget.Location += vOffset
+        ExtPic.Location += vOffset
         mPrevPos = e.Location - vOffset
       Else
         mPrevPos = e.Location
@@ -1203,635 +1105,13 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub ScrnMovPicGadget_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseUp
+  Private Sub ScrnMovPicGadget_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ScrnMovPicGadget.MouseUp, _
+    Pic1.MouseUp, Pic2.MouseUp, Pic3.MouseUp, Pic4.MouseUp, Pic5.MouseUp, Pic6.MouseUp, Pic7.MouseUp, Pic8.MouseUp
     Try
+      Dim ExtPic As PictureBox = sender
       If PictureFrameSizer.ExtPicRbtn.Checked = True Then
         _mouseDown = False
-        ScrnMovPicGadget.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic1.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic1.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic1.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic1.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic1.Width = e.X
-        ElseIf e.X >= Pic1.Width - 3 Then
-          Pic1.Cursor = Cursors.VSplit
-        Else
-          Pic1.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic1.Height = e.Y
-        ElseIf e.Y >= Pic1.Height - 3 Then
-          Pic1.Cursor = Cursors.HSplit
-        Else
-          Pic1.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic1.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic1.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic2.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic2.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic2.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic2.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic2.Width = e.X
-        ElseIf e.X >= Pic2.Width - 3 Then
-          Pic2.Cursor = Cursors.VSplit
-        Else
-          Pic2.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic2.Height = e.Y
-        ElseIf e.Y >= Pic2.Height - 3 Then
-          Pic2.Cursor = Cursors.HSplit
-        Else
-          Pic2.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic2.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic2.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic2.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic3.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic3.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic3.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic3.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic3.Width = e.X
-        ElseIf e.X >= Pic3.Width - 3 Then
-          Pic3.Cursor = Cursors.VSplit
-        Else
-          Pic3.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic3.Height = e.Y
-        ElseIf e.Y >= Pic3.Height - 3 Then
-          Pic3.Cursor = Cursors.HSplit
-        Else
-          Pic3.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic3.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic3.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic3.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic4.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic4.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic4.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic4.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic4.Width = e.X
-        ElseIf e.X >= Pic4.Width - 3 Then
-          Pic4.Cursor = Cursors.VSplit
-        Else
-          Pic4.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic4.Height = e.Y
-        ElseIf e.Y >= Pic4.Height - 3 Then
-          Pic4.Cursor = Cursors.HSplit
-        Else
-          Pic4.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic4.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic4.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic4.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic5.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic5.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic5_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic5.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic5.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic5.Width = e.X
-        ElseIf e.X >= Pic5.Width - 3 Then
-          Pic5.Cursor = Cursors.VSplit
-        Else
-          Pic5.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic5.Height = e.Y
-        ElseIf e.Y >= Pic5.Height - 3 Then
-          Pic5.Cursor = Cursors.HSplit
-        Else
-          Pic5.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic5.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic5.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic6_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic6.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic6.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic6_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic6.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic6.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic6.Width = e.X
-        ElseIf e.X >= Pic6.Width - 3 Then
-          Pic6.Cursor = Cursors.VSplit
-        Else
-          Pic6.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic6.Height = e.Y
-        ElseIf e.Y >= Pic6.Height - 3 Then
-          Pic6.Cursor = Cursors.HSplit
-        Else
-          Pic6.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic6.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic6_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic6.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic6.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic7_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic7.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic7.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic7_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic7.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic7.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic7.Width = e.X
-        ElseIf e.X >= Pic7.Width - 3 Then
-          Pic7.Cursor = Cursors.VSplit
-        Else
-          Pic7.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic7.Height = e.Y
-        ElseIf e.Y >= Pic7.Height - 3 Then
-          Pic7.Cursor = Cursors.HSplit
-        Else
-          Pic7.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic7.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic7_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic7.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic7.Cursor = cursor
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic8_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic8.DragDrop
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        Dim myFiles() As String
-        myFiles = e.Data.GetData(DataFormats.FileDrop)
-        Pic8.ImageLocation = myFiles(0)
-      End If
-    Catch ex As Exception
-
-    End Try
-  End Sub
-
-  Private Sub Pic8_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Pic8.DragEnter
-    Try
-      If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-        e.Effect = DragDropEffects.All
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseDown
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = True
-        Pic8.Cursor = Cursors.HSplit
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseMove
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        If _mouseDown Then
-          Pic8.Width = e.X
-        ElseIf e.X >= Pic8.Width - 3 Then
-          Pic8.Cursor = Cursors.VSplit
-        Else
-          Pic8.Cursor = cursor
-        End If
-
-        If _mouseDown Then
-          Pic8.Height = e.Y
-        ElseIf e.Y >= Pic8.Height - 3 Then
-          Pic8.Cursor = Cursors.HSplit
-        Else
-          Pic8.Cursor = cursor
-        End If
-
-        Exit Sub
-      End If
-      Dim vOffset As Size
-      vOffset = New Drawing.Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-      If e.Button = Windows.Forms.MouseButtons.Left Then
-        Pic8.Location += vOffset
-        mPrevPos = e.Location - vOffset
-      Else
-        mPrevPos = e.Location
-      End If
-    Catch
-
-    End Try
-  End Sub
-
-  Private Sub Pic8_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic8.MouseUp
-    Try
-      If PictureFrameSizer.ExtPicRbtn.Checked = True Then
-        _mouseDown = False
-        Pic8.Cursor = cursor
+        ExtPic.Cursor = cursor
       End If
     Catch
 
