@@ -68,20 +68,7 @@ Public Class BIBLE
         End Try
     End Sub
 
-    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove
-        Try
-            Dim mDiff As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                Me.Location = Location + mDiff
-                mPrevPos = e.Location - mDiff
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub Panel4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel4.MouseMove
+    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove, Panel4.MouseMove
         Try
             Dim mDiff As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
             If e.Button = Windows.Forms.MouseButtons.Left Then

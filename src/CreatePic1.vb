@@ -63,9 +63,10 @@ Public Class CreatePic1
     ''' <summary>
     ''' There are two modes. With ChangeFrameSize checked and the picture box pressed, the cursor's
     ''' client position becomes the width and height, putting the bottom-right corner under the
-    ''' cursor. Otherwise a left-button drag moves the frame.
+    ''' cursor. Otherwise a left-button drag moves the frame. The picture box's moves come here too,
+    ''' in its own coordinates.
     ''' </summary>
-    Private Sub CreatePic1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub CreatePic1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, CreatePictureBox1.MouseMove
         Try
 
             If PictureFrameSizer.ChangeFrameSize.Checked = True Then
@@ -484,70 +485,14 @@ Public Class CreatePic1
 
 #Region "Drag Drop"
     ''' <summary>
-    ''' Only file drops get an effect. Other data keeps DragDropEffects.None and cannot be dropped.
+    ''' Serves the picture box and the form. Only file drops get an effect. Other data keeps
+    ''' DragDropEffects.None and cannot be dropped.
     ''' </summary>
-    Private Sub CreatePictureBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragEnter
+    Private Sub CreatePictureBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragEnter, MyBase.DragOver
         Try
 
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 e.Effect = DragDropEffects.All
-            End If
-
-        Catch ex As Exception
-        End Try
-    End Sub
-    ''' <summary>
-    ''' The rules are the same as the form's MouseMove, in picture-box coordinates. Both handlers
-    ''' share mPrevPos and _mouseDown.
-    ''' </summary>
-    Private Sub CreatePictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreatePictureBox1.MouseMove
-        Try
-
-            If PictureFrameSizer.ChangeFrameSize.Checked = True Then
-
-
-                If _mouseDown Then
-                    ' Resize window width
-                    ' Beware: if one of the window size constraints width or height
-                    ' (minimum / maximum) kicks in, the movement of the mouse is ignored
-                    ' i.e. there's no outline resize but you can still drag the window
-                    Me.Width = e.X
-                Else
-                    If e.X >= Me.Width - 3 Then
-                        Me.Cursor = Cursors.VSplit
-                    Else
-                        Me.Cursor = Me.Cursor
-                    End If
-                End If
-
-                ' Constrain the y-axis
-                If _mouseDown Then
-                    ' Resize window height
-                    Me.Height = e.Y
-                Else
-                    If e.Y >= Me.Height - 3 Then
-                        Me.Cursor = Cursors.HSplit
-                    Else
-                        Me.Cursor = Me.Cursor
-                    End If
-                End If
-            Else
-
-
-                ' Calculate the values
-                Dim ds As New Size((e.X - mPrevPos.X), (e.Y - mPrevPos.Y))
-
-                ' Check which button is clicked
-                If e.Button = Windows.Forms.MouseButtons.Left Then
-                    Me.Cursor = Cursors.Cross
-                    ' Move the form
-                    Me.Location += ds
-                    ' Update the mouse's position compared to the form (mPrevPos)
-                    mPrevPos = (e.Location - ds)
-                Else
-
-                    mPrevPos = e.Location
-                End If
             End If
 
         Catch ex As Exception
@@ -611,10 +556,11 @@ Public Class CreatePic1
         End Try
     End Sub
     ''' <summary>
-    ''' Only the first dropped path is used. The copy is scaled to 320 x 240 pixels. SetResolution
-    ''' changes only the dpi stored in the bitmap, not its size.
+    ''' Drops on the picture box or on the form. Only the first dropped path is used. The copy is
+    ''' scaled to 320 x 240 pixels. SetResolution changes only the dpi stored in the bitmap, not its
+    ''' size.
     ''' </summary>
-    Private Sub CreatePictureBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragDrop
+    Private Sub CreatePictureBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragDrop, MyBase.DragDrop
         Try
 
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
@@ -773,42 +719,6 @@ Public Class CreatePic1
         End Try
     End Sub
 #End Region
-
-    ''' <summary>
-    ''' Drops on the form itself are handled the same way as drops on the picture box.
-    ''' </summary>
-    Private Sub CreatePic1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
-        Try
-
-
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                Dim astra() As String
-                astra = e.Data.GetData(DataFormats.FileDrop)
-                Dim ImageLocation As String
-                ImageLocation = astra(0)
-                CreatePictureBox1.ImageLocation = ImageLocation
-                Dim resizebit As New Size(320, 240)
-                Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
-                img.SetResolution(320, 240)
-                CreatePictureBox1.Image = img
-
-
-            End If
-
-        Catch
-        End Try
-    End Sub
-
-    Private Sub CreatePic1_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragOver
-        Try
-
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-
-        Catch
-        End Try
-    End Sub
 
 #Region "Resizers"
 
@@ -1181,36 +1091,10 @@ Public Class CreatePic1
 #Region "KeyPress"
 
     ''' <summary>
-    ''' A left-button drag always moves the frame, whatever ChangeFrameSize says. mPrevPos is shared
-    ''' with the other move handlers and here holds this panel's coordinates.
+    ''' Panel3 and Panel4: a left-button drag always moves the frame, whatever ChangeFrameSize says.
+    ''' mPrevPos is shared with the other move handlers and here holds the panel's coordinates.
     ''' </summary>
-    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove
-        Try
-
-
-            ' Calculate the values
-            Dim ds As New Size((e.X - mPrevPos.X), (e.Y - mPrevPos.Y))
-
-            ' Check which button is clicked
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                ' Move the form
-                Me.Location += ds
-                ' Update the mouse's position compared to the form (mPrevPos)
-                mPrevPos = (e.Location - ds)
-            Else
-
-                mPrevPos = e.Location
-            End If
-
-        Catch ex As Exception
-        End Try
-
-    End Sub
-
-    ''' <summary>
-    ''' Panel4 drags the frame under the same rules as Panel3.
-    ''' </summary>
-    Private Sub Panel4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel4.MouseMove
+    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove, Panel4.MouseMove
         Try
 
 

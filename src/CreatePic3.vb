@@ -6,7 +6,6 @@
 Public Class CreatePic3
     Public mPrevPos As New Point
     Private _mouseDown As Boolean = False
-    Dim down As Boolean = False
 
     Private Sub CreatePic3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -21,7 +20,7 @@ Public Class CreatePic3
         End Try
     End Sub
 
-    Private Sub CreatePic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub CreatePic3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Panel3.MouseMove, Panel4.MouseMove
         Try
             Dim DeltaPos As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
             If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -56,7 +55,7 @@ Public Class CreatePic3
         End Try
     End Sub
 
-    Private Sub CreatePictureBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragEnter
+    Private Sub CreatePictureBox1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragEnter, Me.DragOver
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 e.Effect = DragDropEffects.All
@@ -139,7 +138,7 @@ Public Class CreatePic3
         End Try
     End Sub
 
-    Private Sub CreatePictureBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragDrop
+    Private Sub CreatePictureBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragDrop, Me.DragDrop
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 Dim paths As String() = e.Data.GetData(DataFormats.FileDrop)
@@ -155,63 +154,11 @@ Public Class CreatePic3
         End Try
     End Sub
 
-    Private Sub CreatePic3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                Dim paths As String() = e.Data.GetData(DataFormats.FileDrop)
-                Dim Name As String = paths(0)
-                Me.CreatePictureBox1.ImageLocation = Name
-                Dim newSize As New Size(320, 240)
-                Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
-                original.SetResolution(320, 240)
-                Me.CreatePictureBox1.Image = original
-            End If
-        Catch
-        End Try
-    End Sub
-
-    Private Sub CreatePic3_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
-        Try
-            If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                e.Effect = DragDropEffects.All
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove
-        Try
-            Dim DeltaPos As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                Me.Location += DeltaPos
-                mPrevPos = e.Location - DeltaPos
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-
-    Private Sub Panel4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel4.MouseMove
-        Try
-            Dim DeltaPos As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                Me.Location += DeltaPos
-                mPrevPos = e.Location - DeltaPos
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
-    End Sub
-
     Private Sub CreatePictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CreatePictureBox1.MouseUp
         Try
             If PictureFrameSizer.ChangeFrameSize.Checked Then
                 _mouseDown = False
                 Me.Cursor = System.Windows.Forms.Cursors.HSplit
-            Else
-                down = False
             End If
         Catch
         End Try
@@ -222,8 +169,6 @@ Public Class CreatePic3
             If PictureFrameSizer.ChangeFrameSize.Checked Then
                 _mouseDown = True
                 Me.Cursor = System.Windows.Forms.Cursors.HSplit
-            Else
-                down = True
             End If
         Catch
         End Try

@@ -31,7 +31,7 @@ Public Class CreateText16
         End Try
     End Sub
 
-    Private Sub CreateText16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub CreateText16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, Text1.MouseMove
         Try
             ' Offset from the grab point to the mouse. Moving the form by this offset puts the
             ' cursor back over the grab point.
@@ -161,23 +161,6 @@ Public Class CreateText16
                 End Try
             End If
         Catch ex As Exception
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Text1 is docked to fill the form, so drags mostly arrive here. Its coordinates match the
-    ''' form's client area because Text1 sits at (0,0).
-    ''' </summary>
-    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            Dim currPos As Drawing.Size = New Drawing.Size(e.X - Me.mPrevPos.X, e.Y - Me.mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                Me.Location += currPos
-                Me.mPrevPos = e.Location - currPos
-            Else
-                Me.mPrevPos = e.Location
-            End If
-        Catch
         End Try
     End Sub
 

@@ -34,7 +34,7 @@ Public Class CreateText2
         End Try
     End Sub
     Public mPrevPos As New Point()
-    Private Sub CreateText2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub CreateText2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, Text1.MouseMove
         Try
             ' Drag step: diff is how far the cursor moved since the last event. For example,
             ' grabbing at (10,5) and moving to (14,8) gives diff (4,3). The window moves by that
@@ -219,20 +219,6 @@ Public Class CreateText2
             Catch ex As Exception
             End Try
         Catch ex As Exception
-        End Try
-    End Sub
-    Private Sub Text1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            ' Same drag step as the form's MouseMove. Both handlers share mPrevPos, because Text1
-            ' fills the form and takes most mouse events.
-            Dim diff As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = Windows.Forms.MouseButtons.Left Then
-                Me.Location += diff
-                mPrevPos = e.Location - diff
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
         End Try
     End Sub
 

@@ -38,7 +38,7 @@ Public Class CreateText3
     ''' label and form client coordinates are the same.
     ''' </summary>
     Public mPrevPos As New System.Drawing.Point
-    Private Sub CreateText3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub CreateText3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Text1.MouseMove
         Try
             Dim tDelta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
             If (e.Button = System.Windows.Forms.MouseButtons.Left) Then
@@ -203,19 +203,6 @@ Public Class CreateText3
             Catch ex As Exception
             End Try
         Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            Dim tDelta As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If (e.Button = System.Windows.Forms.MouseButtons.Left) Then
-                Me.Location += tDelta
-                mPrevPos = e.Location - tDelta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
         End Try
     End Sub
 

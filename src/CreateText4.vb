@@ -49,7 +49,7 @@ Public Class CreateText4
         End Try
     End Sub
 
-    Private Sub CreateText4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub CreateText4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, Text1.MouseMove
         Try
             ' Offset of the cursor from the grab point, e.g. grab (10,5) and cursor (13,5) gives
             ' (3,0).
@@ -312,21 +312,6 @@ Public Class CreateText4
         Catch ex As Exception
         End Try
 
-    End Sub
-
-    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            ' Same drag rule as the form handler. Clicks land on the label because it covers the
-            ' whole form.
-            Dim myDelta As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If e.Button = MouseButtons.Left Then
-                Me.Location = Me.Location + myDelta
-                mPrevPos = e.Location - myDelta
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
-        End Try
     End Sub
 
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick

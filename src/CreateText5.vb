@@ -50,7 +50,7 @@ Public Class CreateText5
         End Try
     End Sub
 
-    Private Sub CreateText5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub CreateText5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, Text1.MouseMove
         Try
             ' The following determines location of mouse move
             Dim frmOffset As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
@@ -226,24 +226,6 @@ Public Class CreateText5
 
         Catch ex As Exception
 
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Text1 covers the whole form, so without this handler the form could not be dragged at all.
-    ''' </summary>
-    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        ' Use the code from CreateText5_MouseMove to allow the window to be dragged by clicking on Text1.
-        Try
-            Dim frmOffset As New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-
-            If e.Button = MouseButtons.Left Then
-                Me.Location += frmOffset
-                mPrevPos = e.Location - frmOffset
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch
         End Try
     End Sub
 

@@ -38,7 +38,7 @@ Public Class CreateText6
         End Try
     End Sub
 
-    Private Sub CreateText6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub CreateText6_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, Text1.MouseMove
         Try
             ' Get how much it moved
             Dim sz As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
@@ -219,26 +219,6 @@ Public Class CreateText6
 
             End Try
         Catch ex As Exception
-
-        End Try
-    End Sub
-
-    Private Sub Text1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            ' Get how much it moved
-            Dim sz As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-
-            If e.Button = System.Windows.Forms.MouseButtons.Left Then
-                ' Move the window
-                Me.Location += sz
-
-                ' Adjust the start point based on our move
-                mPrevPos = e.Location - sz
-            Else
-                ' Set the start point
-                mPrevPos = e.Location
-            End If
-        Catch
 
         End Try
     End Sub

@@ -55,7 +55,7 @@ Public Class CreateText7
 
     End Sub
 
-    Private Sub CreateText7_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyClass.MouseMove
+    Private Sub CreateText7_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyClass.MouseMove, Text1.MouseMove
         Try
             ' mPrevPos holds the grab point in client coordinates. Grab at (10,5) and move to
             ' (14,8): d is (4,3), the form moves by that much, and mPrevPos stays (10,5), because
@@ -240,24 +240,6 @@ Public Class CreateText7
             Catch ex As Exception
             End Try
         Catch ex As Exception
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Same drag logic as the form's MouseMove, sharing mPrevPos. Text1 fills the form from (0,0),
-    ''' so its coordinates match the form's.
-    ''' </summary>
-    Private Sub Text1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Try
-            Dim d As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
-            If (e.Button = Windows.Forms.MouseButtons.Left) Then
-                Me.Location += d
-                mPrevPos = e.Location - d
-            Else
-                mPrevPos = e.Location
-            End If
-        Catch ex As Exception
-
         End Try
     End Sub
 
