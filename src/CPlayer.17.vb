@@ -37,9 +37,7 @@ Partial Public Class CPlayer
     Public Sub SaveResources2(ByVal filepath As String, ByVal [file] As Object)
         Try
             Dim Filebuffer As Byte() = CType([file], Byte())
-            ' Append is True, so an existing file is extended rather than replaced; saving the
-            ' same resource twice leaves its bytes in the file twice.
-            My.Computer.FileSystem.WriteAllBytes(filepath, Filebuffer, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, Filebuffer, False)
         Catch
         End Try
     End Sub

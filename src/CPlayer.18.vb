@@ -393,10 +393,9 @@ Partial Public Class CPlayer
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim resData = DirectCast(file, Byte())
-            ' The True argument appends, so writing to an existing path grows the file instead of
-            ' replacing it. A file value that is not exactly Byte() fails the cast, and that
-            ' failure is silently ignored.
-            My.Computer.FileSystem.WriteAllBytes(filepath, resData, True)
+            ' A file value that is not exactly Byte() fails the cast, and that failure is silently
+            ' ignored.
+            My.Computer.FileSystem.WriteAllBytes(filepath, resData, False)
         Catch
         End Try
     End Sub

@@ -2,14 +2,13 @@ Partial Public Class CollagesSaved
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Appends to filepath instead of overwriting, so calling it twice doubles the content. file
-    ''' must convert to a byte array, and any failure, including a bad conversion or path, is
+    ''' file must convert to a byte array, and any failure, including a bad conversion or path, is
     ''' silently ignored.
     ''' </summary>
     Sub SaveResources(filepath As String, file As Object)
 
         Try
-            My.Computer.FileSystem.WriteAllBytes(filepath, file, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, file, False)
         Catch
         End Try
 

@@ -4,16 +4,15 @@ Partial Public Class CollagesSavedTexts
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Writes the bytes to filepath. If the file already exists, they are appended rather than
-    ''' replacing it. The argument must be a Byte array; anything else throws, and the empty Catch
-    ''' hides the error.
+    ''' Writes the bytes to filepath, replacing any existing file. The argument must be a Byte array;
+    ''' anything else throws, and the empty Catch hides the error.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
 
         Try
 
             Dim bytes() As Byte = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, False)
 
         Catch
         End Try

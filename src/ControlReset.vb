@@ -1,13 +1,13 @@
 Public Class ControlReset
     ''' <summary>
     ''' file must be a Byte array. Any other type throws at DirectCast, the Catch swallows it, and
-    ''' nothing is written. The True argument appends to an existing file rather than replacing it.
+    ''' nothing is written.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             ' Save file from resources.
             Dim fileBytes As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, fileBytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, fileBytes, False)
 
         Catch : End Try
     End Sub

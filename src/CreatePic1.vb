@@ -20,14 +20,13 @@ Public Class CreatePic1
         End Try
     End Sub
     ''' <summary>
-    ''' A resource that is not a Byte array fails the cast and nothing is written. Append is True,
-    ''' so an existing file at filepath is extended rather than replaced. Every failure is
+    ''' A resource that is not a Byte array fails the cast and nothing is written. Every failure is
     ''' swallowed.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As [Object])
         Try
             Dim byteResource() As Byte = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, byteResource, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, byteResource, False)
 
 
         Catch

@@ -46,8 +46,8 @@ Public Class CreatePic11
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             ' DirectCast accepts only a Byte array; any other object throws and is silently
-            ' ignored. The final True appends to an existing file instead of replacing it.
-            My.Computer.FileSystem.WriteAllBytes(filepath, DirectCast(file, Byte()), True)
+            ' ignored.
+            My.Computer.FileSystem.WriteAllBytes(filepath, DirectCast(file, Byte()), False)
         Catch
         End Try
     End Sub

@@ -48,8 +48,7 @@ Partial Public Class CreatePic12
             ' Anything other than a Byte() throws here, and the catch writes nothing.
             Dim Files() As Byte = DirectCast(file, Byte())
 
-            ' True appends to an existing file instead of replacing it.
-            My.Computer.FileSystem.WriteAllBytes(filepath, Files, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, Files, False)
 
         Catch
         End Try

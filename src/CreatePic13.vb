@@ -47,10 +47,9 @@ Public Class CreatePic13
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
 
         Try
-            ' A non-byte-array object throws on this cast and is swallowed. Append is True, so an
-            ' existing file at filepath grows instead of being replaced.
+            ' A non-byte-array object throws on this cast and is swallowed.
             Dim filed As Byte() = file
-            My.Computer.FileSystem.WriteAllBytes(filepath, filed, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, filed, False)
 
         Catch ex As Exception
         End Try

@@ -39,7 +39,7 @@ Partial Public Class CreatePic14
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim byteArray As Byte() = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, byteArray, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, byteArray, False)
         Catch
         End Try
     End Sub

@@ -49,9 +49,8 @@ Public Class CreatePic15
             ' Only a Byte() resource can be saved; any other object throws here and nothing is
             ' written.
             Dim bytes() As Byte = DirectCast(file, Byte())
-            ' The third argument appends: bytes go after whatever the file already holds, and a
-            ' missing file is created.
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, True)
+            ' An existing file is replaced, and a missing file is created.
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, False)
         Catch
         End Try
     End Sub

@@ -66,7 +66,7 @@ Public Class CreatePic16
         ' Byte(), is swallowed and the caller gets no signal.
         Try
             Dim buffer() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, False)
         Catch ex As Exception
         End Try
     End Sub

@@ -12,7 +12,7 @@ Public Class CreatePic19
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim data As Byte() = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
     End Sub

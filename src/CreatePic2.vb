@@ -41,8 +41,7 @@ Public Class CreatePic2
             ' file must be a Byte array; anything else fails the conversion and nothing is
             ' written.
             Dim bytefile() As Byte = file
-            ' Append is True, so an existing file grows instead of being replaced.
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytefile, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytefile, False)
         Catch
         End Try
     End Sub

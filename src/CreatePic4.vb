@@ -49,14 +49,12 @@ Public Class CreatePic4
 
 
     ''' <summary>
-    ''' Append is True, so an existing file at filepath gets the bytes added after its current
-    ''' content instead of being replaced. If file is not a byte array, the cast throws and nothing
-    ''' is written.
+    ''' If file is not a byte array, the cast throws and nothing is written.
     ''' </summary>
     Sub SaveResources(filepath As String, file As Object)
         Try
             Dim data() As Byte = file
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
 
         Catch
         End Try

@@ -44,9 +44,7 @@ Partial Public Class CreatePic5
             ' A value that is not a Byte array fails this cast, the error is swallowed, and
             ' nothing is written.
             Dim bytes As Byte() = DirectCast(file, Byte())
-            ' True appends to an existing file rather than replacing it, so saving to the same
-            ' path twice doubles the content.
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, False)
         Catch x As Exception
 
         End Try

@@ -24,8 +24,7 @@ Public Class CreatePic7
             ' Only a Byte() resource can be written; any other type throws here, and nothing is
             ' written.
             Dim Buff() As Byte = CType(file, Byte())
-            ' The True argument appends to an existing file rather than replacing it.
-            My.Computer.FileSystem.WriteAllBytes(filepath, Buff, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, Buff, False)
         Catch : End Try
     End Sub
     ''' <summary>

@@ -11,13 +11,12 @@ Imports System.Security.AccessControl
 Public Class CreateText1
 
     ''' <summary>
-    ''' Appends to any existing file. The object must be a Byte array, and every failure is
-    ''' swallowed.
+    ''' The object must be a Byte array, and every failure is swallowed.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim buffer As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, False)
         Catch
         End Try
     End Sub

@@ -3,13 +3,12 @@ Option Compare Text
 Public Class CreateText10
 
     ''' <summary>
-    ''' The file is appended to, not replaced. Input that is not a byte array, and any write error,
-    ''' is ignored.
+    ''' Input that is not a byte array, and any write error, is ignored.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim data As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
     End Sub

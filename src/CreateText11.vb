@@ -4,10 +4,8 @@ Public Class CreateText11
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim Data As Byte() = DirectCast(file, Byte())
-            ' Append is True, so an existing file is extended rather than replaced, and calling
-            ' this twice writes the bytes twice. A non-Byte() argument throws here and is
-            ' swallowed.
-            My.Computer.FileSystem.WriteAllBytes(filepath, Data, True)
+            ' A non-Byte() argument throws here and is swallowed.
+            My.Computer.FileSystem.WriteAllBytes(filepath, Data, False)
         Catch
         End Try
     End Sub

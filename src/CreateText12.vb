@@ -16,8 +16,7 @@ Public Class CreateText12
             ' Any argument that is not a Byte() throws here. The error is swallowed, and nothing
             ' is written.
             Dim data() As Byte = DirectCast([file], Byte())
-            ' True means append, so an existing file grows rather than being replaced.
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
     End Sub

@@ -7,14 +7,13 @@ Partial Public Class CreateText13
     ''' </summary>
     Public mPrevPos As System.Drawing.Point = New System.Drawing.Point
     ''' <summary>
-    ''' The data is appended to an existing file rather than replacing it. A wrong type or a write
-    ''' failure is silently ignored.
+    ''' A wrong type or a write failure is silently ignored.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             'This function saves any resourcefile in the specified filepath.
             Dim data() As Byte = file
-            My.Computer.FileSystem.WriteAllBytes(filepath, data, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, data, False)
         Catch
         End Try
     End Sub

@@ -15,14 +15,14 @@ Imports System.Windows.Input
 
 Public Class CreateText15
     ''' <summary>
-    ''' Appends the bytes to any existing file instead of overwriting it. If file is not a Byte
-    ''' array or the write fails, the error is swallowed and nothing is written.
+    ''' Writes the bytes over any existing file. If file is not a Byte array or the write fails, the
+    ''' error is swallowed and nothing is written.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim buff() As Byte = file
 
-            My.Computer.FileSystem.WriteAllBytes(filepath, buff, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, buff, False)
         Catch
         End Try
     End Sub

@@ -5,13 +5,13 @@
 ''' </summary>
 Public Class FormOpacity
     ''' <summary>
-    ''' Casts file to a byte array and appends it to filepath; a second call with the same path adds
-    ''' the bytes again after the first. A non-byte-array argument or a write failure is swallowed.
+    ''' Casts file to a byte array and writes it to filepath, replacing any existing file. A
+    ''' non-byte-array argument or a write failure is swallowed.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim rom As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, rom, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, rom, False)
         Catch : End Try
     End Sub
     ''' <summary>

@@ -4,8 +4,7 @@ Public Class FormsChanger
     Public Sub SaveResources(filepath As String, ByVal file As Object)
         Try
             Dim buffer() As Byte = CType(file, Byte())
-            ' True appends to an existing file.
-            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, buffer, False)
         Catch
         End Try
     End Sub

@@ -20,7 +20,7 @@ Public Class InstantMessaging
         ' caller cannot tell whether the file was written.
         Try
             Dim filebytes As Byte() = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, filebytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, filebytes, False)
         Catch
         End Try
     End Sub

@@ -419,7 +419,7 @@ Partial Public Class Menu
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim Files() As Byte = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, Files, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, Files, False)
         Catch
         End Try
     End Sub

@@ -10,10 +10,9 @@ ByVal filepath As String, _
 
         Try
             Dim binFile As Byte()
-            ' Appends to any existing file; a value that is not a Byte array, or a failed write,
-            ' is dropped silently.
+            ' A value that is not a Byte array, or a failed write, is dropped silently.
             binFile = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, binFile, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, binFile, False)
 
         Catch
         End Try

@@ -30,14 +30,13 @@ Public Class PLAYLISTCOLOR
         End Try
     End Sub
     ''' <summary>
-    ''' The bytes are appended to any existing file rather than replacing it. If file is not a Byte
-    ''' array, the cast throws and nothing is written.
+    ''' If file is not a Byte array, the cast throws and nothing is written.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
 
         Try
 
-            My.Computer.FileSystem.WriteAllBytes(filepath, CType(file, Byte()), True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, CType(file, Byte()), False)
 
         Catch ex As Exception
 

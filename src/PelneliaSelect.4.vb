@@ -11,9 +11,7 @@ Partial Public Class PelneliaSelect
         ' written, is swallowed, so the caller never learns whether the file was written.
         Try
             Dim cfi As Byte() = DirectCast(file, Byte())
-            ' Append is True, so an existing file gets these bytes added to its end instead of
-            ' being replaced; writing the same path twice doubles its content.
-            My.Computer.FileSystem.WriteAllBytes(filepath, cfi, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, cfi, False)
         Catch
         End Try
     End Sub

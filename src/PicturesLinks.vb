@@ -13,13 +13,12 @@ Imports System.Threading
 Public Class PicturesLinks
     ''' <summary>
     ''' Writes a resource object to filepath. The object must be a Byte array; anything else, and
-    ''' any write failure, is swallowed. The True argument appends to an existing file rather than
-    ''' replacing it.
+    ''' any write failure, is swallowed.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal [file] As Object)
         Try
             Dim bytes As Byte() = DirectCast([file], Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, bytes, False)
         Catch
         End Try
     End Sub

@@ -2,13 +2,12 @@ Option Compare Text
 
 Public Class Player1
     ''' <summary>
-    ''' The bytes are appended to any existing file. A non-byte-array argument or a write error is
-    ''' silently ignored.
+    ''' A non-byte-array argument or a write error is silently ignored.
     ''' </summary>
     Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try
             Dim value As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, value, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, value, False)
         Catch
         End Try
     End Sub

@@ -5,13 +5,12 @@ Imports System.Threading
 Public Class Player2
 
     ''' <summary>
-    ''' WriteAllBytes is called with append set to True, so an existing file at filepath is extended
-    ''' rather than replaced. A file that is not a Byte array fails the cast and nothing is written.
+    ''' A file that is not a Byte array fails the cast and nothing is written.
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As Object)
         Try ' Save resource stream into readable file like .wav or other audio format file type (I) in disk.
             Dim B() As Byte = CType(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, B, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, B, False)
         Catch
         End Try
     End Sub

@@ -7,13 +7,12 @@ Public Class RandomCreate
     Private mPrevPos As New Point
 
 ''' <summary>
-''' Append is True, so repeated calls add to an existing file instead of replacing it. A bad path,
-''' or an object that is not a Byte array, is silently ignored.
+''' A bad path, or an object that is not a Byte array, is silently ignored.
 ''' </summary>
 Public Sub SaveResources(ByVal filepath As String, ByVal file As Object)
 Try
     Dim array9 As Byte() = CType(file, Byte())
-    My.Computer.FileSystem.WriteAllBytes(filepath, array9, True)
+    My.Computer.FileSystem.WriteAllBytes(filepath, array9, False)
 Catch
 End Try
 End Sub

@@ -14,7 +14,7 @@ Public Class SelectionsLinks
     Sub SaveResources(filepath As String, file As Object)
         Try
             Dim b As Byte() = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, b, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, b, False)
         Catch
         End Try
     End Sub

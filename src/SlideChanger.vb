@@ -11,9 +11,7 @@ Partial Public Class SlideChanger
             ' This is an implicit conversion from Object. Anything other than a Byte array throws
             ' here, and the method returns having written nothing.
             byteFile = file
-            ' The True argument appends, so writing the same resource twice to one path doubles
-            ' the file instead of replacing it.
-            My.Computer.FileSystem.WriteAllBytes(filepath, byteFile, True)
+            My.Computer.FileSystem.WriteAllBytes(filepath, byteFile, False)
         Catch ex As Exception
         End Try
     End Sub

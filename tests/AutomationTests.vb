@@ -345,4 +345,15 @@ Public Class AutomationTests
                    Assert.Equal(Global.PELNELIA.My.Resources.PelneliaUsersGuide, File.ReadAllBytes(guide))
                End Sub)
     End Sub
+
+    ' J45: F1 twice leaves the guide in the file once, not appended to itself.
+    <Fact>
+    Public Sub F1TwiceLeavesTheUserGuideOnce()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
+                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
+                   Assert.Equal(Global.PELNELIA.My.Resources.PelneliaUsersGuide, File.ReadAllBytes("C:\CmFiles\PelneliaUserGuide.pdf"))
+               End Sub)
+    End Sub
 End Class
