@@ -97,11 +97,11 @@ Partial Public Class CPlayer
     Private Sub Timer332_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer332.Tick
         Try
             Timer332.Interval = 1
-            TrackBar1.Value = TrackBar1.Value - Timer332.Interval
+            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer332.Interval
 
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
 
-                If TrackBar1.Value <= 3 Then
+                If CreatePic15.TrackBar1.Value <= 3 Then
                     Timer33.Start()
                     Timer332.Stop()
                 End If
@@ -378,19 +378,18 @@ Partial Public Class CPlayer
             Timer341.Interval = 1
             ' Value is lowered by Interval, which is fixed at 1 above, so each tick subtracts
             ' exactly one. Going below the TrackBar minimum throws, and the Catch swallows it.
-            TrackBar1.Value = TrackBar1.Value - Timer341.Interval
+            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer341.Interval
 
-            ' The volume is read from CreatePic15's TrackBar1, not from this form's TrackBar1.
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             If My.Forms.Player1.Visible = True Then
-                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
+                My.Forms.Player1.MainTrackBar.Value = CreatePic15.TrackBar1.Value
                 ' The label shows one less than the bar; a value of 51 reads "50%".
                 My.Forms.Player1.LabelOpacity.Text = (My.Forms.Player1.MainTrackBar.Value - 1) & "%"
             End If
 
                 ' Start the next stage before stopping this one, so the chain always has a live
                 ' timer until the last player.
-                If TrackBar1.Value <= 0 Then
+                If CreatePic15.TrackBar1.Value <= 0 Then
                     Timer353.Start()
                 Timer341.Stop()
                 End If
@@ -569,15 +568,15 @@ Partial Public Class CPlayer
     Private Sub Timer349_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer349.Tick
         Try
             Timer349.Interval = 1
-            TrackBar1.Value = TrackBar1.Value - Timer349.Interval
+            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer349.Interval
 
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             If My.Forms.Player1.Visible = True Then
-                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
+                My.Forms.Player1.MainTrackBar.Value = CreatePic15.TrackBar1.Value
                 My.Forms.Player1.LabelOpacity.Text = (My.Forms.Player1.MainTrackBar.Value - 1) & "%"
             End If
 
-                If TrackBar1.Value <= 0 Then
+                If CreatePic15.TrackBar1.Value <= 0 Then
                     Timer361.Start()
                 Timer349.Stop()
                 End If

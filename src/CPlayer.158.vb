@@ -598,7 +598,7 @@ Partial Public Class CPlayer
     ''' Precedence after an error: repeat reloads the current item. Otherwise AutomaticDJ, then
     ''' random players, then random items, and finally the next item in list order.
     ''' </summary>
-    Private Sub cmplayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent)
+    Private Sub cmplayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         If RepeatCB1.Checked = True Then
             TCount.Text = ChordsDJList1.Items.Count
             ' The count is compared as text. Any non-zero count begins with a digit above "0", so

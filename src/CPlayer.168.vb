@@ -245,13 +245,11 @@ Partial Public Class CPlayer
             ' This relies on TrackBar1.Minimum being 0 or lower. Assigning a value below Minimum
             ' throws, the exception is swallowed, and the timer keeps ticking without reaching the
             ' check below.
-            TrackBar1.Value = TrackBar1.Value - Timer375.Interval
-            ' The player volume is read from CreatePic15.TrackBar1, not from the TrackBar1 lowered
-            ' on the line above.
+            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer375.Interval
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             ' Reaching zero hands over to Timer376, which waits VolumeSliderTime seconds before
             ' the main player is faded.
-            If TrackBar1.Value <= 0 Then
+            If CreatePic15.TrackBar1.Value <= 0 Then
                 Timer376.Start()
                 Timer375.Stop()
             End If

@@ -453,6 +453,44 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
+    Public Sub Player1FadesDownOnItsVisibleSliderInTheTwoPlayerChain()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   cp.TrackBar1.Value = 100
+                   slider.Value = 100
+                   cp.VolumeSlidTwoP.Checked = True
+                   Ui.Raise(Global.PELNELIA.My.MyProject.Forms.Scan.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Ui.Raise(cp.Timer360, "Tick")
+                   For i = 1 To 120 : Ui.Raise(cp.Timer349, "Tick") : Next
+                   Assert.Equal(0, slider.Value)
+                   Assert.Equal(0, cp.cmplayer1.settings.volume)
+                   Assert.False(cp.Timer349.Enabled)
+                   Assert.True(cp.Timer361.Enabled)
+                   Ui.Raise(cp.Timer361, "Tick")
+                   For i = 1 To 120 : Ui.Raise(cp.Timer33, "Tick") : Next
+                   cp.VolumeSlidTwoP.Checked = False
+                   Assert.Equal(100, slider.Value)
+                   Assert.Equal(100, cp.cmplayer1.settings.volume)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Player1MovesOnPastAMissingFile()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("miss-", 1)
+                   cp.RepeatCB1.Checked = False
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, New String() {Path.Combine(Ui.Scratch, "m", "gone.mp3"), t(0)})
+                   Click(cp.playselec1)
+                   Assert.Equal(1, cp.ChordsDJList1.SelectedIndex)
+                   Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Assert.True(Playing(cp.cmplayer1))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PlaylistWithWindowsLineEndsLoadsOnePathPerItem()
         Ui.Run(Sub()
                    Dim cp = Open()

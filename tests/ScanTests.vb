@@ -71,7 +71,7 @@ Public Class ScanTests
                    Ui.Raise(cp.Timer352, "Tick")
                    Ui.Raise(cp.Timer341, "Tick")
                    Ui.Raise(cp.Timer34, "Tick")
-                   Assert.True(cp.TrackBar1.Value < 100)
+                   Assert.True(Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1.Value < 100)
                    Assert.True(cp.TrackBar2.Value > 0)
                    Assert.Equal(cp.TrackBar2.Value, cp.cmplayer2.settings.volume)
 
