@@ -289,6 +289,7 @@ Partial Public Class Menu
                     CPlayer.WindowState = FormWindowState.Minimized
 
                     CPlayer.loadDifPlayersAndListsSizeSettings2()
+                    CPlayer.CollageAutomationII()
 
                 End If
 
@@ -614,6 +615,28 @@ Partial Public Class Menu
                 If chosen IsNot SelecMusicCol Then SelecMusicCol.CheckState = CheckState.Unchecked
                 If chosen IsNot RdomPresentations Then RdomPresentations.CheckState = CheckState.Unchecked
                 If chosen IsNot FilesCollage Then FilesCollage.CheckState = CheckState.Unchecked
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CollagePatterns_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollagePatterns.CheckedChanged
+        Try
+            ' Clears the other collage choices as the handler above does, then shows CPlayer and
+            ' runs its patterns collage, ScreenPic filling Screener.
+            If CollagePatterns.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+                CPlayer.Show()
+                CPlayer.collpatterns()
             End If
         Catch ex As Exception
         End Try

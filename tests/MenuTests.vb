@@ -33,6 +33,31 @@ Public Class MenuTests
         If Not CPlayer.Visible Then Ui.Raise(Menu.DoorUnlock, "Click")
     End Sub
 
+    ' Collage II's layout and the patterns collage hide CPlayer's players and lists, collapse its
+    ' player groups and check its picture selectors. Their states are kept here, with CPlayer
+    ' loaded and then hidden for the choice to show it; the action returned puts them back.
+    Private Shared Function KeepCPlayerLayout() As Action
+        OpenCPlayer()
+        Dim parts = {"cmplayer", "ChordsDJList", "PlayerGroup", "DjPicbox"}.SelectMany(Function(n) Enumerable.Range(1, 8).Select(Function(i) CPlayer.Controls.Find(n & i, True)(0))).Append(CPlayer.GlobalfunctionsPanel).ToArray()
+        Dim boxes = {"ActivarSelectores1", "ActivarSelectores2", "RandomPicMvmnts1", "RandomPicMvmnts2", "FrontSelecAll1", "FrontSelecAll2", "FrontPicTimActAll", "FrontPicTimActAll2",
+                     "ExternalSelecAll1", "ExternalSelecAll2", "ExternalPicSyncChk", "MainPicTimmingSel", "MainPicRandomChk"}.Concat(
+                    {"PicChngeSel", "FrontSelect", "FrontPicTimAct", "ExternPicSelect"}.SelectMany(Function(n) Enumerable.Range(1, 16).Select(Function(i) n & i))).SelectMany(Function(n) CPlayer.Controls.Find(n, True)).OfType(Of CheckBox)().ToArray()
+        Dim bounds = parts.Select(Function(c) c.Bounds).ToArray(), shown = parts.Select(Function(c) c.Visible).ToArray()
+        Dim states = boxes.Select(Function(b) b.CheckState).ToArray()
+        CPlayer.Hide()
+        Return Sub()
+                   ' Twice, as a select-all box clears the boxes it selects.
+                   For pass = 1 To 2
+                       For i = 0 To boxes.Length - 1 : boxes(i).CheckState = states(i) : Next
+                   Next
+                   For i = 0 To parts.Length - 1
+                       parts(i).Bounds = bounds(i)
+                       parts(i).Visible = shown(i)
+                   Next
+                   Menu.WindowState = FormWindowState.Normal
+               End Sub
+    End Function
+
     <Fact>
     Public Sub J1_AccessCMdiaShowsLoadScreenAndCPlayerAndLocksTheLayoutButtons()
         Ui.Run(Sub()
@@ -91,7 +116,7 @@ Public Class MenuTests
     <Fact>
     Public Sub J3_CollageIIShowsCPlayerWithTheSelectionsTimerRunning()
         Ui.Run(Sub()
-                   Menu.Show()
+                   Dim putBack = KeepCPlayerLayout()
                    Menu.SelectionsTiming.Checked = True
                    Menu.SelTimeInput.Text = "30"
                    Ui.Answer = DialogResult.Yes
@@ -103,6 +128,28 @@ Public Class MenuTests
                    Menu.Timer2.Stop()
                    Menu.CollageII.Checked = False
                    Menu.SelectionsTiming.Checked = False
+                   putBack()
+               End Sub)
+    End Sub
+
+    ' Collage II runs its own layout on CPlayer, which Collage I does not: players and lists
+    ' hidden, player groups collapsed, the front pictures all selected.
+    <Fact>
+    Public Sub CollageIIHidesCPlayersPlayersAndListsAndCollapsesItsPlayerGroups()
+        Ui.Run(Sub()
+                   Dim putBack = KeepCPlayerLayout()
+                   Ui.Answer = DialogResult.Yes
+                   Menu.CollageII.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.True(CPlayer.Visible)
+                   Assert.False(CPlayer.cmplayer1.Visible)
+                   Assert.False(CPlayer.ChordsDJList8.Visible)
+                   Assert.Equal(Size.Empty, CPlayer.PlayerGroup1.Size)
+                   Assert.Equal(Size.Empty, CPlayer.PlayerGroup8.Size)
+                   Assert.True(CPlayer.FrontSelecAll1.Checked)
+                   Menu.Timer2.Stop()
+                   Menu.CollageII.Checked = False
+                   putBack()
                End Sub)
     End Sub
 
@@ -142,6 +189,24 @@ Public Class MenuTests
                    Assert.False(Menu.CollageIII.Checked)
                    Assert.True(Menu.CollageI.Checked)
                    Menu.CollageI.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CollagePatternsClearsTheOtherChoicesAndFillsScreenerWithItsPicture()
+        Ui.Run(Sub()
+                   Dim putBack = KeepCPlayerLayout()
+                   Ui.Answer = DialogResult.No
+                   Menu.CollageI.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Menu.CollagePatterns.Checked = True
+                   Assert.False(Menu.CollageI.Checked)
+                   Assert.True(CPlayer.Visible)
+                   Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
+                   Assert.True(screener.ScreenPic.Visible)
+                   Assert.Equal(DockStyle.Fill, screener.ScreenPic.Dock)
+                   Menu.CollagePatterns.Checked = False
+                   putBack()
                End Sub)
     End Sub
 
