@@ -1118,4 +1118,44 @@ Partial Public Class Screener
     End Try
   End Sub
 
+  ' As CPlayer's DjPicbox1-8 on hover: CPlayer's "Enlarge / Reduce Screen's Extended Picture" boxes
+  ' grow or shrink by 5 the width or height of the picture whose number is in PicMonEnlrgSel.
+  Private Sub Pic_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pic1.MouseHover, _
+    Pic2.MouseHover, Pic3.MouseHover, Pic4.MouseHover, Pic5.MouseHover, Pic6.MouseHover, Pic7.MouseHover, Pic8.MouseHover
+    Try
+      Dim ExtPic As PictureBox = sender
+      Dim PicNo As Integer = ExtPic.Name.Substring(3)
+      If CPlayer.RszPicsMnFrmWth1.CheckState = CheckState.Checked Then
+        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+          MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
+          ExtPic.Width += 5
+        End If
+      End If
+      If CPlayer.RszPicsMnFrmRdWth2.CheckState = CheckState.Checked Then
+        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+          MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
+          ExtPic.Width -= 5
+        End If
+      End If
+      If CPlayer.RszPicsMnFrmEnlHht1.CheckState = CheckState.Checked Then
+        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+          MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
+          ExtPic.Height += 5
+        End If
+      End If
+      If CPlayer.RszPMnFrmRedHght2.CheckState = CheckState.Checked Then
+        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+          MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
+          ExtPic.Height -= 5
+        End If
+      End If
+    Catch ex As Exception
+
+    End Try
+  End Sub
+
 End Class

@@ -155,6 +155,34 @@ Public Class ScreenerTests
                End Sub)
     End Sub
 
+    ' CPlayer's "Enlarge / Reduce Screen's Extended Picture" boxes act on hover only on the picture
+    ' numbered in PicMonEnlrgSel; a number outside 1-8 is refused with a message.
+    <Fact>
+    Public Sub HoverResizesOnlyThePictureNumberedInCPlayer()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   FreshScreen()
+                   Screener.Pic2.Size = New Size(100, 80)
+                   Screener.Pic3.Size = New Size(100, 80)
+                   cp.RszPicsMnFrmWth1.Checked = True
+                   cp.PicMonEnlrgSel.Text = "3"
+                   Try
+                       Ui.Raise(Screener.Pic3, "MouseHover")
+                       Ui.Raise(Screener.Pic2, "MouseHover")
+                       Assert.Equal(New Size(105, 80), Screener.Pic3.Size)
+                       Assert.Equal(New Size(100, 80), Screener.Pic2.Size)
+                       cp.PicMonEnlrgSel.Text = "9"
+                       Ui.Shown.Clear()
+                       Ui.Raise(Screener.Pic3, "MouseHover")
+                       Assert.Contains(Ui.Shown, Function(s) s.Contains("Enter Picture Frame from: 1 - 8"))
+                       Assert.Equal(New Size(105, 80), Screener.Pic3.Size)
+                   Finally
+                       cp.RszPicsMnFrmWth1.Checked = False
+                       cp.PicMonEnlrgSel.Text = ""
+                   End Try
+               End Sub)
+    End Sub
+
     ' Repeat and random play exclude each other; removing all selections also turns random off.
     <Fact>
     Public Sub RepeatAndRandomExcludeEachOther()
