@@ -82,7 +82,7 @@ Partial Public Class CPlayer
                 ' Both conversions run before any change is made. A non-numeric entry throws here,
                 ' so the picture is not moved or shown and nothing is saved.
                 Dim PocX As Integer = CInt(FrontPicX1.Text)
-                Dim PocY As Integer = CInt(FrontPicH1.Text)
+                Dim PocY As Integer = CInt(FrontPicY1.Text)
                 DjPicbox1.Visible = True
                 DjPicbox1.Location = New Point(PocX, PocY)
                 ' The settings store the raw text, not the converted integers, and Save writes
@@ -98,7 +98,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk2.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX2.Text)
-                Dim PocY As Integer = CInt(FrontPicH2.Text)
+                Dim PocY As Integer = CInt(FrontPicY2.Text)
                 DjPicbox2.Visible = True
                 DjPicbox2.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX2 = FrontPicX2.Text
@@ -112,7 +112,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk3.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX3.Text)
-                Dim PocY As Integer = CInt(FrontPicH3.Text)
+                Dim PocY As Integer = CInt(FrontPicY3.Text)
                 DjPicbox3.Visible = True
                 DjPicbox3.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX3 = FrontPicX3.Text
@@ -126,7 +126,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk4.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX4.Text)
-                Dim PocY As Integer = CInt(FrontPicH4.Text)
+                Dim PocY As Integer = CInt(FrontPicY4.Text)
                 DjPicbox4.Visible = True
                 DjPicbox4.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX4 = FrontPicX4.Text
@@ -140,7 +140,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk5.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX5.Text)
-                Dim PocY As Integer = CInt(FrontPicH5.Text)
+                Dim PocY As Integer = CInt(FrontPicY5.Text)
                 DjPicbox5.Visible = True
                 DjPicbox5.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX5 = FrontPicX5.Text
@@ -154,7 +154,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk6.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX6.Text)
-                Dim PocY As Integer = CInt(FrontPicH6.Text)
+                Dim PocY As Integer = CInt(FrontPicY6.Text)
                 DjPicbox6.Visible = True
                 DjPicbox6.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX6 = FrontPicX6.Text
@@ -168,7 +168,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk7.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX7.Text)
-                Dim PocY As Integer = CInt(FrontPicH7.Text)
+                Dim PocY As Integer = CInt(FrontPicY7.Text)
                 DjPicbox7.Visible = True
                 DjPicbox7.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX7 = FrontPicX7.Text
@@ -182,7 +182,7 @@ Partial Public Class CPlayer
         Try
             If (FrontPicchk8.CheckState = CheckState.Checked) Then
                 Dim PocX As Integer = CInt(FrontPicX8.Text)
-                Dim PocY As Integer = CInt(FrontPicH8.Text)
+                Dim PocY As Integer = CInt(FrontPicY8.Text)
                 DjPicbox8.Visible = True
                 DjPicbox8.Location = New Point(PocX, PocY)
                 My.Settings.FrontPicX8 = FrontPicX8.Text

@@ -254,7 +254,7 @@ Partial Public Class CPlayer
                 My.Settings.Save()
                 SelectionsCollageChk.CheckState = System.Windows.Forms.CheckState.Unchecked
                 Me.ListBoxA.Items.Add(OpenFileDialog1.FileName)
-                Me.ListBoxA.SelectedIndex = "1"
+                Me.ListBoxA.SelectedIndex = Me.ListBoxA.Items.Count - 1
                 ' The path is also added to SoundAssignListBox, because that list, not
                 ' ListBoxA, is what the playlist save writes out.
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)

@@ -270,7 +270,7 @@ Partial Public Class CPlayer
             ' Any change to a slot clears the collage checkbox.
             SelectionsCollageChk.CheckState = CheckState.Unchecked
             ListBoxB.Items.Add(OpenFileDialog1.FileName)
-            ListBoxB.SelectedIndex = "1"
+            ListBoxB.SelectedIndex = ListBoxB.Items.Count - 1
             ' Text is set before the path is added on the next line, so it can only select an
             ' earlier entry with the same text.
             SoundAssignListBox.Text = OpenFileDialog1.FileName
@@ -411,7 +411,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel3 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxC.Items.Add(OpenFileDialog1.FileName)
-            ListBoxC.SelectedIndex = "1"
+            ListBoxC.SelectedIndex = ListBoxC.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -431,7 +431,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel4 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxD.Items.Add(OpenFileDialog1.FileName)
-            ListBoxD.SelectedIndex = "1"
+            ListBoxD.SelectedIndex = ListBoxD.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -451,7 +451,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel5 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxE.Items.Add(OpenFileDialog1.FileName)
-            ListBoxE.SelectedIndex = "1"
+            ListBoxE.SelectedIndex = ListBoxE.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -471,7 +471,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel6 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxF.Items.Add(OpenFileDialog1.FileName)
-            ListBoxF.SelectedIndex = "1"
+            ListBoxF.SelectedIndex = ListBoxF.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -491,7 +491,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel7 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxG.Items.Add(OpenFileDialog1.FileName)
-            ListBoxG.SelectedIndex = "1"
+            ListBoxG.SelectedIndex = ListBoxG.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -511,7 +511,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel8 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxH.Items.Add(OpenFileDialog1.FileName)
-            ListBoxH.SelectedIndex = "1"
+            ListBoxH.SelectedIndex = ListBoxH.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -531,7 +531,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel9 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxI.Items.Add(OpenFileDialog1.FileName)
-            ListBoxI.SelectedIndex = "1"
+            ListBoxI.SelectedIndex = ListBoxI.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -551,7 +551,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel10 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxJ.Items.Add(OpenFileDialog1.FileName)
-            ListBoxJ.SelectedIndex = "1"
+            ListBoxJ.SelectedIndex = ListBoxJ.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -571,7 +571,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel11 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxK.Items.Add(OpenFileDialog1.FileName)
-            ListBoxK.SelectedIndex = "1"
+            ListBoxK.SelectedIndex = ListBoxK.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -591,7 +591,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel12 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxL.Items.Add(OpenFileDialog1.FileName)
-            ListBoxL.SelectedIndex = "1"
+            ListBoxL.SelectedIndex = ListBoxL.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -611,7 +611,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel13 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxM.Items.Add(OpenFileDialog1.FileName)
-            ListBoxM.SelectedIndex = "1"
+            ListBoxM.SelectedIndex = ListBoxM.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
@@ -633,7 +633,7 @@ Partial Public Class CPlayer
             ' Each browse adds to this list without clearing it, unlike a drop, so repeated picks
             ' pile up entries here.
             ListBoxN.Items.Add(OpenFileDialog1.FileName)
-            ListBoxN.SelectedIndex = "1"
+            ListBoxN.SelectedIndex = ListBoxN.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")

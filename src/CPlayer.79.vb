@@ -31,7 +31,7 @@ Partial Public Class CPlayer
                 ' Add does not check for duplicates, so picking the same file twice lists it
                 ' twice.
                 ListBoxO.Items.Add(OpenFileDialog1.FileName)
-                ListBoxO.SelectedIndex = "1"
+                ListBoxO.SelectedIndex = ListBoxO.Items.Count - 1
                 ' Setting Text on a ListBox selects a matching item if one exists. Because the Add
                 ' comes after this line, a path picked for the first time finds nothing to select.
                 ' A path picked before selects its earlier entry.
@@ -60,7 +60,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel16 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxP.Items.Add(OpenFileDialog1.FileName)
-                ListBoxP.SelectedIndex = "1"
+                ListBoxP.SelectedIndex = ListBoxP.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -82,7 +82,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel17 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxQ.Items.Add(OpenFileDialog1.FileName)
-                ListBoxQ.SelectedIndex = "1"
+                ListBoxQ.SelectedIndex = ListBoxQ.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -104,7 +104,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel18 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxR.Items.Add(OpenFileDialog1.FileName)
-                ListBoxR.SelectedIndex = "1"
+                ListBoxR.SelectedIndex = ListBoxR.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -126,7 +126,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel19 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxS.Items.Add(OpenFileDialog1.FileName)
-                ListBoxS.SelectedIndex = "1"
+                ListBoxS.SelectedIndex = ListBoxS.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -148,7 +148,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel20 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxT.Items.Add(OpenFileDialog1.FileName)
-                ListBoxT.SelectedIndex = "1"
+                ListBoxT.SelectedIndex = ListBoxT.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -170,7 +170,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel21 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxU.Items.Add(OpenFileDialog1.FileName)
-                ListBoxU.SelectedIndex = "1"
+                ListBoxU.SelectedIndex = ListBoxU.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -192,7 +192,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel22 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxV.Items.Add(OpenFileDialog1.FileName)
-                ListBoxV.SelectedIndex = "1"
+                ListBoxV.SelectedIndex = ListBoxV.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -214,7 +214,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel23 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxW.Items.Add(OpenFileDialog1.FileName)
-                ListBoxW.SelectedIndex = "1"
+                ListBoxW.SelectedIndex = ListBoxW.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -236,7 +236,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel24 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxX.Items.Add(OpenFileDialog1.FileName)
-                ListBoxX.SelectedIndex = "1"
+                ListBoxX.SelectedIndex = ListBoxX.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -258,7 +258,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel25 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxY.Items.Add(OpenFileDialog1.FileName)
-                ListBoxY.SelectedIndex = "1"
+                ListBoxY.SelectedIndex = ListBoxY.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -281,7 +281,7 @@ Partial Public Class CPlayer
                 My.Settings.soundsel26 = OpenFileDialog1.FileName
                 My.Settings.Save()
                 ListBoxZ.Items.Add(OpenFileDialog1.FileName)
-                ListBoxZ.SelectedIndex = "1"
+                ListBoxZ.SelectedIndex = ListBoxZ.Items.Count - 1
                 SoundAssignListBox.Text = OpenFileDialog1.FileName
                 SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
                 MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")

@@ -297,6 +297,28 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' J40: the first sound picked for a letter through its browse button reaches the
+    ' assignment list and the saved list.
+    <Fact>
+    Public Sub FirstSoundPickedForALetterIsAssignedAndSaved()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim song = Ui.MakeFile("j40b/a.mp3")
+                   cp.ListBoxA.Items.Clear()
+                   cp.SoundAssignListBox.Items.Clear()
+                   Ui.Shown.Clear()
+                   Ui.Files.Enqueue(song)
+                   Ui.Raise(cp.listboxbtnA, "Click")
+                   Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.ListBoxA))
+                   Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.SoundAssignListBox))
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Saved."))
+                   Dim list = Path.Combine(Ui.Scratch, "j40b", "sounds.txt")
+                   cp.SaveFileDialog18.FileName = list
+                   Ui.Raise(cp.SaveFileDialog18, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New String() {song}, File.ReadAllLines(list))
+               End Sub)
+    End Sub
+
     ' J42: a programmed picture runs its text action on double-click (code 9: the running
     ' selection into caption 1).
     <Fact>

@@ -256,6 +256,21 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' A front picture goes to the typed X and Y, not to its height box.
+    <Fact>
+    Public Sub FrontPictureLandsAtTheTypedPosition()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.FrontPicchk2.Checked = True
+                   cp.FrontPicX2.Text = "40"
+                   cp.FrontPicY2.Text = "60"
+                   cp.FrontPicH2.Text = "90"
+                   Ui.Raise(cp.FrntPicLocSv2, "Click")
+                   Assert.Equal(New System.Drawing.Point(40, 60), cp.DjPicbox2.Location)
+                   Assert.Equal("60", Global.PELNELIA.My.MySettings.Default.FrontPicY2)
+               End Sub)
+    End Sub
+
     ' J32: movies dropped on the flash list are counted and one is removed again.
     <Fact>
     Public Sub FlashListTakesDroppedMoviesAndRemovesOne()
