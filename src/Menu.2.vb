@@ -599,7 +599,8 @@ Partial Public Class Menu
 
     Private Sub CollageIII_CheckedChanged(ByVal sender As System.Object, _
                 ByVal e As System.EventArgs) Handles CollageIII.CheckedChanged, YouCreateCol.CheckedChanged, _
-                SelecMusicCol.CheckedChanged, RdomPresentations.CheckedChanged, FilesCollage.CheckedChanged
+                SelecMusicCol.CheckedChanged, RdomPresentations.CheckedChanged, FilesCollage.CheckedChanged, _
+                CollagePatterns.CheckedChanged
         Try
             ' These boxes belong to the collage choices that the handlers above clear, so checking
             ' one clears the others in turn and only one choice stays checked.
@@ -615,28 +616,12 @@ Partial Public Class Menu
                 If chosen IsNot SelecMusicCol Then SelecMusicCol.CheckState = CheckState.Unchecked
                 If chosen IsNot RdomPresentations Then RdomPresentations.CheckState = CheckState.Unchecked
                 If chosen IsNot FilesCollage Then FilesCollage.CheckState = CheckState.Unchecked
-            End If
-        Catch ex As Exception
-        End Try
-    End Sub
-
-    Private Sub CollagePatterns_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollagePatterns.CheckedChanged
-        Try
-            ' Clears the other collage choices as the handler above does, then shows CPlayer and
-            ' runs its patterns collage, ScreenPic filling Screener.
-            If CollagePatterns.CheckState = CheckState.Checked Then
-                CollageI.CheckState = CheckState.Unchecked
-                CollageII.CheckState = CheckState.Unchecked
-                CollageWtext.CheckState = CheckState.Unchecked
-                CollageWVideo.CheckState = CheckState.Unchecked
-                CollageWweb.CheckState = CheckState.Unchecked
-                CollageIII.CheckState = CheckState.Unchecked
-                YouCreateCol.CheckState = CheckState.Unchecked
-                SelecMusicCol.CheckState = CheckState.Unchecked
-                RdomPresentations.CheckState = CheckState.Unchecked
-                FilesCollage.CheckState = CheckState.Unchecked
-                CPlayer.Show()
-                CPlayer.collpatterns()
+                If chosen IsNot CollagePatterns Then CollagePatterns.CheckState = CheckState.Unchecked
+                ' Collage Patterns shows CPlayer and runs its patterns collage, ScreenPic filling Screener.
+                If chosen Is CollagePatterns Then
+                    CPlayer.Show()
+                    CPlayer.collpatterns()
+                End If
             End If
         Catch ex As Exception
         End Try
