@@ -356,7 +356,8 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J45: F1 writes the user guide to C:\CmFiles and tries to open it (no viewer here).
+    ' J45: F1 writes the user guide to C:\CmFiles and tries to open it (no viewer here); a
+    ' second F1 writes it over, so the file holds the guide once.
     <Fact>
     Public Sub F1WritesTheUserGuide()
         Ui.Run(Sub()
@@ -364,18 +365,8 @@ Public Class AutomationTests
                    Dim guide = "C:\CmFiles\PelneliaUserGuide.pdf"
                    If File.Exists(guide) Then File.Delete(guide)
                    Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
+                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
                    Assert.Equal(Global.PELNELIA.My.Resources.PelneliaUsersGuide, File.ReadAllBytes(guide))
-               End Sub)
-    End Sub
-
-    ' J45: F1 twice leaves the guide in the file once, not appended to itself.
-    <Fact>
-    Public Sub F1TwiceLeavesTheUserGuideOnce()
-        Ui.Run(Sub()
-                   Dim cp = CPlayerStart.Open()
-                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
-                   Ui.Raise(cp, "KeyDown", New KeyEventArgs(Keys.F1))
-                   Assert.Equal(Global.PELNELIA.My.Resources.PelneliaUsersGuide, File.ReadAllBytes("C:\CmFiles\PelneliaUserGuide.pdf"))
                End Sub)
     End Sub
 End Class

@@ -125,23 +125,8 @@ Public Class MenuTests
                    Assert.True(CPlayer.Visible)
                    Assert.True(Menu.Timer2.Enabled)
                    Assert.False(Menu.eightplayers1.Enabled)
-                   Menu.Timer2.Stop()
-                   Menu.CollageII.Checked = False
-                   Menu.SelectionsTiming.Checked = False
-                   putBack()
-               End Sub)
-    End Sub
-
-    ' Collage II runs its own layout on CPlayer, which Collage I does not: players and lists
-    ' hidden, player groups collapsed, the front pictures all selected.
-    <Fact>
-    Public Sub CollageIIHidesCPlayersPlayersAndListsAndCollapsesItsPlayerGroups()
-        Ui.Run(Sub()
-                   Dim putBack = KeepCPlayerLayout()
-                   Ui.Answer = DialogResult.Yes
-                   Menu.CollageII.Checked = True
-                   Ui.Answer = DialogResult.OK
-                   Assert.True(CPlayer.Visible)
+                   ' Collage II's own layout, which Collage I does not run: players and lists hidden,
+                   ' player groups collapsed, the front pictures all selected.
                    Assert.False(CPlayer.cmplayer1.Visible)
                    Assert.False(CPlayer.ChordsDJList8.Visible)
                    Assert.Equal(Size.Empty, CPlayer.PlayerGroup1.Size)
@@ -149,6 +134,7 @@ Public Class MenuTests
                    Assert.True(CPlayer.FrontSelecAll1.Checked)
                    Menu.Timer2.Stop()
                    Menu.CollageII.Checked = False
+                   Menu.SelectionsTiming.Checked = False
                    putBack()
                End Sub)
     End Sub
