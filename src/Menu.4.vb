@@ -272,9 +272,9 @@ Partial Public Class Menu
                 ' URL was already cleared above, so the deck is left stopped. With only one item,
                 ' nothing is loaded.
                 CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex + 1
-                ' Volume is taken from TrackBar1 before the URL is assigned, so the new track uses
-                ' the slider's level.
-                CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+                ' Volume is taken from player 1's slider on OPTIONS MENU I (CreatePic15.TrackBar1)
+                ' before the URL is assigned, so the new track uses the slider's level.
+                CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                 CPlayer.cmplayer1.URL = CPlayer.ChordsDJList1.SelectedItem
                 CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                 ' SelectedIndex is zero-based; the label shows the one-based position, so index 2
@@ -308,9 +308,10 @@ Partial Public Class Menu
                 CPlayer.player1()
                 CPlayer.cmplayer1.Visible = True
 
-                ' Timer33 is started only while TrackBar1 is off 100. The same timer is started by
+                ' Timer33 fades player 1 up on its slider on OPTIONS MENU I (CreatePic15.TrackBar1)
+                ' and is started only while that slider is off 100. The same timer is started by
                 ' SwitchToP1_Click.
-                If CPlayer.TrackBar1.Value <> 100 Then
+                If CreatePic15.TrackBar1.Value <> 100 Then
 
                     CPlayer.Timer33.Start()
 
@@ -455,7 +456,8 @@ Partial Public Class Menu
             ' At the first item this sets the index to -1. That clears the selection instead of
             ' wrapping, so SelectedItem is Nothing and indexingNum1 shows 0.
             CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
-            CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+            ' The new track takes player 1's slider on OPTIONS MENU I (CreatePic15.TrackBar1).
+            CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             CPlayer.cmplayer1.URL = CPlayer.ChordsDJList1.SelectedItem
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
             CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1

@@ -321,8 +321,9 @@ Partial Public Class PlayerControl
         Try
             ' At index 0 this sets -1, which clears the selection.
             CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
-            ' The volume is set before the URL, so the new track starts at the slider's level.
-            CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+            ' The volume is set before the URL, so the new track starts at the level of player 1's
+            ' slider on OPTIONS MENU I (CreatePic15.TrackBar1).
+            CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             CPlayer.cmplayer1.URL = (CPlayer.ChordsDJList1.SelectedItem)
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
             ' SelectedIndex is 0-based and the label shows the 1-based position. For example,
@@ -393,7 +394,8 @@ Partial Public Class PlayerControl
                     ' leaves the current track, URL and labels unchanged.
                     CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex + 1
 
-                    CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+                    ' Player 1's slider on OPTIONS MENU I sets the new track's volume.
+                    CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                     CPlayer.cmplayer1.URL = (CPlayer.ChordsDJList1.SelectedItem)
                     CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList1.SelectedItem
                     CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1

@@ -69,7 +69,7 @@ Partial Public Class Scan
             CPlayer.Timer40.Stop()
 
 
-            If CPlayer.ViewReprod1.CheckState = CheckState.Checked AndAlso CPlayer.TrackBar1.Value > 0 Then
+            If CPlayer.ViewReprod1.CheckState = CheckState.Checked AndAlso CreatePic15.TrackBar1.Value > 0 Then
 
             End If
 
@@ -127,9 +127,10 @@ Partial Public Class Scan
 
             If CPlayer.VolumeSliderActv.CheckState = CheckState.Checked Then
 
-                ' The two halves differ only in Timer33, which starts when TrackBar1 is below 100.
-                ' The group handling is the same in both.
-                If CPlayer.TrackBar1.Value = 100 Then
+                ' The two halves differ only in Timer33, which starts when player 1's slider on
+                ' OPTIONS MENU I (CreatePic15.TrackBar1) is off 100 and fades it up. The group
+                ' handling is the same in both.
+                If CreatePic15.TrackBar1.Value = 100 Then
 
                     If CPlayer.VolumeSlidTwoP.CheckState = CheckState.Checked Then
 
@@ -191,7 +192,7 @@ Partial Public Class Scan
 
                 Else
 
-                    If CPlayer.TrackBar1.Value <> 100 Then
+                    If CreatePic15.TrackBar1.Value <> 100 Then
 
                         CPlayer.Timer33.Start()
                     End If

@@ -224,12 +224,27 @@ Public Class MenuTests
                    Dim one = Ui.MakeFile("one.mp3"), two = Ui.MakeFile("two.mp3")
                    CPlayer.ChordsDJList1.Items.AddRange({one, two})
                    CPlayer.ChordsDJList1.SelectedIndex = 0
+                   ' Player 1's slider is the one on OPTIONS MENU I; at 100 Play starts no fade-up.
+                   Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   slider.Value = 100
+                   CPlayer.Timer33.Stop()
                    Menu.Unpause.Enabled = True
                    Ui.Raise(Menu.playselec, "Click")
                    Assert.True(CPlayer.Visible)
                    Assert.Equal(one, CPlayer.cmplayer1.URL)
-                   Ui.Raise(Menu.fowardselec1, "Click")
-                   Assert.Equal(two, CPlayer.cmplayer1.URL)
+                   Assert.False(CPlayer.Timer33.Enabled)
+                   ' Skipping forward and back keeps player 1 at its slider's level.
+                   slider.Value = 60
+                   Try
+                       Ui.Raise(Menu.fowardselec1, "Click")
+                       Assert.Equal(two, CPlayer.cmplayer1.URL)
+                       Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
+                       Ui.Raise(Menu.backselec1, "Click")
+                       Assert.Equal(one, CPlayer.cmplayer1.URL)
+                       Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
+                   Finally
+                       slider.Value = 100
+                   End Try
                    Ui.Raise(Menu.Unpause, "Click")
                    Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, CPlayer.cmplayer1.playState)
                    Ui.Raise(Menu.playselec, "Click")

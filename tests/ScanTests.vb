@@ -64,9 +64,11 @@ Public Class ScanTests
                    cp.VolumeSlidTwoP.Checked = False
                    cp.VolumeSlidMainP.Checked = False
                    cp.VolumeSlidEightP.Checked = True
-                   cp.TrackBar1.Value = 100
+                   ' Player 1's slider on OPTIONS MENU I at 100: no fade-up (Timer33) is started.
+                   Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1.Value = 100
                    Ui.Raise(f.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                    Assert.True(cp.Timer352.Enabled)
+                   Assert.False(cp.Timer33.Enabled)
                    Assert.False(f.ScanBtn.Visible)
                    Ui.Raise(cp.Timer352, "Tick")
                    Ui.Raise(cp.Timer341, "Tick")
