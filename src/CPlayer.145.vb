@@ -633,7 +633,7 @@ Partial Public Class CPlayer
 
                 ' If player 1 is already silent, Timer33 is started straight away instead of
                 ' waiting for a fade.
-                If TrackBar1.Value <= 0 Then
+                If CreatePic15.TrackBar1.Value <= 0 Then
                     Timer33.Start()
                 End If
 
@@ -700,7 +700,7 @@ Partial Public Class CPlayer
                 My.Forms.Menu.EightPScanActv.CheckState = CheckState.Checked
 
 
-                If TrackBar1.Value <= 0 Then
+                If CreatePic15.TrackBar1.Value <= 0 Then
                     Timer33.Start()
                 End If
 

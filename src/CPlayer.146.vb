@@ -112,7 +112,7 @@ Partial Public Class CPlayer
 				Me.VolumeSlidTwoP.CheckState = CheckState.Unchecked
 				Me.VolumeSlidEightP.CheckState = CheckState.Unchecked
 				My.Forms.Menu.MainPScanActv.CheckState = CheckState.Checked
-				If TrackBar1.Value <= 0 Then
+				If CreatePic15.TrackBar1.Value <= 0 Then
 					Timer33.Start()
 				End If
 			Else

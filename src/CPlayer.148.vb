@@ -388,7 +388,7 @@ Partial Public Class CPlayer
     Private Sub PictureSzMode1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumePlayersOn.Click
         Try
             If ViewReprod1.CheckState = CheckState.Checked Then
-                If TrackBar1.Value < 100 Then
+                If CreatePic15.TrackBar1.Value < 100 Then
                     Timer33.Start()
                 End If
             End If
@@ -445,7 +445,7 @@ Partial Public Class CPlayer
     Private Sub PictureSzMode2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumePlayersOff.Click
         Try
             If ViewReprod1.CheckState = CheckState.Checked Then
-                If TrackBar1.Value > 0 Then
+                If CreatePic15.TrackBar1.Value > 0 Then
                     ' Player 1 takes its value from CreatePic15's slider, while players 2 to 8 use
                     ' the sliders on this form.
                     cmplayer1.settings.volume = CreatePic15.TrackBar1.Value

@@ -257,7 +257,7 @@ Partial Public Class CPlayer
                 playerbounce1.Enabled = False
                 ' The player volume is only set and Timer25 only started when the slider is above
                 ' zero. At zero both steps are skipped.
-                If TrackBar1.Value > 0 Then
+                If CreatePic15.TrackBar1.Value > 0 Then
                     cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                     Timer25.Start()
                 End If

@@ -152,9 +152,9 @@ Partial Public Class CPlayer
                             player1()
                             cmplayer1.Visible = True
                             Unpause1.Enabled = True
-                            ' TrackBar1 is set to 100, but the volume below is read from
-                            ' CreatePic15.TrackBar1.
-                            TrackBar1.Value = 100
+                            ' Player 1's slider, CreatePic15.TrackBar1, goes back to 100 and the
+                            ' volume follows it.
+                            CreatePic15.TrackBar1.Value = 100
                             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                             Timer33.Start()
                         End If

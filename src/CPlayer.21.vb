@@ -165,8 +165,9 @@ Partial Public Class CPlayer
           player1()
           My.Forms.Menu.Unpause.Enabled = True
           cmplayer1.Visible = True
-          ' Timer33 is started only when TrackBar1 is not already at 100.
-          If TrackBar1.Value <> 100 Then
+          ' Timer33 is started only when player 1's slider, CreatePic15.TrackBar1, is not already
+          ' at 100.
+          If CreatePic15.TrackBar1.Value <> 100 Then
             Timer33.Start()
           End If
           fadeOutActionChk.CheckState = CheckState.Checked

@@ -210,10 +210,10 @@ Partial Public Class CPlayer
         ' played.
         Timer1.Enabled = True
         Timer7.Enabled = True
-        ' Auto volume moves this form's slider to 100. The volume actually sent to the player
-        ' comes from CreatePic15.TrackBar1 in every path below.
+        ' Auto volume puts player 1's slider, CreatePic15.TrackBar1, back to 100. The volume sent
+        ' to the player is read from that slider here and in every path below.
         If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
-            Me.TrackBar1.Value() = 100
+            CreatePic15.TrackBar1.Value = 100
             Me.cmplayer1.settings.volume = (CreatePic15.TrackBar1.Value)
         End If
 

@@ -214,7 +214,7 @@ Partial Public Class CPlayer
 
                     If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
 
-                        TrackBar1.Value = 100
+                        CreatePic15.TrackBar1.Value = 100
                         Me.cmplayer1.settings.volume =
                             CreatePic15.TrackBar1.Value
                     End If
@@ -238,7 +238,7 @@ Partial Public Class CPlayer
 
                     If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
 
-                        TrackBar1.Value = 100
+                        CreatePic15.TrackBar1.Value = 100
                         Me.cmplayer1.settings.volume =
                             CreatePic15.TrackBar1.Value
                     End If
@@ -271,7 +271,7 @@ Partial Public Class CPlayer
 
                         If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
 
-                            TrackBar1.Value = 100
+                            CreatePic15.TrackBar1.Value = 100
                             Me.cmplayer1.settings.volume =
                                 CreatePic15.TrackBar1.Value
                         End If
@@ -295,7 +295,7 @@ Partial Public Class CPlayer
 
                         If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
 
-                            TrackBar1.Value = 100
+                            CreatePic15.TrackBar1.Value = 100
                             Me.cmplayer1.settings.volume =
                                 CreatePic15.TrackBar1.Value
                         End If

@@ -475,6 +475,47 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' VolumePlayersOff and VolumePlayersOn test player 1's level on its slider, CreatePic15's
+    ' TrackBar1 (CPlayer's own TrackBar1 is hidden and stays 0). Only the timers that the click
+    ' started are ticked.
+    <Fact>
+    Public Sub VolumePlayersOffFadesPlayer1WithTheOthersAndOnBringsItBack()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   Dim ticks = Sub(timers As Timer())
+                                   For i = 1 To 150
+                                       For Each t In timers
+                                           If t.Enabled Then Ui.Raise(t, "Tick")
+                                       Next
+                                   Next
+                               End Sub
+                   cp.ViewReprod1.Checked = True
+                   cp.ViewReprod2.Checked = True
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList2.Items.Clear()
+                   Drop(cp.ChordsDJList1, Tracks("vol1-", 1))
+                   Drop(cp.ChordsDJList2, Tracks("vol2-", 1))
+                   Click(cp.playselec1)
+                   Ui.Raise(cp.playselec2, "Click")
+                   Assert.True(Playing(cp.cmplayer1) AndAlso Playing(cp.cmplayer2))
+                   slider.Value = 100
+                   cp.TrackBar2.Value = 100
+
+                   Ui.Raise(cp.VolumePlayersOff, "Click")
+                   ticks({cp.Timer25, cp.Timer26})
+                   Assert.Equal(0, cp.TrackBar2.Value)
+                   Assert.Equal(0, slider.Value)
+                   Assert.Equal(0, cp.cmplayer1.settings.volume)
+
+                   Ui.Raise(cp.VolumePlayersOn, "Click")
+                   ticks({cp.Timer33, cp.Timer34})
+                   Assert.Equal(100, cp.TrackBar2.Value)
+                   Assert.Equal(100, slider.Value)
+                   Assert.Equal(100, cp.cmplayer1.settings.volume)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Player1MovesOnPastAMissingFile()
         Ui.Run(Sub()
