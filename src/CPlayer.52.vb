@@ -424,14 +424,14 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' There is no Handles clause, so this runs only if attached with AddHandler. The volume comes
     ''' from the TrackBar1 on My.Forms.CreatePic15, whose default instance is created on first
-    ''' access. The mirroring below copies this form's own TrackBar1 instead.
+    ''' access, and the detached Player1 window mirrors that same slider.
     ''' </summary>
     Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Me.cmplayer1.settings.volume = My.Forms.CreatePic15.TrackBar1.Value
             If My.Forms.Player1.Visible = True Then
-                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
-                My.Forms.Player1.LabelOpacity.Text = TrackBar1.Value & "%"
+                My.Forms.Player1.MainTrackBar.Value = My.Forms.CreatePic15.TrackBar1.Value
+                My.Forms.Player1.LabelOpacity.Text = My.Forms.CreatePic15.TrackBar1.Value & "%"
             End If
         Catch
         End Try

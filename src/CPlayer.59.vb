@@ -550,7 +550,7 @@ Partial Public Class CPlayer
             ' The player volume follows the track bar value, so the bar's range bounds the volume.
             cmplayer1.settings.volume = (CreatePic15.TrackBar1.Value)
             If My.Forms.Player1.Visible = True Then
-                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value()
+                My.Forms.Player1.MainTrackBar.Value = CreatePic15.TrackBar1.Value
                 ' The label shows one less than the bar value, so a value of 50 reads "49%".
                 My.Forms.Player1.LabelOpacity.Text = My.Forms.Player1.MainTrackBar.Value - 1 & "%"
 

@@ -567,7 +567,7 @@ Partial Public Class CPlayer
             ' The detached player form is updated only while it is shown, so a hidden form keeps
             ' its old trackbar position until the next tick after it reappears.
             If My.Forms.Player1.Visible = True Then
-                My.Forms.Player1.MainTrackBar.Value = TrackBar1.Value
+                My.Forms.Player1.MainTrackBar.Value = CreatePic15.TrackBar1.Value
                 ' The label shows the value plus one. A value of 99 shows "100%", and 0 shows
                 ' "1%".
                 My.Forms.Player1.LabelOpacity.Text = CType(My.Forms.Player1.MainTrackBar.Value + 1, String) + "%"

@@ -22,9 +22,10 @@ Public Class Player1
     Private Sub MainTrackBar_Scroll(ByVal sender As Object, ByVal e As EventArgs) Handles MainTrackBar.Scroll
         Try
             ' The TrackBar's Maximum is 100, which matches the player's 0–100 volume scale.
-            ' CPlayer.TrackBar1 is kept in step so both panels show the same level.
+            ' Player 1's slider on OPTIONS MENU I (CreatePic15.TrackBar1) is kept in step, as the
+            ' level that CPlayer's play and fade paths read, so both show the same level.
             CPlayer.cmplayer1.settings.volume = MainTrackBar.Value
-            CPlayer.TrackBar1.Value = MainTrackBar.Value
+            My.Forms.CreatePic15.TrackBar1.Value = MainTrackBar.Value
             LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch ex As Exception
 
@@ -193,9 +194,8 @@ Public Class Player1
                 System.Threading.Thread.Sleep(25)
             Next
             CPlayer.matchPlayersIcons()
-            ' The volume is read from CPlayer, so the panel opens at the main player's current
-            ' level.
-            MainTrackBar.Value = CPlayer.TrackBar1.Value
+            ' The panel opens at player 1's current level, its slider on OPTIONS MENU I.
+            MainTrackBar.Value = My.Forms.CreatePic15.TrackBar1.Value
             LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch ex As Exception
         End Try
@@ -227,7 +227,7 @@ Public Class Player1
             End If
             ' From index 0 this sets -1, which clears the selection before player1 is called.
             CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
-            CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+            CPlayer.cmplayer1.settings.volume = My.Forms.CreatePic15.TrackBar1.Value
             CPlayer.player1()
             CPlayer.cmplayer1.Visible = True
             My.Forms.Menu.Unpause.Enabled = True
@@ -262,7 +262,7 @@ Public Class Player1
             If CPlayer.ChordsDJList1.Items.Count > 1 Then
                 Try
                     CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex + 1
-                    CPlayer.cmplayer1.settings.volume = CPlayer.TrackBar1.Value
+                    CPlayer.cmplayer1.settings.volume = My.Forms.CreatePic15.TrackBar1.Value
                     CPlayer.player1()
                     CPlayer.cmplayer1.Visible = True
                     My.Forms.Menu.Unpause.Enabled = True

@@ -251,11 +251,23 @@ Public Class PlayersTests
                    Dim t = Tracks("j19-", 2)
                    cp.ChordsDJList1.Items.Clear()
                    Drop(cp.ChordsDJList1, t)
+                   ' Player 1's level is OPTIONS MENU I's slider (CreatePic15.TrackBar1), not
+                   ' CPlayer's hidden TrackBar1: the window opens at it, plays at it and moves it.
+                   Dim level = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   level.Value = 37
                    Ui.Raise(cp.LoadPlayerAplc1, "Click")
                    Dim p1 = Global.PELNELIA.My.MyProject.Forms.Player1
                    Assert.True(p1.Visible)
+                   Assert.Equal(37, p1.MainTrackBar.Value)
+                   Assert.Equal("37%", p1.LabelOpacity.Text)
                    Ui.Raise(p1.MainPlay, "Click")
                    Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Assert.Equal(37, cp.cmplayer1.settings.volume)
+                   p1.MainTrackBar.Value = 64
+                   Ui.Raise(p1.MainTrackBar, "Scroll")
+                   Assert.Equal(64, level.Value)
+                   Assert.Equal(64, cp.cmplayer1.settings.volume)
+                   level.Value = 100
                    Ui.Raise(p1.MainPause, "Click")
                    Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, cp.cmplayer1.playState)
                    Ui.Raise(cp.ClosePlayerAppl1, "Click")
