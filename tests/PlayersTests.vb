@@ -251,11 +251,23 @@ Public Class PlayersTests
                    Dim t = Tracks("j19-", 2)
                    cp.ChordsDJList1.Items.Clear()
                    Drop(cp.ChordsDJList1, t)
+                   ' Player 1's level is OPTIONS MENU I's slider (CreatePic15.TrackBar1), not
+                   ' CPlayer's hidden TrackBar1: the window opens at it, plays at it and moves it.
+                   Dim level = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   level.Value = 37
                    Ui.Raise(cp.LoadPlayerAplc1, "Click")
                    Dim p1 = Global.PELNELIA.My.MyProject.Forms.Player1
                    Assert.True(p1.Visible)
+                   Assert.Equal(37, p1.MainTrackBar.Value)
+                   Assert.Equal("37%", p1.LabelOpacity.Text)
                    Ui.Raise(p1.MainPlay, "Click")
                    Assert.Equal(t(0), cp.cmplayer1.URL)
+                   Assert.Equal(37, cp.cmplayer1.settings.volume)
+                   p1.MainTrackBar.Value = 64
+                   Ui.Raise(p1.MainTrackBar, "Scroll")
+                   Assert.Equal(64, level.Value)
+                   Assert.Equal(64, cp.cmplayer1.settings.volume)
+                   level.Value = 100
                    Ui.Raise(p1.MainPause, "Click")
                    Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, cp.cmplayer1.playState)
                    Ui.Raise(cp.ClosePlayerAppl1, "Click")
@@ -470,6 +482,47 @@ Public Class PlayersTests
                    Ui.Raise(cp.Timer361, "Tick")
                    For i = 1 To 120 : Ui.Raise(cp.Timer33, "Tick") : Next
                    cp.VolumeSlidTwoP.Checked = False
+                   Assert.Equal(100, slider.Value)
+                   Assert.Equal(100, cp.cmplayer1.settings.volume)
+               End Sub)
+    End Sub
+
+    ' VolumePlayersOff and VolumePlayersOn test player 1's level on its slider, CreatePic15's
+    ' TrackBar1 (CPlayer's own TrackBar1 is hidden and stays 0). Only the timers that the click
+    ' started are ticked.
+    <Fact>
+    Public Sub VolumePlayersOffFadesPlayer1WithTheOthersAndOnBringsItBack()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   Dim ticks = Sub(timers As Timer())
+                                   For i = 1 To 150
+                                       For Each t In timers
+                                           If t.Enabled Then Ui.Raise(t, "Tick")
+                                       Next
+                                   Next
+                               End Sub
+                   cp.ViewReprod1.Checked = True
+                   cp.ViewReprod2.Checked = True
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList2.Items.Clear()
+                   Drop(cp.ChordsDJList1, Tracks("vol1-", 1))
+                   Drop(cp.ChordsDJList2, Tracks("vol2-", 1))
+                   Click(cp.playselec1)
+                   Ui.Raise(cp.playselec2, "Click")
+                   Assert.True(Playing(cp.cmplayer1) AndAlso Playing(cp.cmplayer2))
+                   slider.Value = 100
+                   cp.TrackBar2.Value = 100
+
+                   Ui.Raise(cp.VolumePlayersOff, "Click")
+                   ticks({cp.Timer25, cp.Timer26})
+                   Assert.Equal(0, cp.TrackBar2.Value)
+                   Assert.Equal(0, slider.Value)
+                   Assert.Equal(0, cp.cmplayer1.settings.volume)
+
+                   Ui.Raise(cp.VolumePlayersOn, "Click")
+                   ticks({cp.Timer33, cp.Timer34})
+                   Assert.Equal(100, cp.TrackBar2.Value)
                    Assert.Equal(100, slider.Value)
                    Assert.Equal(100, cp.cmplayer1.settings.volume)
                End Sub)
