@@ -264,10 +264,9 @@ Partial Public Class CPlayer
             ' Items.Add does no duplicate check, so choosing the same path twice lists it twice
             ' here and in SoundAssignListBox.
             ListBoxA2.Items.Add(OpenFileDialog1.FileName)
-            ' The string "1" is converted to index 1, the second item, not the one just added. If
-            ' the list holds fewer than two items, this throws, and the empty Catch skips the
-            ' assignment-list lines and the message below. The setting saved above stays saved.
-            ListBoxA2.SelectedIndex = "1"
+            ' The item just added, the last one, is selected. An index past the end would throw,
+            ' and the empty Catch would then skip the assignment-list lines and the message below.
+            ListBoxA2.SelectedIndex = ListBoxA2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             ' Every slot adds to this one shared list, so it grows with each assignment across all
             ' slots.
@@ -294,7 +293,7 @@ Partial Public Class CPlayer
             SelectionsCollageChk.CheckState = CheckState.Unchecked
 
             ListBoxB2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxB2.SelectedIndex = "1"
+            ListBoxB2.SelectedIndex = ListBoxB2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -319,7 +318,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxC2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxC2.SelectedIndex = "1"
+            ListBoxC2.SelectedIndex = ListBoxC2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -342,7 +341,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxD2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxD2.SelectedIndex = "1"
+            ListBoxD2.SelectedIndex = ListBoxD2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -364,7 +363,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxE2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxE2.SelectedIndex = "1"
+            ListBoxE2.SelectedIndex = ListBoxE2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -386,7 +385,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxF2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxF2.SelectedIndex = "1"
+            ListBoxF2.SelectedIndex = ListBoxF2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -408,7 +407,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxG2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxG2.SelectedIndex = "1"
+            ListBoxG2.SelectedIndex = ListBoxG2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -430,7 +429,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxH2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxH2.SelectedIndex = "1"
+            ListBoxH2.SelectedIndex = ListBoxH2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -452,7 +451,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxI2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxI2.SelectedIndex = "1"
+            ListBoxI2.SelectedIndex = ListBoxI2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -474,7 +473,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxJ2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxJ2.SelectedIndex = "1"
+            ListBoxJ2.SelectedIndex = ListBoxJ2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -496,7 +495,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxK2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxK2.SelectedIndex = "1"
+            ListBoxK2.SelectedIndex = ListBoxK2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -518,7 +517,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxL2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxL2.SelectedIndex = "1"
+            ListBoxL2.SelectedIndex = ListBoxL2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -540,7 +539,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxM2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxM2.SelectedIndex = "1"
+            ListBoxM2.SelectedIndex = ListBoxM2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -562,7 +561,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxN2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxN2.SelectedIndex = "1"
+            ListBoxN2.SelectedIndex = ListBoxN2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -584,7 +583,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxO2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxO2.SelectedIndex = "1"
+            ListBoxO2.SelectedIndex = ListBoxO2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -606,7 +605,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxP2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxP2.SelectedIndex = "1"
+            ListBoxP2.SelectedIndex = ListBoxP2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -628,7 +627,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxQ2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxQ2.SelectedIndex = "1"
+            ListBoxQ2.SelectedIndex = ListBoxQ2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -650,7 +649,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
 
             ListBoxR2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxR2.SelectedIndex = "1"
+            ListBoxR2.SelectedIndex = ListBoxR2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")

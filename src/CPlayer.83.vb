@@ -41,7 +41,7 @@ Partial Public Class CPlayer
             ' Items.Add does no uniqueness check. Picking the same file twice for a slot leaves
             ' two equal entries here and two in the assignment list.
             ListBoxS2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxS2.SelectedIndex = ("1")
+            ListBoxS2.SelectedIndex = ListBoxS2.Items.Count - 1
             ' Setting Text selects an entry whose text matches exactly, if one exists. This runs
             ' before the Add, so a repeat pick selects the earlier copy rather than the new one.
             SoundAssignListBox.Text = OpenFileDialog1.FileName
@@ -72,7 +72,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel46 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxT2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxT2.SelectedIndex = ("1")
+            ListBoxT2.SelectedIndex = ListBoxT2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -98,7 +98,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel47 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxU2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxU2.SelectedIndex = ("1")
+            ListBoxU2.SelectedIndex = ListBoxU2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
 
@@ -124,7 +124,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel48 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxV2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxV2.SelectedIndex = ("1")
+            ListBoxV2.SelectedIndex = ListBoxV2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -149,7 +149,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel49 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxW2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxW2.SelectedIndex = ("1")
+            ListBoxW2.SelectedIndex = ListBoxW2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -174,7 +174,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel50 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxX2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxX2.SelectedIndex = ("1")
+            ListBoxX2.SelectedIndex = ListBoxX2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -199,7 +199,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel51 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxY2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxY2.SelectedIndex = ("1")
+            ListBoxY2.SelectedIndex = ListBoxY2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -225,7 +225,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel52 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxZ2.Items.Add(OpenFileDialog1.FileName)
-            ListBoxZ2.SelectedIndex = ("1")
+            ListBoxZ2.SelectedIndex = ListBoxZ2.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -251,7 +251,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             SelectionsCollageChk.CheckState = CheckState.Unchecked
             ListBoxA3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxA3.SelectedIndex = ("1")
+            ListBoxA3.SelectedIndex = ListBoxA3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -278,7 +278,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             SelectionsCollageChk.CheckState = CheckState.Unchecked
             ListBoxB3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxB3.SelectedIndex = ("1")
+            ListBoxB3.SelectedIndex = ListBoxB3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -304,7 +304,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel55 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxC3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxC3.SelectedIndex = ("1")
+            ListBoxC3.SelectedIndex = ListBoxC3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -329,7 +329,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel56 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxD3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxD3.SelectedIndex = ("1")
+            ListBoxD3.SelectedIndex = ListBoxD3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -354,7 +354,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel57 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxE3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxE3.SelectedIndex = ("1")
+            ListBoxE3.SelectedIndex = ListBoxE3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -380,7 +380,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel58 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxF3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxF3.SelectedIndex = ("1")
+            ListBoxF3.SelectedIndex = ListBoxF3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -405,7 +405,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel59 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxG3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxG3.SelectedIndex = ("1")
+            ListBoxG3.SelectedIndex = ListBoxG3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -430,7 +430,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel60 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxH3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxH3.SelectedIndex = ("1")
+            ListBoxH3.SelectedIndex = ListBoxH3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -455,7 +455,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel61 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxI3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxI3.SelectedIndex = ("1")
+            ListBoxI3.SelectedIndex = ListBoxI3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -480,7 +480,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel62 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxJ3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxJ3.SelectedIndex = ("1")
+            ListBoxJ3.SelectedIndex = ListBoxJ3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -505,7 +505,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel63 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxK3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxK3.SelectedIndex = ("1")
+            ListBoxK3.SelectedIndex = ListBoxK3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -530,7 +530,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel64 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxL3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxL3.SelectedIndex = ("1")
+            ListBoxL3.SelectedIndex = ListBoxL3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -555,7 +555,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel65 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxM3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxM3.SelectedIndex = ("1")
+            ListBoxM3.SelectedIndex = ListBoxM3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")
@@ -581,7 +581,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel66 = OpenFileDialog1.FileName 'back-up
             My.Settings.Save()
             ListBoxN3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxN3.SelectedIndex = ("1")
+            ListBoxN3.SelectedIndex = ListBoxN3.Items.Count - 1
             SoundAssignListBox.Text = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", vbInformation, "Pelnelia")

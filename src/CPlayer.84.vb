@@ -34,9 +34,8 @@ Partial Public Class CPlayer
             ' Paths are appended, not replaced. Picking the same file twice lists it twice here
             ' and in SoundAssignListBox.
             ListBoxO3.Items.Add(OpenFileDialog1.FileName)
-            ' The string "1" converts implicitly to Integer 1, which is the second entry in the
-            ' list.
-            ListBoxO3.SelectedIndex = "1"
+            ' The entry just added, the last one, is selected, whatever the list's length.
+            ListBoxO3.SelectedIndex = ListBoxO3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             ' The two Chr(13) characters put a blank line between the English and Spanish
@@ -61,7 +60,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel68 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxP3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxP3.SelectedIndex = "1"
+            ListBoxP3.SelectedIndex = ListBoxP3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -84,7 +83,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel69 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxQ3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxQ3.SelectedIndex = "1"
+            ListBoxQ3.SelectedIndex = ListBoxQ3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -107,7 +106,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel70 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxR3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxR3.SelectedIndex = "1"
+            ListBoxR3.SelectedIndex = ListBoxR3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -130,7 +129,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel71 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxS3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxS3.SelectedIndex = "1"
+            ListBoxS3.SelectedIndex = ListBoxS3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -153,7 +152,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel72 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxT3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxT3.SelectedIndex = "1"
+            ListBoxT3.SelectedIndex = ListBoxT3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -176,7 +175,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel73 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxU3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxU3.SelectedIndex = "1"
+            ListBoxU3.SelectedIndex = ListBoxU3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -199,7 +198,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel74 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxV3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxV3.SelectedIndex = "1"
+            ListBoxV3.SelectedIndex = ListBoxV3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -222,7 +221,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel75 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxW3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxW3.SelectedIndex = "1"
+            ListBoxW3.SelectedIndex = ListBoxW3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -245,7 +244,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel76 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxX3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxX3.SelectedIndex = "1"
+            ListBoxX3.SelectedIndex = ListBoxX3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -268,7 +267,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel77 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxY3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxY3.SelectedIndex = "1"
+            ListBoxY3.SelectedIndex = ListBoxY3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -292,7 +291,7 @@ Partial Public Class CPlayer
             My.Settings.soundsel78 = OpenFileDialog1.FileName
             My.Settings.Save()
             ListBoxZ3.Items.Add(OpenFileDialog1.FileName)
-            ListBoxZ3.SelectedIndex = "1"
+            ListBoxZ3.SelectedIndex = ListBoxZ3.Items.Count - 1
             SoundAssignListBox.Text() = OpenFileDialog1.FileName
             SoundAssignListBox.Items.Add(OpenFileDialog1.FileName)
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")

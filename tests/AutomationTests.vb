@@ -298,7 +298,8 @@ Public Class AutomationTests
     End Sub
 
     ' J40: the first sound picked for a letter through its browse button reaches the
-    ' assignment list and the saved list.
+    ' assignment list and the saved list; on a later letters page (B3) it reaches the assignment
+    ' list too.
     <Fact>
     Public Sub FirstSoundPickedForALetterIsAssignedAndSaved()
         Ui.Run(Sub()
@@ -316,6 +317,14 @@ Public Class AutomationTests
                    cp.SaveFileDialog18.FileName = list
                    Ui.Raise(cp.SaveFileDialog18, "FileOk", New CancelEventArgs())
                    Assert.Equal(New String() {song}, File.ReadAllLines(list))
+                   Dim beta = Ui.MakeFile("j40b/beta.wav")
+                   cp.ListBoxB3.Items.Clear()
+                   Ui.Shown.Clear()
+                   Ui.Files.Enqueue(beta)
+                   Ui.Raise(cp.listboxbtnB3, "Click")
+                   Assert.Equal(New Object() {beta}, CPlayerStart.Items(cp.ListBoxB3))
+                   Assert.Equal(New Object() {song, beta}, CPlayerStart.Items(cp.SoundAssignListBox))
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Saved."))
                End Sub)
     End Sub
 
