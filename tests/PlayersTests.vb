@@ -469,7 +469,6 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
-                   cp.TrackBar1.Value = 100
                    slider.Value = 100
                    cp.VolumeSlidTwoP.Checked = True
                    Ui.Raise(Global.PELNELIA.My.MyProject.Forms.Scan.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
