@@ -235,16 +235,13 @@ Public Class MenuTests
                    Assert.False(CPlayer.Timer33.Enabled)
                    ' Skipping forward and back keeps player 1 at its slider's level.
                    slider.Value = 60
-                   Try
-                       Ui.Raise(Menu.fowardselec1, "Click")
-                       Assert.Equal(two, CPlayer.cmplayer1.URL)
-                       Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
-                       Ui.Raise(Menu.backselec1, "Click")
-                       Assert.Equal(one, CPlayer.cmplayer1.URL)
-                       Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
-                   Finally
-                       slider.Value = 100
-                   End Try
+                   Ui.Raise(Menu.fowardselec1, "Click")
+                   Assert.Equal(two, CPlayer.cmplayer1.URL)
+                   Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
+                   Ui.Raise(Menu.backselec1, "Click")
+                   Assert.Equal(one, CPlayer.cmplayer1.URL)
+                   Assert.Equal(60, CPlayer.cmplayer1.settings.volume)
+                   slider.Value = 100
                    Ui.Raise(Menu.Unpause, "Click")
                    Assert.Equal(WMPLib.WMPPlayState.wmppsPaused, CPlayer.cmplayer1.playState)
                    Ui.Raise(Menu.playselec, "Click")

@@ -131,20 +131,17 @@ Public Class PlayerControlTests
                    Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
                    CPlayer.Timer33.Stop()
                    slider.Value = 70
-                   Try
-                       Ui.Raise(PC.fowardselec1, "Click")
-                       Assert.Equal(b, CPlayer.cmplayer1.URL)
-                       Assert.Equal("2", CPlayer.indexingNum1.Text)
-                       Assert.Equal(70, CPlayer.cmplayer1.settings.volume)
-                       ' On the last entry a further step leaves the track as it is.
-                       Ui.Raise(PC.fowardselec1, "Click")
-                       Assert.Equal(b, CPlayer.cmplayer1.URL)
-                       Ui.Raise(PC.backselec1, "Click")
-                       Assert.Equal(a, CPlayer.cmplayer1.URL)
-                       Assert.Equal(70, CPlayer.cmplayer1.settings.volume)
-                   Finally
-                       slider.Value = 100
-                   End Try
+                   Ui.Raise(PC.fowardselec1, "Click")
+                   Assert.Equal(b, CPlayer.cmplayer1.URL)
+                   Assert.Equal("2", CPlayer.indexingNum1.Text)
+                   Assert.Equal(70, CPlayer.cmplayer1.settings.volume)
+                   ' On the last entry a further step leaves the track as it is.
+                   Ui.Raise(PC.fowardselec1, "Click")
+                   Assert.Equal(b, CPlayer.cmplayer1.URL)
+                   Ui.Raise(PC.backselec1, "Click")
+                   Assert.Equal(a, CPlayer.cmplayer1.URL)
+                   Assert.Equal(70, CPlayer.cmplayer1.settings.volume)
+                   slider.Value = 100
                    Ui.Raise(PC.stopselec, "Click")
                    Assert.Equal("", CPlayer.cmplayer1.URL)
                End Sub)
