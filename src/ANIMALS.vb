@@ -126,12 +126,14 @@ Public Class ANIMALS
                         Dim WebReq As HttpWebRequest
                         Dim WebRes As HttpWebResponse
                         Dim result As String
-                        ' If the request or the read throws, the empty Catch of this block ends
-                        ' the branch and no link is opened on this tick.
+                        ' If the request or the read throws, the Catch of this block falls back
+                        ' to the same CreateText/LinkWeek choice.
                         WebReq = DirectCast(HttpWebRequest.Create("https://links.example/news/PageLink.txt"), HttpWebRequest)
                         WebRes = DirectCast(WebReq.GetResponse(), HttpWebResponse)
                         Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
                         result = srea.ReadToEnd
+                        srea.Close()
+                        WebRes.Close()
 
                         If result.ToString = "" Then
                             Try
@@ -157,7 +159,15 @@ Public Class ANIMALS
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = ("") Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -182,6 +192,8 @@ Public Class ANIMALS
                         WebRes = DirectCast(WebReq.GetResponse(), HttpWebResponse)
                         Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
                         result = srea.ReadToEnd
+                        srea.Close()
+                        WebRes.Close()
 
                         If result.ToString = "" Then
                             Try
@@ -206,7 +218,15 @@ Public Class ANIMALS
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText2.Text1.Text = ("") Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -302,6 +322,7 @@ Public Class ANIMALS
 
                 ' Setting ImageLocation loads the file straight away, so Image already holds it on
                 ' the next line. Any failure to load or scale is swallowed by the empty Catch.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = path
 
                 ' Every image is rescaled to 320x240 pixels whatever its aspect ratio, e.g. a
@@ -313,6 +334,10 @@ Public Class ANIMALS
                 ' size.
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 
@@ -446,7 +471,7 @@ Public Class ANIMALS
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Try
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width = Panel1.Width + 2
                 Panel2.Height = Panel2.Height + 2
@@ -456,7 +481,7 @@ Public Class ANIMALS
             End If
 
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' The panels' MinimumSize keeps this frame's edges at least 5 px thick, so
                 ' reducing stops there.
                 Panel1.Width = Panel1.Width - 2
