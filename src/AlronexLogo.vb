@@ -292,6 +292,7 @@ Public Class AlronexLogo
 
                 ' Only the first dropped file is used. Any other files are ignored.
                 fileName = data(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fileName
 
                 ' Scales to a fixed 320×240 whatever the source aspect ratio. StretchImage then
@@ -300,6 +301,10 @@ Public Class AlronexLogo
                 ' Sets DPI metadata only. The pixel size stays 320×240.
                 objBitmap.SetResolution(320, 240)
                 CreatePictureBox1.Image = objBitmap
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
 
@@ -402,14 +407,14 @@ Public Class AlronexLogo
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width += 2
                 Me.Panel2.Height += 2
                 Me.Panel3.Width += 2
                 Me.Panel4.Height += 2
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Me.Panel1.Width -= 2
                 Me.Panel2.Height -= 2
