@@ -377,11 +377,10 @@ Partial Public Class CPlayer
             End If
         Catch
             ' Fallback when the play step fails, for example when SelQty1 is not a number or names
-            ' more songs than the list holds. It steps to the next list item instead. This code
-            ' runs outside the Try, so a failure here, such as stepping past the last item, leaves
-            ' the handler.
+            ' more songs than the list holds. It steps to the next list item instead, when SelQty1
+            ' is above zero and a next item exists.
             If PictureFrameSizer.PopOutVideoInt.CheckState = CheckState.Checked Then
-                If ((CDbl(SelQty1.Text)) > 0) Then
+                If Val(SelQty1.Text) > 0 AndAlso CreateListBox1.SelectedIndex + 1 < CreateListBox1.Items.Count Then
 
                     CreateListBox1.SelectedIndex = CreateListBox1.SelectedIndex + 1
                     If CreatePic1.Visible = True Then
@@ -390,11 +389,11 @@ Partial Public Class CPlayer
                     End If
                 End If
             Else
-                If ((CDbl(SelQty1.Text)) > 0) Then
+                If Val(SelQty1.Text) > 0 AndAlso CreateListBox1.SelectedIndex + 1 < CreateListBox1.Items.Count Then
 
                     CreateListBox1.SelectedIndex = CreateListBox1.SelectedIndex + 1
                     ' Outside pop-out mode, only this fallback starts Timer110 and Timer118. A
-                    ' zero or negative SelQty1 stops them.
+                    ' zero or negative SelQty1, or no next item, stops them.
                     Timer110.Start()
                     Timer118.Start()
                 Else
@@ -612,6 +611,7 @@ Partial Public Class CPlayer
             TaDtChckBox7.CheckState = CheckState.Unchecked
             TaDtChckBox8.CheckState = CheckState.Unchecked
             TaDtChckBox9.CheckState = CheckState.Unchecked
+            TaDtChckBox10.CheckState = CheckState.Unchecked
             TaDtChckBox11.CheckState = CheckState.Unchecked
             TaDtChckBox12.CheckState = CheckState.Unchecked
             TaTmeChckBox1.CheckState = CheckState.Unchecked
