@@ -436,7 +436,9 @@ Partial Public Class CPlayer
                     ' The "*.*" filter lets any file be picked. Image.FromFile throws for a file
                     ' it cannot read as an image; the Catch absorbs that and the panel keeps its
                     ' previous background.
+                    Dim oldImage As System.Drawing.Image = PlayerGroup1.BackgroundImage
                     PlayerGroup1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -450,7 +452,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup2.BackgroundImage
                     PlayerGroup2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -464,7 +468,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup3.BackgroundImage
                     PlayerGroup3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -478,7 +484,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup4.BackgroundImage
                     PlayerGroup4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -492,7 +500,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup5.BackgroundImage
                     PlayerGroup5.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -506,7 +516,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup6.BackgroundImage
                     PlayerGroup6.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -520,7 +532,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup7.BackgroundImage
                     PlayerGroup7.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -534,7 +548,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As System.Drawing.Image = PlayerGroup8.BackgroundImage
                     PlayerGroup8.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
