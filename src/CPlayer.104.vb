@@ -646,7 +646,9 @@ Partial Public Class CPlayer
                     ' Image.FromFile keeps the file locked while the image is alive. A file that
                     ' is not a readable image throws, the error is swallowed, and the old
                     ' background stays.
+                    Dim oldImage As Image = PlayerGroup2.BackgroundImage
                     PlayerGroup2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -664,7 +666,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As Image = PlayerGroup3.BackgroundImage
                     PlayerGroup3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -682,7 +686,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As Image = PlayerGroup4.BackgroundImage
                     PlayerGroup4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -700,7 +706,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As Image = PlayerGroup5.BackgroundImage
                     PlayerGroup5.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -718,7 +726,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As Image = PlayerGroup6.BackgroundImage
                     PlayerGroup6.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -736,7 +746,9 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
+                    Dim oldImage As Image = PlayerGroup7.BackgroundImage
                     PlayerGroup7.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
