@@ -21,7 +21,7 @@ Partial Public Class CPlayer
             ' nothing.
             If ViewReprod8.CheckState = CheckState.Checked Then
                 OpenFileDialog1.Title = "Pelnelia"
-                ' Any file can be picked. Image.FromFile throws on a file that is not an image,
+                ' Any file can be picked. Image.FromStream throws on a file that is not an image,
                 ' and the empty Catch then leaves the current background unchanged.
                 OpenFileDialog1.Filter = "All Files |*.*"
                 If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -30,7 +30,11 @@ Partial Public Class CPlayer
                     OpenFileDialog1.Reset()
                 Else
                     'If ther user selects a file, show it in picturebox
-                    PlayerGroup8.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
+                    Dim oldImage As Image = PlayerGroup8.BackgroundImage
+                    Using fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read), loaded As Image = Image.FromStream(fs)
+                        PlayerGroup8.BackgroundImage = New Bitmap(loaded)
+                    End Using
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -59,25 +63,25 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    ' If this folder does not exist, GetFiles throws DirectoryNotFoundException.
-                    ' The Music results stay in the list, and the handler stops before the desktop
-                    ' search and before later decks.
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList1.Items.Add(foundFile)
-                    Next
+                    ' If this folder does not exist, it is skipped and the desktop search still runs.
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList1.Items.Add(foundFile)
+                        Next
+                    End If
 
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList1.Items.Add(foundFile)
                     Next
                     ' Clear resets SelectedIndex to -1, so this test is always true here. If the
-                    ' three searches found no files, setting index 0 throws
-                    ' ArgumentOutOfRangeException and the Catch ends the handler before TCount and
-                    ' the later decks are updated.
+                    ' three searches found no files, no track is selected.
                     If ChordsDJList1.SelectedIndex = CInt("-1") Then
                         ' The string "0" is converted to the integer 0 implicitly. Setting the
                         ' index raises SelectedIndexChanged as if the user had picked the first
                         ' track.
-                        ChordsDJList1.SelectedIndex = "0"
+                        If ChordsDJList1.Items.Count > 0 Then
+                            ChordsDJList1.SelectedIndex = "0"
+                        End If
                     End If
                     ' FormatNumber with 0 decimals groups digits by the current regional settings,
                     ' so 1234 tracks show as "1,234" with a comma separator. Decks 2 to 8 assign
@@ -95,14 +99,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList2.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList2.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList2.Items.Add(foundFile)
                     Next
                     If ChordsDJList2.SelectedIndex = CInt("-1") Then
-                        ChordsDJList2.SelectedIndex = "0"
+                        If ChordsDJList2.Items.Count > 0 Then
+                            ChordsDJList2.SelectedIndex = "0"
+                        End If
                     End If
                     ' The Integer count is converted to text implicitly with no digit grouping,
                     ' for example 1234 becomes "1234".
@@ -118,14 +126,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList3.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList3.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList3.Items.Add(foundFile)
                     Next
                     If ChordsDJList3.SelectedIndex = CInt("-1") Then
-                        ChordsDJList3.SelectedIndex = "0"
+                        If ChordsDJList3.Items.Count > 0 Then
+                            ChordsDJList3.SelectedIndex = "0"
+                        End If
                     End If
                     TCount3.Text = ChordsDJList3.Items.Count()
 
@@ -139,14 +151,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList4.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList4.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList4.Items.Add(foundFile)
                     Next
                     If ChordsDJList4.SelectedIndex = CInt("-1") Then
-                        ChordsDJList4.SelectedIndex = "0"
+                        If ChordsDJList4.Items.Count > 0 Then
+                            ChordsDJList4.SelectedIndex = "0"
+                        End If
                     End If
                     TCount4.Text = ChordsDJList4.Items.Count()
 
@@ -160,14 +176,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList5.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList5.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList5.Items.Add(foundFile)
                     Next
                     If ChordsDJList5.SelectedIndex = CInt("-1") Then
-                        ChordsDJList5.SelectedIndex = "0"
+                        If ChordsDJList5.Items.Count > 0 Then
+                            ChordsDJList5.SelectedIndex = "0"
+                        End If
                     End If
                     TCount5.Text = ChordsDJList5.Items.Count()
 
@@ -181,14 +201,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList6.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList6.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList6.Items.Add(foundFile)
                     Next
                     If ChordsDJList6.SelectedIndex = CInt("-1") Then
-                        ChordsDJList6.SelectedIndex = "0"
+                        If ChordsDJList6.Items.Count > 0 Then
+                            ChordsDJList6.SelectedIndex = "0"
+                        End If
                     End If
                     TCount6.Text = ChordsDJList6.Items.Count()
 
@@ -202,14 +226,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList7.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList7.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList7.Items.Add(foundFile)
                     Next
                     If ChordsDJList7.SelectedIndex = CInt("-1") Then
-                        ChordsDJList7.SelectedIndex = "0"
+                        If ChordsDJList7.Items.Count > 0 Then
+                            ChordsDJList7.SelectedIndex = "0"
+                        End If
                     End If
                     TCount7.Text = ChordsDJList7.Items.Count()
 
@@ -223,14 +251,18 @@ Partial Public Class CPlayer
                     Next
                     'Folder
                     Dim path As String = "C:\CmMusic"
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
-                        ChordsDJList8.Items.Add(foundFile)
-                    Next
+                    If My.Computer.FileSystem.DirectoryExists(path) Then
+                        For Each foundFile As String In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
+                            ChordsDJList8.Items.Add(foundFile)
+                        Next
+                    End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav")
                         ChordsDJList8.Items.Add(foundFile)
                     Next
                     If ChordsDJList8.SelectedIndex = CInt("-1") Then
-                        ChordsDJList8.SelectedIndex = "0"
+                        If ChordsDJList8.Items.Count > 0 Then
+                            ChordsDJList8.SelectedIndex = "0"
+                        End If
                     End If
                     TCount8.Text = ChordsDJList8.Items.Count()
 
