@@ -66,29 +66,31 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
                 "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
-                    ' The download folder is a fixed path. GetFiles throws
-                    ' DirectoryNotFoundException if it is absent, and the Catch then ends the
-                    ' handler before this list is filled or counted.
+                    ' The download folder is a fixed path. It is searched only when it exists,
+                    ' so without it the list is still filled from the other folders and counted.
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
                 'populate the collection object with the files found
+                PictureListBox1.Items.Clear()
                 For b = 0 To TransitionList.Items.Count - 1
-                    ' Items are appended after whatever the list already holds. Nothing here
-                    ' clears PictureListBox1, so a second click adds the same paths again, and the
-                    ' count label then shows the total. For example, 40 files found on two clicks
-                    ' gives 80.
+                    ' The list is emptied first, so a second click shows the same paths once, and
+                    ' the count label shows only this run's total.
                     PictureListBox1.Items.Add(TransitionList.Items.Item(b))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox1.SelectedIndex = "0"
+                If PictureListBox1.Items.Count > 0 Then
+                    PictureListBox1.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty1.Text = PictureListBox1.Items.Count
                 'clear the temp playlist
@@ -129,6 +131,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -137,19 +140,21 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
 
 
                 'populate the collection object with the files found
+                PictureListBox2.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item. With no files found it throws, so the count label keeps
-                    ' its old text and lists 3 to 8 are not filled.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox2.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox2.SelectedIndex = "0"
+                If PictureListBox2.Items.Count > 0 Then
+                    PictureListBox2.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty2.Text = PictureListBox2.Items.Count
                 'clear the temp playlist
@@ -190,6 +195,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -198,17 +204,20 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
 
                 'populate the collection object with the files found
+                PictureListBox3.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox3.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox3.SelectedIndex = "0"
+                If PictureListBox3.Items.Count > 0 Then
+                    PictureListBox3.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty3.Text = PictureListBox3.Items.Count
                 'clear the temp playlist
@@ -249,6 +258,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -257,16 +267,19 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
                 'populate the collection object with the files found
+                PictureListBox4.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox4.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox4.SelectedIndex = "0"
+                If PictureListBox4.Items.Count > 0 Then
+                    PictureListBox4.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty4.Text = PictureListBox4.Items.Count
                 'clear the temp playlist
@@ -307,6 +320,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -315,16 +329,19 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
                 'populate the collection object with the files found
+                PictureListBox5.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox5.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox5.SelectedIndex = "0"
+                If PictureListBox5.Items.Count > 0 Then
+                    PictureListBox5.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty5.Text = PictureListBox5.Items.Count
                 'clear the temp playlist
@@ -365,6 +382,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -373,16 +391,19 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
                 'populate the collection object with the files found
+                PictureListBox6.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox6.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox6.SelectedIndex = "0"
+                If PictureListBox6.Items.Count > 0 Then
+                    PictureListBox6.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty6.Text = PictureListBox6.Items.Count
                 'clear the temp playlist
@@ -423,6 +444,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -431,17 +453,20 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
 
                 'populate the collection object with the files found
+                PictureListBox7.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox7.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox7.SelectedIndex = "0"
+                If PictureListBox7.Items.Count > 0 Then
+                    PictureListBox7.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty7.Text = PictureListBox7.Items.Count
                 'clear the temp playlist
@@ -483,6 +508,7 @@ Partial Public Class CPlayer
                 'point to the latest photos folder in download location
                 picdirectory = "C:\CmPictures"
                 'search latest photo downloads folder for pics
+                If My.Computer.FileSystem.DirectoryExists(picdirectory) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
@@ -491,18 +517,20 @@ Partial Public Class CPlayer
                     TransitionList.Items.Add(foundFile)
 
                 Next
+                End If
 
 
                 'populate the collection object with the files found
+                PictureListBox8.Items.Clear()
                 For i = 0 To TransitionList.Items.Count - 1
-                    ' Appended to the existing items. Setting SelectedIndex to 0 right after needs
-                    ' at least one item, or the handler ends in the Catch with the temp list still
-                    ' holding this scan.
+                    ' The list is emptied first, so a second click shows the same paths once.
                     PictureListBox8.Items.Add(TransitionList.Items.Item(i))
                 Next
 
                 'set the starting pic on the selector to the first one in the list
-                PictureListBox8.SelectedIndex = "0"
+                If PictureListBox8.Items.Count > 0 Then
+                    PictureListBox8.SelectedIndex = "0"
+                End If
                 'display the quantity of transitions available
                 PiclistboxLbQty8.Text = PictureListBox8.Items.Count
                 'clear the temp playlist
