@@ -414,8 +414,8 @@ Partial Public Class CPlayer
 
             aSA1 = CInt(MainMediaPlayer.currentMedia.duration)
             abSA = CInt(MainMediaPlayer.Ctlcontrols.currentPosition)
-            ProgressBar15.Value = CInt(MainMediaPlayer.Ctlcontrols.currentPosition)
             ProgressBar15.Maximum = CInt(MainMediaPlayer.currentMedia.duration)
+            ProgressBar15.Value = CInt(MainMediaPlayer.Ctlcontrols.currentPosition)
 
         Catch
 
@@ -554,8 +554,9 @@ Partial Public Class CPlayer
             ProgressBar15.Value = 0
             MainMediaPlayer.URL = ""
 
-            ' Skipping needs more than one item. With one item, the timers stay stopped.
-            If MainListBox1.Items.Count > 1 Then
+            ' Skipping needs more than one item and a next one. With one item, or at the last
+            ' item, the timers stay stopped.
+            If MainListBox1.Items.Count > 1 AndAlso MainListBox1.SelectedIndex + 1 < MainListBox1.Items.Count Then
 
                 Timer154.Start()
                 Timer155.Start()
@@ -598,7 +599,8 @@ Partial Public Class CPlayer
                 ' starts at volume 0.
                 MainTrackBar.Value = 0
 
-                MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
+                ' At the first item the index stays, and that item plays again.
+                If MainListBox1.SelectedIndex > 0 Then MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
 
                 MainMediaPlayer.URL = (MainListBox1.SelectedItem)
                 MainMediaPlayer.settings.volume = MainTrackBar.Value
