@@ -297,9 +297,9 @@ Partial Public Class CPlayer
         Catch ex As Exception
             ' Runs when anything in the Try throws, such as a random or next index past the list's
             ' end, or SelQty2 text that does not convert. SelQty2.Text is converted to a number
-            ' here too. If it is above zero, the item after the current selection is tried. This
-            ' block is outside the Try, so an exception raised here leaves the handler.
-            If SelQty2.Text > 0 Then
+            ' here too, as 0 when it is not a number. If it is above zero and a next item exists,
+            ' the item after the current selection is tried.
+            If Val(SelQty2.Text) > 0 AndAlso CreateListBox2.SelectedIndex + 1 < CreateListBox2.Items.Count Then
                 PLAYLISTCOLOR.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar2.Value 'Sets the volume to the saved volume 
                 ' Steps one item forward from the current selection, which is the random pick when
                 ' that pick was set before the failure.
@@ -308,8 +308,8 @@ Partial Public Class CPlayer
                 Timer111.Start()
                 Timer119.Start()
             Else
-                ' With SelQty2 at zero or below, nothing is retried and both timers stop. Playback
-                ' already started is left as it is.
+                ' With SelQty2 at zero or below, or no next item, nothing is retried and both
+                ' timers stop. Playback already started is left as it is.
                 Timer111.Stop()
                 Timer119.Stop()
             End If
@@ -337,9 +337,9 @@ Partial Public Class CPlayer
                 Timer120.Start()
             End If
         Catch ex As Exception
-            ' Same fallback as player 2: with SelQty3 above zero, the next item is tried.
-            ' Otherwise both timers stop.
-            If SelQty3.Text > 0 Then
+            ' Same fallback as player 2: with SelQty3 above zero and a next item, the next item is
+            ' tried. Otherwise both timers stop.
+            If Val(SelQty3.Text) > 0 AndAlso CreateListBox3.SelectedIndex + 1 < CreateListBox3.Items.Count Then
                 CreatePic11.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar3.Value 'Sets the volume to the saved volume 
                 CreateListBox3.SelectedIndex = CreateListBox3.SelectedIndex + 1
                 CreatePic11.AxWindowsMediaPlayer1.URL = CreateListBox3.SelectedItem
@@ -374,7 +374,7 @@ Partial Public Class CPlayer
             End If
         Catch ex As Exception
             ' Same fallback as player 2, using SelQty4, Timer113 and Timer121.
-            If SelQty4.Text > 0 Then
+            If Val(SelQty4.Text) > 0 AndAlso CreateListBox4.SelectedIndex + 1 < CreateListBox4.Items.Count Then
                 CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value 'Sets the volume to the saved volume 
                 CreateListBox4.SelectedIndex = CreateListBox4.SelectedIndex + 1
                 CreatePic12.AxWindowsMediaPlayer1.URL = CreateListBox4.SelectedItem
@@ -409,7 +409,7 @@ Partial Public Class CPlayer
             End If
         Catch ex As Exception
             ' Same fallback as player 2, using SelQty5, Timer114 and Timer122.
-            If SelQty5.Text > 0 Then
+            If Val(SelQty5.Text) > 0 AndAlso CreateListBox5.SelectedIndex + 1 < CreateListBox5.Items.Count Then
                 CreatePic13.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar5.Value 'Sets the volume to the saved volume 
                 CreateListBox5.SelectedIndex = CreateListBox5.SelectedIndex + 1
                 CreatePic13.AxWindowsMediaPlayer1.URL = CreateListBox5.SelectedItem
@@ -444,7 +444,7 @@ Partial Public Class CPlayer
             End If
         Catch ex As Exception
             ' Same fallback as player 2, using SelQty6, Timer115 and Timer123.
-            If SelQty6.Text > 0 Then
+            If Val(SelQty6.Text) > 0 AndAlso CreateListBox6.SelectedIndex + 1 < CreateListBox6.Items.Count Then
                 CreatePic14.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar6.Value 'Sets the volume to the saved volume 
                 CreateListBox6.SelectedIndex = CreateListBox6.SelectedIndex + 1
                 CreatePic14.AxWindowsMediaPlayer1.URL = CreateListBox6.SelectedItem
@@ -479,7 +479,7 @@ Partial Public Class CPlayer
             End If
         Catch ex As Exception
             ' Same fallback as player 2, using SelQty7, Timer116 and Timer124.
-            If SelQty7.Text > 0 Then
+            If Val(SelQty7.Text) > 0 AndAlso CreateListBox7.SelectedIndex + 1 < CreateListBox7.Items.Count Then
                 CreatePic15.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar7.Value 'Sets the volume to the saved volume 
                 CreateListBox7.SelectedIndex = CreateListBox7.SelectedIndex + 1
                 CreatePic15.AxWindowsMediaPlayer1.URL = CreateListBox7.SelectedItem
@@ -515,7 +515,7 @@ Partial Public Class CPlayer
         Catch ex As Exception
             ' Same fallback as player 2, using SelQty8, Timer117 and Timer125 on
             ' CreatePic16.cmplayer1.
-            If SelQty8.Text > 0 Then
+            If Val(SelQty8.Text) > 0 AndAlso CreateListBox8.SelectedIndex + 1 < CreateListBox8.Items.Count Then
                 CreatePic16.cmplayer1.settings.volume = SoundMediaTrackBar8.Value 'Sets the volume to the saved volume 
                 CreateListBox8.SelectedIndex = CreateListBox8.SelectedIndex + 1
                 CreatePic16.cmplayer1.URL = CreateListBox8.SelectedItem
