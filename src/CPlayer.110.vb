@@ -184,10 +184,9 @@ Partial Public Class CPlayer
 
 
                                 Dim indexlen As Integer
-                                ' Each New Random is seeded from the clock. Instances created in
-                                ' the same tick give the same first value, so lists with equal
-                                ' SelQty counts can land on the same index.
-                                Dim rdm1 As New Random
+                                ' Each New Random is seeded from a new Guid hash, so instances
+                                ' created in the same tick still give independent values.
+                                Dim rdm1 As New Random(Guid.NewGuid().GetHashCode())
                                 ' Option Strict Off lets the SelQty text convert to Integer here.
                                 ' Non-numeric text throws, which sends control to the Catch below.
                                 ' The upper bound is exclusive: with SelQty1 = 5 the index is 0 to
@@ -198,6 +197,8 @@ Partial Public Class CPlayer
                                     CreatePic1.CoverPageMediaPlayer.settings.volume = SoundMediaTrackBar1.Value
                                     CreatePic1.CoverPageMediaPlayer.URL = CreateListBox1.SelectedItem
                                 End If
+                                Timer110.Start()
+                                Timer118.Start()
 
                             Else
 
@@ -205,6 +206,8 @@ Partial Public Class CPlayer
                                     CreatePic1.CoverPageMediaPlayer.settings.volume = SoundMediaTrackBar1.Value
                                     CreatePic1.CoverPageMediaPlayer.URL = CreateListBox1.SelectedItem
                                 End If
+                                Timer110.Start()
+                                Timer118.Start()
                             End If
 
                         End If
@@ -217,7 +220,7 @@ Partial Public Class CPlayer
 
 
                                 Dim indexlen As Integer
-                                Dim rdm1 As New Random
+                                Dim rdm1 As New Random(Guid.NewGuid().GetHashCode())
                                 indexlen = rdm1.Next(0, SelQty1.Text)
                                 CreateListBox1.SelectedIndex = indexlen
                             End If
@@ -262,7 +265,7 @@ Partial Public Class CPlayer
                     MutePlayer2.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm2 As New Random
+                        Dim rdm2 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm2.Next(0, SelQty2.Text)
                         CreateListBox2.SelectedIndex = indexlen
 
@@ -286,7 +289,7 @@ Partial Public Class CPlayer
                     MutePlayer3.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm3 As New Random
+                        Dim rdm3 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm3.Next(0, SelQty3.Text)
                         CreateListBox3.SelectedIndex = indexlen
 
@@ -311,7 +314,7 @@ Partial Public Class CPlayer
                     MutePlayer4.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm4 As New Random
+                        Dim rdm4 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm4.Next(0, SelQty4.Text)
                         CreateListBox4.SelectedIndex = indexlen
                         CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value
@@ -333,7 +336,7 @@ Partial Public Class CPlayer
                     MutePlayer5.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm5 As New Random
+                        Dim rdm5 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm5.Next(0, SelQty5.Text)
                         CreateListBox5.SelectedIndex = indexlen
 
@@ -355,7 +358,7 @@ Partial Public Class CPlayer
                     MutePlayer6.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm6 As New Random
+                        Dim rdm6 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm6.Next(0, SelQty6.Text)
                         CreateListBox6.SelectedIndex = indexlen
                         'CreatePic14
@@ -375,7 +378,7 @@ Partial Public Class CPlayer
                     MutePlayer7.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm7 As New Random
+                        Dim rdm7 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm7.Next(0, SelQty7.Text)
                         CreateListBox7.SelectedIndex = indexlen
                         CreatePic15.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar7.Value
@@ -393,7 +396,7 @@ Partial Public Class CPlayer
                     MutePlayer8.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
                         Dim indexlen As Integer
-                        Dim rdm8 As New Random
+                        Dim rdm8 As New Random(Guid.NewGuid().GetHashCode())
                         indexlen = rdm8.Next(0, SelQty8.Text)
                         CreateListBox8.SelectedIndex = indexlen
                         CreatePic16.cmplayer1.settings.volume = SoundMediaTrackBar8.Value
@@ -427,6 +430,8 @@ Partial Public Class CPlayer
         Try
 
             Try
+                Timer110.Stop()
+                Timer118.Stop()
                 If PictureFrameSizer.PopOutVideoInt.CheckState = CheckState.Checked Then
                     CreatePic1.CoverPageMediaPlayer.URL = ""
                 End If
