@@ -438,10 +438,10 @@ Partial Public Class CPlayer
             duration19 = PLAYLISTCOLOR.AxWindowsMediaPlayer1.currentMedia.duration
             position19 = PLAYLISTCOLOR.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar17.Value = PLAYLISTCOLOR.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ' duration and currentPosition are Doubles in seconds, and assigning them to these
             ' Integer properties rounds them. A 215.6 s track gives a Maximum of 216.
             ProgressBar17.Maximum = PLAYLISTCOLOR.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar17.Value = PLAYLISTCOLOR.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -458,8 +458,8 @@ Partial Public Class CPlayer
             duration20 = CreatePic11.AxWindowsMediaPlayer1.currentMedia.duration
             position20 = CreatePic11.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar18.Value = CreatePic11.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ProgressBar18.Maximum = CreatePic11.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar18.Value = CreatePic11.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -476,8 +476,8 @@ Partial Public Class CPlayer
             duration21 = CreatePic12.AxWindowsMediaPlayer1.currentMedia.duration
             position21 = CreatePic12.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar19.Value = CreatePic12.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ProgressBar19.Maximum = CreatePic12.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar19.Value = CreatePic12.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -494,8 +494,8 @@ Partial Public Class CPlayer
             duration22 = CreatePic13.AxWindowsMediaPlayer1.currentMedia.duration
             position22 = CreatePic13.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar20.Value = CreatePic13.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ProgressBar20.Maximum = CreatePic13.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar20.Value = CreatePic13.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -512,8 +512,8 @@ Partial Public Class CPlayer
             duration23 = CreatePic14.AxWindowsMediaPlayer1.currentMedia.duration
             position23 = CreatePic14.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar21.Value = CreatePic14.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ProgressBar21.Maximum = CreatePic14.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar21.Value = CreatePic14.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -530,8 +530,8 @@ Partial Public Class CPlayer
             duration24 = CreatePic15.AxWindowsMediaPlayer1.currentMedia.duration
             position24 = CreatePic15.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
 
-            ProgressBar22.Value = CreatePic15.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
             ProgressBar22.Maximum = CreatePic15.AxWindowsMediaPlayer1.currentMedia.duration
+            ProgressBar22.Value = CreatePic15.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
@@ -548,8 +548,8 @@ Partial Public Class CPlayer
             duration25 = CreatePic16.cmplayer1.currentMedia.duration
             position25 = CreatePic16.cmplayer1.Ctlcontrols.currentPosition
 
-            ProgressBar23.Value = CreatePic16.cmplayer1.Ctlcontrols.currentPosition
             ProgressBar23.Maximum = CreatePic16.cmplayer1.currentMedia.duration
+            ProgressBar23.Value = CreatePic16.cmplayer1.Ctlcontrols.currentPosition
         Catch
         End Try
     End Sub
