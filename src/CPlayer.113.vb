@@ -174,12 +174,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     ' Next(0, 900) returns 0 through 899, since the upper bound is excluded.
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
@@ -215,12 +215,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -252,12 +252,12 @@ Partial Public Class CPlayer
                     Dim x As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -287,12 +287,12 @@ Partial Public Class CPlayer
                     Dim x As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -323,12 +323,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -358,12 +358,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -393,12 +393,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -429,12 +429,12 @@ Partial Public Class CPlayer
                     Dim y As Integer
                     Dim Rx As Integer
                     Dim RY As Integer
-                    Dim r1 As New Random
-                    Dim r2 As New Random
-                    Dim r3 As New Random
-                    Dim r4 As New Random
-                    Dim r5 As New Random
-                    Dim r6 As New Random
+                    Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+                    Dim r6 As New Random(Guid.NewGuid().GetHashCode())
                     x = r1.Next(0, 900)
                     y = r2.Next(0, 900)
                     x2 = r1.Next(0, 900)
@@ -456,9 +456,9 @@ Partial Public Class CPlayer
     ''''''''''''MAIN WEB BROWSER '''''''''''''''
     Sub GotoWebPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GotoWebPage.Click
         Try
-            ' Both branches that call GoHome do the same thing, so only a non-empty text box
-            ' changes the outcome, and the stored MainNavPage never decides which page opens. And
-            ' evaluates both sides.
+            ' With an empty text box the stored MainNavPage opens if set, else the home page; a
+            ' non-empty text box always decides which page opens. The And
+            ' here evaluates both sides.
             If My.Settings.MainNavPage = Nothing And mainWebNavtxt.Text = "" Then
                 ' Docking and showing come before navigation so the browser fills the form's
                 ' client area while the page loads.
@@ -469,7 +469,7 @@ Partial Public Class CPlayer
                 If mainWebNavtxt.Text = "" Then
                     MainWebrowser.Dock = DockStyle.Fill
                     MainWebrowser.Visible = True 'VISIBLE THE CURTAIN WEB BROWSER'
-                    MainWebrowser.GoHome()
+                    MainWebrowser.Navigate(My.Settings.MainNavPage)
                 Else
                     MainWebrowser.Dock = DockStyle.Fill
                     MainWebrowser.Visible = True 'VISIBLE THE CURTAIN WEB BROWSER'
