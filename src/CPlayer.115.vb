@@ -545,15 +545,15 @@ Partial Public Class CPlayer
                 ' negative value is refused by Timer.Interval. In those cases the catch skips the
                 ' whole tick and nothing moves.
                 Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
-                Dim rndWidth1 As New Random
+                Dim rndWidth1 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight1 As New Random
-                Dim rndWidth2 As New Random
+                Dim rndHeight1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rndWidth2 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight2 As New Random
-                Dim rndWidth3 As New Random
+                Dim rndHeight2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rndWidth3 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight3 As New Random
+                Dim rndHeight3 As New Random(Guid.NewGuid().GetHashCode())
                 ' Next excludes its upper bound, so each draw is 0 to 749.
                 Dim width1 As Integer = rndWidth1.Next(0, 750)
                 Dim height1 As Integer = rndHeight1.Next(0, 750)
@@ -591,15 +591,15 @@ Partial Public Class CPlayer
                 ' Same steps as the normal-window branch, but each draw is 0 to 899, so each
                 ' combined value lies between -899 and 1798.
                 Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
-                Dim rndWidth21 As New Random
+                Dim rndWidth21 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight21 As New Random
-                Dim rndWidth22 As New Random
+                Dim rndHeight21 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rndWidth22 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight22 As New Random
-                Dim rndWidth23 As New Random
+                Dim rndHeight22 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rndWidth23 As New Random(Guid.NewGuid().GetHashCode())
 
-                Dim rndHeight23 As New Random
+                Dim rndHeight23 As New Random(Guid.NewGuid().GetHashCode())
                 Dim widtha1 As Integer = rndWidth21.Next(0, 900)
                 Dim heighta1 As Integer = rndHeight21.Next(0, 900)
 
@@ -671,7 +671,8 @@ Partial Public Class CPlayer
 
             End If
 
-        Catch
+        Catch ex As Exception
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
