@@ -25,12 +25,12 @@ Partial Public Class CPlayer
                 ' anything moves.
                 Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
 
-                Dim rxa As New System.Random
-                Dim rxb As New System.Random
-                Dim rya As New System.Random
-                Dim ryb As New System.Random
-                Dim rza As New System.Random
-                Dim rzb As New System.Random
+                Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rya As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ryb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rza As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rzb As New System.Random(Guid.NewGuid().GetHashCode())
 
 
                 Dim xa As Integer = rxa.Next(0, 750)
@@ -59,12 +59,12 @@ Partial Public Class CPlayer
                 ' This branch is reached for Maximized. The interval rule is the same as above.
                 Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
 
-                Dim rx As New System.Random
-                Dim rx1 As New System.Random
-                Dim ry As New System.Random
-                Dim ry1 As New System.Random
-                Dim rz As New System.Random
-                Dim rz1 As New System.Random
+                Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz1 As New System.Random(Guid.NewGuid().GetHashCode())
 
                 Dim xx As Integer = rx.Next(0, 900)
                 Dim xy As Integer = rx1.Next(0, 900)
@@ -103,12 +103,12 @@ Partial Public Class CPlayer
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
                 Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
 
-                Dim rxa As New System.Random
-                Dim rxb As New System.Random
-                Dim rya As New System.Random
-                Dim ryb As New System.Random
-                Dim rza As New System.Random
-                Dim rzb As New System.Random
+                Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rya As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ryb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rza As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rzb As New System.Random(Guid.NewGuid().GetHashCode())
 
 
                 Dim xa As Integer = rxa.Next(0, 750)
@@ -130,12 +130,12 @@ Partial Public Class CPlayer
             Else
                 Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
 
-                Dim rx As New System.Random
-                Dim rx1 As New System.Random
-                Dim ry As New System.Random
-                Dim ry1 As New System.Random
-                Dim rz As New System.Random
-                Dim rz1 As New System.Random
+                Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz1 As New System.Random(Guid.NewGuid().GetHashCode())
 
                 Dim xx As Integer = rx.Next(0, 900)
                 Dim xy As Integer = rx1.Next(0, 900)
@@ -173,12 +173,12 @@ Partial Public Class CPlayer
 
                 Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
 
-                Dim rxa As New System.Random
-                Dim rxb As New System.Random
-                Dim rya As New System.Random
-                Dim ryb As New System.Random
-                Dim rza As New System.Random
-                Dim rzb As New System.Random
+                Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rya As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ryb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rza As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rzb As New System.Random(Guid.NewGuid().GetHashCode())
 
 
                 Dim xa As Integer = rxa.Next(0, 750)
@@ -201,12 +201,12 @@ Partial Public Class CPlayer
 
                 Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
 
-                Dim rx As New System.Random
-                Dim rx1 As New System.Random
-                Dim ry As New System.Random
-                Dim ry1 As New System.Random
-                Dim rz As New System.Random
-                Dim rz1 As New System.Random
+                Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz1 As New System.Random(Guid.NewGuid().GetHashCode())
 
                 Dim xx As Integer = rx.Next(0, 900)
                 Dim xy As Integer = rx1.Next(0, 900)
@@ -299,7 +299,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
 
     End Sub
@@ -356,7 +356,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -384,7 +384,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -412,7 +412,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -468,7 +468,7 @@ Partial Public Class CPlayer
 
             End If
         Catch ex As Exception
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -628,12 +628,12 @@ Partial Public Class CPlayer
 
                 Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
 
-                Dim rxa As New System.Random
-                Dim rxb As New System.Random
-                Dim rya As New System.Random
-                Dim ryb As New System.Random
-                Dim rza As New System.Random
-                Dim rzb As New System.Random
+                Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rya As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ryb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rza As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rzb As New System.Random(Guid.NewGuid().GetHashCode())
 
 
                 Dim xa As Integer = rxa.Next(0, 750)
@@ -657,12 +657,12 @@ Partial Public Class CPlayer
             Else
                 Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
 
-                Dim rx As New System.Random
-                Dim rx1 As New System.Random
-                Dim ry As New System.Random
-                Dim ry1 As New System.Random
-                Dim rz As New System.Random
-                Dim rz1 As New System.Random
+                Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz1 As New System.Random(Guid.NewGuid().GetHashCode())
 
                 Dim xx As Integer = rx.Next(0, 900)
                 Dim xy As Integer = rx1.Next(0, 900)
@@ -702,12 +702,12 @@ Partial Public Class CPlayer
 
                 Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
 
-                Dim rxa As New System.Random
-                Dim rxb As New System.Random
-                Dim rya As New System.Random
-                Dim ryb As New System.Random
-                Dim rza As New System.Random
-                Dim rzb As New System.Random
+                Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rya As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ryb As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rza As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rzb As New System.Random(Guid.NewGuid().GetHashCode())
 
 
                 Dim xa As Integer = rxa.Next(0, 750)
@@ -734,12 +734,12 @@ Partial Public Class CPlayer
             Else
                 Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
 
-                Dim rx As New System.Random
-                Dim rx1 As New System.Random
-                Dim ry As New System.Random
-                Dim ry1 As New System.Random
-                Dim rz As New System.Random
-                Dim rz1 As New System.Random
+                Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim ry1 As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz As New System.Random(Guid.NewGuid().GetHashCode())
+                Dim rz1 As New System.Random(Guid.NewGuid().GetHashCode())
 
                 Dim xx As Integer = rx.Next(0, 900)
                 Dim xy As Integer = rx1.Next(0, 900)
