@@ -21,8 +21,8 @@ Partial Public Class CPlayer
                 Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
 
 
-                Dim xA As New Random
-                Dim yA As New Random
+                Dim xA As New Random(Guid.NewGuid().GetHashCode())
+                Dim yA As New Random(Guid.NewGuid().GetHashCode())
                 Dim xrB As New Random
                 Dim yrB As New Random
                 Dim xrC As New Random
@@ -63,8 +63,8 @@ Partial Public Class CPlayer
 
                 Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
 
-                Dim xA As New Random
-                Dim yA As New Random
+                Dim xA As New Random(Guid.NewGuid().GetHashCode())
+                Dim yA As New Random(Guid.NewGuid().GetHashCode())
                 Dim xrB As New Random
                 Dim yrB As New Random
                 Dim xrC As New Random
@@ -113,8 +113,8 @@ Partial Public Class CPlayer
                 Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
 
 
-                Dim xA As New Random
-                Dim yA As New Random
+                Dim xA As New Random(Guid.NewGuid().GetHashCode())
+                Dim yA As New Random(Guid.NewGuid().GetHashCode())
                 Dim xrB As New Random
                 Dim yrB As New Random
                 Dim xrC As New Random
@@ -149,8 +149,8 @@ Partial Public Class CPlayer
 
                 Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
 
-                Dim xA As New Random
-                Dim yA As New Random
+                Dim xA As New Random(Guid.NewGuid().GetHashCode())
+                Dim yA As New Random(Guid.NewGuid().GetHashCode())
                 Dim xrB As New Random
                 Dim yrB As New Random
                 Dim xrC As New Random
@@ -192,8 +192,12 @@ Partial Public Class CPlayer
         Try
 
             ' The image loads before the setting is written, so a missing, non-image or unselected
-            ' entry throws here and leaves djpic1, the label and the message untouched.
+            ' entry throws here, leaves djpic1 and the label untouched, and the Catch says it was
+            ' not saved. The replaced picture is released, unless it is the box's own loading or
+            ' error picture, which the box shows again on its next ImageLocation.
+            Dim oldImage As Image = DjPicbox1.Image
             DjPicbox1.Image = Image.FromFile(PictureListBox1.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox1.InitialImage AndAlso oldImage IsNot DjPicbox1.ErrorImage Then oldImage.Dispose()
             DjPicbox1.ImageLocation = PictureListBox1.SelectedItem
 
             ' My.Settings.Save persists the path, and the label then echoes the stored value
@@ -208,6 +212,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
 
     End Sub
@@ -249,7 +254,9 @@ Partial Public Class CPlayer
 
                 ' Image.FromFile keeps the file open for as long as the image lives. A non-image
                 ' first entry throws here, after the count label has already been updated.
+                Dim oldImage As Image = DjPicbox1.Image
                 DjPicbox1.Image = Image.FromFile(PictureListBox1.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox1.InitialImage AndAlso oldImage IsNot DjPicbox1.ErrorImage Then oldImage.Dispose()
 
             End If
 
@@ -329,7 +336,9 @@ Partial Public Class CPlayer
                 PiclistboxLbQty2.Text = PictureListBox2.Items.Count
 
 
+                Dim oldImage As Image = DjPicbox2.Image
                 DjPicbox2.Image = Image.FromFile(PictureListBox2.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox2.InitialImage AndAlso oldImage IsNot DjPicbox2.ErrorImage Then oldImage.Dispose()
 
             End If
 
@@ -363,7 +372,9 @@ Partial Public Class CPlayer
 
                 PiclistboxLbQty3.Text = PictureListBox3.Items.Count
 
+                Dim oldImage As Image = DjPicbox3.Image
                 DjPicbox3.Image = Image.FromFile(PictureListBox3.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox3.InitialImage AndAlso oldImage IsNot DjPicbox3.ErrorImage Then oldImage.Dispose()
 
 
             End If
@@ -398,7 +409,9 @@ Partial Public Class CPlayer
                 PiclistboxLbQty4.Text = PictureListBox4.Items.Count
 
 
+                Dim oldImage As Image = DjPicbox4.Image
                 DjPicbox4.Image = Image.FromFile(PictureListBox4.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox4.InitialImage AndAlso oldImage IsNot DjPicbox4.ErrorImage Then oldImage.Dispose()
 
 
             End If
@@ -433,7 +446,9 @@ Partial Public Class CPlayer
                 PiclistboxLbQty5.Text = PictureListBox5.Items.Count
 
 
+                Dim oldImage As Image = DjPicbox5.Image
                 DjPicbox5.Image = Image.FromFile(PictureListBox5.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox5.InitialImage AndAlso oldImage IsNot DjPicbox5.ErrorImage Then oldImage.Dispose()
 
             End If
 
@@ -469,7 +484,9 @@ Partial Public Class CPlayer
                 PiclistboxLbQty6.Text = PictureListBox6.Items.Count
 
 
+                Dim oldImage As Image = DjPicbox6.Image
                 DjPicbox6.Image = Image.FromFile(PictureListBox6.SelectedItem)
+                If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox6.InitialImage AndAlso oldImage IsNot DjPicbox6.ErrorImage Then oldImage.Dispose()
 
             End If
 
@@ -527,9 +544,11 @@ Partial Public Class CPlayer
             ' ImageLocation is set first and then replaced by the loaded image. If the file is not
             ' a readable image, FromFile throws, ImageLocation has already changed, and
             ' CurrentFotoDisplaying keeps its old text.
+            Dim oldImage As Image = DjPicbox2.Image
             DjPicbox2.ImageLocation = PictureListBox2.SelectedItem
 
             DjPicbox2.Image = Image.FromFile(PictureListBox2.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox2.InitialImage AndAlso oldImage IsNot DjPicbox2.ErrorImage Then oldImage.Dispose()
             ' CurrentFotoDisplaying is shared by lists 2 to 6, so it shows whichever of them
             ' changed selection last.
             CurrentFotoDisplaying.Text = PictureListBox2.SelectedItem
@@ -579,9 +598,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureListBox3.SelectedIndexChanged
 
         Try
+            Dim oldImage As Image = DjPicbox3.Image
             DjPicbox3.ImageLocation = PictureListBox3.SelectedItem
 
             DjPicbox3.Image = Image.FromFile(PictureListBox3.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox3.InitialImage AndAlso oldImage IsNot DjPicbox3.ErrorImage Then oldImage.Dispose()
             CurrentFotoDisplaying.Text = PictureListBox3.SelectedItem
         Catch ex As Exception
 
@@ -624,9 +645,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox4_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureListBox4.SelectedIndexChanged
 
         Try
+            Dim oldImage As Image = DjPicbox4.Image
             DjPicbox4.ImageLocation = PictureListBox4.SelectedItem
 
             DjPicbox4.Image = Image.FromFile(PictureListBox4.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox4.InitialImage AndAlso oldImage IsNot DjPicbox4.ErrorImage Then oldImage.Dispose()
             CurrentFotoDisplaying.Text = PictureListBox4.SelectedItem
         Catch ex As Exception
 
@@ -669,9 +692,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox5_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureListBox5.SelectedIndexChanged
 
         Try
+            Dim oldImage As Image = DjPicbox5.Image
             DjPicbox5.ImageLocation = PictureListBox5.SelectedItem
 
             DjPicbox5.Image = Image.FromFile(PictureListBox5.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox5.InitialImage AndAlso oldImage IsNot DjPicbox5.ErrorImage Then oldImage.Dispose()
             CurrentFotoDisplaying.Text = PictureListBox5.SelectedItem
         Catch ex As Exception
 
@@ -712,9 +737,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox6_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureListBox6.SelectedIndexChanged
 
         Try
+            Dim oldImage As Image = DjPicbox6.Image
             DjPicbox6.ImageLocation = PictureListBox6.SelectedItem
 
             DjPicbox6.Image = Image.FromFile(PictureListBox6.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox6.InitialImage AndAlso oldImage IsNot DjPicbox6.ErrorImage Then oldImage.Dispose()
             CurrentFotoDisplaying.Text = PictureListBox6.SelectedItem
         Catch ex As Exception
 
