@@ -10,10 +10,15 @@ Partial Public Class CPlayer
     Public Sub PictureListBox7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox7.SelectedIndexChanged
         Try
             'EXECUTION
+            ' The shown picture is taken before ImageLocation puts the box's loading picture in
+            ' its place. It is released once the new one shows, unless it is the box's own
+            ' loading or error picture, which the box shows again on its next ImageLocation.
+            Dim previousImage As System.Drawing.Image = DjPicbox7.Image
             DjPicbox7.ImageLocation = PictureListBox7.SelectedItem
-            ' When nothing is selected or the file is not a loadable image, FromFile throws. The
+            ' When nothing is selected or the file is not a loadable image, the load throws. The
             ' catch then leaves the previous picture and label in place.
-            DjPicbox7.Image = System.Drawing.Image.FromFile(PictureListBox7.SelectedItem)
+            DjPicbox7.Image = LoadImageUnlocked(PictureListBox7.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox7.InitialImage AndAlso previousImage IsNot DjPicbox7.ErrorImage Then previousImage.Dispose()
             ' The label is set after the load, so it only ever names a file that loaded.
             CurrentFotoDisplaying.Text = PictureListBox7.SelectedItem
         Catch
@@ -25,7 +30,7 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Every dropped path is added, including files that are not images. Those fail later in
-    ''' Image.FromFile and are silently skipped.
+    ''' loading and are silently skipped.
     ''' </summary>
     Public Sub PictureListBox8_DragDrop(sender As Object, e As DragEventArgs) Handles PictureListBox8.DragDrop
         Try
@@ -68,10 +73,12 @@ Partial Public Class CPlayer
     Public Sub PictureListBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox8.SelectedIndexChanged
         Try
             'EXECUTION
+            Dim previousImage As System.Drawing.Image = DjPicbox8.Image
             DjPicbox8.ImageLocation = PictureListBox8.SelectedItem
-            ' When nothing is selected or the file is not a loadable image, FromFile throws. The
+            ' When nothing is selected or the file is not a loadable image, the load throws. The
             ' previous picture and label stay as they were.
-            DjPicbox8.Image = System.Drawing.Image.FromFile(PictureListBox8.SelectedItem)
+            DjPicbox8.Image = LoadImageUnlocked(PictureListBox8.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox8.InitialImage AndAlso previousImage IsNot DjPicbox8.ErrorImage Then previousImage.Dispose()
             CurrentFotoDisplaying.Text = PictureListBox8.SelectedItem
         Catch
 
@@ -80,6 +87,13 @@ Partial Public Class CPlayer
     End Sub
 
 
+
+    ''' <summary>
+    ''' Reads the file into memory first, so the shown picture does not keep the file locked.
+    ''' </summary>
+    Private Function LoadImageUnlocked(path As String) As System.Drawing.Image
+        Return System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
+    End Function
 
     Public Sub PicListFont2_Click(sender As Object, e As EventArgs) Handles PicListFont2.Click
         Try
@@ -186,93 +200,114 @@ Partial Public Class CPlayer
     Public Sub PicSelSave2_Click(sender As Object, e As EventArgs) Handles PicSelSave2.Click
         Try
             ' The picture is loaded before the setting is written. A path that fails to load is
-            ' never saved, and no message is shown.
-            DjPicbox2.Image = System.Drawing.Image.FromFile(PictureListBox2.SelectedItem)
+            ' never saved, and the Catch says so.
+            Dim previousImage As System.Drawing.Image = DjPicbox2.Image
+            DjPicbox2.Image = LoadImageUnlocked(PictureListBox2.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox2.InitialImage AndAlso previousImage IsNot DjPicbox2.ErrorImage Then previousImage.Dispose()
             DjPicbox2.ImageLocation = PictureListBox2.SelectedItem
             ' My.Settings.djpic2 keeps the path across runs once Save is called.
             My.Settings.djpic2 = DjPicbox2.ImageLocation
             My.Settings.Save()
             PicListSaved2.Text = My.Settings.djpic2
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave3_Click(sender As Object, e As EventArgs) Handles PicSelSave3.Click
         Try
-            DjPicbox3.Image = System.Drawing.Image.FromFile(PictureListBox3.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox3.Image
+            DjPicbox3.Image = LoadImageUnlocked(PictureListBox3.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox3.InitialImage AndAlso previousImage IsNot DjPicbox3.ErrorImage Then previousImage.Dispose()
             DjPicbox3.ImageLocation = PictureListBox3.SelectedItem
             My.Settings.djpic3 = DjPicbox3.ImageLocation
             My.Settings.Save()
             PicListSaved3.Text = My.Settings.djpic3
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave4_Click(sender As Object, e As EventArgs) Handles PicSelSave4.Click
         Try
-            DjPicbox4.Image = System.Drawing.Image.FromFile(PictureListBox4.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox4.Image
+            DjPicbox4.Image = LoadImageUnlocked(PictureListBox4.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox4.InitialImage AndAlso previousImage IsNot DjPicbox4.ErrorImage Then previousImage.Dispose()
             DjPicbox4.ImageLocation = PictureListBox4.SelectedItem
             My.Settings.djpic4 = DjPicbox4.ImageLocation
             My.Settings.Save()
             PicListSaved4.Text = My.Settings.djpic4
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave5_Click(sender As Object, e As EventArgs) Handles PicSelSave5.Click
         Try
-            DjPicbox5.Image = System.Drawing.Image.FromFile(PictureListBox5.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox5.Image
+            DjPicbox5.Image = LoadImageUnlocked(PictureListBox5.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox5.InitialImage AndAlso previousImage IsNot DjPicbox5.ErrorImage Then previousImage.Dispose()
             DjPicbox5.ImageLocation = PictureListBox5.SelectedItem
             My.Settings.djpic5 = DjPicbox5.ImageLocation
             My.Settings.Save()
             PicListSaved5.Text = My.Settings.djpic5
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave6_Click(sender As Object, e As EventArgs) Handles PicSelSave6.Click
         Try
-            DjPicbox6.Image = System.Drawing.Image.FromFile(PictureListBox6.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox6.Image
+            DjPicbox6.Image = LoadImageUnlocked(PictureListBox6.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox6.InitialImage AndAlso previousImage IsNot DjPicbox6.ErrorImage Then previousImage.Dispose()
             DjPicbox6.ImageLocation = PictureListBox6.SelectedItem
             My.Settings.djpic6 = DjPicbox6.ImageLocation
             My.Settings.Save()
             PicListSaved6.Text = My.Settings.djpic6
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave7_Click(sender As Object, e As EventArgs) Handles PicSelSave7.Click
         Try
-            DjPicbox7.Image = System.Drawing.Image.FromFile(PictureListBox7.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox7.Image
+            DjPicbox7.Image = LoadImageUnlocked(PictureListBox7.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox7.InitialImage AndAlso previousImage IsNot DjPicbox7.ErrorImage Then previousImage.Dispose()
             DjPicbox7.ImageLocation = PictureListBox7.SelectedItem
             My.Settings.djpic7 = DjPicbox7.ImageLocation
             My.Settings.Save()
             PicListSaved7.Text = My.Settings.djpic7
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub PicSelSave8_Click(sender As Object, e As EventArgs) Handles PicSelSave8.Click
         Try
-            DjPicbox8.Image = System.Drawing.Image.FromFile(PictureListBox8.SelectedItem)
+            Dim previousImage As System.Drawing.Image = DjPicbox8.Image
+            DjPicbox8.Image = LoadImageUnlocked(PictureListBox8.SelectedItem)
+            If previousImage IsNot Nothing AndAlso previousImage IsNot DjPicbox8.InitialImage AndAlso previousImage IsNot DjPicbox8.ErrorImage Then previousImage.Dispose()
             DjPicbox8.ImageLocation = PictureListBox8.SelectedItem
             My.Settings.djpic8 = DjPicbox8.ImageLocation
             My.Settings.Save()
             PicListSaved8.Text = My.Settings.djpic8
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
 
         End Try
 
@@ -286,98 +321,112 @@ Partial Public Class CPlayer
         Try
             ' This StreamWriter constructor overwrites any existing file instead of appending to
             ' it.
-            Dim writer As New IO.StreamWriter(SaveFileDialog11.FileName)
-            For b = 0 To PictureListBox2.Items.Count - 1
-                writer.WriteLine(PictureListBox2.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog11.FileName)
+                For b = 0 To PictureListBox2.Items.Count - 1
+                    writer.WriteLine(PictureListBox2.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog12_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog12.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog12.FileName)
-            For b = 0 To PictureListBox3.Items.Count - 1
-                writer.WriteLine(PictureListBox3.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog12.FileName)
+                For b = 0 To PictureListBox3.Items.Count - 1
+                    writer.WriteLine(PictureListBox3.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog13_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog13.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog13.FileName)
-            For b = 0 To PictureListBox4.Items.Count - 1
-                writer.WriteLine(PictureListBox4.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog13.FileName)
+                For b = 0 To PictureListBox4.Items.Count - 1
+                    writer.WriteLine(PictureListBox4.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog14_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog14.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog14.FileName)
-            For b = 0 To PictureListBox5.Items.Count - 1
-                writer.WriteLine(PictureListBox5.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog14.FileName)
+                For b = 0 To PictureListBox5.Items.Count - 1
+                    writer.WriteLine(PictureListBox5.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog15_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog15.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog15.FileName)
-            For b = 0 To PictureListBox6.Items.Count - 1
-                writer.WriteLine(PictureListBox6.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog15.FileName)
+                For b = 0 To PictureListBox6.Items.Count - 1
+                    writer.WriteLine(PictureListBox6.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog16_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog16.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog16.FileName)
-            For b = 0 To PictureListBox7.Items.Count - 1
-                writer.WriteLine(PictureListBox7.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog16.FileName)
+                For b = 0 To PictureListBox7.Items.Count - 1
+                    writer.WriteLine(PictureListBox7.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
     End Sub
     Public Sub SaveFileDialog17_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog17.FileOk
         Try
-            Dim writer As New IO.StreamWriter(SaveFileDialog17.FileName)
-            For b = 0 To PictureListBox8.Items.Count - 1
-                writer.WriteLine(PictureListBox8.Items(b))
-            Next
-            writer.Close()
-            writer.Dispose()
+            Using writer As New IO.StreamWriter(SaveFileDialog17.FileName)
+                For b = 0 To PictureListBox8.Items.Count - 1
+                    writer.WriteLine(PictureListBox8.Items(b))
+                Next
+                writer.Close()
+                writer.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -449,7 +498,7 @@ Partial Public Class CPlayer
                     ' The interval is re-read on every tick, so a time change applies from the
                     ' next tick. A value of 5 gives 5000 ms. The first tick still uses the timer's
                     ' designer interval.
-                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    If IsNumeric(PicListTime1.Text) Then Timer188.Interval = CInt(PicListTime1.Text) * 1000
                     ' Initialize the random-number generator.
                     Dim r As New Random
                     Dim value As Integer
@@ -463,7 +512,7 @@ Partial Public Class CPlayer
                     TimesMoved1.Text += 1
                 Else
                     ' PLAYING IN ORDER
-                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    If IsNumeric(PicListTime1.Text) Then Timer188.Interval = CInt(PicListTime1.Text) * 1000
                     ' Past the last item this index is out of range and throws, which is how the
                     ' end of the list reaches the catch below: with 3 items, index 2 moves to 3
                     ' and fails.
@@ -477,7 +526,7 @@ Partial Public Class CPlayer
             Try
 
                 ' This catch also runs when the tick fails for other reasons, such as a
-                ' non-numeric time. With a count of 0 neither branch runs and the timer keeps
+                ' time of 0. With a count of 0 neither branch runs and the timer keeps
                 ' ticking.
                 If PiclistboxLbQty1.Text > 0 Then
 
