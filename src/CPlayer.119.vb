@@ -36,8 +36,12 @@ Partial Public Class CPlayer
             PiclistboxLbQty7.Text = PictureListBox7.Items.Count
             ' A file that is not a readable image throws here and the error is swallowed. Its path
             ' stays in the list, and the count above already includes it. Image.FromFile keeps the
-            ' file locked while the image is in use.
+            ' file locked while the image is in use. The replaced picture is released, unless it is
+            ' the box's own loading or error picture, which the box shows again on its next
+            ' ImageLocation.
+            Dim oldImage7 As Image = DjPicbox7.Image
             DjPicbox7.Image = (Image.FromFile(PictureListBox7.SelectedItem))
+            If oldImage7 IsNot Nothing AndAlso oldImage7 IsNot DjPicbox7.InitialImage AndAlso oldImage7 IsNot DjPicbox7.ErrorImage Then oldImage7.Dispose()
 
         Catch
         End Try
@@ -71,7 +75,9 @@ Partial Public Class CPlayer
             End If
             PiclistboxLbQty8.Text = PictureListBox8.Items.Count
             ' A non-image file fails here silently but remains listed and counted.
+            Dim oldImage8 As Image = DjPicbox8.Image
             DjPicbox8.Image = (Image.FromFile(PictureListBox8.SelectedItem))
+            If oldImage8 IsNot Nothing AndAlso oldImage8 IsNot DjPicbox8.InitialImage AndAlso oldImage8 IsNot DjPicbox8.ErrorImage Then oldImage8.Dispose()
         Catch
         End Try
     End Sub
@@ -177,23 +183,28 @@ Partial Public Class CPlayer
             Dim mysubtitlesarchive As StreamWriter
             ' This constructor creates the file or overwrites an existing one, writing UTF-8.
             mysubtitlesarchive = New StreamWriter(SaveFileDialog19.FileName)
-            For i = 0 To BackGPictureListbox.Items.Count - 1
-                mysubtitlesarchive.WriteLine(BackGPictureListbox.Items.Item(i))
-            Next
-            mysubtitlesarchive.Close()
-            mysubtitlesarchive.Dispose()
-            ' Reached only when every line was written. Any failure skips the message silently.
+            Try
+                For i = 0 To BackGPictureListbox.Items.Count - 1
+                    mysubtitlesarchive.WriteLine(BackGPictureListbox.Items.Item(i))
+                Next
+            Finally
+                mysubtitlesarchive.Close()
+                mysubtitlesarchive.Dispose()
+            End Try
+            ' Reached only when every line was written. Any failure shows its error instead.
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, vbCritical, "Pelnelia")
         End Try
     End Sub
     Public Sub Timer196_Tick(sender As Object, e As EventArgs) Handles Timer196.Tick
         Try
 
             If MainPicTimmingSel.CheckState = Windows.Forms.CheckState.Checked Then
-                ' The box holds seconds, so "6" gives 6000 ms. Text that is not a whole number, or
-                ' a value of zero or less, throws here and lands in the wrap-around Catch.
-                Timer196.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                ' The box holds seconds, so "6" gives 6000 ms. Text that is not a number keeps the
+                ' last interval; a value of zero or less throws here and lands in the wrap-around
+                ' Catch.
+                If IsNumeric(MainPicTimmingTxt.Text) Then Timer196.Interval = CInt(MainPicTimmingTxt.Text) * 1000
                 ' Stepping past the last entry throws, and the Catch below turns that into a jump
                 ' back to the first picture. That is how the sequential show loops without
                 ' checking for the end.
@@ -203,7 +214,7 @@ Partial Public Class CPlayer
             ' This is not an Else of the sequential branch. With both boxes checked, a tick first
             ' steps forward and then jumps to a random entry.
             If MainPicRandomChk.CheckState = Windows.Forms.CheckState.Checked Then
-                Timer196.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                If IsNumeric(MainPicTimmingTxt.Text) Then Timer196.Interval = CInt(MainPicTimmingTxt.Text) * 1000
                 Dim randomnumber As Integer
                 Dim objrandomnumber As System.Random
                 objrandomnumber = New System.Random
