@@ -18,9 +18,9 @@ Partial Public Class CPlayer
 
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     ' The box holds seconds, so "5" gives an Interval of 5000 ms. It is re-read
-                    ' every tick, so an edit applies from the next tick. Zero, blank or
-                    ' non-numeric text throws and lands in the Catch block.
-                    Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    ' every tick, so an edit applies from the next tick. Blank or non-numeric
+                    ' text keeps the last interval; zero throws and lands in the Catch block.
+                    If IsNumeric(PicListTime6.Text) Then Timer193.Interval = CInt(PicListTime6.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv6 As New Random()
                     ' Next's upper bound is exclusive, so with a stored count of 4 the pick is 0
@@ -32,7 +32,7 @@ Partial Public Class CPlayer
                     ' Non-numeric text throws.
                     TimesMoved6.Text = TimesMoved6.Text + 1
                 Else
-                    Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    If IsNumeric(PicListTime6.Text) Then Timer193.Interval = CInt(PicListTime6.Text) * 1000
                     ' On the last item this throws before the counter below is incremented, so
                     ' TimesMoved counts only moves that happened.
                     PictureListBox6.SelectedIndex += 1
@@ -70,14 +70,14 @@ Partial Public Class CPlayer
             If PicChngeSel7.CheckState = CheckState.Checked Then
 
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    If IsNumeric(PicListTime7.Text) Then Timer194.Interval = CInt(PicListTime7.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv6 As New Random()
                     List4UpDwn = nv6.Next(0, PiclistboxLbQty7.Text)
                     PictureListBox7.SelectedIndex = List4UpDwn
                     TimesMoved7.Text = TimesMoved7.Text + 1
                 Else
-                    Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    If IsNumeric(PicListTime7.Text) Then Timer194.Interval = CInt(PicListTime7.Text) * 1000
                     PictureListBox7.SelectedIndex += 1
                     TimesMoved7.Text = TimesMoved7.Text + 1
                 End If
@@ -108,14 +108,14 @@ Partial Public Class CPlayer
             If PicChngeSel8.CheckState = CheckState.Checked Then
 
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    If IsNumeric(PicListTime8.Text) Then Timer195.Interval = CInt(PicListTime8.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv6 As New Random()
                     List4UpDwn = nv6.Next(0, PiclistboxLbQty8.Text)
                     PictureListBox8.SelectedIndex = List4UpDwn
                     TimesMoved8.Text = TimesMoved8.Text + 1
                 Else
-                    Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    If IsNumeric(PicListTime8.Text) Then Timer195.Interval = CInt(PicListTime8.Text) * 1000
                     PictureListBox8.SelectedIndex += 1
                     TimesMoved8.Text = TimesMoved8.Text + 1
                 End If
@@ -194,7 +194,7 @@ Partial Public Class CPlayer
                     End If
                     ' The move sits between the fade-out and the fade-in, so the selection changes
                     ' while the window is at its faintest.
-                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    If IsNumeric(PicListTime10.Text) Then Timer198.Interval = CInt(PicListTime10.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv8 As New Random()
                     List4UpDwn = nv8.Next(0, PiclistboxLbQty10.Text)
@@ -219,7 +219,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    If IsNumeric(PicListTime10.Text) Then Timer198.Interval = CInt(PicListTime10.Text) * 1000
                     PictureListBox10.SelectedIndex += 1
                     TimesMovedb2.Text = TimesMovedb2.Text + 1
                     If AddEffect2.CheckState = CheckState.Checked Then
@@ -234,6 +234,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
+            If AddEffect2.CheckState = CheckState.Checked Then CreatePic2.Opacity = 1
             Try
                 If PiclistboxLbQty10.Text > 0 Then
                     If PicListRepeat2.Checked = True Then
@@ -264,7 +265,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    If IsNumeric(PicListTime11.Text) Then Timer199.Interval = CInt(PicListTime11.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv9 As New Random()
                     List4UpDwn = nv9.Next(0, PiclistboxLbQty11.Text)
@@ -286,7 +287,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    If IsNumeric(PicListTime11.Text) Then Timer199.Interval = CInt(PicListTime11.Text) * 1000
                     PictureListBox11.SelectedIndex += 1
                     TimesMovedb3.Text = TimesMovedb3.Text + 1
                     If AddEffect3.CheckState = CheckState.Checked Then
@@ -301,6 +302,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
+            If AddEffect3.CheckState = CheckState.Checked Then CreatePic3.Opacity = 1
             Try
                 If PiclistboxLbQty11.Text > 0 Then
                     If PicListRepeat2.Checked = True Then
@@ -331,7 +333,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    If IsNumeric(PicListTime12.Text) Then Timer200.Interval = CInt(PicListTime12.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv10 As New Random()
                     List4UpDwn = nv10.Next(0, PiclistboxLbQty12.Text)
@@ -353,7 +355,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    If IsNumeric(PicListTime12.Text) Then Timer200.Interval = CInt(PicListTime12.Text) * 1000
                     PictureListBox12.SelectedIndex += 1
                     TimesMovedb4.Text = TimesMovedb4.Text + 1
                     If AddEffect4.CheckState = CheckState.Checked Then
@@ -368,6 +370,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
+            If AddEffect4.CheckState = CheckState.Checked Then CreatePic4.Opacity = 1
             Try
                 If PiclistboxLbQty12.Text > 0 Then
                     If PicListRepeat2.Checked = True Then
@@ -398,7 +401,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    If IsNumeric(PicListTime13.Text) Then Timer201.Interval = CInt(PicListTime13.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
                     Dim nv11 As New Random()
                     List4UpDwn = nv11.Next(0, PiclistboxLbQty13.Text)
@@ -420,7 +423,7 @@ Partial Public Class CPlayer
                             System.Threading.Thread.Sleep(20)
                         Next
                     End If
-                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    If IsNumeric(PicListTime13.Text) Then Timer201.Interval = CInt(PicListTime13.Text) * 1000
                     PictureListBox13.SelectedIndex += 1
                     TimesMovedb5.Text = TimesMovedb5.Text + 1
                     If AddEffect5.CheckState = CheckState.Checked Then
@@ -435,6 +438,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
+            If AddEffect5.CheckState = CheckState.Checked Then CreatePic5.Opacity = 1
             Try
                 If PiclistboxLbQty13.Text > 0 Then
                     If PicListRepeat2.Checked = True Then
@@ -478,7 +482,7 @@ Partial Public Class CPlayer
                 Dim nv6 As New Random()
                 List3 = nv6.Next(0, PiclistboxLbQty14.Text)
                 If PictureListBox14.Items.Count >= 2 Then
-                    PictureListBox14.SelectedIndex = (List3 - 1)
+                    PictureListBox14.SelectedIndex = List3
                 Else
                     PictureListBox14.SelectedIndex = List3
                 End If
