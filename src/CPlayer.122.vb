@@ -698,10 +698,18 @@ Partial Public Class CPlayer
         Try
 
             ' The image is loaded first, so with no selection, or a file that is not an image, the
-            ' exception skips every later step and the stored setting keeps its old value.
-            ' Image.FromFile keeps the file open for as long as the image exists.
-            DjPicbox1.Image = Image.FromFile(PictureListBox9.SelectedItem)
+            ' exception skips every later step, the stored setting keeps its old value and the
+            ' Catch says it was not saved. Image.FromFile keeps the file open for as long as the
+            ' image exists.
+            Dim oldPic9 As Image = DjPicbox1.Image
+            Dim newPic9 As Image = Image.FromFile(PictureListBox9.SelectedItem)
+            DjPicbox1.Image = newPic9
             DjPicbox1.ImageLocation = PictureListBox9.SelectedItem
+            ' Load replaces the image now, so the one read above and the previous one can be
+            ' released.
+            DjPicbox1.Load()
+            newPic9.Dispose()
+            If oldPic9 IsNot Nothing AndAlso oldPic9 IsNot DjPicbox1.ErrorImage AndAlso oldPic9 IsNot DjPicbox1.InitialImage Then oldPic9.Dispose()
             ' The setting takes its path from ImageLocation, which holds the same string as the
             ' list item.
             My.Settings.djpic9 = DjPicbox1.ImageLocation
@@ -716,7 +724,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -726,8 +736,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave10.Click
         Try
 
-            DjPicbox2.Image = Image.FromFile(PictureListBox10.SelectedItem)
+            Dim oldPic10 As Image = DjPicbox2.Image
+            Dim newPic10 As Image = Image.FromFile(PictureListBox10.SelectedItem)
+            DjPicbox2.Image = newPic10
             DjPicbox2.ImageLocation = PictureListBox10.SelectedItem
+            DjPicbox2.Load()
+            newPic10.Dispose()
+            If oldPic10 IsNot Nothing AndAlso oldPic10 IsNot DjPicbox2.ErrorImage AndAlso oldPic10 IsNot DjPicbox2.InitialImage Then oldPic10.Dispose()
             My.Settings.djpic10 = DjPicbox2.ImageLocation
             My.Settings.Save()
 
@@ -737,7 +752,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -747,8 +764,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave11.Click
         Try
 
-            DjPicbox3.Image = Image.FromFile(PictureListBox11.SelectedItem)
+            Dim oldPic11 As Image = DjPicbox3.Image
+            Dim newPic11 As Image = Image.FromFile(PictureListBox11.SelectedItem)
+            DjPicbox3.Image = newPic11
             DjPicbox3.ImageLocation = PictureListBox11.SelectedItem
+            DjPicbox3.Load()
+            newPic11.Dispose()
+            If oldPic11 IsNot Nothing AndAlso oldPic11 IsNot DjPicbox3.ErrorImage AndAlso oldPic11 IsNot DjPicbox3.InitialImage Then oldPic11.Dispose()
             My.Settings.djpic11 = DjPicbox3.ImageLocation
             My.Settings.Save()
 
@@ -758,7 +780,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -768,8 +792,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave12.Click
         Try
 
-            DjPicbox4.Image = Image.FromFile(PictureListBox12.SelectedItem)
+            Dim oldPic12 As Image = DjPicbox4.Image
+            Dim newPic12 As Image = Image.FromFile(PictureListBox12.SelectedItem)
+            DjPicbox4.Image = newPic12
             DjPicbox4.ImageLocation = PictureListBox12.SelectedItem
+            DjPicbox4.Load()
+            newPic12.Dispose()
+            If oldPic12 IsNot Nothing AndAlso oldPic12 IsNot DjPicbox4.ErrorImage AndAlso oldPic12 IsNot DjPicbox4.InitialImage Then oldPic12.Dispose()
             My.Settings.djpic12 = DjPicbox4.ImageLocation
             My.Settings.Save()
 
@@ -779,7 +808,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -789,8 +820,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave13.Click
         Try
 
-            DjPicbox5.Image = Image.FromFile(PictureListBox13.SelectedItem)
+            Dim oldPic13 As Image = DjPicbox5.Image
+            Dim newPic13 As Image = Image.FromFile(PictureListBox13.SelectedItem)
+            DjPicbox5.Image = newPic13
             DjPicbox5.ImageLocation = PictureListBox13.SelectedItem
+            DjPicbox5.Load()
+            newPic13.Dispose()
+            If oldPic13 IsNot Nothing AndAlso oldPic13 IsNot DjPicbox5.ErrorImage AndAlso oldPic13 IsNot DjPicbox5.InitialImage Then oldPic13.Dispose()
             My.Settings.djpic13 = DjPicbox5.ImageLocation
             My.Settings.Save()
 
@@ -800,7 +836,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -810,8 +848,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave14.Click
         Try
 
-            DjPicbox6.Image = Image.FromFile(PictureListBox14.SelectedItem)
+            Dim oldPic14 As Image = DjPicbox6.Image
+            Dim newPic14 As Image = Image.FromFile(PictureListBox14.SelectedItem)
+            DjPicbox6.Image = newPic14
             DjPicbox6.ImageLocation = PictureListBox14.SelectedItem
+            DjPicbox6.Load()
+            newPic14.Dispose()
+            If oldPic14 IsNot Nothing AndAlso oldPic14 IsNot DjPicbox6.ErrorImage AndAlso oldPic14 IsNot DjPicbox6.InitialImage Then oldPic14.Dispose()
             My.Settings.djpic14 = DjPicbox6.ImageLocation
             My.Settings.Save()
 
@@ -821,7 +864,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -831,8 +876,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave15.Click
         Try
 
-            DjPicbox7.Image = Image.FromFile(PictureListBox15.SelectedItem)
+            Dim oldPic15 As Image = DjPicbox7.Image
+            Dim newPic15 As Image = Image.FromFile(PictureListBox15.SelectedItem)
+            DjPicbox7.Image = newPic15
             DjPicbox7.ImageLocation = PictureListBox15.SelectedItem
+            DjPicbox7.Load()
+            newPic15.Dispose()
+            If oldPic15 IsNot Nothing AndAlso oldPic15 IsNot DjPicbox7.ErrorImage AndAlso oldPic15 IsNot DjPicbox7.InitialImage Then oldPic15.Dispose()
             My.Settings.djpic15 = DjPicbox7.ImageLocation
             My.Settings.Save()
 
@@ -842,7 +892,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -852,8 +904,13 @@ Partial Public Class CPlayer
     Public Sub PicSelSave16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSave16.Click
         Try
 
-            DjPicbox8.Image = Image.FromFile(PictureListBox16.SelectedItem)
+            Dim oldPic16 As Image = DjPicbox8.Image
+            Dim newPic16 As Image = Image.FromFile(PictureListBox16.SelectedItem)
+            DjPicbox8.Image = newPic16
             DjPicbox8.ImageLocation = PictureListBox16.SelectedItem
+            DjPicbox8.Load()
+            newPic16.Dispose()
+            If oldPic16 IsNot Nothing AndAlso oldPic16 IsNot DjPicbox8.ErrorImage AndAlso oldPic16 IsNot DjPicbox8.InitialImage Then oldPic16.Dispose()
             My.Settings.djpic16 = DjPicbox8.ImageLocation
             My.Settings.Save()
 
@@ -863,7 +920,9 @@ Partial Public Class CPlayer
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
 
     End Sub
 
@@ -924,21 +983,24 @@ Partial Public Class CPlayer
         Try
 
             ' StreamWriter replaces any existing file at this path and writes UTF-8.
-            Dim f1 As New IO.StreamWriter(SaveFileDialog20.FileName)
-            Dim Counter9 As Integer
-            For Counter9 = 0 To PictureListBox9.Items.Count - 1
-                f1.WriteLine(PictureListBox9.Items.Item(Counter9))
-            Next
-            ' Close flushes the buffered lines to disk. Without it the file could stay empty or
-            ' cut short. Dispose afterwards has nothing more to release.
-            f1.Close()
-            f1.Dispose()
+            Using f1 As New IO.StreamWriter(SaveFileDialog20.FileName)
+                Dim Counter9 As Integer
+                For Counter9 = 0 To PictureListBox9.Items.Count - 1
+                    f1.WriteLine(PictureListBox9.Items.Item(Counter9))
+                Next
+                ' Close flushes the buffered lines to disk. Without it the file could stay empty or
+                ' cut short. Dispose afterwards has nothing more to release.
+                f1.Close()
+                f1.Dispose()
+            End Using
 
             MsgBox("Saved." & vbCr & vbCr & _
                     "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
 
     End Sub
 
