@@ -54,102 +54,116 @@ Partial Public Class CPlayer
     Public Sub SaveFileDialog21_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog21.FileOk
         Try
             ' This StreamWriter constructor overwrites any existing file at the path.
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog21.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox10.Items.Count - 1
-                listWriter.WriteLine(PictureListBox10.Items(x))
-            Next
-            ' Close flushes the buffered lines to disk. If any step before this throws, the Catch
-            ' ends the handler silently and no confirmation appears.
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog21.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox10.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox10.Items(x))
+                Next
+                ' Close flushes the buffered lines to disk. If any step before this throws, Using
+                ' still closes the file and the Catch says it was not saved.
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             ' The two carriage returns leave a blank line between the English and Spanish texts.
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog22_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog22.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog22.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox11.Items.Count - 1
-                listWriter.WriteLine(PictureListBox11.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog22.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox11.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox11.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog23_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog23.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog23.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox12.Items.Count - 1
-                listWriter.WriteLine(PictureListBox12.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog23.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox12.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox12.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog24_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog24.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog24.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox13.Items.Count - 1
-                listWriter.WriteLine(PictureListBox13.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog24.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox13.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox13.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog25_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog25.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog25.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox14.Items.Count - 1
-                listWriter.WriteLine(PictureListBox14.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog25.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox14.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox14.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog26_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog26.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog26.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox15.Items.Count - 1
-                listWriter.WriteLine(PictureListBox15.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog26.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox15.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox15.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
     Public Sub SaveFileDialog27_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog27.FileOk
         Try
-            Dim listWriter As New System.IO.StreamWriter(SaveFileDialog27.FileName)
-            Dim x As Integer
-            For x = 0 To PictureListBox16.Items.Count - 1
-                listWriter.WriteLine(PictureListBox16.Items(x))
-            Next
-            listWriter.Close()
-            listWriter.Dispose()
+            Using listWriter As New System.IO.StreamWriter(SaveFileDialog27.FileName)
+                Dim x As Integer
+                For x = 0 To PictureListBox16.Items.Count - 1
+                    listWriter.WriteLine(PictureListBox16.Items(x))
+                Next
+                listWriter.Close()
+                listWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -335,9 +349,7 @@ Partial Public Class CPlayer
 
     Public Sub TextSubtrBox1_Click(sender As Object, e As EventArgs) Handles TextSubtrBox1.Click
         Try
-            ' Remove deletes the first item equal to the selection. With duplicate texts, that can
-            ' be an earlier copy rather than the highlighted one.
-            TextListBox1.Items.Remove(TextListBox1.SelectedItem)
+            TextListBox1.Items.RemoveAt(TextListBox1.SelectedIndex)
             TextQtyBox1.Text = TextListBox1.Items.Count
             ' After the last item is removed, selecting index 0 throws and the Catch swallows it.
             ' The list is left empty with no selection.
@@ -354,11 +366,10 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText1.Font = FontDialog1.Font
-            End If
-            ' This runs after either branch, so on Cancel the pop-out text receives the font that
-            ' Reset restored.
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                CreateText1.Text1.Font = FontDialog1.Font
+                ' The pop-out text takes only a picked font; Cancel leaves it as it is.
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    CreateText1.Text1.Font = FontDialog1.Font
+                End If
             End If
         Catch
         End Try
@@ -371,10 +382,10 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText1.ForeColor = ColorDialog1.Color
-            End If
-            ' This runs after either branch, so on Cancel the pop-out text gets the reset colour.
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                CreateText1.Text1.ForeColor = ColorDialog1.Color
+                ' The pop-out text takes only a picked colour; Cancel leaves it as it is.
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    CreateText1.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -398,15 +409,17 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub SaveFileDialog28_FileOk(sender As Object, e As CancelEventArgs) Handles SaveFileDialog28.FileOk
         Try
-            Dim textWriter As New System.IO.StreamWriter(SaveFileDialog28.FileName)
-            Dim x As Integer
-            For x = 0 To TextListBox1.Items.Count - 1
-                textWriter.WriteLine(TextListBox1.Items(x))
-            Next
-            textWriter.Close()
-            textWriter.Dispose()
+            Using textWriter As New System.IO.StreamWriter(SaveFileDialog28.FileName)
+                Dim x As Integer
+                For x = 0 To TextListBox1.Items.Count - 1
+                    textWriter.WriteLine(TextListBox1.Items(x))
+                Next
+                textWriter.Close()
+                textWriter.Dispose()
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -445,15 +458,22 @@ Partial Public Class CPlayer
         Try
             ' Unlike lists 10 to 12, this list updates CreatePic1 without checking
             ' ExtendPicsToPopOuts.
+            Dim previousImage9 As System.Drawing.Image = CreatePic1.CreatePictureBox1.Image
             CreatePic1.CreatePictureBox1.ImageLocation = PictureListBox9.SelectedItem
             ' The fixed 320 x 240 size ignores the source aspect ratio. A 1920 x 1080 picture, for
             ' example, is squeezed to 4:3.
             Dim sizeImage9 As New Size(320, 240)
-            Dim pic9NewSize = New Bitmap(CreatePic1.CreatePictureBox1.Image, sizeImage9)
+            Dim sourceImage9 As System.Drawing.Image = CreatePic1.CreatePictureBox1.Image
+            Dim pic9NewSize = New Bitmap(sourceImage9, sizeImage9)
             ' SetResolution changes only the DPI metadata, 320 horizontal and 240 vertical. The
             ' pixel size stays 320 x 240.
             pic9NewSize.SetResolution(320, 240)
             CreatePic1.CreatePictureBox1.Image = pic9NewSize
+            ' The source and the replaced picture are released, unless one is the box's own
+            ' loading or error picture (the source is the loading picture while ImageLocation
+            ' still loads), which the box shows again on its next ImageLocation.
+            If sourceImage9 IsNot Nothing AndAlso sourceImage9 IsNot CreatePic1.CreatePictureBox1.InitialImage AndAlso sourceImage9 IsNot CreatePic1.CreatePictureBox1.ErrorImage Then sourceImage9.Dispose()
+            If previousImage9 IsNot Nothing AndAlso previousImage9 IsNot CreatePic1.CreatePictureBox1.InitialImage AndAlso previousImage9 IsNot CreatePic1.CreatePictureBox1.ErrorImage Then previousImage9.Dispose()
         Catch
         End Try
     End Sub
@@ -488,11 +508,13 @@ Partial Public Class CPlayer
     Public Sub PictureListBox10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox10.SelectedIndexChanged
         Try
             If ExtendPicsToPopOuts.CheckState = 1 Then
+                Dim previousImage10 As System.Drawing.Image = CreatePic2.CreatePictureBox1.Image
                 CreatePic2.CreatePictureBox1.ImageLocation = PictureListBox10.SelectedItem
                 ' Image.FromFile keeps the file locked until the image is disposed, so the file
                 ' cannot be moved or deleted while it is shown. The picture is shown at full size,
                 ' unlike list 9, which scales to 320 x 240.
                 CreatePic2.CreatePictureBox1.Image = System.Drawing.Image.FromFile(PictureListBox10.SelectedItem)
+                If previousImage10 IsNot Nothing AndAlso previousImage10 IsNot CreatePic2.CreatePictureBox1.InitialImage AndAlso previousImage10 IsNot CreatePic2.CreatePictureBox1.ErrorImage Then previousImage10.Dispose()
             End If
         Catch
         End Try
@@ -524,9 +546,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox11_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox11.SelectedIndexChanged
         Try
             If ExtendPicsToPopOuts.CheckState = 1 Then
+                Dim previousImage11 As System.Drawing.Image = CreatePic3.CreatePictureBox1.Image
                 CreatePic3.CreatePictureBox1.ImageLocation = PictureListBox11.SelectedItem
                 ' Same as list 10. The file stays locked while shown.
                 CreatePic3.CreatePictureBox1.Image = System.Drawing.Image.FromFile(PictureListBox11.SelectedItem)
+                If previousImage11 IsNot Nothing AndAlso previousImage11 IsNot CreatePic3.CreatePictureBox1.InitialImage AndAlso previousImage11 IsNot CreatePic3.CreatePictureBox1.ErrorImage Then previousImage11.Dispose()
             End If
         Catch
         End Try
@@ -558,9 +582,11 @@ Partial Public Class CPlayer
     Public Sub PictureListBox12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox12.SelectedIndexChanged
         Try
             If ExtendPicsToPopOuts.CheckState = 1 Then
+                Dim previousImage12 As System.Drawing.Image = CreatePic4.CreatePictureBox1.Image
                 CreatePic4.CreatePictureBox1.ImageLocation = PictureListBox12.SelectedItem
                 ' Same as list 10. The file stays locked while shown.
                 CreatePic4.CreatePictureBox1.Image = System.Drawing.Image.FromFile(PictureListBox12.SelectedItem)
+                If previousImage12 IsNot Nothing AndAlso previousImage12 IsNot CreatePic4.CreatePictureBox1.InitialImage AndAlso previousImage12 IsNot CreatePic4.CreatePictureBox1.ErrorImage Then previousImage12.Dispose()
             End If
         Catch
         End Try
