@@ -16,9 +16,14 @@ Partial Public Class CPlayer
     Sub PictureListBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureListBox13.SelectedIndexChanged
         Try
             If ExtendPicsToPopOuts.CheckState = CheckState.Checked Then
+                Dim oldPic5 As Image = CreatePic5.CreatePictureBox1.Image
                 CreatePic5.CreatePictureBox1.ImageLocation = PictureListBox13.SelectedItem
                 ' Image.FromFile keeps the file open for as long as the returned image lives.
-                CreatePic5.CreatePictureBox1.Image = Image.FromFile(PictureListBox13.SelectedItem)
+                Using loaded As Image = Image.FromFile(PictureListBox13.SelectedItem)
+                    CreatePic5.CreatePictureBox1.Image = New Bitmap(loaded)
+                End Using
+                ' Its error picture is kept for later failed loads, so it is not disposed.
+                If oldPic5 IsNot Nothing AndAlso oldPic5 IsNot CreatePic5.CreatePictureBox1.ErrorImage Then oldPic5.Dispose()
             End If
         Catch
         End Try
@@ -90,6 +95,7 @@ Partial Public Class CPlayer
                 Dim imageSize2 = New System.Drawing.Size(320, 240)
                 ' The bitmap is built from whatever Image holds just after ImageLocation is set.
                 ' If that is Nothing, New Bitmap throws and the Catch ends the handler.
+                Dim oldImage2 As Image = Me.resizedImage2
                 Me.resizedImage2 = New Bitmap(CreatePic6.CreatePictureBox1.Image, imageSize2)
                 ' This changes only the DPI metadata (320 across, 240 down), not the pixels. At
                 ' those values the 320x240 bitmap measures 1 inch by 1 inch.
@@ -97,6 +103,7 @@ Partial Public Class CPlayer
                 ' The field keeps a reference to the bitmap the pop-out now shows. Each selection
                 ' replaces it with a new one.
                 CreatePic6.CreatePictureBox1.Image = Me.resizedImage2
+                If oldImage2 IsNot Nothing Then oldImage2.Dispose()
             End If
         Catch
 
@@ -153,9 +160,11 @@ Partial Public Class CPlayer
             If ExtendPicsToPopOuts.CheckState = CheckState.Checked Then
                 CreatePic7.CreatePictureBox1.ImageLocation = PictureListBox15.SelectedItem
                 Dim imageSize3 = New System.Drawing.Size(320, 240)
+                Dim oldImage3 As Image = Me.resizedImage3
                 Me.resizedImage3 = New Bitmap(CreatePic7.CreatePictureBox1.Image, imageSize3)
                 Me.resizedImage3.SetResolution(320, 240)
                 CreatePic7.CreatePictureBox1.Image = Me.resizedImage3
+                If oldImage3 IsNot Nothing Then oldImage3.Dispose()
             End If
         Catch
 
@@ -212,9 +221,11 @@ Partial Public Class CPlayer
             Dim imageSize4 = New System.Drawing.Size(320, 240)
             ' If the box has no image after ImageLocation is set, this throws and the Catch ends
             ' the handler.
+            Dim oldImage4 As Image = Me.resizedImage4
             Me.resizedImage4 = New Bitmap(CreatePic8.CreatePictureBox1.Image, imageSize4)
             Me.resizedImage4.SetResolution(320, 240)
             CreatePic8.CreatePictureBox1.Image = Me.resizedImage4
+            If oldImage4 IsNot Nothing Then oldImage4.Dispose()
 
         Catch
 
