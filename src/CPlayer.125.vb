@@ -102,11 +102,10 @@ Partial Public Class CPlayer
 
         Try
 
-            ' Remove deletes the first entry equal to the selected text. With duplicate messages,
-            ' it can remove an earlier copy than the one selected. When the selected entry itself
-            ' goes, nothing is selected. The step below then reselects the first entry; on an
-            ' emptied list that throws and is swallowed, leaving no selection.
-            TextListBox2.Items.Remove(TextListBox2.SelectedItem)
+            ' RemoveAt deletes the selected entry itself, even when other entries hold the same
+            ' text. Afterwards nothing is selected. The step below then reselects the first
+            ' entry; on an emptied list that throws and is swallowed, leaving no selection.
+            TextListBox2.Items.RemoveAt(TextListBox2.SelectedIndex)
             TextQtyBox2.Text = TextListBox2.Items.Count
 
             If TextListBox2.SelectedIndex = "-1" Then
@@ -121,7 +120,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox3.Items.Remove(TextListBox3.SelectedItem)
+            TextListBox3.Items.RemoveAt(TextListBox3.SelectedIndex)
             TextQtyBox3.Text = TextListBox3.Items.Count
 
             If TextListBox3.SelectedIndex = "-1" Then
@@ -136,7 +135,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox4.Items.Remove(TextListBox4.SelectedItem)
+            TextListBox4.Items.RemoveAt(TextListBox4.SelectedIndex)
             TextQtyBox4.Text = TextListBox4.Items.Count
 
             If TextListBox4.SelectedIndex = "-1" Then
@@ -151,7 +150,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox5.Items.Remove(TextListBox5.SelectedItem)
+            TextListBox5.Items.RemoveAt(TextListBox5.SelectedIndex)
             TextQtyBox5.Text = TextListBox5.Items.Count
 
             If TextListBox5.SelectedIndex = "-1" Then
@@ -166,7 +165,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox6.Items.Remove(TextListBox6.SelectedItem)
+            TextListBox6.Items.RemoveAt(TextListBox6.SelectedIndex)
             TextQtyBox6.Text = TextListBox6.Items.Count
 
             If TextListBox6.SelectedIndex = "-1" Then
@@ -181,7 +180,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox7.Items.Remove(TextListBox7.SelectedItem)
+            TextListBox7.Items.RemoveAt(TextListBox7.SelectedIndex)
             TextQtyBox7.Text = TextListBox7.Items.Count
 
             If TextListBox7.SelectedIndex = "-1" Then
@@ -196,7 +195,7 @@ Partial Public Class CPlayer
 
         Try
 
-            TextListBox8.Items.Remove(TextListBox8.SelectedItem)
+            TextListBox8.Items.RemoveAt(TextListBox8.SelectedIndex)
             TextQtyBox8.Text = TextListBox8.Items.Count
 
             If TextListBox8.SelectedIndex = "-1" Then
@@ -212,15 +211,14 @@ Partial Public Class CPlayer
 
             If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                 ' Cancel resets the shared FontDialog1 to its defaults, so the next slot's dialog
-                ' does not open on this pick. The pop-out copy below runs whether or not the
-                ' dialog was cancelled.
+                ' does not open on this pick. The pop-out copy below runs only when a font was
+                ' picked.
                 FontDialog1.Reset()
             Else
                 MovingText2.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText2.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText2.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -233,10 +231,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText3.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText3.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText3.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -249,10 +246,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText4.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText4.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText4.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -265,10 +261,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText5.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText5.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText5.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -281,10 +276,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText6.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText6.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText6.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -297,10 +291,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText7.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText7.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText7.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -313,10 +306,9 @@ Partial Public Class CPlayer
                 FontDialog1.Reset()
             Else
                 MovingText8.Font = FontDialog1.Font
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText8.Text1.Font = FontDialog1.Font
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText8.Text1.Font = FontDialog1.Font
+                End If
             End If
 
         Catch
@@ -327,14 +319,13 @@ Partial Public Class CPlayer
 
             If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                 ' Cancel resets the shared ColorDialog1 to its defaults. The pop-out copy below
-                ' runs whether or not the dialog was cancelled.
+                ' runs only when a color was picked.
                 ColorDialog1.Reset()
             Else
                 MovingText2.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText2.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText2.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -347,10 +338,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText3.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText3.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText3.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -363,10 +353,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText4.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText4.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText4.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -379,10 +368,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText5.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText5.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText5.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -395,10 +383,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText6.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText6.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText6.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -411,10 +398,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText7.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText7.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText7.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
@@ -427,10 +413,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText8.ForeColor = ColorDialog1.Color
-            End If
-
-            If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
-                CreateText8.Text1.ForeColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
+                    CreateText8.Text1.ForeColor = ColorDialog1.Color
+                End If
             End If
 
         Catch
