@@ -73,7 +73,7 @@ Partial Public Class CPlayer
         End Try
     End Sub
     ''' <summary>
-    ''' An empty TextTimingox5 is filled with 9.
+    ''' Same pattern: an empty TextTimingox5 gets 9, then Timer209 follows the check box.
     ''' </summary>
     Public Sub TextSelectBox5_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles TextSelectBox5.CheckedChanged
         Try
@@ -84,6 +84,12 @@ Partial Public Class CPlayer
 
             If TimingVerification = "" Then
                 TextTimingox5.Text = "9"
+                If TextSelectBox5.CheckState = CheckState.Checked Then
+                    Timer209.Start()
+                Else
+                    Timer209.Stop()
+
+                End If
 
             Else
 
