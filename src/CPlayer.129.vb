@@ -240,12 +240,12 @@ Partial Public Class CPlayer
                 Dim DJI1Y2 As Integer
                 Dim DJI1X3 As Integer
                 Dim DJI1Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 ' Next excludes its upper bound, so each coordinate is 0 to 899. X values come
                 ' from R1 and Y values from R2, in turn.
                 DJI1X1 = R1.Next(0, 900)
@@ -270,12 +270,12 @@ Partial Public Class CPlayer
                 Dim DJI2Y2 As Integer
                 Dim DJI2X3 As Integer
                 Dim DJI2Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI2X1 = R1.Next(0, 900)
                 DJI2Y1 = R2.Next(0, 900)
                 DJI2X2 = R1.Next(0, 900)
@@ -297,12 +297,12 @@ Partial Public Class CPlayer
                 Dim DJI3Y2 As Integer
                 Dim DJI3X3 As Integer
                 Dim DJI3Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI3X1 = R1.Next(0, 900)
                 DJI3Y1 = R2.Next(0, 900)
                 DJI3X2 = R1.Next(0, 900)
@@ -324,12 +324,12 @@ Partial Public Class CPlayer
                 Dim DJI4Y2 As Integer
                 Dim DJI4X3 As Integer
                 Dim DJI4Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI4X1 = R1.Next(0, 900)
                 DJI4Y1 = R2.Next(0, 900)
                 DJI4X2 = R1.Next(0, 900)
@@ -352,12 +352,12 @@ Partial Public Class CPlayer
                 Dim DJI5Y2 As Integer
                 Dim DJI5X3 As Integer
                 Dim DJI5Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI5X1 = R1.Next(0, 900)
                 DJI5Y1 = R2.Next(0, 900)
                 DJI5X2 = R1.Next(0, 900)
@@ -379,12 +379,12 @@ Partial Public Class CPlayer
                 Dim DJI6Y2 As Integer
                 Dim DJI6X3 As Integer
                 Dim DJI6Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI6X1 = R1.Next(0, 900)
                 DJI6Y1 = R2.Next(0, 900)
                 DJI6X2 = R1.Next(0, 900)
@@ -406,12 +406,12 @@ Partial Public Class CPlayer
                 Dim DJI7Y2 As Integer
                 Dim DJI7X3 As Integer
                 Dim DJI7Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI7X1 = R1.Next(0, 900)
                 DJI7Y1 = R2.Next(0, 900)
                 DJI7X2 = R1.Next(0, 900)
@@ -433,12 +433,12 @@ Partial Public Class CPlayer
                 Dim DJI8Y2 As Integer
                 Dim DJI8X3 As Integer
                 Dim DJI8Y3 As Integer
-                Dim R1 As New Random
-                Dim R2 As New Random
-                Dim R3 As New Random
-                Dim R4 As New Random
-                Dim R5 As New Random
-                Dim R7 As New Random
+                Dim R1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim R7 As New Random(Guid.NewGuid().GetHashCode())
                 DJI8X1 = R1.Next(0, 900)
                 DJI8Y1 = R2.Next(0, 900)
                 DJI8X2 = R1.Next(0, 900)
@@ -471,12 +471,12 @@ Partial Public Class CPlayer
             Dim TZAMY1 As Integer
             Dim TZAMX2 As Integer
             Dim TZAMY2 As Integer
-            Dim RNX1 As New Random
-            Dim RNY1 As New Random
-            Dim RNX2 As New Random
-            Dim RNY2 As New Random
-            Dim RNX3 As New Random
-            Dim RNY3 As New Random
+            Dim RNX1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim RNY1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim RNX2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim RNY2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim RNX3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim RNY3 As New Random(Guid.NewGuid().GetHashCode())
             ' The two TZAY2 values are 0 to 511 and the four TZAM values are 0 to 1023. The draws
             ' alternate between RNX1 and RNY1.
             TZAY2X = RNX1.Next(0, 512)
@@ -511,12 +511,12 @@ Partial Public Class CPlayer
             Dim GZAMY1 As Integer
             Dim GZAMX2 As Integer
             Dim GZAMY2 As Integer
-            Dim GNX1 As New Random
-            Dim GNY1 As New Random
-            Dim GNX2 As New Random
-            Dim GNY2 As New Random
-            Dim GNX3 As New Random
-            Dim GNY3 As New Random
+            Dim GNX1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GNY1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GNX2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GNY2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GNX3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GNY3 As New Random(Guid.NewGuid().GetHashCode())
             ' All six values are 0 to 511.
             GZAY2X = GNX1.Next(0, 512)
             GZAY2Y = GNY1.Next(0, 512)
@@ -575,12 +575,12 @@ Partial Public Class CPlayer
             Dim FLAMY1 As Integer
             Dim FLAMX2 As Integer
             Dim FLAMY2 As Integer
-            Dim FNX1 As New Random
-            Dim FNY1 As New Random
-            Dim FNX2 As New Random
-            Dim FNY2 As New Random
-            Dim FNX3 As New Random
-            Dim FNY3 As New Random
+            Dim FNX1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim FNY1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim FNX2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim FNY2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim FNX3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim FNY3 As New Random(Guid.NewGuid().GetHashCode())
             ' Each value is 0 to the primary screen's working-area width minus one; with a width
             ' of 1920 that is 0 to 1919.
             FLAY2X = FNX1.Next(0, Screen.PrimaryScreen.WorkingArea.Width)
@@ -699,7 +699,7 @@ Partial Public Class CPlayer
         Catch ex As Exception
         End Try
     End Sub
-    Public Sub ActionCode8_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionCode8.VisibleChanged
+    Public Sub ActionCode8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionCode8.TextChanged
         Try
             CodePlay1.CheckState = CheckState.Checked
             TAtextOptInput8.Text = ActionCode8.Text
