@@ -15,7 +15,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             ' Splitting on CR alone means that in a CRLF file every piece after the first starts
             ' with an LF. For example, "a" CRLF CRLF "b" gives "a", LF and LF+"b". The blank-line
             ' test below drops the LF-only piece, leaving 2 items.
@@ -40,7 +44,8 @@ Partial Public Class CPlayer
             Next
             ' The count is taken after removal, so blank lines are never counted.
             TextQtyBox1.Text = TextListBox1.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -55,7 +60,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox2.Items.AddRange(strLines)
             strLine = ""
@@ -71,7 +80,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox2.Text = TextListBox2.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -86,7 +96,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox3.Items.AddRange(strLines)
             strLine = ""
@@ -102,7 +116,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox3.Text = TextListBox3.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -117,7 +132,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox4.Items.AddRange(strLines)
             strLine = ""
@@ -133,7 +152,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox4.Text = TextListBox4.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -148,7 +168,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox5.Items.AddRange(strLines)
             strLine = ""
@@ -164,7 +188,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox5.Text = TextListBox5.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -179,7 +204,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox6.Items.AddRange(strLines)
             strLine = ""
@@ -195,7 +224,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox6.Text = TextListBox6.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -210,7 +240,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox7.Items.AddRange(strLines)
             strLine = ""
@@ -226,7 +260,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox7.Text = TextListBox7.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -241,7 +276,11 @@ Partial Public Class CPlayer
             Dim strLine As String
             Dim strl As Integer
 
-            strRead = file101.ReadToEnd()
+            Try
+                strRead = file101.ReadToEnd()
+            Finally
+                file101.Close()
+            End Try
             strLines = strRead.Split(Chr(13))
             TextListBox8.Items.AddRange(strLines)
             strLine = ""
@@ -257,7 +296,8 @@ Partial Public Class CPlayer
                 End If
             Next
             TextQtyBox8.Text = TextListBox8.Items.Count
-        Catch
+        Catch ex As System.Exception
+            MsgBox("Please try with another file." & vbCr & vbCr & "Favor de Intentar con otro archivo." & vbCr & vbCr & ex.Message, vbExclamation, "Pelnelia")
         End Try
     End Sub
 
