@@ -22,7 +22,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub SearchAndPlay_Click(sender As Object, e As EventArgs) Handles SearchAndPlayMusic.Click
 
-        ' Any exception ends the handler silently. A list keeps whatever was added before the
+        ' Any exception ends the handler with a message. A list keeps whatever was added before the
         ' failure, and its selection and count label are not updated.
         Try
 
@@ -60,10 +60,9 @@ Partial Public Class CPlayer
 
                     ' SelectedIndex is an Integer, so the string "-1" is converted before
                     ' comparing. An existing selection from an earlier click is kept.
-                    If ChordsDJList1.SelectedIndex = "-1" Then
+                    If ChordsDJList1.SelectedIndex = "-1" AndAlso ChordsDJList1.Items.Count > 0 Then
 
-                        ' If all three scans found nothing, index 0 is out of range and throws.
-                        ' The count label then keeps its old value.
+                        ' Only reached when the list holds at least one file.
                         ChordsDJList1.SelectedIndex = "0"
 
                     End If
@@ -97,7 +96,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList2.SelectedIndex = "-1" Then
+                    If ChordsDJList2.SelectedIndex = "-1" AndAlso ChordsDJList2.Items.Count > 0 Then
 
                         ChordsDJList2.SelectedIndex = "0"
 
@@ -131,7 +130,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList3.SelectedIndex = "-1" Then
+                    If ChordsDJList3.SelectedIndex = "-1" AndAlso ChordsDJList3.Items.Count > 0 Then
 
                         ChordsDJList3.SelectedIndex = "0"
 
@@ -164,7 +163,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList4.SelectedIndex = "-1" Then
+                    If ChordsDJList4.SelectedIndex = "-1" AndAlso ChordsDJList4.Items.Count > 0 Then
 
                         ChordsDJList4.SelectedIndex = "0"
 
@@ -196,7 +195,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList5.SelectedIndex = "-1" Then
+                    If ChordsDJList5.SelectedIndex = "-1" AndAlso ChordsDJList5.Items.Count > 0 Then
 
                         ChordsDJList5.SelectedIndex = "0"
 
@@ -227,7 +226,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList6.SelectedIndex = "-1" Then
+                    If ChordsDJList6.SelectedIndex = "-1" AndAlso ChordsDJList6.Items.Count > 0 Then
 
                         ChordsDJList6.SelectedIndex = "0"
 
@@ -258,7 +257,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList7.SelectedIndex = "-1" Then
+                    If ChordsDJList7.SelectedIndex = "-1" AndAlso ChordsDJList7.Items.Count > 0 Then
 
                         ChordsDJList7.SelectedIndex = "0"
 
@@ -290,7 +289,7 @@ Partial Public Class CPlayer
                         Next
                     End If
 
-                    If ChordsDJList8.SelectedIndex = "-1" Then
+                    If ChordsDJList8.SelectedIndex = "-1" AndAlso ChordsDJList8.Items.Count > 0 Then
 
                         ChordsDJList8.SelectedIndex = "0"
 
@@ -308,7 +307,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
-
+            MsgBox("The search could not finish." & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
 
     End Sub
