@@ -14,8 +14,8 @@ Partial Public Class CPlayer
     ''' player's TCount label.
     ''' </summary>
     Private Sub SearchAndPlayVideo_Click(sender As Object, e As EventArgs) Handles SearchAndPlayVideo.Click
-        ' Every exception in the body is swallowed by the empty Catch below, so a failing step
-        ' ends the click with no message. Entries already added to the list stay there, and the
+        ' Every exception in the body is caught by the Catch below, which shows its message and
+        ' ends the click. Entries already added to the list stay there, and the
         ' later steps of that branch do not run.
         Try
             ' Only a checked box together with a non-empty player number gets past this test. Any
@@ -43,21 +43,21 @@ Partial Public Class CPlayer
                         ChordsDJList1.Items.Add(foundFiles2) 'Collections the files in the ListBox  
                     Next
                     Dim foundFiles7 As String
-                    ' This folder is searched without checking that it exists. If it is missing,
-                    ' GetFiles throws and the Catch swallows it, so the selection and count below
-                    ' are skipped even though files from the three special folders were already
-                    ' added.
+                    ' This folder is searched only when it exists. If it is missing, it is
+                    ' skipped, and the selection and count below still follow the files from the
+                    ' three special folders.
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList1.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
+                    End If
                     ' The string "-1" is converted to a number for this comparison. An existing
                     ' selection is kept, so only a list with nothing selected moves to its first
                     ' entry.
-                    If ChordsDJList1.SelectedIndex = "-1" Then
-                        ' On an empty list, setting index 0 throws ArgumentOutOfRangeException,
-                        ' which the Catch swallows. The count label then keeps its old text when
-                        ' no videos are found.
+                    If ChordsDJList1.SelectedIndex = "-1" And ChordsDJList1.Items.Count > 0 Then
+                        ' An empty list is not selected, so the count label below is still
+                        ' updated when no videos are found.
                         ChordsDJList1.SelectedIndex = "0"
                     End If
                     ' FormatNumber with zero decimals adds digit grouping for the current culture,
@@ -83,10 +83,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList2.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList2.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList2.SelectedIndex = "-1" And ChordsDJList2.Items.Count > 0 Then
                         ChordsDJList2.SelectedIndex = "0"
                     End If
                     ' The integer count is converted to text implicitly, without digit grouping.
@@ -108,10 +110,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList3.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList3.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList3.SelectedIndex = "-1" And ChordsDJList3.Items.Count > 0 Then
                         ChordsDJList3.SelectedIndex = "0"
                     End If
                     TCount3.Text = ChordsDJList3.Items.Count
@@ -132,10 +136,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList4.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList4.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList4.SelectedIndex = "-1" And ChordsDJList4.Items.Count > 0 Then
                         ChordsDJList4.SelectedIndex = "0"
                     End If
                     TCount4.Text = ChordsDJList4.Items.Count
@@ -156,10 +162,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList5.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList5.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList5.SelectedIndex = "-1" And ChordsDJList5.Items.Count > 0 Then
                         ChordsDJList5.SelectedIndex = "0"
                     End If
                     TCount5.Text = ChordsDJList5.Items.Count
@@ -180,10 +188,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList6.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList6.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList6.SelectedIndex = "-1" And ChordsDJList6.Items.Count > 0 Then
                         ChordsDJList6.SelectedIndex = "0"
                     End If
                     TCount6.Text = ChordsDJList6.Items.Count
@@ -204,10 +214,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList7.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList7.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList7.SelectedIndex = "-1" And ChordsDJList7.Items.Count > 0 Then
                         ChordsDJList7.SelectedIndex = "0"
                     End If
                     TCount7.Text = ChordsDJList7.Items.Count
@@ -227,10 +239,12 @@ Partial Public Class CPlayer
                     Next
                     Dim foundFiles7 As String
                     Dim cmFils As String = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(cmFils) Then
                     For Each foundFiles7 In My.Computer.FileSystem.GetFiles(cmFils, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv") ' For All Files In Default Folder(s)
                         ChordsDJList8.Items.Add(foundFiles7) 'Collections the files in the ListBox  
                     Next
-                    If ChordsDJList8.SelectedIndex = "-1" Then
+                    End If
+                    If ChordsDJList8.SelectedIndex = "-1" And ChordsDJList8.Items.Count > 0 Then
                         ChordsDJList8.SelectedIndex = "0"
                     End If
                     TCount8.Text = ChordsDJList8.Items.Count
@@ -241,7 +255,7 @@ Partial Public Class CPlayer
                 MsgBox("Activate and Enter a Player Option" & Chr(13) & "Activar y Entrar una Opción de Reproductor", MsgBoxStyle.Information, "Pelnelia")
             End If
         Catch ex As Exception
-
+            MsgBox("The search could not finish." & Chr(13) & "La búsqueda no pudo terminar." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 End Class
