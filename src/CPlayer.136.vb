@@ -103,10 +103,12 @@ Partial Public Class CPlayer
             If SrchAutoPlay.CheckState = CheckState.Checked Then
                 If randomItems.CheckState = CheckState.Checked Or randomplayers.CheckState = CheckState.Checked Then
                     ' Only this handler asks first. Answering No leaves the random modes checked
-                    ' alongside this search autoplay box.
+                    ' and unchecks this search autoplay box again.
                     If MessageBox.Show("Your Player mode will be set to normal upon this action." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "El modo de Reproducir regresará al estado normal en la ejecución de esta acción." & vbCr & vbCr & "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                         randomItems.CheckState = CheckState.Unchecked
                         randomplayers.CheckState = CheckState.Unchecked
+                    Else
+                        SrchAutoPlay.CheckState = CheckState.Unchecked
                     End If
                 End If
             Else
@@ -400,11 +402,11 @@ Partial Public Class CPlayer
             ' A border is never the key colour, so the screen picture border and the eight picture
             ' borders are removed to keep frames from staying drawn on the transparent screen.
             Screener.ScreenPic.BorderStyle = BorderStyle.None
-            ' On Cancel the dialog is reset, but the lines below still apply its colour.
-            ' Cancelling therefore sets the key to the dialog's reset colour instead of leaving
-            ' the screen as it was.
+            ' On Cancel the dialog is reset and no colour is applied.
+            ' Cancelling therefore leaves the key, background and widget colours as they were.
             If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 ColorDialog1.Reset()
+                Exit Sub
             Else
                 Screener.BackColor = ColorDialog1.Color
             End If
