@@ -30,7 +30,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                     ' An empty scan keeps the cleared list and the old count label, because
                     ' setting SelectedIndex on an empty ListBox would throw.
                     If ChordsDJList1.Items.Count > 0 Then
-                        If My.Settings.AutTimS1 <= "-1" Then
+                        If My.Settings.AutTimS1 <= "-1" OrElse My.Settings.AutTimS1 >= ChordsDJList1.Items.Count Then
                             ChordsDJList1.SelectedIndex = "0"
                         Else
                             ChordsDJList1.SelectedIndex = My.Settings.AutTimS1
@@ -48,7 +48,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList2.Items.Add(foundFile)
                     Next
                     If ChordsDJList2.Items.Count > 0 Then
-                        If My.Settings.AutTimS2 = Nothing Then
+                        If My.Settings.AutTimS2 = Nothing OrElse My.Settings.AutTimS2 >= ChordsDJList2.Items.Count Then
                             ChordsDJList2.SelectedIndex = "0"
                         Else
                             ChordsDJList2.SelectedIndex = My.Settings.AutTimS2
@@ -64,7 +64,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList3.Items.Add(foundFile)
                     Next
                     If ChordsDJList3.Items.Count > 0 Then
-                        If My.Settings.AutTimS3 = Nothing Then
+                        If My.Settings.AutTimS3 = Nothing OrElse My.Settings.AutTimS3 >= ChordsDJList3.Items.Count Then
                             ChordsDJList3.SelectedIndex = "0"
                         Else
                             ChordsDJList3.SelectedIndex = My.Settings.AutTimS3
@@ -81,7 +81,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList4.Items.Add(foundFile)
                     Next
                     If ChordsDJList4.Items.Count > 0 Then
-                        If My.Settings.AutTimS4 = Nothing Then
+                        If My.Settings.AutTimS4 = Nothing OrElse My.Settings.AutTimS4 >= ChordsDJList4.Items.Count Then
                             ChordsDJList4.SelectedIndex = "0"
                         Else
                             ChordsDJList4.SelectedIndex = My.Settings.AutTimS4
@@ -99,7 +99,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList5.Items.Add(foundFile)
                     Next
                     If ChordsDJList5.Items.Count > 0 Then
-                        If My.Settings.AutTimS5 = Nothing Then
+                        If My.Settings.AutTimS5 = Nothing OrElse My.Settings.AutTimS5 >= ChordsDJList5.Items.Count Then
                             ChordsDJList5.SelectedIndex = "0"
                         Else
                             ChordsDJList5.SelectedIndex = My.Settings.AutTimS5
@@ -115,7 +115,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList6.Items.Add(foundFile)
                     Next
                     If ChordsDJList6.Items.Count > 0 Then
-                        If My.Settings.AutTimS6 = Nothing Then
+                        If My.Settings.AutTimS6 = Nothing OrElse My.Settings.AutTimS6 >= ChordsDJList6.Items.Count Then
                             ChordsDJList6.SelectedIndex = "0"
                         Else
                             ChordsDJList6.SelectedIndex = My.Settings.AutTimS6
@@ -131,12 +131,12 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList7.Items.Add(foundFile)
                     Next
                     If ChordsDJList7.Items.Count > 0 Then
-                        If My.Settings.AutTimS7 = Nothing Then
+                        If My.Settings.AutTimS7 = Nothing OrElse My.Settings.AutTimS7 >= ChordsDJList7.Items.Count Then
                             ChordsDJList7.SelectedIndex = "0"
                         Else
                             ChordsDJList7.SelectedIndex = My.Settings.AutTimS7
                         End If
-                        TCount.Text = ChordsDJList7.Items.Count
+                        TCount7.Text = ChordsDJList7.Items.Count
                     End If
                 End If
                 If playchk8.CheckState = CheckState.Checked Then
@@ -149,7 +149,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                         ChordsDJList8.Items.Add(foundFile)
                     Next
                     If ChordsDJList8.Items.Count > 0 Then
-                        If My.Settings.AutTimS8 = Nothing Then
+                        If My.Settings.AutTimS8 = Nothing OrElse My.Settings.AutTimS8 >= ChordsDJList8.Items.Count Then
                             ChordsDJList8.SelectedIndex = "0"
                         Else
 
@@ -195,22 +195,23 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                         ChordsDJList1.Items.Add(foundFile)
                     Next
-                    ' If this folder is missing, GetFiles throws and the outer Catch ends the
-                    ' handler. The list then holds only the music and desktop files, and playback
-                    ' does not start.
+                    ' If this folder is missing it is skipped, and the list then holds only the
+                    ' music and desktop files.
                     Dim miDirectorio As String = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(miDirectorio) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(miDirectorio,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                         ChordsDJList1.Items.Add(foundFile)
                     Next
-                    ' Clear always leaves SelectedIndex at -1, so this line runs on every fill.
-                    If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
+                    End If
+                    ' Clear always leaves SelectedIndex at -1, so this line runs on every non-empty fill.
+                    If ChordsDJList1.SelectedIndex = "-1" AndAlso ChordsDJList1.Items.Count > 0 Then ChordsDJList1.SelectedIndex = "0"
                     TCount.Text = FormatNumber(CStr(ChordsDJList1.Items.Count), 0)
                     ' The saved selection is applied only to a non-empty list, because setting an
                     ' index on an empty ListBox throws.
                     If ChordsDJList1.Items.Count > 0 Then
-                        If My.Settings.AutTimS1 = Nothing Then
+                        If My.Settings.AutTimS1 = Nothing OrElse My.Settings.AutTimS1 >= ChordsDJList1.Items.Count Then
                             ChordsDJList1.SelectedIndex = "0"
                         Else
                             ChordsDJList1.SelectedIndex = My.Settings.AutTimS1
@@ -261,19 +262,21 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                         ChordsDJList2.Items.Add(foundFile)
                     Next
-                    ' A missing folder here ends the handler through the outer Catch, after the
-                    ' music and desktop files have already been added.
+                    ' A missing folder here is skipped, after the music and desktop files have
+                    ' already been added.
                     Dim miDirectorio As String = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(miDirectorio) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         miDirectorio, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                         ChordsDJList2.Items.Add(foundFile)
                     Next
-                    ' Clear always leaves SelectedIndex at -1, so this line runs on every fill.
-                    If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
+                    End If
+                    ' Clear always leaves SelectedIndex at -1, so this line runs on every non-empty fill.
+                    If ChordsDJList2.SelectedIndex = "-1" AndAlso ChordsDJList2.Items.Count > 0 Then ChordsDJList2.SelectedIndex = "0"
                     TCount2.Text = ChordsDJList2.Items.Count
                     If ChordsDJList2.Items.Count > 0 Then
-                        If (My.Settings.AutTimS2 = Nothing) Then
+                        If (My.Settings.AutTimS2 = Nothing) OrElse My.Settings.AutTimS2 >= ChordsDJList2.Items.Count Then
                             ChordsDJList2.SelectedIndex = "0"
                         Else
                             ChordsDJList2.SelectedIndex = My.Settings.AutTimS2
