@@ -50,9 +50,9 @@ Partial Public Class CPlayer
                     Next
                     Dim strConnect As String
                     strConnect = "C:\CmMusic"
-                    ' GetFiles throws if this folder does not exist. The outer Catch then ends the
-                    ' handler with only the music and desktop files listed, and with the count,
-                    ' selection and playback left unchanged.
+                    ' This folder is searched only when it exists. Without it the list holds only
+                    ' the music and desktop files, and the count, selection and playback follow.
+                    If My.Computer.FileSystem.DirectoryExists(strConnect) Then
                     For Each strFile As String In My.Computer.FileSystem.GetFiles( _
                      strConnect, _
                     Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", _
@@ -61,22 +61,22 @@ Partial Public Class CPlayer
                         ChordsDJList3.Items.Add(strFile)
 
                     Next
+                    End If
 
-                    ' After Clear the selection is always -1, so this always runs. On an empty
-                    ' list, setting index 0 throws, and the outer Catch ends the handler before
-                    ' the count is shown and before any playback starts.
-                    If ChordsDJList3.SelectedIndex = "-1" Then
+                    ' After Clear the selection is always -1, so this runs on every non-empty
+                    ' list. An empty list gets no index, and its count is still shown.
+                    If ChordsDJList3.SelectedIndex = "-1" AndAlso ChordsDJList3.Items.Count > 0 Then
                         ChordsDJList3.SelectedIndex = "0"
                     End If
                     TCount3.Text = CStr(ChordsDJList3.Items.Count)
                     If ChordsDJList3.Items.Count > 0 Then
-                        If My.Settings.AutTimS3 = Nothing Then
+                        If My.Settings.AutTimS3 = Nothing OrElse My.Settings.AutTimS3 >= ChordsDJList3.Items.Count Then
                             ChordsDJList3.SelectedIndex = "0"
                         Else
                             ' The saved value is a position, not a file name, so it selects
-                            ' whatever file now sits there after the rescan. If it is past the
-                            ' end, for example "5" with 3 files, it throws and the outer Catch
-                            ' skips autoplay. A saved "-1" leaves nothing selected.
+                            ' whatever file now sits there after the rescan. A position past the
+                            ' end, for example "5" with 3 files, selects the first file instead.
+                            ' A saved "-1" leaves nothing selected.
                             ChordsDJList3.SelectedIndex = My.Settings.AutTimS3
                         End If
                         TCount3.Text = CStr(ChordsDJList3.Items.Count)
@@ -144,6 +144,7 @@ Partial Public Class CPlayer
                     Next
                     Dim strConnect As String
                     strConnect = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(strConnect) Then
                     For Each strFile As String In My.Computer.FileSystem.GetFiles( _
                      strConnect, _
                     Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", _
@@ -152,13 +153,14 @@ Partial Public Class CPlayer
                         ChordsDJList4.Items.Add(strFile)
 
                     Next
+                    End If
 
-                    If ChordsDJList4.SelectedIndex = "-1" Then
+                    If ChordsDJList4.SelectedIndex = "-1" AndAlso ChordsDJList4.Items.Count > 0 Then
                         ChordsDJList4.SelectedIndex = "0"
                     End If
                     TCount4.Text = CStr(ChordsDJList4.Items.Count)
                     If ChordsDJList4.Items.Count > 0 Then
-                        If My.Settings.AutTimS4 = Nothing Then
+                        If My.Settings.AutTimS4 = Nothing OrElse My.Settings.AutTimS4 >= ChordsDJList4.Items.Count Then
                             ChordsDJList4.SelectedIndex = "0"
                         Else
                             ChordsDJList4.SelectedIndex = My.Settings.AutTimS4
@@ -223,6 +225,7 @@ Partial Public Class CPlayer
                     Next
                     Dim strConnect As String
                     strConnect = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(strConnect) Then
                     For Each strFile As String In My.Computer.FileSystem.GetFiles( _
                      strConnect, _
                     Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", _
@@ -231,13 +234,14 @@ Partial Public Class CPlayer
                         ChordsDJList5.Items.Add(strFile)
 
                     Next
+                    End If
 
-                    If ChordsDJList5.SelectedIndex = "-1" Then
+                    If ChordsDJList5.SelectedIndex = "-1" AndAlso ChordsDJList5.Items.Count > 0 Then
                         ChordsDJList5.SelectedIndex = "0"
                     End If
                     TCount5.Text = CStr(ChordsDJList5.Items.Count)
                     If ChordsDJList5.Items.Count > 0 Then
-                        If My.Settings.AutTimS5 = Nothing Then
+                        If My.Settings.AutTimS5 = Nothing OrElse My.Settings.AutTimS5 >= ChordsDJList5.Items.Count Then
                             ChordsDJList5.SelectedIndex = "0"
                         Else
                             ChordsDJList5.SelectedIndex = My.Settings.AutTimS5
@@ -302,6 +306,7 @@ Partial Public Class CPlayer
                     Next
                     Dim strConnect As String
                     strConnect = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(strConnect) Then
                     For Each strFile As String In My.Computer.FileSystem.GetFiles( _
                      strConnect, _
                     Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", _
@@ -310,13 +315,14 @@ Partial Public Class CPlayer
                         ChordsDJList6.Items.Add(strFile)
 
                     Next
+                    End If
 
-                    If Me.ChordsDJList1.SelectedIndex = "-1" Then
+                    If ChordsDJList6.SelectedIndex = "-1" AndAlso ChordsDJList6.Items.Count > 0 Then
                         ChordsDJList6.SelectedIndex = "0"
                     End If
                     TCount6.Text = CStr(ChordsDJList6.Items.Count)
                     If ChordsDJList6.Items.Count > 0 Then
-                        If My.Settings.AutTimS6 = Nothing Then
+                        If My.Settings.AutTimS6 = Nothing OrElse My.Settings.AutTimS6 >= ChordsDJList6.Items.Count Then
                             ChordsDJList6.SelectedIndex = "0"
                         Else
                             ChordsDJList6.SelectedIndex = My.Settings.AutTimS6
@@ -381,6 +387,7 @@ Partial Public Class CPlayer
                     Next
                     Dim strConnect As String
                     strConnect = "C:\CmMusic"
+                    If My.Computer.FileSystem.DirectoryExists(strConnect) Then
                     For Each strFile As String In My.Computer.FileSystem.GetFiles( _
                      strConnect, _
                     Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", _
@@ -389,13 +396,14 @@ Partial Public Class CPlayer
                         ChordsDJList7.Items.Add(strFile)
 
                     Next
+                    End If
 
-                    If ChordsDJList7.SelectedIndex = "-1" Then
+                    If ChordsDJList7.SelectedIndex = "-1" AndAlso ChordsDJList7.Items.Count > 0 Then
                         ChordsDJList7.SelectedIndex = "0"
                     End If
                     TCount7.Text = CStr(ChordsDJList7.Items.Count)
                     If ChordsDJList7.Items.Count > 0 Then
-                        If My.Settings.AutTimS7 = Nothing Then
+                        If My.Settings.AutTimS7 = Nothing OrElse My.Settings.AutTimS7 >= ChordsDJList7.Items.Count Then
                             ChordsDJList7.SelectedIndex = "0"
                         Else
                             ChordsDJList7.SelectedIndex = My.Settings.AutTimS7
