@@ -31,27 +31,31 @@ Partial Public Class CPlayer
                     ' The fixed folder is scanned after Music and Desktop, so its files are listed
                     ' last.
                     directory8 = ("C:\CmMusic")
-                    ' If this folder does not exist or a subfolder cannot be read, GetFiles
-                    ' throws. The outer Catch then ends the handler silently, leaving the Music
-                    ' and Desktop entries already added but no count, restored selection or
-                    ' autoplay.
+                    ' This folder is searched only when it exists. If it is missing, it is
+                    ' skipped, and the count, restored selection and autoplay below still follow
+                    ' the Music and Desktop entries. A subfolder that cannot be read still makes
+                    ' GetFiles throw, and the outer Catch then ends the handler silently.
+                    If My.Computer.FileSystem.DirectoryExists(directory8) Then
                     For Each filesDir In My.Computer.FileSystem.GetFiles(directory8, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                         ChordsDJList8.Items.Add(filesDir)
                     Next
-                    ' On an empty list, setting index 0 throws, and the outer Catch ends the
-                    ' handler before TCount8 is updated and before autoplay.
-                    If ChordsDJList8.SelectedIndex = "-1" Then
-                        ChordsDJList8.SelectedIndex = "0"
+                    End If
+                    ' On an empty list no index is selected, and the handler goes on to update
+                    ' TCount8 and autoplay.
+                    If ChordsDJList8.Items.Count > 0 Then
+                        If ChordsDJList8.SelectedIndex = "-1" Then
+                            ChordsDJList8.SelectedIndex = "0"
+                        End If
                     End If
                     ' The count is set here and again after the selection is restored, so it is
                     ' shown even if the restore throws.
                     TCount8.Text = ChordsDJList8.Items.Count
                     If ChordsDJList8.Items.Count > 0 Then
-                        If My.Settings.AutTimS8 = vbNullString Then
+                        If My.Settings.AutTimS8 = vbNullString OrElse My.Settings.AutTimS8 < 0 OrElse My.Settings.AutTimS8 >= ChordsDJList8.Items.Count Then
                             ChordsDJList8.SelectedIndex = "0"
                         Else
-                            ' A saved index at or past the new item count throws and ends the
-                            ' handler. A saved -1 clears the selection.
+                            ' A saved index inside the new item count is restored, even if it
+                            ' now lands on a different file.
                             ChordsDJList8.SelectedIndex = My.Settings.AutTimS8
                         End If
                         TCount8.Text = ChordsDJList8.Items.Count
@@ -202,14 +206,14 @@ Partial Public Class CPlayer
                 Else
                     DjPicbox2.Cursor = Me.Cursor
                 End If
-                ' This check runs after the width check, so its cursor choice replaces the width
-                ' one. Near the right edge but above the bottom band, the cursor ends as
-                ' Me.Cursor, and at the corner HSplit wins.
+                ' This check runs after the width check, so at the corner its cursor choice
+                ' replaces the width one. Near the right edge but above the bottom band, the
+                ' cursor stays VSplit, and at the corner HSplit wins.
                 If _mouseDown Then
                     DjPicbox2.Height = e.Y
                 ElseIf e.Y >= DjPicbox2.Height - 3 Then
                     DjPicbox2.Cursor = Cursors.HSplit
-                Else
+                ElseIf e.X < DjPicbox2.Width - 3 Then
                     DjPicbox2.Cursor = Me.Cursor
                 End If
             Else
@@ -286,7 +290,7 @@ Partial Public Class CPlayer
                     DjPicbox3.Height = e.Y
                 ElseIf e.Y >= DjPicbox3.Height - 3 Then
                     DjPicbox3.Cursor = Cursors.HSplit
-                Else
+                ElseIf e.X < DjPicbox3.Width - 3 Then
                     DjPicbox3.Cursor = Me.Cursor
                 End If
             Else
@@ -357,7 +361,7 @@ Partial Public Class CPlayer
                     DjPicbox4.Height = e.Y
                 ElseIf e.Y >= DjPicbox4.Height - 3 Then
                     DjPicbox4.Cursor = Cursors.HSplit
-                Else
+                ElseIf e.X < DjPicbox4.Width - 3 Then
                     DjPicbox4.Cursor = Me.Cursor
                 End If
             Else
