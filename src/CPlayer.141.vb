@@ -95,7 +95,7 @@ Partial Public Class CPlayer
                 Else
                     If (e.Y >= DjPicbox5.Height - 3) Then
                         DjPicbox5.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf (e.X < DjPicbox5.Width - 3) Then
                         DjPicbox5.Cursor = Me.Cursor
                     End If
                 End If
@@ -188,7 +188,7 @@ Partial Public Class CPlayer
                 Else
                     If (e.Y >= DjPicbox6.Height - 3) Then
                         DjPicbox6.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf (e.X < DjPicbox6.Width - 3) Then
                         DjPicbox6.Cursor = Me.Cursor
                     End If
                 End If
@@ -272,7 +272,7 @@ Partial Public Class CPlayer
                 Else
                     If (e.Y >= DjPicbox7.Height - 3) Then
                         DjPicbox7.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf (e.X < DjPicbox7.Width - 3) Then
                         DjPicbox7.Cursor = Me.Cursor
                     End If
                 End If
@@ -356,7 +356,7 @@ Partial Public Class CPlayer
                 Else
                     If (e.Y >= DjPicbox8.Height - 3) Then
                         DjPicbox8.Cursor = System.Windows.Forms.Cursors.HSplit
-                    Else
+                    ElseIf (e.X < DjPicbox8.Width - 3) Then
                         DjPicbox8.Cursor = Me.Cursor
                     End If
                 End If
