@@ -78,7 +78,9 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget1.Image
                     Screener.Widget1.Image = Image.FromFile(WidgListBox1.SelectedItem)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -122,7 +124,9 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget2.Image
                     Screener.Widget2.Image = Image.FromFile(WidgListBox2.SelectedItem)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -163,7 +167,9 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget3.Image
                     Screener.Widget3.Image = Image.FromFile(WidgListBox3.SelectedItem)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -204,7 +210,9 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget4.Image
                     Screener.Widget4.Image = Image.FromFile(WidgListBox4.SelectedItem)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
 
@@ -246,7 +254,9 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget5.Image
                     Screener.Widget5.Image = Image.FromFile(WidgListBox5.SelectedItem)
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If
         Catch
@@ -287,7 +297,13 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget6.Image
                     Screener.Widget6.Image = Image.FromFile(WidgListBox6.SelectedItem)
+                    ' A drop on the widget loads by ImageLocation and can leave its loading or error
+                    ' picture showing; those are kept for later loads, not disposed.
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot Screener.Widget6.InitialImage AndAlso oldImage IsNot Screener.Widget6.ErrorImage Then
+                        oldImage.Dispose()
+                    End If
                 End If
             End If
         Catch
@@ -329,7 +345,13 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget7.Image
                     Screener.Widget7.Image = Image.FromFile(WidgListBox7.SelectedItem)
+                    ' A drop on the widget loads by ImageLocation and can leave its loading or error
+                    ' picture showing; those are kept for later loads, not disposed.
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot Screener.Widget7.InitialImage AndAlso oldImage IsNot Screener.Widget7.ErrorImage Then
+                        oldImage.Dispose()
+                    End If
                 End If
             End If
         Catch
@@ -370,7 +392,13 @@ Partial Public Class CPlayer
         Try
             If WidgActivation.CheckState = CheckState.Checked Then
                 If Screener.Visible Then
+                    Dim oldImage As Image = Screener.Widget8.Image
                     Screener.Widget8.Image = Image.FromFile(WidgListBox8.SelectedItem)
+                    ' A drop on the widget loads by ImageLocation and can leave its loading or error
+                    ' picture showing; those are kept for later loads, not disposed.
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot Screener.Widget8.InitialImage AndAlso oldImage IsNot Screener.Widget8.ErrorImage Then
+                        oldImage.Dispose()
+                    End If
                 End If
             End If
         Catch
