@@ -65,7 +65,7 @@ Partial Public Class CPlayer
                   If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                       ' The new interval applies from the next tick onward, so edits to widgtme1
                       ' take effect one tick late. For example, "12" gives 12000 ms. Text that is
-                      ' not a number throws here and falls into the Catch.
+                      ' not a number throws here, and the last Catch stops the timer and says so.
                       Timer307.Interval = (CInt(widgtme1.Text) * 1000)
                       Dim RandomClass As New Random
                       Dim RandomNumber As Integer
@@ -85,7 +85,7 @@ Partial Public Class CPlayer
                       TimesWidgMoved1.Text = TimesWidgMoved1.Text + 1
                   End If
               End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             ' A nested Try is needed because the recovery code can throw as well, for example when
             ' WidgCount1 is empty or not numeric. Any such error is discarded.
             Try
@@ -109,7 +109,9 @@ Partial Public Class CPlayer
 
             End Try
 
-
+        Catch ex As Exception
+            Timer307.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -133,7 +135,7 @@ Partial Public Class CPlayer
                       TimesWidgMoved2.Text = TimesWidgMoved2.Text + 1
                   End If
               End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount2.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -148,6 +150,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer308.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -170,7 +175,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved3.Text = TimesWidgMoved3.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount3.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -185,6 +190,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer309.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -207,7 +215,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved4.Text = TimesWidgMoved4.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount4.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -221,6 +229,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer310.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -243,7 +254,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved5.Text = TimesWidgMoved5.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount5.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -258,6 +269,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer311.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -280,7 +294,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved6.Text = TimesWidgMoved6.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount6.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -294,6 +308,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer312.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -316,7 +333,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved7.Text = TimesWidgMoved7.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount7.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -331,6 +348,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer313.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -354,7 +374,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved8.Text = TimesWidgMoved8.Text + 1
                 End If
             End If
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If WidgCount8.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -368,6 +388,9 @@ Partial Public Class CPlayer
             Catch
 
             End Try
+        Catch ex As Exception
+            Timer314.Stop()
+            MsgBox("Enter the widget time in seconds." & vbCr & vbCr & "Entre el tiempo del widget en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
