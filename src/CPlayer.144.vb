@@ -62,8 +62,8 @@ Partial Public Class CPlayer
             ' 1000 throws, and both the interval and the size then stay unchanged.
             Timer315.Interval = CInt(PicListTime9.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             ' Next(0, 1024) returns 0 to 1023, so each side stays in that range, and a draw of 0
             ' leaves the picture with no extent in that direction.
             x = r1.Next(0, 1024)
@@ -92,8 +92,8 @@ Partial Public Class CPlayer
             ' Same scheme as Timer315, reading PicListTime10 and resizing PictureBox2.
             Timer316.Interval = CInt(PicListTime10.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox2.Size = New Size(x, y)
@@ -106,8 +106,8 @@ Partial Public Class CPlayer
         Try
             Timer317.Interval = CInt(PicListTime11.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox3.Size = New Size(x, y)
@@ -120,8 +120,8 @@ Partial Public Class CPlayer
         Try
             Timer318.Interval = CInt(PicListTime12.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox4.Size = New Size(x, y)
@@ -134,8 +134,8 @@ Partial Public Class CPlayer
         Try
             Timer319.Interval = CInt(PicListTime13.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox5.Size = New Size(x, y)
@@ -148,8 +148,8 @@ Partial Public Class CPlayer
         Try
             Timer320.Interval = CInt(PicListTime14.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox6.Size = New Size(x, y)
@@ -162,8 +162,8 @@ Partial Public Class CPlayer
         Try
             Timer321.Interval = CInt(PicListTime15.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox7.Size = New Size(x, y)
@@ -176,8 +176,8 @@ Partial Public Class CPlayer
         Try
             Timer322.Interval = CInt(PicListTime16.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             collage.PictureBox8.Size = New Size(x, y)
@@ -256,12 +256,12 @@ Partial Public Class CPlayer
             ' the timer keeps its previous interval.
             Timer323.Interval = CInt(FrontPicTimng1.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -297,12 +297,12 @@ Partial Public Class CPlayer
             ' formula differs.
             Timer324.Interval = CInt(FrontPicTimng2.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -329,12 +329,12 @@ Partial Public Class CPlayer
         Try
             Timer325.Interval = CInt(FrontPicTimng3.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -360,12 +360,12 @@ Partial Public Class CPlayer
         Try
             Timer326.Interval = CInt(FrontPicTimng4.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -391,12 +391,12 @@ Partial Public Class CPlayer
         Try
             Timer327.Interval = CInt(FrontPicTimng5.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -426,12 +426,12 @@ Partial Public Class CPlayer
         Try
             Timer328.Interval = CInt(FrontPicTimng6.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -457,12 +457,12 @@ Partial Public Class CPlayer
         Try
             Timer329.Interval = CInt(FrontPicTimng7.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -490,12 +490,12 @@ Partial Public Class CPlayer
         Try
             Timer330.Interval = CInt(FrontPicTimng8.Text) * 1000
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
-            Dim a1 As New Random()
-            Dim a2 As New Random()
-            Dim b1 As New Random()
-            Dim b2 As New Random()
-            Dim c1 As New Random()
-            Dim c2 As New Random()
+            Dim a1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim a2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim b2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim c2 As New Random(Guid.NewGuid().GetHashCode())
 
             x = a1.Next(0, 900)
             y = a2.Next(0, 900)
@@ -612,7 +612,7 @@ Partial Public Class CPlayer
 
     Private Sub MaximizeCollageI_Click(sender As System.Object, e As System.EventArgs) Handles MaximizeCollageI.Click
         Try
-            collage.WindowState = FormWindowState.Normal
+            collage.WindowState = FormWindowState.Maximized
         Catch
         End Try
     End Sub
