@@ -4,20 +4,20 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' Runs on every flip of SF4b's Checked value, whether the user clicked it or another handler
     ''' cleared it. If SF4b is ticked, the other seven are cleared and SF4b is left as it is.
-    ''' Otherwise all eight are cleared.
+    ''' Otherwise all eight are cleared, but only when no other box of the group is ticked.
     ''' </summary>
     Private Sub PlayerSF4b_CheckedChanged(sender As Object, e As System.EventArgs) Handles PlayerSF4b.CheckedChanged
         ' Any exception is swallowed. Boxes already cleared stay cleared and later ones keep their
         ' state, so the group can be left partly reset. An exception inside a nested handler is
         ' caught by that handler's own Try and never reaches this one.
         Try
-            ' Anything other than Checked, including Indeterminate on a three-state box, goes to
-            ' the Else branch.
+            ' A box cleared by another box's tick finds that box ticked and changes nothing, so
+            ' the new tick stays.
             If PlayerSF4b.CheckState = CheckState.Checked Then
                 ' Setting CheckState to the value a box already holds raises no event, so only a
                 ' box that was ticked reacts. A box that does flip raises its own CheckedChanged
                 ' at once, before the next line runs. Its handler then runs nested inside this
-                ' one, sees that box Unchecked, and takes its Else branch.
+                ' one, sees that box Unchecked and SF4b ticked, and changes nothing.
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -25,7 +25,7 @@ Partial Public Class CPlayer
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -43,7 +43,8 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Same rule for SF5b. Ticked clears the other seven; any other state clears all eight.
+    ''' Same rule for SF5b. Ticked clears the other seven; any other state clears all eight
+    ''' when no other box is ticked.
     ''' </summary>
     Private Sub PlayerSF5b_CheckedChanged(sender As Object, e As System.EventArgs) Handles PlayerSF5b.CheckedChanged
         Try
@@ -55,7 +56,7 @@ Partial Public Class CPlayer
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -84,7 +85,7 @@ Partial Public Class CPlayer
                 PlayerSF5b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -112,7 +113,7 @@ Partial Public Class CPlayer
                 PlayerSF5b.CheckState = CheckState.Unchecked
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF8b.Checked) Then
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -139,7 +140,7 @@ Partial Public Class CPlayer
                 PlayerSF5b.CheckState = CheckState.Unchecked
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked) Then
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -166,7 +167,7 @@ Partial Public Class CPlayer
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 ' FS1 is cleared too, which only changes it when it was Indeterminate.
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
@@ -195,7 +196,7 @@ Partial Public Class CPlayer
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -222,7 +223,7 @@ Partial Public Class CPlayer
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -250,7 +251,7 @@ Partial Public Class CPlayer
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -277,7 +278,7 @@ Partial Public Class CPlayer
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -304,7 +305,7 @@ Partial Public Class CPlayer
                 PlayerFS5.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS7.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -331,7 +332,7 @@ Partial Public Class CPlayer
                 PlayerFS5.CheckState = CheckState.Unchecked
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS8.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -358,7 +359,7 @@ Partial Public Class CPlayer
                 PlayerFS5.CheckState = CheckState.Unchecked
                 PlayerFS6.CheckState = CheckState.Unchecked
                 PlayerFS7.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1.Checked Or PlayerFS2.Checked Or PlayerFS3.Checked Or PlayerFS4.Checked Or PlayerFS5.Checked Or PlayerFS6.Checked Or PlayerFS7.Checked) Then
                 PlayerFS1.CheckState = CheckState.Unchecked
                 PlayerFS2.CheckState = CheckState.Unchecked
                 PlayerFS3.CheckState = CheckState.Unchecked
@@ -378,8 +379,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub PlayerFS1b_CheckedChanged(sender As Object, e As System.EventArgs) Handles PlayerFS1b.CheckedChanged
         Try
-            ' A box reached here by being cleared from another handler is never Checked, so it
-            ' always falls to the Else branch.
+            ' A box reached here by being cleared from another handler is never Checked, and
+            ' the box that cleared it is ticked, so neither branch runs.
             If PlayerFS1b.CheckState = CheckState.Checked Then
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -388,7 +389,7 @@ Partial Public Class CPlayer
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -415,7 +416,7 @@ Partial Public Class CPlayer
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -442,7 +443,7 @@ Partial Public Class CPlayer
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -457,7 +458,7 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Same rule for FS4b. The Else branch clears in the order FS1b to FS8b, so on a swallowed
+    ''' Same rule for FS4b. The ElseIf branch clears in the order FS1b to FS8b, so on a swallowed
     ''' exception the lower-numbered boxes are the ones already cleared.
     ''' </summary>
     Private Sub PlayerFS4b_CheckedChanged(sender As Object, e As System.EventArgs) Handles PlayerFS4b.CheckedChanged
@@ -470,7 +471,7 @@ Partial Public Class CPlayer
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
