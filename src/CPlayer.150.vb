@@ -6,13 +6,14 @@ Partial Class CPlayer
 
     ''' <summary>
     ''' Treats PlayerFS1b to PlayerFS8b as one choice, from PlayerFS5b's side. A tick clears the
-    ''' seven other boxes in the group, and any other change clears all eight. The Checked branch
-    ''' never assigns PlayerFS5b itself, so the tick just made is kept.
+    ''' seven other boxes in the group, and any other change clears all eight when no other box
+    ''' is ticked, so a box cleared by another box's tick leaves that tick alone. The Checked
+    ''' branch never assigns PlayerFS5b itself, so the tick just made is kept.
     ''' </summary>
     Private Sub PlayerFS5b_CheckedChanged(sender As Object, e As EventArgs) Handles PlayerFS5b.CheckedChanged
         Try
             ' The test is on CheckState, not Checked. A box left Indeterminate therefore falls
-            ' into the Else branch and is handled like an untick.
+            ' into the ElseIf branch and is handled like an untick.
             If PlayerFS5b.CheckState = CheckState.Checked Then
                 ' Each assignment that actually changes a box's state raises that box's own
                 ' CheckedChanged handler right away, before the next line runs. Assigning
@@ -26,10 +27,11 @@ Partial Class CPlayer
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
-                ' This branch runs for both Unchecked and Indeterminate. PlayerFS5b is cleared
-                ' along with the rest, which turns Indeterminate into Unchecked. When PlayerFS5b
-                ' is already Unchecked, that assignment changes nothing and raises no event.
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
+                ' This branch runs for both Unchecked and Indeterminate when no other box is
+                ' ticked. PlayerFS5b is cleared along with the rest, which turns Indeterminate
+                ' into Unchecked. When PlayerFS5b is already Unchecked, that assignment changes
+                ' nothing and raises no event.
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -46,7 +48,7 @@ Partial Class CPlayer
 
     ''' <summary>
     ''' Same single-choice rule for the FS-b group, from PlayerFS6b's side. The Checked branch skips
-    ''' PlayerFS6b and the Else branch clears all eight.
+    ''' PlayerFS6b and the ElseIf branch clears all eight when no other box in the group is ticked.
     ''' </summary>
     Private Sub PlayerFS6b_CheckedChanged(sender As Object, e As EventArgs) Handles PlayerFS6b.CheckedChanged
         Try
@@ -58,7 +60,7 @@ Partial Class CPlayer
                 PlayerFS5b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS7b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -86,7 +88,7 @@ Partial Class CPlayer
                 PlayerFS5b.CheckState = CheckState.Unchecked
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS8b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -114,7 +116,7 @@ Partial Class CPlayer
                 PlayerFS5b.CheckState = CheckState.Unchecked
                 PlayerFS6b.CheckState = CheckState.Unchecked
                 PlayerFS7b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerFS1b.Checked Or PlayerFS2b.Checked Or PlayerFS3b.Checked Or PlayerFS4b.Checked Or PlayerFS5b.Checked Or PlayerFS6b.Checked Or PlayerFS7b.Checked) Then
                 PlayerFS1b.CheckState = CheckState.Unchecked
                 PlayerFS2b.CheckState = CheckState.Unchecked
                 PlayerFS3b.CheckState = CheckState.Unchecked
@@ -146,9 +148,9 @@ Partial Class CPlayer
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
-                ' Covers Unchecked and Indeterminate. PlayerIS1 is included so that an
-                ' Indeterminate box ends up Unchecked like the others.
+            ElseIf Not (PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
+                ' Covers Unchecked and Indeterminate when no other IS box is ticked. PlayerIS1
+                ' is included so that an Indeterminate box ends up Unchecked like the others.
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -174,7 +176,7 @@ Partial Class CPlayer
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -200,7 +202,7 @@ Partial Class CPlayer
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -226,7 +228,7 @@ Partial Class CPlayer
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -252,7 +254,7 @@ Partial Class CPlayer
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -278,7 +280,7 @@ Partial Class CPlayer
                 PlayerIS5.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS7.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -306,7 +308,7 @@ Partial Class CPlayer
                 PlayerIS5.CheckState = CheckState.Unchecked
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS7.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS7.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -333,7 +335,7 @@ Partial Class CPlayer
                 PlayerIS5.CheckState = CheckState.Unchecked
                 PlayerIS6.CheckState = CheckState.Unchecked
                 PlayerIS8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1.Checked Or PlayerIS2.Checked Or PlayerIS3.Checked Or PlayerIS4.Checked Or PlayerIS5.Checked Or PlayerIS6.Checked Or PlayerIS8.Checked) Then
                 PlayerIS1.CheckState = CheckState.Unchecked
                 PlayerIS2.CheckState = CheckState.Unchecked
                 PlayerIS3.CheckState = CheckState.Unchecked
@@ -351,7 +353,8 @@ Partial Class CPlayer
 #Region "Not In List Player Section 1"
     ''' <summary>
     ''' Applies the single-choice rule to PlayerIS1b to PlayerIS8b, from PlayerIS1b's side. Ticking
-    ''' it clears the other seven b boxes, and any other change clears all eight.
+    ''' it clears the other seven b boxes, and any other change clears all eight when no other b
+    ''' box is ticked.
     ''' </summary>
     Private Sub PlayerIS1b_CheckedChanged(sender As Object, e As EventArgs) Handles PlayerIS1b.CheckedChanged
         Try
@@ -363,7 +366,7 @@ Partial Class CPlayer
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 ' PlayerIS1b is cleared here too, so an Indeterminate state on it ends as
                 ' Unchecked.
                 PlayerIS1b.CheckState = CheckState.Unchecked
@@ -392,7 +395,7 @@ Partial Class CPlayer
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -418,7 +421,7 @@ Partial Class CPlayer
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -444,7 +447,7 @@ Partial Class CPlayer
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -470,7 +473,7 @@ Partial Class CPlayer
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
