@@ -18,7 +18,7 @@ Partial Public Class CPlayer
                 PlayerIS5b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS7b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -42,7 +42,7 @@ Partial Public Class CPlayer
                 PlayerIS5b.CheckState = CheckState.Unchecked
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS8b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -66,7 +66,7 @@ Partial Public Class CPlayer
                 PlayerIS5b.CheckState = CheckState.Unchecked
                 PlayerIS6b.CheckState = CheckState.Unchecked
                 PlayerIS7b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerIS1b.Checked Or PlayerIS2b.Checked Or PlayerIS3b.Checked Or PlayerIS4b.Checked Or PlayerIS5b.Checked Or PlayerIS6b.Checked Or PlayerIS7b.Checked) Then
                 PlayerIS1b.CheckState = CheckState.Unchecked
                 PlayerIS2b.CheckState = CheckState.Unchecked
                 PlayerIS3b.CheckState = CheckState.Unchecked
@@ -539,7 +539,7 @@ Partial Public Class CPlayer
                 End Try
             End If
 
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", vbInformation, "Pelnelia")
@@ -582,7 +582,7 @@ Partial Public Class CPlayer
                     ChordsDJList2.Height = e.Y
                 ElseIf e.Y >= ChordsDJList2.Height - 3 Then
                     ChordsDJList2.Cursor = Cursors.HSplit
-                Else
+                ElseIf e.X < ChordsDJList2.Width - 3 Then
                     ChordsDJList2.Cursor = Cursor
                 End If
 
