@@ -82,7 +82,7 @@ L1:
                 End Try
             End If
 L2:
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -128,7 +128,7 @@ L3:
                 Else
                     If (e.Y >= ChordsDJList3.Height - 3) Then
                         ChordsDJList3.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf (e.X < ChordsDJList3.Width - 3) Then
                         ChordsDJList3.Cursor = Me.Cursor
                     End If
                 End If
@@ -214,7 +214,7 @@ L1:
                 End Try
             End If
 L2:
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -254,7 +254,7 @@ L3:
                 Else
                     If (e.Y >= ChordsDJList4.Height - 3) Then
                         ChordsDJList4.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf (e.X < ChordsDJList4.Width - 3) Then
                         ChordsDJList4.Cursor = Me.Cursor
                     End If
                 End If
@@ -330,7 +330,7 @@ L1:
                 End Try
             End If
 L2:
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -370,7 +370,7 @@ L3:
                 Else
                     If (e.Y >= ChordsDJList5.Height - 3) Then
                         ChordsDJList5.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf (e.X < ChordsDJList5.Width - 3) Then
                         ChordsDJList5.Cursor = Me.Cursor
                     End If
                 End If
@@ -447,7 +447,7 @@ L1:
                 End Try
             End If
 L2:
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -488,7 +488,7 @@ L3:
                 Else
                     If (e.Y >= ChordsDJList6.Height - 3) Then
                         ChordsDJList6.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf (e.X < ChordsDJList6.Width - 3) Then
                         ChordsDJList6.Cursor = Me.Cursor
                     End If
                 End If
