@@ -70,7 +70,7 @@ Partial Public Class CPlayer
                 Catch ex As Exception
                 End Try
             End If
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -119,11 +119,11 @@ Partial Public Class CPlayer
                 If _mouseDown Then
                     ChordsDJList7.Height = e.Y
                 Else
-                    ' This check runs after the width check and sets the cursor last, so its
-                    ' choice is the one shown.
+                    ' This check runs after the width check and sets the cursor last, so near the
+                    ' bottom its choice is the one shown.
                     If e.Y >= (ChordsDJList7.Height - 3) Then
                         ChordsDJList7.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf e.X < (ChordsDJList7.Width - 3) Then
                         ChordsDJList7.Cursor = Cursor
                     End If
                 End If
@@ -214,7 +214,7 @@ Partial Public Class CPlayer
                 Catch ex As Exception
                 End Try
             End If
-            If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
+            If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
                     If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
@@ -255,10 +255,11 @@ Partial Public Class CPlayer
                 If _mouseDown Then
                     ChordsDJList8.Height = e.Y
                 Else
-                    ' Checked after the width test, so this one decides the cursor shown.
+                    ' Checked after the width test, so near the bottom this one decides the
+                    ' cursor shown.
                     If e.Y >= (ChordsDJList8.Height - 3) Then
                         ChordsDJList8.Cursor = Cursors.HSplit
-                    Else
+                    ElseIf e.X < (ChordsDJList8.Width - 3) Then
                         ChordsDJList8.Cursor = Cursor
                     End If
                 End If
