@@ -180,10 +180,10 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub PinPlayerList_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PinPlayerList.CheckedChanged
         Try
-            ' Text is converted to a number for each comparison. Non-numeric text throws, and the
-            ' empty Catch drops it, so no message shows and nothing docks. A value such as 2.5
-            ' passes the range check but matches no list.
-            If PinPlayerSel.Text < 1 Or PinPlayerSel.Text >= 9 Then
+            ' Text is converted to a number for each comparison. Empty or non-numeric text shows
+            ' the range message and nothing docks. A value such as 2.5 passes the range check but
+            ' matches no list.
+            If Not IsNumeric(PinPlayerSel.Text) OrElse PinPlayerSel.Text < 1 OrElse PinPlayerSel.Text >= 9 Then
                 MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre el Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
             Else
                 If PinPlayerSel.Text = 1 Then
@@ -315,12 +315,12 @@ Partial Public Class CPlayer
                 Dim mousex, mousey, xlo, ylo, xc, yc As Integer
                 If Me.Height < 10 Or Me.Width < 10 Then
                     For xlo = 100 To 10 Step -5
-                        Me.Width = Me.Width - xlo
+                        Me.Width = Me.Width + xlo
                         Me.Refresh()
                         Thread.Sleep(50)
                     Next
                     For ylo = 100 To 10 Step -5
-                        Me.Height = Me.Height - ylo
+                        Me.Height = Me.Height + ylo
                         Me.Refresh()
                         Thread.Sleep(50)
                     Next
