@@ -431,8 +431,8 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' This follows the same rules as the ASelectText handler and adds the same entry:
-    ''' ASelectText.Text, to each checked DJ list.
+    ''' This follows the same rules as the ASelectText handler and adds its own entry:
+    ''' ASelectText2.Text, to each checked DJ list.
     ''' </summary>
     Private Sub ASelectText2_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ASelectText2.MouseDoubleClick
         Try
@@ -444,38 +444,38 @@ Partial Public Class CPlayer
                 ' condition.
                 If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                     If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                        ChordsDJList1.Items.Add(ASelectText.Text)
+                        ChordsDJList1.Items.Add(ASelectText2.Text)
                         ' The same selection rule as above applies: index 0 is set only when
                         ' nothing is selected, and only after the add guarantees at least one
                         ' item.
                         If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                        ChordsDJList2.Items.Add(ASelectText.Text)
+                        ChordsDJList2.Items.Add(ASelectText2.Text)
                         If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                        ChordsDJList3.Items.Add(ASelectText.Text)
+                        ChordsDJList3.Items.Add(ASelectText2.Text)
                         If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                        ChordsDJList4.Items.Add(ASelectText.Text)
+                        ChordsDJList4.Items.Add(ASelectText2.Text)
                         If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                        ChordsDJList5.Items.Add(ASelectText.Text)
+                        ChordsDJList5.Items.Add(ASelectText2.Text)
                         If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                        ChordsDJList6.Items.Add(ASelectText.Text)
+                        ChordsDJList6.Items.Add(ASelectText2.Text)
                         If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                        ChordsDJList7.Items.Add(ASelectText.Text)
+                        ChordsDJList7.Items.Add(ASelectText2.Text)
                         If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                     End If
                     If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                        ChordsDJList8.Items.Add(ASelectText.Text)
+                        ChordsDJList8.Items.Add(ASelectText2.Text)
                         If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                     End If
                 End If
@@ -485,7 +485,7 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' This follows the same rules as the ASelectText handler and adds ASelectText.Text to each
+    ''' This follows the same rules as the ASelectText handler and adds ASelectText3.Text to each
     ''' checked DJ list. The main player list and Screener are never touched here.
     ''' </summary>
     Private Sub ASelectText3_MouseDoubleClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ASelectText3.MouseDoubleClick
@@ -494,37 +494,37 @@ Partial Public Class CPlayer
             ' the event is triggered ny double clicking the element with the mouse
             If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText3.Text)
                     ' The first item is selected only when the list had no selection. A list that
                     ' already had a selection keeps it.
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText3.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText3.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText3.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText3.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText3.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText3.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText3.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
