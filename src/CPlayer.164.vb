@@ -108,38 +108,38 @@ Partial Public Class CPlayer
         End Try
     End Sub
     ''' <summary>
-    ''' Collapses the same lists, ListBoxA to ListBoxM, to 80 wide as AssignAtrib1 does, but shows
-    ''' the name boxes set below instead of boxes 1 to 13. ListBoxN to ListBoxZ are not resized
+    ''' Collapses ListBoxN to ListBoxZ to 80 wide, as AssignAtrib1 does for ListBoxA to ListBoxM,
+    ''' and shows name boxes 14 to 26 again. ListBoxA to ListBoxM are not resized
     ''' here.
     ''' </summary>
     Private Sub AssignAtrib2_Click(sender As Object, e As System.EventArgs) Handles AssignAtrib2.Click
         Try
-            ListBoxA.Size = New Size(80, 15)
+            ListBoxN.Size = New Size(80, 15)
             AssignName14.Visible = True
-            ListBoxB.Size = New Size(80, 15)
+            ListBoxO.Size = New Size(80, 15)
             AssignName15.Visible = True
-            ListBoxC.Size = New Size(80, 15)
+            ListBoxP.Size = New Size(80, 15)
             AssignName16.Visible = True
-            ListBoxD.Size = New Size(80, 15)
-            AssignName16.Visible = True
-            ListBoxE.Size = New Size(80, 15)
+            ListBoxQ.Size = New Size(80, 15)
             AssignName17.Visible = True
-            ListBoxF.Size = New Size(80, 15)
+            ListBoxR.Size = New Size(80, 15)
             AssignName18.Visible = True
-            ListBoxG.Size = New Size(80, 15)
-            AssignName7.Visible = True
-            ListBoxH.Size = New Size(80, 15)
+            ListBoxS.Size = New Size(80, 15)
             AssignName19.Visible = True
-            ListBoxI.Size = New Size(80, 15)
+            ListBoxT.Size = New Size(80, 15)
             AssignName20.Visible = True
-            ListBoxJ.Size = New Size(80, 15)
+            ListBoxU.Size = New Size(80, 15)
             AssignName21.Visible = True
-            ListBoxK.Size = New Size(80, 15)
+            ListBoxV.Size = New Size(80, 15)
             AssignName22.Visible = True
-            ListBoxL.Size = New Size(80, 15)
+            ListBoxW.Size = New Size(80, 15)
             AssignName23.Visible = True
-            ListBoxM.Size = New Size(80, 15)
+            ListBoxX.Size = New Size(80, 15)
             AssignName24.Visible = True
+            ListBoxY.Size = New Size(80, 15)
+            AssignName25.Visible = True
+            ListBoxZ.Size = New Size(80, 15)
+            AssignName26.Visible = True
         Catch ex As Exception
         End Try
     End Sub
@@ -334,13 +334,14 @@ Partial Public Class CPlayer
     Private Sub PNameS1_Click(sender As Object, e As System.EventArgs) Handles PNameS1.Click
         Try
             My.Settings.PlnamSf1 = AssignName1.Text
-            ' The confirmation below only appears after Save returns. If Save throws, no message
-            ' is shown and the new value stays only in memory.
+            ' The confirmation below only appears after Save returns. If Save throws, a message
+            ' reports it and the new value stays only in memory.
             My.Settings.Save()
             ' The same text carries both languages, separated by a blank line. vbCr + vbCr gives
             ' the gap.
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
@@ -353,6 +354,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS3_Click(sender As Object, e As System.EventArgs) Handles PNameS3.Click
@@ -361,6 +363,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS4_Click(sender As Object, e As System.EventArgs) Handles PNameS4.Click
@@ -369,6 +372,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS5_Click(sender As Object, e As System.EventArgs) Handles PNameS5.Click
@@ -377,6 +381,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS6_Click(sender As Object, e As System.EventArgs) Handles PNameS6.Click
@@ -385,6 +390,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS7_Click(sender As Object, e As System.EventArgs) Handles PNameS7.Click
@@ -393,6 +399,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS8_Click(sender As Object, e As System.EventArgs) Handles PNameS8.Click
@@ -401,6 +408,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS9_Click(sender As Object, e As System.EventArgs) Handles PNameS9.Click
@@ -409,6 +417,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS10_Click(sender As Object, e As System.EventArgs) Handles PNameS10.Click
@@ -417,6 +426,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS11_Click(sender As Object, e As System.EventArgs) Handles PNameS11.Click
@@ -425,6 +435,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS12_Click(sender As Object, e As System.EventArgs) Handles PNameS12.Click
@@ -433,6 +444,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PNameS13_Click(sender As Object, e As System.EventArgs) Handles PNameS13.Click
@@ -441,6 +453,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
@@ -453,6 +466,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub PName15_Click(sender As Object, e As System.EventArgs) Handles PName15.Click
@@ -461,6 +475,7 @@ Partial Public Class CPlayer
             My.Settings.Save()
             MsgBox("Saved." + vbCr + vbCr + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." + vbCr + vbCr + "No guardado." + vbCr + vbCr + ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 End Class
