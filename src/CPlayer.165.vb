@@ -12,8 +12,8 @@ Partial Public Class CPlayer
 
         Try
 
-            ' The setting changes in memory first. If Save then throws, the exception is dropped,
-            ' no message appears, and the new name stays only in memory.
+            ' The setting changes in memory first. If Save then throws, a message reports it
+            ' and the new name stays only in memory.
             My.Settings.PlnamSf16 = AssignName16.Text
 
             ' Every click writes the user settings again. The confirmation below only shows once
@@ -23,6 +23,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -41,6 +42,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -59,6 +61,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -77,6 +80,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -95,6 +99,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -113,6 +118,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -131,6 +137,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -149,6 +156,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -167,6 +175,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -185,6 +194,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -203,6 +213,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -224,12 +235,13 @@ Partial Public Class CPlayer
                 Exit Sub
             End If
             ' The font is shown before it is stored. If storing or saving throws, the entry keeps
-            ' the new look while the failure is dropped silently.
+            ' the new look while a message reports the failure.
             favoriteS1.Font = FontDialog1.Font
 
             My.Settings.PlnamSfont1 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -250,6 +262,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont2 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -270,6 +283,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont3 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -290,6 +304,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont4 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -310,6 +325,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont5 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -330,6 +346,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont6 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -350,6 +367,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont7 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -370,6 +388,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont8 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -390,6 +409,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont9 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -410,6 +430,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont10 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -430,6 +451,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont11 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -450,6 +472,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont12 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -470,6 +493,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont13 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -490,6 +514,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont14 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -510,6 +535,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont15 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -530,6 +556,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont16 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -550,6 +577,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont17 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -570,6 +598,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont18 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -590,6 +619,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont19 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -610,6 +640,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont20 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -630,6 +661,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont21 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -650,6 +682,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont22 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -670,6 +703,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont23 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -690,6 +724,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont24 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -710,6 +745,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont25 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -730,6 +766,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSfont26 = FontDialog1.Font
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -750,13 +787,14 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
                 Exit Sub
             End If
-            ' As with fonts, the colour is shown before Save runs. A failure there is dropped
-            ' silently, and the entry keeps the new colour.
+            ' As with fonts, the colour is shown before Save runs. A failure there is reported
+            ' in a message, and the entry keeps the new colour.
             favoriteS1.ForeColor = ColorDialog1.Color
 
             My.Settings.PlnamSColor1 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -778,6 +816,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor2 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -799,6 +838,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor3 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -820,6 +860,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor4 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -841,6 +882,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor5 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -862,6 +904,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor6 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -883,6 +926,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor7 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -904,6 +948,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor8 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -925,6 +970,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor9 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
@@ -946,6 +992,7 @@ Partial Public Class CPlayer
             My.Settings.PlnamSColor10 = ColorDialog1.Color
             My.Settings.Save()
         Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Pelnelia")
 
         End Try
 
