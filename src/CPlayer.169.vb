@@ -106,20 +106,22 @@ Partial Public Class CPlayer
                     ' subdirectories, like the other two sources.
                     Artist1 = "C:\CmMusic"
 
-                    ' GetFiles throws when this fixed folder does not exist or a subfolder cannot
-                    ' be read. The catch at the end then ends the handler: the paths already added
-                    ' from the music folder and desktop stay in the list, but no item is selected
-                    ' and the count label is not updated.
+                    ' This fixed folder is searched only when it exists. GetFiles still throws when
+                    ' a subfolder cannot be read. The catch at the end then shows the error: the
+                    ' paths already added from the music folder and desktop stay in the list, but
+                    ' no item is selected and the count label is not updated.
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList1.Items.Add(Artist)
                     Next
+                    End If
 
 
                     ' SelectedIndex is -1 when nothing is selected, and the string literals here
-                    ' are converted to Integer. If all three scans found nothing, setting index 0
-                    ' throws, and the catch skips the count label.
-                    If (ChordsDJList1.SelectedIndex = "-1") Then
+                    ' are converted to Integer. If all three scans found nothing, no index is set
+                    ' and the count label still shows the count.
+                    If (ChordsDJList1.SelectedIndex = "-1") And ChordsDJList1.Items.Count > 0 Then
                         ChordsDJList1.SelectedIndex = "0"
                     End If
 
@@ -148,12 +150,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList2.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList2.SelectedIndex = "-1") Then
+                    If (ChordsDJList2.SelectedIndex = "-1") And ChordsDJList2.Items.Count > 0 Then
                         ChordsDJList2.SelectedIndex = "0"
                     End If
 
@@ -177,12 +181,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList3.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList3.SelectedIndex = "-1") Then
+                    If (ChordsDJList3.SelectedIndex = "-1") And ChordsDJList3.Items.Count > 0 Then
                         ChordsDJList3.SelectedIndex = "0"
                     End If
 
@@ -205,12 +211,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList4.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList4.SelectedIndex = "-1") Then
+                    If (ChordsDJList4.SelectedIndex = "-1") And ChordsDJList4.Items.Count > 0 Then
                         ChordsDJList4.SelectedIndex = "0"
                     End If
 
@@ -233,12 +241,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList5.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList5.SelectedIndex = "-1") Then
+                    If (ChordsDJList5.SelectedIndex = "-1") And ChordsDJList5.Items.Count > 0 Then
                         ChordsDJList5.SelectedIndex = "0"
                     End If
 
@@ -261,12 +271,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList6.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList6.SelectedIndex = "-1") Then
+                    If (ChordsDJList6.SelectedIndex = "-1") And ChordsDJList6.Items.Count > 0 Then
                         ChordsDJList6.SelectedIndex = "0"
                     End If
 
@@ -289,12 +301,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList7.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList7.SelectedIndex = "-1") Then
+                    If (ChordsDJList7.SelectedIndex = "-1") And ChordsDJList7.Items.Count > 0 Then
                         ChordsDJList7.SelectedIndex = "0"
                     End If
 
@@ -317,12 +331,14 @@ Partial Public Class CPlayer
 
                     Artist1 = "C:\CmMusic"
 
+                    If My.Computer.FileSystem.DirectoryExists(Artist1) Then
                     For Each Artist As String In My.Computer.FileSystem.GetFiles(Artist1, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                         ChordsDJList8.Items.Add(Artist)
                     Next
+                    End If
 
-                    If (ChordsDJList8.SelectedIndex = "-1") Then
+                    If (ChordsDJList8.SelectedIndex = "-1") And ChordsDJList8.Items.Count > 0 Then
                         ChordsDJList8.SelectedIndex = "0"
                     End If
 
@@ -335,6 +351,7 @@ Partial Public Class CPlayer
                 MsgBox("Activate and Enter a Player Option" & vbCr & vbCr & "Activar y Entrar una Opción de Reproductor", MsgBoxStyle.Information, "Pelnelia")
             End If
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
