@@ -39,15 +39,16 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy As String = "C:\CmMusic"
 
-                ' If this fixed folder does not exist, GetFiles throws and the outer Catch ends
-                ' the whole handler. This list then keeps only the music-folder entries, its count
-                ' is not updated, and playlists 2 to 8 are skipped.
+                ' This fixed folder is searched only when it exists. Without it the list holds
+                ' the music-folder and desktop entries, and playlists 2 to 8 still follow.
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy) Then
                 For Each myJDir In My.Computer.FileSystem.GetFiles _
     (JANTIArmy, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList1.Items.Add(myJDir)
 
                 Next myJDir
+                End If
 
                 For Each myVDir In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -58,8 +59,8 @@ Partial Public Class CPlayer
 
                 ' The string "-1" is converted to a number before the compare, so this is a plain
                 ' test for no selection. If all three searches found nothing, the list is empty
-                ' and setting index 0 throws. The outer Catch then skips every later playlist.
-                If ChordsDJList1.SelectedIndex = "-1" Then
+                ' and is left with no selection.
+                If ChordsDJList1.SelectedIndex = "-1" AndAlso ChordsDJList1.Items.Count > 0 Then
 
                     ChordsDJList1.SelectedIndex = "0"
 
@@ -90,12 +91,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy2 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy2) Then
                 For Each myJDir2 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy2, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList2.Items.Add(myJDir2)
 
                 Next myJDir2
+                End If
 
                 For Each myVDir2 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -104,7 +107,7 @@ Partial Public Class CPlayer
 
                 Next myVDir2
 
-                If ChordsDJList2.SelectedIndex = "-1" Then
+                If ChordsDJList2.SelectedIndex = "-1" AndAlso ChordsDJList2.Items.Count > 0 Then
 
                     ChordsDJList2.SelectedIndex = "0"
 
@@ -134,12 +137,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy3 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy3) Then
                 For Each myJDir3 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy3, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList3.Items.Add(myJDir3)
 
                 Next myJDir3
+                End If
 
                 For Each myVDir3 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -148,7 +153,7 @@ Partial Public Class CPlayer
 
                 Next myVDir3
 
-                If ChordsDJList3.SelectedIndex = "-1" Then
+                If ChordsDJList3.SelectedIndex = "-1" AndAlso ChordsDJList3.Items.Count > 0 Then
 
                     ChordsDJList3.SelectedIndex = "0"
 
@@ -176,12 +181,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy4 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy4) Then
                 For Each myJDir4 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy4, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList4.Items.Add(myJDir4)
 
                 Next myJDir4
+                End If
 
                 For Each myVDir4 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -190,7 +197,7 @@ Partial Public Class CPlayer
 
                 Next myVDir4
 
-                If ChordsDJList4.SelectedIndex = "-1" Then
+                If ChordsDJList4.SelectedIndex = "-1" AndAlso ChordsDJList4.Items.Count > 0 Then
 
                     ChordsDJList4.SelectedIndex = "0"
 
@@ -217,12 +224,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy5 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy5) Then
                 For Each myJDir5 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy5, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList5.Items.Add(myJDir5)
 
                 Next myJDir5
+                End If
 
                 For Each myVDir5 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -231,7 +240,7 @@ Partial Public Class CPlayer
 
                 Next myVDir5
 
-                If ChordsDJList5.SelectedIndex = "-1" Then
+                If ChordsDJList5.SelectedIndex = "-1" AndAlso ChordsDJList5.Items.Count > 0 Then
 
                     ChordsDJList5.SelectedIndex = "0"
 
@@ -258,12 +267,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy6 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy6) Then
                 For Each myJDir6 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy6, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList6.Items.Add(myJDir6)
 
                 Next myJDir6
+                End If
 
                 For Each myVDir6 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -272,7 +283,7 @@ Partial Public Class CPlayer
 
                 Next myVDir6
 
-                If ChordsDJList6.SelectedIndex = "-1" Then
+                If ChordsDJList6.SelectedIndex = "-1" AndAlso ChordsDJList6.Items.Count > 0 Then
 
                     ChordsDJList6.SelectedIndex = "0"
 
@@ -300,12 +311,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy7 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy7) Then
                 For Each myJDir7 In My.Computer.FileSystem.GetFiles _
     (JANTIArmy7, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList7.Items.Add(myJDir7)
 
                 Next myJDir7
+                End If
 
                 For Each myVDir7 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -314,7 +327,7 @@ Partial Public Class CPlayer
 
                 Next myVDir7
 
-                If ChordsDJList7.SelectedIndex = "-1" Then
+                If ChordsDJList7.SelectedIndex = "-1" AndAlso ChordsDJList7.Items.Count > 0 Then
 
                     ChordsDJList7.SelectedIndex = "0"
 
@@ -342,12 +355,14 @@ Partial Public Class CPlayer
 
                 Dim JANTIArmy8 As String = "C:\CmMusic"
 
+                If My.Computer.FileSystem.DirectoryExists(JANTIArmy8) Then
                 For Each myJDir8 In My.Computer.FileSystem.GetFiles _
 (JANTIArmy8, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList8.Items.Add(myJDir8)
 
                 Next myJDir8
+                End If
 
                 For Each myVDir8 In My.Computer.FileSystem.GetFiles _
 (My.Computer.FileSystem.SpecialDirectories.Desktop, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -356,7 +371,7 @@ Partial Public Class CPlayer
 
                 Next myVDir8
 
-                If ChordsDJList8.SelectedIndex = "-1" Then
+                If ChordsDJList8.SelectedIndex = "-1" AndAlso ChordsDJList8.Items.Count > 0 Then
 
                     ChordsDJList8.SelectedIndex = "0"
 
