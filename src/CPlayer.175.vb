@@ -375,13 +375,13 @@ Partial Public Class CPlayer
             ' FileOk fires only after the user confirms a name. This StreamWriter overwrites an
             ' existing file, and an empty list still produces an empty file. Each item goes on its
             ' own line as its ToString text.
-            Dim writer As New StreamWriter(SaveFileDialog29.FileName)
-            For i As Integer = 0 To WidgListBox1.Items.Count - 1
+            ' Using closes the file also when a write fails.
+            Using writer As New StreamWriter(SaveFileDialog29.FileName)
+                For i As Integer = 0 To WidgListBox1.Items.Count - 1
 
-                writer.WriteLine(WidgListBox1.Items(i))
-            Next
-            writer.Close()
-            writer.Dispose()
+                    writer.WriteLine(WidgListBox1.Items(i))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
@@ -391,9 +391,8 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' This runs on both checking and unchecking. Setting a box to Unchecked raises CheckedChanged
-    ''' only when it was not already unchecked, so this handler and TextRepetirChk1_CheckedChanged
-    ''' call each other at most once before settling.
+    ''' This runs on both checking and unchecking. Only a box that is being checked unchecks its
+    ''' partner, so the box the user checks stays checked.
     ''' </summary>
     Private Sub TextRandomChk1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextRandomChk1.CheckedChanged
         Try
@@ -405,7 +404,7 @@ Partial Public Class CPlayer
             TextSelectBox6.CheckState = Windows.Forms.CheckState.Unchecked
             TextSelectBox7.CheckState = Windows.Forms.CheckState.Unchecked
             TextSelectBox8.CheckState = Windows.Forms.CheckState.Unchecked
-            TextRepetirChk1.CheckState = Windows.Forms.CheckState.Unchecked
+            If TextRandomChk1.Checked Then TextRepetirChk1.CheckState = Windows.Forms.CheckState.Unchecked
 
         Catch exc As Exception
         End Try
@@ -416,7 +415,7 @@ Partial Public Class CPlayer
 
             ' When TextRandomChk1 was checked, this re-enters its handler, which also unchecks all
             ' eight TextSelectBox boxes.
-            TextRandomChk1.CheckState = Windows.Forms.CheckState.Unchecked
+            If TextRepetirChk1.Checked Then TextRandomChk1.CheckState = Windows.Forms.CheckState.Unchecked
 
         Catch exc As Exception
         End Try
@@ -497,11 +496,9 @@ Partial Public Class CPlayer
                     ' and the double-click only stops playback.
                     If MainListBox1.Items.Count > 1 Then
                         MainTrackBar.Value = 0
-                        ' Steps back one item. From index 0 this sets -1, which clears the
-                        ' selection, so SelectedItem and the URL become Nothing. With no selection
-                        ' it sets -2, which throws, and the inner Catch skips the screen step
-                        ' below.
-                        MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
+                        ' Steps back one item. At the first item the index stays, and that item
+                        ' plays again.
+                        If MainListBox1.SelectedIndex > 0 Then MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
                         MainMediaPlayer.URL = MainListBox1.SelectedItem
                         ' The volume is read right after the trackbar is set to 0, so the new item
                         ' starts silent.
@@ -560,9 +557,9 @@ Partial Public Class CPlayer
                     If MainListBox1.Items.Count > 1 Then
                         MainTrackBar.Value = 0
                         ' Steps forward one item. With no selection, -1 becomes 0 and the first
-                        ' item plays. On the last item the new index equals Items.Count, which
-                        ' throws, and the inner Catch skips the screen step below.
-                        MainListBox1.SelectedIndex = MainListBox1.SelectedIndex + 1
+                        ' item plays. On the last item the index stays, and that item plays
+                        ' again.
+                        If MainListBox1.SelectedIndex < MainListBox1.Items.Count - 1 Then MainListBox1.SelectedIndex = MainListBox1.SelectedIndex + 1
                         MainMediaPlayer.URL = MainListBox1.SelectedItem
                         MainMediaPlayer.settings.volume = MainTrackBar.Value
                         Timer368.Start()
