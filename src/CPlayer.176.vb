@@ -183,17 +183,18 @@ Partial Public Class CPlayer
             If My.Forms.Menu.ExtendToPictures.CheckState = CheckState.Checked Then
                 Try
 
-                    ' At the first item this sets -1, which clears the selection and leaves
-                    ' SelectedItem as Nothing. With nothing selected it would be -2, which throws,
-                    ' and the catch skips the rest.
-                    ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
-                    cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
-                    cmplayer1.URL = ChordsDJList1.SelectedItem
-                    ' The same item goes to CreatePic5's player so the two stay on one track.
-                    CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
-                    SelectionRunning.Text = ChordsDJList1.SelectedItem
-                    ' Shown one-based: index 0 displays "1".
-                    indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                    ' At the first item, or with nothing selected, nothing changes, so playback
+                    ' stays on the current track.
+                    If ChordsDJList1.SelectedIndex > 0 Then
+                        ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
+                        cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
+                        cmplayer1.URL = ChordsDJList1.SelectedItem
+                        ' The same item goes to CreatePic5's player so the two stay on one track.
+                        CreatePic5.cmplayer1.URL = ChordsDJList1.SelectedItem
+                        SelectionRunning.Text = ChordsDJList1.SelectedItem
+                        ' Shown one-based: index 0 displays "1".
+                        indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
+                    End If
 
 
                 Catch
