@@ -233,20 +233,26 @@ Partial Public Class CPlayer
                     ' Each panel gets its own Image loaded from the same file, not one shared
                     ' instance. Image.FromFile keeps the file locked while an image loaded from it
                     ' is alive.
-                    PlayerGroup1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup5.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup6.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup7.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    PlayerGroup8.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup1, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup2, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup3, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup4, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup5, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup6, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup7, OpenFileDialog1.FileName)
+                    SetGroupBackground(PlayerGroup8, OpenFileDialog1.FileName)
                 End If
             End If
         Catch ex As Exception
 
         End Try
 
+    End Sub
+
+    Private Sub SetGroupBackground(ByVal group As Control, ByVal fileName As String)
+        Dim oldImage As Image = group.BackgroundImage
+        group.BackgroundImage = System.Drawing.Image.FromFile(fileName)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     ''' <summary>
