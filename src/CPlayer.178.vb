@@ -75,10 +75,10 @@ Partial Public Class CPlayer
         Try
             Timer383.Interval = 1
             ' Interval doubles as the step size: each tick lowers the volume by Interval, here 1,
-            ' so changing the tick rate changes the step too. Going below the trackbar's Minimum
-            ' makes the Value setter throw, and the empty Catch swallows it.
-            SoundMediaTrackBar1.Value = SoundMediaTrackBar1.Value - Timer383.Interval
-            If SoundMediaTrackBar1.Value <= 0 Then
+            ' so changing the tick rate changes the step too. The value is held at the trackbar's
+            ' Minimum, and the ramp stops there or at 0.
+            SoundMediaTrackBar1.Value = Math.Max(SoundMediaTrackBar1.Minimum, SoundMediaTrackBar1.Value - Timer383.Interval)
+            If SoundMediaTrackBar1.Value <= Math.Max(0, SoundMediaTrackBar1.Minimum) Then
                 Timer383.Stop()
             End If
         Catch
@@ -532,7 +532,10 @@ Partial Public Class CPlayer
             g = Graphics.FromImage(target)
             g.CopyFromScreen(rect.X, rect.Y, 0, 0, rect.Size, _
                 Drawing.CopyPixelOperation.SourceCopy)
+            g.Dispose()
+            Dim oldImage As Image = backselec1.Image
             backselec1.Image = target
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             ' This is a one-shot timer, but it disables itself only after a successful capture. If
             ' anything above throws, it stays enabled and tries again on the next tick.
             Timer388.Enabled = False
