@@ -18,13 +18,13 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' FileOk fires before the dialog closes. StreamWriter here overwrites an existing file and
-    ''' writes each item's text on its own line. An empty list gives an empty file. Any failure is
-    ''' swallowed and no message is shown.
+    ''' writes each item's text on its own line. An empty list gives an empty file. On failure the
+    ''' writer is released, a message is shown and the dialog stays open.
     ''' </summary>
     Private Sub SaveFileDialog50_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog50.FileOk
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
-            Dim sw As System.IO.StreamWriter
             sw = New System.IO.StreamWriter(SaveFileDialog50.FileName)
             Dim i As Integer
             For i = 0 To TextListBox7.Items.Count - 1
@@ -34,6 +34,9 @@ Partial Public Class CPlayer
             sw.Dispose()
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
         Catch
+            If sw IsNot Nothing Then sw.Dispose()
+            e.Cancel = True
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", vbExclamation, "Pelnelia")
         End Try
 
     End Sub
@@ -43,8 +46,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Private Sub SaveFileDialog51_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog51.FileOk
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
-            Dim sw As System.IO.StreamWriter
             sw = New System.IO.StreamWriter(SaveFileDialog51.FileName)
             Dim i As Integer
             For i = 0 To TextListBox8.Items.Count - 1
@@ -54,6 +57,9 @@ Partial Public Class CPlayer
             sw.Dispose()
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", vbInformation, "Pelnelia")
         Catch
+            If sw IsNot Nothing Then sw.Dispose()
+            e.Cancel = True
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", vbExclamation, "Pelnelia")
         End Try
 
 
@@ -728,7 +734,7 @@ Partial Public Class CPlayer
             End If
             If ChordsDJList1.Items.Count <= 1 Then Exit Sub
             Try
-                ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
+                If ChordsDJList1.SelectedIndex > 0 Then ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
                 player1()
                 Me.cmplayer1.Visible = True
                 SelectionRunning.Text = ChordsDJList1.SelectedItem : indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
