@@ -187,9 +187,9 @@ Partial Public Class CPlayer
   Public Sub crlocations()
     Try
       Dim rnd As New Random
-      ' Random.Next excludes its upper bound, so this yields 1 to 6. The Integer is stored as "1"
-      ' to "6", and the branches compare that text.
-      My.Forms.Menu.rlab1.Text = rnd.Next(1, 7)
+      ' Random.Next excludes its upper bound, so this yields 1 to 7. The Integer is stored as "1"
+      ' to "7", and the branches compare that text.
+      My.Forms.Menu.rlab1.Text = rnd.Next(1, 8)
       If My.Forms.Menu.rlab1.Text = "1" Then
         CreatePic1.Location = New Point(5, 658)
         CreatePic2.Location = New Point(124, 580)
