@@ -90,7 +90,7 @@ Partial Public Class CPlayer
                         Me.ActivarSelectores2.CheckState = CheckState.Checked : Me.RandomPicMvmnts2.CheckState = CheckState.Checked : Me.PicChngeSel11.CheckState = CheckState.Checked
                     End If
                     If Me.PiclistboxLbQty12.Text > "0" Then
-                        Me.ActivarSelectores2.CheckState = CheckState.Checked : Me.RandomPicMvmnts2.CheckState = CheckState.Checked : Me.PicChngeSel2.CheckState = CheckState.Checked
+                        Me.ActivarSelectores2.CheckState = CheckState.Checked : Me.RandomPicMvmnts2.CheckState = CheckState.Checked : Me.PicChngeSel12.CheckState = CheckState.Checked
                     End If
                     If Me.PiclistboxLbQty13.Text > "0" Then
                         Me.ActivarSelectores2.CheckState = CheckState.Checked : Me.RandomPicMvmnts2.CheckState = CheckState.Checked : Me.PicChngeSel13.CheckState = CheckState.Checked
@@ -120,7 +120,7 @@ Partial Public Class CPlayer
                 Try : Me.PlayerGroup1.Size = New Size(0, 0) : Me.PlayerGroup2.Size = New Size(0, 0) : Me.PlayerGroup3.Size = New Size(0, 0) : Me.PlayerGroup4.Size = New Size(0, 0) : Me.PlayerGroup5.Size = New Size(0, 0) : Me.PlayerGroup6.Size = New Size(0, 0) : Me.PlayerGroup7.Size = New Size(0, 0) : Me.PlayerGroup8.Size = New Size(0, 0)
                 Catch : End Try
             End If
-        Catch : CollageAutomationII()
+        Catch
         End Try
     End Sub
 #End Region
