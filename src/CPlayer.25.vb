@@ -11,8 +11,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub crun6()
         ' This folder is scanned recursively with My.Computer.FileSystem.GetFiles, which throws if
-        ' the directory is missing. It is not checked with DirectoryExists the way the drive
-        ' folders are. So if C:\CmMusic is absent, every later source in the branch is skipped.
+        ' the directory is missing. Both branches check it with DirectoryExists first, so without
+        ' C:\CmMusic the later sources are still read.
         Dim oscs1 As String = "C:\CmMusic"
         ' The deskN, mym and mym2 variables each hold only the path of the selection folder being
         ' read at that moment. They carry nothing between blocks, and the two branches reuse them
@@ -69,15 +69,17 @@ Partial Public Class CPlayer
 
                 Next
                 ' This is the fixed local folder from oscs1, searched recursively like the special
-                ' folders. It needs no drive check, but it must exist or the scan throws.
-                For Each fileName In My.Computer.FileSystem.GetFiles(oscs1, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(fileName)
+                ' folders. It needs no drive check, and it is read only when it exists.
+                If My.Computer.FileSystem.DirectoryExists(oscs1) Then
+                    For Each fileName In My.Computer.FileSystem.GetFiles(oscs1, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+                        ChordsDJList1.Items.Add(fileName)
 
-                Next
+                    Next
+                End If
                 ' The Desktop is searched here a second time with the same wildcards as the
-                ' earlier Desktop scan.
+                ' earlier Desktop scan; files already listed by that scan are not added again.
                 For Each fileName In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(fileName)
+                    If Not ChordsDJList1.Items.Contains(fileName) Then ChordsDJList1.Items.Add(fileName)
 
                 Next
 
@@ -100,128 +102,126 @@ Partial Public Class CPlayer
                         desk5 = "E:\CmMusic\PelneliaSelections1"
                         ' Directory.GetFiles with only a path and pattern reads just the top level
                         ' of the folder. Subfolders inside a selection folder are never scanned,
-                        ' unlike the recursive scans above. The trailing asterisk lets anything
-                        ' follow the extension, so a name such as song.mp3.bak also matches.
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wav*"))
-                        ' This pattern has no dot before mpeg1. It matches any name containing
-                        ' "mpeg1" anywhere, whatever its extension.
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.avi*"))
-                        ' Both this pattern and the mpeg1 pattern above match a name such as
-                        ' clip.mpeg1. Such a file is added by both calls and appears twice in the
-                        ' list.
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg*"))
+                        ' unlike the recursive scans above. Each pattern ends at the extension, so a
+                        ' renamed copy such as song.mp3.bak is not listed.
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wav"))
+                        ' This pattern matches only names ending in the mpeg1 extension.
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.avi"))
+                        ' This pattern matches only names ending in .mpeg, so a name such as
+                        ' clip.mpeg1 is added once, by the call above.
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg"))
                         ' Each pattern is a separate call, so the files from one folder are
                         ' appended grouped by pattern, not in directory order. For example, all
                         ' mp3 files come first, then all wma files.
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections2") Then
                         desk6 = "E:\CmMusic\PelneliaSelections2"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections3") Then
                         desk3 = "E:\CmMusic\PelneliaSelections3"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections4") Then
                         desk4 = "E:\CmMusic\PelneliaSelections4"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections5") Then
                         mym = "E:\CmMusic\PelneliaSelections5"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections6") Then
                         desk9 = "E:\CmMusic\PelneliaSelections6"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk9, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections7") Then
                         desk7 = "E:\CmMusic\PelneliaSelections7"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections8") Then
                         desk8 = "E:\CmMusic\PelneliaSelections8"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wmv"))
                     End If
                     ' Folder 9 follows the same top-level, per-pattern reading as folders 1 to 8.
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections9") Then
                         desk10 = "E:\CmMusic\PelneliaSelections9"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wmv"))
                     End If
                     ' Folder 10 is the last number checked on E:. A folder 11 or higher is never
                     ' read.
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections10") Then
                         desk11 = "E:\CmMusic\PelneliaSelections10"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wmv"))
                     End If
                 End If
                 ' The F: drive is handled the same way as E: and is scanned after it. A missing or
@@ -232,129 +232,128 @@ Partial Public Class CPlayer
                     ' level only, one pattern per call.
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections1") Then
                         desk0 = "F:\CmMusic\PelneliaSelections1"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk0, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections2") Then
                         desk2 = "F:\CmMusic\PelneliaSelections2"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections3") Then
                         mym2 = "F:\CmMusic\PelneliaSelections3"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(mym2, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections4") Then
                         desk19 = "F:\CmMusic\PelneliaSelections4"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk19, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections5") Then
                         desk17 = "F:\CmMusic\PelneliaSelections5"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections6") Then
                         desk18 = "F:\CmMusic\PelneliaSelections6"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections7") Then
                         desk20 = "F:\CmMusic\PelneliaSelections7"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections8") Then
                         desk21 = "F:\CmMusic\PelneliaSelections8"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wmv"))
                     End If
                     ' desk17 already held the folder 5 path. It is overwritten here, which is
                     ' harmless because each block uses its variable only inside itself.
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections9") Then
                         desk17 = "F:\CmMusic\PelneliaSelections9"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv"))
                     End If
                     ' desk18 is reassigned from the folder 6 path to the folder 10 path. Only the
                     ' current block reads it.
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections10") Then
                         desk18 = "F:\CmMusic\PelneliaSelections10"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv"))
                     End If
                 End If
 
                 ' Both outcomes set the selection to the first entry, so the prior selection never
                 ' matters. The string literals are converted to Integer here. On an empty list,
-                ' index 0 is out of range, and the exception goes to the empty Catch, so TCount is
-                ' not updated.
-                If ChordsDJList1.SelectedIndex = "-1" Then
+                ' no index is set, and TCount is still updated.
+                If ChordsDJList1.Items.Count > 0 AndAlso ChordsDJList1.SelectedIndex = "-1" Then
                     ChordsDJList1.SelectedIndex = "0"
-                Else
+                ElseIf ChordsDJList1.Items.Count > 0 Then
                     ChordsDJList1.SelectedIndex = "0"
                 End If
 
@@ -381,15 +380,18 @@ Partial Public Class CPlayer
                     ChordsDJList1.Items.Add(fileName)
 
                 Next
-                ' C:\CmMusic is scanned recursively here too and must exist. If it does not, the
-                ' Desktop, Pictures and drive scans that follow are never reached.
+                ' C:\CmMusic is scanned recursively here too, only when it exists. If it does not,
+                ' the Desktop, Pictures and drive scans that follow are still read.
+                If My.Computer.FileSystem.DirectoryExists(oscs1) Then
                 For Each fileName In My.Computer.FileSystem.GetFiles(oscs1, FileIO.SearchOption.SearchAllSubDirectories, "*.m4a", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     ChordsDJList1.Items.Add(fileName)
 
                 Next
-                ' As in the other branch, the Desktop is searched a second time at this point.
+                End If
+                ' As in the other branch, the Desktop is searched a second time at this point;
+                ' files already listed by the first Desktop scan are not added again.
                 For Each fileName In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.m4a", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-                    ChordsDJList1.Items.Add(fileName)
+                    If Not ChordsDJList1.Items.Contains(fileName) Then ChordsDJList1.Items.Add(fileName)
 
                 Next
                 For Each fileName In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, "*.m4a", "*.mp4", "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -403,139 +405,139 @@ Partial Public Class CPlayer
 
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections1") Then
                         desk2 = "E:\CmMusic\PelneliaSelections1"
-                        ' *.m4a* and *.mp4* come first, so in each selection folder those files
-                        ' are appended before the mp3 files. The mpeg1 and mpeg patterns overlap
-                        ' the same way as in the XP branch.
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wmv*"))
+                        ' *.m4a and *.mp4 come first, so in each selection folder those files
+                        ' are appended before the mp3 files. As in the XP branch, the mpeg1 and
+                        ' mpeg patterns no longer overlap.
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk2, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections2") Then
                         desk4 = "E:\CmMusic\PelneliaSelections2"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk4, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections3") Then
                         desk6 = "E:\CmMusic\PelneliaSelections3"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk6, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections4") Then
                         desk8 = "E:\CmMusic\PelneliaSelections4"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk8, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections5") Then
                         desk1 = "E:\CmMusic\PelneliaSelections5"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk1, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections6") Then
                         desk7 = "E:\CmMusic\PelneliaSelections6"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk7, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections7") Then
                         desk3 = "E:\CmMusic\PelneliaSelections7"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk3, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections8") Then
                         desk5 = "E:\CmMusic\PelneliaSelections8"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk5, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections9") Then
                         desk10 = "E:\CmMusic\PelneliaSelections9"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk10, "*.wmv"))
                     End If
                     ' Folder 10 is again the last one read on E:.
                     If My.Computer.FileSystem.DirectoryExists("E:\CmMusic\PelneliaSelections10") Then
                         desk11 = "E:\CmMusic\PelneliaSelections10"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk11, "*.wmv"))
                     End If
                 End If
                 ' The F: drive is scanned after E:. If it is absent or has no media, all ten
@@ -544,155 +546,152 @@ Partial Public Class CPlayer
 
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections1") Then
                         desk12 = "F:\CmMusic\PelneliaSelections1"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk12, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections2") Then
                         desk14 = "F:\CmMusic\PelneliaSelections2"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk14, "*.wmv"))
                     End If
 
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections3") Then
                         desk15 = "F:\CmMusic\PelneliaSelections3"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk15, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections4") Then
                         desk16 = "F:\CmMusic\PelneliaSelections4"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk16, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections5") Then
                         desk17 = "F:\CmMusic\PelneliaSelections5"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk17, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections6") Then
                         desk18 = "F:\CmMusic\PelneliaSelections6"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk18, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections7") Then
                         desk20 = "F:\CmMusic\PelneliaSelections7"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk20, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections8") Then
                         desk21 = "F:\CmMusic\PelneliaSelections8"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk21, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections9") Then
                         ' desk23 is declared inside this If, so it exists only for this block. It
                         ' does not carry over to folder 10.
                         Dim desk23 As String = "F:\CmMusic\PelneliaSelections9"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk23, "*.wmv"))
                     End If
                     If My.Computer.FileSystem.DirectoryExists("F:\CmMusic\PelneliaSelections10") Then
                         ' desk24 is likewise local to this block and holds the folder 10 path only
                         ' while it is read.
                         Dim desk24 As String = "F:\CmMusic\PelneliaSelections10"
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.m4a*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mp4*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mp3*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wma*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wav*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*mpeg1*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mpg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.avi*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mpeg*"))
-                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wmv*"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.m4a"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mp4"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mp3"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wma"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wav"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mpeg1"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mpg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.avi"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.mpeg"))
+                        ChordsDJList1.Items.AddRange(System.IO.Directory.GetFiles(desk24, "*.wmv"))
                     End If
                 End If
 
                 ' Index 0 is always selected, whether or not an entry was selected before. An
-                ' empty list makes this assignment throw, which ends the method before TCount is
-                ' written.
-                If ChordsDJList1.SelectedIndex = "-1" Then
+                ' empty list gets no index, and TCount is still written.
+                If ChordsDJList1.Items.Count > 0 AndAlso ChordsDJList1.SelectedIndex = "-1" Then
                     ChordsDJList1.SelectedIndex = "0"
-                Else
+                ElseIf ChordsDJList1.Items.Count > 0 Then
                     ChordsDJList1.SelectedIndex = "0"
                 End If
 
 
                 ' The shown total is the number of list entries, not the number of distinct files.
-                ' Entries matched twice, such as a Desktop file or a .mpeg1 file in a selection
-                ' folder, are each counted twice.
                 TCount.Text = FormatNumber(CType(ChordsDJList1.Items.Count, String), 0)
 
             End If
