@@ -64,9 +64,9 @@ Partial Public Class CPlayer
                     End Try
                 ElseIf TAtextOptInput1.Text = "4" Then
                     Try
-                        ' On the first track this steps to -1. That clears the selection instead
-                        ' of throwing, so the lines below get Nothing as the item and the position
-                        ' shows 0. A second step back throws and is absorbed.
+                        ' On the first track, or with no selection, nothing changes and the
+                        ' current track keeps playing.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
@@ -263,8 +263,8 @@ Partial Public Class CPlayer
                     End Try
                 ElseIf TAtextOptInput2.Text = "4" Then
                     Try
-                        ' From the first track this clears the selection, so the item becomes
-                        ' Nothing and the position shows 0.
+                        ' On the first track, or with no selection, nothing changes.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = ChordsDJList1.SelectedIndex - 1
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
