@@ -61,8 +61,9 @@ Partial Public Class CPlayer
                     End Try
                 ElseIf TAtextOptInput5.Text = "4" = True Then
                     Try
-                        ' There is no count guard here. Any index below -1 throws and is caught,
-                        ' and the rest of this block is then skipped.
+                        ' On the first track, or with no selection, nothing changes and the
+                        ' current track keeps playing.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
@@ -262,8 +263,8 @@ Partial Public Class CPlayer
 
                 ElseIf TAtextOptInput6.Text = "4" = True Then
                     Try
-                        ' There is no count guard. An index below -1 throws and the rest of this
-                        ' block is skipped.
+                        ' On the first track, or with no selection, nothing changes.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
@@ -439,6 +440,7 @@ Partial Public Class CPlayer
                     End Try
                 ElseIf TAtextOptInput7.Text = "4" = True Then
                     Try
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
@@ -592,6 +594,7 @@ Partial Public Class CPlayer
                     End Try
                 ElseIf TAtextOptInput8.Text = "4" = True Then
                     Try
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex = -1 + ChordsDJList1.SelectedIndex
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
