@@ -151,7 +151,11 @@ Partial Public Class CPlayer
                             End Try
                             schkActivatebox1.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
                             emailOption.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
+                            correo.Dispose()
+                            smtpC.Dispose()
                         Catch
+                            MessageBox.Show("There was a problem sending your message. Please try again." & Chr(13) _
+                            & "Error de envio!. Favor intentar nuevamente.")
                         End Try
                     End If
                 ElseIf OPTSearchBox1.Text = 4 Then 'stop player 4
@@ -820,8 +824,7 @@ Partial Public Class CPlayer
                                 Call GenRigthDown() 'sends a left and right click down, simulating 2 clicks
                                 If mouseClckProg.CheckState = Windows.Forms.CheckState.Checked Then
 
-                                    Thread.Sleep(5000)
-                                    Timer109.Enabled = True
+                                    EnableTimerAfter(Timer109, 5000)
                                 End If
                             Catch
                             End Try
@@ -840,8 +843,7 @@ Partial Public Class CPlayer
                                 Call GenRigthDown() 'sends a left and right click down, simulating 2 clicks
                                 If mouseClckProg.CheckState = Windows.Forms.CheckState.Checked Then
                                     mouseClckProg.CheckState = Windows.Forms.CheckState.Unchecked
-                                    Thread.Sleep(12000)
-                                    Timer109.Enabled = True
+                                    EnableTimerAfter(Timer109, 12000)
                                 End If
                             Catch
                             End Try
@@ -864,8 +866,7 @@ Partial Public Class CPlayer
                     '05/09/15 
                 End If
             End If
-            schkActivatebox2.CheckState = Windows.Forms.CheckState.Unchecked
-            emailOption.CheckState = Windows.Forms.CheckState.Unchecked
+            schkActivatebox1.CheckState = Windows.Forms.CheckState.Unchecked
 
         Catch
 
@@ -920,7 +921,11 @@ Partial Public Class CPlayer
                                 schkActivatebox2.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
                                 emailOption.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
                             End Try
+                            correo.Dispose()
+                            smtpC.Dispose()
                         Catch
+                            MessageBox.Show("There was a problem sending your message. Please try again." & Chr(13) _
+                            & "Error de envio!. Favor intentar nuevamente.")
                         End Try
                         schkActivatebox2.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
                         emailOption.CheckState = Windows.Forms.CheckState.Unchecked 'becomes unchecked after function is preformed
@@ -998,7 +1003,7 @@ Partial Public Class CPlayer
                         'starts 
                         'start any of the players
 
-                        If startplyerOption.Text = 1 Then
+                        If PlayerStartInput.Text = 1 Then
                             Timer33.Enabled = True
                             Me.cmplayer1.URL = Me.ChordsDJList1.SelectedItem
                             Timer1.Start()
@@ -1006,7 +1011,7 @@ Partial Public Class CPlayer
                             Pause1.Visible = True
                             Me.cmplayer1.Visible = True
 
-                        ElseIf startplyerOption.Text = 2 Then
+                        ElseIf PlayerStartInput.Text = 2 Then
                             Timer34.Enabled = True
                             cmplayer2.URL = ChordsDJList2.SelectedItem
 
@@ -1016,7 +1021,7 @@ Partial Public Class CPlayer
                             Pause2.Visible = True
                             cmplayer2.Visible = True
 
-                        ElseIf startplyerOption.Text = 3 Then
+                        ElseIf PlayerStartInput.Text = 3 Then
                             Timer35.Enabled = True
                             cmplayer3.URL = ChordsDJList3.SelectedItem
                             Timer3.Start()
@@ -1026,7 +1031,7 @@ Partial Public Class CPlayer
                             Pause3.Visible = True
                             cmplayer3.Visible = True
 
-                        ElseIf startplyerOption.Text = 4 Then
+                        ElseIf PlayerStartInput.Text = 4 Then
                             Timer36.Enabled = True
                             cmplayer4.URL = ChordsDJList4.SelectedItem
 
@@ -1036,7 +1041,7 @@ Partial Public Class CPlayer
                             Pause4.Visible = True
                             cmplayer4.Visible = True
 
-                        ElseIf startplyerOption.Text = 5 Then
+                        ElseIf PlayerStartInput.Text = 5 Then
                             Timer37.Enabled = True
                             cmplayer5.URL = ChordsDJList5.SelectedItem
 
@@ -1046,7 +1051,7 @@ Partial Public Class CPlayer
                             Pause5.Visible = True
                             cmplayer5.Visible = True
 
-                        ElseIf startplyerOption.Text = 6 Then
+                        ElseIf PlayerStartInput.Text = 6 Then
                             Timer38.Enabled = True
                             Timer12.Enabled = True
                             cmplayer6.URL = ChordsDJList6.SelectedItem
@@ -1056,7 +1061,7 @@ Partial Public Class CPlayer
                             Pause6.Visible = True
                             cmplayer6.Visible = True
 
-                        ElseIf startplyerOption.Text = 7 Then
+                        ElseIf PlayerStartInput.Text = 7 Then
                             Timer39.Enabled = True
                             cmplayer7.URL = ChordsDJList7.SelectedItem
 
@@ -1066,7 +1071,7 @@ Partial Public Class CPlayer
                             Pause7.Visible = True
                             cmplayer7.Visible = True
 
-                        ElseIf startplyerOption.Text = 8 Then
+                        ElseIf PlayerStartInput.Text = 8 Then
                             Timer40.Enabled = True
                             cmplayer8.URL = ChordsDJList8.SelectedItem
                             Timer14.Start()
@@ -1832,8 +1837,7 @@ Partial Public Class CPlayer
                                 Call GenRigthDown() 'sends a left and right click down, simulating 2 clicks
                                 If mouseClckProg.CheckState = Windows.Forms.CheckState.Checked Then
 
-                                    Thread.Sleep(5000)
-                                    Timer109.Enabled = True
+                                    EnableTimerAfter(Timer109, 5000)
                                 End If
                             Catch
                             End Try
@@ -1852,8 +1856,7 @@ Partial Public Class CPlayer
                                 Call GenRigthDown() 'sends a left and right click down, simulating 2 clicks
                                 If mouseClckProg.CheckState = Windows.Forms.CheckState.Checked Then
                                     mouseClckProg.CheckState = Windows.Forms.CheckState.Unchecked
-                                    Thread.Sleep(12000)
-                                    Timer109.Enabled = True
+                                    EnableTimerAfter(Timer109, 12000)
                                 End If
                             Catch
                             End Try
@@ -1967,6 +1970,17 @@ Partial Public Class CPlayer
 
         End Try
 
+    End Sub
+
+    Private Sub EnableTimerAfter(ByVal timer As System.Windows.Forms.Timer, ByVal delayMs As Integer)
+        Dim waitTimer As New System.Windows.Forms.Timer()
+        waitTimer.Interval = delayMs
+        AddHandler waitTimer.Tick, Sub(s, e)
+                                       waitTimer.Stop()
+                                       waitTimer.Dispose()
+                                       timer.Enabled = True
+                                   End Sub
+        waitTimer.Start()
     End Sub
 
 End Class
