@@ -154,9 +154,8 @@ Partial Public Class CPlayer
                             Dim transmitter As System.Net.Mail.SmtpClient
                             Dim credentials As System.Net.NetworkCredential
                             ' MailAddress throws on an empty or malformed address. That exception
-                            ' lands in the outer empty Catch, as does a non-numeric port, so
-                            ' nothing is sent and no message appears. Only a failure inside Send
-                            ' reaches the error box.
+                            ' lands in the outer Catch, as does a non-numeric port, so nothing is
+                            ' sent and the same error box appears as for a failure inside Send.
                             from = New System.Net.Mail.MailAddress(txtFrom.Text)
                             ' txtUsername holds the recipient. txtFrom serves as both the sender
                             ' address and the SMTP login name.
@@ -194,8 +193,13 @@ Partial Public Class CPlayer
                             Catch ex As Exception
                                 MessageBox.Show("There was a problem sending your message. Please try again." +
                                                 vbCr + "Error de envio!. Favor intentar nuevamente.")
+                            Finally
+                                MESSAGE.Dispose()
+                                transmitter.Dispose()
                             End Try
                         Catch
+                            MessageBox.Show("There was a problem sending your message. Please try again." +
+                                            vbCr + "Error de envio!. Favor intentar nuevamente.")
                         End Try
                     End If
                 ElseIf OPTIndexBox1.Text = 4 Then
@@ -798,11 +802,10 @@ Partial Public Class CPlayer
 
                                 If mouseClckProg.CheckState = CheckState.Checked Then
 
-                                    ' Thread.Sleep blocks the calling thread for 5 seconds before
-                                    ' Timer109 is enabled. If this runs on the form's thread, the
-                                    ' form cannot repaint or respond during the wait.
-                                    Thread.Sleep(5000)
-                                    Timer109.Enabled = True
+                                    ' Timer109 is enabled 5 seconds later by a one-shot timer, so
+                                    ' the program opened by the double click can take the focus
+                                    ' first, while the form keeps repainting and responding.
+                                    EnableTimerAfter(Timer109, 5000)
                                 End If
                             Catch
 
@@ -825,10 +828,8 @@ Partial Public Class CPlayer
 
                                     mouseClckProg.CheckState = CheckState.Unchecked
 
-                                    ' 12000 milliseconds is a 12-second wait, with the same
-                                    ' blocking as the 5-second wait above.
-                                    Thread.Sleep(12000)
-                                    Timer109.Enabled = True
+                                    ' The same one-shot wait, here 12 seconds.
+                                    EnableTimerAfter(Timer109, 12000)
 
                                 End If
                             Catch
@@ -857,9 +858,10 @@ Partial Public Class CPlayer
             ' launches a program and 11 searches songs. Codes 12 to 15 do nothing in this block,
             ' so a schedule written for one box does not carry over unchanged to the other.
             If OPTIndexBox2.Text = 0 Then
-                ' Here IndexChkActivateBox2 is left checked, so every pass with code 0 in the
-                ' second block starts all eight players again from their selected items.
+                ' As in the first block, IndexChkActivateBox2 is unchecked before starting, so
+                ' code 0 in the second block is a one-shot step.
                 If IndexChkActivateBox2.CheckState = CheckState.Checked Then
+                    IndexChkActivateBox2.CheckState = CheckState.Unchecked
                     If PlayAllPlayrsSimult.CheckState = CheckState.Checked Then
                         Try
                             Timer33.Enabled = True
@@ -972,8 +974,13 @@ Partial Public Class CPlayer
                         Catch ex As Exception
                             MessageBox.Show("There was a problem sending your message. Please try again." + vbCr +
                                             "Error de envio!. Favor intentar nuevamente.")
+                        Finally
+                            MESSAGE.Dispose()
+                            transmitter.Dispose()
                         End Try
                     Catch
+                        MessageBox.Show("There was a problem sending your message. Please try again." + vbCr +
+                                        "Error de envio!. Favor intentar nuevamente.")
                     End Try
                 End If
 
