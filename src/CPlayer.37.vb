@@ -33,7 +33,7 @@ Partial Public Class CPlayer
 
         Me.cmplayer2.Visible = True
         cmplayer2.Location = New Point((217), (25))
-        cmplayer2.Size = New Size((868), (36))
+        cmplayer2.Size = New Size((868), (360))
         ChordsDJList2.Location = New Point(32, 375)
         ChordsDJList2.Size = New Size(868, 240)
         PlayerGroup2.Location = New Point((217), (25))
@@ -197,19 +197,20 @@ Partial Public Class CPlayer
     ''' nothing new plays.
     ''' </summary>
     Public Sub player1()
-        My.Forms.Menu.Unpause.Enabled = True
-        Pause1.Visible() = True
-        Unpause1.Visible() = False
+        ' The deck shows as playing and its timers run only when the playlist has tracks.
+        If Me.ChordsDJList1.Items.Count > 0 Then
+            My.Forms.Menu.Unpause.Enabled = True
+            Pause1.Visible() = True
+            Unpause1.Visible() = False
 
-        ' The icons are matched only while the Player1 form is shown.
-        If My.Forms.Player1.Visible Then
-            matchPlayersIcons()
+            ' The icons are matched only while the Player1 form is shown.
+            If My.Forms.Player1.Visible Then
+                matchPlayersIcons()
+            End If
+
+            Timer1.Enabled = True
+            Timer7.Enabled = True
         End If
-
-        ' Both timers are on before the list is checked, so they run even when nothing gets
-        ' played.
-        Timer1.Enabled = True
-        Timer7.Enabled = True
         ' Auto volume puts player 1's slider, CreatePic15.TrackBar1, back to 100. The volume sent
         ' to the player is read from that slider here and in every path below.
         If CheckBoxPly1AutVol.CheckState = CheckState.Checked Then
