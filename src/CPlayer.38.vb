@@ -12,13 +12,15 @@ Partial Public Class CPlayer
         ' Every exception inside is caught and dropped, so a failed start reports nothing and
         ' leaves any controls already changed in their new state.
         Try
-            ' These show the deck as playing and start its timers before the empty-list exit
-            ' below, so they take effect even when nothing gets played.
-            Pause2.Visible = True
-            playselec2.Visible = False
-            If My.Forms.Player2.Visible = True Then matchPlayersIcons()
-            Timer2.Start()
-            Timer8.Start()
+            ' These show the deck as playing and start its timers, but only when the playlist
+            ' has tracks.
+            If ChordsDJList2.Items.Count > 0 Then
+                Pause2.Visible = True
+                playselec2.Visible = False
+                If My.Forms.Player2.Visible = True Then matchPlayersIcons()
+                Timer2.Start()
+                Timer8.Start()
+            End If
             ' Windows Media Player volume runs from 0 to 100, so 100 is full volume. The trackbar
             ' is set first and then copied, so the slider and the player agree.
             If CheckBoxPly2AutVol.CheckState = CheckState.Checked Then
@@ -165,17 +167,19 @@ Partial Public Class CPlayer
         ' This has the same structure as player2, using list 3, TrackBar3, cmplayer3, and Timer3
         ' with Timer9.
         Try
-            Pause3.Visible = True
-            playselec3.Visible = False
-            If My.Forms.Player3.Visible = True Then matchPlayersIcons()
-            Timer3.Start()
-            Timer9.Start()
+            If ChordsDJList3.Items.Count > 0 Then
+                Pause3.Visible = True
+                playselec3.Visible = False
+                If My.Forms.Player3.Visible = True Then matchPlayersIcons()
+                Timer3.Start()
+                Timer9.Start()
+            End If
             If CheckBoxPly3AutVol.CheckState = CheckState.Checked Then
                 TrackBar3.Value = 100
                 cmplayer3.settings.volume() = TrackBar3.Value
             End If
-            ' An empty playlist stops here, after the icons and timers above have already been
-            ' switched.
+            ' An empty playlist stops here; the icons and timers above are switched only when
+            ' it has tracks.
             If ChordsDJList3.Items.Count = 0 Then Exit Sub
             If randomplayers.CheckState = CheckState.Checked Then
                 If RepeatCB3.CheckState = CheckState.Checked Then
@@ -294,17 +298,19 @@ Partial Public Class CPlayer
         ' This has the same structure as player2, using list 4, TrackBar4, cmplayer4, and Timer4
         ' with Timer10.
         Try
-            Pause4.Visible = True
-            playselec4.Visible = False
-            If My.Forms.Player4.Visible = True Then matchPlayersIcons()
-            Timer4.Start()
-            Timer10.Start()
+            If ChordsDJList4.Items.Count > 0 Then
+                Pause4.Visible = True
+                playselec4.Visible = False
+                If My.Forms.Player4.Visible = True Then matchPlayersIcons()
+                Timer4.Start()
+                Timer10.Start()
+            End If
             If CheckBoxPly4AutVol.CheckState = CheckState.Checked Then
                 TrackBar4.Value = 100
                 cmplayer4.settings.volume() = TrackBar4.Value
             End If
-            ' An empty playlist stops here, after the icons and timers above have already been
-            ' switched.
+            ' An empty playlist stops here; the icons and timers above are switched only when
+            ' it has tracks.
             If ChordsDJList4.Items.Count = 0 Then Exit Sub
             If randomplayers.CheckState = CheckState.Checked Then
                 If RepeatCB4.CheckState = CheckState.Checked Then
@@ -424,17 +430,19 @@ Partial Public Class CPlayer
         ' This has the same structure as player2, using list 5, TrackBar5, cmplayer5, and Timer5
         ' with Timer11.
         Try
-            Pause5.Visible = True
-            playselec5.Visible = False
-            If My.Forms.Player5.Visible = True Then matchPlayersIcons()
-            Timer5.Start()
-            Timer11.Start()
+            If ChordsDJList5.Items.Count > 0 Then
+                Pause5.Visible = True
+                playselec5.Visible = False
+                If My.Forms.Player5.Visible = True Then matchPlayersIcons()
+                Timer5.Start()
+                Timer11.Start()
+            End If
             If CheckBoxPly5AutVol.CheckState = CheckState.Checked Then
                 TrackBar5.Value = 100
                 cmplayer5.settings.volume() = TrackBar5.Value
             End If
-            ' An empty playlist stops here, after the icons and timers above have already been
-            ' switched.
+            ' An empty playlist stops here; the icons and timers above are switched only when
+            ' it has tracks.
             If ChordsDJList5.Items.Count = 0 Then Exit Sub
             If randomplayers.CheckState = CheckState.Checked Then
                 If RepeatCB5.CheckState = CheckState.Checked Then
