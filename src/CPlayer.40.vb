@@ -15,7 +15,7 @@ Partial Public Class CPlayer
     ''' Picks one of the eight decks at random and starts a random track from that deck's playlist.
     ''' It draws again whenever the chosen deck has no tracks or no selected item, and also after
     ''' any error that escapes a deck's own handler, so it only returns once some deck has taken a
-    ''' track.
+    ''' track, or at once when no deck has both tracks and a selected item.
     ''' </summary>
     Sub randomplyer()
 
@@ -50,16 +50,23 @@ Partial Public Class CPlayer
             PicQuick7.BackgroundImage = My.Resources.photo
             PicQuick8.BackgroundImage = My.Resources.photo
 
+            ' With no deck holding tracks and a selected item, every draw would be redrawn
+            ' without end, so the routine returns at once.
+            If Not ((ChordsDJList1.Items.Count <> 0 AndAlso ChordsDJList1.SelectedItem <> "") OrElse (ChordsDJList2.Items.Count <> 0 AndAlso ChordsDJList2.SelectedItem <> "") OrElse _
+                    (ChordsDJList3.Items.Count <> 0 AndAlso ChordsDJList3.SelectedItem <> "") OrElse (ChordsDJList4.Items.Count <> 0 AndAlso ChordsDJList4.SelectedItem <> "") OrElse _
+                    (ChordsDJList5.Items.Count <> 0 AndAlso ChordsDJList5.SelectedItem <> "") OrElse (ChordsDJList6.Items.Count <> 0 AndAlso ChordsDJList6.SelectedItem <> "") OrElse _
+                    (ChordsDJList7.Items.Count <> 0 AndAlso ChordsDJList7.SelectedItem <> "") OrElse (ChordsDJList8.Items.Count <> 0 AndAlso ChordsDJList8.SelectedItem <> "")) Then Exit Sub
             ' Next(1, 17) gives 1 to 16. The branches below map each deck to exactly two of those
             ' values (deck 1 gets 1 and 13, deck 5 gets 5 and 9, and so on), so each deck has the
             ' same 2-in-16 chance.
-            Dim rand As New Random
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
             randomnum.Text = rand.Next(1, 17)
             ' The label text is converted back to a number for these comparisons, so the branches
             ' depend on randomnum holding only the drawn integer.
             If randomnum.Text = 1 Or randomnum.Text = 13 Then
 
                 Pause1.Visible = True
+                playselec1.Visible = False
 
 
                 If My.Forms.Player1.Visible = True Then
