@@ -366,9 +366,8 @@ Partial Public Class CPlayer
 
                     ' The box text is converted to a number before comparing. Selected index 4 is
                     ' position 5, so this matches when indexBox1 holds "5". Non-numeric or empty
-                    ' text throws, and the Catch below skips the rest of the index triggers for
-                    ' this tick.
-                    If ChordsDJList1.SelectedIndex + 1 = indexBox1.Text Then
+                    ' text is skipped without a comparison, so this trigger cannot fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList1.SelectedIndex + 1 = indexBox1.Text Then
 
                         indexsearching1()
 
@@ -486,9 +485,9 @@ Partial Public Class CPlayer
 
                 Try
 
-                    ' This call is separate from the randomItems branch further down. When random
-                    ' items is on and random players is off, player1 is reached twice in the same
-                    ' stopped tick.
+                    ' This call stands for the randomItems and randomplayers branches further
+                    ' down: player1 itself hands off to a random player when random players is on.
+                    ' Exit Sub ends the tick here, so the hand-off runs once.
                     If randomItems.CheckState = CheckState.Checked Then
 
                         player1()
@@ -497,6 +496,7 @@ Partial Public Class CPlayer
                         If My.Forms.Player1.Visible = True Then
                             matchPlayersIcons()
                         End If
+                        Exit Sub
                     End If
                 Catch ex As Exception
 
@@ -554,10 +554,10 @@ Partial Public Class CPlayer
                 Else
                     ' When photo functions are on, this branch always ends the tick, so the repeat
                     ' and end-of-list handling below never runs. If the find box is checked but
-                    ' SoundFind1 is empty, nothing new is loaded.
+                    ' SoundFind1 is empty, the list advances to the next item as usual.
                     If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
 
-                        If SoundFindCheckBox.CheckState = CheckState.Checked Then
+                        If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
                             If SoundFind1.Text <> "" Then
 
                                 If SoundFindCheckBox.CheckState = CheckState.Checked Then
