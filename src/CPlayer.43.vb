@@ -256,9 +256,9 @@ Partial Public Class CPlayer
                     CurrentIndex1.Text = ChordsDJList2.SelectedIndex + 1
                     ' An Integer is compared with text here, so VB converts indexBox1.Text to a
                     ' number. For example, the third item selected matches "3". Empty or
-                    ' non-numeric text throws, and the Catch then skips the second index trigger
-                    ' as well.
-                    If ChordsDJList2.SelectedIndex + 1 = indexBox1.Text Then
+                    ' non-numeric text is skipped without a comparison, so this trigger cannot
+                    ' fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList2.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked Then
@@ -363,7 +363,9 @@ Partial Public Class CPlayer
                         If My.Forms.Player2.Visible = True Then
                             matchPlayersIcons()
                         End If
-
+                        ' player2 itself hands off to a random player when random players is on,
+                        ' so the tick ends here and the hand-off runs once.
+                        Exit Sub
                     End If
                 Catch ex As Exception
 
@@ -387,8 +389,6 @@ Partial Public Class CPlayer
                             ' Assigning the URL of the still-selected item restarts that same
                             ' item.
                             cmplayer2.URL = ChordsDJList2.SelectedItem
-                            ' Timer2 may have been stopped by the random-items hand-off above, so
-                            ' it is started again here.
                             Timer2.Start()
                             Timer8.Start()
                         End If
@@ -416,10 +416,10 @@ Partial Public Class CPlayer
                         If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
 
 
-                            If SoundFindCheckBox.CheckState = CheckState.Checked Then
+                            ' With SoundFind1 empty the list advances to the next item as
+                            ' usual.
+                            If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
 
-                                ' With SoundFind1 empty nothing is loaded, so the player stays
-                                ' stopped and this path runs again on the next tick.
                                 If SoundFind1.Text <> "" Then
 
 
@@ -585,7 +585,7 @@ Partial Public Class CPlayer
                             ' With 10 items, index 8 passes and index 9 falls to the stop branch.
                             If filenumber + 1 < TCount2.Text Then
 
-                                Me.ChordsDJList1.SelectedIndex = filenumber + 1
+                                Me.ChordsDJList2.SelectedIndex = filenumber + 1
 
                                 cmplayer2.settings.volume = TrackBar2.Value
                                 cmplayer2.URL = ChordsDJList2.SelectedItem
