@@ -262,9 +262,9 @@ Partial Public Class CPlayer
                     CurrentIndex1.Text = ChordsDJList3.SelectedIndex + 1
 
                     ' The index box holds a 1-based track number, so SelectedIndex 4 matches "5".
-                    ' With nothing selected, -1 + 1 gives 0. Text that is not a number throws, and
-                    ' the empty Catch skips the rest of the index section for this tick.
-                    If ChordsDJList3.SelectedIndex + 1 = indexBox1.Text Then
+                    ' With nothing selected, -1 + 1 gives 0. Text that is not a number is skipped
+                    ' without a comparison, so this trigger cannot fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList3.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked Then
@@ -361,6 +361,9 @@ Partial Public Class CPlayer
                         If My.Forms.Player3.Visible = True Then
                             matchPlayersIcons()
                         End If
+                        ' player3 itself hands off to a random player when random players is on,
+                        ' so the tick ends here and the hand-off runs once.
+                        Exit Sub
                     End If
                 Catch
                 End Try
@@ -405,10 +408,9 @@ Partial Public Class CPlayer
 
                 Else
                     If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
-                        If SoundFindCheckBox.CheckState = CheckState.Checked Then
-                            ' If the search text is empty, nothing is loaded and the tick ends at
-                            ' the Exit Sub below. The player stays stopped, so this branch runs
-                            ' again on every tick until text is entered or the box is cleared.
+                        ' If the search text is empty, the list advances to the next item as
+                        ' usual.
+                        If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
                             If SoundFind1.Text <> "" Then
                                 If SoundFindCheckBox.CheckState = CheckState.Checked Then
                                     ' A saved value of 0 means play the item after
