@@ -240,9 +240,8 @@ Partial Public Class CPlayer
                     SelectionRunning.Text = ChordsDJList4.SelectedItem
                     CurrentIndex1.Text = ChordsDJList4.SelectedIndex + 1
                     ' Position and box value are compared as numbers. Text in indexBox1 that is
-                    ' not numeric raises an exception that the empty Catch below discards, so this
-                    ' trigger cannot fire.
-                    If ChordsDJList4.SelectedIndex + 1 = indexBox1.Text Then
+                    ' not numeric is skipped without a comparison, so this trigger cannot fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList4.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked Then
@@ -338,6 +337,9 @@ Partial Public Class CPlayer
                         If My.Forms.Player4.Visible = True Then
                             matchPlayersIcons()
                         End If
+                        ' player4 itself hands off to a random player when random players is on,
+                        ' so the tick ends here and the hand-off runs once.
+                        Exit Sub
                     End If
                 Catch
 
@@ -389,11 +391,10 @@ Partial Public Class CPlayer
                         ' functions are off.
                         If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
 
-                            If SoundFindCheckBox.CheckState = CheckState.Checked Then
+                            ' If SoundFind1 is empty, the list advances to the next item as
+                            ' usual.
+                            If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
 
-                                ' If SoundFind1 is empty, nothing here moves the selection and the
-                                ' Exit Sub below is reached. The stopped track is not advanced,
-                                ' and the same check runs again on the next tick.
                                 If SoundFind1.Text <> "" Then
                                     If SoundFindCheckBox.CheckState = CheckState.Checked Then
 
@@ -449,8 +450,6 @@ Partial Public Class CPlayer
                                     matchPlayersIcons()
                                 End If
                             End If
-                            ' This ends the handler even when the sound-find branch changed
-                            ' nothing.
                             Exit Sub
                         End If
 
