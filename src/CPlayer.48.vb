@@ -210,9 +210,9 @@ Partial Public Class CPlayer
                     CurrentIndex1.Text = ChordsDJList5.SelectedIndex + 1
                     ' An Integer compared with text converts the text to a number. For example,
                     ' with the third item selected, 2 + 1 = 3 matches "3". Non-numeric text in
-                    ' indexBox1 throws, and the empty Catch below then skips both index slots for
-                    ' this tick. With nothing selected the left side is 0.
-                    If ChordsDJList5.SelectedIndex + 1 = indexBox1.Text Then
+                    ' indexBox1 is skipped without a comparison, so this trigger cannot fire.
+                    ' With nothing selected the left side is 0.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList5.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked Then
@@ -303,9 +303,9 @@ Partial Public Class CPlayer
                         playselec5.Visible = False
                         If My.Forms.Player5.Visible = True Then matchPlayersIcons()
 
-                        ' Exit Try leaves only the inner Try, so execution carries on with the
-                        ' checks below.
-                        Exit Try
+                        ' Exit Sub ends the handler here, so none of the checks below run on
+                        ' this tick.
+                        Exit Sub
                     End If
                 Catch
                 End Try
@@ -351,9 +351,8 @@ Partial Public Class CPlayer
                     If My.Forms.Player5.Visible = True Then matchPlayersIcons()
                 Else
                     If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
-                        If SoundFindCheckBox.CheckState = CheckState.Checked Then
-                            ' With SoundFind1 empty nothing is queued, so the player stays stopped
-                            ' and the same branch is reached again on the next tick.
+                        ' With SoundFind1 empty the list advances to the next item as usual.
+                        If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
                             If SoundFind1.Text <> "" Then
                                 If SoundFindCheckBox.CheckState = CheckState.Checked Then
                                     ' When searchSaver5 is 0, the item after searchSavePrev1
