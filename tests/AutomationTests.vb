@@ -49,6 +49,19 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' J33: ticking another player box of the index watch moves the tick to it.
+    <Fact>
+    Public Sub IndexWatchPlayerTickMovesToTheNewBox()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PlayerIS6b.Checked = True
+                   cp.PlayerIS8b.Checked = True
+                   Assert.True(cp.PlayerIS8b.Checked)
+                   Assert.False(cp.PlayerIS6b.Checked)
+                   cp.PlayerIS8b.Checked = False
+               End Sub)
+    End Sub
+
     ' J34: a task set a moment ahead runs its action when Timer98 ticks after that moment
     ' (code 1: shutdown in 60 s), once.
     <Fact>

@@ -147,6 +147,23 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
+    Public Sub J13_ListSearchWithNothingSelectedSelectsTheFirstFile()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Ui.UserFolders()
+                   Ui.MakeFile(Path.Combine("Music", "a.mp3"))
+                   Directory.CreateDirectory("C:\CmMusic")
+                   cp.ViewReprod8.Checked = True
+                   cp.playchk8.Checked = True
+                   cp.AutoTimSearchPlay.Checked = False
+                   cp.ChordsDJList8.Items.Clear()
+                   Ui.Raise(cp.playPicCh8, "Click")
+                   Assert.Equal(0, cp.ChordsDJList8.SelectedIndex)
+                   Assert.Equal(CStr(cp.ChordsDJList8.Items.Count), cp.TCount8.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J14_SearchByNameAndJumpByNumber()
         Ui.Run(Sub()
                    Dim cp = Open()
