@@ -62,6 +62,37 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' J33: the second song trigger runs its own action (code 5: start the player typed in the
+    ' player box) when its song comes up.
+    <Fact>
+    Public Sub SecondSongActionStartsTheTypedPlayer()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim song = Ui.MakeFile("j33/second.mp3")
+                   Dim other = Ui.MakeFile("j33/player2.mp3")
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList1.Items.Add(song)
+                   cp.ChordsDJList1.SelectedIndex = 0
+                   cp.ChordsDJList2.Items.Clear()
+                   cp.ChordsDJList2.Items.Add(other)
+                   cp.ChordsDJList2.SelectedIndex = 0
+                   cp.cmplayer2.URL = ""
+                   cp.SongTransitSaver2.Text = song
+                   cp.OPTSearchBox2.Text = "5"
+                   cp.PlayerStartInput.Text = "2"
+                   cp.SongFunctionsCheckBox.Checked = True
+                   cp.schkActivatebox1.Checked = False
+                   cp.PlayerSF1b.Checked = True
+                   cp.AutomaticSProgRepeat.Checked = False
+                   cp.AutomaticSProgRepeat2.Checked = False
+                   cp.schkActivatebox2.Checked = True
+                   Ui.Raise(cp.Timer1, "Tick")
+                   Assert.Equal(other, cp.cmplayer2.URL)
+                   Assert.False(cp.schkActivatebox2.Checked)
+                   cp.PlayerSF1b.Checked = False
+               End Sub)
+    End Sub
+
     ' J34: a task set a moment ahead runs its action when Timer98 ticks after that moment
     ' (code 1: shutdown in 60 s), once.
     <Fact>
@@ -192,6 +223,25 @@ Public Class AutomationTests
             server.Kill()
             server.WaitForExit()
         End Try
+    End Sub
+
+    ' J35: an address typed wrong sends nothing and says so.
+    <Fact>
+    Public Sub EmailTaskWithAWrongAddressSaysItWasNotSent()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.txtFrom.Text = "dj at pelnelia.test"
+                   cp.txtUsername.Text = "friend@pelnelia.test"
+                   cp.txtServer.Text = "localhost"
+                   cp.puerto.Text = "587"
+                   cp.statistics.Checked = False
+                   cp.emailOption.Checked = True
+                   Ui.Shown.Clear()
+                   SetTask1(cp, Now.AddMinutes(-1), "3")
+                   Ui.Raise(cp.Timer98, "Tick")
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("There was a problem sending your message."))
+                   Assert.False(cp.emailOption.Checked)
+               End Sub)
     End Sub
 
     Private Shared Sub RunTool(ByVal tool As String, ByVal args As String)

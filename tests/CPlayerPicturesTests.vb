@@ -226,6 +226,30 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J29: Play in random mode before the list's count is shown (quantity label still empty)
+    ' plays nothing and stops the player's timers, on players 1 and 2.
+    <Fact>
+    Public Sub RandomPlayBeforeTheCountIsShownStopsQuietly()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim song = Ui.MakeFile("j29/random.mp3")
+                   cp.PlayInRndmMode.Checked = True
+                   cp.CreateListBox1.Items.Clear()
+                   cp.CreateListBox1.Items.Add(song)
+                   cp.CreateListBox1.SelectedIndex = 0
+                   cp.SelQty1.Text = ""
+                   Ui.Raise(cp.SoundMediaPlay1, "Click")
+                   Assert.False(cp.Timer110.Enabled)
+                   cp.CreateListBox2.Items.Clear()
+                   cp.CreateListBox2.Items.Add(song)
+                   cp.CreateListBox2.SelectedIndex = 0
+                   cp.SelQty2.Text = ""
+                   Ui.Raise(cp.SoundMediaPlay2, "Click")
+                   Assert.False(cp.Timer111.Enabled)
+                   cp.PlayInRndmMode.Checked = False
+               End Sub)
+    End Sub
+
     ' J30 and J44: the collage windows open from CPlayer.
     <Fact>
     Public Sub CollageWindowsOpenFromCPlayer()
