@@ -340,11 +340,10 @@ Partial Public Class CPlayer
                 If _mouseDown Then
                     DjPicbox1.Height = e.Y
                 Else
-                    ' This check runs after the width check in the same event. Its cursor choice
-                    ' is the one that remains, so VSplit only shows while the cursor is also
-                    ' within 3 pixels of the bottom edge.
+                    ' This check runs after the width check in the same event. Near the bottom
+                    ' edge its HSplit is the cursor shown; elsewhere it keeps the width check's.
                     If e.Y >= DjPicbox1.Height - 3 Then _
-           DjPicbox1.Cursor = Cursors.HSplit Else DjPicbox1.Cursor = Me.Cursor
+           DjPicbox1.Cursor = Cursors.HSplit Else If e.X < DjPicbox1.Width - 3 Then DjPicbox1.Cursor = Me.Cursor
                 End If
 
             Else

@@ -75,7 +75,7 @@ Partial Public Class Screener
           Widget5.Height = e.Y
         ElseIf e.Y >= Widget5.Height - 3 Then
           Widget5.Cursor = Cursors.HSplit
-        Else
+        ElseIf e.X < Widget5.Width - 3 Then
           Widget5.Cursor = cursor
         End If
 
@@ -192,7 +192,7 @@ Partial Public Class Screener
           Widget6.Height = e.Y
         ElseIf e.Y >= Widget6.Height - 3 Then
           Widget6.Cursor = Cursors.HSplit
-        Else
+        ElseIf e.X < Widget6.Width - 3 Then
           Widget6.Cursor = cursor
         End If
 
@@ -298,7 +298,7 @@ Partial Public Class Screener
           Widget7.Height = e.Y
         ElseIf e.Y >= Widget7.Height - 3 Then
           Widget7.Cursor = Cursors.HSplit
-        Else
+        ElseIf e.X < Widget7.Width - 3 Then
           Widget7.Cursor = cursor
         End If
 
@@ -405,7 +405,7 @@ Partial Public Class Screener
           Widget8.Height = e.Y
         ElseIf e.Y >= Widget8.Height - 3 Then
           Widget8.Cursor = Cursors.HSplit
-        Else
+        ElseIf e.X < Widget8.Width - 3 Then
           Widget8.Cursor = cursor
         End If
 
@@ -1086,7 +1086,7 @@ Partial Public Class Screener
           ExtPic.Height = e.Y
         ElseIf e.Y >= ExtPic.Height - 3 Then
           ExtPic.Cursor = Cursors.HSplit
-        Else
+        ElseIf e.X < ExtPic.Width - 3 Then
           ExtPic.Cursor = cursor
         End If
 
