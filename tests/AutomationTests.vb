@@ -409,6 +409,27 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' Code 4 (step back) on the first track keeps that track and its selection.
+    <Fact>
+    Public Sub ProgrammedStepBackOnTheFirstTrackKeepsIt()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = Ui.MakeFile("j42/a.mp3"), b = Ui.MakeFile("j42/b.mp3")
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList1.Items.AddRange(New Object() {a, b})
+                   cp.ChordsDJList1.SelectedIndex = 0
+                   cp.cmplayer1.URL = a
+                   cp.TAPlayerOptInput1.Text = "1"
+                   cp.TAtextOptInput1.Text = "4"
+                   cp.Programming.Checked = True
+                   cp.PictureProg1.Checked = True
+                   Ui.Raise(cp.DjPicbox1, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                   cp.Programming.Checked = False
+                   Assert.Equal(0, cp.ChordsDJList1.SelectedIndex)
+                   Assert.Equal(a, cp.cmplayer1.URL)
+               End Sub)
+    End Sub
+
     ' J43: transparency on and off, borders off and on.
     <Fact>
     Public Sub TransparencyAndBordersOfCPlayerToggle()

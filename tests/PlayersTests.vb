@@ -317,6 +317,21 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
+    Public Sub MainPlayerBackOnTheFirstTrackReplaysIt()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j20b-", 2)
+                   cp.MainListBox1.Items.Clear()
+                   Drop(cp.MainListBox1, t)
+                   Ui.Raise(cp.MainPlay, "Click")
+                   Ui.Raise(cp.MainBackward, "Click")
+                   Assert.Equal(0, cp.MainListBox1.SelectedIndex)
+                   Assert.Equal(t(0), cp.MainMediaPlayer.URL)
+                   Ui.Raise(cp.MainStop, "Click")
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J21_BouncingPlayerMovesAndCaptionIsSaved()
         Ui.Run(Sub()
                    Dim cp = Open()
@@ -462,6 +477,27 @@ Public Class PlayersTests
                    cp.AutomaticDJ.Checked = False
                    Assert.True(Playing(cp.cmplayer6))
                    Assert.Equal(CStr(cp.ChordsDJList6.Items(0)), cp.cmplayer6.URL)
+               End Sub)
+    End Sub
+
+    ' A deck handed to the random pick when no deck has a track selected: nothing can be drawn,
+    ' so the pick returns and no deck shows as playing.
+    <Fact>
+    Public Sub RandomDeckPickWithNothingToPlayReturns()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ViewReprod2.Checked = True
+                   For Each l In {cp.ChordsDJList1, cp.ChordsDJList2, cp.ChordsDJList3, cp.ChordsDJList4, cp.ChordsDJList5, cp.ChordsDJList6, cp.ChordsDJList7, cp.ChordsDJList8}
+                       l.Items.Clear()
+                   Next
+                   Drop(cp.ChordsDJList2, Tracks("none-", 1))
+                   cp.ChordsDJList2.SelectedIndex = -1
+                   cp.RepeatCB2.Checked = False
+                   cp.randomplayers.Checked = True
+                   Ui.Raise(cp.playselec2, "Click")
+                   cp.randomplayers.Checked = False
+                   Assert.False(cp.Pause2.Visible)
+                   Assert.True(cp.playselec2.Visible)
                End Sub)
     End Sub
 
