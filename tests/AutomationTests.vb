@@ -49,19 +49,6 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J33: ticking another player box of the index watch moves the tick to it.
-    <Fact>
-    Public Sub IndexWatchPlayerTickMovesToTheNewBox()
-        Ui.Run(Sub()
-                   Dim cp = CPlayerStart.Open()
-                   cp.PlayerIS6b.Checked = True
-                   cp.PlayerIS8b.Checked = True
-                   Assert.True(cp.PlayerIS8b.Checked)
-                   Assert.False(cp.PlayerIS6b.Checked)
-                   cp.PlayerIS8b.Checked = False
-               End Sub)
-    End Sub
-
     ' J33: the second song trigger runs its own action (code 5: start the player typed in the
     ' player box) when its song comes up.
     <Fact>
@@ -90,6 +77,25 @@ Public Class AutomationTests
                    Assert.Equal(other, cp.cmplayer2.URL)
                    Assert.False(cp.schkActivatebox2.Checked)
                    cp.PlayerSF1b.Checked = False
+               End Sub)
+    End Sub
+
+    ' J33 rule: each group of player boxes (song b, picture, picture b, index, index b) holds one
+    ' choice; ticking another box of the group moves the tick to it.
+    <Fact>
+    Public Sub TickingAnotherPlayerBoxMovesTheChoiceToIt()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   For Each pair In New CheckBox()() {New CheckBox() {cp.PlayerSF5b, cp.PlayerSF8b},
+                           New CheckBox() {cp.PlayerFS2, cp.PlayerFS7}, New CheckBox() {cp.PlayerFS6b, cp.PlayerFS1b},
+                           New CheckBox() {cp.PlayerIS3, cp.PlayerIS8}, New CheckBox() {cp.PlayerIS4b, cp.PlayerIS2b},
+                           New CheckBox() {cp.PlayerIS6b, cp.PlayerIS8b}}
+                       pair(0).Checked = True
+                       pair(1).Checked = True
+                       Assert.True(pair(1).Checked, pair(1).Name)
+                       Assert.False(pair(0).Checked, pair(0).Name)
+                       pair(1).Checked = False
+                   Next
                End Sub)
     End Sub
 

@@ -91,6 +91,47 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J24 rule: a faded step past the end of list 10 leaves its frame fully shown.
+    <Fact>
+    Public Sub FadedStepPastTheListEndLeavesTheFrameShown()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PictureListBox10.Items.Clear()
+                   cp.PictureListBox10.Items.Add(CPlayerStart.MakePng("j24f/a.png"))
+                   cp.PictureListBox10.SelectedIndex = 0
+                   cp.PicListTime10.Text = "5"
+                   cp.RandomPicMvmnts2.Checked = False
+                   cp.PicListRepeat2.Checked = False
+                   cp.ExtendPicsToPopOuts.Checked = True
+                   cp.PicChngeSel10.Checked = True
+                   cp.AddEffect2.Checked = True
+                   Ui.Raise(cp.Timer198, "Tick")
+                   cp.PicChngeSel10.Checked = False
+                   cp.AddEffect2.Checked = False
+                   cp.ExtendPicsToPopOuts.Checked = False
+                   Assert.Equal(1.0, Global.PELNELIA.My.MyProject.Forms.CreatePic2.Opacity)
+               End Sub)
+    End Sub
+
+    ' J24 rule: the ring's random pick on list 14 can land on the last picture and always leaves
+    ' one selected.
+    <Fact>
+    Public Sub RingPickOnList14ReachesTheLastPicture()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PictureListBox14.Items.Clear()
+                   cp.PictureListBox14.Items.AddRange(New Object() {CPlayerStart.MakePng("j24g/a.png"), CPlayerStart.MakePng("j24g/b.png")})
+                   Dim seen As New HashSet(Of Integer)
+                   For i = 1 To 40
+                       Ui.Raise(cp.Timer202, "Tick")
+                       seen.Add(cp.PictureListBox14.SelectedIndex)
+                   Next
+                   cp.Timer203.Stop()
+                   Assert.DoesNotContain(-1, seen)
+                   Assert.Contains(1, seen)
+               End Sub)
+    End Sub
+
     ' J25: a picture list written through the save dialog's FileOk and read back through the
     ' open dialog's FileOk.
     <Fact>
@@ -156,6 +197,36 @@ Public Class CPlayerPicturesTests
                    cp.TextListBox1.SelectedIndex = 1
                    Assert.True(Global.PELNELIA.My.MyProject.Forms.CreateText1.Visible)
                    Assert.Equal("World", Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1.Text)
+               End Sub)
+    End Sub
+
+    ' J26 rule: removing a text takes the selected entry, even where an earlier one holds the
+    ' same text.
+    <Fact>
+    Public Sub RemovingATextTakesTheSelectedCopy()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TextListBox2.Items.Clear()
+                   cp.TextListBox2.Items.AddRange(New Object() {"Same", "Other", "Same"})
+                   cp.TextListBox2.SelectedIndex = 2
+                   Ui.Raise(cp.TextSubtrBox2, "Click")
+                   Assert.Equal(New Object() {"Same", "Other"}, CPlayerStart.Items(cp.TextListBox2))
+               End Sub)
+    End Sub
+
+    ' J26 rule: ticking text list 5 with an empty timing box fills in the default and starts its
+    ' timer.
+    <Fact>
+    Public Sub TextList5StartsWithAnEmptyTimingBox()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TextSelectBox5.Checked = False
+                   cp.TextTimingox5.Text = ""
+                   cp.TextSelectBox5.Checked = True
+                   Assert.Equal("9", cp.TextTimingox5.Text)
+                   Assert.True(cp.Timer209.Enabled)
+                   cp.TextSelectBox5.Checked = False
+                   Assert.False(cp.Timer209.Enabled)
                End Sub)
     End Sub
 

@@ -80,6 +80,23 @@ Public Class PlayerControlTests
                End Sub)
     End Sub
 
+    ' Each selection label adds its own text to the chosen players.
+    <Fact>
+    Public Sub EverySelectionLabelAddsItsOwnText()
+        Ui.Run(Sub()
+                   Open()
+                   PC.StartSelectionsRoutine.Checked = True
+                   PC.SelectPlayer1.Checked = True
+                   CPlayer.ASelectText.Text = "first"
+                   CPlayer.ASelectText2.Text = "second"
+                   CPlayer.ASelectText3.Text = "third"
+                   Ui.Raise(CPlayer.ASelectText2, "MouseDoubleClick", DoubleClick())
+                   Ui.Raise(CPlayer.ASelectText3, "MouseDoubleClick", DoubleClick())
+                   PC.StartSelectionsRoutine.Checked = False
+                   Assert.Equal({"second", "third"}, CPlayer.ChordsDJList1.Items.Cast(Of String)().ToArray())
+               End Sub)
+    End Sub
+
     ' Open mode: the file goes to the system, not to a player; a file that cannot be opened
     ' is told. Choosing a player again leaves open mode.
     <Fact>

@@ -426,6 +426,29 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' J10/J33 rule: with photo functions on and the sound search ticked but empty, a stopped
+    ' track still moves on to the next.
+    <Fact>
+    Public Sub EmptySoundSearchStillMovesOnToTheNext()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("find-", 2)
+                   cp.RepeatCB5.Checked = False
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   Ui.Raise(cp.playselec5, "Click")
+                   cp.PhotoFunctionsCheckBox.Checked = True
+                   cp.SoundFindCheckBox.Checked = True
+                   cp.SoundFind1.Text = ""
+                   cp.cmplayer5.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer5, "Tick")
+                   cp.SoundFindCheckBox.Checked = False
+                   cp.PhotoFunctionsCheckBox.Checked = False
+                   Assert.Equal(t(1), cp.cmplayer5.URL)
+                   Assert.True(Playing(cp.cmplayer5))
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub RepeatReplaysTheSameTrack()
         Ui.Run(Sub()
