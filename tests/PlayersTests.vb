@@ -146,6 +146,77 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' The other searches for the lists also read the user's Pictures folder.
+    Private Shared Sub UserFoldersWithPictures()
+        Ui.UserFolders()
+        Environment.SetEnvironmentVariable("XDG_PICTURES_DIR", Directory.CreateDirectory(Path.Combine(Ui.Scratch, "Pictures")).FullName)
+    End Sub
+
+    <Fact>
+    Public Sub J13_PictureSearchListsEachPictureOnceOnASecondClick()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   UserFoldersWithPictures()
+                   Dim pic = Ui.MakeFile(Path.Combine("Pictures", "j13.png"))
+                   cp.SoptionP1.Checked = True
+                   Ui.Raise(cp.photosearch, "Click")
+                   Ui.Raise(cp.photosearch, "Click")
+                   Dim items = cp.PictureListBox1.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToList()
+                   Assert.Single(items.Where(Function(x) x = pic))
+                   Assert.Equal(CStr(items.Count), cp.PiclistboxLbQty1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_StartListHoldsADesktopFileOnce()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   UserFoldersWithPictures()
+                   Ui.MakeFile(Path.Combine("Desktop", "j13-once.mp3"))
+                   cp.TCount.Text = ""
+                   Ui.Raise(cp.BackgArt, "Click")
+                   Dim names = cp.ChordsDJList1.Items.Cast(Of Object)().Select(Function(x) Path.GetFileName(CStr(x))).ToList()
+                   Assert.Single(names.Where(Function(x) x = "j13-once.mp3"))
+                   Assert.Equal(FormatNumber(names.Count, 0), cp.TCount.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_ARefilledListPlaysWhenItsSavedPlaceIsGone()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Ui.UserFolders()
+                   Ui.MakeFile(Path.Combine("Desktop", "j13-refill.mp3"))
+                   cp.ViewReprod2.Checked = True
+                   cp.playchk2.Checked = True
+                   cp.AutoTimSearchPlay.Checked = True
+                   cp.cmplayer2.Ctlcontrols.stop()
+                   cp.ChordsDJList2.Items.Clear()
+                   cp.ChordsDJList2.Items.AddRange(Enumerable.Range(1, 500).Select(Function(i) CObj("gone" & i & ".mp3")).ToArray())
+                   cp.ChordsDJList2.SelectedIndex = 499
+                   Ui.Raise(cp.playPicCh2, "Click")
+                   cp.AutoTimSearchPlay.Checked = False
+                   Assert.Equal(0, cp.ChordsDJList2.SelectedIndex)
+                   Assert.Equal(CStr(cp.ChordsDJList2.Items(0)), cp.cmplayer2.URL)
+                   Assert.True(Playing(cp.cmplayer2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_SearchAutoplayAnsweredNoStaysOff()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.SrchAutoPlay.Checked = False
+                   cp.randomItems.Checked = True
+                   Ui.Answer = DialogResult.No
+                   cp.SrchAutoPlay.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.False(cp.SrchAutoPlay.Checked)
+                   Assert.True(cp.randomItems.Checked)
+                   cp.randomItems.Checked = False
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J13_ListSearchWithNothingSelectedSelectsTheFirstFile()
         Ui.Run(Sub()
