@@ -132,6 +132,28 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J24 rule: a time that is not a number, typed while the show runs, does not send the show back
+    ' to the first picture.
+    <Fact>
+    Public Sub SlideshowWithATimeThatIsNotANumberStillMovesOn()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j24t/a.png"), b = CPlayerStart.MakePng("j24t/b.png"), c = CPlayerStart.MakePng("j24t/c.png")
+                   cp.PictureListBox1.Items.Clear()
+                   Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b, c))
+                   cp.PicListTime1.Text = "5"
+                   cp.PicChngeSel1.Checked = True
+                   cp.PicListRepeat1.Checked = True
+                   cp.PictureListBox1.SelectedIndex = 1
+                   cp.PicListTime1.Text = "five"
+                   Ui.Raise(cp.Timer188, "Tick")
+                   Assert.Equal(2, cp.PictureListBox1.SelectedIndex)
+                   Assert.True(cp.Timer188.Enabled)
+                   cp.PicListRepeat1.Checked = False
+                   cp.PicChngeSel1.Checked = False
+               End Sub)
+    End Sub
+
     ' J25: a picture list written through the save dialog's FileOk and read back through the
     ' open dialog's FileOk.
     <Fact>
@@ -168,6 +190,21 @@ Public Class CPlayerPicturesTests
                    Assert.Equal(New Object() {"p1.png", "p2.png", "p3.png", "p4.png"}, CPlayerStart.Items(cp.PictureListBox1))
                    Assert.Equal("4", cp.PiclistboxLbQty1.Text)
                    cp.PictureListBox1.Items.Clear()
+               End Sub)
+    End Sub
+
+    ' J25 rule: a list that cannot be written, here into a folder that is not there, is reported.
+    <Fact>
+    Public Sub PictureListThatCannotBeWrittenSaysSo()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PictureListBox2.Items.Clear()
+                   cp.PictureListBox2.Items.Add(CPlayerStart.MakePng("j25n/a.png"))
+                   cp.SaveFileDialog11.FileName = Path.Combine(Ui.Scratch, "j25n", "gone", "list2.txt")
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.SaveFileDialog11, "FileOk", New CancelEventArgs())
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Not saved."))
+                   Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("Guardado."))
                End Sub)
     End Sub
 
@@ -227,6 +264,25 @@ Public Class CPlayerPicturesTests
                    Assert.True(cp.Timer209.Enabled)
                    cp.TextSelectBox5.Checked = False
                    Assert.False(cp.Timer209.Enabled)
+               End Sub)
+    End Sub
+
+    ' J26 rule: cancelling the font dialog of text 1 leaves the pop-out text's font as it was.
+    <Fact>
+    Public Sub CancelledFontLeavesThePopOutText()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim popOut = Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1
+                   cp.ExtendTextsToPopOuts.CheckState = CheckState.Checked
+                   Dim chosen As New System.Drawing.Font(System.Drawing.FontFamily.GenericSerif, 30)
+                   popOut.Font = chosen
+                   Ui.Answer = DialogResult.Cancel
+                   Try
+                       Ui.Raise(cp.TextSizeBox1, "Click")
+                   Finally
+                       Ui.Answer = DialogResult.OK
+                   End Try
+                   Assert.Same(chosen, popOut.Font)
                End Sub)
     End Sub
 
