@@ -590,7 +590,7 @@ Partial Public Class CPlayer
                     ' The interval is read again on every tick, so a changed PicListTime2 takes
                     ' effect from the next tick; "7" gives 7000 ms. CInt rounds fractions, and a
                     ' result of zero or less throws when assigned to Interval.
-                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    If IsNumeric(PicListTime2.Text) Then Timer189.Interval = CInt(PicListTime2.Text) * 1000
                     Dim Random As New System.Random()
                     ' The upper bound is exclusive, so a count of "5" picks an index from 0 to 4,
                     ' and the same picture can come up on consecutive ticks. A count above
@@ -602,7 +602,7 @@ Partial Public Class CPlayer
                     ' picture.
                     TimesMoved2.Text = TimesMoved2.Text + 1
                 Else
-                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    If IsNumeric(PicListTime2.Text) Then Timer189.Interval = CInt(PicListTime2.Text) * 1000
                     ' Stepping past the last item makes SelectedIndex throw, and the Catch treats
                     ' that as the end of the list: it either wraps to the first picture or stops
                     ' the timer. With nothing selected (-1) the step lands on the first item.
@@ -612,7 +612,7 @@ Partial Public Class CPlayer
             End If
         Catch
             ' Any failure in the tick lands here, not only reaching the end of the list. A display
-            ' time that is not a number or is below 1 second, a count larger than the list, or a
+            ' time below 1 second, a count larger than the list, or a
             ' TimesMoved2 that is not a number all end up here too.
             Try
                 ' If the count is zero or less, or not a number, nothing is reset or stopped, so
@@ -641,7 +641,7 @@ Partial Public Class CPlayer
         Try
             If PicChngeSel3.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    If IsNumeric(PicListTime3.Text) Then Timer190.Interval = CInt(PicListTime3.Text) * 1000
                     Dim Random As New System.Random()
                     stp = Random.Next(0, PiclistboxLbQty3.Text)
                     PictureListBox3.SelectedIndex = stp
@@ -649,7 +649,7 @@ Partial Public Class CPlayer
                 Else
                     ' Going past the last item throws, which sends control to the Catch to wrap or
                     ' stop.
-                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    If IsNumeric(PicListTime3.Text) Then Timer190.Interval = CInt(PicListTime3.Text) * 1000
                     PictureListBox3.SelectedIndex = PictureListBox3.SelectedIndex + 1
                     TimesMoved3.Text = TimesMoved3.Text + 1
                 End If
@@ -679,7 +679,7 @@ Partial Public Class CPlayer
         Try
             If PicChngeSel4.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    If IsNumeric(PicListTime4.Text) Then Timer191.Interval = CInt(PicListTime4.Text) * 1000
                     Dim Random As New System.Random()
                     ' The bound is exclusive, so indexes run from 0 to the count minus 1. A count
                     ' above the list size can throw into the Catch.
@@ -687,7 +687,7 @@ Partial Public Class CPlayer
                     PictureListBox4.SelectedIndex = stp
                     TimesMoved4.Text = TimesMoved4.Text + 1
                 Else
-                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    If IsNumeric(PicListTime4.Text) Then Timer191.Interval = CInt(PicListTime4.Text) * 1000
                     PictureListBox4.SelectedIndex = PictureListBox4.SelectedIndex + 1
                     TimesMoved4.Text = TimesMoved4.Text + 1
                 End If
@@ -715,7 +715,7 @@ Partial Public Class CPlayer
         Try
             If PicChngeSel5.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    If IsNumeric(PicListTime5.Text) Then Timer192.Interval = CInt(PicListTime5.Text) * 1000
                     Dim Random As New System.Random()
                     stp = Random.Next(0, PiclistboxLbQty5.Text)
                     PictureListBox5.SelectedIndex = stp
@@ -723,7 +723,7 @@ Partial Public Class CPlayer
                     ' moved.
                     TimesMoved5.Text = TimesMoved5.Text + 1
                 Else
-                    Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    If IsNumeric(PicListTime5.Text) Then Timer192.Interval = CInt(PicListTime5.Text) * 1000
                     PictureListBox5.SelectedIndex = PictureListBox5.SelectedIndex + 1
                     TimesMoved5.Text = TimesMoved5.Text + 1
                 End If
