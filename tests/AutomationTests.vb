@@ -436,6 +436,18 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' J42: an action code typed in picture 8's code box becomes its action, as for pictures 1-7.
+    <Fact>
+    Public Sub ActionCodeTypedForPicture8BecomesItsAction()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TAtextOptInput8.Text = ""
+                   cp.ActionCode8.Text = "9"
+                   Assert.Equal("9", cp.TAtextOptInput8.Text)
+                   cp.ActionCode8.Text = ""
+               End Sub)
+    End Sub
+
     ' J43: transparency on and off, borders off and on.
     <Fact>
     Public Sub TransparencyAndBordersOfCPlayerToggle()

@@ -327,6 +327,35 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J28 rule: a blank widget time stops the cycle with a notice and keeps the picture; only the
+    ' end of the list starts it over (with repeat).
+    <Fact>
+    Public Sub WidgetCycleWithABlankTimeStopsAndKeepsItsPicture()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.WidgListBox1.Items.Clear()
+                   cp.WidgListBox1.Items.AddRange({"w1.png", "w2.png", "w3.png"})
+                   cp.WidgCount1.Text = "3"
+                   cp.WidgSelectRndmChk.Checked = False
+                   cp.WidgSelectRepeat.Checked = True
+                   cp.WidgSelect1.Checked = True
+                   cp.WidgListBox1.SelectedIndex = 1
+                   cp.widgtme1.Text = ""
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.Timer307, "Tick")
+                   Assert.Equal(1, cp.WidgListBox1.SelectedIndex)
+                   Assert.False(cp.Timer307.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Entre el tiempo del widget"))
+                   cp.widgtme1.Text = "5"
+                   cp.WidgListBox1.SelectedIndex = 2
+                   Ui.Raise(cp.Timer307, "Tick")
+                   Assert.Equal(0, cp.WidgListBox1.SelectedIndex)
+                   Assert.True(cp.Timer307.Enabled)
+                   cp.WidgSelect1.Checked = False
+                   cp.WidgSelectRepeat.Checked = False
+               End Sub)
+    End Sub
+
     ' J29: pop-out picture and text frames open from CPlayer; frame 8's list plays on its player;
     ' a text frame takes the transparency colour.
     <Fact>
@@ -419,6 +448,21 @@ Public Class CPlayerPicturesTests
                    Ui.Raise(cp.FrntPicLocSv2, "Click")
                    Assert.Equal(New System.Drawing.Point(40, 60), cp.DjPicbox2.Location)
                    Assert.Equal("60", Global.PELNELIA.My.MySettings.Default.FrontPicY2)
+               End Sub)
+    End Sub
+
+    ' A front picture size that is not a number is not saved, and the user is told so.
+    <Fact>
+    Public Sub FrontPictureSizeThatIsNotANumberIsReported()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.FrntPicZoom1.Checked = True
+                   cp.FrontPicW1.Text = "wide"
+                   cp.FrontPicH1.Text = "90"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.FrntPicSZSv1, "Click")
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("No se pudo guardar"))
+                   cp.FrntPicZoom1.Checked = False
                End Sub)
     End Sub
 

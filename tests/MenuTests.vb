@@ -139,6 +139,25 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    ' J3 rule: Collage II turns on the timed change of each picture list that holds pictures,
+    ' list 12 among them.
+    <Fact>
+    Public Sub CollageIITurnsOnTheChangeOfPictureList12()
+        Ui.Run(Sub()
+                   Dim putBack = KeepCPlayerLayout()
+                   CPlayer.PicChngeSel12.Checked = False
+                   Ui.Raise(CPlayer.PictureListBox12, "DragDrop", CPlayerStart.Drop(MakePicture("list12.png", 4, 4)))
+                   Ui.Answer = DialogResult.Yes
+                   Menu.CollageII.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.True(CPlayer.PicChngeSel12.Checked)
+                   Menu.CollageII.Checked = False
+                   putBack()
+                   CPlayer.PictureListBox12.Items.Clear()
+                   CPlayer.PiclistboxLbQty12.Text = "0"
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheSelectionsTimerStopsPlayer1WhenTheTimeIsUp()
         Ui.Run(Sub()
