@@ -1133,11 +1133,6 @@ Partial Public Class CPlayer
 
             End If
         Catch
-            ' Any exception that no inner Try catches ends up here and starts a fresh draw through
-            ' a nested call, and that call checks ActvSmartCollage again. Changes made before the
-            ' failure are kept, so the screen can show parts of two layouts. The retry is repeated
-            ' for as long as the failure repeats, and each retry adds a stack frame.
-            CollageAutomationI()
         End Try
     End Sub
 End Class

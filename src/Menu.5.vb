@@ -447,7 +447,7 @@ Partial Public Class Menu
                 CPlayer.Show()
                 CPlayer.MainWebrowser.Dock = DockStyle.Fill
                 CPlayer.MainWebrowser.Visible = True
-                CPlayer.MainWebrowser.Navigate(mainWebNavtxt.Text)
+                CPlayer.MainWebrowser.Navigate(If(mainWebNavtxt.Text = "", My.Settings.MainNavPage, mainWebNavtxt.Text))
                 CPlayer.DjPicbox1.Visible = False
                 CPlayer.DjPicbox2.Visible = False
                 CPlayer.DjPicbox3.Visible = False
