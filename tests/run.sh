@@ -13,7 +13,7 @@ runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9
 # report then hangs). Such a run, one that ends without the runner's summary, is started again,
 # up to three times; a run that reaches its summary passes or fails on it.
 for attempt in 1 2 3; do
-  rm -rf "$safe/config" "$safe/data"
+  rm -rf "$safe/config" "$safe/data" "$safe/shutdown.log"
   SHUTDOWN_LOG="$safe/shutdown.log" PATH="$safe:$PATH" XDG_CONFIG_HOME="$safe/config" XDG_DATA_HOME="$safe/data" \
     xvfb-run -a timeout -k 10 900 mono "$runner" tests/bin/Debug/net48/PELNELIA.Tests.dll -noshadow -noappdomain -parallel none "$@" \
     | tee "$safe/out" || true
