@@ -174,10 +174,9 @@ Partial Public Class CPlayer
 
 
             If doMsearch.CheckState = CheckState.Checked Then
-                ' This blocks the UI thread for 5 seconds before Timer108 starts. The form stays
-                ' frozen for that time.
-                System.Threading.Thread.Sleep(5000)
-                Timer108.Enabled = True
+                ' Timer108 starts 5 seconds later by a one-shot timer, so the form keeps
+                ' responding for that time.
+                EnableTimerAfter(Timer108, 5000)
 
             End If
         Catch
@@ -547,10 +546,9 @@ Partial Public Class CPlayer
             GenRigthDown()
 
             If doMsearch.CheckState = CheckState.Checked Then
-                ' This is the same pattern as mouseOutGo, but with a 10 second blocking wait
-                ' before Timer108 starts.
-                System.Threading.Thread.Sleep(10000)
-                Timer108.Enabled = True
+                ' This is the same pattern as mouseOutGo, but with a 10 second wait before
+                ' Timer108 starts.
+                EnableTimerAfter(Timer108, 10000)
 
             End If
 

@@ -34,10 +34,9 @@ Partial Public Class CPlayer
                 GenRigthDown()
 
                 If mouseClckProg.CheckState = Windows.Forms.CheckState.Checked Then
-                    ' This blocks the UI thread for 10000 ms (10 s) before the timer is enabled,
-                    ' so the form does not repaint or respond during the wait.
-                    Threading.Thread.Sleep(10000)
-                    Timer109.Enabled = True
+                    ' The timer is enabled 10000 ms (10 s) later by a one-shot timer, so the
+                    ' form keeps repainting and responding during the wait.
+                    EnableTimerAfter(Timer109, 10000)
                 End If
 
             End If

@@ -983,14 +983,13 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 Call GenRigthDown()
 
                                 ' This branch does not uncheck mouseClckProg. If mouse2Clicks2 is
-                                ' also armed, the next branch sees it checked too, and both waits
-                                ' run: 5 plus 12 seconds.
+                                ' also armed, the next branch sees it checked too and starts its
+                                ' own 12 second wait as well.
                                 If Me.mouseClckProg.CheckState = CheckState.Checked Then
-                                    ' Thread.Sleep runs on the UI thread, so the window stops
-                                    ' repainting and no form timer ticks for these 5 seconds. The
-                                    ' 12 second wait below does the same.
-                                    System.Threading.Thread.Sleep(5000)
-                                    Timer109.Enabled = True
+                                    ' The wait is a one-shot timer, so the window keeps
+                                    ' repainting and responding for these 5 seconds. The 12 second
+                                    ' wait below does the same.
+                                    EnableTimerAfter(Timer109, 5000)
                                 End If
 
                             Catch
@@ -1011,8 +1010,7 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
 
                                 If Me.mouseClckProg.CheckState = CheckState.Checked Then
                                     Me.mouseClckProg.CheckState = CheckState.Unchecked
-                                    System.Threading.Thread.Sleep(12000)
-                                    Timer109.Enabled = True
+                                    EnableTimerAfter(Timer109, 12000)
                                 End If
 
                             Catch
