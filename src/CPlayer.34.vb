@@ -126,7 +126,8 @@ Shell("shutdown -r -t 60", AppWinStyle.MinimizedFocus)
                             ' create a mail message object
                             Dim to1 As New MailAddress(Me.txtFrom.Text)
                             ' MailAddress throws on an empty or malformed address. That lands in
-                            ' the outer empty Catch, so no message is shown and nothing is sent.
+                            ' the outer Catch, so nothing is sent and the send-problem message
+                            ' appears.
                             Dim from1 As New MailAddress(Me.txtUsername.Text)
                             ' MailMessage takes the sender first and the recipient second.
                             ' Whatever the variable names say, the address in txtFrom is the
@@ -176,9 +177,8 @@ Shell("shutdown -r -t 60", AppWinStyle.MinimizedFocus)
                             Client.EnableSsl = True
 
                             ' CType throws on non-numeric text, and the Port setter throws on
-                            ' values outside 1 to 65535. Both skip to the outer empty Catch
-                            ' without a message. Only a failure of Send itself reaches the error
-                            ' box below.
+                            ' values outside 1 to 65535. Both skip to the outer Catch, which
+                            ' shows the same error box as a failure of Send itself.
                             Client.Port = CType(Me.puerto.Text, Integer)
                             Try
                                 ' send the message to your inbox
@@ -192,9 +192,13 @@ Shell("shutdown -r -t 60", AppWinStyle.MinimizedFocus)
                                 ' display an error message to indicate failure
                                 MessageBox.Show("There was a problem sending your message. Please try again." + vbCr + "Error de envio!. Favor intentar nuevamente.")
 
+                            Finally
+                                Message.Dispose()
+                                Client.Dispose()
                             End Try
 
                         Catch
+                            MessageBox.Show("There was a problem sending your message. Please try again." + vbCr + "Error de envio!. Favor intentar nuevamente.")
                         End Try
                     End If
                 ElseIf OPTPicBox2.Text = 4 Then
@@ -1217,9 +1221,10 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
 
 
             If OPTPicBox2.Text = 0 Then
-                ' This path leaves PchkActivatebox2 checked, so every later call with code 0
-                ' starts all eight players again.
+                ' As in the first block, PchkActivatebox2 is unchecked before starting, so
+                ' code 0 here is a one-shot step.
                 If PchkActivatebox2.CheckState = CheckState.Checked Then
+                    PchkActivatebox2.CheckState = CheckState.Unchecked
 
                     If Me.PlayAllPlayrsSimult.CheckState = CheckState.Checked Then
                         Try
@@ -1343,7 +1348,7 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                         Client.EnableSsl = True
 
                         ' The port rules match the first block: bad text or an out-of-range port
-                        ' ends in the empty Catch with no message.
+                        ' ends in the outer Catch with the send-problem message.
                         Client.Port = CType(Me.puerto.Text, Integer)
                         Try
                             ' send the message to your inbox
@@ -1357,10 +1362,14 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             ' display an error message to indicate failure
                             MessageBox.Show("There was a problem sending your message. Please try again." + vbCr + "Error de envio!. Favor intentar nuevamente.")
 
+                        Finally
+                            Message.Dispose()
+                            Client.Dispose()
                         End Try
 
 
                     Catch
+                        MessageBox.Show("There was a problem sending your message. Please try again." + vbCr + "Error de envio!. Favor intentar nuevamente.")
                     End Try
                 End If
             ElseIf OPTPicBox2.Text = 4 Then
