@@ -228,9 +228,9 @@ Partial Public Class CPlayer
                     SelectionRunning.Text = ChordsDJList7.SelectedItem
                     CurrentIndex1.Text = ChordsDJList7.SelectedIndex + 1
                     ' The integer is compared with the box text after numeric conversion; index 2
-                    ' matches "3". Non-numeric text throws, and the Catch skips the rest of the
-                    ' index section for this tick.
-                    If ChordsDJList7.SelectedIndex + 1 = indexBox1.Text Then
+                    ' matches "3". Non-numeric text is skipped without a comparison, so this
+                    ' trigger cannot fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList7.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked Then

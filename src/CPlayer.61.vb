@@ -250,9 +250,9 @@ Partial Public Class CPlayer
 
                     ' Under Option Strict Off the text is converted to a number for this
                     ' comparison. indexBox1 holding "3" matches when the third item (SelectedIndex
-                    ' 2) is selected. Empty or non-numeric text throws, the Catch swallows it, and
-                    ' the second index slot is skipped for this tick.
-                    If ChordsDJList8.SelectedIndex + 1 = indexBox1.Text Then
+                    ' 2) is selected. Empty or non-numeric text is skipped without a comparison,
+                    ' so this trigger cannot fire.
+                    If IsNumeric(indexBox1.Text) AndAlso ChordsDJList8.SelectedIndex + 1 = indexBox1.Text Then
                         indexsearching1()
                         IndexChkActivateBox1.CheckState = CheckState.Unchecked
                         If AutomaticSProgRepeat.CheckState = CheckState.Checked = True Then
