@@ -30,10 +30,9 @@ Partial Public Class CPlayer
             SmaxSeconds = cmplayer1.currentMedia.duration
             StiMe = cmplayer1.Ctlcontrols.currentPosition
 
-            ' ProgressBar accepts Value only within Minimum to Maximum. A value outside that range
-            ' throws, and the outer Catch turns that into an early end of the tick.
-            ProgressBar1.Value = cmplayer1.Ctlcontrols.currentPosition
+            ' ProgressBar accepts Value only within Minimum to Maximum, so Maximum is set first.
             ProgressBar1.Maximum = cmplayer1.currentMedia.duration
+            ProgressBar1.Value = cmplayer1.Ctlcontrols.currentPosition
 
             If Scan.Visible = True Then Scan.NowPlayingDj.Text = ChordsDJList1.SelectedItem
             If My.Forms.Player1.Visible = True Then matchPlayersIcons()
@@ -254,8 +253,8 @@ Partial Public Class CPlayer
             ProgressBar2.Increment(1)
             SmaxSeconds = cmplayer2.currentMedia.duration
             StiMe = cmplayer2.Ctlcontrols.currentPosition
-            ProgressBar2.Value = cmplayer2.Ctlcontrols.currentPosition
             ProgressBar2.Maximum = cmplayer2.currentMedia.duration
+            ProgressBar2.Value = cmplayer2.Ctlcontrols.currentPosition
             If My.Forms.Player2.Visible = True Then matchPlayersIcons()
 
             SongMaxSeconds2.Text = SmaxSeconds
@@ -393,8 +392,8 @@ Partial Public Class CPlayer
             Dim StiMe As Integer
             SmaxSeconds = cmplayer3.currentMedia.duration
             StiMe = cmplayer3.Ctlcontrols.currentPosition
-            ProgressBar3.Value = cmplayer3.Ctlcontrols.currentPosition
             ProgressBar3.Maximum = cmplayer3.currentMedia.duration
+            ProgressBar3.Value = cmplayer3.Ctlcontrols.currentPosition
             If My.Forms.Player3.Visible = True Then matchPlayersIcons()
 
             SongMaxSeconds3.Text = SmaxSeconds

@@ -25,10 +25,9 @@ Partial Public Class CPlayer
             Dim maxGet4 As Integer = cmplayer4.currentMedia.duration
             Dim currentSongStatus As Integer = cmplayer4.Ctlcontrols.currentPosition
 
-            ' Value is set before Maximum, so a position above the previous Maximum throws and the
-            ' outer Catch skips the rest of this tick.
-            ProgressBar4.Value = cmplayer4.Ctlcontrols.currentPosition
+            ' Maximum is set before Value, so a position above the previous Maximum fits.
             ProgressBar4.Maximum = cmplayer4.currentMedia.duration
+            ProgressBar4.Value = cmplayer4.Ctlcontrols.currentPosition
 
             ' Icons are re-matched only while the deck 4 window is open.
             If My.Forms.Player4.Visible = True Then
@@ -220,8 +219,8 @@ Partial Public Class CPlayer
             Dim maxGet5 As Integer = cmplayer5.currentMedia.duration
             Dim currentSongStatus As Integer = cmplayer5.Ctlcontrols.currentPosition
 
-            ProgressBar5.Value = cmplayer5.Ctlcontrols.currentPosition
             ProgressBar5.Maximum = cmplayer5.currentMedia.duration
+            ProgressBar5.Value = cmplayer5.Ctlcontrols.currentPosition
 
 
             If My.Forms.Player5.Visible = True Then
@@ -411,8 +410,8 @@ Partial Public Class CPlayer
             Dim maxGet6 As Integer = cmplayer6.currentMedia.duration
             Dim currentSongStatus As Integer = cmplayer6.Ctlcontrols.currentPosition
 
-            ProgressBar6.Value = cmplayer6.Ctlcontrols.currentPosition
             ProgressBar6.Maximum = cmplayer6.currentMedia.duration
+            ProgressBar6.Value = cmplayer6.Ctlcontrols.currentPosition
 
 
             If My.Forms.Player6.Visible = True Then

@@ -17,8 +17,8 @@ Partial Public Class CPlayer
             ' Example: a duration of 245.6 becomes 246.
             Dim PbarLenght8 As Integer = cmplayer8.currentMedia.duration
             Dim CurrentProg8 As Integer = cmplayer8.Ctlcontrols.currentPosition
-            ProgressBar8.Value = cmplayer8.Ctlcontrols.currentPosition
             ProgressBar8.Maximum = cmplayer8.currentMedia.duration
+            ProgressBar8.Value = cmplayer8.Ctlcontrols.currentPosition
             If (PlayerOcho.Visible = True) Then
                 matchPlayersIcons()
             End If

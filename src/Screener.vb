@@ -621,8 +621,8 @@ Partial Public Class Screener
       ProgressBar15.Increment(1)
       Dim toti As Integer = MainCmMediaPlayer.currentMedia.duration
       tsec = MainCmMediaPlayer.Ctlcontrols.currentPosition
-      ProgressBar15.Value = MainCmMediaPlayer.Ctlcontrols.currentPosition
       ProgressBar15.Maximum = MainCmMediaPlayer.currentMedia.duration
+      ProgressBar15.Value = MainCmMediaPlayer.Ctlcontrols.currentPosition
     Catch
 
     End Try
