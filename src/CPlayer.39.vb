@@ -11,17 +11,19 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub player6()
         Try
-            ' These steps run before the empty-list check. An empty list still shows the pause
-            ' icon, hides the play icon and starts Timer6 and Timer12.
-            Pause6.Visible = True
-            playselec6.Visible = False
+            ' These show the pause icon, hide the play icon and start Timer6 and Timer12, but
+            ' only when the list has tracks.
+            If ChordsDJList6.Items.Count > 0 Then
+                Pause6.Visible = True
+                playselec6.Visible = False
 
-            ' Icons are synchronised only while PELNELIA.Player6 is visible.
-            If PELNELIA.Player6.Visible = True Then
-                matchPlayersIcons()
+                ' Icons are synchronised only while PELNELIA.Player6 is visible.
+                If PELNELIA.Player6.Visible = True Then
+                    matchPlayersIcons()
+                End If
+                Timer6.Start()
+                Timer12.Start()
             End If
-            Timer6.Start()
-            Timer12.Start()
             ' The bar's Maximum must be at least 100. Otherwise setting Value throws, the outer
             ' Catch takes it, and nothing after this line runs.
             If CheckBoxPly6AutVol.CheckState = CheckState.Checked Then
@@ -243,20 +245,22 @@ Partial Public Class CPlayer
     Public Sub player7()
 
         Try
-            Pause7.Visible = True
-            playselec7.Visible = False
+            If ChordsDJList7.Items.Count > 0 Then
+                Pause7.Visible = True
+                playselec7.Visible = False
 
-            If PELNELIA.Player7.Visible = True Then
-                matchPlayersIcons()
+                If PELNELIA.Player7.Visible = True Then
+                    matchPlayersIcons()
+                End If
+                Timer13.Start()
+                Timer19.Start()
             End If
-            Timer13.Start()
-            Timer19.Start()
             If CheckBoxPly7AutVol.CheckState = CheckState.Checked Then
                 TrackBar7.Value = 100
                 cmplayer7.settings.volume = TrackBar7.Value
             End If
-            ' Icons, timers and auto-volume above already ran, so an empty list still shows the
-            ' pause icon.
+            ' Auto-volume above already ran; the icons and timers are switched only when the list
+            ' has tracks.
             If ChordsDJList7.Items.Count = 0 Then
 
                 Exit Sub
@@ -438,15 +442,17 @@ Partial Public Class CPlayer
 
 
         Try
-            Pause8.Visible = True
-            playselec8.Visible = False
+            If ChordsDJList8.Items.Count > 0 Then
+                Pause8.Visible = True
+                playselec8.Visible = False
 
 
-            If PELNELIA.PlayerOcho.Visible = True Then
-                matchPlayersIcons()
+                If PELNELIA.PlayerOcho.Visible = True Then
+                    matchPlayersIcons()
+                End If
+                Timer14.Start()
+                Timer20.Start()
             End If
-            Timer14.Start()
-            Timer20.Start()
             If CheckBoxPly8AutVol.CheckState = CheckState.Checked Then
                 TrackBar8.Value = 100
                 cmplayer8.settings.volume = TrackBar8.Value
