@@ -75,10 +75,9 @@ Partial Public Class CPlayer
                 ElseIf TAtextOptInput3.Text = "4" Then
 
                     Try
-                        ' Unlike code 3, there is no Count check here. At index 0 the step gives
-                        ' -1, which the ListBox accepts as no selection, so SelectedItem is
-                        ' Nothing and indexingNum1 shows 0. From -1, the step to -2 throws and
-                        ' nothing after it runs.
+                        ' On the first track, or with no selection, nothing changes and the
+                        ' current track keeps playing.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex -= 1
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem
@@ -311,8 +310,8 @@ Partial Public Class CPlayer
                 ElseIf TAtextOptInput4.Text = "4" Then
 
                     Try
-                        ' At index 0 this gives -1 (no selection); below that it throws and
-                        ' nothing else runs.
+                        ' On the first track, or with no selection, nothing changes.
+                        If ChordsDJList1.SelectedIndex < 1 Then Exit Try
                         ChordsDJList1.SelectedIndex -= 1
                         cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
                         cmplayer1.URL = ChordsDJList1.SelectedItem

@@ -389,9 +389,8 @@ Partial Public Class CPlayer
 
             If e.KeyCode = Keys.F5 AndAlso ViewReprod1.CheckState = CheckState.Checked Then
                 Try
-                    ' At index 0 this sets -1, which clears the selection without an error. At -1
-                    ' already, the -2 throws and the Catch skips the rest of this block.
-                    Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.SelectedIndex - 1
+                    ' At the first item the index stays, and player1 plays that item again.
+                    If Me.ChordsDJList1.SelectedIndex > 0 Then Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.SelectedIndex - 1
                     REVERSEPLAYER.CreatePictureBox1.Enabled = True
                     FOWARDPLAYER.CreatePictureBox1.Enabled = True
                     Unpause1.Enabled = True

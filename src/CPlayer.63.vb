@@ -124,10 +124,8 @@ Partial Public Class CPlayer
                 Catch
                 End Try
             End If
-            ' There is no count check here. From index 0 the index becomes -1, which the ListBox
-            ' accepts as no selection, and SelectedItem is then Nothing. From -1, the step to -2
-            ' throws and the outer Catch swallows it.
-            ChordsDJList2.SelectedIndex = ChordsDJList2.SelectedIndex - 1
+            ' At the first item the index stays, and player2 plays that item again.
+            If ChordsDJList2.SelectedIndex > 0 Then ChordsDJList2.SelectedIndex = ChordsDJList2.SelectedIndex - 1
             player2()
             cmplayer2.Visible = True
             SelectionRunning.Text = ChordsDJList2.SelectedItem
@@ -158,7 +156,7 @@ Partial Public Class CPlayer
                 Catch
                 End Try
             End If
-            ChordsDJList3.SelectedIndex = ChordsDJList3.SelectedIndex - 1
+            If ChordsDJList3.SelectedIndex > 0 Then ChordsDJList3.SelectedIndex = ChordsDJList3.SelectedIndex - 1
             player3()
             cmplayer3.Visible = True
             SelectionRunning.Text = ChordsDJList3.SelectedItem
@@ -189,7 +187,7 @@ Partial Public Class CPlayer
 
                 End Try
             End If
-            ChordsDJList6.SelectedIndex = ChordsDJList6.SelectedIndex - 1
+            If ChordsDJList6.SelectedIndex > 0 Then ChordsDJList6.SelectedIndex = ChordsDJList6.SelectedIndex - 1
             player6()
             cmplayer6.Visible = True
             SelectionRunning.Text = ChordsDJList6.SelectedItem
@@ -220,7 +218,7 @@ Partial Public Class CPlayer
 
                 End Try
             End If
-            ChordsDJList7.SelectedIndex = ChordsDJList7.SelectedIndex - 1
+            If ChordsDJList7.SelectedIndex > 0 Then ChordsDJList7.SelectedIndex = ChordsDJList7.SelectedIndex - 1
             player7()
             cmplayer7.Visible = True
             SelectionRunning.Text = ChordsDJList7.SelectedItem
@@ -255,7 +253,7 @@ Partial Public Class CPlayer
                 End Try
 
             End If
-            ChordsDJList4.SelectedIndex = ChordsDJList4.SelectedIndex - 1
+            If ChordsDJList4.SelectedIndex > 0 Then ChordsDJList4.SelectedIndex = ChordsDJList4.SelectedIndex - 1
             player4()
             cmplayer4.Visible = True
             SelectionRunning.Text = ChordsDJList4.SelectedItem
@@ -287,7 +285,7 @@ Partial Public Class CPlayer
                 End Try
 
             End If
-            ChordsDJList8.SelectedIndex = ChordsDJList8.SelectedIndex - 1
+            If ChordsDJList8.SelectedIndex > 0 Then ChordsDJList8.SelectedIndex = ChordsDJList8.SelectedIndex - 1
             player8()
             cmplayer8.Visible = True
             SelectionRunning.Text = ChordsDJList8.SelectedItem

@@ -67,9 +67,8 @@ Partial Public Class CPlayer
                 End Try
 
             End If
-            ' At index 0 this moves to -1, which clears the selection. Going lower throws, and the
-            ' outer Catch skips everything after it.
-            ChordsDJList5.SelectedIndex -= 1
+            ' At the first item the index stays, and player5 plays that item again.
+            If ChordsDJList5.SelectedIndex > 0 Then ChordsDJList5.SelectedIndex -= 1
             player5()
             cmplayer5.Visible = True
             SelectionRunning.Text = ChordsDJList5.SelectedItem

@@ -344,9 +344,8 @@ Public Class CreatePic13
 
             If e.KeyCode = Keys.F5 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 Try
-                    ' At index 0 this sets SelectedIndex to -1, which clears the selection without
-                    ' throwing. From -1 it becomes -2, which throws into the empty Catch.
-                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                    ' At the first item the index stays, and player1 plays that item again.
+                    If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
                     REVERSEPLAYER.CreatePictureBox1.Enabled = True
                     FOWARDPLAYER.CreatePictureBox1.Enabled = True
                     CPlayer.Unpause1.Enabled = True

@@ -310,9 +310,8 @@ Public Class CreatePic18
                     Try
 
 
-                        ' At the first item this sets -1, which clears the ListBox selection
-                        ' instead of wrapping. player1 then runs with no item selected.
-                        cplayer.ChordsDJList1.SelectedIndex = cplayer.ChordsDJList1.SelectedIndex - 1
+                        ' At the first item the index stays, and player1 plays that item again.
+                        If cplayer.ChordsDJList1.SelectedIndex > 0 Then cplayer.ChordsDJList1.SelectedIndex = cplayer.ChordsDJList1.SelectedIndex - 1
 
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True

@@ -415,11 +415,10 @@ Public Class CreatePic4
                 CPlayer.PlayerGroup1.Visible = True
             End If
 
-            ' At index 0 this becomes -1, which a ListBox accepts as no selection. From -1 the
-            ' assignment throws and the inner Try skips the rest.
+            ' At the first item the index stays, and player1 plays that item again.
             If e.KeyCode = Keys.F5 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then 'GOES BACK A SELECTION ***F5***
                 Try
-                    CPlayer.ChordsDJList1.SelectedIndex -= 1 'runs one minus the seleccion in the queue
+                    If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex -= 1 'runs one minus the seleccion in the queue
                     REVERSEPLAYER.CreatePictureBox1.Enabled = True
                     FOWARDPLAYER.CreatePictureBox1.Enabled = True
                     CPlayer.Unpause1.Enabled = True

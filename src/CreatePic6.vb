@@ -284,9 +284,8 @@ Public Class CreatePic6
             End If
             If (e.KeyCode = Keys.F5) AndAlso (CPlayer.ViewReprod1.CheckState = CheckState.Checked) Then
                 Try
-                    ' At row 0 this sets -1, which clears the ListBox selection. player1 still
-                    ' runs afterwards.
-                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                    ' At the first item the index stays, and player1 plays that item again.
+                    If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
                     REVERSEPLAYER.CreatePictureBox1.Enabled = True
                     FOWARDPLAYER.CreatePictureBox1.Enabled = True
                     CPlayer.Unpause1.Enabled = True

@@ -701,8 +701,8 @@ Partial Public Class Screener
         Timer154.Start()
         Timer155.Start()
 
-        ' At index 0 this assigns -1, which clears the ListBox selection.
-        MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
+        ' At the first item the index stays, and that item plays again.
+        If MainListBox1.SelectedIndex > 0 Then MainListBox1.SelectedIndex = MainListBox1.SelectedIndex - 1
         MainCmMediaPlayer.URL = MainListBox1.SelectedItem
         MainCmMediaPlayer.settings.volume = MainTrackBar.Value
       End If
