@@ -307,9 +307,10 @@ Partial Public Class CPlayer
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF2b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
                 ' Unticking this box clears the whole group, itself included, so the group can end
-                ' with nothing ticked.
+                ' with nothing ticked. A box cleared by another box's tick finds that box ticked and
+                ' changes nothing, so the new tick stays.
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
                 PlayerSF3b.CheckState = CheckState.Unchecked
@@ -590,7 +591,7 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' PlayerSF group rule with PlayerSF2b as the ticked box. Ticking it clears the other seven,
-    ''' and unticking it clears all eight.
+    ''' and unticking it clears all eight when no other box is ticked.
     ''' </summary>
     Private Sub PlayerSF2b_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayerSF2b.CheckedChanged
         Try
@@ -602,7 +603,7 @@ Partial Public Class CPlayer
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF3b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
 
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
@@ -623,7 +624,7 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' PlayerSF group rule with PlayerSF3b as the ticked box. Ticking it clears the other seven,
-    ''' and unticking it clears all eight.
+    ''' and unticking it clears all eight when no other box is ticked.
     ''' </summary>
     Private Sub PlayerSF3b_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayerSF3b.CheckedChanged
         Try
@@ -635,7 +636,7 @@ Partial Public Class CPlayer
                 PlayerSF6b.CheckState = CheckState.Unchecked
                 PlayerSF7b.CheckState = CheckState.Unchecked
                 PlayerSF8b.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSF1b.Checked Or PlayerSF2b.Checked Or PlayerSF4b.Checked Or PlayerSF5b.Checked Or PlayerSF6b.Checked Or PlayerSF7b.Checked Or PlayerSF8b.Checked) Then
 
                 PlayerSF1b.CheckState = CheckState.Unchecked
                 PlayerSF2b.CheckState = CheckState.Unchecked
