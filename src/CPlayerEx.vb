@@ -330,7 +330,7 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' Keeps at most one of PlayerSs1 to PlayerSs8 ticked. Ticking PlayerSs1 clears the other
-    ''' seven, and unticking it clears all eight.
+    ''' seven, and unticking it clears all eight when no other box is ticked.
     ''' </summary>
     Private Sub PlayerSf1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayerSs1.CheckedChanged
         Try
@@ -342,7 +342,7 @@ Partial Public Class CPlayer
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -374,7 +374,7 @@ Partial Public Class CPlayer
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -406,7 +406,7 @@ Partial Public Class CPlayer
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -439,7 +439,7 @@ Partial Public Class CPlayer
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -471,7 +471,7 @@ Partial Public Class CPlayer
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -504,7 +504,7 @@ Partial Public Class CPlayer
                 PlayerSs5.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs7.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -537,7 +537,7 @@ Partial Public Class CPlayer
                 PlayerSs5.CheckState = CheckState.Unchecked
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs8.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs8.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
@@ -569,7 +569,7 @@ Partial Public Class CPlayer
                 PlayerSs5.CheckState = CheckState.Unchecked
                 PlayerSs6.CheckState = CheckState.Unchecked
                 PlayerSs7.CheckState = CheckState.Unchecked
-            Else
+            ElseIf Not (PlayerSs1.Checked Or PlayerSs2.Checked Or PlayerSs3.Checked Or PlayerSs4.Checked Or PlayerSs5.Checked Or PlayerSs6.Checked Or PlayerSs7.Checked) Then
 
                 PlayerSs1.CheckState = CheckState.Unchecked
                 PlayerSs2.CheckState = CheckState.Unchecked
