@@ -8,7 +8,7 @@ Partial Public Class CPlayer
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' When the selections routine is on, this appends ASelectText.Text to the playlist of each of
+    ''' When the selections routine is on, this appends ASelectText4.Text to the playlist of each of
     ''' players 1 to 8 whose SelectPlayer box is ticked. Each box is tested on its own, so any mix
     ''' of players works, and with none ticked nothing is added. Items.Add does not skip duplicates,
     ''' so each double-click adds another copy.
@@ -23,7 +23,7 @@ Partial Public Class CPlayer
                 ' Players are visited in order 1 to 8. The order only matters when an add throws,
                 ' since the later players are then skipped.
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText4.Text)
                     ' SelectedIndex is an Integer, so "-1" and "0" are converted to numbers when
                     ' compared and assigned. The add just above leaves at least one item, so index
                     ' 0 is always valid here. A list that already has a selection keeps it; the
@@ -31,31 +31,31 @@ Partial Public Class CPlayer
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText4.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText4.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText4.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText4.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText4.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText4.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText4.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
@@ -65,42 +65,42 @@ Partial Public Class CPlayer
 
 
     ''' <summary>
-    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText.Text as the other four
-    ''' handlers do. A change to one of these five handlers has to be repeated in all of them.
+    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText5.Text. A change to one of
+    ''' these five handlers has to be repeated in all of them.
     ''' </summary>
     Private Sub ASelectText5_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ASelectText5.MouseDoubleClick
         Try
             If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText5.Text)
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText5.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText5.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText5.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText5.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText5.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText5.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText5.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
@@ -110,41 +110,41 @@ Partial Public Class CPlayer
 
 
     ''' <summary>
-    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText.Text.
+    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText6.Text.
     ''' </summary>
     Private Sub ASelectText6_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ASelectText6.MouseDoubleClick
         Try
             If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText6.Text)
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText6.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText6.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText6.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText6.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText6.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText6.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText6.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
@@ -154,41 +154,41 @@ Partial Public Class CPlayer
 
 
     ''' <summary>
-    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText.Text.
+    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText7.Text.
     ''' </summary>
     Private Sub ASelectText7_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ASelectText7.MouseDoubleClick
         Try
             If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText7.Text)
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText7.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText7.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText7.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText7.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText7.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText7.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText7.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
@@ -197,41 +197,41 @@ Partial Public Class CPlayer
     End Sub
 
     ''' <summary>
-    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText.Text.
+    ''' Same steps as ASelectText4_MouseDoubleClick, adding ASelectText8.Text.
     ''' </summary>
     Private Sub ASelectText8_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles ASelectText8.MouseDoubleClick
         Try
             If PlayerControl.StartSelectionsRoutine.CheckState = CheckState.Checked Then
                 If PlayerControl.SelectPlayer1.CheckState = CheckState.Checked Then
-                    ChordsDJList1.Items.Add(ASelectText.Text)
+                    ChordsDJList1.Items.Add(ASelectText8.Text)
                     If ChordsDJList1.SelectedIndex = "-1" Then ChordsDJList1.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer2.CheckState = CheckState.Checked Then
-                    ChordsDJList2.Items.Add(ASelectText.Text)
+                    ChordsDJList2.Items.Add(ASelectText8.Text)
                     If ChordsDJList2.SelectedIndex = "-1" Then ChordsDJList2.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer3.CheckState = CheckState.Checked Then
-                    ChordsDJList3.Items.Add(ASelectText.Text)
+                    ChordsDJList3.Items.Add(ASelectText8.Text)
                     If ChordsDJList3.SelectedIndex = "-1" Then ChordsDJList3.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer4.CheckState = CheckState.Checked Then
-                    ChordsDJList4.Items.Add(ASelectText.Text)
+                    ChordsDJList4.Items.Add(ASelectText8.Text)
                     If ChordsDJList4.SelectedIndex = "-1" Then ChordsDJList4.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer5.CheckState = CheckState.Checked Then
-                    ChordsDJList5.Items.Add(ASelectText.Text)
+                    ChordsDJList5.Items.Add(ASelectText8.Text)
                     If ChordsDJList5.SelectedIndex = "-1" Then ChordsDJList5.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer6.CheckState = CheckState.Checked Then
-                    ChordsDJList6.Items.Add(ASelectText.Text)
+                    ChordsDJList6.Items.Add(ASelectText8.Text)
                     If ChordsDJList6.SelectedIndex = "-1" Then ChordsDJList6.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer7.CheckState = CheckState.Checked Then
-                    ChordsDJList7.Items.Add(ASelectText.Text)
+                    ChordsDJList7.Items.Add(ASelectText8.Text)
                     If ChordsDJList7.SelectedIndex = "-1" Then ChordsDJList7.SelectedIndex = "0"
                 End If
                 If PlayerControl.SelectPlayer8.CheckState = CheckState.Checked Then
-                    ChordsDJList8.Items.Add(ASelectText.Text)
+                    ChordsDJList8.Items.Add(ASelectText8.Text)
                     If ChordsDJList8.SelectedIndex = "-1" Then ChordsDJList8.SelectedIndex = "0"
                 End If
             End If
