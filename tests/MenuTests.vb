@@ -179,6 +179,25 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    ' The time-up also starts CPlayer's fade-out; at the lowest volume it stops at once.
+    <Fact>
+    Public Sub TheFadeOutAtTheTimeUpStopsAtTheLowestVolume()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   CPlayer.SoundMediaTrackBar1.Value = CPlayer.SoundMediaTrackBar1.Minimum
+                   Menu.SelTimeInput.Text = "1"
+                   Menu.Timer2.Start()
+                   Try
+                       Ui.Raise(Menu.Timer2, "Tick")
+                       Ui.Raise(CPlayer.Timer383, "Tick")
+                       Assert.False(CPlayer.Timer383.Enabled)
+                       Assert.Equal(CPlayer.SoundMediaTrackBar1.Minimum, CPlayer.SoundMediaTrackBar1.Value)
+                   Finally
+                       CPlayer.Timer25.Stop()             ' player 1's own fade, also started by the time-up
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub CollageChoicesExcludeEachOther()
         Ui.Run(Sub()

@@ -234,6 +234,35 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' With no C:\CmMusic folder and nothing found in Music or on the desktop, each chosen list
+    ' is emptied and counted, and the search goes on to the next deck.
+    <Fact>
+    Public Sub J13_SoundSearchWithoutCmMusicOrFindsStillCountsEachDeck()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim music = Environment.GetEnvironmentVariable("XDG_MUSIC_DIR"), desk = Environment.GetEnvironmentVariable("XDG_DESKTOP_DIR")
+                   Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Directory.CreateDirectory(Path.Combine(Ui.Scratch, "no-music")).FullName)
+                   Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Directory.CreateDirectory(Path.Combine(Ui.Scratch, "no-desktop")).FullName)
+                   Dim away = Directory.Exists("C:\CmMusic")
+                   If away Then Directory.Move("C:\CmMusic", "C:\CmMusic-away")
+                   Try
+                       cp.ViewReprod3.Checked = True : cp.SoptionP3.Checked = True
+                       cp.ViewReprod4.Checked = True : cp.SoptionP4.Checked = True
+                       cp.ChordsDJList3.Items.Add("old.mp3") : cp.TCount3.Text = "9"
+                       cp.ChordsDJList4.Items.Add("old.mp3") : cp.TCount4.Text = "9"
+                       Ui.Raise(cp.soundsearch, "Click")
+                       Assert.Equal(0, cp.ChordsDJList3.Items.Count)
+                       Assert.Equal("0", cp.TCount3.Text)
+                       Assert.Equal(0, cp.ChordsDJList4.Items.Count)
+                       Assert.Equal("0", cp.TCount4.Text)
+                   Finally
+                       If away Then Directory.Move("C:\CmMusic-away", "C:\CmMusic")
+                       Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", music)
+                       Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", desk)
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J14_SearchByNameAndJumpByNumber()
         Ui.Run(Sub()
