@@ -453,9 +453,8 @@ Partial Public Class Menu
             CPlayer.PicQuick1.BackgroundImage = My.Resources.photo
             CPlayer.cmplayer1.URL = ""
 
-            ' At the first item this sets the index to -1. That clears the selection instead of
-            ' wrapping, so SelectedItem is Nothing and indexingNum1 shows 0.
-            CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+            ' At the first item the index stays, and that item plays again.
+            If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
             ' The new track takes player 1's slider on OPTIONS MENU I (CreatePic15.TrackBar1).
             CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             CPlayer.cmplayer1.URL = CPlayer.ChordsDJList1.SelectedItem

@@ -204,7 +204,7 @@ Partial Public Class Menu
                 ' silent. Timer368 is then started for it.
                 CPlayer.MainTrackBar.Value = 0
 
-                CPlayer.MainListBox1.SelectedIndex = CPlayer.MainListBox1.SelectedIndex - 1
+                If CPlayer.MainListBox1.SelectedIndex > 0 Then CPlayer.MainListBox1.SelectedIndex = CPlayer.MainListBox1.SelectedIndex - 1
                 CPlayer.MainMediaPlayer.URL = CPlayer.MainListBox1.SelectedItem
                 CPlayer.MainMediaPlayer.settings.volume = CPlayer.MainTrackBar.Value
                 CPlayer.Timer368.Start()

@@ -225,8 +225,8 @@ Public Class Player1
                 Catch
                 End Try
             End If
-            ' From index 0 this sets -1, which clears the selection before player1 is called.
-            CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+            ' At the first item the index stays, and player1 plays that item again.
+            If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
             CPlayer.cmplayer1.settings.volume = My.Forms.CreatePic15.TrackBar1.Value
             CPlayer.player1()
             CPlayer.cmplayer1.Visible = True

@@ -226,7 +226,7 @@ Public Class Player2
                     End If
                 Catch : End Try
             End If
-            CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.SelectedIndex - 1
+            If CPlayer.ChordsDJList2.SelectedIndex > 0 Then CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.SelectedIndex - 1
             CPlayer.cmplayer2.settings.volume = CPlayer.TrackBar2.Value
             CPlayer.player2()
             CPlayer.cmplayer2.Visible = True

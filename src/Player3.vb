@@ -200,7 +200,7 @@ Public Class Player3
 
     Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox3.Click
         Try
-            CPlayer.ChordsDJList3.SelectedIndex = CPlayer.ChordsDJList3.SelectedIndex - 1
+            If CPlayer.ChordsDJList3.SelectedIndex > 0 Then CPlayer.ChordsDJList3.SelectedIndex = CPlayer.ChordsDJList3.SelectedIndex - 1
             ' Reapply the deck volume from the main window's slider before loading the new file.
             CPlayer.cmplayer3.settings.volume = CPlayer.TrackBar3.Value
             CPlayer.cmplayer3.URL = CPlayer.ChordsDJList3.SelectedItem

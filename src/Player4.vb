@@ -186,7 +186,7 @@ Public Class Player4
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         Try
-            CPlayer.ChordsDJList4.SelectedIndex = CPlayer.ChordsDJList4.SelectedIndex - 1
+            If CPlayer.ChordsDJList4.SelectedIndex > 0 Then CPlayer.ChordsDJList4.SelectedIndex = CPlayer.ChordsDJList4.SelectedIndex - 1
             CPlayer.cmplayer4.settings.volume = CPlayer.TrackBar4.Value
             CPlayer.cmplayer4.URL = CPlayer.ChordsDJList4.SelectedItem
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList4.SelectedItem

@@ -197,9 +197,8 @@ Public Class Player5
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         Try
-            ' At the first item the index becomes -1, which clears the selection instead of
-            ' wrapping.
-            CPlayer.ChordsDJList5.SelectedIndex = CPlayer.ChordsDJList5.SelectedIndex - 1
+            ' At the first item the index stays, and that item plays again.
+            If CPlayer.ChordsDJList5.SelectedIndex > 0 Then CPlayer.ChordsDJList5.SelectedIndex = CPlayer.ChordsDJList5.SelectedIndex - 1
             CPlayer.cmplayer5.settings.volume = CPlayer.TrackBar5.Value
             CPlayer.cmplayer5.URL = CPlayer.ChordsDJList5.SelectedItem
 

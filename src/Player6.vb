@@ -195,7 +195,7 @@ Public Class Player6
         Try
             ' The player volume is reapplied from TrackBar6 before the URL changes, so the new
             ' track starts at the deck's volume.
-            CPlayer.ChordsDJList6.SelectedIndex -= 1
+            If CPlayer.ChordsDJList6.SelectedIndex > 0 Then CPlayer.ChordsDJList6.SelectedIndex -= 1
             CPlayer.cmplayer6.settings.volume = CPlayer.TrackBar6.Value
             CPlayer.cmplayer6.URL = CPlayer.ChordsDJList6.SelectedItem
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList6.SelectedItem

@@ -200,9 +200,8 @@ Public Class Player7
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Try
-            ' On the first item the index becomes -1, which clears the selection. From -1 the next
-            ' step throws and the Catch skips the rest.
-            CPlayer.ChordsDJList7.SelectedIndex = CPlayer.ChordsDJList7.SelectedIndex - 1
+            ' At the first item the index stays, and that item plays again.
+            If CPlayer.ChordsDJList7.SelectedIndex > 0 Then CPlayer.ChordsDJList7.SelectedIndex = CPlayer.ChordsDJList7.SelectedIndex - 1
             CPlayer.cmplayer7.settings.volume = CPlayer.TrackBar7.Value
             CPlayer.cmplayer7.URL = CPlayer.ChordsDJList7.SelectedItem
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList7.SelectedItem

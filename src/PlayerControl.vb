@@ -319,8 +319,8 @@ Partial Public Class PlayerControl
     End Sub
     Private Sub backselec1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles backselec1.Click
         Try
-            ' At index 0 this sets -1, which clears the selection.
-            CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+            ' At index 0 the index stays, and that item plays again.
+            If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
             ' The volume is set before the URL, so the new track starts at the level of player 1's
             ' slider on OPTIONS MENU I (CreatePic15.TrackBar1).
             CPlayer.cmplayer1.settings.volume = CreatePic15.TrackBar1.Value

@@ -195,8 +195,8 @@ Public Class PlayerOcho
 
     Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox3.Click
         Try
-            ' At the first song the index becomes -1, which clears the list's selection.
-            CPlayer.ChordsDJList8.SelectedIndex = CPlayer.ChordsDJList8.SelectedIndex - 1
+            ' At the first song the index stays, and that song plays again.
+            If CPlayer.ChordsDJList8.SelectedIndex > 0 Then CPlayer.ChordsDJList8.SelectedIndex = CPlayer.ChordsDJList8.SelectedIndex - 1
             CPlayer.cmplayer8.settings.volume = CPlayer.TrackBar8.Value
             CPlayer.cmplayer8.URL = CPlayer.ChordsDJList8.SelectedItem
             CPlayer.SelectionRunning.Text = CPlayer.ChordsDJList8.SelectedItem

@@ -286,9 +286,10 @@ Public Class REVERSEPLAYER
 
                 End If
 
-                ' At the first entry this gives -1. The index is moved before player1 is called
-                ' and before the labels below read the selection.
-                CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                ' At the first entry the index stays, and player1 plays that entry again. The
+                ' index is moved before player1 is called and before the labels below read the
+                ' selection.
+                If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
 
                 CPlayer.player1()
                 CPlayer.cmplayer1.Visible = True

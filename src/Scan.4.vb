@@ -220,14 +220,13 @@ Partial Public Class Scan
             End If
             If e.KeyCode = Keys.F5 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
-                    ' Steps back one item. From the first item the index becomes -1, which a
-                    ' ListBox accepts as no selection. From no selection the index would be -2,
-                    ' which throws, and the Catch skips playback.
+                    ' Steps back one item. At the first item the index stays, and that item
+                    ' plays again.
                     Try
 
                         'backsel para tocar tema anterior
 
-                        CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                        If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
 
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
