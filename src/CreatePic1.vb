@@ -907,22 +907,21 @@ Public Class CreatePic1
 
     ''' <summary>
     ''' Each tick moves all four border panels by 2 pixels. When ResizeIFramesAll is also checked,
-    ''' this frame's panels change again in the same tick, 4 pixels in all, while the other frames
-    ''' change by 2.
+    ''' the all-frames blocks move them together with the other frames.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         Try
 
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
 
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' The designer MinimumSize of each panel keeps its thickness at 5 pixels or more.
                 Panel1.Width -= 2
                 Panel2.Height -= 2

@@ -696,22 +696,19 @@ Public Class CreatePic11
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
 
-            ' When ResizeIFramesAll and ResizeIFrameReduc are both checked, the block above has
-            ' already run. This form's borders therefore shrink by 4 px per tick while the sibling
-            ' frames shrink by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
@@ -779,8 +776,7 @@ Public Class CreatePic11
                 CreatePic16.Panel4.Height -= 2
             End If
 
-            ' This mirrors the reduce block. This form grows by 4 px per tick and the listed
-            ' siblings by 2.
+            ' This mirrors the reduce block.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 Panel1.Width += 2
                 Panel2.Height += 2

@@ -3,19 +3,17 @@ Partial Public Class CreatePic12
 
     ''' <summary>
     ''' Each tick nudges the frame edges by 2 pixels: Panel1 and Panel3 by width, Panel2 and Panel4
-    ''' by height. The blocks are independent, so when ResizeIFramesAll is checked together with Inc
-    ''' or Reduc, this form's panels change twice per tick (4 pixels) while the sibling frames
-    ''' change by 2. With both Inc and Reduc checked, this form's own changes cancel out.
+    ''' by height. With both Inc and Reduc checked, this form's own changes cancel out.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width = (Panel1.Width) + 2
                 Panel2.Height = (Panel2.Height) + 2
                 Panel3.Width = (Panel3.Width) + 2
                 Panel4.Height = (Panel4.Height) + 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width = (Panel1.Width) - 2
                 Panel2.Height = (Panel2.Height) - 2
                 Panel3.Width = (Panel3.Width) - 2

@@ -929,9 +929,7 @@ Public Class CreatePic13
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         Try
-            ' With ResizeIFramesAll also checked, the combined block below runs as well. This
-            ' frame's borders then change by 4 px per tick while the siblings change by 2.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
@@ -939,7 +937,7 @@ Public Class CreatePic13
 
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each border panel has a designer MinimumSize of 5 px across. Reducing stops at 5
                 ' px here, however long the button is held.
                 Panel1.Width -= 2

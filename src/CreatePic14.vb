@@ -736,7 +736,7 @@ Partial Public Class CreatePic14
     End Sub
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each tick grows or shrinks the four edges by 2 px while the mouse is held on an
                 ' edge. Each panel's MinimumSize is 5 across its thin side, so shrinking stops at
                 ' 5 px. No upper bound is set, so growth has none.
@@ -745,14 +745,12 @@ Partial Public Class CreatePic14
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
-            ' This block runs in addition to the one above. With ResizeIFramesAll checked, this
-            ' form's own edges therefore move 4 px per tick while the other frames move 2 px.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And _
                PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 Panel1.Width -= 2

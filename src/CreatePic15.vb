@@ -877,7 +877,7 @@ Public Class CreatePic15
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
 
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each tick thickens the four border strips by 2 pixels; Timer4 runs from mouse
                 ' down to mouse up on Panel1 or Panel2.
                 Panel1.Width += 2
@@ -887,7 +887,7 @@ Public Class CreatePic15
             End If
 
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Strip thickness does not go below its MinimumSize of 5 pixels, so holding the
                 ' button past that changes nothing.
                 Panel1.Width -= 2
@@ -897,8 +897,6 @@ Public Class CreatePic15
             End If
 
 
-            ' With ResizeIFramesAll also checked, this form's strips change here a second time, 4
-            ' pixels per tick in all, while the other frames change by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 
                 Panel1.Width -= 2

@@ -792,7 +792,7 @@ Public Class CreatePic16
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width = Me.Panel1.Width + 2
                 Me.Panel2.Height = Me.Panel2.Height + 2
                 Me.Panel3.Width = Me.Panel3.Width + 2
@@ -800,7 +800,7 @@ Public Class CreatePic16
 
             Else
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width = Me.Panel1.Width - 2
                 Me.Panel2.Height = Me.Panel2.Height - 2
                 Me.Panel3.Width = Me.Panel3.Width - 2

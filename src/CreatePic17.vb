@@ -264,7 +264,7 @@ Public Class CreatePic17
 
     Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each tick grows all four borders by 2 px while the mouse is held on Panel1 or
                 ' Panel2.
                 Panel1.Width = Panel1.Width + 2
@@ -272,7 +272,7 @@ Public Class CreatePic17
                 Panel3.Width = Panel3.Width + 2
                 Panel4.Height = Panel4.Height + 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Shrinking stops at the panels' MinimumSize, 5 px thick, because Windows Forms
                 ' clamps Width and Height to it.
                 Panel1.Width = Panel1.Width - 2
@@ -281,8 +281,6 @@ Public Class CreatePic17
                 Panel4.Height = Panel4.Height - 2
             End If
 
-            ' When ResizeIFramesAll is also checked, this form's own panels get a second 2 px step
-            ' here, so its borders move by 4 px per tick.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CreatePic1.Panel1.Width = CreatePic1.Panel1.Width - 2
                 CreatePic1.Panel2.Height = CreatePic1.Panel2.Height - 2

@@ -803,7 +803,7 @@ Public Class CreatePic18
             ' Each panel has a MinimumSize of 5 in its thickness, so reduction stops at 5 pixels.
             ' Timer4 keeps the default 100 ms interval, which is 20 pixels per second per edge
             ' while held.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width += 2
                 End With
@@ -817,7 +817,7 @@ Public Class CreatePic18
                     .Height += 2
                 End With
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width -= 2
                 End With
@@ -1028,9 +1028,6 @@ Public Class CreatePic18
                     .Height -= 2
                 End With
             End If
-            ' When ResizeIFramesAll and ResizeIFrameInc are both checked, this form's own panels
-            ' grow by 2 in the first block and 2 more here, 4 per tick. Reduce mode works the same
-            ' way.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 With CreatePic1.Panel1
                     .Width += 2

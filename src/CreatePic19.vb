@@ -573,7 +573,7 @@ Public Class CreatePic19
     Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Panel1 and Panel3 are docked right and left and Panel2 and Panel4 bottom and
                 ' top, so these sizes are the thickness of each frame edge. Reduction stops at 5
                 ' px, because each panel has a MinimumSize of 5 on that axis.
@@ -582,14 +582,12 @@ Public Class CreatePic19
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
-            ' This form's own panels were already changed by the block above, so with the
-            ' all-frames option on they move 4 px per tick, while the other frames move 2 px.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CreatePic1.Panel1.Width -= 2
                 CreatePic1.Panel2.Height -= 2

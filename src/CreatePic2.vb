@@ -438,14 +438,14 @@ Public Class CreatePic2
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each edge's MinimumSize keeps its thickness from going below 5 px, so reducing
                 ' stops there.
                 Panel1.Width -= 2
@@ -453,8 +453,6 @@ Public Class CreatePic2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
-            ' With ResizeIFramesAll also checked, this frame's own edges change by 4 px per tick
-            ' (2 above, 2 here) while each sibling's change by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked And PictureFrameSizer.ResizeIFrameReduc.Checked Then
 
                 CreatePic1.Panel1.Width -= 2

@@ -452,7 +452,7 @@ Public Class CreatePic20
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Timer4 keeps the default 100 ms interval, so holding an edge changes the frame
                 ' by 2 pixels per tick, about 20 pixels per second. Reductions stop at the panels'
                 ' designer MinimumSize thickness of 5 pixels.
@@ -462,7 +462,7 @@ Public Class CreatePic20
                 Me.Panel4.Height += 2
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width -= 2
                 Me.Panel2.Height -= 2
                 Me.Panel3.Width -= 2
@@ -479,9 +479,6 @@ Public Class CreatePic20
                 CreatePic1.Panel3.Width -= 2
                 CreatePic1.Panel4.Height -= 2
 
-                ' This tile's own panels change here again, on top of the change above. With both
-                ' options checked, its frame shrinks 4 pixels per tick while the other tiles
-                ' shrink by 2.
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
@@ -567,8 +564,6 @@ Public Class CreatePic20
                 CreatePic1.Panel3.Width += 2
                 CreatePic1.Panel4.Height += 2
 
-                ' As in the reduce block, this tile's own panels grow 4 pixels per tick with both
-                ' options checked, the other tiles 2.
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2

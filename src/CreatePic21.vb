@@ -1008,7 +1008,7 @@ Public Class CreatePic21
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
 
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 ' Panel1 and Panel3 are docked right and left, so their Width is the border
                 ' thickness; Panel2 and Panel4 are docked bottom and top, so their Height is.
@@ -1017,7 +1017,7 @@ Public Class CreatePic21
                 Panel3.Width += 2 'my
                 Panel4.Height += 2 'my
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 ' These panels have a MinimumSize of 5 px in the thin direction, so thinning stops
                 ' at 5 px.

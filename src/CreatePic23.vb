@@ -408,21 +408,19 @@ Public Class CreatePic23
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
 
-            ' When the all-frames option is set, this block runs in addition to the one above, so
-            ' this tile's own panels change by 4 px per tick while the other tiles change by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked And PictureFrameSizer.ResizeIFrameReduc.Checked Then
                 CreatePic1.Panel1.Width -= 2
                 CreatePic1.Panel2.Height -= 2

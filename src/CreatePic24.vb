@@ -415,7 +415,7 @@ Public Class CreatePic24
         Try
             ' Border thickness steps by 2 px per tick while a handle is held. The panels'
             ' MinimumSize keeps each edge at 5 px or more, so reduction stops there.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width += 2
                 Panel2.Height += 2
@@ -424,14 +424,12 @@ Public Class CreatePic24
             End If
 
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
-            ' With ResizeIFramesAll checked, this frame's own panels are changed again below, so
-            ' they step 4 px per tick while the other frames step 2 px.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CreatePic1.Panel1.Width -= 2
                 CreatePic1.Panel2.Height -= 2

@@ -450,14 +450,14 @@ Public Class CreatePic26
 
             ' Grows or shrinks the border strips 2 px per tick while a strip is held. Each strip
             ' has a MinimumSize of 5 in the changed direction, so shrinking stops at 5 px.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width -= 2
                 Panel2.Height -= 2
@@ -465,8 +465,6 @@ Public Class CreatePic26
                 Panel4.Height -= 2
             End If
 
-            ' This tile's own strips are changed again inside this block (after CreatePic1), so
-            ' with "resize all" checked they move 4 px per tick while the other tiles move 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 
 

@@ -881,21 +881,20 @@ Public Class CreatePic4
     End Sub
 
     ''' <summary>
-    ''' Each tick changes the edge panels by 2 px. When ResizeIFramesAll is also checked, this
-    ''' form's panels change in two blocks, 4 px per tick. The designer MinimumSize values keep each
-    ''' panel at least 5 px thick.
+    ''' Each tick changes the edge panels by 2 px. The designer MinimumSize values keep each panel
+    ''' at least 5 px thick.
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         'panels resizes
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width += 2
                 Me.Panel2.Height += 2
                 Me.Panel3.Width += 2
                 Me.Panel4.Height += 2
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width += -2
                 Me.Panel2.Height += -2
                 Me.Panel3.Width += -2

@@ -752,7 +752,7 @@ Public Class CreatePic6
     End Sub
     Private Sub Timer4_Tick(sender As Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Grows or shrinks this frame's four edges by 2 px per tick. Timer2, Timer3 and
                 ' Timer4 have no interval set in the designer, so they use the Timer default of
                 ' 100 ms.
@@ -761,7 +761,7 @@ Public Class CreatePic6
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each panel's MinimumSize from the designer stops it at 5 px, so repeated ticks
                 ' cannot shrink an edge below that.
                 Panel1.Width -= 2
@@ -835,9 +835,6 @@ Public Class CreatePic6
                 CreatePic16.Panel3.Width -= 2
                 CreatePic16.Panel4.Height -= 2
             End If
-            ' When ResizeIFramesAll and ResizeIFrameInc are both checked, this frame's own edges
-            ' grow here and also in the block above. That makes 4 px per tick here against 2 px on
-            ' each sibling. The reduce block above behaves the same way.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 Panel1.Width += 2
                 Panel2.Height += 2

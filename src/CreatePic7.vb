@@ -733,7 +733,7 @@ Public Class CreatePic7
             ' Border thickness changes by 2 pixels per Timer4 tick for as long as the mouse is
             ' held on Panel1 or Panel2. Because the panels are docked, a thicker border leaves
             ' less room for the picture.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width = .Width + 2
                 End With
@@ -747,7 +747,7 @@ Public Class CreatePic7
                     .Height = .Height + 2
                 End With
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width = .Width - 2
                 End With
@@ -761,9 +761,7 @@ Public Class CreatePic7
                     .Height = .Height - 2
                 End With
             End If
-            ' With ResizeIFramesAll and ResizeIFrameReduc both checked, this form's borders shrink
-            ' here as well as in the block above, so they lose 4 pixels per tick while the other
-            ' windows lose 2. The borders' MinimumSize stops them at 5 pixels.
+            ' The borders' MinimumSize stops them at 5 pixels.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 With Panel1
                     .Width = .Width - 2
@@ -958,8 +956,6 @@ Public Class CreatePic7
                     .Height = .Height - 2
                 End With
             End If
-            ' Same doubling as the reduce branch: this form's borders grow by 4 per tick, the
-            ' other windows' borders by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 With Panel1
                     .Width = .Width + 2

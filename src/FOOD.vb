@@ -416,7 +416,7 @@ Public Class FOOD
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Panel1 and Panel3 are docked right and left, so their thickness is Width; Panel2
                 ' and Panel4 are docked bottom and top, so theirs is Height.
                 Me.Panel1.Width = (Me.Panel1.Width + 2)
@@ -425,9 +425,7 @@ Public Class FOOD
                 Me.Panel3.Width = (Me.Panel3.Width + 2)
                 Me.Panel4.Height = (Me.Panel4.Height + 2)
             End If
-            ' With the all-frames option also on, the block below changes this frame's edges
-            ' again, so they move 4 px per tick while siblings move 2.
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width = (Me.Panel1.Width - 2)
                 Me.Panel2.Height = (Me.Panel2.Height - 2)
                 Me.Panel3.Width = (Me.Panel3.Width - 2)
@@ -534,8 +532,7 @@ Public Class FOOD
                 CreatePic16.Panel4.Height = (CreatePic16.Panel4.Height - 2)
                 '================
             End If
-            ' Mirror of the shrink block with +2. This frame's own edges are again changed twice
-            ' per tick.
+            ' Mirror of the shrink block with +2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 'FNAME 1
                 CreatePic1.Panel1.Width = (CreatePic1.Panel1.Width + 2)

@@ -338,7 +338,7 @@ Public Class FaceCMLogo
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
             ' Each tick while an edge is held changes the border thickness by 2 pixels.
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' The panels have MinimumSize set, so reducing them stops at 5 pixels thick
                 ' instead of going to zero or below.
                 Panel1.Width += 2
@@ -346,14 +346,12 @@ Public Class FaceCMLogo
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
-            ' When all frames are resized, this form's own panels are changed here a second time.
-            ' They therefore move 4 pixels per tick while the other frames move 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CreatePic1.Panel1.Width -= 2
                 CreatePic1.Panel2.Height -= 2

@@ -390,21 +390,19 @@ Public Class LornerixLogo
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
 
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
 
-            ' With ResizeIFramesAll also checked, this form's own panels change twice per tick, so
-            ' 4 px in total: once in the block above and once in this block.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CreatePic1.Panel1.Width -= 2
                 CreatePic1.Panel2.Height -= 2
@@ -487,8 +485,7 @@ Public Class LornerixLogo
                 CreatePic16.Panel4.Height -= 2
             End If
 
-            ' Same as the block above but growing. Here too this form's panels change 4 px per
-            ' tick and the other frames' panels change 2.
+            ' Same as the block above but growing.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 CreatePic1.Panel1.Width += 2
                 CreatePic1.Panel2.Height += 2

@@ -190,7 +190,7 @@ Public Class Msg
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
@@ -198,7 +198,7 @@ Public Class Msg
             Else
 
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
@@ -206,8 +206,6 @@ Public Class Msg
             Else
 
             End If
-            ' When combined with the single-window blocks above, this window's own bars change by
-            ' 4 per tick, while the other frames change by 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And _
             PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 

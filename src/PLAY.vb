@@ -460,15 +460,13 @@ Public Class PLAY
 
     ''' <summary>
     ''' Each tick thickens or thins the edge panels by 2 px. Every panel has a MinimumSize of 5 px,
-    ''' so thinning stops there. When ResizeIFramesAll is also checked, this form's own panels
-    ''' change twice per tick, 4 px in total. If Inc and Reduc are both checked, the changes cancel
-    ''' out.
+    ''' so thinning stops there. If Inc and Reduc are both checked, the changes cancel out.
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Try
 
             'Incremental width and Height
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
@@ -478,7 +476,7 @@ Public Class PLAY
 
             'Minimizing width and Height
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2

@@ -550,7 +550,7 @@ Public Class PLAYLISTCOLOR
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width += 2
                 End With
@@ -567,7 +567,7 @@ Public Class PLAYLISTCOLOR
 
             ' The designer MinimumSize keeps this form's edges at 5 px or more, so shrinking stops
             ' at that thickness.
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 With Panel1
                     .Width -= 2
                 End With
@@ -778,9 +778,6 @@ Public Class PLAYLISTCOLOR
 
             End If
 
-            ' When ResizeIFramesAll is checked as well, this form's own panels pass through both
-            ' this block and the one above. They therefore change by 4 px per tick, while the
-            ' other frames change by 2 px.
             If PictureFrameSizer.ResizeIFramesAll.Checked And PictureFrameSizer.ResizeIFrameInc.Checked Then
                 With Panel1
                     .Width += 2

@@ -439,7 +439,7 @@ Public Class REVERSEPLAYER
 
             ' Each tick grows the four border panels 2 px. Holding the mouse down keeps it growing
             ' until MouseUp stops the timer.
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Me.Panel1.Width += 2
                 Me.Panel2.Height += 2
                 Me.Panel3.Width += 2
@@ -448,7 +448,7 @@ Public Class REVERSEPLAYER
             End If
 
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' The designer MinimumSize limits how far the borders shrink: 5 px for Panel1's
                 ' width.
                 Me.Panel1.Width = Me.Panel1.Width - 2

@@ -431,7 +431,7 @@ Public Class SPORTS
     ''' </summary>
     Private Sub Timer4_Tick(sender As System.Object, e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Size changes respect MinimumSize. On this tile the designer sets a 5 px minimum
                 ' thickness, so shrinking stops at 5 px.
                 Panel1.Width += +2
@@ -439,7 +439,7 @@ Public Class SPORTS
                 Panel3.Width += +2
                 Panel4.Height += +2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += -2
                 Panel2.Height += -2
                 Panel3.Width += -2

@@ -379,22 +379,20 @@ Public Class STOPLAYER
         Try
             ' Each panel's MinimumSize is 5 px across its thin side. Shrinking therefore stops at
             ' 5, and shrinking from the designer size of 5 has no effect.
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width += 2
                 Panel2.Height += 2
                 Panel3.Width += 2
                 Panel4.Height += 2
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width -= 2
                 Panel2.Height -= 2
                 Panel3.Width -= 2
                 Panel4.Height -= 2
             End If
 
-            ' With "all frames" also checked, this form's own panels change a second time in the
-            ' block below. Its border then moves 4 px per tick while the other frames move 2.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
                 CREATEPIC1.Panel1.Width -= 2
                 CREATEPIC1.Panel2.Height -= 2

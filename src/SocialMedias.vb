@@ -504,7 +504,7 @@ noError:
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width += 2
                 Panel2.Height += 2
@@ -513,7 +513,7 @@ noError:
 
             End If
 
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
 
                 Panel1.Width -= 2
                 Panel2.Height -= 2
@@ -521,8 +521,6 @@ noError:
                 Panel4.Height -= 2
 
             End If
-            ' With ResizeIFramesAll also checked, this window's own bars change by 4 px per tick:
-            ' 2 in the blocks above and 2 more here.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 
                 CreatePic1.Panel1.Width -= 2
@@ -617,8 +615,7 @@ noError:
                 CreatePic16.Panel4.Height -= 2
 
             End If
-            ' Mirror of the reduction block. The own bars again change a second time, growing 4 px
-            ' per tick in total.
+            ' Mirror of the reduction block.
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameInc.Checked = True Then
 
 

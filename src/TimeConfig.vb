@@ -170,7 +170,7 @@ Public Class TimeConfig
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
         Try
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' The designer's MinimumSize keeps each edge at least 5 pixels thick, so reducing
                 ' stops there for this form.
                 Panel1.Width = Panel1.Width + 2
@@ -178,7 +178,7 @@ Public Class TimeConfig
                 Panel3.Width = Panel3.Width + 2
                 Panel4.Height = Panel4.Height + 2
             End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 Panel1.Width = Panel1.Width - 2
                 Panel2.Height = Panel2.Height - 2
                 Panel3.Width = Panel3.Width - 2
@@ -186,8 +186,6 @@ Public Class TimeConfig
             End If
             'all panels
             If PictureFrameSizer.ResizeIFramesAll.Checked = True And PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                ' This form's own edges are changed again further down, so with ResizeIFramesAll
-                ' checked they move 4 pixels per tick while the other frames move 2.
                 CreatePic1.Panel1.Width = CreatePic1.Panel1.Width - 2
                 CreatePic1.Panel2.Height = CreatePic1.Panel2.Height - 2
                 CreatePic1.Panel3.Width = CreatePic1.Panel3.Width - 2

@@ -335,7 +335,7 @@ Public Class ViewSelector
         Try
 
             'Resize Incremental Image Frame 2 pixels
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameInc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Each tick adds 2 px to each strip's docked thickness. At the 100 ms default
                 ' interval, a one-second press adds about 20 px.
                 With Panel1
@@ -352,7 +352,7 @@ Public Class ViewSelector
                 End With
             End If
             'Resize Reduced Image Frame 2 pixels
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
+            If PictureFrameSizer.ResizeIFrameReduc.Checked = True And PictureFrameSizer.ResizeIFramesAll.Checked = False Then
                 ' Strips cannot shrink below their designer MinimumSize, so the side strips stop
                 ' at 5 px wide and the top and bottom strips at 5 px high, however long the press
                 ' lasts.
