@@ -566,11 +566,16 @@ Public Class CreatePic1
                 astra = e.Data.GetData(DataFormats.FileDrop)
                 Dim ImageLocation As String
                 ImageLocation = astra(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = ImageLocation
                 Dim resizebit As New Size(320, 240)
                 Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
                 img.SetResolution(320, 240)
                 CreatePictureBox1.Image = img
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
 

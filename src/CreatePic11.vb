@@ -323,6 +323,7 @@ Public Class CreatePic11
                 files = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim str As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = str
                 ' This is a fixed 320x240 with no aspect ratio kept; a 1600x900 picture becomes
                 ' 320x240.
@@ -335,6 +336,10 @@ Public Class CreatePic11
                 ' stays 320x240.
                 imgtoresize.SetResolution(320, 240)
                 CreatePictureBox1.Image = imgtoresize
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
 
         Catch ex As Exception
@@ -348,11 +353,16 @@ Public Class CreatePic11
                 Dim files() As String
                 files = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = str
                 Dim NewSizeimg As New Size(320, 240)
                 Dim imgtoresize As New Bitmap(CreatePictureBox1.Image, NewSizeimg)
                 imgtoresize.SetResolution(320, 240)
                 CreatePictureBox1.Image = imgtoresize
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

@@ -390,6 +390,7 @@ Partial Public Class CreatePic12
                 ' Filename --> Path as string
                 Dim path As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myfile As String = path(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = myfile
                 Dim OurSize As New Size(320, 240)
                 ' Redraws the image as a 320x240 copy whatever its aspect ratio, so a 1000x500
@@ -398,6 +399,10 @@ Partial Public Class CreatePic12
                 ' Sets only the DPI metadata to 320x240, not the pixel size.
                 cloneImage.SetResolution(320, 240)
                 CreatePictureBox1.Image = cloneImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -422,11 +427,16 @@ Partial Public Class CreatePic12
                 ' Filename --> Path as string
                 Dim path As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myfile As String = path(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = myfile
                 Dim OurSize As New Size(320, 240)
                 Dim cloneImage As New Bitmap(CreatePictureBox1.Image, OurSize)
                 cloneImage.SetResolution(320, 240)
                 CreatePictureBox1.Image = cloneImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch
         End Try

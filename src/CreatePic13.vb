@@ -558,6 +558,7 @@ Public Class CreatePic13
                 ' Only the first dropped file is used. The picture box must hold the loaded image
                 ' before the Bitmap constructor reads it. A file that is not an image ends in the
                 ' Catch.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = FileNames
 
                 Dim size1 As New Size(320, 240)
@@ -567,6 +568,10 @@ Public Class CreatePic13
                 ' anyway.
                 bmp4.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp4
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 
@@ -664,12 +669,17 @@ Public Class CreatePic13
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 Dim files As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim FileNames As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = FileNames
 
                 Dim size1 As New Size(320, 240)
                 Dim bmp4 As New Bitmap(CreatePictureBox1.Image, size1)
                 bmp4.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp4
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

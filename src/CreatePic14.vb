@@ -467,6 +467,7 @@ Partial Public Class CreatePic14
                 ' Only the first dropped file is shown; the rest are ignored.
                 Dim s() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim z As String = s(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = z
                 ' A 320×240 copy replaces the loaded image. SetResolution changes only the DPI
                 ' stored with the bitmap, not its pixel size. If no image is loaded at this point,
@@ -476,6 +477,10 @@ Partial Public Class CreatePic14
                 Dim abmp As New Bitmap(CreatePictureBox1.Image, d)
                 abmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = abmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -549,11 +554,16 @@ Partial Public Class CreatePic14
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 Dim s() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim z As String = s(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = z
                 Dim d As New Size(320, 240)
                 Dim abmp As New Bitmap(CreatePictureBox1.Image, d)
                 abmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = abmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch
         End Try

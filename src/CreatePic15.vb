@@ -551,6 +551,7 @@ Public Class CreatePic15
 
                 ' Only the first dropped file is used.
                 Dim myimage As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = myimage
 
                 ' The image is copied at 320 x 240; StretchImage then scales that copy to the box.
@@ -558,6 +559,10 @@ Public Class CreatePic15
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, s)
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -641,12 +646,17 @@ Public Class CreatePic15
                 ' Assign the files to an array.
                 Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myimage As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = myimage
 
                 Dim s As New Size(320, 240)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, s)
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch

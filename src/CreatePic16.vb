@@ -475,6 +475,7 @@ Public Class CreatePic16
                 Dim MyF As String
                 ' Only the first dropped file is used.
                 MyF = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyF
                 ' The image is copied into a 320x240 bitmap. SetResolution then sets DPI metadata
                 ' of 320 by 240 and leaves the pixel size as it is. A load failure is dropped by
@@ -483,6 +484,10 @@ Public Class CreatePic16
                 Dim Decoded As New Bitmap(CreatePictureBox1.Image, ImageS)
                 Decoded.SetResolution(320.0, 240.0)
                 CreatePictureBox1.Image = Decoded
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -573,11 +578,16 @@ Public Class CreatePic16
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 Dim MyF As String
                 MyF = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyF
                 Dim ImageS As System.Drawing.Size = New Size(320, 240)
                 Dim Decoded As New Bitmap(CreatePictureBox1.Image, ImageS)
                 Decoded.SetResolution(320.0, 240.0)
                 CreatePictureBox1.Image = Decoded
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch
         End Try

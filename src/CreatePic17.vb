@@ -166,6 +166,7 @@ Public Class CreatePic17
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim MyFile1 As String = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyFile1
                 ' A file that is not an image throws here or in the lines above, and the catch
                 ' leaves the picture as it was.
@@ -175,6 +176,10 @@ Public Class CreatePic17
                 ' This sets only the DPI metadata. The pixel size stays 320x240.
                 thumb.SetResolution(320, 240)
                 CreatePictureBox1.Image = thumb
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -616,6 +616,7 @@ Public Class CreatePic18
                 Dim FileName() As String = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used, even when several are dropped.
                 Dim strFram As String = FileName(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = strFram
 
                 Dim img As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
@@ -623,6 +624,10 @@ Public Class CreatePic18
                 ' constructor above.
                 img.SetResolution(320, 240)
                 CreatePictureBox1.Image = img
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -317,6 +317,7 @@ Public Class CreatePic19
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used; any others are ignored.
                 MyFile = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyFile
                 'CREATE IMAGE
                 Dim Size1 As Size = New Size(320, 240)
@@ -326,6 +327,10 @@ Public Class CreatePic19
                 ' Changes only the DPI metadata, not the pixel size.
                 bmp1.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp1
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -858,6 +858,7 @@ Public Class CreatePic21
                 Dim FirstFile As String
                 ' Only the first file is used. An empty list throws, and the Catch ignores it.
                 FirstFile = FileList(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = FirstFile
                 Dim userImage As Bitmap
                 ' Stretches to 320 x 240 whatever the source's aspect ratio; StretchImage on the
@@ -867,6 +868,10 @@ Public Class CreatePic21
                 ' size comes from the Size on the line above.
                 userImage.SetResolution(320, 240) 'picturebox resolutiion
                 CreatePictureBox1.Image = userImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

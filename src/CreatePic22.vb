@@ -341,6 +341,7 @@ Public Class CreatePic22
                 Dim files As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim DragDrop As String = files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = DragDrop
                 ' Every image is forced to 320 by 240 whatever its shape. A 640x480 photo is
                 ' halved; a 1920x1080 one is also squashed vertically.
@@ -351,6 +352,10 @@ Public Class CreatePic22
                 img.SetResolution(320, 240)
 
                 CreatePictureBox1.Image = img
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

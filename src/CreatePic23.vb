@@ -301,6 +301,7 @@ Public Class CreatePic23
                 ' an image makes the following lines throw, and the empty catch leaves the old
                 ' picture.
                 Dim oneFilePath As String = pathArray(0)
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = oneFilePath
                 ' The picture is rebuilt at a fixed 320 x 240 pixels whatever the source
                 ' dimensions.
@@ -308,6 +309,10 @@ Public Class CreatePic23
                 Dim resized As New Bitmap(CreatePictureBox1.Image, newsize)
                 resized.SetResolution(320, 240)
                 Me.CreatePictureBox1.Image = resized
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -323,6 +323,7 @@ Public Class CreatePic26
                 dropped = MyFiles(0)
                 Dim lol2 As String = dropped
 
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = lol2
                 Dim SizeA As New Size(320, 240)
                 Dim bm As New Bitmap(CreatePictureBox1.Image, SizeA)
@@ -331,6 +332,10 @@ Public Class CreatePic26
                 bm.SetResolution(320, 240)
 
                 Me.CreatePictureBox1.Image = bm
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch ex As Exception

@@ -646,6 +646,7 @@ Public Class CreatePic4
                 Dim s() As String
                 s = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = s(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = str
                 ' Only the first dropped file is used, and the current Image is scaled to 320x240.
                 Dim NewSize As New Size(320, 240)
@@ -656,6 +657,10 @@ Public Class CreatePic4
                 ' fill the frame.
                 resizeit.SetResolution(320, 240)
                 CreatePictureBox1.Image = resizeit
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
                 'new size resize image to fit exact size 
             End If
         Catch ex As Exception
@@ -685,12 +690,17 @@ Public Class CreatePic4
                 Dim s() As String
                 s = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = s(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = str
                 Dim NewSize As New Size(320, 240)
                 Dim resizeit As New Bitmap(CreatePictureBox1.Image, NewSize)
 
                 resizeit.SetResolution(320, 240)
                 CreatePictureBox1.Image = resizeit
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
                 'new size resize image to fit exact size 
             End If
         Catch ex As Exception

@@ -454,11 +454,16 @@ Public Class CreatePic6
                 ' Only the first dropped file is used.
                 Dim filedirectory As String() = CType((e.Data.GetData(DataFormats.FileDrop)), String())
                 Dim filedirectoryin1 As String = filedirectory(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = filedirectoryin1
                 ' Stretches to 320x240 whatever the source aspect ratio.
                 Dim newImageSize As New Size(320, 240)
                 resizedImage = New Bitmap(CreatePictureBox1.Image, newImageSize)
                 CreatePictureBox1.Image = resizedImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -584,6 +589,7 @@ Public Class CreatePic6
             If (e.Data.GetDataPresent(DataFormats.FileDrop)) Then
                 Dim filedirectory As String() = CType((e.Data.GetData(DataFormats.FileDrop)), String())
                 Dim filedirectoryin1 As String = filedirectory(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = filedirectoryin1
                 Dim newImageSize As New Size(320, 240)
                 Dim resizedImage As New Bitmap(CreatePictureBox1.Image, newImageSize)
@@ -591,6 +597,10 @@ Public Class CreatePic6
                 ' stays 320x240.
                 resizedImage.SetResolution(320, 240)
                 CreatePictureBox1.Image = resizedImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch
         End Try

@@ -459,6 +459,7 @@ Public Class CreatePic7
                     fileread As String = ofiles(0)
                 ' Only the first dropped file is used. Setting ImageLocation loads it into Image,
                 ' which the next lines read.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fileread
                 Dim Resizezer As New Size(320, 240) 'Sets image size
                 ' Scales a copy to 320x240 pixels, and SetResolution marks it 320 DPI horizontal
@@ -466,6 +467,10 @@ Public Class CreatePic7
                 Dim charge As New Bitmap(CreatePictureBox1.Image, Resizezer)
                 charge.SetResolution(320, 240) ' Sets image Resolution.
                 CreatePictureBox1.Image = charge
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception : End Try
     End Sub
@@ -574,11 +579,16 @@ Public Class CreatePic7
                 Dim ofiles() As String = e.Data.GetData(DataFormats.FileDrop),
                     fileread As String = ofiles(0)
                 ' Same handling as a drop on the picture box, for drops on the form itself.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fileread
                 Dim Resizezer As New Size(320, 240) 'Sets image size
                 Dim charge As New Bitmap(CreatePictureBox1.Image, Resizezer)
                 charge.SetResolution(320, 240) ' Sets image Resolution.
                 CreatePictureBox1.Image = charge
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch : End Try
     End Sub

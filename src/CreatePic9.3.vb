@@ -479,6 +479,7 @@ Partial Public Class CreatePic9
                 ' Only the first dropped file is used. Other files in the same drop are ignored.
                 strParam = MyFiles(0)
 
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = strParam
                 Dim intImgWidth As Integer = 320
                 Dim intImgHeight As Integer = 240
@@ -490,6 +491,10 @@ Partial Public Class CreatePic9
                 ' This changes only the DPI stored with the bitmap. The pixel size stays 320x240.
                 bmp.SetResolution(320.0F, 240.0F)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

@@ -80,6 +80,7 @@ Partial Public Class CreatePic9
                 ' Only the first dropped file is used.
                 Dim dc As String = fls(0)
 
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = dc
 
 
@@ -95,6 +96,10 @@ Partial Public Class CreatePic9
                 trans.SetResolution(320.0F, 240.0F)
 
                 CreatePictureBox1.Image = trans
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch

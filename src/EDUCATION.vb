@@ -306,6 +306,7 @@ Public Class EDUCATION
 
                 ' The resize below reads Image, so it depends on this assignment having loaded the
                 ' dropped file. If the file cannot be used, the exception is swallowed.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = myString
                 Dim NewSize As New Size(320, 240)
                 ' Pixel size comes from NewSize, and SetResolution below only changes the DPI
@@ -314,6 +315,10 @@ Public Class EDUCATION
                 Dim ResizedImage As New Bitmap(CreatePictureBox1.Image, NewSize)
                 ResizedImage.SetResolution(320, 240)
                 CreatePictureBox1.Image = ResizedImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
 

@@ -271,6 +271,7 @@ Public Class FOOD
                 Dim Files() As String = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is shown; the others are ignored.
                 Dim MyFile As String = Files(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyFile
                 ' Resamples to a fixed 320 x 240 whatever the source aspect, so the stretched
                 ' picture box draws a small fixed bitmap.
@@ -280,6 +281,10 @@ Public Class FOOD
                 ' Assigned last, so if loading or resampling throws, the frame keeps its current
                 ' picture.
                 CreatePictureBox1.Image = grDownSampled
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -233,6 +233,7 @@ Public Class FOWARDPLAYER
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped path is used; any other files are ignored.
                 Dim fil As String = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fil
                 ' Scales to a fixed 320×240 copy whatever the source size. The frame itself keeps
                 ' its current size.
@@ -242,6 +243,10 @@ Public Class FOWARDPLAYER
                 ' the pixel size.
                 myBitmap.SetResolution(320, 240)
                 CreatePictureBox1.Image = myBitmap
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -224,6 +224,7 @@ Public Class FaceCMLogo
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 ' When several files are dropped, only the first is used.
                 Dim MyFile As String = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = (MyFile)
 
                 Dim resizedImagee As New Size(320, 240)
@@ -232,6 +233,10 @@ Public Class FaceCMLogo
                 Dim originall As New Bitmap(CreatePictureBox1.Image, resizedImagee)
                 originall.SetResolution(320, 240)
                 CreatePictureBox1.Image = originall
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -246,6 +246,7 @@ Public Class LornerixLogo
                 imagefile = myFiles(0)
 
                 'Load Logo Image into Picture Box & Resize to No Skew to Stretch
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = imagefile
                 ' The copy is always 320 by 240 whatever the source proportions are. StretchImage
                 ' then scales it again to the form's current size.
@@ -253,6 +254,10 @@ Public Class LornerixLogo
                 ' Only the stored DPI changes here. The pixel size stays 320 by 240.
                 bmp__1.SetResolution(320.0F, 240.0F)
                 CreatePictureBox1.Image = bmp__1
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch ex As Exception

@@ -31,10 +31,15 @@ Public Class MediaLinksLogo
                 ' Only the first file is used when several are dropped.
                 Dim fileList() As String = e.Data.GetData(DataFormats.FileDrop)
                 Dim path As String = fileList(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = path
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -56,6 +56,7 @@ Public Class Msg
                 Dim FileNames As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 ' Only the first dropped file is used; any others are ignored.
                 Dim fn1 As String = FileNames(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fn1
                 ' Bitmap(image, size) rescales to exactly 320 by 240 pixels whatever the source
                 ' aspect. SetResolution only changes the DPI metadata, not the pixel count.
@@ -63,6 +64,10 @@ Public Class Msg
                 Dim pic As New Bitmap(CreatePictureBox1.Image, siize)
                 pic.SetResolution(320, 240)
                 CreatePictureBox1.Image = pic
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

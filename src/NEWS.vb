@@ -342,6 +342,7 @@ Public Class NEWS
                 Dim s As String = len(0)
                 ' Setting ImageLocation loads the file into Image, and the next line reads that
                 ' loaded Image.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = s
                 ' The picture is scaled to 320x240 without keeping its aspect ratio. A 640x360
                 ' photo becomes 320x240, squeezed vertically.
@@ -351,6 +352,10 @@ Public Class NEWS
                 ' Any exception in this block, such as from a file that cannot be read as an
                 ' image, is swallowed.
                 CreatePictureBox1.Image = CType(newBM, Image)
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
 

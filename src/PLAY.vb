@@ -342,6 +342,7 @@ Public Class PLAY
                 path = e.Data.GetData(DataFormats.FileDrop)
                 Dim file As String
                 file = path(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = file
 
                 'Resize it
@@ -354,6 +355,10 @@ Public Class PLAY
                 bm1 = newbmp
                 bm1.SetResolution(320, 240)
                 CreatePictureBox1.Image = bm1
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
 
 

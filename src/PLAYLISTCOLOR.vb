@@ -240,6 +240,7 @@ Public Class PLAYLISTCOLOR
                 ' Only the first dropped file is used. A file that is not an image fails here or
                 ' below, the exception is swallowed, and the previous picture stays.
                 Dim File As String = FileList(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = File
                 Dim sz As New Size(320, 240) ' size you prefer
                 Dim oldbmp As New Bitmap(CreatePictureBox1.Image, sz)
@@ -247,6 +248,10 @@ Public Class PLAYLISTCOLOR
                 ' comes from sz.
                 oldbmp.SetResolution(320, 240) ' resolution you prefer
                 CreatePictureBox1.Image = oldbmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
@@ -288,11 +293,16 @@ Public Class PLAYLISTCOLOR
                 ' Extract the data from the DataObject-Container into a string list
                 Dim FileList As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim File As String = FileList(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = File
                 Dim sz As New Size(320, 240) ' size you prefer
                 Dim oldbmp As New Bitmap(CreatePictureBox1.Image, sz)
                 oldbmp.SetResolution(320, 240) ' resolution you prefer
                 CreatePictureBox1.Image = oldbmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

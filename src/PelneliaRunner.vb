@@ -232,6 +232,7 @@ Public Class PelneliaRunner
                 Dim txt As String = fileList(0)
                 ' The PictureBox loads from this path. Image is read back on the next line, so the
                 ' load has to have produced an image; otherwise the exception is swallowed below.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = txt
                 Dim size2 As Size
                 ' The dropped picture is stretched to 320x240 whatever its aspect ratio.
@@ -240,6 +241,10 @@ Public Class PelneliaRunner
                 bmp.SetResolution(320.0F, 240.0F)
                 ' The scaled copy replaces the loaded image.
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

@@ -281,6 +281,7 @@ Public Class SPORTS
                 MyFiles1 = myFiles(0)
                 ' A file that can't be read as an image makes the PictureBox show its ErrorImage,
                 ' the black background.
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = MyFiles1
                 ' Every picture is scaled to a fixed 320 x 240 bitmap regardless of its aspect
                 ' ratio. StretchImage then fits that bitmap to the tile.
@@ -288,6 +289,10 @@ Public Class SPORTS
                 Dim ResizeBitmap As Bitmap = New Bitmap(CreatePictureBox1.Image, SizeForPic)
                 ResizeBitmap.SetResolution(320, 240)
                 CreatePictureBox1.Image = ResizeBitmap
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -221,6 +221,7 @@ Public Class STOPLAYER
                 _FilesStr = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first of several dropped files is used.
                 Dim _Current As String = _FilesStr(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = _Current
                 Dim newsize As New Size(320, 240)
                 ' Copies the current image into a new 320x240 bitmap, stretched without keeping
@@ -230,6 +231,10 @@ Public Class STOPLAYER
                 ' 320x240.
                 fullsizeimage.SetResolution(320, 240)
                 CreatePictureBox1.Image = fullsizeimage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

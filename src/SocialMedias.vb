@@ -375,12 +375,17 @@ noError:
                 MyFiles = e.Data.GetData(DataFormats.FileDrop)
                 Dim fil As String
                 fil = MyFiles(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = fil
                 ' The image is copied into a new 320x240 bitmap. SetResolution below changes only
                 ' the DPI values, so the pixel size stays 320x240.
                 Dim loadedimage As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 loadedimage.SetResolution(320, 240)
                 CreatePictureBox1.Image = CType(loadedimage, System.Drawing.Image)
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

@@ -207,6 +207,7 @@ Public Class ViewSelector
                 ' Only the first dropped file is used; any others in the list are ignored.
                 ImageLocation = files(0)
                 'Set Picture Background
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = ImageLocation
                 'For 640x480 pixel picture
                 Dim newsize As New Size(320, 240)
@@ -216,6 +217,10 @@ Public Class ViewSelector
                 ' SetResolution changes only the DPI stored in the bitmap, not its pixel size.
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -291,6 +291,7 @@ Public Class VoiceWidget
                 ' Only the first dropped file is used. Any others are ignored.
                 strDropFile = strPath(0)
 
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = strDropFile
 
 
@@ -300,6 +301,10 @@ Public Class VoiceWidget
                 Dim img As New Bitmap(CreatePictureBox1.Image, imgSize)
                 img.SetResolution(320, 240)
                 CreatePictureBox1.Image = img
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 
