@@ -323,6 +323,7 @@ Public Class CreatePic20
                 Dim filePath() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim txtFiletoRead As String = filePath(0)
 
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = txtFiletoRead
                 ' The bitmap is scaled to 320x240 whatever the source aspect ratio.
                 Dim objBitmap As New Bitmap(Me.CreatePictureBox1.Image, New Size(320, 240))
@@ -330,6 +331,10 @@ Public Class CreatePic20
                 ' 320x240.
                 objBitmap.SetResolution(320, 240)
                 Me.CreatePictureBox1.Image = objBitmap
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
 
             End If

@@ -285,6 +285,7 @@ Public Class CreatePic24
                 Dim paths As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 ' Only the first dropped file is used; any further files are ignored.
                 Dim path As String = paths(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = path
 
                 Dim bm As System.Drawing.Bitmap
@@ -296,6 +297,10 @@ Public Class CreatePic24
                 bm = New System.Drawing.Bitmap(CreatePictureBox1.Image, sz)
                 bm.SetResolution(320, 240)
                 CreatePictureBox1.Image = bm
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch ex As Exception

@@ -144,11 +144,16 @@ Public Class CreatePic3
                 Dim paths As String() = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used, redrawn as a 320x240 bitmap.
                 Dim Name As String = paths(0)
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = Name
                 Dim newSize As New Size(320, 240)
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)
                 Me.CreatePictureBox1.Image = original
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try

@@ -446,6 +446,7 @@ Partial Public Class CreatePic5
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
                 Dim FileList As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim sFileName As String = FileList(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.ImageLocation = sFileName
                 ' The preview is stretched to 320 x 240 pixels whatever its aspect ratio.
                 ' SetResolution only changes the stored DPI, not the pixel size. An exception in
@@ -454,6 +455,10 @@ Partial Public Class CreatePic5
                 Dim newBmp = New Bitmap(CreatePictureBox1.Image, newSize)
                 newBmp.SetResolution(320F, 240F)
                 CreatePictureBox1.Image = newBmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
             Try

@@ -224,6 +224,7 @@ Public Class REVERSEPLAYER
                 Dim files() As String = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped file is used; the rest are ignored.
                 Dim filesa As String = files(0)
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = filesa
                 Dim ReSize As New Size(320, 240)
                 ' The image is copied at a fixed 320 x 240, whatever its aspect ratio, so later
@@ -233,6 +234,10 @@ Public Class REVERSEPLAYER
                 ' size stays 320 x 240.
                 bmp.SetResolution(320, 240)
                 Me.CreatePictureBox1.Image = bmp
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
 

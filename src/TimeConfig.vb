@@ -37,6 +37,7 @@ Public Class TimeConfig
                 ' failure is swallowed and the current image stays.
                 Dim folderName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim Folder As String = folderName(0)
+                Dim oldImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.ImageLocation = Folder
                 ' Resamples to a fixed 320 × 240 whatever the source aspect ratio. StretchImage
                 ' then fits it to the frame.
@@ -44,6 +45,10 @@ Public Class TimeConfig
                 ' Sets only the DPI values. The pixel size stays 320 × 240.
                 myImage.SetResolution(320, 240)
                 Me.CreatePictureBox1.Image = myImage
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
