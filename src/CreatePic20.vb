@@ -153,12 +153,14 @@ Public Class CreatePic20
                     Try
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink.txt"), HttpWebRequest)
                         ' GetResponse blocks the UI thread until the server answers or the request
-                        ' times out. An error status or a failed request is caught by the empty
-                        ' Catch below, and nothing opens on that tick.
+                        ' times out. An error status or a failed request is caught by the Catch
+                        ' below, which falls back to the same CreateText/LinkWeek choice.
                         Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                         Dim sr As New StreamReader(response.GetResponseStream())
                         Dim newstext As String
                         newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
 
                         If newstext.ToString = "" Then
                             Try
@@ -186,6 +188,15 @@ Public Class CreatePic20
                         End If
 
                     Catch ex As Exception
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -212,6 +223,8 @@ Public Class CreatePic20
                         Dim sr As New StreamReader(response.GetResponseStream())
                         Dim newstext2 As String
                         newstext2 = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
 
                         If newstext2.ToString = "" Then
                             Try
@@ -239,6 +252,15 @@ Public Class CreatePic20
 
 
                     Catch ex As Exception
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -263,6 +285,8 @@ Public Class CreatePic20
                         Dim sr As New StreamReader(response.GetResponseStream())
                         Dim newstext3 As String
                         newstext3 = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
 
                         If newstext3.ToString = "" Then
                             Try
@@ -290,6 +314,15 @@ Public Class CreatePic20
 
 
                     Catch ex As Exception
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

@@ -153,12 +153,14 @@ Public Class CreatePic22
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                     Try
                         ' Any response, empty or not, leads to CreateText1's link. If the request
-                        ' or read throws, the empty Catch swallows it and nothing opens on this
-                        ' tick.
+                        ' or read throws, the Catch falls back to the same CreateText/LinkWeek
+                        ' choice.
                         Dim hwr As HttpWebRequest = HttpWebRequest.Create("https://files.example/links/NewsPageLink.txt")
                         Dim hwr2 As HttpWebResponse = hwr.GetResponse()
                         Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
                         Dim HTMLCODE As String = sr.ReadToEnd()
+                        sr.Close()
+                        hwr2.Close()
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -186,6 +188,15 @@ Public Class CreatePic22
 
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
 
@@ -211,6 +222,8 @@ Public Class CreatePic22
                         Dim hwr2 As HttpWebResponse = hwr.GetResponse()
                         Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
                         Dim HTMLCODE As String = sr.ReadToEnd()
+                        sr.Close()
+                        hwr2.Close()
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -238,6 +251,15 @@ Public Class CreatePic22
 
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
 
@@ -263,6 +285,8 @@ Public Class CreatePic22
                         Dim hwr2 As HttpWebResponse = hwr.GetResponse()
                         Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
                         Dim HTMLCODE As String = sr.ReadToEnd()
+                        sr.Close()
+                        hwr2.Close()
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
@@ -290,6 +314,15 @@ Public Class CreatePic22
 
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
 

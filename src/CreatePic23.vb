@@ -121,13 +121,15 @@ Public Class CreatePic23
                 End Try
             ElseIf RandomNumber = 8 Then
                 ' Branches 8 to 10 open saved link 1, 2 or 3 respectively. If the request or the
-                ' read throws, the inner catch is empty and no page opens on this tick.
+                ' read throws, the inner catch falls back to the same CreateText/LinkWeek choice.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://files.example/newslinks/NewsPageLink.txt")
                         Dim response As System.Net.HttpWebResponse = request.GetResponse()
                         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
                         Dim newspageText As String = reader.ReadToEnd()
+                        reader.Close()
+                        response.Close()
 
                         If newspageText.ToString = "" Then
                             Try
@@ -153,7 +155,15 @@ Public Class CreatePic23
 
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." + CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -174,6 +184,8 @@ Public Class CreatePic23
                         Dim response As System.Net.HttpWebResponse = request.GetResponse()
                         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
                         Dim newspageText As String = reader.ReadToEnd()
+                        reader.Close()
+                        response.Close()
                         If newspageText.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -196,6 +208,15 @@ Public Class CreatePic23
                             End Try
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." + CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -216,6 +237,8 @@ Public Class CreatePic23
                         Dim response As System.Net.HttpWebResponse = request.GetResponse()
                         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
                         Dim newspageText As String = reader.ReadToEnd()
+                        reader.Close()
+                        response.Close()
 
                         If newspageText.ToString = "" Then
                             Try
@@ -239,6 +262,15 @@ Public Class CreatePic23
                             End Try
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." + CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

@@ -138,7 +138,7 @@ Public Class CreatePic26
 
             If W = 8 Then
                 ' With no network reported, CreateText1's link opens directly. With a network, a
-                ' failed download is swallowed by the empty Catch and nothing opens on this tick.
+                ' failed download falls back in the Catch to the same CreateText/LinkWeek choice.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim LocalString As String
@@ -147,6 +147,8 @@ Public Class CreatePic26
                         Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
                         LocalString = SR.ReadToEnd()
+                        SR.Close()
+                        WResp.Close()
                         If LocalString.ToString = "" Then
 
                             Try
@@ -173,6 +175,15 @@ Public Class CreatePic26
 
                         End If
                     Catch
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -198,6 +209,8 @@ Public Class CreatePic26
                         Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
                         LocalString2 = SR.ReadToEnd()
+                        SR.Close()
+                        WResp.Close()
                         If LocalString2.ToString = "" Then
 
                             Try
@@ -225,6 +238,15 @@ Public Class CreatePic26
 
                         End If
                     Catch
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
 
@@ -250,6 +272,8 @@ Public Class CreatePic26
                         Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
                         LocalString3 = SR.ReadToEnd()
+                        SR.Close()
+                        WResp.Close()
 
                         If LocalString3.ToString = "" Then
 
@@ -276,6 +300,15 @@ Public Class CreatePic26
 
                         End If
                     Catch
+                        Try
+                            If PELNELIA.CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

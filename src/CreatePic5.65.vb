@@ -71,6 +71,8 @@ Partial Public Class CreatePic5
                     ' ReadToEnd returns the whole body, so a trailing line break or any further
                     ' lines stay in the text.
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     ' With Option Compare Text this is still only an emptiness test, because
                     ' ToLower cannot make a non-empty string empty. A body of only spaces or a
                     ' line break counts as non-empty and goes to the Else branch.
@@ -110,6 +112,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     ' An empty body and a failed request both give an empty Text. Nothing here
                     ' changes the button's visibility, so it stays with no caption.
                     If nextline.ToLower = "" Then
@@ -133,6 +137,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton2.Text = ""
                     Else
@@ -150,6 +156,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton3.Text = ""
                     Else
@@ -166,6 +174,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton4.Text = ""
                     Else
@@ -182,6 +192,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton5.Text = ""
                     Else
@@ -198,6 +210,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton6.Text = ""
                     Else
@@ -214,6 +228,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton7.Text = ""
                     Else
@@ -230,6 +246,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton8.Text = ""
                     Else
@@ -246,6 +264,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton9.Text = ""
                     Else
@@ -262,6 +282,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton10.Text = ""
                     Else
@@ -278,6 +300,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton11.Text = ""
                     Else
@@ -294,6 +318,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton12.Text = ""
                     Else
@@ -310,6 +336,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton13.Text = ""
                     Else
@@ -326,6 +354,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton14.Text = ""
                     Else
@@ -342,6 +372,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton15.Text = ""
                     Else
@@ -358,6 +390,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton16.Text = ""
                     Else
@@ -374,6 +408,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton17.Text = ""
                     Else
@@ -390,6 +426,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton18.Text = ""
                     Else
@@ -406,6 +444,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton19.Text = ""
                     Else
@@ -422,6 +462,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton20.Text = ""
                     Else
@@ -439,6 +481,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton21.Text = ""
                     Else
@@ -455,6 +499,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton22.Text = ""
                     Else
@@ -471,6 +517,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton23.Text = ""
                     Else
@@ -487,6 +535,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton24.Text = ""
                     Else
@@ -503,6 +553,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton25.Text = ""
                     Else
@@ -519,6 +571,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton26.Text = ""
                     Else
@@ -535,6 +589,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton27.Text = ""
                     Else
@@ -551,6 +607,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton28.Text = ""
                     Else
@@ -567,6 +625,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton29.Text = ""
                     Else
@@ -583,6 +643,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton30.Text = ""
                     Else
@@ -600,6 +662,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton31.Text = ""
                     Else
@@ -616,6 +680,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton32.Text = ""
                     Else
@@ -632,6 +698,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton33.Text = ""
                     Else
@@ -648,6 +716,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton34.Text = ""
                     Else
@@ -664,6 +734,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton35.Text = ""
                     Else
@@ -680,6 +752,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton36.Text = ""
                     Else
@@ -696,6 +770,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton37.Text = ""
                     Else
@@ -712,6 +788,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton38.Text = ""
                     Else
@@ -728,6 +806,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton39.Text = ""
                     Else
@@ -744,6 +824,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton40.Text = ""
                     Else
@@ -760,6 +842,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton41.Text = ""
                     Else
@@ -776,6 +860,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton42.Text = ""
                     Else
@@ -792,6 +878,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton43.Text = ""
                     Else
@@ -808,6 +896,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton44.Text = ""
                     Else
@@ -824,6 +914,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton45.Text = ""
                     Else
@@ -840,6 +932,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton46.Text = ""
                     Else
@@ -856,6 +950,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton47.Text = ""
                     Else
@@ -872,6 +968,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton48.Text = ""
                     Else
@@ -888,6 +986,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton49.Text = ""
                     Else
@@ -904,6 +1004,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton50.Text = ""
                     Else
@@ -920,6 +1022,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton51.Text = ""
                     Else
@@ -936,6 +1040,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton52.Text = ""
                     Else
@@ -952,6 +1058,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton53.Text = ""
                     Else
@@ -968,6 +1076,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton54.Text = ""
                     Else
@@ -984,6 +1094,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton55.Text = ""
                     Else
@@ -1000,6 +1112,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton56.Text = ""
                     Else
@@ -1016,6 +1130,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton57.Text = ""
                     Else
@@ -1032,6 +1148,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton58.Text = ""
                     Else
@@ -1048,6 +1166,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton59.Text = ""
                     Else
@@ -1067,6 +1187,8 @@ Partial Public Class CreatePic5
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
                     Reader = New StreamReader(Response.GetResponseStream)
                     Dim nextline As String = Reader.ReadToEnd()
+                    Reader.Close()
+                    Response.Close()
                     If nextline.ToLower = "" Then
                         Me.RadioButton60.Text = ""
                     Else

@@ -56,6 +56,8 @@ Partial Public Class CreatePic5
                     ' line break or spaces in the file end up in the button text. A file holding
                     ' more than one line shows all of its lines.
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     ' Lowercasing cannot make a non-empty string empty. Option Compare Text at the
                     ' top of the file also makes this "=" a case-insensitive comparison. Together
                     ' these mean the test is true only for a zero-length body; a body of only
@@ -89,6 +91,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton2.Text = ""
                     Else
@@ -108,6 +112,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton3.Text = ""
                     Else
@@ -122,6 +128,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton4.Text = ""
                     Else
@@ -136,6 +144,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton5.Text = ""
                     Else
@@ -151,6 +161,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton6.Text = ""
                     Else
@@ -165,6 +177,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton7.Text = ""
                     Else
@@ -179,6 +193,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton8.Text = ""
                     Else
@@ -193,6 +209,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton9.Text = ""
                     Else
@@ -207,6 +225,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton10.Text = ""
                     Else
@@ -221,6 +241,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton11.Text = ""
                     Else
@@ -237,6 +259,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton12.Text = ""
                     Else
@@ -251,6 +275,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton13.Text = ""
                     Else
@@ -265,6 +291,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton14.Text = ""
                     Else
@@ -279,6 +307,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton15.Text = ""
                     Else
@@ -293,6 +323,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton16.Text = ""
                     Else
@@ -307,6 +339,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton17.Text = ""
                     Else
@@ -321,6 +355,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton18.Text = ""
                     Else
@@ -335,6 +371,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton19.Text = ""
                     Else
@@ -349,6 +387,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton20.Text = ""
                     Else
@@ -365,6 +405,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton21.Text = ""
                     Else
@@ -379,6 +421,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton22.Text = ""
                     Else
@@ -393,6 +437,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton23.Text = ""
                     Else
@@ -407,6 +453,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton24.Text = ""
                     Else
@@ -421,6 +469,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton25.Text = ""
                     Else
@@ -435,6 +485,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton26.Text = ""
                     Else
@@ -449,6 +501,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton27.Text = ""
                     Else
@@ -463,6 +517,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton28.Text = ""
                     Else
@@ -477,6 +533,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton29.Text = ""
                     Else
@@ -493,6 +551,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton30.Text = ""
                     Else
@@ -511,6 +571,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton31.Text = ""
                     Else
@@ -525,6 +587,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton32.Text = ""
                     Else
@@ -539,6 +603,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton33.Text = ""
                     Else
@@ -554,6 +620,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton34.Text = ""
                     Else
@@ -568,6 +636,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton35.Text = ""
                     Else
@@ -582,6 +652,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton36.Text = ""
                     Else
@@ -596,6 +668,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton37.Text = ""
                     Else
@@ -610,6 +684,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton38.Text = ""
                     Else
@@ -624,6 +700,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton39.Text = ""
                     Else
@@ -639,6 +717,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton40.Text = ""
                     Else
@@ -654,6 +734,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton41.Text = ""
                     Else
@@ -668,6 +750,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton42.Text = ""
                     Else
@@ -682,6 +766,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton43.Text = ""
                     Else
@@ -696,6 +782,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton44.Text = ""
                     Else
@@ -711,6 +799,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton45.Text = ""
                     Else
@@ -725,6 +815,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton46.Text = ""
                     Else
@@ -740,6 +832,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton47.Text = ""
                     Else
@@ -754,6 +848,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton48.Text = ""
                     Else
@@ -768,6 +864,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton49.Text = ""
                     Else
@@ -782,6 +880,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton50.Text = ""
                     Else
@@ -797,6 +897,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton51.Text = ""
                     Else
@@ -811,6 +913,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton52.Text = ""
                     Else
@@ -826,6 +930,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton53.Text = ""
                     Else
@@ -840,6 +946,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton54.Text = ""
                     Else
@@ -855,6 +963,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton55.Text = ""
                     Else
@@ -869,6 +979,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton56.Text = ""
                     Else
@@ -883,6 +995,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton57.Text = ""
                     Else
@@ -898,6 +1012,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton58.Text = ""
                     Else
@@ -912,6 +1028,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton59.Text = ""
                     Else
@@ -928,6 +1046,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                     Dim objReader As New StreamReader(response.GetResponseStream())
                     Dim contenidos As String = objReader.ReadToEnd()
+                    objReader.Close()
+                    response.Close()
                     If contenidos.ToLower = "" Then
                         RadioButton60.Text = ""
                     Else

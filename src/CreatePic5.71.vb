@@ -46,6 +46,8 @@ Partial Public Class CreatePic5
                     ' The whole body becomes the caption as it stands, including any trailing line
                     ' break or spaces. Only a body of length zero is treated as empty.
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     ' ToLower cannot turn non-empty text into an empty string, so this branch
@@ -71,6 +73,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -91,6 +95,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -105,6 +111,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -119,6 +127,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -134,6 +144,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -148,6 +160,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -164,6 +178,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -179,6 +195,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -193,6 +211,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -208,6 +228,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -223,6 +245,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -239,6 +263,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -254,6 +280,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -269,6 +297,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -283,6 +313,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -298,6 +330,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -312,6 +346,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -327,6 +363,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -342,6 +380,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -360,6 +400,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -374,6 +416,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -388,6 +432,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -403,6 +449,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -418,6 +466,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -433,6 +483,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -448,6 +500,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -463,6 +517,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -478,6 +534,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -493,6 +551,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -512,6 +572,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -526,6 +588,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -540,6 +604,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -554,6 +620,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -568,6 +636,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -582,6 +652,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -596,6 +668,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -610,6 +684,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -625,6 +701,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -639,6 +717,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -654,6 +734,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -668,6 +750,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -683,6 +767,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -698,6 +784,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -713,6 +801,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -727,6 +817,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -741,6 +833,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -755,6 +849,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -769,6 +865,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -783,6 +881,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -797,6 +897,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -811,6 +913,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -825,6 +929,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -841,6 +947,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -855,6 +963,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -869,6 +979,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -884,6 +996,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -898,6 +1012,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -912,6 +1028,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then
@@ -929,6 +1047,8 @@ Partial Public Class CreatePic5
                     Dim response As HttpWebResponse = request.GetResponse()
                     Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                     Dim newstext As String = sr.ReadToEnd()
+                    sr.Close()
+                    response.Close()
 
 
                     If newstext.ToLower = "" Then

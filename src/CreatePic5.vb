@@ -59,6 +59,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     ' This test is true only when the file has no characters at all. Lowercasing
                     ' cannot make a non-empty string empty, and Option Compare Text only changes
                     ' how case is weighed. A file holding only spaces or a line break is not empty
@@ -103,6 +105,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton2.Text = ""
                     Else
@@ -133,6 +137,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton3.Text = ""
                     Else
@@ -161,6 +167,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton4.Text = ""
                     Else
@@ -185,6 +193,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton5.Text = ""
                     Else
@@ -209,6 +219,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton6.Text = ""
                     Else
@@ -235,6 +247,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton7.Text = ""
                     Else
@@ -259,6 +273,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton8.Text = ""
                     Else
@@ -285,6 +301,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton9.Text = ""
                     Else
@@ -309,6 +327,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton10.Text = ""
                     Else
@@ -333,6 +353,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton11.Text = ""
                     Else
@@ -360,6 +382,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton12.Text = ""
                     Else
@@ -384,6 +408,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton13.Text = ""
                     Else
@@ -408,6 +434,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton14.Text = ""
                     Else
@@ -432,6 +460,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton15.Text = ""
                     Else
@@ -456,6 +486,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton16.Text = ""
                     Else
@@ -480,6 +512,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton17.Text = ""
                     Else
@@ -504,6 +538,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton18.Text = ""
                     Else
@@ -528,6 +564,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton19.Text = ""
                     Else
@@ -552,6 +590,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton20.Text = ""
                     Else
@@ -578,6 +618,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton21.Text = ""
                     Else
@@ -602,6 +644,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton22.Text = ""
                     Else
@@ -626,6 +670,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton23.Text = ""
                     Else
@@ -650,6 +696,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton24.Text = ""
                     Else
@@ -674,6 +722,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton25.Text = ""
                     Else
@@ -698,6 +748,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton26.Text = ""
                     Else
@@ -722,6 +774,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton27.Text = ""
                     Else
@@ -746,6 +800,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton28.Text = ""
                     Else
@@ -770,6 +826,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton29.Text = ""
                     Else
@@ -794,6 +852,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton30.Text = ""
                     Else
@@ -821,6 +881,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton31.Text = ""
                     Else
@@ -845,6 +907,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton32.Text = ""
                     Else
@@ -869,6 +933,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton33.Text = ""
                     Else
@@ -893,6 +959,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton34.Text = ""
                     Else
@@ -917,6 +985,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton35.Text = ""
                     Else
@@ -941,6 +1011,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton36.Text = ""
                     Else
@@ -965,6 +1037,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton37.Text = ""
                     Else
@@ -989,6 +1063,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton38.Text = ""
                     Else
@@ -1013,6 +1089,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton39.Text = ""
                     Else
@@ -1037,6 +1115,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton40.Text = ""
                     Else
@@ -1061,6 +1141,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton41.Text = ""
                     Else
@@ -1088,6 +1170,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton42.Text = ""
                     Else
@@ -1112,6 +1196,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton43.Text = ""
                     Else
@@ -1136,6 +1222,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton44.Text = ""
                     Else
@@ -1160,6 +1248,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton45.Text = ""
                     Else
@@ -1184,6 +1274,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton46.Text = ""
                     Else
@@ -1208,6 +1300,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton47.Text = ""
                     Else
@@ -1232,6 +1326,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton48.Text = ""
                     Else
@@ -1256,6 +1352,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton49.Text = ""
                     Else
@@ -1280,6 +1378,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton50.Text = ""
                     Else
@@ -1304,6 +1404,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton51.Text = ""
                     Else
@@ -1328,6 +1430,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton52.Text = ""
                     Else
@@ -1352,6 +1456,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton53.Text = ""
                     Else
@@ -1376,6 +1482,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton54.Text = ""
                     Else
@@ -1400,6 +1508,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton55.Text = ""
                     Else
@@ -1424,6 +1534,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton56.Text = ""
                     Else
@@ -1448,6 +1560,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton57.Text = ""
                     Else
@@ -1472,6 +1586,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton58.Text = ""
                     Else
@@ -1496,6 +1612,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton59.Text = ""
                     Else
@@ -1522,6 +1640,8 @@ Partial Public Class CreatePic5
                     MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
                     'Read Stream
                     Result = MyStreamReader.ReadToEnd()
+                    MyStreamReader.Close()
+                    MyWebResponse.Close()
                     If Result.ToLower = "" Then
                         Me.RadioButton60.Text = ""
                         ' Exit Try leaves only this inner Try and continues after its End Try,

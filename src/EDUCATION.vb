@@ -146,13 +146,15 @@ Public Class EDUCATION
                         Dim request3 As HttpWebRequest = WebRequest.Create( _
                           "https://files.example/links/NewsPageLink.txt")
                         ' GetResponse blocks the UI thread until the server answers or the default
-                        ' 100-second timeout passes. If it fails, the empty Catch below swallows
-                        ' the error and no link is opened on this tick.
+                        ' 100-second timeout passes. If it fails, the Catch below falls back to
+                        ' the same CreateText/LinkWeek choice.
                         Dim response3 As HttpWebResponse = request3.GetResponse()
                         Dim sr3 As System.IO.StreamReader = _
                              New System.IO.StreamReader(response3.GetResponseStream())
 
                         Dim txt3 As String = sr3.ReadToEnd
+                        sr3.Close()
+                        response3.Close()
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -175,7 +177,15 @@ Public Class EDUCATION
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -199,6 +209,8 @@ Public Class EDUCATION
                         Dim sr3 As System.IO.StreamReader = _
                              New System.IO.StreamReader(response3.GetResponseStream())
                         Dim txt3 As String = sr3.ReadToEnd
+                        sr3.Close()
+                        response3.Close()
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -222,7 +234,15 @@ Public Class EDUCATION
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -244,6 +264,8 @@ Public Class EDUCATION
                         Dim sr3 As System.IO.StreamReader = _
                              New System.IO.StreamReader(response3.GetResponseStream())
                         Dim txt3 As String = sr3.ReadToEnd
+                        sr3.Close()
+                        response3.Close()
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
@@ -268,7 +290,15 @@ Public Class EDUCATION
 
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

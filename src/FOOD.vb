@@ -108,8 +108,8 @@ Public Class FOOD
             ElseIf num = 8 Then
                 ' With no network the download is skipped and CreateText1's link opens directly.
                 If NetworkInterface.GetIsNetworkAvailable = True Then
-                    ' When online, any failure in the request or the launch is swallowed by the
-                    ' empty Catch below, and no page opens on this tick.
+                    ' When online, any failure in the request or the launch is caught by the
+                    ' Catch below, which falls back to the same CreateText/LinkWeek choice.
                     Try
                         Dim url As String = "https://files.example/links/NewsPageLink.txt"
                         Dim request As HttpWebRequest = HttpWebRequest.Create(url)
@@ -117,6 +117,8 @@ Public Class FOOD
                         Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
                         t = sr.ReadToEnd
+                        sr.Close()
+                        response.Close()
                         If t.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -139,7 +141,15 @@ Public Class FOOD
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -162,6 +172,8 @@ Public Class FOOD
                         Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
                         t = sr.ReadToEnd
+                        sr.Close()
+                        response.Close()
                         If t.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -184,7 +196,15 @@ Public Class FOOD
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -207,6 +227,8 @@ Public Class FOOD
                         Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
                         t = sr.ReadToEnd
+                        sr.Close()
+                        response.Close()
                         If t.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
@@ -230,7 +252,15 @@ Public Class FOOD
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

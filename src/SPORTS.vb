@@ -130,14 +130,16 @@ Public Class SPORTS
                     ' disabling Timer1.
                     Exit Try
                 End If
-                ' Any failure in this block, including a fallback launch that throws, is swallowed
-                ' by the empty Catch, so no page opens on that tick.
+                ' Any failure in this block, including a fallback launch that throws, is caught by
+                ' the Catch, which falls back to the same CreateText/LinkWeek choice.
                 Try
                     Dim myRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.example/news/PageLink.txt"), System.Net.HttpWebRequest)
                     Dim myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
                     Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent As String
                     myContent = sr.ReadToEnd
+                    sr.Close()
+                    myResponce.Close()
                     If myContent.ToString = "" Then
                         Try
                             If CreateText1.Text1.Text = "" Then
@@ -161,6 +163,15 @@ Public Class SPORTS
                         Process.Start("www." & CreatePic14.LinkWeek.Text)
                     End Try
                 Catch ex As Exception
+                    Try
+                        If CreateText1.Text1.Text = "" Then
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Exit Try
+                        End If
+                        Process.Start("www." & CreateText1.Text1.Text)
+                    Catch ex2 As Exception
+                        Process.Start("www." & CreatePic14.LinkWeek.Text)
+                    End Try
                 End Try
             ElseIf numero = 9 Then
                 If Not System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
@@ -181,6 +192,8 @@ Public Class SPORTS
                     Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent2 As String
                     myContent2 = sr.ReadToEnd
+                    sr.Close()
+                    myResponce.Close()
                     If myContent2.ToString = "" Then
                         Try
                             If CreateText2.Text1.Text = "" Then
@@ -203,6 +216,15 @@ Public Class SPORTS
                         Process.Start("www." & CreatePic14.LinkWeek.Text)
                     End Try
                 Catch ex As Exception
+                    Try
+                        If CreateText2.Text1.Text = "" Then
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Exit Try
+                        End If
+                        Process.Start("www." & CreateText2.Text1.Text)
+                    Catch ex2 As Exception
+                        Process.Start("www." & CreatePic14.LinkWeek.Text)
+                    End Try
                 End Try
             ElseIf numero = 10 Then
                 If Not System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
@@ -223,6 +245,8 @@ Public Class SPORTS
                     Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent3 As String
                     myContent3 = sr.ReadToEnd
+                    sr.Close()
+                    myResponce.Close()
                     If myContent3.ToString = "" Then
                         Try
                             If CreateText3.Text1.Text = "" Then
@@ -245,6 +269,15 @@ Public Class SPORTS
                         Process.Start("www." & CreatePic14.LinkWeek.Text)
                     End Try
                 Catch ex As Exception
+                    Try
+                        If CreateText3.Text1.Text = "" Then
+                            Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Exit Try
+                        End If
+                        Process.Start("www." & CreateText3.Text1.Text)
+                    Catch ex2 As Exception
+                        Process.Start("www." & CreatePic14.LinkWeek.Text)
+                    End Try
                 End Try
             End If
         Catch ex As Exception
