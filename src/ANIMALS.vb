@@ -36,7 +36,7 @@ Public Class ANIMALS
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            Dim Random As New Random()
+            Dim Random As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so value is 1 through 9, each equally likely.
             Dim value As Integer = Random.Next(1, 10)
 

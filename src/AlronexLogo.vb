@@ -35,10 +35,10 @@ Public Class AlronexLogo
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Dim number As Integer
-        Dim randclass As New Random
+        Dim randclass As New Random(Guid.NewGuid().GetHashCode())
         Try
             ' The upper bound of Random.Next is exclusive, so number runs from 1 through 29. A new
-            ' time-seeded Random is built on every tick.
+            ' Guid-seeded Random is built on every tick.
             number = randclass.Next(1, 30)
 
             ' Numbers 1 to 6 and 20 open fixed links. The remaining numbers prefer the user's text

@@ -343,7 +343,7 @@ Partial Public Class CPlayer
                     ' Unmutes first so the chosen song can be heard.
                     MutePlayer1.CheckState = CheckState.Unchecked
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
-                        Dim BrndBGPopNum As New Random
+                        Dim BrndBGPopNum As New Random(Guid.NewGuid().GetHashCode())
                         ' Random.Next excludes its upper bound, so SelQty1 "5" gives an index from
                         ' 0 to 4. If SelQty1 is larger than the list's item count, setting
                         ' SelectedIndex can throw, and the Catch below takes over.
@@ -369,7 +369,7 @@ Partial Public Class CPlayer
                     ' In random mode, the pick follows the same 0 to SelQty1 - 1 range as in
                     ' pop-out mode.
                     If PlayInRndmMode.CheckState = CheckState.Checked Then
-                        Dim BrndBGPopNum As New Random
+                        Dim BrndBGPopNum As New Random(Guid.NewGuid().GetHashCode())
                         Dim RndmSongIndex1 As Integer = BrndBGPopNum.Next(0, CInt(SelQty1.Text))
                         CreateListBox1.SelectedIndex = RndmSongIndex1
                     End If

@@ -320,7 +320,7 @@ Partial Public Class CPlayer
                     Timer155.Start()
                 ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
 
-                    Dim random As New Random()
+                    Dim random As New Random(Guid.NewGuid().GetHashCode())
                     Dim mynum As Integer
 
                     ' The count comes from the label text, converted implicitly to Integer.
@@ -368,7 +368,7 @@ Partial Public Class CPlayer
 
             ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
 
-                Dim random As New Random()
+                Dim random As New Random(Guid.NewGuid().GetHashCode())
                 Dim mynum As Integer
 
                 mynum = random.Next(0, (MainListBoxQty.Text))
@@ -627,7 +627,7 @@ Partial Public Class CPlayer
 
             If RandmMPSelChk.CheckState = CheckState.Checked Then
 
-                Dim random As New Random()
+                Dim random As New Random(Guid.NewGuid().GetHashCode())
                 Dim mynum As Integer
 
                 mynum = random.Next(0, (MainListBoxQty.Text))
@@ -749,7 +749,7 @@ Partial Public Class CPlayer
 
             If RandmMPSelChk.CheckState = CheckState.Checked Then
 
-                Dim random As New Random()
+                Dim random As New Random(Guid.NewGuid().GetHashCode())
                 Dim mynum As Integer
 
                 mynum = random.Next(0, (MainListBoxQty.Text))

@@ -269,11 +269,11 @@ Partial Public Class CPlayer
             MutePlayer2.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 ' Next excludes its upper bound, so SelQty2 at "5" gives an index from 0 to 4, and
                 ' "0" always gives 0. The text is converted to Integer implicitly, and text that
-                ' does not convert throws into the Catch. Each click builds a new Random seeded
-                ' from the clock.
+                ' does not convert throws into the Catch. Each click builds a new Random seeded from
+                ' a Guid.
                 i = rndm.Next(0, SelQty2.Text) ' Generates random number within the range of 'X'
                 ' An index at or past the list's item count throws, which moves control to the
                 ' Catch.
@@ -323,7 +323,7 @@ Partial Public Class CPlayer
             MutePlayer3.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty3.Text) ' Generates random number within the range of 'X'
                 CreateListBox3.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic11.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar3.Value 'Sets the volume to the saved volume 
@@ -359,7 +359,7 @@ Partial Public Class CPlayer
             MutePlayer4.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty4.Text) ' Generates random number within the range of 'X'
                 CreateListBox4.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value 'Sets the volume to the saved volume 
@@ -394,7 +394,7 @@ Partial Public Class CPlayer
             MutePlayer5.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty5.Text) ' Generates random number within the range of 'X'
                 CreateListBox5.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic13.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar5.Value 'Sets the volume to the saved volume 
@@ -429,7 +429,7 @@ Partial Public Class CPlayer
             MutePlayer6.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty6.Text) ' Generates random number within the range of 'X'
                 CreateListBox6.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic14.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar6.Value 'Sets the volume to the saved volume 
@@ -464,7 +464,7 @@ Partial Public Class CPlayer
             MutePlayer7.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty7.Text) ' Generates random number within the range of 'X'
                 CreateListBox7.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic15.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar7.Value 'Sets the volume to the saved volume 
@@ -499,7 +499,7 @@ Partial Public Class CPlayer
             MutePlayer8.CheckState = 0
             If PlayInRndmMode.CheckState = 1 Then
                 Dim i As Integer
-                Dim rndm As New Random() 'New instance of the random class
+                Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty8.Text) ' Generates random number within the range of 'X'
                 CreateListBox8.SelectedIndex = i 'Selectes random file to play based on value generated above
                 CreatePic16.cmplayer1.settings.volume = SoundMediaTrackBar8.Value 'Sets the volume to the saved volume 

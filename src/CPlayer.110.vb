@@ -550,7 +550,7 @@ Partial Public Class CPlayer
                     Timer119.Start()
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim indexlen As Integer
-                    Dim rdm2 As New Random
+                    Dim rdm2 As New Random(Guid.NewGuid().GetHashCode())
                     indexlen = rdm2.Next(0, SelQty2.Text)
                     CreateListBox2.SelectedIndex = indexlen
 

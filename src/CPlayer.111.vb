@@ -45,7 +45,7 @@ Partial Public Class CPlayer
                     ' PlayInRndmMode is one checkbox shared by every deck, while repeat is set per
                     ' deck through RecSoundRepeat3.
                     Dim r2 As Integer
-                    Dim rnd2 As New Random
+                    Dim rnd2 As New Random(Guid.NewGuid().GetHashCode())
                     ' Next(0, n) returns 0 to n - 1, so 5 items give a pick from 0 to 4, which may
                     ' be the track just played. SelQty3 was set to the item count earlier in this
                     ' same tick.
@@ -126,7 +126,7 @@ Partial Public Class CPlayer
 
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim r As Integer
-                    Dim rnd As New Random
+                    Dim rnd As New Random(Guid.NewGuid().GetHashCode())
                     r = rnd.Next(0, CInt(SelQty4.Text))
                     CreateListBox4.SelectedIndex = r
                     CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value
@@ -191,7 +191,7 @@ Partial Public Class CPlayer
 
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim r As Integer
-                    Dim rnd As New Random
+                    Dim rnd As New Random(Guid.NewGuid().GetHashCode())
                     r = rnd.Next(0, CInt(SelQty5.Text))
                     CreateListBox5.SelectedIndex = r
                     CreatePic13.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar5.Value
@@ -256,7 +256,7 @@ Partial Public Class CPlayer
 
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim r As Integer
-                    Dim rnd As New Random
+                    Dim rnd As New Random(Guid.NewGuid().GetHashCode())
                     r = rnd.Next(0, CInt(SelQty6.Text))
                     CreateListBox6.SelectedIndex = r
                     CreatePic14.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar6.Value
@@ -321,7 +321,7 @@ Partial Public Class CPlayer
 
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim r As Integer
-                    Dim rnd As New Random
+                    Dim rnd As New Random(Guid.NewGuid().GetHashCode())
                     r = rnd.Next(0, CInt(SelQty7.Text))
                     CreateListBox7.SelectedIndex = r
                     CreatePic15.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar7.Value
@@ -386,7 +386,7 @@ Partial Public Class CPlayer
 
                 ElseIf PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim r As Integer
-                    Dim rnd As New Random
+                    Dim rnd As New Random(Guid.NewGuid().GetHashCode())
                     r = rnd.Next(0, CInt(SelQty8.Text))
                     CreateListBox8.SelectedIndex = r
                     CreatePic16.cmplayer1.settings.volume = SoundMediaTrackBar8.Value

@@ -237,12 +237,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 ' Next(0, 900) gives 0 to 899, so each coordinate sum below lies between -899 and
                 ' 1798; a negative value puts the panel partly off the left or top edge of the
                 ' form.
@@ -401,12 +401,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -429,12 +429,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -457,12 +457,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -485,12 +485,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -513,12 +513,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -541,12 +541,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)
@@ -569,12 +569,12 @@ Partial Public Class CPlayer
                 Dim l4 As Integer
                 Dim l5 As Integer
                 Dim l6 As Integer
-                Dim rp1 As New Random
-                Dim rp2 As New Random
-                Dim rp3 As New Random
-                Dim rp4 As New Random
-                Dim rp5 As New Random
-                Dim rp6 As New Random
+                Dim rp1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp3 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp4 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp5 As New Random(Guid.NewGuid().GetHashCode())
+                Dim rp6 As New Random(Guid.NewGuid().GetHashCode())
                 l1 = rp1.Next(0, 900)
                 l2 = rp2.Next(0, 900)
                 l3 = rp1.Next(0, 900)

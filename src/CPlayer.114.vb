@@ -29,7 +29,7 @@ Partial Public Class CPlayer
                 ' and ranges from -899 to 1798; for example, 400 + 300 - 500 gives 200. Negative
                 ' values place the caption partly or wholly above or left of its container.
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -57,7 +57,7 @@ Partial Public Class CPlayer
                 Timer173.Interval = CInt(mTextTime2.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -84,7 +84,7 @@ Partial Public Class CPlayer
                 Timer174.Interval = CInt(mTextTime3.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -111,7 +111,7 @@ Partial Public Class CPlayer
                 Timer175.Interval = CInt(mTextTime4.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -417,7 +417,7 @@ Partial Public Class CPlayer
                 Timer176.Interval = CInt(mTextTime5.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -444,7 +444,7 @@ Partial Public Class CPlayer
                 Timer177.Interval = CInt(mTextTime6.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -471,7 +471,7 @@ Partial Public Class CPlayer
                 Timer178.Interval = CInt(mTextTime7.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)
@@ -498,7 +498,7 @@ Partial Public Class CPlayer
                 Timer179.Interval = CInt(mTextTime8.Text) * 1000
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
-                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random 'You need more than 1 new random
+                Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
 
                 'Get random number
                 trnd1 = rnd11.Next(0, 900)

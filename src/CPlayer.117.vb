@@ -23,10 +23,10 @@ Partial Public Class CPlayer
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())
-                Dim xrB As New Random
-                Dim yrB As New Random
-                Dim xrC As New Random
-                Dim yrC As New Random
+                Dim xrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim xrC As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrC As New Random(Guid.NewGuid().GetHashCode())
 
                 ' Only xA and yA are drawn from. Repeated calls on one generator give successive
                 ' values, so the three xA draws are not forced to match.
@@ -65,10 +65,10 @@ Partial Public Class CPlayer
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())
-                Dim xrB As New Random
-                Dim yrB As New Random
-                Dim xrC As New Random
-                Dim yrC As New Random
+                Dim xrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim xrC As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrC As New Random(Guid.NewGuid().GetHashCode())
 
                 Dim selectxA As Integer = xA.Next(0, 900)
                 Dim selectyA As Integer = yA.Next(0, 900)
@@ -115,10 +115,10 @@ Partial Public Class CPlayer
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())
-                Dim xrB As New Random
-                Dim yrB As New Random
-                Dim xrC As New Random
-                Dim yrC As New Random
+                Dim xrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim xrC As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrC As New Random(Guid.NewGuid().GetHashCode())
 
                 Dim selectxA As Integer = xA.Next(0, 750)
                 Dim selectyA As Integer = yA.Next(0, 750)
@@ -151,10 +151,10 @@ Partial Public Class CPlayer
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())
-                Dim xrB As New Random
-                Dim yrB As New Random
-                Dim xrC As New Random
-                Dim yrC As New Random
+                Dim xrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrB As New Random(Guid.NewGuid().GetHashCode())
+                Dim xrC As New Random(Guid.NewGuid().GetHashCode())
+                Dim yrC As New Random(Guid.NewGuid().GetHashCode())
 
                 Dim selectxA As Integer = xA.Next(0, 900)
                 Dim selectyA As Integer = yA.Next(0, 900)

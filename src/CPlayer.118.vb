@@ -500,7 +500,7 @@ Partial Public Class CPlayer
                     ' designer interval.
                     If IsNumeric(PicListTime1.Text) Then Timer188.Interval = CInt(PicListTime1.Text) * 1000
                     ' Initialize the random-number generator.
-                    Dim r As New Random
+                    Dim r As New Random(Guid.NewGuid().GetHashCode())
                     Dim value As Integer
                     ' Random.Next excludes its upper bound, so a count label of 4 picks an index
                     ' from 0 to 3. The range comes from the count label, not from Items.Count, so

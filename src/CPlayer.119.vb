@@ -217,7 +217,7 @@ Partial Public Class CPlayer
                 If IsNumeric(MainPicTimmingTxt.Text) Then Timer196.Interval = CInt(MainPicTimmingTxt.Text) * 1000
                 Dim randomnumber As Integer
                 Dim objrandomnumber As System.Random
-                objrandomnumber = New System.Random
+                objrandomnumber = New System.Random(Guid.NewGuid().GetHashCode())
                 ' The label text is the exclusive upper bound, so it must equal the item count.
                 ' With 5 entries Next(0, 5) yields 0 to 4. If the label is stale and larger than
                 ' the count, the index is out of range, and the Catch goes back to entry 0 and

@@ -591,7 +591,7 @@ Partial Public Class CPlayer
                     ' effect from the next tick; "7" gives 7000 ms. CInt rounds fractions, and a
                     ' result of zero or less throws when assigned to Interval.
                     If IsNumeric(PicListTime2.Text) Then Timer189.Interval = CInt(PicListTime2.Text) * 1000
-                    Dim Random As New System.Random()
+                    Dim Random As New System.Random(Guid.NewGuid().GetHashCode())
                     ' The upper bound is exclusive, so a count of "5" picks an index from 0 to 4,
                     ' and the same picture can come up on consecutive ticks. A count above
                     ' Items.Count can pick a missing index and throw into the Catch.
@@ -642,7 +642,7 @@ Partial Public Class CPlayer
             If PicChngeSel3.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     If IsNumeric(PicListTime3.Text) Then Timer190.Interval = CInt(PicListTime3.Text) * 1000
-                    Dim Random As New System.Random()
+                    Dim Random As New System.Random(Guid.NewGuid().GetHashCode())
                     stp = Random.Next(0, PiclistboxLbQty3.Text)
                     PictureListBox3.SelectedIndex = stp
                     TimesMoved3.Text = TimesMoved3.Text + 1
@@ -680,7 +680,7 @@ Partial Public Class CPlayer
             If PicChngeSel4.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     If IsNumeric(PicListTime4.Text) Then Timer191.Interval = CInt(PicListTime4.Text) * 1000
-                    Dim Random As New System.Random()
+                    Dim Random As New System.Random(Guid.NewGuid().GetHashCode())
                     ' The bound is exclusive, so indexes run from 0 to the count minus 1. A count
                     ' above the list size can throw into the Catch.
                     stp = Random.Next(0, PiclistboxLbQty4.Text)
@@ -716,7 +716,7 @@ Partial Public Class CPlayer
             If PicChngeSel5.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     If IsNumeric(PicListTime5.Text) Then Timer192.Interval = CInt(PicListTime5.Text) * 1000
-                    Dim Random As New System.Random()
+                    Dim Random As New System.Random(Guid.NewGuid().GetHashCode())
                     stp = Random.Next(0, PiclistboxLbQty5.Text)
                     PictureListBox5.SelectedIndex = stp
                     ' TimesMoved5 must hold a number, or the tick fails after the picture has

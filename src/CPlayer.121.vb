@@ -22,7 +22,7 @@ Partial Public Class CPlayer
                     ' text keeps the last interval; zero throws and lands in the Catch block.
                     If IsNumeric(PicListTime6.Text) Then Timer193.Interval = CInt(PicListTime6.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv6 As New Random()
+                    Dim nv6 As New Random(Guid.NewGuid().GetHashCode())
                     ' Next's upper bound is exclusive, so with a stored count of 4 the pick is 0
                     ' to 3. The count box is refreshed only in the Catch block, so items added
                     ' since then are not picked until a reset.
@@ -72,7 +72,7 @@ Partial Public Class CPlayer
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     If IsNumeric(PicListTime7.Text) Then Timer194.Interval = CInt(PicListTime7.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv6 As New Random()
+                    Dim nv6 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv6.Next(0, PiclistboxLbQty7.Text)
                     PictureListBox7.SelectedIndex = List4UpDwn
                     TimesMoved7.Text = TimesMoved7.Text + 1
@@ -110,7 +110,7 @@ Partial Public Class CPlayer
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     If IsNumeric(PicListTime8.Text) Then Timer195.Interval = CInt(PicListTime8.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv6 As New Random()
+                    Dim nv6 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv6.Next(0, PiclistboxLbQty8.Text)
                     PictureListBox8.SelectedIndex = List4UpDwn
                     TimesMoved8.Text = TimesMoved8.Text + 1
@@ -151,7 +151,7 @@ Partial Public Class CPlayer
             Else
                 PiclistboxLbQty9.Text = PictureListBox9.Items.Count
                 Dim List4UpDwn As Integer 'Random Number  
-                Dim nv As New Random()
+                Dim nv As New Random(Guid.NewGuid().GetHashCode())
                 List4UpDwn = nv.Next(0, PiclistboxLbQty9.Text)
                 PictureListBox9.SelectedIndex = List4UpDwn
 
@@ -196,7 +196,7 @@ Partial Public Class CPlayer
                     ' while the window is at its faintest.
                     If IsNumeric(PicListTime10.Text) Then Timer198.Interval = CInt(PicListTime10.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv8 As New Random()
+                    Dim nv8 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv8.Next(0, PiclistboxLbQty10.Text)
                     PictureListBox10.SelectedIndex = List4UpDwn
 
@@ -267,7 +267,7 @@ Partial Public Class CPlayer
                     End If
                     If IsNumeric(PicListTime11.Text) Then Timer199.Interval = CInt(PicListTime11.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv9 As New Random()
+                    Dim nv9 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv9.Next(0, PiclistboxLbQty11.Text)
                     PictureListBox11.SelectedIndex = List4UpDwn
 
@@ -335,7 +335,7 @@ Partial Public Class CPlayer
                     End If
                     If IsNumeric(PicListTime12.Text) Then Timer200.Interval = CInt(PicListTime12.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv10 As New Random()
+                    Dim nv10 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv10.Next(0, PiclistboxLbQty12.Text)
                     PictureListBox12.SelectedIndex = List4UpDwn
 
@@ -403,7 +403,7 @@ Partial Public Class CPlayer
                     End If
                     If IsNumeric(PicListTime13.Text) Then Timer201.Interval = CInt(PicListTime13.Text) * 1000
                     Dim List4UpDwn As Integer 'Random Number  
-                    Dim nv11 As New Random()
+                    Dim nv11 As New Random(Guid.NewGuid().GetHashCode())
                     List4UpDwn = nv11.Next(0, PiclistboxLbQty13.Text)
                     PictureListBox13.SelectedIndex = List4UpDwn
 
@@ -479,7 +479,7 @@ Partial Public Class CPlayer
 
                 PiclistboxLbQty14.Text = PictureListBox14.Items.Count
                 Dim List3 As Integer 'Random Number  
-                Dim nv6 As New Random()
+                Dim nv6 As New Random(Guid.NewGuid().GetHashCode())
                 List3 = nv6.Next(0, PiclistboxLbQty14.Text)
                 If PictureListBox14.Items.Count >= 2 Then
                     PictureListBox14.SelectedIndex = List3
@@ -523,7 +523,7 @@ Partial Public Class CPlayer
 
                 PiclistboxLbQty15.Text = PictureListBox15.Items.Count
                 Dim List4 As Integer 'Random Number  
-                Dim nv7 As New Random()
+                Dim nv7 As New Random(Guid.NewGuid().GetHashCode())
                 List4 = nv7.Next(0, PiclistboxLbQty15.Text)
                 If PictureListBox15.Items.Count >= 0 Then
                     PictureListBox15.SelectedIndex = List4
@@ -571,7 +571,7 @@ Partial Public Class CPlayer
 
                 PiclistboxLbQty16.Text = PictureListBox16.Items.Count
                 Dim List5 As Integer 'Random Number  
-                Dim nv8 As New Random()
+                Dim nv8 As New Random(Guid.NewGuid().GetHashCode())
                 List5 = nv8.Next(0, PiclistboxLbQty16.Text)
                 If PictureListBox16.Items.Count >= 0 Then
                     PictureListBox16.SelectedIndex = List5

@@ -568,12 +568,12 @@ Partial Public Class CPlayer
                     ' one.
                     Timer205.Interval = CInt(TextTimingox1.Text) * 1000
                     Dim randomvalue As Integer
-                    Dim r As System.Random = New System.Random()
+                    Dim r As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     ' Next(0, n) returns 0 to n-1, so a count of 4 picks index 0, 1, 2 or 3. The
                     ' bound comes from TextQtyBox1, not from the list, so it has to match
                     ' TextListBox1.Items.Count. A larger count can pick an index past the end,
                     ' which throws into the Catch below. A new Random is created on each tick and
-                    ' seeded from the clock.
+                    ' seeded from a Guid.
                     randomvalue = r.Next(0, CInt(TextQtyBox1.Text()))
                     TextListBox1.SelectedIndex = randomvalue
                 Else

@@ -67,7 +67,7 @@ Partial Public Class CPlayer
                       ' take effect one tick late. For example, "12" gives 12000 ms. Text that is
                       ' not a number throws here, and the last Catch stops the timer and says so.
                       Timer307.Interval = (CInt(widgtme1.Text) * 1000)
-                      Dim RandomClass As New Random
+                      Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                       Dim RandomNumber As Integer
                       ' Random.Next excludes its upper bound, so a count of 5 yields an index from
                       ' 0 to 4. WidgCount1 holds text and is converted implicitly, so it must
@@ -124,7 +124,7 @@ Partial Public Class CPlayer
               If WidgSelect2.CheckState = CheckState.Checked Then
                   If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                       Timer308.Interval = (CInt(widgtme2.Text) * 1000)
-                      Dim RandomClass As New Random
+                      Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                       Dim RandomNumber As Integer
                       RandomNumber = RandomClass.Next(0, WidgCount2.Text)
                       WidgListBox2.SelectedIndex = RandomNumber
@@ -164,7 +164,7 @@ Partial Public Class CPlayer
             If WidgSelect3.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer309.Interval = (CInt(widgtme3.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount3.Text)
                     WidgListBox3.SelectedIndex = RandomNumber
@@ -204,7 +204,7 @@ Partial Public Class CPlayer
             If WidgSelect4.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer310.Interval = (CInt(widgtme4.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount4.Text)
                     WidgListBox4.SelectedIndex = RandomNumber
@@ -243,7 +243,7 @@ Partial Public Class CPlayer
             If WidgSelect5.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer311.Interval = (CInt(widgtme5.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount5.Text)
                     WidgListBox5.SelectedIndex = RandomNumber
@@ -283,7 +283,7 @@ Partial Public Class CPlayer
             If WidgSelect6.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer312.Interval = (CInt(widgtme6.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount6.Text)
                     WidgListBox6.SelectedIndex = RandomNumber
@@ -322,7 +322,7 @@ Partial Public Class CPlayer
             If WidgSelect7.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer313.Interval = (CInt(widgtme7.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount7.Text)
                     WidgListBox7.SelectedIndex = RandomNumber
@@ -363,7 +363,7 @@ Partial Public Class CPlayer
             If WidgSelect8.CheckState = CheckState.Checked Then
                 If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                     Timer314.Interval = (CInt(widgtme8.Text) * 1000)
-                    Dim RandomClass As New Random
+                    Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                     Dim RandomNumber As Integer
                     RandomNumber = RandomClass.Next(0, WidgCount8.Text)
                     WidgListBox8.SelectedIndex = RandomNumber

@@ -93,7 +93,7 @@ Partial Public Class CPlayer
             If MainPicRandomChk.CheckState = CheckState.Checked Then
                 Timer365.Interval = CInt(MainPicTimmingTxt.Text) * 1000
                 Dim Randomnum2 As Integer
-                Dim rnd2 As New Random
+                Dim rnd2 As New Random(Guid.NewGuid().GetHashCode())
                 ' The upper bound of Next is exclusive, so a quantity equal to the item count
                 ' gives indexes 0 to Count - 1. A stale, larger quantity can give an index past
                 ' the end, which goes to the Catch.

@@ -335,12 +335,12 @@ Partial Public Class CPlayer
                 Next
                 ' Ticks come 7000 ms apart from here on, whatever interval the timer started with.
                 Me.Timer372.Interval = 7000
-                Dim PlacX As New Random
-                Dim PlacY As New Random
-                Dim PlacX1 As New Random
-                Dim PlacY1 As New Random
-                Dim PlacX2 As New Random
-                Dim PlacY2 As New Random
+                Dim PlacX As New Random(Guid.NewGuid().GetHashCode())
+                Dim PlacY As New Random(Guid.NewGuid().GetHashCode())
+                Dim PlacX1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim PlacY1 As New Random(Guid.NewGuid().GetHashCode())
+                Dim PlacX2 As New Random(Guid.NewGuid().GetHashCode())
+                Dim PlacY2 As New Random(Guid.NewGuid().GetHashCode())
                 mousex = PlacX.Next(0, 900)
                 mousey = PlacY.Next(0, 900)
                 xlo = PlacX.Next(0, 900)

@@ -724,9 +724,9 @@ Partial Public Class CPlayer
             End If
             If RandmMPSelChk.CheckState = CheckState.Checked Then
                 Dim selrandmp As Integer
-                ' A new Random is created per error and seeded from the clock, so two errors
-                ' inside one clock tick can give the same pick.
-                Dim getrand As New Random
+                ' A new Random is created per error and seeded from a Guid, so two errors close
+                ' together pick independently.
+                Dim getrand As New Random(Guid.NewGuid().GetHashCode())
                 ' The upper bound is exclusive: with MainListBoxQty "5" the pick is 0 to 4. It can
                 ' pick the track that just failed. With "0", Next returns 0, and selecting index 0
                 ' in an empty list throws; the empty Catch absorbs that.
@@ -770,7 +770,7 @@ Partial Public Class CPlayer
             End If
             If RandmMPSelChk.CheckState = CheckState.Checked Then
                 Dim selrandmp As Integer
-                Dim getrand As New Random
+                Dim getrand As New Random(Guid.NewGuid().GetHashCode())
                 selrandmp = getrand.Next(0, MainListBoxQty.Text)
                 MainListBox1.SelectedIndex = selrandmp
                 MainMediaPlayer.settings.volume = MainTrackBar.Value

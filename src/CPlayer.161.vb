@@ -22,12 +22,12 @@ Partial Public Class CPlayer
 
             ' Only rand and rand2 are drawn from below. The other four instances are created but
             ' never read.
-            Dim rand As New Random()
-            Dim rand2 As New Random()
-            Dim rand3 As New Random()
-            Dim rand4 As New Random()
-            Dim rand5 As New Random()
-            Dim rand6 As New Random()
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand4 As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand5 As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand6 As New Random(Guid.NewGuid().GetHashCode())
 
             ' Next(0, 900) returns 0 to 899, because the upper bound is exclusive.
             a = rand.Next(0, 900)      'random puntos

@@ -87,9 +87,9 @@ Partial Public Class CPlayer
                     Dim Indexs As Integer = MainListBox1.SelectedIndex
                     If RandmMPSelChk.CheckState = CheckState.Checked Then
                         Dim randomValue As Integer
-                        ' A new Random is seeded from the clock each time, so two double-clicks
-                        ' very close together can pick the same index.
-                        Dim random As New Random()
+                        ' A new Random is seeded from a Guid each time, so double-clicks close
+                        ' together pick independently.
+                        Dim random As New Random(Guid.NewGuid().GetHashCode())
                         ' The upper bound is exclusive, so the pick is 0 to n-1. A quantity of "5"
                         ' gives 0..4. If the quantity exceeds the real item count, the assignment
                         ' below throws.

@@ -65,7 +65,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub LinksStartPosition()
         Try
-            Dim rand1 As New System.Random
+            Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
             PlayerControl.PiclistboxLbQty1.Text = PlayerControl.SenderListBox.Items.Count
             PlayerControl.PiclistboxLbQtyA.Text = PlayerControl.SenderGroupBoxA.Items.Count
             PlayerControl.PiclistboxLbQtyb.Text = PlayerControl.SenderGroupBoxb.Items.Count

@@ -186,7 +186,7 @@ Partial Public Class CPlayer
   ''' </summary>
   Public Sub crlocations()
     Try
-      Dim rnd As New Random
+      Dim rnd As New Random(Guid.NewGuid().GetHashCode())
       ' Random.Next excludes its upper bound, so this yields 1 to 7. The Integer is stored as "1"
       ' to "7", and the branches compare that text.
       My.Forms.Menu.rlab1.Text = rnd.Next(1, 8)

@@ -27,7 +27,7 @@ Partial Public Class CPlayer
                     ' integer.
                     TCount.Text = FormatNumber(CStr(ChordsDJList1.Items.Count), 0)
                     Dim actualpos As Integer = ChordsDJList1.SelectedIndex
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta1 As Integer
                     RanHasta1 = ChordsDJList1.Items.Count
                     Dim cadena As String
@@ -96,7 +96,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList2.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList2.Items.Count
                     Dim cadena As String
 
@@ -155,7 +155,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList3.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList3.Items.Count
                     Dim cadena As String
 
@@ -206,7 +206,7 @@ Partial Public Class CPlayer
 
 
                     Dim actualpos As Integer = ChordsDJList4.SelectedIndex
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList4.Items.Count
                     Dim cadena As String
 
@@ -258,7 +258,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList5.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList5.Items.Count
                     Dim cadena As String
 
@@ -310,7 +310,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList6.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList6.Items.Count
                     Dim cadena As String
                     cadena = rnd.Next(1, CInt(RanHasta) + 1)
@@ -362,7 +362,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList7.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList7.Items.Count
                     Dim cadena As String
 
@@ -416,7 +416,7 @@ Partial Public Class CPlayer
 
                     Dim actualpos As Integer = ChordsDJList8.SelectedIndex
 
-                    Dim rnd As System.Random = New System.Random()
+                    Dim rnd As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     Dim RanHasta As Integer = ChordsDJList8.Items.Count
                     Dim cadena As String
 

@@ -297,9 +297,8 @@ Partial Public Class CPlayer
 Sel0:
                         Try
                             selectedIndex = Me.ChordsDJList1.SelectedIndex
-                            ' The generator is created anew on every call and is seeded from the
-                            ' system clock.
-                            Dim rand As New Random()
+                            ' The generator is created anew on every call and is seeded from a Guid.
+                            Dim rand As New Random(Guid.NewGuid().GetHashCode())
                             Dim total2 As Integer = Me.ChordsDJList1.Items.Count
                             Dim total1 As String = total2
 

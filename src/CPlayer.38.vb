@@ -78,7 +78,7 @@ Partial Public Class CPlayer
                     Else
                         Try
                             N = ChordsDJList2.SelectedIndex
-                            Dim r = New Random
+                            Dim r = New Random(Guid.NewGuid().GetHashCode())
                             Dim first As Integer = ChordsDJList2.Items.Count
                             ' The upper bound of Next is exclusive. With 5 items this returns 1 to
                             ' 5, and subtracting one below gives an index from 0 to 4.
@@ -223,7 +223,7 @@ Partial Public Class CPlayer
                     Else
                         Try
                             N = ChordsDJList3.SelectedIndex
-                            Dim r = New Random
+                            Dim r = New Random(Guid.NewGuid().GetHashCode())
                             Dim first As Integer = ChordsDJList3.Items.Count
                             ' With 3 items this returns 1 to 3, which maps to index 0 to 2.
                             randomnum.Text = r.Next(1, first + 1)
@@ -354,7 +354,7 @@ Partial Public Class CPlayer
                     Else
                         Try
                             N = ChordsDJList4.SelectedIndex
-                            Dim r = New Random
+                            Dim r = New Random(Guid.NewGuid().GetHashCode())
                             Dim first As Integer = ChordsDJList4.Items.Count
                             ' The upper bound is exclusive: a count of 4 gives 1 to 4, which maps
                             ' to index 0 to 3.
@@ -486,7 +486,7 @@ Partial Public Class CPlayer
                     Else
                         Try
                             N = ChordsDJList5.SelectedIndex
-                            Dim r = New Random
+                            Dim r = New Random(Guid.NewGuid().GetHashCode())
                             Dim first As Integer = ChordsDJList5.Items.Count
                             ' The upper bound is exclusive: a count of 6 gives 1 to 6, which maps
                             ' to index 0 to 5.

@@ -107,7 +107,7 @@ Partial Public Class CPlayer
 
 
                                 indextocct = ChordsDJList6.SelectedIndex
-                                Dim rd As New Random
+                                Dim rd As New Random(Guid.NewGuid().GetHashCode())
 
 
                                 Dim ind As String = ChordsDJList6.Items.Count
@@ -323,7 +323,7 @@ Partial Public Class CPlayer
 
 
                                 indextocct = ChordsDJList7.SelectedIndex
-                                Dim rd As New Random
+                                Dim rd As New Random(Guid.NewGuid().GetHashCode())
 
 
                                 Dim ind As String = ChordsDJList7.Items.Count
@@ -519,7 +519,7 @@ Partial Public Class CPlayer
 
 
                                 indextocct = ChordsDJList8.SelectedIndex
-                                Dim rd As New Random
+                                Dim rd As New Random(Guid.NewGuid().GetHashCode())
 
 
                                 Dim ind As String = ChordsDJList8.Items.Count

@@ -91,7 +91,7 @@ Partial Public Class CPlayer
                             ' The other decks show the raw count.
                             TCount.Text = FormatNumber(ChordsDJList1.Items.Count, 0)
                             ind = ChordsDJList1.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList1.Items.Count
                             ' Next(1, mx + 1) gives 1 to mx, and the line below subtracts 1 for a
@@ -176,7 +176,7 @@ Partial Public Class CPlayer
                         Try
                             TCount2.Text = ChordsDJList2.Items.Count
                             ind = ChordsDJList2.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList2.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -240,7 +240,7 @@ Partial Public Class CPlayer
                         Try
                             TCount3.Text = ChordsDJList3.Items.Count
                             ind = ChordsDJList3.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList3.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -303,7 +303,7 @@ Partial Public Class CPlayer
                         Try
                             TCount4.Text = ChordsDJList4.Items.Count
                             ind = ChordsDJList4.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList4.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -365,7 +365,7 @@ Partial Public Class CPlayer
                         Try
                             TCount5.Text = ChordsDJList5.Items.Count
                             ind = ChordsDJList5.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList5.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -427,7 +427,7 @@ Partial Public Class CPlayer
                         Try
                             TCount6.Text = ChordsDJList6.Items.Count
                             ind = ChordsDJList6.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList6.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -488,7 +488,7 @@ Partial Public Class CPlayer
                         Try
                             TCount7.Text = ChordsDJList7.Items.Count
                             ind = ChordsDJList7.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList7.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)
@@ -555,7 +555,7 @@ Partial Public Class CPlayer
                         Try
                             TCount8.Text = ChordsDJList8.Items.Count
                             ind = ChordsDJList8.SelectedIndex
-                            Dim rand2 As New Random
+                            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
                             Dim mx As Integer
                             mx = ChordsDJList8.Items.Count
                             randomnum2.Text = rand2.Next(1, mx + 1)

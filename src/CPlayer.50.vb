@@ -289,7 +289,7 @@ Partial Public Class CPlayer
                     RndNum = ChordsDJList1.SelectedIndex
 
 
-                    Dim ButNum3VariantA As New System.Random
+                    Dim ButNum3VariantA As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim ButNum3VariantB As Integer = ChordsDJList1.Items.Count
                     Me.randomnum.Text = ButNum3VariantA.Next(1, ButNum3VariantB + 1)
 

@@ -204,7 +204,7 @@ Partial Public Class CPlayer
                 ' with 5 lines it picks 0 to 4.
                 If Scan.TransferPiclistboxLbQty.Text > 0 Then
 
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(Scan.TransferPiclistboxLbQty.Text))
                     Scan.TransferGroupBox.SelectedIndex = mynumber1
                 Else
@@ -212,140 +212,140 @@ Partial Public Class CPlayer
 
                 End If
                 If PlayerControl.PiclistboxLbQty1.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQty1.Text))
                     PlayerControl.SenderListBox.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderListBox.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyA.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyA.Text))
                     PlayerControl.SenderGroupBoxA.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxA.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyb.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyb.Text))
                     PlayerControl.SenderGroupBoxb.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxb.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyc.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyc.Text))
                     PlayerControl.SenderGroupBoxc.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxc.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyd.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyd.Text))
                     PlayerControl.SenderGroupBoxd.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxd.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtye.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtye.Text))
                     PlayerControl.SenderGroupBoxE.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxE.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyf.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyf.Text))
                     PlayerControl.SenderGroupBoxF.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxF.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyg.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyg.Text))
                     PlayerControl.SenderGroupBoxG.SelectedIndex = mynumber1
                 Else
                     PlayerControl.SenderGroupBoxG.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyh.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyh.Text))
                     PlayerControl.SenderGroupBoxH.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxH.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyi.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyi.Text))
                     PlayerControl.SenderGroupBoxi.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxi.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyj.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
                     PlayerControl.SenderGroupBoxj.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxj.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyk.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
                     PlayerControl.SenderGroupBoxk.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxk.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyl.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
                     PlayerControl.SenderGroupBoxl.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxl.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtym.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
                     PlayerControl.SenderGroupBoxm.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxm.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyn.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
                     PlayerControl.SenderGroupBoxn.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxn.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyo.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
                     PlayerControl.SenderGroupBoxo.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxo.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyp.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
                     PlayerControl.SenderGroupBoxp.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxp.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyq.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
                     PlayerControl.SenderGroupBoxq.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxq.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtyr.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
                     PlayerControl.SenderGroupBoxr.SelectedIndex = mynumber2
                 Else
                     PlayerControl.SenderGroupBoxr.SelectedIndex = 0
                 End If
                 If PlayerControl.PiclistboxLbQtys.Text > 0 Then
-                    Dim rand1 As New System.Random
+                    Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber3 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
                     PlayerControl.SenderGroupBoxs.SelectedIndex = mynumber3
                 Else

@@ -55,7 +55,7 @@ Partial Public Class CPlayer
                     Dim i As Integer
                     i = ChordsDJList1.SelectedIndex
                     i = ChordsDJList1.SelectedIndex
-                    Dim r As New Random
+                    Dim r As New Random(Guid.NewGuid().GetHashCode())
                     Dim length As Integer = ChordsDJList1.Items.Count
                     ' The upper bound of Next is exclusive, so the pick runs from 1 to Count,
                     ' and subtracting 1 below gives a valid index. With 5 items the pick is
@@ -148,7 +148,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList2.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList2.Items.Count
                                 ' This is the same 1-to-Count pick as player 1. An empty list
                                 ' cannot reach here, because it has no selection and takes the
@@ -229,7 +229,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList3.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList3.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList3.SelectedIndex = CInt(randomnum.Text) - 1
@@ -301,7 +301,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList4.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList4.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList4.SelectedIndex = CInt(randomnum.Text) - 1
@@ -371,7 +371,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList5.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList5.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList5.SelectedIndex = CInt(randomnum.Text) - 1
@@ -440,7 +440,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList6.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList6.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList6.SelectedIndex = CInt(randomnum.Text) - 1
@@ -509,7 +509,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList7.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList7.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList7.SelectedIndex = CInt(randomnum.Text) - 1
@@ -580,7 +580,7 @@ Partial Public Class CPlayer
                         Else
                             Try
                                 i = ChordsDJList8.SelectedIndex
-                                Dim r As New Random
+                                Dim r As New Random(Guid.NewGuid().GetHashCode())
                                 Dim length As Integer = ChordsDJList8.Items.Count
                                 randomnum.Text = r.Next(1, length + 1)
                                 ChordsDJList8.SelectedIndex = CInt(randomnum.Text) - 1

@@ -509,7 +509,7 @@ Partial Public Class CPlayer
                 ' The label text is converted to a number implicitly. If it is not numeric, this
                 ' throws and the tick ends without doing anything.
                 trackPlayer1Played.Text = trackPlayer1Notplay.Text - 1
-                Dim rand1 As New Random
+                Dim rand1 As New Random(Guid.NewGuid().GetHashCode())
                 Dim removeitemLoop As Integer = ChordsDJList1.Items.Count()
                 ' The upper bound of Random.Next is exclusive, so this picks 1 to Count. For
                 ' example, 10 items give 1 to 10, which is index 0 to 9.

@@ -106,7 +106,7 @@ Partial Public Class CPlayer
                 ' Both labels hold text that is converted implicitly, so non-numeric text throws
                 ' here, before any track is chosen or loaded.
                 trackPlayer2Played.Text = trackPlayer2Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 ' With an empty list Count is 0 and Next(1, 0) throws ArgumentOutOfRangeException.
                 ' With one item Next(1, 1) returns 1.
                 Dim high As Integer = ChordsDJList2.Items.Count
@@ -149,7 +149,7 @@ Partial Public Class CPlayer
             If cmplayer3.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 trackPlayer3.Text = ChordsDJList3.Items.Count
                 trackPlayer3Played.Text = trackPlayer3Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList3.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num
@@ -179,7 +179,7 @@ Partial Public Class CPlayer
             If cmplayer4.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 trackPlayer4.Text = ChordsDJList4.Items.Count
                 trackPlayer4Played.Text = trackPlayer4Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList4.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num
@@ -211,7 +211,7 @@ Partial Public Class CPlayer
                 ' Decks 5 to 8 decrement the not-played label in place, while decks 2 to 4 write
                 ' the result into the played label.
                 trackPlayer5Notplay.Text = trackPlayer5Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList5.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num
@@ -241,7 +241,7 @@ Partial Public Class CPlayer
             If cmplayer6.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 trackPlayer6.Text = ChordsDJList6.Items.Count
                 trackPlayer6Notplay.Text = trackPlayer6Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList6.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num
@@ -271,7 +271,7 @@ Partial Public Class CPlayer
             If cmplayer7.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 trackPlayer7.Text = ChordsDJList7.Items.Count
                 trackPlayer7Notplay.Text = trackPlayer7Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList7.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num
@@ -301,7 +301,7 @@ Partial Public Class CPlayer
             If cmplayer8.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 trackPlayer8.Text = ChordsDJList8.Items.Count
                 trackPlayer8Notplay.Text = trackPlayer8Notplay.Text - 1
-                Dim generator As New Random
+                Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList8.Items.Count
                 Dim num As Integer = generator.Next(1, high)
                 randomnum.Text = num

@@ -216,7 +216,7 @@ Partial Public Class CPlayer
 
                 If PlayInRndmMode.CheckState = CheckState.Checked Then
                     Dim i As Integer
-                    Dim rnd As Random = New Random()
+                    Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
                     ' Random.Next never returns its upper bound, so if SelQty1 shows 5 this picks
                     ' an index from 0 to 4. SelQty1.Text is converted to a number here, so it must
                     ' hold the item count written by the drop handler.
@@ -249,7 +249,7 @@ Partial Public Class CPlayer
 
         If PlayInRndmMode.CheckState = CheckState.Checked Then
             Dim i As Integer
-            Dim rnd As Random = New Random()
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             i = rnd.Next(0, SelQty1.Text)
             CreateListBox1.SelectedIndex = i
             Timer110.Start()
@@ -333,7 +333,7 @@ Partial Public Class CPlayer
             ' List 2 always loads the URL on PLAYLISTCOLOR's player, with no pop-out check.
             If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
-                Dim rnd As Random = New Random()
+                Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
                 ' The index is picked from 0 to SelQty2 minus 1, as for list 1.
                 i = rnd.Next(0, SelQty2.Text)
                 CreateListBox2.SelectedIndex = i
@@ -404,7 +404,7 @@ Partial Public Class CPlayer
         ' List 3 plays on CreatePic11's player and drives Timer112 and Timer120.
         If PlayInRndmMode.CheckState = CheckState.Checked Then
             Dim i As Integer
-            Dim rnd As Random = New Random()
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             i = rnd.Next(0, SelQty3.Text)
             CreateListBox3.SelectedIndex = i
             CreatePic11.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar3.Value
@@ -473,7 +473,7 @@ Partial Public Class CPlayer
         ' List 4 plays on CreatePic12's player and drives Timer113 and Timer121.
         If PlayInRndmMode.CheckState = CheckState.Checked Then
             Dim i As Integer
-            Dim rnd As Random = New Random()
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             i = rnd.Next(0, SelQty4.Text)
             CreateListBox4.SelectedIndex = i
             CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value
@@ -542,7 +542,7 @@ Partial Public Class CPlayer
         ' List 5 plays on CreatePic13's player and drives Timer114 and Timer122.
         If PlayInRndmMode.CheckState = CheckState.Checked Then
             Dim i As Integer
-            Dim rnd As Random = New Random()
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             i = rnd.Next(0, SelQty5.Text)
             CreateListBox5.SelectedIndex = i
             CreatePic13.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar5.Value

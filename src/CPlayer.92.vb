@@ -35,7 +35,7 @@ Partial Public Class CPlayer
             If PlayInRndmMode.CheckState = CheckState.Checked Then
 
                 Dim Num As Integer
-                Dim rdm6 As New Random
+                Dim rdm6 As New Random(Guid.NewGuid().GetHashCode())
                 ' Random.Next excludes its upper bound, so with SelQty6 at "5" the pick is 0 to 4.
                 ' SelQty6 must hold this list's item count for every entry to be reachable.
                 Num = rdm6.Next(0, CInt(SelQty6.Text))
@@ -153,7 +153,7 @@ Partial Public Class CPlayer
             If PlayInRndmMode.CheckState = CheckState.Checked Then
 
                 Dim Num As Integer
-                Dim rdm7 As New Random
+                Dim rdm7 As New Random(Guid.NewGuid().GetHashCode())
                 ' The upper bound comes from SelQty7, so it must match this list's item count.
                 Num = rdm7.Next(0, CInt(SelQty7.Text))
 
@@ -254,7 +254,7 @@ Partial Public Class CPlayer
             If PlayInRndmMode.CheckState = CheckState.Checked Then
 
                 Dim Num As Integer
-                Dim rdm8 As New Random
+                Dim rdm8 As New Random(Guid.NewGuid().GetHashCode())
                 Num = rdm8.Next(0, CInt(SelQty8.Text))
 
                 CreateListBox8.SelectedIndex = Num

@@ -45,14 +45,14 @@ Partial Public Class CPlayer
             Dim x3 As Integer
             Dim y3 As Integer
 
-            Dim generator1 As System.Random = New System.Random()
-            Dim generator2 As System.Random = New System.Random()
+            Dim generator1 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim generator2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
-            Dim generator3 As System.Random = New System.Random()
-            Dim generator4 As System.Random = New System.Random()
+            Dim generator3 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim generator4 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
-            Dim generator5 As System.Random = New System.Random()
-            Dim generator6 As System.Random = New System.Random()
+            Dim generator5 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim generator6 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
             ' Next(0, 900) returns 0 to 899 because the upper bound is exclusive. The x values
             ' come from generator1 and the y values from generator2.

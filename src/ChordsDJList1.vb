@@ -68,13 +68,13 @@ Public Class ChordsDJList1
             Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
 
 
-            Dim jj1 As System.Random = New System.Random()
-            Dim jj2 As System.Random = New System.Random()
-            Dim jj3 As System.Random = New System.Random()
-            Dim jj4 As System.Random = New System.Random()
+            Dim jj1 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim jj2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim jj3 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim jj4 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
-            Dim jj5 As System.Random = New System.Random()
-            Dim jj6 As System.Random = New System.Random()
+            Dim jj5 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim jj6 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
             Dim XOffset As Integer
             Dim YOffset As Integer

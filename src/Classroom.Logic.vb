@@ -72,7 +72,7 @@ Partial Public Class CPlayer
                     ' uses the interval the timer already had.
                     Timer206.Interval = CInt(TextTimingox2.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     ' Next excludes its upper bound, so a count of 4 picks 0 to 3. The count comes
                     ' from TextQtyBox2, not from the list itself, so a count larger than the list
                     ' can pick an index that throws.
@@ -119,7 +119,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer207.Interval = CInt(TextTimingox3.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox3.Text)
                     TextListBox3.SelectedIndex = r
                 Else
@@ -152,7 +152,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer208.Interval = CInt(TextTimingox4.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox4.Text)
                     TextListBox4.SelectedIndex = r
                 Else
@@ -185,7 +185,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer209.Interval = CInt(TextTimingox5.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox5.Text)
                     TextListBox5.SelectedIndex = r
                 Else
@@ -218,7 +218,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer210.Interval = CInt(TextTimingox6.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox6.Text)
                     TextListBox6.SelectedIndex = r
                 Else
@@ -251,7 +251,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer211.Interval = CInt(TextTimingox7.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox7.Text)
                     TextListBox7.SelectedIndex = r
                 Else
@@ -284,7 +284,7 @@ Partial Public Class CPlayer
                 If TextRandomChk1.CheckState = 1 Then
                     Timer212.Interval = CInt(TextTimingox8.Text) * 1000
                     Dim r As Integer
-                    Dim rng As New Random
+                    Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     r = rng.Next(0, TextQtyBox8.Text)
                     TextListBox8.SelectedIndex = r
                 Else

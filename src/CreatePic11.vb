@@ -270,12 +270,12 @@ Public Class CreatePic11
             ' Timer.Interval. Either way the whole tick is skipped, because this line runs first.
             Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
 
-            Dim moveR As New Random()
-            Dim moveR2 As New Random()
-            Dim moveR3 As New Random()
-            Dim moveR4 As New Random()
-            Dim moveR5 As New Random()
-            Dim moveR6 As New Random()
+            Dim moveR As New Random(Guid.NewGuid().GetHashCode())
+            Dim moveR2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim moveR3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim moveR4 As New Random(Guid.NewGuid().GetHashCode())
+            Dim moveR5 As New Random(Guid.NewGuid().GetHashCode())
+            Dim moveR6 As New Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 ' Next excludes its upper bound, so this position lies at x 0–449 and y 0–1023 in
@@ -286,14 +286,14 @@ Public Class CreatePic11
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim moveW As New Random()
+                Dim moveW As New Random(Guid.NewGuid().GetHashCode())
                 Dim w As Integer = moveW.Next(0, 1024)
                 ' The width is drawn from 0 to 1023.
                 Me.Width = w
             End If
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim moveH As New Random()
+                Dim moveH As New Random(Guid.NewGuid().GetHashCode())
                 Dim h As Integer = moveH.Next(0, 1024)
                 Me.Height = h
             End If

@@ -86,7 +86,7 @@ Partial Public Class CreatePic12
                     If CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim dd As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         dd = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim r As New Random()
+                        Dim r As New Random(Guid.NewGuid().GetHashCode())
                         Dim max As Integer = CInt(CStr(CPlayer.ChordsDJList1.Items.Count))
                         ' Next(1, max + 1) returns 1..max, and the next line subtracts 1. With 5
                         ' items this gives index 0..4. With no items it returns 1, which asks for
@@ -344,12 +344,12 @@ Partial Public Class CreatePic12
             ' tick's moves and leaves the interval as it was.
             Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
 
-            Dim random As Random = New Random()
-            Dim random1 As Random = New Random()
-            Dim sec As Random = New Random()
-            Dim sec1 As Random = New Random()
-            Dim rwid As Random = New Random()
-            Dim Rhei As Random = New Random()
+            Dim random As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim random1 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim sec As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim sec1 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rwid As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim Rhei As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim width2, height2 As Integer
             Dim xx, yy As Integer
             Dim screenLeft, screenTop As Integer
@@ -360,13 +360,13 @@ Partial Public Class CreatePic12
                 Me.Location = New Point(xx + screenLeft, yy + screenTop)
             End If
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim Wrel As Random = New Random()
+                Dim Wrel As Random = New Random(Guid.NewGuid().GetHashCode())
                 ' New width is 0..1023.
                 Dim wid As Integer = Wrel.Next(0, 1024)
                 Me.Width = wid
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim Hrel As Random = New Random()
+                Dim Hrel As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim Higt As Integer = Hrel.Next(0, 1024)
                 Me.Height = Higt 'Height of the form
             End If

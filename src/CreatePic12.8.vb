@@ -25,9 +25,8 @@ Partial Public Class CreatePic12
             ' comes 30 minutes after the one before.
             Timer6.Interval = 1800000
 
-            ' A new Random is created on each tick and seeded from the system tick count. Ticks 30
-            ' minutes apart therefore start from different seeds.
-            Dim rnd As New Random
+            ' A new Random is created on each tick and seeded from a Guid.
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             Dim num As Integer
             ' Random.Next excludes its upper bound, so Next(1, 30) gives num a value from 1
             ' through 29, each equally likely. A branch is reached only if its number is below the

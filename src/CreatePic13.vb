@@ -234,7 +234,7 @@ Public Class CreatePic13
                     Dim ind As Integer
                     ind = CPlayer.ChordsDJList1.SelectedIndex
                     ind = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim intRNG As New Random
+                    Dim intRNG As New Random(Guid.NewGuid().GetHashCode())
                     Dim TrackCount As Integer = CInt(CStr(CPlayer.ChordsDJList1.Items.Count))
                     ' Random.Next excludes its upper bound, so this gives 1..TrackCount.
                     ' Subtracting 1 gives a valid index. Example: 8 items give 1..8, which becomes
@@ -496,12 +496,12 @@ Public Class CreatePic13
             Dim nx As Integer
             Dim ny As Integer
 
-            Dim xr As New System.Random
-            Dim yr As New System.Random
-            Dim xl As New System.Random
-            Dim yl As New System.Random
-            Dim widthRnd As New System.Random
-            Dim heightRnd As New System.Random
+            Dim xr As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim yr As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim xl As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim yl As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim widthRnd As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim heightRnd As New System.Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
 
@@ -515,7 +515,7 @@ Public Class CreatePic13
 
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim wn1 As New System.Random
+                Dim wn1 As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim wn12 As Integer
                 wn12 = wn1.Next(0, 1024)
                 Me.Width = wn12
@@ -524,7 +524,7 @@ Public Class CreatePic13
 
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim hn1 As New System.Random
+                Dim hn1 As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim hN12 As Integer
                 hN12 = hn1.Next(0, 1024)
                 Me.Height = hN12
@@ -1587,7 +1587,7 @@ Public Class CreatePic13
                     cmplayer1.Visible = True
                 ElseIf PlayerControl.ListBox4.Items.Count > 0 Then
                     Dim varS As Integer
-                    Dim ranS As New Random
+                    Dim ranS As New Random(Guid.NewGuid().GetHashCode())
                     ' Next excludes its upper bound, so this is 0..Count-1.
                     varS = ranS.Next(0, PlayerControl.ListBox4.Items.Count)
 
@@ -1613,7 +1613,7 @@ Public Class CreatePic13
 
         Try
             Dim Var As Integer
-            Dim Ran As New Random
+            Dim Ran As New Random(Guid.NewGuid().GetHashCode())
             ' The label text converts to the upper bound, so "6" gives 0..5. A value above the
             ' item count makes SelectedIndex throw, and non-numeric text throws as well. Both end
             ' in the empty Catch.

@@ -198,7 +198,7 @@ Partial Public Class CreatePic14
                     If CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim indexCount As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         indexCount = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim randomImg As New Random
+                        Dim randomImg As New Random(Guid.NewGuid().GetHashCode())
                         Dim randomItem As Integer = CPlayer.ChordsDJList1.Items.Count
                         ' Random.Next excludes its upper bound. With 5 items it returns 1 to 4, so
                         ' the index set below is 0 to 3. With 1 item, Next(1, 1) returns 1, giving
@@ -422,12 +422,12 @@ Partial Public Class CreatePic14
             ' ms for the next tick. Non-numeric text throws, and the whole tick is skipped with
             ' the old interval kept.
             Timer1.Interval = (CInt(CPlayer.PicListTime14.Text) * 1000)
-            Dim randomFirstNum As New Random
-            Dim randomSecondNum As New Random
-            Dim randomFirstNumWidth As New Random
-            Dim randomSecondNumHeight As New Random
-            Dim randomFirstNumMaxW As New Random
-            Dim randomSecondNumMaxH As New Random
+            Dim randomFirstNum As New Random(Guid.NewGuid().GetHashCode())
+            Dim randomSecondNum As New Random(Guid.NewGuid().GetHashCode())
+            Dim randomFirstNumWidth As New Random(Guid.NewGuid().GetHashCode())
+            Dim randomSecondNumHeight As New Random(Guid.NewGuid().GetHashCode())
+            Dim randomFirstNumMaxW As New Random(Guid.NewGuid().GetHashCode())
+            Dim randomSecondNumMaxH As New Random(Guid.NewGuid().GetHashCode())
             Dim offsetX As Integer
             Dim offsetY As Integer
             Dim firstPos As Integer
@@ -442,12 +442,12 @@ Partial Public Class CreatePic14
                 Me.Location = New Point(firstPos + offsetX, secondPos + offsetY)
             End If
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim RS As New Random
+                Dim RS As New Random(Guid.NewGuid().GetHashCode())
                 Dim UGJ As Integer = RS.Next(0, 1024)
                 Me.Width = UGJ
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim X5 As New Random
+                Dim X5 As New Random(Guid.NewGuid().GetHashCode())
                 Dim X6 As Integer = X5.Next(0, 1024)
                 Me.Height = X6
             End If
@@ -1155,7 +1155,7 @@ Partial Public Class CreatePic14
                     Me.cmplayer1.Visible = True
                 Else
                     If PlayerControl.ListBox3.Items.Count > 0 Then
-                        Dim gen As New Random
+                        Dim gen As New Random(Guid.NewGuid().GetHashCode())
                         ' Next excludes its upper bound, so the index stays between 0 and Count -
                         ' 1.
                         Dim num As Integer = gen.Next(0, PlayerControl.ListBox3.Items.Count)
@@ -1176,7 +1176,7 @@ Partial Public Class CreatePic14
     End Sub
     Private Sub cmplayer1_MediaError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
-            Dim generator As New Random
+            Dim generator As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is read from ListBLabel3's text and converted to a number; Next
             ' excludes it. Non-numeric text, or an index outside ListBox3, throws and leaves the
             ' player on its failed URL.

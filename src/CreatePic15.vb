@@ -230,7 +230,7 @@ Public Class CreatePic15
                         Dim g As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         g = CPlayer.ChordsDJList1.SelectedIndex
 
-                        Dim c As New Random
+                        Dim c As New Random(Guid.NewGuid().GetHashCode())
 
                         Dim Qs1 = CPlayer.ChordsDJList1.Items.Count
                         ' randomnum holds a 1-based position, so 1 is taken off for SelectedIndex;
@@ -497,14 +497,14 @@ Public Class CreatePic15
             Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
             Dim offsetX As Integer
             Dim offsetY As Integer
-            Dim RandomNumberGeneratorX As Random = New Random()
-            Dim RandomNumberGeneratorY As Random = New Random()
+            Dim RandomNumberGeneratorX As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim RandomNumberGeneratorY As Random = New Random(Guid.NewGuid().GetHashCode())
 
-            Dim RandomNumberGeneratorRf As Random = New Random()
-            Dim RandomNumberGeneratorf As Random = New Random()
+            Dim RandomNumberGeneratorRf As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim RandomNumberGeneratorf As Random = New Random(Guid.NewGuid().GetHashCode())
 
-            Dim RandomNumberGeneratorRfh As Random = New Random()
-            Dim RandomNumberGeneratorfh As Random = New Random()
+            Dim RandomNumberGeneratorRfh As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim RandomNumberGeneratorfh As Random = New Random(Guid.NewGuid().GetHashCode())
 
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
@@ -517,7 +517,7 @@ Public Class CreatePic15
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
 
-                Dim RandomNumberGeneratorfw As Random = New Random()
+                Dim RandomNumberGeneratorfw As Random = New Random(Guid.NewGuid().GetHashCode())
                 ' Width is drawn from 0 to 1023 pixels on every tick.
                 Dim numRf = RandomNumberGeneratorfw.Next(0, 1024)
                 Me.Width = numRf
@@ -525,7 +525,7 @@ Public Class CreatePic15
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
 
-                Dim RandomNumberGeneratorfd As Random = New Random()
+                Dim RandomNumberGeneratorfd As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim numRD = RandomNumberGeneratorfd.Next(0, 1024)
                 Me.Height = numRD
             End If
@@ -1481,7 +1481,7 @@ Public Class CreatePic15
                     cmplayer1.Visible = True
                 Else
                     If PlayerControl.ListBox1.Items.Count > 0 Then
-                        Dim r As System.Random = New Random
+                        Dim r As System.Random = New Random(Guid.NewGuid().GetHashCode())
 
                         Dim i As Integer
                         ' Next excludes its upper bound, so any item from 0 to Count - 1 can be

@@ -192,7 +192,7 @@ Public Class CreatePic16
                         Dim RanIndex As Integer = CPlayer.ChordsDJList1.SelectedIndex
 
                         RanIndex = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim ransong As New Random()
+                        Dim ransong As New Random(Guid.NewGuid().GetHashCode())
                         Dim int As Integer = CPlayer.ChordsDJList1.Items.Count
                         ' Next(1, count + 1) yields 1 to count, and the next line turns it into a
                         ' 0-based index: five items give 1 to 5, then index 0 to 4. With an empty
@@ -427,12 +427,12 @@ Public Class CreatePic16
             Dim y2 As Integer
             Dim PicWidth As Integer
             Dim PicHeight As Integer
-            Dim r As New Random()
-            Dim r2 As New Random()
-            Dim r3 As New Random()
-            Dim r4 As New Random()
-            Dim r5 As New Random()
-            Dim r6 As New Random()
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r4 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r5 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r6 As New Random(Guid.NewGuid().GetHashCode())
 
             ' The new location is X 0 to 749 and Y 0 to 1023; the offsets added below are both 0.
             If (CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked) Then
@@ -444,14 +444,14 @@ Public Class CreatePic16
 
             ' Width and height each come from 0 to 1023, apart from any move.
             If (CPlayer.PopOutsWidth.CheckState = CheckState.Checked) Then
-                Dim r11 As New Random()
+                Dim r11 As New Random(Guid.NewGuid().GetHashCode())
                 Dim x11 As Integer
                 x11 = r11.Next(0, 1024)
                 Me.Width = x11
             End If
 
             If (CPlayer.PopOutsHeight.CheckState = CheckState.Checked) Then
-                Dim r11 As New Random()
+                Dim r11 As New Random(Guid.NewGuid().GetHashCode())
                 Dim y11 As Integer
                 y11 = r11.Next(0, 1024)
                 Me.Height = y11
@@ -1281,7 +1281,7 @@ Public Class CreatePic16
                 Else
                     If PlayerControl.ListBox2.Items.Count > 0 Then
                         Dim x As Integer
-                        Dim r As New Random()
+                        Dim r As New Random(Guid.NewGuid().GetHashCode())
                         x = r.Next(0, PlayerControl.ListBox2.Items.Count)
 
                         PlayerControl.ListBox2.SelectedIndex = x
@@ -1305,7 +1305,7 @@ Public Class CreatePic16
         Try
 
             Dim x As Integer
-            Dim r As New Random()
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Expects ListBLabel2 to hold a whole number no greater than ListBox2's item count;
             ' otherwise the conversion or the selection throws and nothing plays.
             x = r.Next(0, PlayerControl.ListBLabel2.Text)

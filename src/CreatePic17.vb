@@ -601,7 +601,7 @@ Public Class CreatePic17
                     If PlayerControl.ListBox3.Items.Count > 0 Then
                         cmplayer1.Refresh()
                         Try
-                            Dim g As Random = New Random()
+                            Dim g As Random = New Random(Guid.NewGuid().GetHashCode())
                             Dim p As Integer = PlayerControl.ListBox3.Items.Count
                             ' Next(1, p + 1) returns 1..p, so id - 1 is a valid index 0..p-1. With
                             ' p = 5, the index is 0..4.
@@ -613,7 +613,7 @@ Public Class CreatePic17
                             cmplayer1.Visible = True
                         Catch
                             cmplayer1.Refresh()
-                            Dim g As Random = New Random()
+                            Dim g As Random = New Random(Guid.NewGuid().GetHashCode())
                             Dim p As Integer = PlayerControl.ListBox3.Items.Count
                             Dim id As Integer = g.Next(1, p + 1)
 
@@ -649,7 +649,7 @@ Public Class CreatePic17
     ''' </summary>
     Private Sub cmplayer1_MediaError(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
-            Dim g As Random = New Random()
+            Dim g As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim p As Integer = PlayerControl.ListBox3.Items.Count
             ' With an empty list, Next(1, 1) returns 1, and setting SelectedIndex to 0 then
             ' throws. The catch below swallows it, so nothing plays.

@@ -36,16 +36,16 @@ Public Class CreatePic18
             ' load and later ones every 7 seconds.
             Timer1.Interval = 7000
 
-            Dim intcontrolx As New Random
-            Dim intcontroly As New Random
-            Dim intcontrolw As New Random
-            Dim intcontrolz As New Random
-            Dim intcontrolh As New Random
-            Dim intcontrolj As New Random
-            Dim intcontrolk As New Random
-            Dim intcontroll As New Random
-            Dim intcontrolm As New Random
-            Dim intcontrolnx As New Random
+            Dim intcontrolx As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontroly As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolw As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolz As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolh As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolj As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolk As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontroll As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolm As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontrolnx As New Random(Guid.NewGuid().GetHashCode())
 
             ' Only intcontrolx and intcontroly are drawn from here. Successive Next calls on the
             ' same instance give the different values that the positions below combine.
@@ -190,7 +190,7 @@ Public Class CreatePic18
                         x = cplayer.ChordsDJList1.SelectedIndex
 
 
-                        Dim intcontrol As New Random
+                        Dim intcontrol As New Random(Guid.NewGuid().GetHashCode())
                         Dim Max1 As Integer = cplayer.ChordsDJList1.Items.Count
 
                         ' Next(1, Max1) returns 1 up to Max1 - 1, so after the -1 below the index
@@ -438,7 +438,7 @@ Public Class CreatePic18
 
             Dim sngMin As Integer
             Dim sngMax As Integer
-            Dim intcontrol As New Random
+            Dim intcontrol As New Random(Guid.NewGuid().GetHashCode())
             sngMin = Int(1)
             sngMax = Int(30)
             ' Next(1, 30) returns 1 to 29.

@@ -105,7 +105,7 @@ Public Class CreatePic19
                 If CPlayer.randomItems.CheckState = CheckState.Checked Then
                     Dim tAnt As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     tAnt = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim generater1 = New Random()
+                    Dim generater1 = New Random(Guid.NewGuid().GetHashCode())
                     Dim varran1 As Integer =
                     (CPlayer.ChordsDJList1.Items.Count)
                     ' Random.Next excludes its upper bound, so this yields 1 to Count inclusive.

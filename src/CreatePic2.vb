@@ -180,15 +180,15 @@ Public Class CreatePic2
             Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
 
 
-            Dim generator As New System.Random()
+            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             '=================== AUTO EFECTO SONG 5 =================================
-            Dim rndwdth As Random = New Random()
-            ' On .NET Framework, Random instances created within the same clock tick get the same
-            ' seed, so these generators can return matching values on one tick.
-            Dim rndwdth2 As Random = New Random()
-            Dim rndhbtd As Random = New Random()
-            Dim frop5w As Random = New Random()
-            Dim frop5h As Random = New Random()
+            Dim rndwdth As Random = New Random(Guid.NewGuid().GetHashCode())
+            ' Each Random gets its own seed from a Guid, so these generators give independent
+            ' values.
+            Dim rndwdth2 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rndhbtd As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim frop5w As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim frop5h As Random = New Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 rndx = generator.Next(0, 300)
@@ -198,7 +198,7 @@ Public Class CreatePic2
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim rndw As Random = New Random()
+                Dim rndw As Random = New Random(Guid.NewGuid().GetHashCode())
 
                 Dim valuew As Integer = rndw.Next(0, 1024)
                 Me.Width = valuew
@@ -207,7 +207,7 @@ Public Class CreatePic2
 
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim rndh As Random = New Random()
+                Dim rndh As Random = New Random(Guid.NewGuid().GetHashCode())
 
                 Dim valueH As Integer = rndh.Next(0, 1024)
                 Me.Height = valueH
@@ -735,7 +735,7 @@ Public Class CreatePic2
     Private Sub cmplayer1_MediaError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
             '===================== AUTO PLAY CONTROL 20'' VIDEOS ================================
-            Dim generator As New System.Random()
+            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             ' Triggered by a media error: another playlist entry is chosen and loaded.
             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
             ' Next's upper bound is exclusive, so value runs from 1 to Count-1 and the index from
@@ -768,7 +768,7 @@ Public Class CreatePic2
                         '==================== AUTO PLAY ===============================
                         cmplayer1.Refresh()
                         Try
-                            Dim generator As New System.Random()
+                            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
                             ' Same pick as in MediaError: with 5 items the index is 0 to 3; one
                             ' item gives index 0.
@@ -780,7 +780,7 @@ Public Class CreatePic2
                             ' Second attempt with the same random pick; a failure here goes to the
                             ' outer Catch.
                             cmplayer1.Refresh()
-                            Dim generator As New System.Random()
+                            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
                             Dim value As Integer = CInt(generator.Next(1, (DataBB)))
                             PlayerControl.ListBox1.SelectedIndex = value - 1

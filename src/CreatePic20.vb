@@ -54,7 +54,7 @@ Public Class CreatePic20
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim thisVal As Integer
-            Dim thisRandom As New System.Random()
+            Dim thisRandom As New System.Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so thisVal runs from 1 to 10. Values 1 to 7
             ' open saved links directly, and 8 to 10 check the network first.
             thisVal = thisRandom.Next(1, 11)

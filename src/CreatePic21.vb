@@ -35,8 +35,8 @@ Public Class CreatePic21
             ' nothing.
             Timer1.Interval = 15000
             Dim vrFac As Integer
-            Dim nRand As New Random
-            Dim nNum As New Random
+            Dim nRand As New Random(Guid.NewGuid().GetHashCode())
+            Dim nNum As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 30) excludes the upper bound, so vrFac is 1 to 29. Each value picks which
             ' Facelink text and picture files to request; 16 of the 29 values check Facelink1.txt,
             ' so that face comes up most often.

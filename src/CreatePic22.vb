@@ -40,7 +40,7 @@ Public Class CreatePic22
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Dim THOITEM As New Random
+            Dim THOITEM As New Random(Guid.NewGuid().GetHashCode())
             Dim ITEM As Integer
             ' Next excludes its upper bound, so ITEM is an integer from 1 through 9.
             ITEM = THOITEM.Next(1, 10)

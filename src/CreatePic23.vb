@@ -42,7 +42,7 @@ Public Class CreatePic23
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim RandomNumber As Integer
-            Dim RandomClass As Random = New Random()
+            Dim RandomClass As Random = New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so this yields 1 to 10 with equal chance. Branches
             ' 1 to 7 each open one saved link; 8 to 10 first need a reported network connection.
             RandomNumber = RandomClass.Next(1, 11)

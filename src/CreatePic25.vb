@@ -36,8 +36,8 @@ Public Class CreatePic25
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
             Dim valor As Integer
-            Dim numRandom As New Random
-            ' A new Random is seeded from the clock on every tick.
+            Dim numRandom As New Random(Guid.NewGuid().GetHashCode())
+            ' A new Random is seeded from a Guid on every tick.
             valor = numRandom.Next(1, 30)
             If valor = 1 Then
                 Diagnostics.Process.Start("https://files.example/Lornerix/PromoPics/Promo1.jpg")

@@ -44,7 +44,7 @@ Public Class CreatePic26
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            Dim RandomClass As New Random
+            Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
 
             Dim W As Integer
             ' Random.Next's upper bound is exclusive, so W is 1 through 9.

@@ -108,8 +108,8 @@ Public Class CreatePic3
             ' The text box holds seconds; Interval wants milliseconds. Example: "5" gives 5000.
             Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
 
-            Dim generator As New System.Random()
-            Dim rndwdth As Random = New Random()
+            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
+            Dim rndwdth As Random = New Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 rndx = generator.Next(0, 300)
@@ -118,13 +118,13 @@ Public Class CreatePic3
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim rndw As Random = New Random()
+                Dim rndw As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim valuew As Integer = rndw.Next(0, 1024)
                 Me.Width = valuew
             End If
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim rndh As Random = New Random()
+                Dim rndh As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim valueH As Integer = rndh.Next(0, 1024)
                 Me.Height = valueH
             End If
@@ -182,7 +182,7 @@ Public Class CreatePic3
     Private Sub cmplayer1_MediaError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
             ' A media error picks another entry of the second selection list and loads it.
-            Dim generator As New System.Random()
+            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
             Dim value As Integer = CInt(generator.Next(1, (DataBB)))
             PlayerControl.ListBox2.SelectedIndex = value - 1
@@ -205,7 +205,7 @@ Public Class CreatePic3
                     If PlayerControl.ListBox2.Items.Count > 0 Then
                         cmplayer1.Refresh()
                         Try
-                            Dim generator As New System.Random()
+                            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
                             Dim value As Integer = CInt(generator.Next(1, (DataBB)))
                             PlayerControl.ListBox2.SelectedIndex = value - 1
@@ -213,7 +213,7 @@ Public Class CreatePic3
                             cmplayer1.Visible = True
                         Catch
                             cmplayer1.Refresh()
-                            Dim generator As New System.Random()
+                            Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
                             Dim value As Integer = CInt(generator.Next(1, (DataBB)))
                             PlayerControl.ListBox2.SelectedIndex = value - 1

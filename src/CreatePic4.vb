@@ -197,7 +197,7 @@ Public Class CreatePic4
                 End Try
             Else
                 ' Next(1, 7) returns 1 through 6, because the upper bound is exclusive.
-                Dim rand As New Random
+                Dim rand As New Random(Guid.NewGuid().GetHashCode())
                 Dim bdr As Integer = rand.Next(1, 7)
 
                 If bdr = 1 Then
@@ -322,7 +322,7 @@ Public Class CreatePic4
                     ' The selected index before the random pick.
                     Dim rr = CPlayer.ChordsDJList1.SelectedIndex 'sending variables through the proccese
                     rr = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim rgen As New Random
+                    Dim rgen As New Random(Guid.NewGuid().GetHashCode())
                     ' Next's upper bound is exclusive, so this draws 1 through Count. Subtracting
                     ' 1 below gives an index from 0 to Count-1. Example: 5 items draw 1 to 5 and
                     ' select index 0 to 4. With an empty list Next(1,1) returns 1, setting index 0
@@ -593,15 +593,14 @@ Public Class CreatePic4
             ' skips the rest of this tick and the interval stays as it was.
             Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
 
-            ' On .NET Framework the parameterless Random seeds itself from the tick count.
-            ' Instances created together here can start from the same seed and give matching
+            ' Each Random gets its own seed from a Guid, so these generators give independent
             ' sequences.
-            Dim GenLoc1 As New Random
-            Dim GenLoc2 As New Random
-            Dim GenSize1 As New Random
-            Dim GenSize2 As New Random
-            Dim GenLoc3 As New Random
-            Dim GenWidth As New Random
+            Dim GenLoc1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GenLoc2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GenSize1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GenSize2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GenLoc3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim GenWidth As New Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 ' xx and yy are never assigned, so they stay 0. The location is x 0 to 599 and y 0
@@ -612,14 +611,14 @@ Public Class CreatePic4
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim rr As New Random
+                Dim rr As New Random(Guid.NewGuid().GetHashCode())
                 Dim width As Integer
                 width = rr.Next(0, 1024)
                 Me.Width = width
             End If
             '/PICTURES WIDTH
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim gg As New Random
+                Dim gg As New Random(Guid.NewGuid().GetHashCode())
                 Dim height As Integer
                 height = gg.Next(0, 1024)
                 Me.Height = height 'height

@@ -11,7 +11,7 @@ Partial Public Class CreatePic5
         ' label stay as far as the branch had got.
         Try
             Dim y As Integer
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next excludes its upper bound, so y is an integer from 1 to 60 inclusive, one
             ' value for each branch below. A 61st category would need the bound raised to 62 as
             ' well as a new branch.

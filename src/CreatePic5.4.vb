@@ -18,9 +18,9 @@ Partial Public Class CreatePic5
     ''' </summary>
     Sub LoadLinksRandom()
         Try
-            ' A new Random is seeded from the system clock on each call, so two calls within the
-            ' same clock tick can pick the same category.
-            Dim linink As New Random
+            ' A new Random is seeded from a Guid on each call, so calls made close together pick
+            ' independently.
+            Dim linink As New Random(Guid.NewGuid().GetHashCode())
             Dim liniife As Integer
             ' The upper bound of Next is exclusive, so the value is 1 through 59.
             liniife = linink.Next(1, 60)

@@ -104,7 +104,7 @@ Partial Public Class CreatePic5
                         Dim Instances As System.Random
 
                         Dim ListCalc As Integer = CInt(CPlayer.ChordsDJList1.Items.Count)
-                        Instances = New System.Random()
+                        Instances = New System.Random(Guid.NewGuid().GetHashCode())
                         ' Next excludes its upper bound, so this yields 1 through Count and the
                         ' index below is 0 through Count - 1. With 5 items, 1..5 maps to index
                         ' 0..4. With an empty list Next(1, 1) returns 1, index 0 is out of range,
@@ -395,12 +395,12 @@ Partial Public Class CreatePic5
             Timer1.Interval = CInt(CPlayer.PicListTime13.Text) * 1000
 
             Dim x, y, w, e1, f, g As Integer
-            Dim ran As System.Random = New System.Random()
-            Dim ranHeight As System.Random = New System.Random()
-            Dim ran2 As System.Random = New System.Random()
-            Dim ran2Height As System.Random = New System.Random()
-            Dim ran2W As System.Random = New System.Random()
-            Dim ran2W2 As System.Random = New System.Random()
+            Dim ran As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ranHeight As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran2Height As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran2W As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran2W2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
 
                 ' Next excludes its upper bound, so x lies in 0..749 and y in 0..1023 screen
@@ -411,13 +411,13 @@ Partial Public Class CreatePic5
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim wddy As System.Random = New System.Random()
+                Dim wddy As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                 Dim wid As Integer = wddy.Next(0, 1024)
                 Me.Width = wid
             End If
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim hgght As System.Random = New System.Random()
+                Dim hgght As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                 Dim hit As Integer = hgght.Next(0, 1024)
                 Me.Height = hit
             End If

@@ -197,7 +197,7 @@ Public Class CreatePic6
                 If (CPlayer.randomItems.CheckState = CheckState.Checked) Then
                     Dim i As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     i = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim rn As New Random()
+                    Dim rn As New Random(Guid.NewGuid().GetHashCode())
                     Dim r As Integer = CPlayer.ChordsDJList1.Items.Count()
                     ' Next(1, r + 1) yields 1 to r inclusive, and the - 1 on the next line makes
                     ' it 0-based. Example: r = 5 gives an index from 0 to 4. On an empty list
@@ -410,12 +410,12 @@ Public Class CreatePic6
             ' The text is read as seconds. Example: "5" gives 5000 ms. Non-numeric text throws
             ' before anything moves.
             Timer1.Interval = CPlayer.PicListTime14.Text * 1000
-            Dim rnd As Random = New Random()
-            Dim rnd1 As Random = New Random()
-            Dim rnd2 As Random = New Random()
-            Dim rwd As Random = New Random()
-            Dim rwd1 As Random = New Random()
-            Dim rwd2 As Random = New Random()
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rnd1 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rnd2 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rwd As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rwd1 As Random = New Random(Guid.NewGuid().GetHashCode())
+            Dim rwd2 As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim x As Integer
             Dim y As Integer
             Dim newWidth As Integer
@@ -430,12 +430,12 @@ Public Class CreatePic6
                 Me.Location = New Point(x + x1, y + y1)
             End If
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim rw As Random = New Random()
+                Dim rw As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim width1 As Integer = rw.Next(0, 1024)
                 Me.Width = width1
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim rw As Random = New Random()
+                Dim rw As Random = New Random(Guid.NewGuid().GetHashCode())
                 Dim width2 As Integer = rw.Next(0, 1024)
                 Me.Height = width2
             End If

@@ -209,7 +209,7 @@ Public Class CreatePic7
                 If CPlayer.randomItems.CheckState = CheckState.Checked Then
                     Dim cmd As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     cmd = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim rnum As New Random
+                    Dim rnum As New Random(Guid.NewGuid().GetHashCode())
                     Dim listcount As Integer = CPlayer.ChordsDJList1.Items.Count
                     ' Next(1, count + 1) gives 1 to count, and the minus 1 below turns it into a
                     ' zero-based index. Example: 4 items give 1 to 4, so index 0 to 3. With an
@@ -419,12 +419,12 @@ Public Class CreatePic7
             Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
             Dim x, y, z, w As Integer
             Dim dx, dy As Integer
-            Dim runx = New Random
-            Dim runy = New Random
-            Dim direcx = New Random
-            Dim direcy = New Random
-            Dim runw = New Random
-            Dim runh = New Random
+            Dim runx = New Random(Guid.NewGuid().GetHashCode())
+            Dim runy = New Random(Guid.NewGuid().GetHashCode())
+            Dim direcx = New Random(Guid.NewGuid().GetHashCode())
+            Dim direcy = New Random(Guid.NewGuid().GetHashCode())
+            Dim runw = New Random(Guid.NewGuid().GetHashCode())
+            Dim runh = New Random(Guid.NewGuid().GetHashCode())
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 ' Random.Next excludes its upper bound, so X is 0 to 349 and Y is 0 to 1023 screen
                 ' pixels. dx and dy are never assigned and stay 0.
@@ -433,13 +433,13 @@ Public Class CreatePic7
                 Me.Location = New Point(x + dx, y + dy)
             End If
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim randomwidth = New Random
+                Dim randomwidth = New Random(Guid.NewGuid().GetHashCode())
                 ' Random width from 0 to 1023 pixels; the same range is used for the height below.
                 Dim newwidth As Integer = randomwidth.Next(0, 1024)
                 Me.Width = newwidth
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim randomhight = New Random
+                Dim randomhight = New Random(Guid.NewGuid().GetHashCode())
                 Dim newheight As Integer = randomhight.Next(0, 1024)
                 Me.Height = newheight
             End If

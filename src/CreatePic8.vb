@@ -260,7 +260,7 @@ Public Class CreatePic8
                         Dim predictableAL As Integer
                         predictableAL = CPlayer.ChordsDJList1.SelectedIndex
                         predictableAL = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim randPl As New Random
+                        Dim randPl As New Random(Guid.NewGuid().GetHashCode())
                         ' Random.Next excludes its upper bound, so the value is 1 to Count - 1 and
                         ' the index 0 to Count - 2. With one item, Next(1, 1) returns 1 and index
                         ' 0 is selected. An empty list throws, and the outer handler skips the
@@ -533,14 +533,14 @@ Public Class CreatePic8
         Try
             Timer1.Interval = CInt(CPlayer.PicListTime16.Text) * 1000
 
-            ' On .NET Framework, Random instances created in the same clock tick get the same
-            ' seed, so these generators usually produce the same sequence.
-            Dim past1 As New Random
-            Dim past2 As New Random
-            Dim past3 As New Random
-            Dim past4 As New Random
-            Dim past5 As New Random
-            Dim past6 As New Random
+            ' Each Random gets its own seed from a Guid, so these generators give independent
+            ' sequences.
+            Dim past1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim past2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim past3 As New Random(Guid.NewGuid().GetHashCode())
+            Dim past4 As New Random(Guid.NewGuid().GetHashCode())
+            Dim past5 As New Random(Guid.NewGuid().GetHashCode())
+            Dim past6 As New Random(Guid.NewGuid().GetHashCode())
             Dim predictableposX1 As Integer
             Dim predictableposX2 As Integer
             Dim predictableposY As Integer
@@ -554,14 +554,14 @@ Public Class CreatePic8
             End If
 
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim past3widthConst As New Random
+                Dim past3widthConst As New Random(Guid.NewGuid().GetHashCode())
                 Dim predictableWidth As Integer
                 ' Random.Next(0, 1024) gives a width of 0 to 1023 pixels.
                 predictableWidth = past3widthConst.Next(0, 1024)
                 Me.Width = predictableWidth   ' preset control size
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim past3heightConst As New Random
+                Dim past3heightConst As New Random(Guid.NewGuid().GetHashCode())
                 Dim predictableHeight As Integer
                 predictableHeight = past3heightConst.Next(0, 1024)
                 Me.Height = predictableHeight ' preset control size

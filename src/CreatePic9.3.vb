@@ -178,7 +178,7 @@ Partial Public Class CreatePic9
                         Dim rand As Random
                         Dim ListTop As Integer
 
-                        rand = New Random
+                        rand = New Random(Guid.NewGuid().GetHashCode())
                         ListTop = CInt(CStr(CPlayer.ChordsDJList1.Items.Count))
                         ' Next excludes its upper bound, so this yields 1 to ListTop. With 5 items
                         ' that is 1–5, and the index set below is 0–4. With an empty list Next
@@ -423,12 +423,12 @@ Partial Public Class CreatePic9
             'Start Your Timer
             Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
             'Declare variables 
-            Dim rand As New Random
-            Dim rand2 As New Random
-            Dim screeenx As New Random
-            Dim screeeny As New Random
-            Dim sizeRandX As New Random
-            Dim sizeRandY As New Random
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
+            Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
+            Dim screeenx As New Random(Guid.NewGuid().GetHashCode())
+            Dim screeeny As New Random(Guid.NewGuid().GetHashCode())
+            Dim sizeRandX As New Random(Guid.NewGuid().GetHashCode())
+            Dim sizeRandY As New Random(Guid.NewGuid().GetHashCode())
 
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 Y = rand.Next(0, 300)
@@ -442,7 +442,7 @@ Partial Public Class CreatePic9
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
                 Dim Maxwidth As Integer
 
-                Dim ScreenX As New Random
+                Dim ScreenX As New Random(Guid.NewGuid().GetHashCode())
                 ' Next(0, 1024) gives 0–1023 pixels.
                 Maxwidth = ScreenX.Next(0, 1024)
                 Me.Width = Maxwidth
@@ -450,7 +450,7 @@ Partial Public Class CreatePic9
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
                 Dim Maxheight As Integer
-                Dim ScreenY As New Random
+                Dim ScreenY As New Random(Guid.NewGuid().GetHashCode())
                 Maxheight = ScreenY.Next(0, 1024)
                 Me.Height = Maxheight
 

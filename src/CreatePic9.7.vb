@@ -553,7 +553,7 @@ Partial Public Class CreatePic9
                     cmplayer1.Visible = True
                 ElseIf PlayerControl.ListBox5.Items.Count > 0 Then
 
-                    Dim rndm As New Random
+                    Dim rndm As New Random(Guid.NewGuid().GetHashCode())
                     Dim rndmnum As Integer
 
                     rndmnum = rndm.Next(0, PlayerControl.ListBox5.Items.Count)
@@ -575,7 +575,7 @@ Partial Public Class CreatePic9
 
     Private Sub cmplayer1_MediaError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
-            Dim rndm As New Random
+            Dim rndm As New Random(Guid.NewGuid().GetHashCode())
             Dim rndmnum As Integer
 
             ' The upper bound comes from the text of ListBLabel5, not from the list. It must

@@ -62,7 +62,7 @@ Public Class EDUCATION
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Dim rndClick As New Random
+            Dim rndClick As New Random(Guid.NewGuid().GetHashCode())
             ' Next excludes its upper bound, so rndNum is 1 through 9. Each value is equally
             ' likely.
             Dim rndNum As Integer = rndClick.Next(1, 10)

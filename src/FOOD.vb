@@ -32,7 +32,7 @@ Public Class FOOD
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
             Dim num As Integer
-            Dim newr As New Random
+            Dim newr As New Random(Guid.NewGuid().GetHashCode())
             num = newr.Next(1, 10)
             If num = 1 Then
                 Try

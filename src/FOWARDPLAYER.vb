@@ -45,7 +45,7 @@ Public Class FOWARDPLAYER
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim number As Integer
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             number = rnd.Next(1, 31)
             Select Case number
                 Case 1 : System.Diagnostics.Process.Start("https://promo.example/PromoPics/Promo1.jpg")

@@ -32,9 +32,8 @@ Public Class FaceCMLogo
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim nails As Integer
         Try
-            ' A new Random is seeded from the clock on each tick. The timer runs once per Start,
-            ' so repeated seeds within one tick cannot occur.
-            Dim R As Random = New Random
+            ' A new Random is seeded from a Guid on each tick. The timer runs once per Start.
+            Dim R As Random = New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next excludes the upper bound, so the values drawn run from 1 to 29.
             nails = R.Next(1, 30)
             If nails = 1 Then

@@ -213,7 +213,7 @@ Public Class InstantMessaging
 
                     Dim selID As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     selID = CPlayer.ChordsDJList1.SelectedIndex
-                    Dim generator As System.Random = New System.Random
+                    Dim generator As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
 
                     Dim number As Integer = CInt(CStr(CPlayer.ChordsDJList1.Items.Count))
                     ' Next(1, n + 1) returns 1..n. With 5 items it gives 1..5, and the next line

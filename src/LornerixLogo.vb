@@ -44,9 +44,9 @@ Public Class LornerixLogo
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
             ' Random's upper bound is exclusive, so NummRand is always 1 to 29. A new Random each
-            ' tick is seeded from the clock.
+            ' tick is seeded from a Guid.
             Dim NummRand As Integer
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             NummRand = rnd.Next(1, 30)
             If NummRand = 1 Then
                 System.Diagnostics.Process.Start("https://promo.example/PromoPics/Promo1.jpg")

@@ -73,7 +73,7 @@ Partial Public Class Menu
                     counter = CPlayer.MainListBox1.SelectedIndex
 
                     If CPlayer.RandmMPSelChk.CheckState = CheckState.Checked Then
-                        Dim RandomClass As New Random
+                        Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                         Dim RandomNumber As Integer
                         ' Next treats its upper bound as exclusive, and the label text is
                         ' converted to Integer implicitly. A quantity of "5" yields an index from

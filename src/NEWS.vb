@@ -46,7 +46,7 @@ Public Class NEWS
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim Linkses As Integer
-            Dim Rnd As New Random
+            Dim Rnd As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so Linkses is 1 to 10, each about one time in
             ' ten. Values 1-7 use CreateText1-7, and 8-10 first check the network.
             Linkses = Rnd.Next(1, 11)

@@ -8,7 +8,7 @@ Partial Public Class PelneliaSelect
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         Try
             Dim number1 As Integer
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 10) excludes its upper bound, so this yields 1 through 9. The branches split
             ' those nine values unevenly: CreatePic2 gets 2, 5 and 7 (3 in 9), while CreatePic3,
             ' CreatePic17 and PLAYLISTCOLOR get two values each (2 in 9).

@@ -62,7 +62,7 @@ Public Class PLAY
             'Construct a New RAMDOM number
             'Construir un Nuevo Numero aleatorio 
             Dim i As Integer
-            Dim j As New Random
+            Dim j As New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next excludes its upper bound, so i is 1 through 29.
             i = j.Next(1, 30)
 

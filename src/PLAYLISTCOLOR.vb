@@ -191,12 +191,12 @@ Public Class PLAYLISTCOLOR
             ' gives 5000 ms. Text that is not a number, zero or a negative throws here, which
             ' skips the whole tick and keeps the previous interval.
             Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
-            Dim ran As System.Random = New System.Random()
-            Dim ran2 As System.Random = New System.Random()
-            Dim ran3 As System.Random = New System.Random()
-            Dim ran4 As System.Random = New System.Random()
-            Dim ran5 As System.Random = New System.Random()
-            Dim ran6 As System.Random = New System.Random()
+            Dim ran As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran3 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran4 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran5 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
+            Dim ran6 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             If CPlayer.PopOutAutoMovmnt.CheckState = CheckState.Checked Then
                 ' Generate random numbers.
                 xx = ran.Next(0, 300)
@@ -207,13 +207,13 @@ Public Class PLAYLISTCOLOR
 
             End If
             If CPlayer.PopOutsWidth.CheckState = CheckState.Checked Then
-                Dim ran12 As System.Random = New System.Random()
+                Dim ran12 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                 Dim xwidth As Integer = ran12.Next(0, 1024)
                 Me.Width = xwidth
             End If
 
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
-                Dim ran11 As System.Random = New System.Random()
+                Dim ran11 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                 Dim xheight As Integer = ran11.Next(0, 1024)
                 Me.Height = xheight
             End If
@@ -1097,7 +1097,7 @@ Public Class PLAYLISTCOLOR
                     If PlayerControl.ListBox4.Items.Count > 0 Then
                         cmplayer1.Refresh()
                         Try
-                            Dim R As System.Random = New System.Random()
+                            Dim R As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                             Dim upperLimit As Integer = CStr(PlayerControl.ListBox4.Items.Count)
                             ' Next's upper bound is exclusive, so this draws 1 to Count.
                             ' Subtracting 1 gives a valid index. Example: 5 items give a draw of
@@ -1109,7 +1109,7 @@ Public Class PLAYLISTCOLOR
                             cmplayer1.Visible = True
                         Catch ex As Exception
                             cmplayer1.Refresh()
-                            Dim R As System.Random = New System.Random()
+                            Dim R As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                             Dim upperLimit As Integer = CStr(PlayerControl.ListBox4.Items.Count)
                             Dim NumAsStr As String = CStr(R.Next(1, upperLimit + 1))
                             Dim NumAsInt As Integer = CInt(NumAsStr)
@@ -1149,7 +1149,7 @@ Public Class PLAYLISTCOLOR
     ''' </summary>
     Private Sub cmplayer1_MediaError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaErrorEvent) Handles cmplayer1.MediaError
         Try
-            Dim R As System.Random = New System.Random()
+            Dim R As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             Dim upperLimit As Integer = CStr(PlayerControl.ListBox4.Items.Count)
             Dim NumAsStr As String = CStr(R.Next(1, upperLimit + 1))
             Dim NumAsInt As Integer = CInt(NumAsStr)

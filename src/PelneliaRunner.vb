@@ -30,7 +30,7 @@ Public Class PelneliaRunner
 
             ' Random.Next(1, 30) returns values from 1 to 29. Each tick creates a new generator.
             Dim Launcher As Integer
-            Dim ranGen As New Random
+            Dim ranGen As New Random(Guid.NewGuid().GetHashCode())
             Launcher = ranGen.Next(1, 30)
             If Launcher = 1 Then
                 Process.Start("https://files.example/promo/PromoPics/Promo1.jpg")

@@ -27,7 +27,7 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub LoadAWidget_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadAWidget.Click
         Try
-            Dim rnd = New Random()
+            Dim rnd = New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next excludes its upper bound, so this yields 1 to 28 and every branch below
             ' is reachable. Adding a window means raising 29 as well as adding a branch.
             Dim randomBox As Integer = rnd.Next(1, 29)
@@ -219,7 +219,7 @@ Partial Public Class PelneliaSelect
                     CreatePic2.cmplayer1.Refresh()
                     CreatePic2.cmplayer1.Focus()
                 Else
-                    Dim rnd = New Random()
+                    Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim limit = CStr(PlayerControl.ListBox1.Items.Count)
                     Dim integr = CInt(limit)
                     ' The upper bound is exclusive, so this gives 1 to Count; subtracting 1 below
@@ -268,7 +268,7 @@ Partial Public Class PelneliaSelect
                 CreatePic2.cmplayer1.Refresh()
                 CreatePic2.cmplayer1.Focus()
             Else
-                Dim rnd = New Random()
+                Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim limit = CStr(PlayerControl.ListBox1.Items.Count)
                 Dim integr = CInt(limit)
                 Dim amount As Integer = rnd.Next(1, integr + 1)
@@ -348,7 +348,7 @@ Partial Public Class PelneliaSelect
                     CreatePic3.cmplayer1.Refresh()
                     CreatePic3.cmplayer1.Focus()
                 Else
-                    Dim rnd = New Random()
+                    Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim limit = CStr(PlayerControl.ListBox2.Items.Count)
                     Dim integr = CInt(limit)
                     Dim amount As Integer = rnd.Next(1, integr + 1)
@@ -386,7 +386,7 @@ Partial Public Class PelneliaSelect
                 CreatePic3.cmplayer1.Refresh()
                 CreatePic3.cmplayer1.Focus()
             Else
-                Dim rnd = New Random()
+                Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim limit = CStr(PlayerControl.ListBox2.Items.Count)
                 Dim integr = CInt(limit)
                 Dim amount As Integer = rnd.Next(1, integr + 1)

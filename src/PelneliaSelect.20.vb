@@ -36,7 +36,7 @@ Partial Public Class PelneliaSelect
                     CreatePic17.cmplayer1.Refresh()
                     CreatePic17.cmplayer1.Focus()
                 Else
-                    Dim rnd = New Random
+                    Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim gg = PlayerControl.ListBox3.Items.Count
                     ' Random.Next excludes its upper bound. With 5 items, Next(1, 5) returns 1 to
                     ' 4, so the index set below is 0 to 3. With 1 item it is always 1, giving
@@ -77,7 +77,7 @@ Partial Public Class PelneliaSelect
                 CreatePic17.cmplayer1.Refresh()
                 CreatePic17.cmplayer1.Focus()
             Else
-                Dim rnd = New Random
+                Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox3.Items.Count
                 Dim aa = rnd.Next(1, gg)
                 PlayerControl.ListBox3.SelectedIndex = aa
@@ -119,7 +119,7 @@ Partial Public Class PelneliaSelect
                     PLAYLISTCOLOR.cmplayer1.Refresh()
                     PLAYLISTCOLOR.cmplayer1.Focus()
                 Else
-                    Dim rnd = New Random
+                    Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim gg = PlayerControl.ListBox4.Items.Count
                     ' Same range as for list 3. With 5 items, aa is 1 to 4 and the selected index
                     ' is 0 to 3.
@@ -150,7 +150,7 @@ Partial Public Class PelneliaSelect
                 PLAYLISTCOLOR.cmplayer1.Refresh()
                 PLAYLISTCOLOR.cmplayer1.Focus()
             Else
-                Dim rnd = New Random
+                Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox4.Items.Count
                 Dim aa = rnd.Next(1, gg)
                 PlayerControl.ListBox4.SelectedIndex = aa - 1
@@ -185,7 +185,7 @@ Partial Public Class PelneliaSelect
                 CreatePic9.cmplayer1.Dock = DockStyle.Fill
                 CreatePic9.cmplayer1.Visible = True
                 Dim S As Integer
-                Dim rnd = New Random
+                Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 ' Next(0, Count) can return any valid index, 0 to Count - 1. The Count > 0 check
                 ' above keeps the range non-empty.
                 S = rnd.Next(0, PlayerControl.ListBox5.Items.Count)

@@ -29,9 +29,8 @@ Partial Public Class PelneliaSelect
 
             Dim RandomChoice As Integer
 
-            ' A new Random is seeded from the clock on each tick. Ticks are at least a second
-            ' apart, so successive seeds differ.
-            Dim rand As New Random
+            ' A new Random is seeded from a Guid on each tick, so successive seeds differ.
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
 
             ' Next(1, 15) excludes its upper bound, so it yields 1 through 14 with equal odds.
             ' Over those fourteen values CreatePic17 wins 4/14, CreatePic2 and CreatePic8 3/14

@@ -32,8 +32,8 @@ Partial Public Class PelneliaSelect
             End If
 
 
-            ' A new Random is created every tick and is seeded from the system tick count.
-            Dim random As New Random()
+            ' A new Random is created every tick and is seeded from a Guid.
+            Dim random As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so roll is 1 through 12. Over that range CreatePic2
             ' wins 4 of 12 rolls (2, 5, 7, 11), CreatePic3 wins 3 (1, 10, 12), CreatePic17 and
             ' PLAYLISTCOLOR win 2 each, and CreatePic5 wins 1 (8).

@@ -18,7 +18,7 @@ Partial Public Class PelneliaSelect
                 CreatePic18.CreatePictureBox1.Visible = True
             End If
             Dim aRandomNumber As Integer
-            Dim myFactory As New System.Random
+            Dim myFactory As New System.Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Random.Next is exclusive, so this draws 1 to 8.
             aRandomNumber = myFactory.Next(1, 9)
             ' Every branch maximises CreatePic1 along with one other window and minimises the
@@ -209,7 +209,7 @@ Partial Public Class PelneliaSelect
                 ' Clearing the URL first drops the current media before the next one is assigned.
                 CreatePic2.cmplayer1.URL = Nothing
                 CreatePic2.cmplayer1.Refresh()
-                Dim myFactory As New System.Random
+                Dim myFactory As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim myMaxNumber As Integer
                 myMaxNumber = (PlayerControl.ListBox1.Items.Count)
                 Dim aRandomNumber As Integer
@@ -225,7 +225,7 @@ Partial Public Class PelneliaSelect
             ElseIf CreatePic2.cmplayer1.playState = WMPLib.WMPPlayState.wmppsWaiting Then
                 ' Same random pick as the paused case, without the Refresh call.
                 CreatePic2.cmplayer1.URL = Nothing
-                Dim myFactory As New System.Random
+                Dim myFactory As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim myMaxNumber As Integer
                 myMaxNumber = (PlayerControl.ListBox1.Items.Count)
                 Dim aRandomNumber As Integer
@@ -236,7 +236,7 @@ Partial Public Class PelneliaSelect
             ElseIf CreatePic2.cmplayer1.playState = WMPLib.WMPPlayState.wmppsUndefined Then
                 ' Same random pick as the paused case, without the Refresh call.
                 CreatePic2.cmplayer1.URL = Nothing
-                Dim myFactory As New System.Random
+                Dim myFactory As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim myMaxNumber As Integer
                 myMaxNumber = (PlayerControl.ListBox1.Items.Count)
                 Dim aRandomNumber As Integer
@@ -248,7 +248,7 @@ Partial Public Class PelneliaSelect
                 ' Covers every remaining state, such as stopped, media ended, ready or
                 ' transitioning, with the same random pick.
                 CreatePic2.cmplayer1.URL = Nothing
-                Dim myFactory As New System.Random
+                Dim myFactory As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim myMaxNumber As Integer
                 myMaxNumber = (PlayerControl.ListBox1.Items.Count)
                 Dim aRandomNumber As Integer

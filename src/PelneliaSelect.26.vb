@@ -21,7 +21,7 @@ Partial Public Class PelneliaSelect
             If PLAYLISTCOLOR.cmplayer1.playState = 2 Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
                 PLAYLISTCOLOR.cmplayer1.Refresh()
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox4.Items.Count
                 ' Next(1, count + 1) returns 1..count, and the -1 below maps that to 0..count-1.
                 ' With 5 items it returns 1..5, giving index 0..4.
@@ -41,7 +41,7 @@ Partial Public Class PelneliaSelect
             If PLAYLISTCOLOR.cmplayer1.playState = 7 Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox4.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox4.SelectedIndex = randomNumber4 - 1
@@ -54,7 +54,7 @@ Partial Public Class PelneliaSelect
             If PLAYLISTCOLOR.cmplayer1.playState = 0 Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox4.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox4.SelectedIndex = randomNumber4 - 1
@@ -67,7 +67,7 @@ Partial Public Class PelneliaSelect
             ' States not tested above, such as 1 (Stopped) or 6 (Buffering), also land here and
             ' load a new item.
             PLAYLISTCOLOR.cmplayer1.URL = Nothing
-            Dim RandomGenerator As New Random()
+            Dim RandomGenerator As New Random(Guid.NewGuid().GetHashCode())
             Dim listCount As Integer = PlayerControl.ListBox4.Items.Count
             Dim randomNumber As Integer = RandomGenerator.[Next](1, listCount + 1)
             PlayerControl.ListBox4.SelectedIndex = randomNumber - 1
@@ -88,7 +88,7 @@ Partial Public Class PelneliaSelect
             If CreatePic17.cmplayer1.playState = 2 Then
                 CreatePic17.cmplayer1.URL = Nothing
                 CreatePic17.cmplayer1.Refresh()
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox3.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox3.SelectedIndex = randomNumber4 - 1
@@ -101,7 +101,7 @@ Partial Public Class PelneliaSelect
             If CreatePic17.cmplayer1.playState = 7 Then
                 CreatePic17.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox3.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox3.SelectedIndex = randomNumber4 - 1
@@ -114,7 +114,7 @@ Partial Public Class PelneliaSelect
             If CreatePic17.cmplayer1.playState = 0 Then
                 CreatePic17.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox3.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox3.SelectedIndex = randomNumber4 - 1
@@ -125,7 +125,7 @@ Partial Public Class PelneliaSelect
             End If
 
             CreatePic17.cmplayer1.URL = Nothing
-            Dim RandomGenerator As New Random()
+            Dim RandomGenerator As New Random(Guid.NewGuid().GetHashCode())
             Dim listCount As Integer = PlayerControl.ListBox3.Items.Count
             Dim randomNumber As Integer = RandomGenerator.[Next](1, listCount + 1)
             PlayerControl.ListBox3.SelectedIndex = randomNumber - 1
@@ -147,7 +147,7 @@ Partial Public Class PelneliaSelect
             If CreatePic3.cmplayer1.playState = 8 Then
                 CreatePic3.cmplayer1.URL = Nothing
                 CreatePic3.cmplayer1.Refresh()
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox2.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox2.SelectedIndex = randomNumber4 - 1
@@ -160,7 +160,7 @@ Partial Public Class PelneliaSelect
             If CreatePic3.cmplayer1.playState = 2 Then
                 CreatePic3.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox2.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox2.SelectedIndex = randomNumber4 - 1
@@ -172,7 +172,7 @@ Partial Public Class PelneliaSelect
             If CreatePic3.cmplayer1.playState = 7 Then
                 CreatePic3.cmplayer1.URL = Nothing
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox2.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox2.SelectedIndex = randomNumber4 - 1
@@ -185,7 +185,7 @@ Partial Public Class PelneliaSelect
                 CreatePic3.cmplayer1.URL = Nothing
 
 
-                Dim RandomGenerator4 As New Random()
+                Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
                 Dim listCount4 As Integer = PlayerControl.ListBox2.Items.Count
                 Dim randomNumber4 As Integer = RandomGenerator4.[Next](1, listCount4 + 1)
                 PlayerControl.ListBox2.SelectedIndex = randomNumber4 - 1
@@ -196,7 +196,7 @@ Partial Public Class PelneliaSelect
             End If
 
             CreatePic3.cmplayer1.URL = Nothing
-            Dim RandomGenerator As New Random()
+            Dim RandomGenerator As New Random(Guid.NewGuid().GetHashCode())
             Dim listCount As Integer = PlayerControl.ListBox2.Items.Count
             Dim randomNumber As Integer = RandomGenerator.[Next](1, listCount + 1)
             PlayerControl.ListBox2.SelectedIndex = randomNumber - 1

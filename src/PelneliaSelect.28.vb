@@ -25,7 +25,7 @@ Partial Public Class PelneliaSelect
                 CreatePic18.CreatePictureBox1.Visible = True
             End If
             Dim anyInteger0 As Integer
-            Dim rndFunc0 As New Random
+            Dim rndFunc0 As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so this yields 1 to 14. Across those 14 values
             ' CreatePic8 fades in on 4 (1, 6, 11, 14), CreatePic2 and CreatePic17 each come up on
             ' 3, and PLAYLISTCOLOR and CreatePic3 each on 2.

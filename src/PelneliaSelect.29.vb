@@ -22,9 +22,9 @@ Partial Public Class PelneliaSelect
                 CreatePic18.Visible = True
                 CreatePic18.CreatePictureBox1.Visible = True
             End If
-            ' A new Random is made on each tick and seeded from the clock. No sequence carries
-            ' over between ticks.
-            Dim rnd As New Random
+            ' A new Random is made on each tick and seeded from a Guid. No sequence carries over
+            ' between ticks.
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             Dim x As Integer
             ' The upper bound of Random.Next is exclusive, so x is 1 to 14. Out of 14 values,
             ' CreatePic17 is shown for 4, CreatePic3 for 3, CreatePic5, PLAYLISTCOLOR and

@@ -75,7 +75,7 @@ Partial Public Class PelneliaSelect
                     If CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim currentindex As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         currentindex = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim randomitem As New Random
+                        Dim randomitem As New Random(Guid.NewGuid().GetHashCode())
                         Dim totalitems As Integer = CStr(CPlayer.ChordsDJList1.Items.Count)
                         ' Next(1, n + 1) returns a value from 1 to n, and the - 1 below turns it
                         ' into a zero-based index. With 3 items it gives 1..3, which maps to index

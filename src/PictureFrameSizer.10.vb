@@ -13,9 +13,8 @@ Partial Public Class PictureFrameSizer
         Try
 
 
-            ' A new Random is seeded from the system clock, so two calls within the same clock
-            ' tick draw the same number.
-            Dim numcolor9 As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim numcolor9 As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The Integer is turned
             ' into its digit string (7 becomes "7"), and the branches below compare against that
             ' text, so the label is the only place the drawn number is kept.

@@ -17,7 +17,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt10()
         Try
-            Dim autorandom As Random = New Random()
+            Dim autorandom As Random = New Random(Guid.NewGuid().GetHashCode())
             ' Next excludes its upper bound, so the value runs from 1 to 50. The Integer is stored
             ' as label text, and the branches below compare that text with string literals. To
             ' widen the palette, raise the 51 and add branches together. A number with no branch

@@ -24,7 +24,7 @@ Partial Public Class PictureFrameSizer
 
         ' Any exception is swallowed, so on failure the text keeps whatever colour it had before.
         Try
-            Dim gen As New Random
+            Dim gen As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes its upper bound, so the value runs from 1 to 50. The Integer is
             ' turned into text when stored in the label, and the branches below compare against
             ' that text, not a number.

@@ -24,7 +24,7 @@ Partial Public Class PictureFrameSizer
         ' Any exception is caught and dropped, so a failure leaves the caption with whatever
         ' colour it already had.
         Try
-            Dim rr As New System.Random
+            Dim rr As New System.Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 through 50. The integer is
             ' stored as text, and the branches below read that text back, so it must be written
             ' before the tests run.

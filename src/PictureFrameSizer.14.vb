@@ -15,7 +15,7 @@ Partial Public Class PictureFrameSizer
         ' step can leave the new number showing while the caption keeps its old colour.
         Try
             'THIS CODE WORKS FOR RANDOM COLOR
-            Dim generator = New Random
+            Dim generator = New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the draw is 1 to 50. The integer is turned
             ' into text when it is stored in the label.
             My.Forms.Menu.rlab1.Text = generator.Next(1, 51)

@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception in here is dropped without notice, and MovingText14 then keeps whatever
         ' colour it had before.
         Try
-            ' A new Random is seeded from the clock on each call, so calls made very close
-            ' together can pick the same number.
-            Dim rrundm As Random = New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rrundm As Random = New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes the upper bound, giving 1 to 50. The Integer is stored as text,
             ' and the branches below read that text back.
             My.Forms.Menu.rlab1.Text = rrundm.Next(1, 51)

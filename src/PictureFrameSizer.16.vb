@@ -14,9 +14,8 @@ Partial Public Class PictureFrameSizer
         ' place and nothing is reported.
         Try
 
-            ' A new Random is seeded from the system clock, so calls made very close together can
-            ' draw the same number.
-            Dim rint As New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rint As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so this draws 1 to 50. The number is turned
             ' into text, and the branches below read it back from the label, so the label's text

@@ -17,7 +17,7 @@ Partial Public Class PictureFrameSizer
         ' swallowed. The caption then keeps its previous colour, and rlab1 may already hold the
         ' new number.
         Try
-            Dim x As New Random
+            Dim x As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes the upper bound, so the value is 1 to 50 and every case below
             ' has a matching branch. The integer is stored as text, so the branches compare
             ' strings such as "7" rather than numbers.

@@ -22,9 +22,8 @@ Partial Public Class PictureFrameSizer
 ''' </summary>
 Public Sub automcolortxt17()
     Try
-        ' A new Random is seeded from the system clock on each call, so calls made within the same
-        ' clock tick draw the same number and colour.
-        Dim ran As New Random()
+        ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+        Dim ran As New Random(Guid.NewGuid().GetHashCode())
         ' The upper bound of Next is exclusive, so this gives 1 to 50. The integer is stored as
         ' text, and the branches below compare that text.
         My.Forms.Menu.rlab1.Text = ran.Next(1, 51)

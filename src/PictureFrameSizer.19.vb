@@ -13,9 +13,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt18() 'automatically sets the color of the moving text
         Try
-            ' A new Random is seeded from the system clock, so two calls within the same clock
-            ' tick give the same number.
-            Dim rand As New System.Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rand As New System.Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50. With Option Strict Off
             ' the integer is turned into text such as "7".
             My.Forms.Menu.rlab1.Text = rand.Next(1, 51)

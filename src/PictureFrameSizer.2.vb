@@ -18,9 +18,8 @@ Partial Public Class PictureFrameSizer
         ' were, and the caller gets no sign of it.
         Try
 
-            ' A new Random on each call is seeded from the system tick count, so calls made within
-            ' the same tick get the same number and pick the same item.
-            Dim rd1 As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rd1 As New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next(1, 26) excludes its upper bound, so the pick is 1 to 25. It is stored as
             ' text on rlab1 and every branch below compares that text, so the branches must stay
             ' in step with this range. A pick with no matching branch changes nothing.
@@ -152,9 +151,8 @@ Partial Public Class PictureFrameSizer
         ' were.
         Try
 
-            ' The seeding is the same as in automcolortxtchange1, so calls within one tick repeat
-            ' the same pick.
-            Dim rd1 As New Random
+            ' The seeding is the same as in automcolortxtchange1.
+            Dim rd1 As New Random(Guid.NewGuid().GetHashCode())
 
             ' Next(1, 51) gives 1 to 50, one value for each MovingText, so each item has a 1 in 50
             ' chance per call. rlab1 is also written by automcolortxtchange1, so it holds the last
@@ -382,7 +380,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolorchng()
         Try
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             Dim clr As Color = Color.FromArgb(rnd.Next(256), rnd.Next(256), rnd.Next(256))
             If PicOptionColor.Text = "1" Then CreatePic1.Panel1.BackColor = clr : CreatePic1.Panel2.BackColor = clr : CreatePic1.Panel3.BackColor = clr : CreatePic1.Panel4.BackColor = clr
             If PicOptionColor.Text = "2" Then CreatePic2.Panel1.BackColor = clr : CreatePic2.Panel2.BackColor = clr : CreatePic2.Panel3.BackColor = clr : CreatePic2.Panel4.BackColor = clr

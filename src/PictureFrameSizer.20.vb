@@ -15,7 +15,7 @@ Partial Public Class PictureFrameSizer
         Try
 
 
-            Dim randomcol As New Random()
+            Dim randomcol As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so 51 yields 1 to 50. The Integer is
             ' implicitly converted to its decimal string.
             My.Forms.Menu.rlab1.Text = randomcol.Next(1, 51)

@@ -10,7 +10,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Sub automcolortxt20()
         Try
-            Dim rann As New Random()
+            Dim rann As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes its upper bound, so the draw is 1 to 50 and each branch below
             ' has a matching number. Option Strict Off lets the Integer go into Text as a string.
             My.Forms.Menu.rlab1.Text = rann.Next(1, 51)

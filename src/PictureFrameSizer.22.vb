@@ -10,9 +10,8 @@ Partial Class PictureFrameSizer
     ''' </summary>
     Sub automcolortxt21()
         Try
-            ' A Random created with no seed takes its seed from the system clock, so calls in
-            ' quick succession can draw the same number.
-            Dim ra As Random = New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim ra As Random = New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The Integer is turned
             ' into its plain digit string, for example 7 becomes "7", which is what the branches

@@ -16,9 +16,8 @@ Partial Public Class PictureFrameSizer
         ' Every error is swallowed. If something fails after the number is written, the label
         ' keeps the new number while the caption keeps its old colour.
         Try
-            ' A new generator is made on each call and seeded from the clock, so two calls close
-            ' together can draw the same number.
-            Dim Random As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim Random As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so this draws 1 to 50. The integer is stored as text,
             ' and the branches below compare strings.
             My.Forms.Menu.rlab1.Text = Random.Next(1, 51)

@@ -12,9 +12,8 @@ Partial Public Class PictureFrameSizer
         ' If any step throws, the rest is skipped and the caption keeps its current colour. No
         ' error reaches the caller.
         Try
-            ' A new Random is seeded from the system clock on each call, so two calls very close
-            ' together can draw the same number.
-            Dim rand As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this draws 1 to 50 inclusive. The integer
             ' is turned into its decimal text, for example 7 becomes "7".
             My.Forms.Menu.rlab1.Text = rand.Next(1, 51)

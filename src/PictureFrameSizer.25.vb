@@ -23,7 +23,7 @@ Partial Public Class PictureFrameSizer
         ' comes after the label is set, the label shows the new number while the color keeps its
         ' old value.
         Try
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The Integer becomes
             ' the label's string here, and every branch below tests that string. The label

@@ -12,7 +12,7 @@ Partial Public Class PictureFrameSizer
     Sub automcolortxt25()
         Try
             'PICTURE FRAME 25 RANDOM COLOR CODE
-            Dim rlabA1 As New Random
+            Dim rlabA1 As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes its upper bound, so the label gets 1 to 50 and every value has
             ' a branch below. The Integer is stored as label text, and the branches read that text
             ' back instead of the number. So if the label showed the value in any other form, no

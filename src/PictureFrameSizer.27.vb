@@ -14,10 +14,9 @@ Partial Public Class PictureFrameSizer
         ' nothing is reported to the caller.
         Try
 
-            Dim rnd As New Random()
-            ' The upper bound of Next is exclusive, so this yields 1 through 50. A new Random
-            ' seeded from the clock is made on every call, so calls within the same clock tick get
-            ' the same number.
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
+            ' The upper bound of Next is exclusive, so this yields 1 through 50. A new Random seeded
+            ' from a Guid is made on every call, so calls made close together draw independently.
             My.Forms.Menu.rlab1.Text = rnd.Next(1, 51)
 
 

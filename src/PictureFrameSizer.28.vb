@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Sub automcolortxt27() '' an automatically generated random forecolor generator for some screen text
         Try
-            ' A new Random is seeded from the system clock, so calls made very close together can
-            ' draw the same number and the same colour.
-            Dim r As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so this gives 1 to 50. The integer is turned into
             ' text such as "7", and the branches below compare against that text.
             My.Forms.Menu.rlab1.Text = r.Next(1, 51)

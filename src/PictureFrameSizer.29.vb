@@ -13,7 +13,7 @@ Partial Public Class PictureFrameSizer
         ' Any exception ends the method with no message. The caption keeps its old colour, but
         ' rlab1 may already show the new number.
         Try
-            Dim random1 As New Random
+            Dim random1 As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this draws 1 to 50 inclusive. The Integer
             ' is stored as text, so the checks below compare strings like "7", not numbers.
             My.Forms.Menu.rlab1.Text = random1.Next(1, 51)

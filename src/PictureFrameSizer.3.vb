@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed. If it happens after the label is written, the label shows
         ' the new number while the caption keeps its old colour.
         Try
-            ' A new Random is seeded from the system clock. Two calls within the same clock tick
-            ' can therefore draw the same number.
-            Dim randGen As System.Random = New System.Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim randGen As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so values run 1 to 50 and each one has a
             ' branch below. The Integer is converted to its string form, such as 7 becoming "7".
             My.Forms.Menu.rlab1.Text = randGen.Next(1, 51)

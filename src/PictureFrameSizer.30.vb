@@ -16,9 +16,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed. If it happens after rlab1 is set, the label shows the
         ' new number but the caption keeps its old colour.
         Try
-            ' A new Random uses a clock-based seed, so calls made within the same clock tick
-            ' draw the same number.
-            Dim genrator As System.Random = New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim genrator As System.Random = New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes the upper bound, so the number is 1 to 50. It is converted
             ' to its decimal text, and the branches below read that text back from the label.
             My.Forms.Menu.rlab1.Text = (genrator.Next(1, 51))

@@ -9,9 +9,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt30()
         Try
-            ' A fresh Random is seeded from the system clock. Two calls made within the same clock
-            ' tick can therefore draw the same number.
-            Dim rndcolor32 As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rndcolor32 As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the draw is 1 to 50 inclusive. The number
             ' is stored as text in rlab1, so the last pick stays visible on Menu. The branches
             ' below compare strings, not integers.

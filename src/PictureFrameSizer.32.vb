@@ -16,9 +16,8 @@ Partial Public Class PictureFrameSizer
         ' new number while the caption keeps its old colour.
         Try
 
-            ' Each call makes a new Random seeded from the system clock, so calls that come very
-            ' close together can draw the same number.
-            Dim av As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim av As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this gives 1 to 50. The integer becomes
             ' plain decimal text such as "7", with no padding, which is the form the string tests
             ' below expect.

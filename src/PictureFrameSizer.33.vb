@@ -21,9 +21,8 @@ Partial Public Class PictureFrameSizer
     Public Sub automcolortxt32()
         ' If any step throws, the exception is dropped and the caption keeps its previous colour.
         Try
-            ' A new Random is made on every call, seeded from the system clock, so calls made very
-            ' close together can draw the same number and the same colour.
-            Dim rondom1 As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rondom1 As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so 51 gives the range 1 to 50. Tests below
             ' compare this text against digit strings, so the number must be written without
             ' padding or grouping.

@@ -10,7 +10,7 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed and the caption keeps its old colour. If it is thrown after
         ' the label is set, the menu already shows a number whose colour was never applied.
         Try
-            Dim s As New Random
+            Dim s As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so the draw is 1 to 50. Changing 51 leaves draws
             ' with no branch, or branches that are never reached.
             My.Forms.Menu.rlab1.Text = CStr(s.Next(1, 51))

@@ -20,9 +20,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception, such as one raised while reaching either form, is discarded and
         ' MovingText34 keeps its previous colour.
         Try
-            ' A new Random is seeded from the system clock, so calls made within the same clock
-            ' tick can draw the same number.
-            Dim RandomClassInstance As New System.Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim RandomClassInstance As New System.Random(Guid.NewGuid().GetHashCode())
             'find randomly one color
             My.Forms.Menu.rlab1.Text = RandomClassInstance.Next(1, 51)
             ' The chain tests the label's text, not the drawn number, so the label must be set

@@ -10,9 +10,8 @@ Partial Public Class PictureFrameSizer
     Sub automcolortxt35()
         'Creating the color for the text
         Try
-            ' A new Random is seeded from the clock, so calls made within the same tick draw the
-            ' same number.
-            Dim rand As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50; the integer is stored
             ' as text and read back below, so the shown number and the colour always agree.
             My.Forms.Menu.rlab1.Text = rand.Next(1, 51)

@@ -12,7 +12,7 @@ Partial Public Class PictureFrameSizer
     Public Sub automcolortxt36()
         'JUST CHANGE THE DIFFERENT MOVING TEXT
         Try
-            Dim number36 As New Random
+            Dim number36 As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so the draw is 1 to 50. The integer becomes the
             ' label's text here, and every branch below compares against that text, so the colour
             ' always matches the number shown on the menu.

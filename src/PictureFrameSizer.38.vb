@@ -10,9 +10,8 @@ Partial Public Class PictureFrameSizer
         ' it. The empty Catch swallows every error, so a failure after the menu label is written
         ' leaves the new number shown with the old colour.
         Try
-            ' A fresh Random is seeded from the system clock on each call, so calls made within
-            ' the same clock tick draw the same number.
-            Dim myNumbergen As New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim myNumbergen As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so the draw is 1 to 50. The label is written
             ' first and then read back, so the shown number and the colour always come from the

@@ -17,9 +17,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt38()
         Try
-            ' A new Random made on each call is seeded from the system clock, so calls within the
-            ' same clock tick can give the same number and colour.
-            Dim random As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim random As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The integer is stored
             ' as its text, so 7 becomes "7".
             My.Forms.Menu.rlab1.Text = random.Next(1, 51)

@@ -8,7 +8,7 @@ Partial Public Class PictureFrameSizer
         ' colour.
         Try
             ' A new generator is made on every call.
-            Dim ranint99 As New Random
+            Dim ranint99 As New Random(Guid.NewGuid().GetHashCode())
 
             ' Next(1, 51) excludes its upper bound, so the number is 1 to 50 and every value
             ' matches one branch below. The integer is stored as its text, for example "7". The

@@ -10,9 +10,8 @@ Partial Public Class PictureFrameSizer
     Public Sub automcolortxt39() 'Auto Text Color
         ' Any exception is swallowed, leaving the caption's colour unchanged.
         Try
-            ' A new Random is seeded from the system clock, so calls made within the same clock
-            ' tick draw the same number.
-            Dim letter As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim letter As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so the draw is 1 to 50. The Integer is turned into
             ' text such as "7", which the branches below compare as strings.
             My.Forms.Menu.rlab1.Text = letter.Next(1, 51)

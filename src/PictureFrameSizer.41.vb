@@ -13,7 +13,7 @@ Partial Public Class PictureFrameSizer
         ' menu label is set, the menu shows the new number while the caption keeps its old colour.
         Try
             ' random color
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the draw runs from 1 to 50. The number is
             ' written into the label first, and every branch below compares against that label's
             ' text rather than the Integer.

@@ -21,7 +21,7 @@ Sub automcolortxt41()
         Try
 
 
-            Dim rm As New Random
+            Dim rm As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so the draw is 1 to 50 inclusive. A higher
             ' bound would yield numbers with no branch, and the colour would stay as it was. The

@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is discarded. The caption then keeps its previous colour, though rlab1 may
         ' already show the new number.
         Try
-            ' A new Random is seeded from the system clock on every call, so two calls within the
-            ' same clock tick draw the same number and give the same colour.
-            Dim rgen As New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rgen As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The number is stored
             ' as label text and the branches below compare that text, so "7" picks Brown.
             ' Accessing My.Forms.Menu creates the default Menu form if none exists yet.

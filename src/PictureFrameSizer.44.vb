@@ -15,9 +15,8 @@ Partial Public Class PictureFrameSizer
         Try
 
 
-            ' A new Random is seeded from the clock on each call, so two calls within the same
-            ' clock tick draw the same number.
-            Dim rnum As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rnum As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 51) excludes its upper bound, giving 1 to 50. The Integer is converted to
             ' text such as "7" when assigned, and the branches below compare against that text.
             ' Because the label is written first, it shows the new number even if setting the

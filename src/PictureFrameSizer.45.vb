@@ -12,9 +12,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed. The label is set before the colour, so a failure while
         ' setting the colour leaves the new number shown with the old colour.
         Try
-            ' A new Random is seeded from the clock on each call, so two calls close together can
-            ' give the same number.
-            Dim rnd As Random = New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so this gives 1 to 50. The Integer is converted
             ' implicitly to its digits, such as "7", with no padding.
             My.Forms.Menu.rlab1.Text = rnd.Next(1, 51)

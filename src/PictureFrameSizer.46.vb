@@ -20,9 +20,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt45()
         Try
-            ' A new Random is seeded from the clock on each call, so calls made very close
-            ' together can draw the same number.
-            Dim txtcolor As Random = New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim txtcolor As Random = New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so the draw is 1 to 50 and every branch below can be
             ' reached. The number is stored as text, and the label, not a local, is what the chain
             ' reads back. Writing the label first means it still shows the number even if setting

@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Sub automcolortxt46()
         Try
-            ' A new Random is made on each call. Under .NET Framework it is seeded from the system
-            ' clock, so calls that land in the same clock tick draw the same number.
-            Dim myRand As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim myRand As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so the draw runs from 1 to 50. The Integer is
             ' turned into text such as "7" and stays in the Menu label, where users can see it.

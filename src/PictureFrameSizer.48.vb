@@ -12,9 +12,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed. If it happens after the label is written, the menu shows a
         ' slot number while the caption keeps its old color.
         Try
-            ' A new Random is seeded from the clock on each call, so calls in quick succession can
-            ' pick the same slot.
-            Dim R As New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim R As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound is exclusive, so the slot is 1 to 50.
             My.Forms.Menu.rlab1.Text = R.Next(1, 51)

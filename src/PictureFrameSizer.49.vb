@@ -12,9 +12,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed. If it is raised after the label is set, the menu shows the
         ' new number while the caption keeps its previous colour.
         Try
-            ' A new Random is seeded from the system clock on each call, so calls made within the
-            ' same clock tick draw the same number.
-            Dim r As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the draw is 1 to 50 and every value has a
             ' branch below. The integer becomes its decimal string when assigned to Text.
             My.Forms.Menu.rlab1.Text = r.Next(1, 51)

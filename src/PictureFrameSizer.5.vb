@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
         ' Every exception is swallowed. A failure after the label is set leaves the new number
         ' shown but the old colour in place.
         Try
-            ' A new Random is seeded from the system clock, so two calls within the same clock
-            ' tick draw the same number and give the same colour.
-            Dim rb3 As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rb3 As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50. The Integer is
             ' converted to its decimal string, for example 7 becomes "7", which is the form the
             ' branches below compare against.

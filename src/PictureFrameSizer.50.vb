@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception, such as a form or control that can't be reached, leaves the color
         ' unchanged. If it happens after the draw, rlab1 still shows the new number.
         Try
-            ' A new Random is seeded from the system tick count, so calls within the same tick
-            ' draw the same number.
-            Dim rand As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim rand As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound is exclusive, so the draw is 1 to 50 inclusive; the integer is
             ' stored as text in the label.
             My.Forms.Menu.rlab1.Text = rand.Next(1, 51)

@@ -15,9 +15,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Sub automcolortxt50()
         Try
-            ' A new Random is seeded from the clock on each call, so calls made very close
-            ' together can pick the same colour.
-            Dim r As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' The number is stored in rlab1 as text and compared as text below. Any change to this
             ' label between the write and the comparisons changes which colour is chosen.
             My.Forms.Menu.rlab1.Text = r.Next(1, 51)

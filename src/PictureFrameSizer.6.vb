@@ -13,9 +13,8 @@ Partial Public Class PictureFrameSizer
         ' failure leaves the text in its previous colour with no report.
         Try
 
-            ' A new Random is seeded from the system clock, so calls made within the same clock
-            ' tick can draw the same number.
-            Dim Rand As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim Rand As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the draw is 1 to 50. The Integer becomes
             ' plain digits such as "7", and the branches below read it back from the label, so
             ' rlab1.Text is the only carrier of the draw.

@@ -379,12 +379,12 @@ Partial Public Class PictureFrameSizer
             ' All draws below use only randWidth1 and randHeight1. Each frame takes one value from
             ' each of them, so both sequences advance once per frame.
             Dim randWidth1, randHeight1, randWidth2, randHeight2, randWidth, randHeight As Random
-            randWidth1 = New Random
-            randHeight1 = New Random
-            randWidth2 = New Random
-            randHeight2 = New Random
-            randWidth = New Random
-            randHeight = New Random
+            randWidth1 = New Random(Guid.NewGuid().GetHashCode())
+            randHeight1 = New Random(Guid.NewGuid().GetHashCode())
+            randWidth2 = New Random(Guid.NewGuid().GetHashCode())
+            randHeight2 = New Random(Guid.NewGuid().GetHashCode())
+            randWidth = New Random(Guid.NewGuid().GetHashCode())
+            randHeight = New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Random.Next is exclusive. Widths fall in 0 to 599 and heights in
             ' 0 to 299, so a frame can be given a width or height of 0.

@@ -12,12 +12,12 @@ Partial Public Class PictureFrameSizer
         ' If any assignment throws, the empty Catch stops the rest without a message. Pictures
         ' moved before the failure keep their new places, and the others stay where they were.
         Try
-            Dim PICL1x As New Random
-            Dim PICL1y As New Random
-            Dim PICL2x As New Random
-            Dim PICL2y As New Random
-            Dim PICL3x As New Random
-            Dim PICL3y As New Random
+            Dim PICL1x As New Random(Guid.NewGuid().GetHashCode())
+            Dim PICL1y As New Random(Guid.NewGuid().GetHashCode())
+            Dim PICL2x As New Random(Guid.NewGuid().GetHashCode())
+            Dim PICL2y As New Random(Guid.NewGuid().GetHashCode())
+            Dim PICL3x As New Random(Guid.NewGuid().GetHashCode())
+            Dim PICL3y As New Random(Guid.NewGuid().GetHashCode())
             ' Next(0, 600) never returns its upper bound, so every coordinate falls between 0 and
             ' 599.
             Dim NP1 As Integer = PICL1x.Next(0, 600)
@@ -84,7 +84,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub RandWidhts_Click(sender As Object, e As EventArgs) Handles RandWidhts.Click
         Try
-            Dim Np1 As Random = New Random
+            Dim Np1 As Random = New Random(Guid.NewGuid().GetHashCode())
             ' A single Random supplies all sixteen draws. Each value runs from 0 to 599, since the
             ' upper bound is excluded, so a width of 0 can be requested.
             Dim Np2 As Integer = Np1.Next(0, 600)
@@ -133,7 +133,7 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub RandHeights_Click(sender As Object, e As EventArgs) Handles RandHeights.Click
         Try
-            Dim Np1 As Random = New Random
+            Dim Np1 As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim Np2 As Integer = Np1.Next(0, 600)
             CreatePic1.Height = Np2
             Dim Np3 As Integer = Np1.Next(0, 600)

@@ -10,9 +10,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Public Sub automcolortxt6()
         Try
-            ' A new Random is seeded from the system clock, so two calls within the same clock
-            ' tick draw the same number.
-            Dim generator As New Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim generator As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so this yields 1 to 50 inclusive. The Integer
             ' is stored as text here and matched as text below.
             My.Forms.Menu.rlab1.Text = generator.Next(1, 51)

@@ -13,9 +13,8 @@ Partial Public Class PictureFrameSizer
         ' Any exception ends the method with no message. If it comes after the label is set, the
         ' label shows the new number while the colour stays as it was.
         Try
-            ' A new Random is seeded from the system clock, so two calls within the same clock
-            ' tick draw the same number.
-            Dim ran As New System.Random
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim ran As New System.Random(Guid.NewGuid().GetHashCode())
             ' With Option Strict Off the Integer is turned into text here. The checks below read
             ' this label back, so it must be written before them and must keep plain digits with
             ' no formatting.

@@ -46,7 +46,7 @@ Partial Public Class PictureFrameSizer
             tval = tval + 1000
             ' A fresh draw every second picks the widget slot that the next colour change applies
             ' to.
-            Dim rnd As New Random()
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' Random.Next excludes its upper bound, so this draws 1 to 45. The integer is stored
             ' as text in a label on the Menu form, and the branches below compare that text.
             My.Forms.Menu.rlab1.Text = rnd.Next(1, 46)
@@ -269,7 +269,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer7.Interval = 1000
             tval = tval + 1000
-            Dim rnd As New Random()
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' Draws 1 to 15, because the upper bound is excluded. Only the first fifteen slots are
             ' candidates in this stage.
             My.Forms.Menu.rlab1.Text = rnd.Next(1, 16)
@@ -363,7 +363,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer8.Interval = 1000
             tval = tval + 1000
-            Dim rnd As New Random()
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' Draws 1 to 15, the same range as Timer7.
             My.Forms.Menu.rlab1.Text = rnd.Next(1, 16)
             If My.Forms.Menu.rlab1.Text = "1" Then

@@ -30,9 +30,8 @@ Partial Public Class PictureFrameSizer
             Timer9.Interval = 1000
             tval = tval + 1000
 
-            ' A new Random each tick is seeded from the system clock; ticks a second apart give
-            ' different seeds.
-            Dim r As New Random
+            ' A new Random each tick is seeded from a Guid, so successive ticks get different seeds.
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
 
             Dim rno As Integer
             ' The upper bound is exclusive, so rno is 1 to 16, one value per slot below.
@@ -209,7 +208,7 @@ Partial Public Class PictureFrameSizer
             Timer10.Interval = 1000
             tval = tval + 1000
 
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
 
             Dim rno As Integer
             rno = r.Next(1, 17)
@@ -371,7 +370,7 @@ Partial Public Class PictureFrameSizer
             Timer11.Interval = 1000
             tval = tval + 1000
 
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
 
             Dim rno As Integer
             rno = r.Next(1, 17)
@@ -530,7 +529,7 @@ Partial Public Class PictureFrameSizer
             Timer12.Interval = 1000
             tval = tval + 1000
 
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
 
             Dim rno As Integer
             rno = r.Next(1, 17)
@@ -689,7 +688,7 @@ Partial Public Class PictureFrameSizer
             Timer13.Interval = 1000
             tval = tval + 1000
 
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
 
             Dim rno As Integer
             rno = r.Next(1, 17)

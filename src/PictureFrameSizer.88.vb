@@ -26,9 +26,9 @@ Partial Public Class PictureFrameSizer
             ' Adds one tick's worth of time. Starting from 0, ten ticks reach 10000, which
             ' triggers the change below.
             tval = tval + 1000
-            ' Random is seeded from the clock. A new instance each second gets a different seed,
-            ' so repeated picks are not expected to match.
-            Dim r As Random = New Random()
+            ' Random is seeded from a Guid. A new instance each second gets a different seed, so
+            ' repeated picks are not expected to match.
+            Dim r As Random = New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the pick is 1 to 16. The integer is stored
             ' as text on the Menu form's label, which is then compared as a string below. Reading
             ' My.Forms.Menu creates that form's default instance if it does not exist yet.
@@ -137,7 +137,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer15.Interval = 1000
             tval = tval + 1000
-            Dim r As Random = New Random()
+            Dim r As Random = New Random(Guid.NewGuid().GetHashCode())
             ' Same 1 to 16 range and text comparison as in Timer14. Keep all the handlers in step
             ' when adding or removing swatches.
             My.Forms.Menu.rlab1.Text = r.Next(1, 17)
@@ -228,7 +228,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer16.Interval = 1000
             tval = tval + 1000
-            Dim r As Random = New Random()
+            Dim r As Random = New Random(Guid.NewGuid().GetHashCode())
             My.Forms.Menu.rlab1.Text = r.Next(1, 17)
 
             If My.Forms.Menu.rlab1.Text = "1" Then
@@ -317,7 +317,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer17.Interval = 1000
             tval = tval + 1000
-            Dim r As Random = New Random()
+            Dim r As Random = New Random(Guid.NewGuid().GetHashCode())
             My.Forms.Menu.rlab1.Text = r.Next(1, 17)
 
             If My.Forms.Menu.rlab1.Text = "1" Then
@@ -407,7 +407,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer18.Interval = 1000
             tval = tval + 1000
-            Dim r As Random = New Random()
+            Dim r As Random = New Random(Guid.NewGuid().GetHashCode())
             My.Forms.Menu.rlab1.Text = r.Next(1, 17)
 
             If My.Forms.Menu.rlab1.Text = "1" Then

@@ -18,7 +18,7 @@ Partial Public Class PictureFrameSizer
             ' follow the designer interval.
             Timer19.Interval = 1000
             tval = tval + 1000
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so the slot is 1 to 16. The Integer is converted to
             ' text here, and the branches below compare it as a string.
             My.Forms.Menu.rlab1.Text = r.Next(1, 17)
@@ -116,8 +116,8 @@ Partial Public Class PictureFrameSizer
         Try
             Timer20.Interval = 1000
             tval = tval + 1000
-            ' A new Random on each tick takes its seed from the system clock.
-            Dim r1 As New Random
+            ' A new Random on each tick takes its seed from a Guid.
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             My.Forms.Menu.rlab1.Text = r1.Next(1, 17)
             If My.Forms.Menu.rlab1.Text = "1" Then
                 If CreatePic1.Visible = True Then
@@ -207,7 +207,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer21.Interval = 1000
             tval = tval + 1000
-            Dim r2 As New Random
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             My.Forms.Menu.rlab1.Text = r2.Next(1, 17)
             If My.Forms.Menu.rlab1.Text = "1" Then
                 If CreatePic1.Visible = True Then
@@ -297,7 +297,7 @@ Partial Public Class PictureFrameSizer
         Try
             Timer22.Interval = 1000
             tval = tval + 1000
-            Dim rtxt As New Random
+            Dim rtxt As New Random(Guid.NewGuid().GetHashCode())
             ' This writes to the same rlab1 label as the picture timers, so whichever handler ran
             ' last decides what it shows.
             My.Forms.Menu.rlab1.Text = rtxt.Next(1, 17)

@@ -12,7 +12,7 @@ Partial Public Class PictureFrameSizer
         ' Any exception is swallowed, so a failure before a match leaves the caption's colour as
         ' it was.
         Try
-            Dim r As New Random
+            Dim r As New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so the draw is 1 to 50. The integer is stored as
             ' text and the checks below compare strings.
             My.Forms.Menu.rlab1.Text = r.Next(1, 51)

@@ -25,9 +25,8 @@ Partial Public Class PictureFrameSizer
             ' Integer addition is overflow-checked. If the count is never reset, it throws after
             ' about 2,147,483 ticks, and the Catch then skips every later tick at this line.
             tval = tval + 1000
-            ' A new Random is seeded from the clock on each tick; with ticks a second apart the
-            ' seeds differ.
-            Dim findr As New Random
+            ' A new Random is seeded from a Guid on each tick, so successive seeds differ.
+            Dim findr As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so the value is 1 to 50. It is stored as text
             ' in a label on the Menu form, which Timer39_Tick also overwrites, so the label holds
             ' only the latest draw.
@@ -288,7 +287,7 @@ Partial Public Class PictureFrameSizer
             ' Below the threshold the tick only adds to the count and makes no draw.
             If tval >= 10000 Then
                 If AllSimultaneousFrmClr2.CheckState = CheckState.Checked Then
-                    Dim findr As New Random
+                    Dim findr As New Random(Guid.NewGuid().GetHashCode())
                     ' Same 1 to 50 draw as Timer38_Tick, and it overwrites that handler's value in
                     ' rlab1. The chosen caption is recoloured whether or not it is visible.
                     My.Forms.Menu.rlab1.Text = findr.Next(1, 51) 'returns a random number between 1 - 50

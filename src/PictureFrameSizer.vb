@@ -15,10 +15,8 @@ Partial Public Class PictureFrameSizer
     Sub framechange()
         Try
             Dim buttonnumber As Integer
-            ' A new Random is built on every call and seeded from the system clock. Calls made
-            ' within the same clock tick can therefore draw the same number and repeat the same
-            ' style.
-            Dim randomnumber As New Random()
+            ' Each call seeds a new Random from a Guid, so calls close together draw independently.
+            Dim randomnumber As New Random(Guid.NewGuid().GetHashCode())
 
             ' The upper bound of Next is exclusive, so Next(1, 4) returns 1, 2 or 3, each about a
             ' third of the time. Widening the bound to 5 would add a value that no branch handles,

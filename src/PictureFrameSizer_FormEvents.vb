@@ -14,7 +14,7 @@ Partial Public Class PictureFrameSizer
         ' number while the caption keeps its old colour.
         Try
 
-            Dim rnd1 = New Random()
+            Dim rnd1 = New Random(Guid.NewGuid().GetHashCode())
             ' Next's upper bound is exclusive, so the value is 1 to 50. The Integer becomes the
             ' label's text by implicit conversion. The branches below read it back from there and
             ' match plain decimal digits with no padding.

@@ -269,7 +269,7 @@ Public Class PicturesLinks
                         Dim selec As Integer
                         selec = CPlayer.ChordsDJList1.SelectedIndex
                         selec = CPlayer.ChordsDJList1.SelectedIndex
-                        Dim rdm As New Random
+                        Dim rdm As New Random(Guid.NewGuid().GetHashCode())
                         Dim max As Integer
                         max = CInt(CPlayer.ChordsDJList1.Items.Count)
                         ' Random.Next excludes its upper bound. With 5 items it returns 1 to 4,

@@ -220,8 +220,8 @@ Partial Public Class PlayerControl
         Try
             Me.Timer368.Interval = 7000
 
-            Dim intcontrolx As New Random
-            Dim intcontroly As New Random
+            Dim intcontrolx As New Random(Guid.NewGuid().GetHashCode())
+            Dim intcontroly As New Random(Guid.NewGuid().GetHashCode())
 
             Dim x As Integer = intcontrolx.Next(0, 900)
             Dim y As Integer = intcontroly.Next(0, 900)

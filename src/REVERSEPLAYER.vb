@@ -29,9 +29,8 @@ Public Class REVERSEPLAYER
 
         Try
 
-            ' A new Random is seeded from the clock on each tick. That is enough here because only
-            ' one number is drawn per enable.
-            Dim myObj As New Random()
+            ' A new Random is seeded from a Guid on each tick. Only one number is drawn per enable.
+            Dim myObj As New Random(Guid.NewGuid().GetHashCode())
             Dim Randnum As Integer = myObj.Next(1, 30)
             If Randnum = 1 Then
                 System.Diagnostics.Process.Start("https://files.example/PromoPics/Promo1.jpg")

@@ -27,7 +27,7 @@ End Sub
    
     Private Sub ScanBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ScanBtn.Click
 Try
-Dim rnd As New Random
+Dim rnd As New Random(Guid.NewGuid().GetHashCode())
 ' Next's upper bound is exclusive, so this yields 1 to 9. The number is stored as label text, and
 ' each branch below compares it as a string, "1" to "9".
 My.Forms.Menu.rlab1.Text = rnd.Next(1, 10)

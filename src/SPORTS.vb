@@ -35,7 +35,7 @@ Public Class SPORTS
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim numero As Integer
-            Dim aleatorio As New Random()
+            Dim aleatorio As New Random(Guid.NewGuid().GetHashCode())
             ' Next excludes its upper bound, so numero falls in 1 to 9. Values 1 to 7 open a saved
             ' link directly, and 8 and 9 check the network first.
             numero = aleatorio.Next(1, 10)

@@ -35,7 +35,7 @@ Public Class STOPLAYER
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' The upper bound of Next is exclusive, so randomInt is 1 through 29.
             Dim randomInt As Integer = rnd.Next(1, 30) '(number of pics)
             If randomInt = 1 Then

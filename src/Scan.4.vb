@@ -94,8 +94,8 @@ Partial Public Class Scan
                     If CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim Saveitem As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         Saveitem = CPlayer.ChordsDJList1.SelectedIndex
-                        ' A new Random is created on each key press, seeded from the clock.
-                        Dim Rnd As New Random
+                        ' A new Random is created on each key press, seeded from a Guid.
+                        Dim Rnd As New Random(Guid.NewGuid().GetHashCode())
                         Dim NumeroVocalesEnPalabra As Integer = CInt(CStr((CPlayer.ChordsDJList1.Items.Count)))
 
                         ' Next(1, n + 1) returns 1 to n, and the line below subtracts 1 to get an

@@ -475,7 +475,7 @@ Partial Public Class Screener
       My.Forms.Menu.Unpause2.Enabled = True
 
       If RandmMPSelChk.CheckState = CheckState.Checked Then
-        Dim rand As New Random
+        Dim rand As New Random(Guid.NewGuid().GetHashCode())
         ' Shuffle only picks the index here; the Repeat/else block below loads that SelectedItem
         ' into the player.
         Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
@@ -518,7 +518,7 @@ Partial Public Class Screener
       ' If anything above fails, a random index is chosen and the timers are restarted, leaving
       ' Timer154 to decide what plays next.
       Dim AutoPlayNext1 As Integer
-      Dim rbidx1 As New Random
+      Dim rbidx1 As New Random(Guid.NewGuid().GetHashCode())
 
       ScreenPic.Dock = DockStyle.None
       ScreenPic.Visible = False
@@ -554,7 +554,7 @@ Partial Public Class Screener
           MainListBoxQty.Text = MainListBox1.Items.Count
           Timer155.Start()
         ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
-          Dim rand As New Random
+          Dim rand As New Random(Guid.NewGuid().GetHashCode())
           ' The label text is converted to an integer and the upper bound of Next is exclusive. A
           ' label of "5" yields an index from 0 to 4, so the label must hold the current item
           ' count.
@@ -590,7 +590,7 @@ Partial Public Class Screener
         Timer155.Start()
       ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
 
-        Dim rand As New Random
+        Dim rand As New Random(Guid.NewGuid().GetHashCode())
         Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
         MainListBox1.SelectedIndex = randselectm
         MainCmMediaPlayer.settings.volume = MainTrackBar.Value
@@ -777,7 +777,7 @@ Partial Public Class Screener
     Try
       ' With random on, the index is re-picked before the selection is played.
       If RandmMPSelChk.CheckState = CheckState.Checked Then
-        Dim random As New Random()
+        Dim random As New Random(Guid.NewGuid().GetHashCode())
         Dim mynum As Integer
         mynum = random.Next(0, (MainListBoxQty.Text))
         MainListBox1.SelectedIndex = mynum
@@ -914,7 +914,7 @@ Partial Public Class Screener
       End If
       If RandmMPSelChk.CheckState = CheckState.Checked Then
         Dim selrandmp As Integer
-        Dim getrand As New Random
+        Dim getrand As New Random(Guid.NewGuid().GetHashCode())
         selrandmp = getrand.Next(0, MainListBoxQty.Text)
         MainListBox1.SelectedIndex = selrandmp
         MainCmMediaPlayer.settings.volume = MainTrackBar.Value

@@ -267,8 +267,8 @@ Public Class SelectionsLinks
                     If CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim lValue As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         lValue = CPlayer.ChordsDJList1.SelectedIndex
-                        ' A new Random is made on each key press, seeded from the clock.
-                        Dim rndnum As New Random
+                        ' A new Random is made on each key press, seeded from a Guid.
+                        Dim rndnum As New Random(Guid.NewGuid().GetHashCode())
                         Dim count As Integer = CStr(CPlayer.ChordsDJList1.Items.Count)
                         ' randomnum keeps a 1-based position; the selected index is that value
                         ' minus one.

@@ -30,7 +30,7 @@ Public Class SocialMedias
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim num As Integer
-            Dim rnd As New Random
+            Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             ' Next(1, 11) yields 1 to 10. Values 8, 9 and 10 end up at Text1, Text2 and Text3, so
             ' each of those three can be reached from two values, and Text4 to Text7 from one
             ' each.

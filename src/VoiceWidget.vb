@@ -43,7 +43,7 @@ Public Class VoiceWidget
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim CHANGEPROMO As Integer
-            Dim rndnum As New Random
+            Dim rndnum As New Random(Guid.NewGuid().GetHashCode())
             ' Next excludes its upper bound, so CHANGEPROMO is always between 1 and 29.
             CHANGEPROMO = rndnum.Next(1, 30)
             If CHANGEPROMO = 1 Then

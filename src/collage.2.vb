@@ -1672,8 +1672,8 @@ Partial Public Class collage
         Try
             Timer315.Interval = CInt(PicListTime9.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox1.Size = New Size(x, y)
@@ -1685,8 +1685,8 @@ Partial Public Class collage
         Try
             Timer316.Interval = CInt(PicListTime10.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox2.Size = New Size(x, y)
@@ -1698,8 +1698,8 @@ Partial Public Class collage
         Try
             Timer317.Interval = CInt(PicListTime11.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox3.Size = New Size(x, y)
@@ -1711,8 +1711,8 @@ Partial Public Class collage
         Try
             Timer318.Interval = CInt(PicListTime12.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox4.Size = New Size(x, y)
@@ -1724,8 +1724,8 @@ Partial Public Class collage
         Try
             Timer319.Interval = CInt(PicListTime13.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox5.Size = New Size(x, y)
@@ -1737,8 +1737,8 @@ Partial Public Class collage
         Try
             Timer320.Interval = CInt(PicListTime14.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox6.Size = New Size(x, y)
@@ -1750,8 +1750,8 @@ Partial Public Class collage
         Try
             Timer321.Interval = CInt(PicListTime15.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox7.Size = New Size(x, y)
@@ -1763,8 +1763,8 @@ Partial Public Class collage
         Try
             Timer322.Interval = CInt(PicListTime16.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox8.Size = New Size(x, y)
@@ -1776,8 +1776,8 @@ Partial Public Class collage
         Try
             Timer323.Interval = CInt(PicListTime1.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox1.Size = New Size(x, y)
@@ -1789,8 +1789,8 @@ Partial Public Class collage
         Try
             Timer324.Interval = CInt(PicListTime2.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox2.Size = New Size(x, y)
@@ -1802,8 +1802,8 @@ Partial Public Class collage
         Try
             Timer325.Interval = CInt(PicListTime3.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox3.Size = New Size(x, y)
@@ -1815,8 +1815,8 @@ Partial Public Class collage
         Try
             Timer326.Interval = CInt(PicListTime4.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox4.Size = New Size(x, y)
@@ -1828,8 +1828,8 @@ Partial Public Class collage
         Try
             Timer327.Interval = CInt(PicListTime5.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox5.Size = New Size(x, y)
@@ -1841,8 +1841,8 @@ Partial Public Class collage
         Try
             Timer328.Interval = CInt(PicListTime6.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox6.Size = New Size(x, y)
@@ -1854,8 +1854,8 @@ Partial Public Class collage
         Try
             Timer329.Interval = CInt(PicListTime7.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox7.Size = New Size(x, y)
@@ -1867,8 +1867,8 @@ Partial Public Class collage
         Try
             Timer330.Interval = CInt(PicListTime8.Text) * 1000
             Dim x As Integer, y As Integer
-            Dim r1 As New Random()
-            Dim r2 As New Random()
+            Dim r1 As New Random(Guid.NewGuid().GetHashCode())
+            Dim r2 As New Random(Guid.NewGuid().GetHashCode())
             x = r1.Next(0, 1024)
             y = r2.Next(0, 1024)
             PictureBox8.Size = New Size(x, y)

@@ -14,7 +14,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer188.Interval = CInt(PicListTime1.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty1.Text)
                     PictureListBox1.SelectedIndex = num
                     TimesMoved1.Text = TimesMoved1.Text + 1
@@ -56,7 +56,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer189.Interval = CInt(PicListTime2.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty2.Text)
                     PictureListBox2.SelectedIndex = num
                     TimesMoved2.Text = TimesMoved2.Text + 1
@@ -98,7 +98,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer190.Interval = CInt(PicListTime3.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty3.Text)
                     PictureListBox3.SelectedIndex = num
                     TimesMoved3.Text = TimesMoved3.Text + 1
@@ -140,7 +140,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer191.Interval = CInt(PicListTime4.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty4.Text)
                     PictureListBox4.SelectedIndex = num
                     TimesMoved4.Text = TimesMoved4.Text + 1
@@ -190,7 +190,7 @@ Partial Public Class collage
                     ' from the wait after this tick. For example, "5" gives 5000 ms.
                     Timer192.Interval = CInt(PicListTime5.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
 
                     ' Random.Next excludes the upper bound. With the count label at 4 the pick is
                     ' 0 to 3. A count above the real number of items can pick a missing index,
@@ -251,7 +251,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer193.Interval = CInt(PicListTime6.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty6.Text)
                     PictureListBox6.SelectedIndex = num
                     TimesMoved6.Text = TimesMoved6.Text + 1
@@ -296,7 +296,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer194.Interval = CInt(PicListTime7.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty7.Text)
                     PictureListBox7.SelectedIndex = num
                     TimesMoved7.Text = TimesMoved7.Text + 1
@@ -340,7 +340,7 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     Timer195.Interval = CInt(PicListTime8.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty8.Text)
                     PictureListBox8.SelectedIndex = num
                     TimesMoved8.Text = TimesMoved8.Text + 1
@@ -384,7 +384,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer197.Interval = CInt(PicListTime9.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty9.Text)
                     PictureListBox9.SelectedIndex = num
                     TimesMovedb1.Text = TimesMovedb1.Text + 1
@@ -426,7 +426,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer198.Interval = CInt(PicListTime10.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty10.Text)
                     PictureListBox10.SelectedIndex = num
                     TimesMovedb2.Text = TimesMovedb2.Text + 1
@@ -468,7 +468,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer199.Interval = CInt(PicListTime11.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty11.Text)
                     PictureListBox11.SelectedIndex = num
                     TimesMovedb3.Text = TimesMovedb3.Text + 1
@@ -510,7 +510,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer200.Interval = CInt(PicListTime12.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty12.Text)
                     PictureListBox12.SelectedIndex = num
                     TimesMovedb4.Text = TimesMovedb4.Text + 1
@@ -552,7 +552,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer201.Interval = CInt(PicListTime13.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty13.Text)
                     PictureListBox13.SelectedIndex = num
                     TimesMovedb5.Text = TimesMovedb5.Text + 1
@@ -594,7 +594,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer202.Interval = CInt(PicListTime14.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty14.Text)
                     PictureListBox14.SelectedIndex = num
                     TimesMovedb6.Text = TimesMovedb6.Text + 1
@@ -636,7 +636,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer203.Interval = CInt(PicListTime15.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty15.Text)
                     PictureListBox15.SelectedIndex = num
                     TimesMovedb7.Text = TimesMovedb7.Text + 1
@@ -678,7 +678,7 @@ Partial Public Class collage
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
                     Timer204.Interval = CInt(PicListTime16.Text) * 1000
                     Dim num As Int32
-                    Dim myObject As New Random() 'Declaring the object
+                    Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty16.Text)
                     PictureListBox16.SelectedIndex = num
                     TimesMovedb8.Text = TimesMovedb8.Text + 1
