@@ -62,14 +62,16 @@ Partial Public Class CPlayer
                     directorio5 = foundFiles
                     ChordsDJList1.Items.Add(directorio5)
                 Next
-                ' This folder path is fixed. If it does not exist, GetFiles throws. Because it is
-                ' the last scan, the list has already received the other three folders' files. The
-                ' selection and count lines below are then skipped, along with every later block.
+                ' This folder path is fixed and is searched only when it exists. Without it the
+                ' list holds the other three folders' files, and the selection, count and later
+                ' blocks still follow.
                 Dim directorio9999 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9999) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9999, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     directorio25 = foundFiles
                     ChordsDJList1.Items.Add(directorio25)
                 Next
+                End If
                 ' Setting SelectedIndex on an empty list throws ArgumentOutOfRangeException, which
                 ' would end the handler, so the guard is needed. The string "0" is converted to
                 ' the integer 0 by implicit conversion.
@@ -96,13 +98,14 @@ Partial Public Class CPlayer
                     directorio8 = archivos
                     ChordsDJList2.Items.Add(directorio8)
                 Next
-                ' Same fixed folder as list 1. If it is missing, lists 2 to 8 stop here in the
-                ' same way.
+                ' Same fixed folder as list 1, skipped in the same way when it is missing.
                 Dim directorio9998 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9998) Then
                 For Each archivos As String In My.Computer.FileSystem.GetFiles(directorio9998, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     directorio24 = archivos
                     ChordsDJList2.Items.Add(directorio24)
                 Next
+                End If
                 ' The guard is required because an empty result would otherwise throw on
                 ' SelectedIndex.
                 If ChordsDJList2.Items.Count > 0 Then ChordsDJList2.SelectedIndex = "0"
@@ -127,10 +130,12 @@ Partial Public Class CPlayer
                     ChordsDJList3.Items.Add(directorio12)
                 Next
                 Dim directorio9997 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9997) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9997, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     directorio23 = foundFiles
                     ChordsDJList3.Items.Add(directorio23)
                 Next
+                End If
                 If ChordsDJList3.Items.Count > 0 Then ChordsDJList3.SelectedIndex = "0"
                 TCount3.Text = ChordsDJList3.Items.Count.ToString
             End If
@@ -151,10 +156,12 @@ Partial Public Class CPlayer
                     ChordsDJList4.Items.Add(directorio15)
                 Next
                 Dim directorio9996 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9996) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9996, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     directorio22 = foundFiles
                     ChordsDJList4.Items.Add(directorio22)
                 Next
+                End If
                 If ChordsDJList4.Items.Count > 0 Then ChordsDJList4.SelectedIndex = "0"
                 TCount4.Text = ChordsDJList4.Items.Count.ToString
             End If
@@ -175,10 +182,12 @@ Partial Public Class CPlayer
                     ChordsDJList5.Items.Add(directorio20)
                 Next
                 Dim directorio9995 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9995) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9995, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     directorio21 = foundFiles
                     ChordsDJList5.Items.Add(directorio21)
                 Next
+                End If
                 If ChordsDJList5.Items.Count > 0 Then ChordsDJList5.SelectedIndex = "0"
                 TCount5.Text = ChordsDJList5.Items.Count.ToString
             End If
@@ -200,10 +209,12 @@ Partial Public Class CPlayer
                     ChordsDJList6.Items.Add(directorio26)
                 Next
                 Dim directorio9994 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9994) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9994, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     Dim directorio27 As String : directorio27 = foundFiles
                     ChordsDJList6.Items.Add(directorio27)
                 Next
+                End If
                 If ChordsDJList6.Items.Count > 0 Then ChordsDJList6.SelectedIndex = "0"
                 TCount6.Text = ChordsDJList6.Items.Count.ToString
             End If
@@ -224,10 +235,12 @@ Partial Public Class CPlayer
                     ChordsDJList7.Items.Add(directorio9)
                 Next
                 Dim directorio9993 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9993) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9993, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     Dim directorio30 As String : directorio30 = foundFiles
                     ChordsDJList7.Items.Add(directorio30)
                 Next
+                End If
                 If ChordsDJList7.Items.Count > 0 Then ChordsDJList7.SelectedIndex = "0"
                 TCount7.Text = ChordsDJList7.Items.Count.ToString
             End If
@@ -248,10 +261,12 @@ Partial Public Class CPlayer
                     ChordsDJList8.Items.Add(directorio33)
                 Next
                 Dim directorio9992 As String = "C:\" + "CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(directorio9992) Then
                 For Each foundFiles As String In My.Computer.FileSystem.GetFiles(directorio9992, FileIO.SearchOption.SearchAllSubDirectories, "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     Dim directorio34 As String : directorio34 = foundFiles
                     ChordsDJList8.Items.Add(directorio34)
                 Next
+                End If
                 ' The guard is needed because an empty result would otherwise throw on
                 ' SelectedIndex.
                 If ChordsDJList8.Items.Count > 0 Then ChordsDJList8.SelectedIndex = "0"

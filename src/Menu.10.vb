@@ -186,10 +186,10 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
-                ' One fixed folder is the third source for every list. If it does not exist,
-                ' GetFiles throws and the Catch ends the load before the remaining lists and the
-                ' player setup.
+                ' One fixed folder is the third source for every list. It is searched only when
+                ' it exists, so without it the remaining lists and the player setup still follow.
                 Dim StrRutaT2 As String = "C:\CmMusic"
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList1.Items.Add(foundFile)
@@ -210,6 +210,7 @@ Partial Public Class Menu
                         progresstotF = progresstotF + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -279,6 +280,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList2.Items.Add(foundFile)
@@ -297,6 +299,7 @@ Partial Public Class Menu
                         progresstotG = progresstotG + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -355,6 +358,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList3.Items.Add(foundFile)
@@ -373,6 +377,7 @@ Partial Public Class Menu
                         progresstotI = progresstotI + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -431,6 +436,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList4.Items.Add(foundFile)
@@ -449,6 +455,7 @@ Partial Public Class Menu
                         progresstotK = progresstotK + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -507,6 +514,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList5.Items.Add(foundFile)
@@ -525,6 +533,7 @@ Partial Public Class Menu
                         progresstotM = progresstotM + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -583,6 +592,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList6.Items.Add(foundFile)
@@ -601,6 +611,7 @@ Partial Public Class Menu
                         progresstotO = progresstotO + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -659,6 +670,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList7.Items.Add(foundFile)
@@ -677,6 +689,7 @@ Partial Public Class Menu
                         progresstotQ = progresstotQ + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -734,6 +747,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList8.Items.Add(foundFile)
@@ -752,6 +766,7 @@ Partial Public Class Menu
                         progresstotN = progresstotN + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 

@@ -260,9 +260,11 @@ Partial Public Class Menu
                 ' This fixed path is scanned once per list, eight times in all.
                 contad = "C:\CmMusic"
 
-                ' GetFiles throws when C:\CmMusic does not exist or a subfolder cannot be read.
-                ' The empty Catch then ends the whole handler, so list 1 keeps only the music and
-                ' desktop files and no player is started. The menu also stays minimized and faded.
+                ' C:\CmMusic is searched only when it exists. A subfolder that cannot be read
+                ' still makes GetFiles throw, and the empty Catch then ends the whole handler, so
+                ' list 1 keeps only the music and desktop files and no player is started. The menu
+                ' also stays minimized and faded.
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile5 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -287,6 +289,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
 
                 progressload.Close()
 
@@ -382,6 +385,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile8 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -407,6 +411,7 @@ Partial Public Class Menu
                         progre16 = progre16 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -492,6 +497,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile11 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -516,6 +522,7 @@ Partial Public Class Menu
                         progre17 = progre17 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -601,6 +608,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile14 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -625,6 +633,7 @@ Partial Public Class Menu
                         progre18 = progre18 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -711,6 +720,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile17 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -735,6 +745,7 @@ Partial Public Class Menu
                         progre19 = progre19 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -822,6 +833,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile20 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -846,6 +858,7 @@ Partial Public Class Menu
                         progre20 = progre20 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -933,6 +946,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile23 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -957,6 +971,7 @@ Partial Public Class Menu
                         progre21 = progre21 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 
@@ -1044,6 +1059,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(contad) Then
                 For Each foundfile26 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1068,6 +1084,7 @@ Partial Public Class Menu
                         progre23 = progre23 + 1
                     End If
                 Next
+                End If
 
                 progressload.Close()
 

@@ -251,9 +251,10 @@ Partial Public Class Menu
 
                 Dim pathpat As String = "C:\CmMusic"
 
-                ' GetFiles throws DirectoryNotFoundException when this folder does not exist. An
-                ' unreadable subfolder under any of the three roots also throws. Either exception
-                ' lands in the empty Catch and leaves the remaining lists unfilled.
+                ' This folder is searched only when it exists. An unreadable subfolder under any
+                ' of the three roots still makes GetFiles throw, and the exception lands in the
+                ' empty Catch and leaves the remaining lists unfilled.
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -283,6 +284,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 ' Clear above left SelectedIndex at -1, and adding items does not change it, so
@@ -390,6 +392,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -422,6 +425,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
@@ -518,6 +522,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -546,6 +551,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
@@ -642,6 +648,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -670,6 +677,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
@@ -766,6 +774,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -794,6 +803,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
@@ -890,6 +900,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -918,6 +929,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
@@ -1015,6 +1027,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -1043,6 +1056,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
@@ -1140,6 +1154,7 @@ Partial Public Class Menu
 
                 End If
 
+                If My.Computer.FileSystem.DirectoryExists(pathpat) Then
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -1168,6 +1183,7 @@ Partial Public Class Menu
                     End If
 
                 Next
+                End If
                 progressload.Close()
 
                 If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then

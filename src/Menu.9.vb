@@ -222,9 +222,8 @@ Partial Public Class Menu
 
 
           
-                ' Fixed folder searched after Music and Desktop for every list. If it does not
-                ' exist, GetFiles throws, and the outer Catch ends the handler before TCount, the
-                ' selection and the player setup for this list are set.
+                ' Fixed folder searched after Music and Desktop for every list, only when it
+                ' exists. Without it TCount, the selection and the player setup still follow.
                 Dim anotherpath1 = "C:\CmMusic"
 
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
@@ -235,6 +234,7 @@ Partial Public Class Menu
 
 
                 Try
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -257,6 +257,7 @@ Partial Public Class Menu
                             js17 = js17 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -364,6 +365,7 @@ Partial Public Class Menu
 
                 Try
 
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -388,6 +390,7 @@ Partial Public Class Menu
                         End If
 
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -489,6 +492,7 @@ Partial Public Class Menu
                 End If
 
                 Try
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -512,6 +516,7 @@ Partial Public Class Menu
                             js19 = js19 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -619,6 +624,7 @@ Partial Public Class Menu
                 End If
 
                 Try
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -642,6 +648,7 @@ Partial Public Class Menu
                             js20 = js20 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -743,6 +750,7 @@ Partial Public Class Menu
 
                 Try
 
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -766,6 +774,7 @@ Partial Public Class Menu
                             js21 = js21 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -867,6 +876,7 @@ Partial Public Class Menu
 
                 Try
 
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -889,6 +899,7 @@ Partial Public Class Menu
                             js23 = js23 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -987,6 +998,7 @@ Partial Public Class Menu
 
                 Try
 
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1010,6 +1022,7 @@ Partial Public Class Menu
                             js24 = js24 + 1
                         End If
                     Next
+                    End If
                 Finally
 
                 End Try
@@ -1107,6 +1120,7 @@ Partial Public Class Menu
 
                 Try
 
+                    If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 anotherpath1,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1132,6 +1146,7 @@ Partial Public Class Menu
 
                         End If
                     Next
+                    End If
                 Finally
                 End Try
 

@@ -603,10 +603,11 @@ Partial Public Class PlayerControl
                 SenderGroupBoxi.Items.Add(SubFolder2)
             Next
 
-            ' A missing folder here throws, so Music and Desktop results are kept but the counts
-            ' below are not refreshed.
+            ' This folder is searched only when it exists, so without it the Music and Desktop
+            ' results are kept and the counts below are still refreshed.
             Dim directory2 As String = "C:\CmMusic"
 
+            If My.Computer.FileSystem.DirectoryExists(directory2) Then
             For Each SubFolder3 In My.Computer.FileSystem.GetFiles( _
                 directory2, _
                FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -621,6 +622,7 @@ Partial Public Class PlayerControl
                 SenderGroupBoxH.Items.Add(SubFolder3)
                 SenderGroupBoxi.Items.Add(SubFolder3)
             Next
+            End If
 
             ' Setting index 0 on a list with no items throws. Because the Catch is shared, an
             ' empty result leaves the later counts unchanged.
