@@ -215,10 +215,9 @@ Partial Public Class Menu
                 progressload.Close()
 
                 ' Clear left nothing selected, so this always picks the first entry. The quoted
-                ' values are converted and compared as numbers. On an empty list, index 0 is out
-                ' of range and throws, which ends the handler in the Catch and leaves the later
-                ' lists as they were.
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                ' values are converted and compared as numbers. An empty list is left with no
+                ' selection, and its count and the later lists still follow.
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList1.Items.Count > 0 Then
                     CPlayer.ChordsDJList1.SelectedIndex = "0"
                 End If
 
@@ -303,7 +302,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList2.Items.Count > 0 Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
 
@@ -381,7 +380,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList3.Items.Count > 0 Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
                 End If
 
@@ -459,7 +458,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList4.Items.Count > 0 Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
                 End If
 
@@ -537,7 +536,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList5.Items.Count > 0 Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
                 End If
 
@@ -615,7 +614,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList6.Items.Count > 0 Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
                 End If
 
@@ -693,7 +692,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList7.Items.Count > 0 Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
                 End If
 
@@ -770,7 +769,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList8.Items.Count > 0 Then
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
                 End If
                 CPlayer.TCount8.Text = CPlayer.ChordsDJList8.Items.Count

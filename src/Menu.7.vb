@@ -294,10 +294,10 @@ Partial Public Class Menu
                 progressload.Close()
 
                 If _
-                CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                CPlayer.ChordsDJList1.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList1.Items.Count > 0 Then
                     ' The string literals are converted to numbers here, so this compares against
-                    ' -1 and selects index 0. If the list is empty, setting index 0 throws, the
-                    ' handler stops here, and lists 2 to 8 stay as they were.
+                    ' -1 and selects index 0. An empty list is left with no selection, and its
+                    ' count and lists 2 to 8 still follow.
                     CPlayer.ChordsDJList1.SelectedIndex = "0"
                 End If
 
@@ -415,7 +415,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList2.Items.Count > 0 Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
 
@@ -526,7 +526,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList3.Items.Count > 0 Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
                 End If
 
@@ -637,7 +637,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList4.Items.Count > 0 Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
                 End If
 
@@ -749,7 +749,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList5.Items.Count > 0 Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
                 End If
 
@@ -862,7 +862,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList6.Items.Count > 0 Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
                 End If
 
@@ -975,7 +975,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList7.Items.Count > 0 Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
                 End If
 
@@ -1088,11 +1088,10 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
-                    ' Assigning index 0 throws ArgumentOutOfRangeException when the list has no
-                    ' items. So if none of the three sources holds a matching file, control jumps
-                    ' to the empty Catch and every later step is skipped. This applies to each
-                    ' list, not only the last one.
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList8.Items.Count > 0 Then
+                    ' A list with no items is not selected, so if none of the three sources holds
+                    ' a matching file, the count and every later step still follow. This applies
+                    ' to each list, not only the last one.
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
                 End If
 

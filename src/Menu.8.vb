@@ -289,9 +289,9 @@ Partial Public Class Menu
 
                 ' Clear above left SelectedIndex at -1, and adding items does not change it, so
                 ' this branch runs after every fill. The string literals are converted to Integer
-                ' implicitly. When all three sources were empty the list has no index 0, so the
-                ' assignment throws and the empty Catch stops the handler here.
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                ' implicitly. When all three sources were empty the list has no index 0, so it is
+                ' left with no selection and the count below is still updated.
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList1.Items.Count > 0 Then
                     CPlayer.ChordsDJList1.SelectedIndex = "0"
 
                 End If
@@ -428,7 +428,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList2.Items.Count > 0 Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
 
                 End If
@@ -554,7 +554,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList3.Items.Count > 0 Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
 
                 End If
@@ -680,7 +680,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList4.Items.Count > 0 Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
 
                 End If
@@ -806,7 +806,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList5.Items.Count > 0 Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
 
                 End If
@@ -932,7 +932,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList6.Items.Count > 0 Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
 
                 End If
@@ -1059,7 +1059,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList7.Items.Count > 0 Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
 
                 End If
@@ -1186,7 +1186,7 @@ Partial Public Class Menu
                 End If
                 progressload.Close()
 
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList8.Items.Count > 0 Then
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
 
                 End If

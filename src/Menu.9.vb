@@ -266,9 +266,9 @@ Partial Public Class Menu
 
 
                 ' -1 means nothing is selected, and VB converts the string literals to numbers for
-                ' the comparison. If no files were found, index 0 does not exist, so setting it
-                ' throws and the outer Catch ends the handler.
-                If CPlayer.ChordsDJList1.SelectedIndex = "-1" Then
+                ' the comparison. If no files were found, index 0 does not exist, so the list is
+                ' left with no selection and the count below is still updated.
+                If CPlayer.ChordsDJList1.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList1.Items.Count > 0 Then
                     CPlayer.ChordsDJList1.SelectedIndex = "0"
                 End If
 
@@ -398,7 +398,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList2.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList2.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList2.Items.Count > 0 Then
                     CPlayer.ChordsDJList2.SelectedIndex = "0"
                 End If
 
@@ -524,7 +524,7 @@ Partial Public Class Menu
                 progressload.Close()
 
 
-                If CPlayer.ChordsDJList3.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList3.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList3.Items.Count > 0 Then
                     CPlayer.ChordsDJList3.SelectedIndex = "0"
 
                 End If
@@ -655,7 +655,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList4.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList4.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList4.Items.Count > 0 Then
                     CPlayer.ChordsDJList4.SelectedIndex = "0"
 
                 End If
@@ -781,7 +781,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList5.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList5.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList5.Items.Count > 0 Then
                     CPlayer.ChordsDJList5.SelectedIndex = "0"
 
                 End If
@@ -906,7 +906,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList6.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList6.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList6.Items.Count > 0 Then
                     CPlayer.ChordsDJList6.SelectedIndex = "0"
 
                 End If
@@ -1029,7 +1029,7 @@ Partial Public Class Menu
 
                 progressload.Close()
 
-                If CPlayer.ChordsDJList7.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList7.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList7.Items.Count > 0 Then
                     CPlayer.ChordsDJList7.SelectedIndex = "0"
 
                 End If
@@ -1153,7 +1153,7 @@ Partial Public Class Menu
                 progressload.Close()
 
 
-                If CPlayer.ChordsDJList8.SelectedIndex = "-1" Then
+                If CPlayer.ChordsDJList8.SelectedIndex = "-1" AndAlso CPlayer.ChordsDJList8.Items.Count > 0 Then
                     CPlayer.ChordsDJList8.SelectedIndex = "0"
 
                 End If

@@ -624,64 +624,64 @@ Partial Public Class PlayerControl
             Next
             End If
 
-            ' Setting index 0 on a list with no items throws. Because the Catch is shared, an
-            ' empty result leaves the later counts unchanged.
-            If SenderListBox.SelectedIndex = "-1" Then
+            ' A list with no items is not selected, so an empty result still updates every
+            ' count.
+            If SenderListBox.SelectedIndex = "-1" AndAlso SenderListBox.Items.Count > 0 Then
                 SenderListBox.SelectedIndex = "0" ' (entered as number or string)
             End If
             Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
 
-            If SenderGroupBoxA.SelectedIndex = "-1" Then
+            If SenderGroupBoxA.SelectedIndex = "-1" AndAlso SenderGroupBoxA.Items.Count > 0 Then
                 SenderGroupBoxA.SelectedIndex = "0"
             End If
 
             Me.PiclistboxLbQtyA.Text = CStr(SenderGroupBoxA.Items.Count)
 
-            If SenderGroupBoxb.SelectedIndex = "-1" Then
+            If SenderGroupBoxb.SelectedIndex = "-1" AndAlso SenderGroupBoxb.Items.Count > 0 Then
                 SenderGroupBoxb.SelectedIndex = "0"
             End If
 
             Me.PiclistboxLbQtyb.Text = CStr(SenderGroupBoxb.Items.Count)
 
-            If SenderGroupBoxc.SelectedIndex = "-1" Then
+            If SenderGroupBoxc.SelectedIndex = "-1" AndAlso SenderGroupBoxc.Items.Count > 0 Then
                 SenderGroupBoxc.SelectedIndex = "0"
             End If
 
             Me.PiclistboxLbQtyc.Text = CStr(SenderGroupBoxc.Items.Count)
 
-            If SenderGroupBoxd.SelectedIndex = "-1" Then
+            If SenderGroupBoxd.SelectedIndex = "-1" AndAlso SenderGroupBoxd.Items.Count > 0 Then
                 SenderGroupBoxd.SelectedIndex = "0"
             End If
 
             Me.PiclistboxLbQtyd.Text = CStr(SenderGroupBoxd.Items.Count)
 
-            If SenderGroupBoxE.SelectedIndex = "-1" Then
+            If SenderGroupBoxE.SelectedIndex = "-1" AndAlso SenderGroupBoxE.Items.Count > 0 Then
                 SenderGroupBoxE.SelectedIndex = "0"
             End If
             Me.PiclistboxLbQtye.Text = CStr(SenderGroupBoxE.Items.Count)
 
-            If SenderGroupBoxF.SelectedIndex = "-1" Then
+            If SenderGroupBoxF.SelectedIndex = "-1" AndAlso SenderGroupBoxF.Items.Count > 0 Then
                 SenderGroupBoxF.SelectedIndex = "0"
 
             End If
 
             Me.PiclistboxLbQtyf.Text = CStr(SenderGroupBoxF.Items.Count)
 
-            If SenderGroupBoxG.SelectedIndex = "-1" Then
+            If SenderGroupBoxG.SelectedIndex = "-1" AndAlso SenderGroupBoxG.Items.Count > 0 Then
                 SenderGroupBoxG.SelectedIndex = "0"
 
             End If
 
             Me.PiclistboxLbQtyg.Text = CStr(SenderGroupBoxG.Items.Count)
 
-            If SenderGroupBoxH.SelectedIndex = "-1" Then
+            If SenderGroupBoxH.SelectedIndex = "-1" AndAlso SenderGroupBoxH.Items.Count > 0 Then
                 SenderGroupBoxH.SelectedIndex = "0"
 
             End If
 
             Me.PiclistboxLbQtyh.Text = CStr(SenderGroupBoxH.Items.Count)
 
-            If SenderGroupBoxi.SelectedIndex = "-1" Then
+            If SenderGroupBoxi.SelectedIndex = "-1" AndAlso SenderGroupBoxi.Items.Count > 0 Then
                 SenderGroupBoxi.SelectedIndex = "0"
 
             End If
