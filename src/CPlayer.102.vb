@@ -436,9 +436,7 @@ Partial Public Class CPlayer
                     ' The "*.*" filter lets any file be picked. Image.FromFile throws for a file
                     ' it cannot read as an image; the Catch absorbs that and the panel keeps its
                     ' previous background.
-                    Dim oldImage As System.Drawing.Image = PlayerGroup1.BackgroundImage
-                    PlayerGroup1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup1, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -452,9 +450,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup2.BackgroundImage
-                    PlayerGroup2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup2, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -468,9 +464,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup3.BackgroundImage
-                    PlayerGroup3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup3, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -484,9 +478,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup4.BackgroundImage
-                    PlayerGroup4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup4, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -500,9 +492,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup5.BackgroundImage
-                    PlayerGroup5.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup5, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -516,9 +506,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup6.BackgroundImage
-                    PlayerGroup6.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup6, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -532,9 +520,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup7.BackgroundImage
-                    PlayerGroup7.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup7, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -548,9 +534,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then
                     OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As System.Drawing.Image = PlayerGroup8.BackgroundImage
-                    PlayerGroup8.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup8, OpenFileDialog1.FileName)
                 End If
             End If
         Catch

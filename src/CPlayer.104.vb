@@ -646,9 +646,7 @@ Partial Public Class CPlayer
                     ' Image.FromFile keeps the file locked while the image is alive. A file that
                     ' is not a readable image throws, the error is swallowed, and the old
                     ' background stays.
-                    Dim oldImage As Image = PlayerGroup2.BackgroundImage
-                    PlayerGroup2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup2, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -666,9 +664,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As Image = PlayerGroup3.BackgroundImage
-                    PlayerGroup3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup3, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -686,9 +682,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As Image = PlayerGroup4.BackgroundImage
-                    PlayerGroup4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup4, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -706,9 +700,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As Image = PlayerGroup5.BackgroundImage
-                    PlayerGroup5.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup5, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -726,9 +718,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As Image = PlayerGroup6.BackgroundImage
-                    PlayerGroup6.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup6, OpenFileDialog1.FileName)
                 End If
             End If
         Catch
@@ -746,9 +736,7 @@ Partial Public Class CPlayer
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     Me.OpenFileDialog1.Reset()
                 Else
-                    Dim oldImage As Image = PlayerGroup7.BackgroundImage
-                    PlayerGroup7.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    SetGroupBackground(PlayerGroup7, OpenFileDialog1.FileName)
                 End If
             End If
         Catch

@@ -31,9 +31,7 @@ Partial Public Class CPlayer
                 Else
                     'If ther user selects a file, show it in picturebox
                     Dim oldImage As Image = PlayerGroup8.BackgroundImage
-                    Using fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read), loaded As Image = Image.FromStream(fs)
-                        PlayerGroup8.BackgroundImage = New Bitmap(loaded)
-                    End Using
+                    PlayerGroup8.BackgroundImage = LoadImageUnlocked(OpenFileDialog1.FileName)
                     If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
             End If

@@ -325,8 +325,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox2.Items.Count - 1
                     writer.WriteLine(PictureListBox2.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -341,8 +339,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox3.Items.Count - 1
                     writer.WriteLine(PictureListBox3.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -357,8 +353,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox4.Items.Count - 1
                     writer.WriteLine(PictureListBox4.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -373,8 +367,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox5.Items.Count - 1
                     writer.WriteLine(PictureListBox5.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -389,8 +381,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox6.Items.Count - 1
                     writer.WriteLine(PictureListBox6.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -405,8 +395,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox7.Items.Count - 1
                     writer.WriteLine(PictureListBox7.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -421,8 +409,6 @@ Partial Public Class CPlayer
                 For b = 0 To PictureListBox8.Items.Count - 1
                     writer.WriteLine(PictureListBox8.Items(b))
                 Next
-                writer.Close()
-                writer.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception

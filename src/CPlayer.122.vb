@@ -988,10 +988,8 @@ Partial Public Class CPlayer
                 For Counter9 = 0 To PictureListBox9.Items.Count - 1
                     f1.WriteLine(PictureListBox9.Items.Item(Counter9))
                 Next
-                ' Close flushes the buffered lines to disk. Without it the file could stay empty or
-                ' cut short. Dispose afterwards has nothing more to release.
-                f1.Close()
-                f1.Dispose()
+                ' End Using closes the file, which flushes the buffered lines to disk, also when a
+                ' write fails.
             End Using
 
             MsgBox("Saved." & vbCr & vbCr & _

@@ -59,10 +59,8 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox10.Items.Count - 1
                     listWriter.WriteLine(PictureListBox10.Items(x))
                 Next
-                ' Close flushes the buffered lines to disk. If any step before this throws, Using
-                ' still closes the file and the Catch says it was not saved.
-                listWriter.Close()
-                listWriter.Dispose()
+                ' End Using closes the file, which flushes the buffered lines to disk. If a write
+                ' throws, it still closes the file and the Catch says it was not saved.
             End Using
             ' The two carriage returns leave a blank line between the English and Spanish texts.
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
@@ -78,8 +76,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox11.Items.Count - 1
                     listWriter.WriteLine(PictureListBox11.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -94,8 +90,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox12.Items.Count - 1
                     listWriter.WriteLine(PictureListBox12.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -110,8 +104,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox13.Items.Count - 1
                     listWriter.WriteLine(PictureListBox13.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -126,8 +118,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox14.Items.Count - 1
                     listWriter.WriteLine(PictureListBox14.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -142,8 +132,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox15.Items.Count - 1
                     listWriter.WriteLine(PictureListBox15.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -158,8 +146,6 @@ Partial Public Class CPlayer
                 For x = 0 To PictureListBox16.Items.Count - 1
                     listWriter.WriteLine(PictureListBox16.Items(x))
                 Next
-                listWriter.Close()
-                listWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
@@ -414,8 +400,6 @@ Partial Public Class CPlayer
                 For x = 0 To TextListBox1.Items.Count - 1
                     textWriter.WriteLine(TextListBox1.Items(x))
                 Next
-                textWriter.Close()
-                textWriter.Dispose()
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception

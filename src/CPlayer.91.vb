@@ -191,9 +191,7 @@ Partial Public Class CPlayer
                 ' The filter accepts any file, and a file that is not an image makes
                 ' Image.FromFile throw. The empty Catch then keeps the old background. The chosen
                 ' file stays locked while the image is in use.
-                Dim oldImage As Image = PlayerGroup1.BackgroundImage
-                PlayerGroup1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                SetGroupBackground(PlayerGroup1, OpenFileDialog1.FileName)
 
             End If
 
