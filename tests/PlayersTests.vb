@@ -688,6 +688,10 @@ Public Class PlayersTests
                    Assert.True(Playing(cp.cmplayer1) AndAlso Playing(cp.cmplayer2))
                    slider.Value = 100
                    cp.TrackBar2.Value = 100
+                   ' A fade-up an earlier test left running (the scan starts Timer34) would lift
+                   ' the bars again between these ticks.
+                   cp.Timer33.Stop()
+                   cp.Timer34.Stop()
 
                    Ui.Raise(cp.VolumePlayersOff, "Click")
                    ticks({cp.Timer25, cp.Timer26})
