@@ -38,10 +38,10 @@ Partial Public Class CreatePic5
                     ' another encoding when the file begins with a byte order mark.
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        ' Peek returns -1 at the end of the stream, which ends the loop. An empty
+                        ' EndOfStream is True at the end of the stream, which ends the loop. An empty
                         ' file adds nothing and does not trigger the fallback, so that list's
                         ' count stays at whatever it held before the call.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' Trim runs before the blank test, so a line holding only spaces or
                             ' tabs counts as blank. Every line that is kept is stored without
@@ -103,7 +103,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -145,7 +145,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -186,7 +186,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -227,7 +227,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -268,7 +268,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -309,7 +309,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -350,7 +350,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -391,7 +391,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -432,7 +432,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -473,7 +473,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -514,7 +514,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -555,7 +555,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -596,7 +596,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -637,7 +637,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -678,7 +678,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -719,7 +719,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -760,7 +760,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -801,7 +801,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
@@ -842,7 +842,7 @@ Partial Public Class CreatePic5
 
                     Using reader As StreamReader = New StreamReader(stream)
 
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             Dim linejectionlines As String = reader.ReadLine.Trim
 
