@@ -10,7 +10,7 @@ Partial Public Class CPlayer
             Using response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream = response.GetResponseStream()
                     Using reader = New IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Lines are trimmed before the blank test, so whitespace-only lines
                             ' are skipped too when skipBlankLines is True.
                             Dim line = reader.ReadLine().Trim()

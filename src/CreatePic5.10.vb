@@ -37,7 +37,7 @@ Partial Public Class CreatePic5
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             ' Trim removes leading and trailing whitespace before the entry is
                             ' stored, so "  a.example  " is added as "a.example". It also turns a
                             ' whitespace-only line into an empty string, so the blank check below
@@ -80,7 +80,7 @@ Restart1:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -107,7 +107,7 @@ Restart2:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -134,7 +134,7 @@ Restart3:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -161,7 +161,7 @@ Restart4:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -188,7 +188,7 @@ Restart5:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -215,7 +215,7 @@ Restart6:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -243,7 +243,7 @@ Restart7:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -270,7 +270,7 @@ Restart8:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -296,7 +296,7 @@ Restart9:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -322,7 +322,7 @@ Restart10:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -349,7 +349,7 @@ Restart11:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -375,7 +375,7 @@ Restart12:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -401,7 +401,7 @@ Restart13:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -427,7 +427,7 @@ Restart14:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -453,7 +453,7 @@ Restart15:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -479,7 +479,7 @@ Restart16:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -504,7 +504,7 @@ Restart17:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -531,7 +531,7 @@ Restart18:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -558,7 +558,7 @@ Restart19:
                     Using reader As StreamReader = New StreamReader(dataStream)
 
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

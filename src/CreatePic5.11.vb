@@ -26,10 +26,10 @@ Partial Public Class CreatePic5
                     ' StreamReader defaults to UTF-8 and switches encoding if the file starts with
                     ' a byte order mark.
                     Using reader As New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once the stream is exhausted, so the loop reads to the
-                        ' end of the file. An empty file adds nothing and does not reach the
+                        ' EndOfStream is True once the stream is exhausted, so the loop reads to
+                        ' the end of the file. An empty file adds nothing and does not reach the
                         ' Catch, so the list gets no fallback entry.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' ReadLine splits on CR, LF or CRLF. Trim then removes surrounding
                             ' whitespace, so "  a.example " is stored as "a.example". A line of
                             ' only spaces becomes "" and counts as blank.
@@ -66,7 +66,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -92,7 +92,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trimmed exactly as in the first block, so the blank-line rule is
                             ' identical for every list.
                             Dim thisLine As String = reader.ReadLine.Trim
@@ -119,7 +119,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -142,7 +142,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -165,7 +165,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -213,7 +213,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -239,7 +239,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -262,7 +262,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -286,7 +286,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -309,7 +309,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -378,7 +378,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -470,7 +470,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then
@@ -494,7 +494,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim thisLine As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If Not thisLine = "" Then

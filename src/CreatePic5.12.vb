@@ -33,10 +33,10 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
-                            ' Peek returns -1 at end of stream, so ReadLine never returns Nothing
-                            ' here and calling Trim on it cannot fail. Trimming before the blank
-                            ' test means a line holding only spaces or tabs counts as blank.
+                        While Not reader.EndOfStream
+                            ' EndOfStream is True at end of stream, so ReadLine never returns
+                            ' Nothing here and calling Trim on it cannot fail. Trimming before the
+                            ' blank test means a line holding only spaces or tabs counts as blank.
                             Dim lineText As String = reader.ReadLine.Trim
                             ' With skipBlankLines True, a file of 3 text lines and 2 blank ones
                             ' adds 3 items; with False it adds 5, the blank ones as empty strings.
@@ -74,7 +74,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -103,7 +103,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -130,7 +130,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -157,7 +157,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -186,7 +186,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -213,7 +213,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -240,7 +240,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -267,7 +267,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -294,7 +294,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -321,7 +321,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -348,7 +348,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -375,7 +375,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -402,7 +402,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -429,7 +429,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -483,7 +483,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -510,7 +510,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -537,7 +537,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then
@@ -566,7 +566,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the content.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim lineText As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If lineText <> "" Then

@@ -37,10 +37,10 @@ Partial Public Class CreatePic5
                     ' order mark for another encoding.
                     Using sr As New StreamReader(resDataStream)
 
-                        ' Peek returns -1 once the stream is exhausted, which ends this loop. An
-                        ' empty file adds nothing and raises no error, so its box gets neither
+                        ' EndOfStream is True once the stream is exhausted, which ends this loop.
+                        ' An empty file adds nothing and raises no error, so its box gets neither
                         ' lines nor the fallback entry.
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             ' Trim removes whitespace at both ends, so entries are stored without
                             ' it, and a line of only whitespace becomes an empty string here.
@@ -87,7 +87,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -123,7 +123,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -157,7 +157,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -191,7 +191,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -225,7 +225,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -259,7 +259,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -293,7 +293,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -327,7 +327,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -361,7 +361,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -395,7 +395,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -429,7 +429,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -463,7 +463,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -497,7 +497,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -531,7 +531,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -565,7 +565,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -599,7 +599,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -633,7 +633,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -667,7 +667,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 
@@ -701,7 +701,7 @@ Partial Public Class CreatePic5
                 Using resDataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(resDataStream)
 
-                        While (sr.Peek() >= 0)
+                        While (Not sr.EndOfStream)
 
                             myText = sr.ReadLine.Trim
 

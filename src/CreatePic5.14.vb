@@ -32,10 +32,10 @@ Partial Public Class CreatePic5
             Using myResponse As HttpWebResponse = myRequest.GetResponse
                 Using myResponseStream As Stream = myResponse.GetResponseStream
                     Using myStreamReader As New StreamReader(myResponseStream)
-                        ' Peek returns -1 at the end of the stream. An empty file therefore adds
-                        ' nothing and raises no exception, so the list gets no fallback entry, and
-                        ' its count stays as it was (0 on a fresh list).
-                        Do While myStreamReader.Peek >= 0
+                        ' EndOfStream is True at the end of the stream. An empty file therefore
+                        ' adds nothing and raises no exception, so the list gets no fallback
+                        ' entry, and its count stays as it was (0 on a fresh list).
+                        Do While Not myStreamReader.EndOfStream
                             ' Trim removes leading and trailing white space, so a line holding
                             ' only spaces or tabs becomes "" and is treated as blank by the check
                             ' below.
@@ -72,7 +72,7 @@ Partial Public Class CreatePic5
             Using myResponsea As HttpWebResponse = myRequesta.GetResponse
                 Using myResponseStreama As Stream = myResponsea.GetResponseStream
                     Using myStreamReadera As New StreamReader(myResponseStreama)
-                        Do While myStreamReadera.Peek >= 0
+                        Do While Not myStreamReadera.EndOfStream
                             Dim lineToAdda As String = myStreamReadera.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAdda <> "" Then
@@ -97,7 +97,7 @@ Partial Public Class CreatePic5
             Using myResponseb As HttpWebResponse = myRequestb.GetResponse
                 Using myResponseStreamb As Stream = myResponseb.GetResponseStream
                     Using myStreamReaderb As New StreamReader(myResponseStreamb)
-                        Do While myStreamReaderb.Peek >= 0
+                        Do While Not myStreamReaderb.EndOfStream
                             Dim lineToAddb As String = myStreamReaderb.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddb <> "" Then
@@ -121,7 +121,7 @@ Partial Public Class CreatePic5
             Using myResponsec As HttpWebResponse = myRequestc.GetResponse
                 Using myResponseStreamc As Stream = myResponsec.GetResponseStream
                     Using myStreamReaderc As New StreamReader(myResponseStreamc)
-                        Do While myStreamReaderc.Peek >= 0
+                        Do While Not myStreamReaderc.EndOfStream
                             Dim lineToAddc As String = myStreamReaderc.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddc <> "" Then
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
             Using myResponsed As HttpWebResponse = myRequestd.GetResponse
                 Using myResponseStreamd As Stream = myResponsed.GetResponseStream
                     Using myStreamReaderd As New StreamReader(myResponseStreamd)
-                        Do While myStreamReaderd.Peek >= 0
+                        Do While Not myStreamReaderd.EndOfStream
                             Dim lineToAddd As String = myStreamReaderd.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddd <> "" Then
@@ -167,7 +167,7 @@ Partial Public Class CreatePic5
             Using myResponsee As HttpWebResponse = myRequeste.GetResponse
                 Using myResponseStreame As Stream = myResponsee.GetResponseStream
                     Using myStreamReadere As New StreamReader(myResponseStreame)
-                        Do While myStreamReadere.Peek >= 0
+                        Do While Not myStreamReadere.EndOfStream
                             Dim lineToAdde As String = myStreamReadere.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAdde <> "" Then
@@ -189,7 +189,7 @@ Partial Public Class CreatePic5
             Using myResponsef As HttpWebResponse = myRequestf.GetResponse
                 Using myResponseStreamf As Stream = myResponsef.GetResponseStream
                     Using myStreamReaderf As New StreamReader(myResponseStreamf)
-                        Do While myStreamReaderf.Peek >= 0
+                        Do While Not myStreamReaderf.EndOfStream
                             Dim lineToAddf As String = myStreamReaderf.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddf <> "" Then
@@ -211,7 +211,7 @@ Partial Public Class CreatePic5
             Using myResponseg As HttpWebResponse = myRequestg.GetResponse
                 Using myResponseStreamg As Stream = myResponseg.GetResponseStream
                     Using myStreamReaderg As New StreamReader(myResponseStreamg)
-                        Do While myStreamReaderg.Peek >= 0
+                        Do While Not myStreamReaderg.EndOfStream
                             Dim lineToAddg As String = myStreamReaderg.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddg <> "" Then
@@ -233,7 +233,7 @@ Partial Public Class CreatePic5
             Using myResponseh As HttpWebResponse = myRequesth.GetResponse
                 Using myResponseStreamh As Stream = myResponseh.GetResponseStream
                     Using myStreamReaderh As New StreamReader(myResponseStreamh)
-                        Do While myStreamReaderh.Peek >= 0
+                        Do While Not myStreamReaderh.EndOfStream
                             Dim lineToAddh As String = myStreamReaderh.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddh <> "" Then
@@ -255,7 +255,7 @@ Partial Public Class CreatePic5
             Using myResponsei As HttpWebResponse = myRequesti.GetResponse
                 Using myResponseStreami As Stream = myResponsei.GetResponseStream
                     Using myStreamReaderi As New StreamReader(myResponseStreami)
-                        Do While myStreamReaderi.Peek >= 0
+                        Do While Not myStreamReaderi.EndOfStream
                             Dim lineToAddi As String = myStreamReaderi.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddi <> "" Then
@@ -277,7 +277,7 @@ Partial Public Class CreatePic5
             Using myResponsej As HttpWebResponse = myRequestj.GetResponse
                 Using myResponseStreamj As Stream = myResponsej.GetResponseStream
                     Using myStreamReaderj As New StreamReader(myResponseStreamj)
-                        Do While myStreamReaderj.Peek >= 0
+                        Do While Not myStreamReaderj.EndOfStream
                             Dim lineToAddj As String = myStreamReaderj.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddj <> "" Then
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
             Using myResponsek As HttpWebResponse = myRequestk.GetResponse
                 Using myResponseStreamk As Stream = myResponsek.GetResponseStream
                     Using myStreamReaderk As New StreamReader(myResponseStreamk)
-                        Do While myStreamReaderk.Peek >= 0
+                        Do While Not myStreamReaderk.EndOfStream
                             Dim lineToAddk As String = myStreamReaderk.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddk <> "" Then
@@ -321,7 +321,7 @@ Partial Public Class CreatePic5
             Using myResponsel As HttpWebResponse = myRequestl.GetResponse
                 Using myResponseStreaml As Stream = myResponsel.GetResponseStream
                     Using myStreamReaderl As New StreamReader(myResponseStreaml)
-                        Do While myStreamReaderl.Peek >= 0
+                        Do While Not myStreamReaderl.EndOfStream
                             Dim lineToAddl As String = myStreamReaderl.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddl <> "" Then
@@ -343,7 +343,7 @@ Partial Public Class CreatePic5
             Using myResponsem As HttpWebResponse = myRequestm.GetResponse
                 Using myResponseStreamm As Stream = myResponsem.GetResponseStream
                     Using myStreamReaderm As New StreamReader(myResponseStreamm)
-                        Do While myStreamReaderm.Peek >= 0
+                        Do While Not myStreamReaderm.EndOfStream
                             Dim lineToAddm As String = myStreamReaderm.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddm <> "" Then
@@ -366,7 +366,7 @@ Partial Public Class CreatePic5
             Using myResponsen As HttpWebResponse = myRequestn.GetResponse
                 Using myResponseStreamn As Stream = myResponsen.GetResponseStream
                     Using myStreamReadern As New StreamReader(myResponseStreamn)
-                        Do While myStreamReadern.Peek >= 0
+                        Do While Not myStreamReadern.EndOfStream
                             Dim lineToAddn As String = myStreamReadern.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddn <> "" Then
@@ -390,7 +390,7 @@ Partial Public Class CreatePic5
                 ' the CATL9eLINKS block above, which was already disposed when that block ended.
                 Using myResponseStreamd As Stream = myResponseo.GetResponseStream
                     Using myStreamReadero As New StreamReader(myResponseStreamd)
-                        Do While myStreamReadero.Peek >= 0
+                        Do While Not myStreamReadero.EndOfStream
                             Dim lineToAddo As String = myStreamReadero.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddo <> "" Then
@@ -412,7 +412,7 @@ Partial Public Class CreatePic5
             Using myResponsep As HttpWebResponse = myRequestp.GetResponse
                 Using myResponseStreamp As Stream = myResponsep.GetResponseStream
                     Using myStreamReaderp As New StreamReader(myResponseStreamp)
-                        Do While myStreamReaderp.Peek >= 0
+                        Do While Not myStreamReaderp.EndOfStream
                             Dim lineToAddp As String = myStreamReaderp.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddp <> "" Then
@@ -434,7 +434,7 @@ Partial Public Class CreatePic5
             Using myResponseq As HttpWebResponse = myRequestq.GetResponse
                 Using myResponseStreamq As Stream = myResponseq.GetResponseStream
                     Using myStreamReaderq As New StreamReader(myResponseStreamq)
-                        Do While myStreamReaderq.Peek >= 0
+                        Do While Not myStreamReaderq.EndOfStream
                             Dim lineToAddq As String = myStreamReaderq.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddq <> "" Then
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
             Using myResponser As HttpWebResponse = myRequestr.GetResponse
                 Using myResponseStreamr As Stream = myResponser.GetResponseStream
                     Using myStreamReaderr As New StreamReader(myResponseStreamr)
-                        Do While myStreamReaderr.Peek >= 0
+                        Do While Not myStreamReaderr.EndOfStream
                             Dim lineToAddr As String = myStreamReaderr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAddr <> "" Then
@@ -478,7 +478,7 @@ Partial Public Class CreatePic5
             Using myResponses As HttpWebResponse = myRequests.GetResponse
                 Using myResponseStreams As Stream = myResponses.GetResponseStream
                     Using myStreamReaders As New StreamReader(myResponseStreams)
-                        Do While myStreamReaders.Peek >= 0
+                        Do While Not myStreamReaders.EndOfStream
                             Dim lineToAdds As String = myStreamReaders.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineToAdds <> "" Then

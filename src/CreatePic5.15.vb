@@ -40,7 +40,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trimming first means a line of only spaces or tabs counts as blank
                             ' when skipBlankLines is set, and surrounding whitespace never reaches
                             ' the box.
@@ -77,7 +77,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -106,7 +106,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -156,7 +156,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -181,7 +181,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -206,7 +206,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -231,7 +231,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -258,7 +258,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -283,7 +283,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -308,7 +308,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -333,7 +333,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -358,7 +358,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -383,7 +383,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -410,7 +410,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -435,7 +435,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -460,7 +460,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -485,7 +485,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -510,7 +510,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -535,7 +535,7 @@ Partial Public Class CreatePic5
 
 
                         ' Just dump the entire file into a list
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then

@@ -25,9 +25,9 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        ' The loop ends when Peek returns -1. An empty file adds nothing and
+                        ' The loop ends when EndOfStream is True. An empty file adds nothing and
                         ' raises no exception, so it gets no fallback entry and its label shows 0.
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             ' Trim runs before the blank check, so a line of only spaces or tabs
                             ' counts as blank. Kept lines lose leading and trailing whitespace,
                             ' e.g. "  site  " is stored as "site".
@@ -62,7 +62,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -85,7 +85,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -106,7 +106,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -127,7 +127,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -150,7 +150,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -171,7 +171,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -192,7 +192,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -213,7 +213,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -234,7 +234,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -255,7 +255,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -276,7 +276,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -297,7 +297,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -318,7 +318,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -339,7 +339,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -360,7 +360,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -381,7 +381,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -402,7 +402,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -423,7 +423,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -446,7 +446,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(dataStream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

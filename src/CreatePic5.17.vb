@@ -39,9 +39,9 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        ' Peek returns -1 once nothing more can be read, so this loop ends at the
-                        ' end of the response.
-                        While rdr.Peek >= 0
+                        ' EndOfStream is True once nothing more can be read, so this loop ends at
+                        ' the end of the response.
+                        While Not rdr.EndOfStream
                             ' Trim removes leading and trailing spaces, tabs and the carriage
                             ' return of Windows line endings. A line holding only spaces becomes
                             ' an empty string. For example, "  site.example  " is added as
@@ -87,7 +87,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -117,7 +117,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -170,7 +170,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -198,7 +198,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -224,7 +224,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -250,7 +250,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -276,7 +276,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -302,7 +302,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -328,7 +328,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -354,7 +354,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -406,7 +406,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -432,7 +432,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -458,7 +458,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -484,7 +484,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -510,7 +510,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -538,7 +538,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -567,7 +567,7 @@ Partial Public Class CreatePic5
                     Using rdr As New IO.StreamReader(rStream)
                         Dim buffer As String
 
-                        While rdr.Peek >= 0
+                        While Not rdr.EndOfStream
                             buffer = rdr.ReadLine.Trim
 
                             If skipBlankLines = True Then

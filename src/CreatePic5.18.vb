@@ -28,10 +28,10 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        ' Peek returns -1 only at the end of the stream. While it is 0 or more,
+                        ' EndOfStream is True only at the end of the stream. While it is False,
                         ' ReadLine has a line to return and never gives Nothing, so the Trim call
                         ' after it cannot fail on a missing line.
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             ' Trimming comes before the blank test, so a line of only spaces or
                             ' tabs counts as blank. Without skipBlankLines, such a line is added
                             ' as an empty item and counts toward the label.
@@ -64,7 +64,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -88,7 +88,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -110,7 +110,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -132,7 +132,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -154,7 +154,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -176,7 +176,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -198,7 +198,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -220,7 +220,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -242,7 +242,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -264,7 +264,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -290,7 +290,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -312,7 +312,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -334,7 +334,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -356,7 +356,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -378,7 +378,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -400,7 +400,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -422,7 +422,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -444,7 +444,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then
@@ -468,7 +468,7 @@ Public Sub ReturnTextFromURLCATL10(ByVal url As String, Optional ByVal skipBlank
             Using webResponse As HttpWebResponse = WebRequest.GetResponse()
                 Using WebStream As Stream = webResponse.GetResponseStream()
                     Using WebStreamReader As New StreamReader(WebStream)
-                        While WebStreamReader.Peek >= 0
+                        While Not WebStreamReader.EndOfStream
                             Dim Line As String = WebStreamReader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If Line <> "" Then

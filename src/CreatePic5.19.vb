@@ -27,10 +27,10 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        ' Peek returns -1 once the reader has no more characters. An empty file
+                        ' EndOfStream is True once the reader has no more characters. An empty file
                         ' adds nothing and raises no error, so its list stays empty and its label
                         ' shows 0, with no placeholder.
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             ' Trimming happens before the blank test, so a line holding only
                             ' spaces or tabs counts as blank when skipBlankLines is True. When it
                             ' is False, that line is added as an empty item. Example: "  site  "
@@ -67,7 +67,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -91,7 +91,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -113,7 +113,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -135,7 +135,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -157,7 +157,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -182,7 +182,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -204,7 +204,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -226,7 +226,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -248,7 +248,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -270,7 +270,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -292,7 +292,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -314,7 +314,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -336,7 +336,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -358,7 +358,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -402,7 +402,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -446,7 +446,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then
@@ -468,7 +468,7 @@ Partial Public Class CreatePic5
             Using resp As HttpWebResponse = req.GetResponse()
                 Using stream As Stream = resp.GetResponseStream()
                     Using tr As StreamReader = New StreamReader(stream)
-                        While tr.Peek >= 0
+                        While Not tr.EndOfStream
                             Dim thisLine As String = tr.ReadLine.Trim()
                             ' If there's nothing to skip, or the option to skip is disabled, add the line.
                             If (skipBlankLines) Then

@@ -44,7 +44,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             ' Trim runs before the blank test, so a line holding only spaces or
                             ' tabs counts as blank. With skipBlankLines False, such lines go in as
                             ' empty entries.
@@ -90,7 +90,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -121,7 +121,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -150,7 +150,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -180,7 +180,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -210,7 +210,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -239,7 +239,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -267,7 +267,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -297,7 +297,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -327,7 +327,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -357,7 +357,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -386,7 +386,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -416,7 +416,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -446,7 +446,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -474,7 +474,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -502,7 +502,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -529,7 +529,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -558,7 +558,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -586,7 +586,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -614,7 +614,7 @@ Partial Public Class CreatePic5
                     ' Load the response stream into a reader.
                     Using reader As New StreamReader(responseStream)
                         ' Read each line from the file.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

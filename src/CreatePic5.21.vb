@@ -31,14 +31,14 @@ Partial Public Class CreatePic5
                     ' connection even when reading throws partway. StreamReader reads UTF-8 by
                     ' default and switches encoding if the file starts with a byte order mark.
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        ' Peek returns -1 once the stream is exhausted, and that ends the loop. A
-                        ' file ending in a line break does not yield an extra empty entry, because
-                        ' ReadLine consumes the break with the last line.
-                        While (sr2.Peek >= 0)
+                        ' EndOfStream is True once the stream is exhausted, and that ends the
+                        ' loop. A file ending in a line break does not yield an extra empty entry,
+                        ' because ReadLine consumes the break with the last line.
+                        While (Not sr2.EndOfStream)
                             ' Trimming happens before the blank test, so a line holding only
                             ' spaces or tabs counts as blank and is skipped. When skipping is off,
-                            ' such a line is added as an empty entry. Peek has already confirmed a
-                            ' line remains, so ReadLine does not return Nothing here.
+                            ' such a line is added as an empty entry. EndOfStream has already
+                            ' confirmed a line remains, so ReadLine does not return Nothing here.
                             Dim s As String = sr2.ReadLine.Trim
                             ' With skipBlankLines True, only lines that are non-empty after
                             ' trimming are added. With the default False, every line is kept, so
@@ -76,7 +76,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -102,7 +102,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -125,7 +125,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -148,7 +148,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -171,7 +171,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -194,7 +194,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -217,7 +217,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -240,7 +240,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -263,7 +263,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -286,7 +286,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -309,7 +309,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -378,7 +378,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -470,7 +470,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then
@@ -496,7 +496,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using sr As Stream = response.GetResponseStream
                     Using sr2 As StreamReader = New StreamReader(sr)
-                        While (sr2.Peek >= 0)
+                        While (Not sr2.EndOfStream)
                             Dim s As String = sr2.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If s <> "" Then

@@ -33,10 +33,10 @@ Partial Public Class CreatePic5
                     ' decodes as UTF-8 unless the data starts with a byte order mark naming
                     ' another encoding.
                     Using reader As New StreamReader(stream)
-                        ' Peek returns -1 once no more characters can be read, which ends the
+                        ' EndOfStream is True once no more characters can be read, which ends the
                         ' loop. An empty file therefore adds no items and throws nothing, so its
                         ' list gets no fallback entry and its label shows 0.
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Trim runs before the blank test, so a line of only spaces or tabs
                             ' counts as blank. For example, "   " becomes "" and is skipped when
                             ' skipBlankLines is True. Entries that are kept lose their leading and
@@ -71,7 +71,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -93,7 +93,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -115,7 +115,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -159,7 +159,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -181,7 +181,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -203,7 +203,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -225,7 +225,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -247,7 +247,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -291,7 +291,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -313,7 +313,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -335,7 +335,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -357,7 +357,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -379,7 +379,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -423,7 +423,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -445,7 +445,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -467,7 +467,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

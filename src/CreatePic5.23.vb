@@ -31,10 +31,10 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        ' The loop stops once Peek reports no more characters. A file that
+                        ' The loop stops once EndOfStream reports no more characters. A file that
                         ' downloads but is empty adds nothing and throws nothing, so its box gets
                         ' no fallback entry and its label shows 0.
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Trim removes surrounding whitespace, so a line holding only spaces
                             ' counts as blank in the check below.
                             Dim result As String = reader.ReadLine().Trim()
@@ -68,7 +68,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -91,7 +91,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -114,7 +114,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -160,7 +160,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -183,7 +183,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -206,7 +206,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -229,7 +229,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -252,7 +252,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -275,7 +275,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -298,7 +298,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -321,7 +321,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -344,7 +344,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -367,7 +367,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -390,7 +390,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -413,7 +413,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -436,7 +436,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -459,7 +459,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then
@@ -482,7 +482,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim result As String = reader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If result <> "" Then

@@ -40,9 +40,9 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientMain.GetResponse
                 Using myStreamMain As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderMain As New IO.StreamReader(myStreamMain)
-                        ' Peek returns -1 once the reader reaches the end, so inside the loop
+                        ' EndOfStream is True once the reader reaches the end, so inside the loop
                         ' ReadLine does not return Nothing and Trim has a string to work on.
-                        While myStreamReaderMain.Peek >= 0
+                        While Not myStreamReaderMain.EndOfStream
                             ' Trim strips leading and trailing whitespace. A line of only spaces
                             ' or tabs becomes empty and counts as blank below, and stored entries
                             ' carry no surrounding whitespace.
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientA.GetResponse
                 Using myStreamA As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderA As New IO.StreamReader(myStreamA)
-                        While myStreamReaderA.Peek >= 0
+                        While Not myStreamReaderA.EndOfStream
                             Dim linerawA As String = myStreamReaderA.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If linerawA = "" Then
@@ -105,7 +105,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientb.GetResponse
                 Using myStreamb As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderb As New IO.StreamReader(myStreamb)
-                        While myStreamReaderb.Peek >= 0
+                        While Not myStreamReaderb.EndOfStream
                             Dim lineRawb As String = myStreamReaderb.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawb = "" Then
@@ -130,7 +130,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientc.GetResponse
                 Using myStreamc As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderc As New IO.StreamReader(myStreamc)
-                        While myStreamReaderc.Peek >= 0
+                        While Not myStreamReaderc.EndOfStream
                             Dim lineRawc As String = myStreamReaderc.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawc = "" Then
@@ -155,7 +155,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientd.GetResponse
                 Using myStreamd As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderd As New IO.StreamReader(myStreamd)
-                        While myStreamReaderd.Peek >= 0
+                        While Not myStreamReaderd.EndOfStream
                             Dim lineRawd As String = myStreamReaderd.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawd = "" Then
@@ -180,7 +180,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientE.GetResponse
                 Using myStreamE As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderE As New IO.StreamReader(myStreamE)
-                        While myStreamReaderE.Peek >= 0
+                        While Not myStreamReaderE.EndOfStream
                             Dim lineRawE As String = myStreamReaderE.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawE = "" Then
@@ -205,7 +205,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientF.GetResponse
                 Using myStreamF As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderF As New IO.StreamReader(myStreamF)
-                        While myStreamReaderF.Peek >= 0
+                        While Not myStreamReaderF.EndOfStream
                             Dim lineRawF As String = myStreamReaderF.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawF = "" Then
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientG.GetResponse
                 Using myStreamG As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderG As New IO.StreamReader(myStreamG)
-                        While myStreamReaderG.Peek >= 0
+                        While Not myStreamReaderG.EndOfStream
                             Dim lineRawG As String = myStreamReaderG.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawG = "" Then
@@ -255,7 +255,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClienti.GetResponse
                 Using myStreami As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderi As New IO.StreamReader(myStreami)
-                        While myStreamReaderi.Peek >= 0
+                        While Not myStreamReaderi.EndOfStream
                             Dim lineRawi As String = myStreamReaderi.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawi = "" Then
@@ -280,7 +280,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientj.GetResponse
                 Using myStreamj As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderj As New IO.StreamReader(myStreamj)
-                        While myStreamReaderj.Peek >= 0
+                        While Not myStreamReaderj.EndOfStream
                             Dim lineRawj As String = myStreamReaderj.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawj = "" Then
@@ -305,7 +305,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientk.GetResponse
                 Using myStreamk As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderk As New IO.StreamReader(myStreamk)
-                        While myStreamReaderk.Peek >= 0
+                        While Not myStreamReaderk.EndOfStream
                             Dim lineRawk As String = myStreamReaderk.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawk = "" Then
@@ -330,7 +330,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientl.GetResponse
                 Using myStreaml As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderl As New IO.StreamReader(myStreaml)
-                        While myStreamReaderl.Peek >= 0
+                        While Not myStreamReaderl.EndOfStream
                             Dim lineRawl As String = myStreamReaderl.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawl = "" Then
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientm.GetResponse
                 Using myStreamm As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderm As New IO.StreamReader(myStreamm)
-                        While myStreamReaderm.Peek >= 0
+                        While Not myStreamReaderm.EndOfStream
                             Dim lineRawm As String = myStreamReaderm.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawm = "" Then
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientn.GetResponse
                 Using myStreamn As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReadern As New IO.StreamReader(myStreamn)
-                        While myStreamReadern.Peek >= 0
+                        While Not myStreamReadern.EndOfStream
                             Dim lineRawn As String = myStreamReadern.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawn = "" Then
@@ -405,7 +405,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClienth.GetResponse
                 Using myStreamh As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderh As New IO.StreamReader(myStreamh)
-                        While myStreamReaderh.Peek >= 0
+                        While Not myStreamReaderh.EndOfStream
                             Dim lineRawh As String = myStreamReaderh.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawh = "" Then
@@ -430,7 +430,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientp.GetResponse
                 Using myStreamp As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderp As New IO.StreamReader(myStreamp)
-                        While myStreamReaderp.Peek >= 0
+                        While Not myStreamReaderp.EndOfStream
                             Dim lineRawp As String = myStreamReaderp.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawp = "" Then
@@ -455,7 +455,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientq.GetResponse
                 Using myStreamq As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderq As New IO.StreamReader(myStreamq)
-                        While myStreamReaderq.Peek >= 0
+                        While Not myStreamReaderq.EndOfStream
                             Dim lineRawq As String = myStreamReaderq.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawq = "" Then
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientr.GetResponse
                 Using myStreamr As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaderr As New IO.StreamReader(myStreamr)
-                        While myStreamReaderr.Peek >= 0
+                        While Not myStreamReaderr.EndOfStream
                             Dim lineRawr As String = myStreamReaderr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawr = "" Then
@@ -505,7 +505,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClients.GetResponse
                 Using myStreams As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReaders As New IO.StreamReader(myStreams)
-                        While myStreamReaders.Peek >= 0
+                        While Not myStreamReaders.EndOfStream
                             Dim lineRaws As String = myStreamReaders.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRaws = "" Then
@@ -530,7 +530,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = webClientt.GetResponse
                 Using myStreamt As IO.Stream = myResponse.GetResponseStream
                     Using myStreamReadert As New IO.StreamReader(myStreamt)
-                        While myStreamReadert.Peek >= 0
+                        While Not myStreamReadert.EndOfStream
                             Dim lineRawt As String = myStreamReadert.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If lineRawt = "" Then

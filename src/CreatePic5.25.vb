@@ -27,9 +27,9 @@ Partial Public Class CreatePic5
                     ' StreamReader defaults to UTF-8 and switches encoding if the file starts with
                     ' a byte order mark.
                     Using textReader As New StreamReader(content)
-                        ' Peek returns -1 only at the end of the stream. A last line with no
+                        ' EndOfStream is True only at the end of the stream. A last line with no
                         ' trailing newline is still read.
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             ' Trim removes leading and trailing whitespace, including a stray
                             ' carriage return. A line of only spaces therefore counts as blank in
                             ' the check below.
@@ -73,7 +73,7 @@ Partial Public Class CreatePic5
 
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -97,7 +97,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -121,7 +121,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -167,7 +167,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -191,7 +191,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -215,7 +215,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -239,7 +239,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -263,7 +263,7 @@ Partial Public Class CreatePic5
 
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -285,7 +285,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -308,7 +308,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -331,7 +331,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -354,7 +354,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -377,7 +377,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -400,7 +400,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -423,7 +423,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -446,7 +446,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -469,7 +469,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then
@@ -492,7 +492,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = Linktxt.GetResponse
                 Using content As Stream = webResponse.GetResponseStream
                     Using textReader As New StreamReader(content)
-                        While textReader.Peek >= 0
+                        While Not textReader.EndOfStream
                             Dim stringToAdd As String = textReader.ReadLine.Trim
                             If skipBlankLines Then
                                 If stringToAdd <> "" Then

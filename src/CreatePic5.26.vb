@@ -35,10 +35,10 @@ Partial Public Class CreatePic5
                     ' With no encoding given, the reader decodes as UTF-8 and switches only if the
                     ' file begins with a byte-order mark.
                     Using reader As StreamReader = New StreamReader(stream)
-                        ' Peek returns -1 once no more characters are available. This guard ends
+                        ' EndOfStream is True once no more characters are available. This guard ends
                         ' the loop before ReadLine could return Nothing and the Trim call fail on
                         ' it.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -110,7 +110,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -139,7 +139,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -167,7 +167,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -195,7 +195,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -223,7 +223,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -251,7 +251,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -279,7 +279,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -307,7 +307,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -336,7 +336,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -364,7 +364,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -393,7 +393,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -422,7 +422,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -451,7 +451,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -509,7 +509,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -538,7 +538,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -567,7 +567,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 
@@ -597,7 +597,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(stream)
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim strLine As String
 

@@ -39,9 +39,9 @@ Partial Public Class CreatePic5
                     ' stream and response even when an exception is thrown, so the connection is
                     ' released before the next file is requested.
                     Using reader As New IO.StreamReader(stream)
-                        ' The loop runs while Peek sees a character. With a character buffered,
+                        ' The loop runs while EndOfStream is False. With a character buffered,
                         ' ReadLine returns a string, so Trim is never called on Nothing.
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             ' Trim also turns a line of only spaces or tabs into "", so such a
                             ' line counts as blank. For example, a file with five lines, two of
                             ' them whitespace only, adds three items when skipBlankLines is True.
@@ -76,7 +76,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxA.Items.Add(line)
@@ -98,7 +98,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxb.Items.Add(line)
@@ -120,7 +120,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxc.Items.Add(line)
@@ -142,7 +142,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxd.Items.Add(line)
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxE.Items.Add(line)
@@ -186,7 +186,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxF.Items.Add(line)
@@ -208,7 +208,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxG.Items.Add(line)
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxH.Items.Add(line)
@@ -252,7 +252,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxi.Items.Add(line)
@@ -274,7 +274,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxj.Items.Add(line)
@@ -296,7 +296,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxk.Items.Add(line)
@@ -318,7 +318,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxl.Items.Add(line)
@@ -340,7 +340,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxm.Items.Add(line)
@@ -362,7 +362,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxn.Items.Add(line)
@@ -384,7 +384,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxo.Items.Add(line)
@@ -406,7 +406,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxp.Items.Add(line)
@@ -428,7 +428,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxq.Items.Add(line)
@@ -450,7 +450,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxr.Items.Add(line)
@@ -472,7 +472,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = myreq.GetResponse
                 Using stream As IO.Stream = response.GetResponseStream
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0  ' read each line in the
+                        While Not reader.EndOfStream  ' read each line in the
                             Dim line As String = reader.ReadLine.Trim  ' file and Trim to remove excess spaces
                             If skipBlankLines Then
                                 If line <> "" Then PlayerControl.SenderGroupBoxs.Items.Add(line)

@@ -23,10 +23,10 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        ' Peek returns -1 once no more characters are available, which ends the
+                        ' EndOfStream is True once no more characters are available, which ends the
                         ' loop. An empty file adds nothing to the list and raises no exception, so
                         ' it gets no fallback entry and its count shows 0.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             ' Trim removes leading and trailing whitespace, so a line holding only
                             ' spaces or tabs becomes empty and counts as blank below. For example,
@@ -72,7 +72,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -103,7 +103,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -159,7 +159,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -187,7 +187,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -215,7 +215,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -243,7 +243,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -271,7 +271,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -327,7 +327,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -383,7 +383,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -411,7 +411,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -439,7 +439,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -467,7 +467,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -495,7 +495,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -523,7 +523,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -551,7 +551,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then
@@ -579,7 +579,7 @@ Partial Public Class CreatePic5
                 Using myStream As IO.Stream = myHttpWebResponse.GetResponseStream()
                     ' Read the stream. 
                     Using reader As IO.StreamReader = New IO.StreamReader(myStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String
                             line = reader.ReadLine().Trim
                             If Not skipBlankLines Then

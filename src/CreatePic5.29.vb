@@ -27,12 +27,12 @@ Partial Public Class CreatePic5
                     ' below runs. A StreamReader given no encoding reads the text as UTF-8 unless
                     ' the data starts with a byte order mark for another encoding.
                     Using reader = New StreamReader(stream)
-                        ' Peek returns -1 only at the end of the stream, so the loop reads every
+                        ' EndOfStream is True only at the end of the stream, so the loop reads every
                         ' line, including a last line with no line break. An empty file adds
                         ' nothing and is not treated as a failure, so its list gets no default
                         ' entry and its count stays as it was.
-                        Do While (reader.Peek >= 0)
-                            ' Peek has just returned zero or more, so ReadLine returns a line here
+                        Do While (Not reader.EndOfStream)
+                            ' EndOfStream has just returned False, so ReadLine returns a line here
                             ' rather than Nothing, and Trim can be called on it. Trimming before
                             ' the test means a line of only spaces or tabs counts as blank when
                             ' skipping. With skipping off, such a line goes in as an empty string.
@@ -67,7 +67,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -88,7 +88,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -109,7 +109,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -130,7 +130,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -151,7 +151,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -172,7 +172,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -193,7 +193,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -214,7 +214,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -235,7 +235,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -277,7 +277,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -298,7 +298,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -319,7 +319,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -340,7 +340,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -361,7 +361,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -382,7 +382,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -403,7 +403,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -445,7 +445,7 @@ Partial Public Class CreatePic5
             Using response = DirectCast(request.GetResponse, HttpWebResponse)
                 Using stream = response.GetResponseStream
                     Using reader = New StreamReader(stream)
-                        Do While (reader.Peek >= 0)
+                        Do While (Not reader.EndOfStream)
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then

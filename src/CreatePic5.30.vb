@@ -33,10 +33,10 @@ Partial Public Class CreatePic5
                     ' frees the connection for the next request.
                     Using reader As New StreamReader(stream)
 
-                        ' Peek returns -1 only at the end of the stream, so ReadLine below never
+                        ' EndOfStream is True only at the end of the stream, so ReadLine below never
                         ' returns Nothing inside the loop. An empty file adds no items and no
                         ' fallback, and its label shows 0.
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             ' Trim removes spaces, tabs and line-end characters from both ends. A
                             ' line of only spaces therefore becomes empty and is dropped when
@@ -84,7 +84,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -120,7 +120,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -154,7 +154,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -222,7 +222,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -290,7 +290,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -324,7 +324,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -358,7 +358,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -392,7 +392,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -426,7 +426,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -460,7 +460,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -494,7 +494,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -528,7 +528,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -562,7 +562,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -596,7 +596,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -630,7 +630,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -664,7 +664,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 
@@ -700,7 +700,7 @@ Partial Public Class CreatePic5
                 Using stream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(stream)
 
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
 
                             Dim line As String = reader.ReadLine().Trim()
 

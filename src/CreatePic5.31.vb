@@ -39,9 +39,9 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        ' Peek returns -1 once the stream is exhausted. An empty file therefore
+                        ' EndOfStream is True once the stream is exhausted. An empty file therefore
                         ' adds nothing and gets no fallback entry, so its label shows 0.
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             ' Trim turns a whitespace-only line into an empty string, so such
                             ' lines count as blank for skipBlankLines. Leading and trailing spaces
                             ' are removed from every stored entry.
@@ -83,7 +83,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -113,7 +113,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -143,7 +143,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -174,7 +174,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -205,7 +205,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -237,7 +237,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -267,7 +267,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -298,7 +298,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -328,7 +328,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -359,7 +359,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -390,7 +390,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -420,7 +420,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -451,7 +451,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -482,7 +482,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -513,7 +513,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -544,7 +544,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -575,7 +575,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -606,7 +606,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then
@@ -637,7 +637,7 @@ Partial Public Class CreatePic5
                 Using oStream As Stream = oResponse.GetResponseStream
                     Using oReader As New StreamReader(oStream)
 
-                        While oReader.Peek >= 0
+                        While Not oReader.EndOfStream
                             Dim line As String = oReader.ReadLine.Trim
 
                             If skipBlankLines Then

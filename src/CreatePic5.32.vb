@@ -31,9 +31,9 @@ Partial Public Class CreatePic5
                 ' could hold up the later requests to the same host.
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        ' Peek returns -1 at the end of the stream, so an empty file adds nothing,
-                        ' and its count later shows 0.
-                        While sr.Peek() >= 0
+                        ' EndOfStream is True at the end of the stream, so an empty file adds
+                        ' nothing, and its count later shows 0.
+                        While Not sr.EndOfStream
                             ' The line is trimmed before the blank check, so a line of only spaces
                             ' or tabs counts as blank. Trimmed text is what the list receives in
                             ' both branches.
@@ -69,7 +69,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -116,7 +116,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -158,7 +158,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -182,7 +182,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -203,7 +203,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -224,7 +224,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -245,7 +245,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -266,7 +266,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -287,7 +287,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -308,7 +308,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -329,7 +329,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -350,7 +350,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -371,7 +371,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -392,7 +392,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -413,7 +413,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -434,7 +434,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then
@@ -455,7 +455,7 @@ Partial Public Class CreatePic5
             Using responseReader As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using sourceStream As Stream = responseReader.GetResponseStream()
                     Using sr As StreamReader = New StreamReader(sourceStream)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim elem As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If elem <> "" Then

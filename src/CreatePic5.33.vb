@@ -43,9 +43,9 @@ Partial Public Class CreatePic5
                     ' exception leaves the block, so the connection is released before the Catch
                     ' runs.
                     Using reader As StreamReader = New StreamReader(strm)
-                        ' Peek returns -1 at the end of the stream, so an empty file adds nothing
-                        ' and the box stays empty unless the request itself fails.
-                        While reader.Peek >= 0
+                        ' EndOfStream is True at the end of the stream, so an empty file adds
+                        ' nothing and the box stays empty unless the request itself fails.
+                        While Not reader.EndOfStream
                             ' Trim runs before the blank check, so a line holding only spaces or
                             ' tabs counts as blank when skipBlankLines is True. When it is False,
                             ' such lines are added as empty items.
@@ -81,7 +81,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -104,7 +104,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -126,7 +126,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -148,7 +148,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -170,7 +170,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -192,7 +192,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -214,7 +214,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -238,7 +238,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -260,7 +260,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -282,7 +282,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -304,7 +304,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -326,7 +326,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -348,7 +348,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -370,7 +370,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -392,7 +392,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -436,7 +436,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -458,7 +458,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -482,7 +482,7 @@ Partial Public Class CreatePic5
             Using Response As HttpWebResponse = CType(Address.GetResponse(), HttpWebResponse)
                 Using strm As Stream = Response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(strm)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then

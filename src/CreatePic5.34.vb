@@ -34,9 +34,9 @@ Partial Public Class CreatePic5
                     ' with a byte order mark.
                     Using br As StreamReader = New StreamReader(stream)
 
-                        ' Peek returns -1 once nothing is left to read. An empty file therefore
+                        ' EndOfStream is True once nothing is left to read. An empty file therefore
                         ' adds no items and no fallback entry, and its label shows 0.
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             ' Trim runs before the blank check, so a line holding only spaces or
                             ' tabs counts as blank. Stored entries lose their outer whitespace, so
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim ba = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -115,7 +115,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bb = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -148,7 +148,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bc = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -181,7 +181,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bd = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -214,7 +214,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim be = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -247,7 +247,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bf = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -280,7 +280,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bg = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -315,7 +315,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bh = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -348,7 +348,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bi = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -381,7 +381,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bj = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bk = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bl = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bm = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -513,7 +513,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bn = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -546,7 +546,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bo = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -579,7 +579,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bp = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -612,7 +612,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bq = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -647,7 +647,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bt = br.ReadLine().Trim()
                             If skipBlankLines Then
@@ -682,7 +682,7 @@ Partial Public Class CreatePic5
 
                     Using br As StreamReader = New StreamReader(stream)
 
-                        While br.Peek >= 0
+                        While Not br.EndOfStream
 
                             Dim bs = br.ReadLine().Trim()
                             If skipBlankLines Then

@@ -44,7 +44,7 @@ Partial Public Class CreatePic5
                     ' responsestream.
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -98,7 +98,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -232,7 +232,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -277,7 +277,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -321,7 +321,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -365,7 +365,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -409,7 +409,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -453,7 +453,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -497,7 +497,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -541,7 +541,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -585,7 +585,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -629,7 +629,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -673,7 +673,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -717,7 +717,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -761,7 +761,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -805,7 +805,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -849,7 +849,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it
@@ -893,7 +893,7 @@ Partial Public Class CreatePic5
                 Using responsestream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New StreamReader(responsestream)
                         'iterate over results line by line
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
 
 
                             'Store the next line after trimming it

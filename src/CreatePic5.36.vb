@@ -32,10 +32,10 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        ' Peek returns -1 once no more characters can be read, and that ends the
+                        ' EndOfStream is True once no more characters can be read, and that ends the
                         ' loop. An empty file adds nothing, and since no exception is raised it
                         ' gets no fallback entry either, so its box stays as it was.
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             ' Trim runs before the blank test, so a line of only spaces or tabs
                             ' counts as blank. Leading and trailing whitespace never reaches the
@@ -93,7 +93,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -181,7 +181,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -225,7 +225,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -313,7 +313,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -357,7 +357,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -445,7 +445,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -489,7 +489,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -533,7 +533,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -577,7 +577,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -621,7 +621,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -665,7 +665,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -709,7 +709,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -753,7 +753,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -797,7 +797,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -841,7 +841,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 
@@ -885,7 +885,7 @@ Partial Public Class CreatePic5
                     Using loReader As New StreamReader(responseStream)
 
 
-                        Do While loReader.Peek >= 0
+                        Do While Not loReader.EndOfStream
 
                             Dim thisLine As String = loReader.ReadLine().Trim()
 

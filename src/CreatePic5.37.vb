@@ -27,10 +27,10 @@ Partial Public Class CreatePic5
                     ' StreamReader reads the body as UTF-8 unless a byte order mark at the start
                     ' says otherwise.
                     Using reader As New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once the reader has nothing left, which ends the loop.
-                        ' ReadLine is only called after Peek reports a character, so it always
+                        ' EndOfStream is True once the reader has nothing left, which ends the loop.
+                        ' ReadLine is only called after EndOfStream reports False, so it always
                         ' returns a string here and Trim has something to work on.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trim runs before the blank test, so a line holding only spaces or
                             ' tabs counts as blank and is skipped when skipBlankLines is True.
                             ' Kept lines are stored trimmed, so leading and trailing spaces in the
@@ -74,7 +74,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -99,7 +99,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -124,7 +124,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -149,7 +149,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -174,7 +174,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -199,7 +199,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -224,7 +224,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -249,7 +249,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -274,7 +274,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -324,7 +324,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -349,7 +349,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -374,7 +374,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -399,7 +399,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -449,7 +449,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -474,7 +474,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -499,7 +499,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then
@@ -524,7 +524,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine().Trim()
                             ' Add it to the listbox if we are not skipping lines OR we are skipping blank lines and the line is not blank. 
                             If (skipBlankLines = True) Then

@@ -31,10 +31,10 @@ Partial Public Class CreatePic5
                     ' shows wrong characters for anything outside ASCII. Disposing the reader also
                     ' closes dataStream.
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        ' Peek returns -1 at the end of the stream, which ends the loop. An empty
-                        ' file adds nothing and raises no error, so its list gets no fallback
+                        ' EndOfStream is True at the end of the stream, which ends the loop. An
+                        ' empty file adds nothing and raises no error, so its list gets no fallback
                         ' entry and its count shows 0.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' ReadLine drops the line ending (CR, LF or CRLF), and Trim removes
                             ' the leading and trailing whitespace that remains. Because of this a
                             ' line of spaces or tabs counts as blank in the test below, and stored
@@ -74,7 +74,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -98,7 +98,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -120,7 +120,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -142,7 +142,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -189,7 +189,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -211,7 +211,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -233,7 +233,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -255,7 +255,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -277,7 +277,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -321,7 +321,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -343,7 +343,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -365,7 +365,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -387,7 +387,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -409,7 +409,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -431,7 +431,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -453,7 +453,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then
@@ -475,7 +475,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim data As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If data <> "" Then

@@ -36,9 +36,9 @@ Partial Public Class CreatePic5
                     ' No encoding is given, so the reader decodes UTF-8 unless the file starts
                     ' with a byte order mark naming another Unicode encoding.
                     Using reader As New IO.StreamReader(stream)
-                        ' Peek returns -1 once no characters are left, so ReadLine inside the loop
-                        ' always yields a line and Trim is never called on Nothing.
-                        While reader.Peek >= 0
+                        ' EndOfStream is True once no characters are left, so ReadLine inside the
+                        ' loop always yields a line and Trim is never called on Nothing.
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             ' Because the line is trimmed first, a line holding only spaces or
@@ -78,7 +78,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -102,7 +102,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -126,7 +126,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -151,7 +151,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -176,7 +176,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -202,7 +202,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -229,7 +229,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -255,7 +255,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -280,7 +280,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -306,7 +306,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -357,7 +357,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -382,7 +382,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -407,7 +407,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -431,7 +431,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -455,7 +455,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -479,7 +479,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -502,7 +502,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
@@ -525,7 +525,7 @@ Partial Public Class CreatePic5
             Using wbresponse As HttpWebResponse = wbrequest.GetResponse()
                 Using stream As IO.Stream = wbresponse.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             'Gets each line of text, trims any leading and trailing whitespace for evaluation
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then

@@ -33,9 +33,9 @@ Partial Public Class CreatePic5
                     ' With no encoding argument, StreamReader reads UTF-8 and switches to UTF-16
                     ' or UTF-32 only when the file starts with a byte order mark.
                     Using sr As New StreamReader(reader)
-                        ' Peek returns -1 at the end of the stream, which ends the loop. An empty
-                        ' file adds nothing, and the list keeps whatever it already held.
-                        While sr.Peek() >= 0
+                        ' EndOfStream is True at the end of the stream, which ends the loop. An
+                        ' empty file adds nothing, and the list keeps whatever it already held.
+                        While Not sr.EndOfStream
                             ' Trim runs before the blank test, so with skipBlankLines a line of
                             ' only spaces or tabs is dropped too. Kept lines lose their outer
                             ' white space, e.g. "  a.example " is added as "a.example".
@@ -74,7 +74,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -116,7 +116,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -137,7 +137,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -158,7 +158,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -179,7 +179,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -200,7 +200,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -223,7 +223,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -246,7 +246,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -267,7 +267,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -288,7 +288,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -309,7 +309,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -330,7 +330,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -351,7 +351,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -372,7 +372,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -393,7 +393,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -435,7 +435,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
             Using webResponse As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                 Using reader As Stream = webResponse.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines = True Then
                                 If line <> "" Then

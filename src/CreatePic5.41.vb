@@ -29,10 +29,10 @@ Partial Public Class CreatePic5
                     ' mark for another encoding.
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        ' Peek returns -1 once nothing more can be read, which ends the loop. An
-                        ' empty file adds nothing and is not treated as a failure, so its list
+                        ' EndOfStream is True once nothing more can be read, which ends the loop.
+                        ' An empty file adds nothing and is not treated as a failure, so its list
                         ' stays empty with no default entry and its label later shows 0.
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             ' Trim runs before the blank test, so a line holding only spaces or
                             ' tabs counts as blank. When blanks are not skipped, such a line is
                             ' added as an empty item and still counts toward the total on the
@@ -67,7 +67,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxA.Items.Add(sLine)
@@ -88,7 +88,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxb.Items.Add(sLine)
@@ -110,7 +110,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxc.Items.Add(sLine)
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxd.Items.Add(sLine)
@@ -152,7 +152,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxE.Items.Add(sLine)
@@ -173,7 +173,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxF.Items.Add(sLine)
@@ -194,7 +194,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxG.Items.Add(sLine)
@@ -215,7 +215,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxH.Items.Add(sLine)
@@ -236,7 +236,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxi.Items.Add(sLine)
@@ -257,7 +257,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxj.Items.Add(sLine)
@@ -278,7 +278,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxk.Items.Add(sLine)
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxl.Items.Add(sLine)
@@ -320,7 +320,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxm.Items.Add(sLine)
@@ -341,7 +341,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxn.Items.Add(sLine)
@@ -362,7 +362,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxo.Items.Add(sLine)
@@ -383,7 +383,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxp.Items.Add(sLine)
@@ -404,7 +404,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxq.Items.Add(sLine)
@@ -425,7 +425,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxr.Items.Add(sLine)
@@ -446,7 +446,7 @@ Partial Public Class CreatePic5
                 Using plStream As Stream = plResp.GetResponseStream()
                     Using plReader As StreamReader = New StreamReader(plStream)
 
-                        While (plReader.Peek >= 0)
+                        While (Not plReader.EndOfStream)
                             Dim sLine As String = plReader.ReadLine().Trim()
                             If skipBlankLines Then
                                 If sLine <> "" Then PlayerControl.SenderGroupBoxs.Items.Add(sLine)

@@ -27,10 +27,10 @@ Partial Public Class CreatePic5
                     ' With no encoding argument, StreamReader reads UTF-8 and honours a byte order
                     ' mark. It does not consult the response's charset header.
                     Using reader As New IO.StreamReader(stream)
-                        ' Peek returns -1 once the stream is exhausted. An empty file therefore
+                        ' EndOfStream is True once the stream is exhausted. An empty file therefore
                         ' adds nothing, and since no exception occurs it gets no default link
                         ' either. That list keeps its previous contents and count.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' ReadLine already drops the line break, including a trailing carriage
                             ' return. Trim then strips leading and trailing whitespace, so a line
                             ' of only spaces or tabs becomes "" and is treated as blank below.
@@ -64,7 +64,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxA.Items.Add(S)
@@ -84,7 +84,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxb.Items.Add(S)
@@ -104,7 +104,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxc.Items.Add(S)
@@ -124,7 +124,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxd.Items.Add(S)
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxE.Items.Add(S)
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxF.Items.Add(S)
@@ -184,7 +184,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxG.Items.Add(S)
@@ -204,7 +204,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxH.Items.Add(S)
@@ -224,7 +224,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxi.Items.Add(S)
@@ -244,7 +244,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxj.Items.Add(S)
@@ -264,7 +264,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxk.Items.Add(S)
@@ -284,7 +284,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxl.Items.Add(S)
@@ -304,7 +304,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxm.Items.Add(S)
@@ -324,7 +324,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxn.Items.Add(S)
@@ -344,7 +344,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxo.Items.Add(S)
@@ -364,7 +364,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxp.Items.Add(S)
@@ -384,7 +384,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxq.Items.Add(S)
@@ -404,7 +404,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxr.Items.Add(S)
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response As Net.HttpWebResponse = request.GetResponse()
                 Using stream As IO.Stream = response.GetResponseStream()
                     Using reader As New IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim S As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If S <> "" Then PlayerControl.SenderGroupBoxs.Items.Add(S)

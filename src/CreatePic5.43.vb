@@ -42,10 +42,10 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        ' Peek returns -1 only at the end of the stream. After a non-negative
-                        ' Peek, ReadLine returns a line rather than Nothing, so the Trim that
+                        ' EndOfStream is True only at the end of the stream. While it is False,
+                        ' ReadLine returns a line rather than Nothing, so the Trim that
                         ' follows is never called on Nothing.
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -85,7 +85,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -115,7 +115,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -145,7 +145,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -175,7 +175,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -205,7 +205,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -235,7 +235,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -265,7 +265,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -294,7 +294,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -324,7 +324,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -354,7 +354,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -384,7 +384,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -444,7 +444,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -474,7 +474,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -504,7 +504,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -534,7 +534,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -564,7 +564,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -593,7 +593,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox
@@ -624,7 +624,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        While (reader.Peek() >= 0)
+                        While (Not reader.EndOfStream)
                             'Read each line from file
                             Dim line As String = reader.ReadLine().Trim()
                             'Add each line to ListBox

@@ -27,9 +27,9 @@ Partial Public Class CreatePic5
                 ' Both Using blocks close the reader and the response even when adding an item
                 ' throws, so each connection is released before the next request starts.
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    ' Peek returns -1 once the stream has no more characters. An empty file adds
-                    ' nothing and gets no fallback entry, so its list stays as it was.
-                    While (reader.Peek() >= 0)
+                    ' EndOfStream is True once the stream has no more characters. An empty file
+                    ' adds nothing and gets no fallback entry, so its list stays as it was.
+                    While (Not reader.EndOfStream)
                         ' Trim runs before the blank test, so a line of only spaces or tabs counts
                         ' as blank when skipBlankLines is True.
                         Dim line = reader.ReadLine().Trim()
@@ -62,7 +62,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -83,7 +83,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -104,7 +104,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -125,7 +125,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -146,7 +146,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -167,7 +167,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -209,7 +209,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -251,7 +251,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -272,7 +272,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -293,7 +293,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -314,7 +314,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -335,7 +335,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -356,7 +356,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -377,7 +377,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -398,7 +398,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -419,7 +419,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then
@@ -440,7 +440,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
 
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    While (reader.Peek() >= 0)
+                    While (Not reader.EndOfStream)
                         Dim line = reader.ReadLine().Trim()
                         If skipBlankLines Then
                             If line <> "" Then

@@ -31,10 +31,10 @@ Partial Public Class CreatePic5
                     ' another encoding. The nested Using blocks close the reader, the stream and
                     ' the response even when reading throws partway.
                     Using reader As New StreamReader(dataStream)
-                        ' Peek returns -1 once there is nothing more to read. An empty reply
+                        ' EndOfStream is True once there is nothing more to read. An empty reply
                         ' therefore adds nothing and gets no fallback entry either, and its count
                         ' shows 0.
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -78,7 +78,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -112,7 +112,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -143,7 +143,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -176,7 +176,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -207,7 +207,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -238,7 +238,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -301,7 +301,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -363,7 +363,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -394,7 +394,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -425,7 +425,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -487,7 +487,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -518,7 +518,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -549,7 +549,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -580,7 +580,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -611,7 +611,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace
@@ -642,7 +642,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As New StreamReader(dataStream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Get an entire line
                             Dim line As String = reader.ReadLine()
                             ' Trim the line of whitespace

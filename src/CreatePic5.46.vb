@@ -25,10 +25,10 @@ Partial Public Class CreatePic5
             ' a failed list does not keep its connection open while the next blocks run.
             Using response As HttpWebResponse = CType(request.GetResponse, HttpWebResponse)
                 Using reader As StreamReader = New StreamReader(response.GetResponseStream)
-                    ' Peek returns -1 once the stream is at its end, so the loop stops there. A
+                    ' EndOfStream is True once the stream is at its end, so the loop stops there. A
                     ' file of zero bytes adds nothing at all and is not treated as a failure,
                     ' which leaves the box empty with a count of 0 rather than 1.
-                    Do While reader.Peek >= 0
+                    Do While Not reader.EndOfStream
                         ' Trim runs before the blank test, so a line of only spaces or tabs counts
                         ' as blank. For example, "  " becomes "" and is dropped when
                         ' skipBlankLines is True. Entries that are kept also lose their leading
@@ -59,7 +59,7 @@ Partial Public Class CreatePic5
             Dim request1 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13bLINKS.txt")
             Using response1 As HttpWebResponse = CType(request1.GetResponse, HttpWebResponse)
                 Using reader1 As StreamReader = New StreamReader(response1.GetResponseStream)
-                    Do While reader1.Peek >= 0
+                    Do While Not reader1.EndOfStream
                         Dim tmp1 As String = reader1.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp1 <> "" Then
@@ -81,7 +81,7 @@ Partial Public Class CreatePic5
             Dim request2 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13cLINKS.txt")
             Using response2 As HttpWebResponse = CType(request2.GetResponse, HttpWebResponse)
                 Using reader2 As StreamReader = New StreamReader(response2.GetResponseStream)
-                    Do While reader2.Peek >= 0
+                    Do While Not reader2.EndOfStream
                         Dim tmp2 As String = reader2.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp2 <> "" Then
@@ -101,7 +101,7 @@ Partial Public Class CreatePic5
             Dim request3 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13dLINKS.txt")
             Using response3 As HttpWebResponse = CType(request3.GetResponse, HttpWebResponse)
                 Using reader3 As StreamReader = New StreamReader(response3.GetResponseStream)
-                    Do While reader3.Peek >= 0
+                    Do While Not reader3.EndOfStream
                         Dim tmp3 As String = reader3.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp3 <> "" Then
@@ -120,7 +120,7 @@ Partial Public Class CreatePic5
             Dim request4 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13eLINKS.txt")
             Using response4 As HttpWebResponse = CType(request4.GetResponse, HttpWebResponse)
                 Using reader4 As StreamReader = New StreamReader(response4.GetResponseStream)
-                    Do While reader4.Peek >= 0
+                    Do While Not reader4.EndOfStream
                         Dim tmp4 As String = reader4.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp4 <> "" Then
@@ -139,7 +139,7 @@ Partial Public Class CreatePic5
             Dim request5 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13fLINKS.txt")
             Using response5 As HttpWebResponse = CType(request5.GetResponse, HttpWebResponse)
                 Using reader5 As StreamReader = New StreamReader(response5.GetResponseStream)
-                    Do While reader5.Peek >= 0
+                    Do While Not reader5.EndOfStream
                         Dim tmp5 As String = reader5.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp5 <> "" Then
@@ -158,7 +158,7 @@ Partial Public Class CreatePic5
             Dim request6 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13gLINKS.txt")
             Using response6 As HttpWebResponse = CType(request6.GetResponse, HttpWebResponse)
                 Using reader6 As StreamReader = New StreamReader(response6.GetResponseStream)
-                    Do While reader6.Peek >= 0
+                    Do While Not reader6.EndOfStream
                         Dim tmp6 As String = reader6.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp6 <> "" Then
@@ -177,7 +177,7 @@ Partial Public Class CreatePic5
             Dim request7 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13hLINKS.txt")
             Using response7 As HttpWebResponse = CType(request7.GetResponse, HttpWebResponse)
                 Using reader7 As StreamReader = New StreamReader(response7.GetResponseStream)
-                    Do While reader7.Peek >= 0
+                    Do While Not reader7.EndOfStream
                         Dim tmp7 As String = reader7.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp7 <> "" Then
@@ -198,7 +198,7 @@ Partial Public Class CreatePic5
             Dim request8 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13iLINKS.txt")
             Using response8 As HttpWebResponse = CType(request8.GetResponse, HttpWebResponse)
                 Using reader8 As StreamReader = New StreamReader(response8.GetResponseStream)
-                    Do While reader8.Peek >= 0
+                    Do While Not reader8.EndOfStream
                         Dim tmp8 As String = reader8.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp8 <> "" Then
@@ -218,7 +218,7 @@ Partial Public Class CreatePic5
             Dim request9 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13jLINKS.txt")
             Using response9 As HttpWebResponse = CType(request9.GetResponse, HttpWebResponse)
                 Using reader9 As StreamReader = New StreamReader(response9.GetResponseStream)
-                    Do While reader9.Peek >= 0
+                    Do While Not reader9.EndOfStream
                         Dim tmp9 As String = reader9.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp9 <> "" Then
@@ -237,7 +237,7 @@ Partial Public Class CreatePic5
             Dim request10 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13kLINKS.txt")
             Using response10 As HttpWebResponse = CType(request10.GetResponse, HttpWebResponse)
                 Using reader10 As StreamReader = New StreamReader(response10.GetResponseStream)
-                    Do While reader10.Peek >= 0
+                    Do While Not reader10.EndOfStream
                         Dim tmp10 As String = reader10.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp10 <> "" Then
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
             Dim request11 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13lLINKS.txt")
             Using response11 As HttpWebResponse = CType(request11.GetResponse, HttpWebResponse)
                 Using reader11 As StreamReader = New StreamReader(response11.GetResponseStream)
-                    Do While reader11.Peek >= 0
+                    Do While Not reader11.EndOfStream
                         Dim tmp11 As String = reader11.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp11 <> "" Then
@@ -275,7 +275,7 @@ Partial Public Class CreatePic5
             Dim request12 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13mLINKS.txt")
             Using response12 As HttpWebResponse = CType(request12.GetResponse, HttpWebResponse)
                 Using reader12 As StreamReader = New StreamReader(response12.GetResponseStream)
-                    Do While reader12.Peek >= 0
+                    Do While Not reader12.EndOfStream
                         Dim tmp12 As String = reader12.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp12 <> "" Then
@@ -294,7 +294,7 @@ Partial Public Class CreatePic5
             Dim request13 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13nLINKS.txt")
             Using response13 As HttpWebResponse = CType(request13.GetResponse, HttpWebResponse)
                 Using reader13 As StreamReader = New StreamReader(response13.GetResponseStream)
-                    Do While reader13.Peek >= 0
+                    Do While Not reader13.EndOfStream
                         Dim tmp13 As String = reader13.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp13 <> "" Then
@@ -313,7 +313,7 @@ Partial Public Class CreatePic5
             Dim request14 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13oLINKS.txt")
             Using response14 As HttpWebResponse = CType(request14.GetResponse, HttpWebResponse)
                 Using reader14 As StreamReader = New StreamReader(response14.GetResponseStream)
-                    Do While reader14.Peek >= 0
+                    Do While Not reader14.EndOfStream
                         Dim tmp14 As String = reader14.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp14 <> "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Dim request15 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13pLINKS.txt")
             Using response15 As HttpWebResponse = CType(request15.GetResponse, HttpWebResponse)
                 Using reader15 As StreamReader = New StreamReader(response15.GetResponseStream)
-                    Do While reader15.Peek >= 0
+                    Do While Not reader15.EndOfStream
                         Dim tmp15 As String = reader15.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp15 <> "" Then
@@ -351,7 +351,7 @@ Partial Public Class CreatePic5
             Dim request16 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13qLINKS.txt")
             Using response16 As HttpWebResponse = CType(request16.GetResponse, HttpWebResponse)
                 Using reader16 As StreamReader = New StreamReader(response16.GetResponseStream)
-                    Do While reader16.Peek >= 0
+                    Do While Not reader16.EndOfStream
                         Dim tmp16 As String = reader16.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp16 <> "" Then
@@ -370,7 +370,7 @@ Partial Public Class CreatePic5
             Dim request17 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13rLINKS.txt")
             Using response17 As HttpWebResponse = CType(request17.GetResponse, HttpWebResponse)
                 Using reader17 As StreamReader = New StreamReader(response17.GetResponseStream)
-                    Do While reader17.Peek >= 0
+                    Do While Not reader17.EndOfStream
                         Dim tmp17 As String = reader17.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp17 <> "" Then
@@ -391,7 +391,7 @@ Partial Public Class CreatePic5
             Dim request18 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13sLINKS.txt")
             Using response18 As HttpWebResponse = CType(request18.GetResponse, HttpWebResponse)
                 Using reader18 As StreamReader = New StreamReader(response18.GetResponseStream)
-                    Do While reader18.Peek >= 0
+                    Do While Not reader18.EndOfStream
                         Dim tmp18 As String = reader18.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp18 <> "" Then
@@ -412,7 +412,7 @@ Partial Public Class CreatePic5
             Dim request19 As WebRequest = WebRequest.Create("https://content.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13tLINKS.txt")
             Using response19 As HttpWebResponse = CType(request19.GetResponse, HttpWebResponse)
                 Using reader19 As StreamReader = New StreamReader(response19.GetResponseStream)
-                    Do While reader19.Peek >= 0
+                    Do While Not reader19.EndOfStream
                         Dim tmp19 As String = reader19.ReadLine().Trim()
                         If skipBlankLines = True Then
                             If tmp19 <> "" Then

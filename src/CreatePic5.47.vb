@@ -35,11 +35,11 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14.GetResponseStream
                     Using readerTB14 As New System.IO.StreamReader(stream)
 
-                        ' Peek returns -1 only when no character is left. Since Peek is at least 0
-                        ' inside the loop, ReadLine always has text to return and is never
+                        ' EndOfStream is True only when no character is left. Since EndOfStream is
+                        ' False inside the loop, ReadLine always has text to return and is never
                         ' Nothing. An empty file adds no items and raises no exception, so its box
                         ' gets no fallback entry either.
-                        While readerTB14.Peek >= 0
+                        While Not readerTB14.EndOfStream
                             ' Trim strips leading and trailing whitespace, so "  a  " is stored as
                             ' "a". A line of only spaces or tabs becomes "" and counts as blank.
                             Dim lineTB14 As String = readerTB14.ReadLine.Trim()
@@ -86,7 +86,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14b.GetResponseStream
                     Using readerTB14b As New System.IO.StreamReader(stream)
 
-                        While readerTB14b.Peek >= 0
+                        While Not readerTB14b.EndOfStream
                             Dim lineTB14b As String = readerTB14b.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14b <> "" Then
@@ -121,7 +121,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14c.GetResponseStream
                     Using readerTB14c As New System.IO.StreamReader(stream)
 
-                        While readerTB14c.Peek >= 0
+                        While Not readerTB14c.EndOfStream
                             Dim lineTB14c As String = readerTB14c.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14c <> "" Then
@@ -155,7 +155,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14d.GetResponseStream
                     Using readerTB14d As New System.IO.StreamReader(stream)
 
-                        While readerTB14d.Peek >= 0
+                        While Not readerTB14d.EndOfStream
                             Dim lineTB14d As String = readerTB14d.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14d <> "" Then
@@ -187,7 +187,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14e.GetResponseStream
                     Using readerTB14e As New System.IO.StreamReader(stream)
 
-                        While readerTB14e.Peek >= 0
+                        While Not readerTB14e.EndOfStream
                             Dim lineTB14e As String = readerTB14e.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14e <> "" Then
@@ -220,7 +220,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14f.GetResponseStream
                     Using readerTB14f As New System.IO.StreamReader(stream)
 
-                        While readerTB14f.Peek >= 0
+                        While Not readerTB14f.EndOfStream
                             Dim lineTB14f As String = readerTB14f.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14f <> "" Then
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14g.GetResponseStream
                     Using readerTB14g As New System.IO.StreamReader(stream)
 
-                        While readerTB14g.Peek >= 0
+                        While Not readerTB14g.EndOfStream
                             Dim lineTB14g As String = readerTB14g.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14g <> "" Then
@@ -288,7 +288,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14h.GetResponseStream
                     Using readerTB14h As New System.IO.StreamReader(stream)
 
-                        While readerTB14h.Peek >= 0
+                        While Not readerTB14h.EndOfStream
                             Dim lineTB14h As String = readerTB14h.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14h <> "" Then
@@ -320,7 +320,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14i.GetResponseStream
                     Using readerTB14i As New System.IO.StreamReader(stream)
 
-                        While readerTB14i.Peek >= 0
+                        While Not readerTB14i.EndOfStream
                             Dim lineTB14i As String = readerTB14i.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14i <> "" Then
@@ -352,7 +352,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14j.GetResponseStream
                     Using readerTB14j As New System.IO.StreamReader(stream)
 
-                        While readerTB14j.Peek >= 0
+                        While Not readerTB14j.EndOfStream
                             Dim lineTB14j As String = readerTB14j.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14j <> "" Then
@@ -385,7 +385,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14k.GetResponseStream
                     Using readerTB14k As New System.IO.StreamReader(stream)
 
-                        While readerTB14k.Peek >= 0
+                        While Not readerTB14k.EndOfStream
                             Dim lineTB14k As String = readerTB14k.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14k <> "" Then
@@ -418,7 +418,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14l.GetResponseStream
                     Using readerTB14l As New System.IO.StreamReader(stream)
 
-                        While readerTB14l.Peek >= 0
+                        While Not readerTB14l.EndOfStream
                             Dim lineTB14l As String = readerTB14l.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14l <> "" Then
@@ -451,7 +451,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14m.GetResponseStream
                     Using readerTB14m As New System.IO.StreamReader(stream)
 
-                        While readerTB14m.Peek >= 0
+                        While Not readerTB14m.EndOfStream
                             Dim lineTB14m As String = readerTB14m.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14m <> "" Then
@@ -484,7 +484,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14n.GetResponseStream
                     Using readerTB14n As New System.IO.StreamReader(stream)
 
-                        While readerTB14n.Peek >= 0
+                        While Not readerTB14n.EndOfStream
                             Dim lineTB14n As String = readerTB14n.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14n <> "" Then
@@ -517,7 +517,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14o.GetResponseStream
                     Using readerTB14o As New System.IO.StreamReader(stream)
 
-                        While readerTB14o.Peek >= 0
+                        While Not readerTB14o.EndOfStream
                             Dim lineTB14o As String = readerTB14o.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14o <> "" Then
@@ -550,7 +550,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14p.GetResponseStream
                     Using readerTB14p As New System.IO.StreamReader(stream)
 
-                        While readerTB14p.Peek >= 0
+                        While Not readerTB14p.EndOfStream
                             Dim lineTB14p As String = readerTB14p.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14p <> "" Then
@@ -583,7 +583,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14q.GetResponseStream
                     Using readerTB14q As New System.IO.StreamReader(stream)
 
-                        While readerTB14q.Peek >= 0
+                        While Not readerTB14q.EndOfStream
                             Dim lineTB14q As String = readerTB14q.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14q <> "" Then
@@ -616,7 +616,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14r.GetResponseStream
                     Using readerTB14r As New System.IO.StreamReader(stream)
 
-                        While readerTB14r.Peek >= 0
+                        While Not readerTB14r.EndOfStream
                             Dim lineTB14r As String = readerTB14r.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14r <> "" Then
@@ -649,7 +649,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14s.GetResponseStream
                     Using readerTB14s As New System.IO.StreamReader(stream)
 
-                        While readerTB14s.Peek >= 0
+                        While Not readerTB14s.EndOfStream
                             Dim lineTB14s As String = readerTB14s.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14s <> "" Then
@@ -684,7 +684,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = respTB14t.GetResponseStream
                     Using readerTB14t As New System.IO.StreamReader(stream)
 
-                        While readerTB14t.Peek >= 0
+                        While Not readerTB14t.EndOfStream
                             Dim lineTB14t As String = readerTB14t.ReadLine.Trim()
                             If skipBlankLines Then
                                 If lineTB14t <> "" Then

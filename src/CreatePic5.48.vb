@@ -38,10 +38,10 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trim is applied whatever skipBlankLines is set to, so stored entries
                             ' never carry leading or trailing whitespace. A line that holds only
-                            ' spaces or tabs becomes empty here. Peek returns -1 once the stream
+                            ' spaces or tabs becomes empty here. EndOfStream is True once the stream
                             ' is exhausted, which ends the loop.
                             Dim line As String = reader.ReadLine.Trim
 
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Lines As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -110,7 +110,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesb As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -140,7 +140,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesc As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -170,7 +170,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesd As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -200,7 +200,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linese As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesf As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -260,7 +260,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesg As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -290,7 +290,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesh As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -320,7 +320,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesi As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -350,7 +350,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesj As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesk As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -410,7 +410,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesl As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -440,7 +440,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesm As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -470,7 +470,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesn As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -500,7 +500,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Lineso As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -530,7 +530,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesp As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -560,7 +560,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesq As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -590,7 +590,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Linesr As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then
@@ -620,7 +620,7 @@ Partial Public Class CreatePic5
                     Using reader As System.IO.StreamReader = New IO.StreamReader(stream)
 
                         ' Retrieve the data from the stream reader.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim Liness As String = reader.ReadLine.Trim
 
                             If skipBlankLines = True Then

@@ -37,9 +37,9 @@ Partial Public Class CreatePic5
                     ' StreamReader reads UTF-8 by default and switches encoding if the file starts
                     ' with a byte order mark.
                     Using sr As New StreamReader(reader)
-                        ' Peek returns -1 only at the end of the stream, so the loop reads every
-                        ' line, including a blank last line followed by a line break.
-                        While sr.Peek >= 0
+                        ' EndOfStream is True only at the end of the stream, so the loop reads
+                        ' every line, including a blank last line followed by a line break.
+                        While Not sr.EndOfStream
                             ' ReadLine splits on CR, LF or CR LF. Trim then strips the spaces and
                             ' tabs around the text, so "  abc " is stored as "abc" and a line of
                             ' only spaces becomes empty.
@@ -79,7 +79,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -108,7 +108,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -134,7 +134,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -160,7 +160,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -186,7 +186,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -212,7 +212,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -238,7 +238,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -266,7 +266,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -292,7 +292,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -318,7 +318,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -344,7 +344,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -370,7 +370,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -396,7 +396,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -422,7 +422,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -448,7 +448,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -474,7 +474,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -500,7 +500,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -526,7 +526,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then
@@ -553,7 +553,7 @@ Partial Public Class CreatePic5
 
 
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim
                             If skipBlankLines = True Then
                                 If line <> "" Then

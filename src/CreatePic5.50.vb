@@ -33,7 +33,7 @@ Partial Public Class CreatePic5
                          ' legacy code page will have its non-ASCII characters misread.
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                 ' Trim strips leading and trailing whitespace before the blank
                                 ' test. A line holding only spaces or a tab therefore counts as
                                 ' blank, and a kept address is stored without surrounding spaces.
@@ -75,7 +75,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -104,7 +104,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -126,7 +126,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -148,7 +148,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -170,7 +170,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -193,7 +193,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -216,7 +216,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -239,7 +239,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -261,7 +261,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -283,7 +283,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -305,7 +305,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -328,7 +328,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -350,7 +350,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -372,7 +372,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -394,7 +394,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -416,7 +416,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -439,7 +439,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -462,7 +462,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do
@@ -487,7 +487,7 @@ Partial Public Class CreatePic5
                     Using stream As System.IO.Stream = response.GetResponseStream()
                          Using sr As New System.IO.StreamReader(stream)
                               '' Loop through the lines of the document until we get to the end.
-                              Do While sr.Peek() >= 0
+                              Do While Not sr.EndOfStream
                                  Dim line As String = sr.ReadLine.Trim
                                  If skipBlankLines = True AndAlso line = "" Then
                                      Continue Do

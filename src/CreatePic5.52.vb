@@ -31,10 +31,10 @@ Partial Public Class CreatePic5
                     ' The reader uses its default encoding and detects a byte order mark if the
                     ' file has one.
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        ' Peek returning 0 or more means at least one character is left. ReadLine
+                        ' EndOfStream being False means at least one character is left. ReadLine
                         ' on the next line therefore returns text rather than Nothing, and Trim is
                         ' safe to call on it.
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -76,7 +76,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -111,7 +111,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -141,7 +141,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -171,7 +171,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -201,7 +201,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -235,7 +235,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -265,7 +265,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -295,7 +295,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -325,7 +325,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -385,7 +385,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -415,7 +415,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -445,7 +445,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -475,7 +475,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -505,7 +505,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -535,7 +535,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -565,7 +565,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -595,7 +595,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 
@@ -625,7 +625,7 @@ Partial Public Class CreatePic5
             Using INFO As HttpWebResponse = UMF.GetResponse()
                 Using UNF As Stream = INFO.GetResponseStream()
                     Using SNF As StreamReader = New StreamReader(UNF)
-                        While SNF.Peek() >= 0
+                        While Not SNF.EndOfStream
 
                             Dim HNF As String = SNF.ReadLine().Trim()
 

@@ -35,9 +35,9 @@ Partial Public Class CreatePic5
                 ' even when a line fails to add.
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        ' Peek returns -1 once the stream is exhausted, so an empty file adds
+                        ' EndOfStream is True once the stream is exhausted, so an empty file adds
                         ' nothing and leaves the list empty with no fallback.
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             ' Trim runs before the blank check, so a line of only spaces or tabs
                             ' counts as blank. Duplicate lines are added as often as they appear.
                             Dim sLine As String = sr.ReadLine.Trim
@@ -69,7 +69,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -92,7 +92,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -115,7 +115,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -138,7 +138,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -161,7 +161,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -184,7 +184,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -207,7 +207,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -253,7 +253,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -276,7 +276,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -299,7 +299,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -322,7 +322,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -345,7 +345,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -368,7 +368,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -391,7 +391,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -437,7 +437,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -461,7 +461,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then
@@ -485,7 +485,7 @@ Partial Public Class CreatePic5
             Using myResponse As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using myStream As IO.Stream = myResponse.GetResponseStream
                     Using sr As New System.IO.StreamReader(myStream)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim sLine As String = sr.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If sLine <> "" Then

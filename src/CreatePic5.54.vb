@@ -25,10 +25,10 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once no further character can be read. Because a
+                        ' EndOfStream is True once no further character can be read. Because a
                         ' character is available whenever the loop body runs, ReadLine below
                         ' returns a string, not Nothing, and Trim has something to work on.
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             ' Both branches trim each line, but only with skipBlankLines set are
                             ' lines that are empty after trimming dropped. For example, a file
                             ' holding "a", "   ", "b" gives two items with skipping and three
@@ -59,7 +59,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -101,7 +101,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -122,7 +122,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -143,7 +143,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -185,7 +185,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -206,7 +206,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -227,7 +227,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -248,7 +248,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -290,7 +290,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -311,7 +311,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -353,7 +353,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -374,7 +374,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -395,7 +395,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -416,7 +416,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then
@@ -437,7 +437,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = request.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             If skipBlankLines Then
                                 Dim line As String = reader.ReadLine().Trim()
                                 If line <> "" Then

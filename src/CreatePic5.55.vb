@@ -30,9 +30,9 @@ Partial Class CreatePic5
                     ' With no encoding given, StreamReader reads UTF-8 and switches to UTF-16 or
                     ' UTF-32 if the file starts with a byte order mark.
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        ' Peek returns -1 once the reader has nothing more to hand out, which ends
-                        ' the loop.
-                        Do While Reader.Peek >= 0
+                        ' EndOfStream is True once the reader has nothing more to hand out, which
+                        ' ends the loop.
+                        Do While Not Reader.EndOfStream
                             ' ReadLine drops the line break and Trim removes leading and trailing
                             ' white space. A line of only spaces or tabs therefore becomes "" and
                             ' counts as blank. For example, "  site.example  " is stored as
@@ -69,7 +69,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -92,7 +92,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -114,7 +114,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -136,7 +136,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -158,7 +158,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -183,7 +183,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -205,7 +205,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -227,7 +227,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -249,7 +249,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -271,7 +271,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -293,7 +293,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -315,7 +315,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -337,7 +337,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -359,7 +359,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -381,7 +381,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -403,7 +403,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -425,7 +425,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -447,7 +447,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then
@@ -469,7 +469,7 @@ Partial Class CreatePic5
             Using Response As Net.HttpWebResponse = Request.GetResponse
                 Using Stream As System.IO.Stream = Response.GetResponseStream
                     Using Reader As System.IO.StreamReader = New System.IO.StreamReader(Stream)
-                        Do While Reader.Peek >= 0
+                        Do While Not Reader.EndOfStream
                             Dim Line As String = Reader.ReadLine.Trim
                             If skipBlankLines = True Then
                                 If Not Line = "" Then

@@ -30,10 +30,10 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        ' Peek returns -1 only at the end of the stream, so a last line without a
-                        ' trailing newline is still read. An empty file adds nothing and reaches
+                        ' EndOfStream is True only at the end of the stream, so a last line without
+                        ' a trailing newline is still read. An empty file adds nothing and reaches
                         ' no Catch, so that list keeps whatever it held before.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trim also strips tabs and spaces, so a line holding only whitespace
                             ' becomes an empty string here.
                             Dim line As String = reader.ReadLine.Trim
@@ -68,7 +68,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -92,7 +92,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -116,7 +116,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -140,7 +140,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -164,7 +164,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -212,7 +212,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -236,7 +236,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -260,7 +260,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -284,7 +284,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -308,7 +308,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -356,7 +356,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -404,7 +404,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -428,7 +428,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -452,7 +452,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -476,7 +476,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -501,7 +501,7 @@ Partial Public Class CreatePic5
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = _
                         New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then

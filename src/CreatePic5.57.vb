@@ -26,10 +26,10 @@ Partial Public Class CreatePic5
                     ' a byte-order mark for another Unicode encoding. Text saved in any other
                     ' encoding shows its non-ASCII characters wrongly.
                     Using reader As New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once no characters remain, which ends the loop. An empty
-                        ' file adds nothing and no placeholder either, so its list keeps its
+                        ' EndOfStream is True once no characters remain, which ends the loop. An
+                        ' empty file adds nothing and no placeholder either, so its list keeps its
                         ' earlier entries and count, 0 on a fresh list.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trim removes leading and trailing whitespace before the blank test.
                             ' A line of only spaces or tabs therefore counts as blank and is
                             ' skipped when skipBlankLines is True, and kept lines are stored
@@ -73,7 +73,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -99,7 +99,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -124,7 +124,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -149,7 +149,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -176,7 +176,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -201,7 +201,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -226,7 +226,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -252,7 +252,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -278,7 +278,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -304,7 +304,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -329,7 +329,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -354,7 +354,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -379,7 +379,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -405,7 +405,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -430,7 +430,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -455,7 +455,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -506,7 +506,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then
@@ -533,7 +533,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             ' choose to skip blank lines
                             If skipBlankLines = True Then

@@ -30,11 +30,11 @@ Partial Public Class CreatePic5
                     ' The reader decodes the body as UTF-8 unless it starts with a byte order mark
                     ' for another encoding. The charset declared by the response is not consulted.
                     Using sr As New StreamReader(s)
-                        ' Peek returns -1 once the reader has no further character available,
+                        ' EndOfStream is True once the reader has no further character available,
                         ' which ends the loop. An empty file ends it at once and adds nothing.
                         ' Because no exception is raised in that case, the list stays empty rather
                         ' than getting the default entry.
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             ' Trim strips leading and trailing white space, so a line holding only
                             ' spaces or tabs becomes "" and counts as blank below.
                             Dim line As String = sr.ReadLine().Trim()
@@ -72,7 +72,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -96,7 +96,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -120,7 +120,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -144,7 +144,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -168,7 +168,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -192,7 +192,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -216,7 +216,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -240,7 +240,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -264,7 +264,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -288,7 +288,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -312,7 +312,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -336,7 +336,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -360,7 +360,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -384,7 +384,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -408,7 +408,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -432,7 +432,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -504,7 +504,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using s As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(s)
-                        While sr.Peek() >= 0
+                        While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine().Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

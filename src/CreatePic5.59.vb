@@ -33,10 +33,10 @@ Partial Public Class CreatePic5
                     ' With no encoding given, the reader decodes as UTF-8 and uses a byte
                     ' order mark if the file starts with one.
                     Using myStreamReader As New StreamReader(myResponseStream)
-                        ' Peek returns -1 once no more characters can be read, which ends the
+                        ' EndOfStream is True once no more characters can be read, which ends the
                         ' loop. So ReadLine never runs past the end and never returns Nothing
                         ' into Trim.
-                        While myStreamReader.Peek >= 0
+                        While Not myStreamReader.EndOfStream
                             ' Trim runs before the blank test, so a line made only of spaces
                             ' or tabs counts as blank. Kept entries never carry leading or
                             ' trailing white space.
@@ -69,7 +69,7 @@ Partial Public Class CreatePic5
             Using myWebResponsea As HttpWebResponse = DirectCast(myWebRequesta.GetResponse, HttpWebResponse)
                 Using myResponseStreama As Stream = myWebResponsea.GetResponseStream
                     Using myStreamReadera As New StreamReader(myResponseStreama)
-                        While myStreamReadera.Peek >= 0
+                        While Not myStreamReadera.EndOfStream
                             Dim lineOfTexta As String = myStreamReadera.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexta <> "" Then PlayerControl.SenderGroupBoxA.Items.Add(lineOfTexta)
@@ -90,7 +90,7 @@ Partial Public Class CreatePic5
             Using myWebResponseb As HttpWebResponse = DirectCast(myWebRequestb.GetResponse, HttpWebResponse)
                 Using myResponseStreamb As Stream = myWebResponseb.GetResponseStream
                     Using myStreamReaderb As New StreamReader(myResponseStreamb)
-                        While myStreamReaderb.Peek >= 0
+                        While Not myStreamReaderb.EndOfStream
                             Dim lineOfTextb As String = myStreamReaderb.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextb <> "" Then PlayerControl.SenderGroupBoxb.Items.Add(lineOfTextb)
@@ -109,7 +109,7 @@ Partial Public Class CreatePic5
             Using myWebResponsec As HttpWebResponse = DirectCast(myWebRequestc.GetResponse, HttpWebResponse)
                 Using myResponseStreamc As Stream = myWebResponsec.GetResponseStream
                     Using myStreamReaderc As New StreamReader(myResponseStreamc)
-                        While myStreamReaderc.Peek >= 0
+                        While Not myStreamReaderc.EndOfStream
                             Dim lineOfTextc As String = myStreamReaderc.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextc <> "" Then PlayerControl.SenderGroupBoxc.Items.Add(lineOfTextc)
@@ -128,7 +128,7 @@ Partial Public Class CreatePic5
             Using myWebResponsed As HttpWebResponse = DirectCast(myWebRequestd.GetResponse, HttpWebResponse)
                 Using myResponseStreamd As Stream = myWebResponsed.GetResponseStream
                     Using myStreamReaderd As New StreamReader(myResponseStreamd)
-                        While myStreamReaderd.Peek >= 0
+                        While Not myStreamReaderd.EndOfStream
                             Dim lineOfTextd As String = myStreamReaderd.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextd <> "" Then PlayerControl.SenderGroupBoxd.Items.Add(lineOfTextd)
@@ -150,7 +150,7 @@ Partial Public Class CreatePic5
             Using myWebResponsee As HttpWebResponse = DirectCast(myWebRequeste.GetResponse, HttpWebResponse)
                 Using myResponseStreame As Stream = myWebResponsee.GetResponseStream
                     Using myStreamReadere As New StreamReader(myResponseStreame)
-                        While myStreamReadere.Peek >= 0
+                        While Not myStreamReadere.EndOfStream
                             Dim lineOfTexte As String = myStreamReadere.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexte <> "" Then PlayerControl.SenderGroupBoxE.Items.Add(lineOfTexte)
@@ -169,7 +169,7 @@ Partial Public Class CreatePic5
             Using myWebResponsef As HttpWebResponse = DirectCast(myWebRequestf.GetResponse, HttpWebResponse)
                 Using myResponseStreamf As Stream = myWebResponsef.GetResponseStream
                     Using myStreamReaderf As New StreamReader(myResponseStreamf)
-                        While myStreamReaderf.Peek >= 0
+                        While Not myStreamReaderf.EndOfStream
                             Dim lineOfTextf As String = myStreamReaderf.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextf <> "" Then PlayerControl.SenderGroupBoxF.Items.Add(lineOfTextf)
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
             Using myWebResponseg As HttpWebResponse = DirectCast(myWebRequestg.GetResponse, HttpWebResponse)
                 Using myResponseStreamg As Stream = myWebResponseg.GetResponseStream
                     Using myStreamReaderg As New StreamReader(myResponseStreamg)
-                        While myStreamReaderg.Peek >= 0
+                        While Not myStreamReaderg.EndOfStream
                             Dim lineOfTextg As String = myStreamReaderg.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextg <> "" Then PlayerControl.SenderGroupBoxG.Items.Add(lineOfTextg)
@@ -207,7 +207,7 @@ Partial Public Class CreatePic5
             Using myWebResponseh As HttpWebResponse = DirectCast(myWebRequesth.GetResponse, HttpWebResponse)
                 Using myResponseStreamh As Stream = myWebResponseh.GetResponseStream
                     Using myStreamReaderh As New StreamReader(myResponseStreamh)
-                        While myStreamReaderh.Peek >= 0
+                        While Not myStreamReaderh.EndOfStream
                             Dim lineOfTexth As String = myStreamReaderh.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexth <> "" Then PlayerControl.SenderGroupBoxH.Items.Add(lineOfTexth)
@@ -227,7 +227,7 @@ Partial Public Class CreatePic5
             Using myWebResponsei As HttpWebResponse = DirectCast(myWebRequesti.GetResponse, HttpWebResponse)
                 Using myResponseStreami As Stream = myWebResponsei.GetResponseStream
                     Using myStreamReaderi As New StreamReader(myResponseStreami)
-                        While myStreamReaderi.Peek >= 0
+                        While Not myStreamReaderi.EndOfStream
                             Dim lineOfTexti As String = myStreamReaderi.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexti <> "" Then PlayerControl.SenderGroupBoxi.Items.Add(lineOfTexti)
@@ -246,7 +246,7 @@ Partial Public Class CreatePic5
             Using myWebResponsej As HttpWebResponse = DirectCast(myWebRequestj.GetResponse, HttpWebResponse)
                 Using myResponseStreamj As Stream = myWebResponsej.GetResponseStream
                     Using myStreamReaderj As New StreamReader(myResponseStreamj)
-                        While myStreamReaderj.Peek >= 0
+                        While Not myStreamReaderj.EndOfStream
                             Dim lineOfTextj As String = myStreamReaderj.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextj <> "" Then PlayerControl.SenderGroupBoxj.Items.Add(lineOfTextj)
@@ -265,7 +265,7 @@ Partial Public Class CreatePic5
             Using myWebResponsek As HttpWebResponse = DirectCast(myWebRequestk.GetResponse, HttpWebResponse)
                 Using myResponseStreamk As Stream = myWebResponsek.GetResponseStream
                     Using myStreamReaderk As New StreamReader(myResponseStreamk)
-                        While myStreamReaderk.Peek >= 0
+                        While Not myStreamReaderk.EndOfStream
                             Dim lineOfTextk As String = myStreamReaderk.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextk <> "" Then PlayerControl.SenderGroupBoxk.Items.Add(lineOfTextk)
@@ -284,7 +284,7 @@ Partial Public Class CreatePic5
             Using myWebResponsel As HttpWebResponse = DirectCast(myWebRequestl.GetResponse, HttpWebResponse)
                 Using myResponseStreaml As Stream = myWebResponsel.GetResponseStream
                     Using myStreamReaderl As New StreamReader(myResponseStreaml)
-                        While myStreamReaderl.Peek >= 0
+                        While Not myStreamReaderl.EndOfStream
                             Dim lineOfTextl As String = myStreamReaderl.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextl <> "" Then PlayerControl.SenderGroupBoxl.Items.Add(lineOfTextl)
@@ -303,7 +303,7 @@ Partial Public Class CreatePic5
             Using myWebResponsem As HttpWebResponse = DirectCast(myWebRequestm.GetResponse, HttpWebResponse)
                 Using myResponseStreamm As Stream = myWebResponsem.GetResponseStream
                     Using myStreamReaderm As New StreamReader(myResponseStreamm)
-                        While myStreamReaderm.Peek >= 0
+                        While Not myStreamReaderm.EndOfStream
                             Dim lineOfTextm As String = myStreamReaderm.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextm <> "" Then PlayerControl.SenderGroupBoxm.Items.Add(lineOfTextm)
@@ -322,7 +322,7 @@ Partial Public Class CreatePic5
             Using myWebResponsen As HttpWebResponse = DirectCast(myWebRequestn.GetResponse, HttpWebResponse)
                 Using myResponseStreamn As Stream = myWebResponsen.GetResponseStream
                     Using myStreamReadern As New StreamReader(myResponseStreamn)
-                        While myStreamReadern.Peek >= 0
+                        While Not myStreamReadern.EndOfStream
                             Dim lineOfTextn As String = myStreamReadern.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextn <> "" Then PlayerControl.SenderGroupBoxn.Items.Add(lineOfTextn)
@@ -341,7 +341,7 @@ Partial Public Class CreatePic5
             Using myWebResponseo As HttpWebResponse = DirectCast(myWebRequesto.GetResponse, HttpWebResponse)
                 Using myResponseStreamo As Stream = myWebResponseo.GetResponseStream
                     Using myStreamReadero As New StreamReader(myResponseStreamo)
-                        While myStreamReadero.Peek >= 0
+                        While Not myStreamReadero.EndOfStream
                             Dim lineOfTexto As String = myStreamReadero.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexto <> "" Then PlayerControl.SenderGroupBoxo.Items.Add(lineOfTexto)
@@ -360,7 +360,7 @@ Partial Public Class CreatePic5
             Using myWebResponsep As HttpWebResponse = DirectCast(myWebRequestp.GetResponse, HttpWebResponse)
                 Using myResponseStreamp As Stream = myWebResponsep.GetResponseStream
                     Using myStreamReaderp As New StreamReader(myResponseStreamp)
-                        While myStreamReaderp.Peek >= 0
+                        While Not myStreamReaderp.EndOfStream
                             Dim lineOfTextp As String = myStreamReaderp.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextp <> "" Then PlayerControl.SenderGroupBoxp.Items.Add(lineOfTextp)
@@ -380,7 +380,7 @@ Partial Public Class CreatePic5
             Using myWebResponseq As HttpWebResponse = DirectCast(myWebRequestq.GetResponse, HttpWebResponse)
                 Using myResponseStreamq As Stream = myWebResponseq.GetResponseStream
                     Using myStreamReaderq As New StreamReader(myResponseStreamq)
-                        While myStreamReaderq.Peek >= 0
+                        While Not myStreamReaderq.EndOfStream
                             Dim lineOfTextq As String = myStreamReaderq.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextq <> "" Then PlayerControl.SenderGroupBoxq.Items.Add(lineOfTextq)
@@ -400,7 +400,7 @@ Partial Public Class CreatePic5
             Using myWebResponses As HttpWebResponse = DirectCast(myWebRequests.GetResponse, HttpWebResponse)
                 Using myResponseStreams As Stream = myWebResponses.GetResponseStream
                     Using myStreamReaders As New StreamReader(myResponseStreams)
-                        While myStreamReaders.Peek >= 0
+                        While Not myStreamReaders.EndOfStream
                             Dim lineOfTexts As String = myStreamReaders.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTexts <> "" Then PlayerControl.SenderGroupBoxr.Items.Add(lineOfTexts)
@@ -421,7 +421,7 @@ Partial Public Class CreatePic5
             Using myWebResponset As HttpWebResponse = DirectCast(myWebRequestt.GetResponse, HttpWebResponse)
                 Using myResponseStreamt As Stream = myWebResponset.GetResponseStream
                     Using myStreamReadert As New StreamReader(myResponseStreamt)
-                        While myStreamReadert.Peek >= 0
+                        While Not myStreamReadert.EndOfStream
                             Dim lineOfTextt As String = myStreamReadert.ReadLine.Trim()
                             If skipBlankLines = True Then
                                 If lineOfTextt <> "" Then PlayerControl.SenderGroupBoxs.Items.Add(lineOfTextt)

@@ -32,7 +32,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -88,7 +88,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -169,7 +169,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -208,7 +208,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -248,7 +248,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -286,7 +286,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -324,7 +324,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -363,7 +363,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -439,7 +439,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -478,7 +478,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -516,7 +516,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -554,7 +554,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -593,7 +593,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -631,7 +631,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -669,7 +669,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -707,7 +707,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -745,7 +745,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.
@@ -785,7 +785,7 @@ Partial Public Class CreatePic5
                     Using reader As New StreamReader(dataStream)
 
                         ' Read the source text file one line at a time.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
 
                             ' The Trim() method removes spaces at both ends
                             ' of the line just read from the file stream.

@@ -24,9 +24,9 @@ Partial Public Class CreatePic5
                     ' A StreamReader built without an encoding reads UTF-8 unless the file starts
                     ' with a byte order mark for another Unicode encoding.
                     Using reader As New System.IO.StreamReader(stream)
-                        ' Peek returns -1 at the end of the stream, so ReadLine inside the loop
+                        ' EndOfStream is True at the end of the stream, so ReadLine inside the loop
                         ' never returns Nothing and Trim cannot fail on it.
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             ' Trim turns a line of only spaces or tabs into "", so with
                             ' skipBlankLines True such lines are dropped as well.
                             Dim line As String = reader.ReadLine.Trim
@@ -56,7 +56,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -79,7 +79,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -102,7 +102,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -125,7 +125,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -148,7 +148,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -171,7 +171,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -194,7 +194,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -217,7 +217,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -240,7 +240,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -263,7 +263,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -286,7 +286,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -309,7 +309,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -332,7 +332,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -355,7 +355,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -378,7 +378,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -471,7 +471,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = r.GetResponse
                 Using stream As System.IO.Stream = response.GetResponseStream
                     Using reader As New System.IO.StreamReader(stream)
-                        While reader.Peek >= 0
+                        While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim
                             If skipBlankLines Then
                                 If line <> "" Then

@@ -25,9 +25,9 @@ Partial Public Class CreatePic5
             ' makes GetResponse throw a WebException, which lands in the Catch below. The Using
             ' list disposes the reader, stream and response even when the loop throws.
             Using Response As System.Net.HttpWebResponse = CType(request2.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                ' Peek returns -1 once the reader has no more characters, which ends the loop. A
-                ' last line without a trailing newline is still read.
-                While sr.Peek() >= 0
+                ' EndOfStream is True once the reader has no more characters, which ends the loop.
+                ' A last line without a trailing newline is still read.
+                While Not sr.EndOfStream
                     ' Trim runs before the blank test, so a line of only spaces or tabs counts as
                     ' blank. Every stored entry also loses its leading and trailing whitespace.
                     Dim nextLine As String = sr.ReadLine().Trim()
@@ -62,7 +62,7 @@ Partial Public Class CreatePic5
             ' pairing when adding or moving a list.
             Dim request3 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28bLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request3.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -80,7 +80,7 @@ Partial Public Class CreatePic5
         Try
             Dim request4 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28cLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request4.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -98,7 +98,7 @@ Partial Public Class CreatePic5
         Try
             Dim request5 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28dLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request5.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -116,7 +116,7 @@ Partial Public Class CreatePic5
         Try
             Dim request6 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28eLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request6.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -134,7 +134,7 @@ Partial Public Class CreatePic5
         Try
             Dim request7 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28fLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request7.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -152,7 +152,7 @@ Partial Public Class CreatePic5
         Try
             Dim request8 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28gLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request8.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -170,7 +170,7 @@ Partial Public Class CreatePic5
         Try
             Dim request9 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28hLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request9.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -189,7 +189,7 @@ Partial Public Class CreatePic5
         Try
             Dim request52 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28iLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request52.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -208,7 +208,7 @@ Partial Public Class CreatePic5
         Try
             Dim request54 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28jLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request54.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -226,7 +226,7 @@ Partial Public Class CreatePic5
         Try
             Dim request55 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28kLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request55.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -244,7 +244,7 @@ Partial Public Class CreatePic5
         Try
             Dim request56 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28lLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request56.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -262,7 +262,7 @@ Partial Public Class CreatePic5
         Try
             Dim request57 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28mLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request57.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -280,7 +280,7 @@ Partial Public Class CreatePic5
         Try
             Dim request58 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28nLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request58.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -298,7 +298,7 @@ Partial Public Class CreatePic5
         Try
             Dim request59 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28oLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request59.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -316,7 +316,7 @@ Partial Public Class CreatePic5
         Try
             Dim request60 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28pLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request60.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -334,7 +334,7 @@ Partial Public Class CreatePic5
         Try
             Dim request61 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28qLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request61.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -352,7 +352,7 @@ Partial Public Class CreatePic5
         Try
             Dim request62 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28rLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request62.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -371,7 +371,7 @@ Partial Public Class CreatePic5
         Try
             Dim request63 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28sLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request63.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then
@@ -389,7 +389,7 @@ Partial Public Class CreatePic5
         Try
             Dim request64 As System.Net.WebRequest = System.Net.WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28tLINKS.txt")
             Using Response As System.Net.HttpWebResponse = CType(request64.GetResponse(), System.Net.HttpWebResponse), responseStream As Stream = Response.GetResponseStream(), sr As StreamReader = New StreamReader(responseStream)
-                While sr.Peek() >= 0
+                While Not sr.EndOfStream
                     Dim nextLine As String = sr.ReadLine().Trim()
                     If skipBlankLines = True Then
                         If nextLine <> "" Then

@@ -27,8 +27,8 @@ Partial Public Class CreatePic5
                     ' characters.
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
-                            ' The loop stops when Peek returns -1. A file that ends in a line
+                        While Not reader.EndOfStream
+                            ' The loop stops when EndOfStream is True. A file that ends in a line
                             ' break therefore adds no extra empty entry. An empty file adds
                             ' nothing to its list, not even the placeholder, and its count shows 0
                             ' unless the list already held items.
@@ -65,7 +65,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -87,7 +87,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -109,7 +109,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -131,7 +131,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -153,7 +153,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -175,7 +175,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -197,7 +197,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -219,7 +219,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -241,7 +241,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -263,7 +263,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -285,7 +285,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -307,7 +307,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -329,7 +329,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -351,7 +351,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -373,7 +373,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -395,7 +395,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -417,7 +417,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -439,7 +439,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 
@@ -461,7 +461,7 @@ Partial Public Class CreatePic5
                 Using dataStream As Stream = response.GetResponseStream()
                     Using reader As StreamReader = New StreamReader(dataStream)
                         ' read all lines in the text file
-                        While reader.Peek() >= 0
+                        While Not reader.EndOfStream
                             Dim lineData As String = reader.ReadLine().Trim()
 
                             ' add also the blank lines? 

@@ -25,10 +25,10 @@ Partial Public Class CreatePic5
                 ' order, even when a read throws midway.
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        ' Peek returns -1 once the stream is exhausted, so the loop ends after the
-                        ' last line. An empty file adds nothing and raises no error, so that list
-                        ' gets no default entry and its label shows 0.
-                        While sr.Peek >= 0
+                        ' EndOfStream is True once the stream is exhausted, so the loop ends after
+                        ' the last line. An empty file adds nothing and raises no error, so that
+                        ' list gets no default entry and its label shows 0.
+                        While Not sr.EndOfStream
                             ' Trim strips leading and trailing whitespace, so a line holding only
                             ' spaces or tabs becomes "" and counts as blank.
                             Dim subString As String = sr.ReadLine.Trim()
@@ -59,7 +59,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxA.Items.Add(subString)
@@ -78,7 +78,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxb.Items.Add(subString)
@@ -97,7 +97,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxc.Items.Add(subString)
@@ -116,7 +116,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxd.Items.Add(subString)
@@ -135,7 +135,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxE.Items.Add(subString)
@@ -154,7 +154,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxF.Items.Add(subString)
@@ -173,7 +173,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxG.Items.Add(subString)
@@ -192,7 +192,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxH.Items.Add(subString)
@@ -211,7 +211,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxi.Items.Add(subString)
@@ -230,7 +230,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxj.Items.Add(subString)
@@ -249,7 +249,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxk.Items.Add(subString)
@@ -268,7 +268,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxl.Items.Add(subString)
@@ -287,7 +287,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxm.Items.Add(subString)
@@ -306,7 +306,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxn.Items.Add(subString)
@@ -325,7 +325,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxo.Items.Add(subString)
@@ -344,7 +344,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxp.Items.Add(subString)
@@ -363,7 +363,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxq.Items.Add(subString)
@@ -382,7 +382,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxr.Items.Add(subString)
@@ -401,7 +401,7 @@ Partial Public Class CreatePic5
             Using response As HttpWebResponse = request.GetResponse()
                 Using reader As Stream = response.GetResponseStream()
                     Using sr As New StreamReader(reader)
-                        While sr.Peek >= 0
+                        While Not sr.EndOfStream
                             Dim subString As String = sr.ReadLine.Trim()
                             If skipBlankLines Then
                                 If subString <> "" Then PlayerControl.SenderGroupBoxs.Items.Add(subString)

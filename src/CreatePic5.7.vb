@@ -26,13 +26,13 @@ Partial Public Class CreatePic5
             Using response1 As HttpWebResponse = request1.GetResponse()
                 ' Read the stream from the resource.
                 Using stream1 As Stream = response1.GetResponseStream()
-                    ' Peek returns -1 only at the end of the stream, so a file ending in a line
+                    ' EndOfStream is True only at the end of the stream, so a file ending in a line
                     ' break yields no extra empty entry. An empty file adds nothing and takes no
                     ' fallback, so the list keeps whatever it held before.
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -89,7 +89,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -134,7 +134,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -174,7 +174,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -214,7 +214,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -254,7 +254,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -294,7 +294,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -334,7 +334,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -374,7 +374,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -414,7 +414,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -454,7 +454,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -496,7 +496,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -536,7 +536,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -576,7 +576,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -616,7 +616,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -656,7 +656,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -696,7 +696,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -736,7 +736,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -776,7 +776,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()
@@ -818,7 +818,7 @@ Partial Public Class CreatePic5
                     Using sReader1 As StreamReader = New StreamReader(stream1)
 
                         ' Read the stream from the Internet resource while.
-                        While sReader1.Peek >= 0
+                        While Not sReader1.EndOfStream
 
                             ' Read each line of the stream.
                             Dim nextLine As String = sReader1.ReadLine().Trim()

@@ -28,11 +28,11 @@ Partial Public Class CreatePic5
                     ' order mark. A file saved in another code page would show its non-ASCII
                     ' characters wrongly in the list.
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once nothing is left. A successful response with an
+                        ' EndOfStream is True once nothing is left. A successful response with an
                         ' empty body adds no items and no default entry, because the Catch
                         ' only runs on an exception. That list then stays as it was, and its
                         ' count label shows 0 if it started empty.
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             ' Trim strips leading and trailing whitespace, including tabs. For
                             ' example, "  a.example \t" becomes "a.example", and a line
                             ' holding only spaces becomes "", so the blank check below also
@@ -70,7 +70,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -119,7 +119,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -141,7 +141,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -166,7 +166,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -188,7 +188,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -210,7 +210,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -234,7 +234,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -256,7 +256,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -278,7 +278,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -300,7 +300,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -322,7 +322,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -344,7 +344,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -368,7 +368,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -390,7 +390,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -412,7 +412,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -434,7 +434,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -456,7 +456,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then
@@ -480,7 +480,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using sr As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
                             Dim line As String = sr.ReadLine.Trim()
                             If skipBlankLines Then 'If the caller wants to skip blank lines (or lines that only contain whitespace), and the line is _ 'a blanker (or a ghostie who only contains whitespace), then don't add it. Otherwise, add it.
                                 If line <> "" Then

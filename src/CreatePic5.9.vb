@@ -37,11 +37,11 @@ Partial Public Class CreatePic5
                     ' reading throws part-way, before control reaches the Catch.
                     Using sr As New IO.StreamReader(s)
 
-                        ' Peek returns -1 once no character is left. A file that downloads fine
+                        ' EndOfStream is True once no character is left. A file that downloads fine
                         ' but holds no lines adds nothing, and because nothing threw, no default
                         ' entry is added either, so that list keeps its count from before the
                         ' call.
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             ' Trim runs before the blank test, so a line of only spaces or tabs
                             ' counts as blank. Kept lines lose their outer whitespace, e.g. "
@@ -85,7 +85,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -115,7 +115,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -146,7 +146,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -177,7 +177,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -207,7 +207,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -238,7 +238,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -269,7 +269,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -300,7 +300,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -331,7 +331,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -362,7 +362,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -393,7 +393,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -424,7 +424,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -455,7 +455,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -486,7 +486,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -517,7 +517,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -548,7 +548,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -579,7 +579,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -610,7 +610,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 
@@ -641,7 +641,7 @@ Partial Public Class CreatePic5
 
                     Using sr As New IO.StreamReader(s)
 
-                        Do While sr.Peek() >= 0
+                        Do While Not sr.EndOfStream
 
                             Dim temp As String = sr.ReadLine().Trim()
 

@@ -31,10 +31,10 @@ Partial Public Class CreatePic5
                     ' byte-order mark, so a mark at the start of the file does not end up in the
                     ' first entry.
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        ' Peek returns -1 once the reader has no more characters, which ends the
-                        ' loop. An empty file adds nothing and is not a failure, so that list gets
-                        ' no default entry and can show a count of zero.
-                        Do While reader.Peek() >= 0
+                        ' EndOfStream is True once the reader has no more characters, which ends
+                        ' the loop. An empty file adds nothing and is not a failure, so that list
+                        ' gets no default entry and can show a count of zero.
+                        Do While Not reader.EndOfStream
                             ' Trim strips leading and trailing whitespace before the blank check.
                             ' A line of only spaces or tabs therefore becomes empty and is dropped
                             ' when skipBlankLines is True. For example, "  abc  " is stored as
@@ -73,7 +73,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -117,7 +117,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -139,7 +139,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -161,7 +161,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -183,7 +183,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -205,7 +205,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -227,7 +227,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -249,7 +249,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -271,7 +271,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -293,7 +293,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -315,7 +315,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -337,7 +337,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -359,7 +359,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -381,7 +381,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -403,7 +403,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -425,7 +425,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then
@@ -469,7 +469,7 @@ Partial Public Class CreatePic5
             Using response As System.Net.HttpWebResponse = myRequest.GetResponse()
                 Using stream As System.IO.Stream = response.GetResponseStream()
                     Using reader As System.IO.StreamReader = New System.IO.StreamReader(stream)
-                        Do While reader.Peek() >= 0
+                        Do While Not reader.EndOfStream
                             Dim line As String = reader.ReadLine.Trim()
                             If skipBlankLines Then
                                 If line <> "" Then

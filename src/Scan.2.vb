@@ -27,7 +27,7 @@ Partial Class Scan
     Private Sub ReturnTextToList(ByVal url As String, ByVal skipBlankLines As Boolean, ByVal linkList As ListBox, ByVal linkQty As Label)
         Try
             Using reader As New IO.StreamReader(System.Net.WebRequest.Create(url).GetResponse().GetResponseStream())
-                Do While reader.Peek() >= 0
+                Do While Not reader.EndOfStream
                     Dim line = reader.ReadLine().Trim()
                     If line <> "" Or Not skipBlankLines Then linkList.Items.Add(line)
                 Loop
