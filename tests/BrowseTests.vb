@@ -153,6 +153,22 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
+    Public Sub J63_ALinkListThatArrivesInPiecesIsLoadedWhole()
+        Dim links = Enumerable.Range(1, 150).Select(Function(i) "www.site" & i.ToString("000") & ".example").ToArray()
+        Content.Serve("files.example/browser/CATEGORIES/CATB18/CATB18LINKS.txt", String.Join(vbLf, links))
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
+                   f.Show()
+                   Ui.Raise(f.NextCat, "Click")
+                   Ui.Raise(f.RadioButton48, "Click")
+                   Ui.Answer = DialogResult.Yes
+                   Ui.Raise(f.LoadCategory2, "Click")
+                   Ui.Answer = DialogResult.OK
+                   Assert.Equal(links, Global.PELNELIA.My.MyProject.Forms.PlayerControl.SenderListBox.Items.Cast(Of String)())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J64_APdfFileIsShownInTheReader()
         Dim pdf = Ui.MakeFile("docs/letter.PDF", "%PDF-1.4")
         Ui.Run(Sub()

@@ -119,8 +119,13 @@ class Handler(http.server.BaseHTTPRequestHandler):
         else:
             self.send_header("Transfer-Encoding", "chunked")
         self.end_headers()
-        if body:
-            self.wfile.write(data if data else b"0\r\n\r\n")
+        if body and not data:
+            self.wfile.write(b"0\r\n\r\n")
+        elif body:
+            # The body goes in pieces of about one network packet, as a server across a network
+            # is read: each read of the response returns what has come so far.
+            for i in range(0, len(data), 1400):
+                self.wfile.write(data[i:i + 1400])
 
     def do_HEAD(self):
         self.do_GET(body=False)
