@@ -334,7 +334,7 @@ Partial Public Class CPlayer
                 playselec6.Visible = True
                 Pause6.Visible = False
                 Try
-                    If randomItems.CheckState = CheckState.Checked Then
+                    If randomItems.CheckState = CheckState.Checked And randomplayers.CheckState = CheckState.Checked Then
                         player6()
                         Pause6.Visible = True
                         playselec6.Visible = False
