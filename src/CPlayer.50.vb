@@ -10,9 +10,9 @@ Partial Public Class CPlayer
     'Remove from play
     Public Sub removeselec3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec3.Click
         Try
-            ' Items.Remove drops the first equal entry. If the same track appears twice, the
-            ' earlier copy goes even when the later one is selected.
-            ChordsDJList3.Items.Remove(Me.ChordsDJList3.SelectedItem)
+            ' The entry is removed by its position, so the selected copy of a repeated track is the
+            ' one that goes.
+            If Me.ChordsDJList3.SelectedIndex <> -1 Then ChordsDJList3.Items.RemoveAt(Me.ChordsDJList3.SelectedIndex)
             ' Three displays show the same count and must all be refreshed after every change to
             ' this list.
             trackPlayer3Notplay.Text = Me.ChordsDJList3.Items.Count
