@@ -6,14 +6,15 @@ Partial Public Class CPlayer
     Public Sub HideFrontPic1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles1.Click
         Try
 
-            Dim sFileinC, sFile, sFileC, sFileD, sFileDS, sAbSL As String
+            Dim sFileinC, sFile, sFileC, sFileD, sAbSL As String
             ' The whole scan shares one Try. If any folder is missing or unreadable, GetFiles
             ' throws and every later folder is skipped, while earlier results stay in the list.
+            ChordsDJList1.Items.Clear()
             For Each sFile In My.Computer.FileSystem.GetFiles _
                                         (My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, _
                                             "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
-                ' Items are only appended and the list is never cleared, so each click adds the
-                ' same paths again.
+                ' The list is cleared before the scan, so each click shows only the paths found
+                ' this time.
                 ChordsDJList1.Items.Add(sFile)
             Next
 
@@ -26,12 +27,6 @@ Partial Public Class CPlayer
                                              (My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, _
                                                  "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList1.Items.Add(sFileD)
-            Next
-
-            For Each sFileDS In My.Computer.FileSystem.GetFiles _
-                                             (My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, _
-                                                 "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
-                ChordsDJList1.Items.Add(sFileDS)
             Next
 
 
@@ -307,9 +302,9 @@ Partial Public Class CPlayer
 
     Public Sub removeselecPno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec4.Click
         Try
-            ' Remove takes out the first entry equal to the selected path. If the same path was
-            ' added twice, that may be an earlier copy rather than the highlighted one.
-            ChordsDJList4.Items.Remove(ChordsDJList4.SelectedItem)
+            ' RemoveAt takes out the highlighted entry, even when the same path was added more
+            ' than once.
+            If ChordsDJList4.SelectedIndex >= 0 Then ChordsDJList4.Items.RemoveAt(ChordsDJList4.SelectedIndex)
             trackPlayer4Notplay.Text = ChordsDJList4.Items.Count
             trackPlayer4.Text = ChordsDJList4.Items.Count
             TCount4.Text = ChordsDJList4.Items.Count
