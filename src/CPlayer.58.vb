@@ -52,26 +52,26 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' Fills deck 4's list with image paths from Pictures, Music, Desktop and the fixed folder, in
-    ''' that order. Any failure stops the search silently.
+    ''' that order. Any failure stops the search and shows its message.
     ''' </summary>
     Public Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles4.Click
         Try
             ' get the files, including sub-folders
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ' The list is never cleared here, so each click appends the full set again and
                 ' repeats every entry.
                 ChordsDJList4.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyMusic,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList4.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList4.Items.Add(foundFile)
             Next
             Dim path As String = "C:\CmPictures"
@@ -80,10 +80,11 @@ Partial Public Class CPlayer
             ' listed.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 path,
-            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList4.Items.Add(foundFile)
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
@@ -129,26 +130,27 @@ Partial Public Class CPlayer
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList3.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList3.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyMusic,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList3.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList3.Items.Add(foundFile)
             Next
             Dim path As String = "C:\CmPictures"
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 path,
-            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList3.Items.Add(foundFile)
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     Public Sub hideCtrlGroupView2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles2.Click
@@ -156,26 +158,27 @@ Partial Public Class CPlayer
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList2.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList2.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyMusic,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList2.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList2.Items.Add(foundFile)
             Next
             Dim path As String = "C:\CmPictures"
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 path,
-            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList2.Items.Add(foundFile)
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -184,26 +187,27 @@ Partial Public Class CPlayer
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList6.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList6.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyMusic,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList6.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList6.Items.Add(foundFile)
             Next
             Dim path As String = "C:\CmPictures"
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 path,
-            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList6.Items.Add(foundFile)
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     Public Sub hideCtrlGroupView6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles7.Click
@@ -211,26 +215,27 @@ Partial Public Class CPlayer
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList7.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList7.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyMusic,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList7.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
-                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList7.Items.Add(foundFile)
             Next
             Dim path As String = "C:\CmPictures"
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 path,
-            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList7.Items.Add(foundFile)
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
