@@ -742,7 +742,7 @@ Partial Class CPlayer
         Me.playbview1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.playbview1.TabIndex = 1217
         Me.playbview1.TabStop = False
-        Me.ToolTip2.SetToolTip(Me.playbview1, "View Player 1." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Ver el Reproductor 2.")
+        Me.ToolTip2.SetToolTip(Me.playbview1, "View Player 1." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Ver el Reproductor 1.")
         '
         'twoplayerview
         '
