@@ -497,13 +497,13 @@ Partial Class CPlayer
         '
         'OpenFileDialog28
         '
-        Me.OpenFileDialog28.Filter = "|*.wmv;|*.avi;|*.mpeg;|*.jpeg;|*.bitmap;|*.tiff;|"
+        Me.OpenFileDialog28.Filter = "*.wmv|*.wmv|*.avi|*.avi|*.mpeg|*.mpeg|*.jpeg|*.jpeg|*.bitmap|*.bitmap|*.tiff|*.tiff"
         Me.OpenFileDialog28.Multiselect = True
         Me.OpenFileDialog28.Title = "Chords DJ - Discoteca"
         '
         'OpenFileDialog29
         '
-        Me.OpenFileDialog29.Filter = "|*.mp3;|*.wma;|*.wav;|*.mid;|*.kar;|*.wmv;|*.avi;|*.mpeg;|"
+        Me.OpenFileDialog29.Filter = "*.mp3|*.mp3|*.wma|*.wma|*.wav|*.wav|*.mid|*.mid|*.kar|*.kar|*.wmv|*.wmv|*.avi|*.avi|*.mpeg|*.mpeg"
         Me.OpenFileDialog29.Multiselect = True
         Me.OpenFileDialog29.Title = "Chords DJ - Discoteca"
         '
