@@ -113,8 +113,8 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' The same advance for deck 8, using Timer32, Timer14, Timer20 and the 7-numbered checkbox and
-    ''' slider. Its timed branch compares PlayStime, not PlayStime8, and does not look at
-    ''' FadeOutInScnds.
+    ''' slider. Its timed branch reads PlayStime, the time left on deck 1 that takes over from deck
+    ''' 8, and also requires FadeOutInScnds to be checked.
     ''' </summary>
     Sub Timer49_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer49.Tick
 
@@ -155,7 +155,7 @@ Partial Public Class CPlayer
 
                 End Try
 
-            ElseIf CDbl(PlayStime.Text) <= CDbl(UserInputSeconds2.Text) Then
+            ElseIf CDbl(PlayStime.Text) <= CDbl(UserInputSeconds2.Text) AndAlso FadeOutInScnds.CheckState = CheckState.Checked Then
 
                 Timer32.Start()
                 Timer49.Stop()
