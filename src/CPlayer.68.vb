@@ -107,10 +107,10 @@ Partial Public Class CPlayer
                 ' here, before any track is chosen or loaded.
                 trackPlayer2Played.Text = trackPlayer2Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
-                ' With an empty list Count is 0 and Next(1, 0) throws ArgumentOutOfRangeException.
-                ' With one item Next(1, 1) returns 1.
+                ' With an empty list Count is 0, so the index set below is out of range and throws
+                ' ArgumentOutOfRangeException. With one item Next(1, 2) returns 1.
                 Dim high As Integer = ChordsDJList2.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ' The index is read back from the randomnum label rather than from num. That label
                 ' is shared by every deck's timer, so it shows whichever deck picked last.
@@ -151,7 +151,7 @@ Partial Public Class CPlayer
                 trackPlayer3Played.Text = trackPlayer3Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList3.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ChordsDJList3.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer3.settings.volume = TrackBar3.Value
@@ -181,7 +181,7 @@ Partial Public Class CPlayer
                 trackPlayer4Played.Text = trackPlayer4Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList4.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ChordsDJList4.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer4.settings.volume = TrackBar4.Value
@@ -213,9 +213,9 @@ Partial Public Class CPlayer
                 trackPlayer5Notplay.Text = trackPlayer5Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList5.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
-                ChordsDJList5.SelectedIndex = CInt(last + randomnum.Text()) - 1
+                ChordsDJList5.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer5.settings.volume = TrackBar5.Value
                 cmplayer5.URL = ChordsDJList5.SelectedItem
                 If PlayerGroup5.Height <> 195 Then
@@ -243,7 +243,7 @@ Partial Public Class CPlayer
                 trackPlayer6Notplay.Text = trackPlayer6Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList6.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ChordsDJList6.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer6.settings.volume = TrackBar6.Value
@@ -273,7 +273,7 @@ Partial Public Class CPlayer
                 trackPlayer7Notplay.Text = trackPlayer7Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList7.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ChordsDJList7.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer7.settings.volume = TrackBar7.Value
@@ -303,7 +303,7 @@ Partial Public Class CPlayer
                 trackPlayer8Notplay.Text = trackPlayer8Notplay.Text - 1
                 Dim generator As New Random(Guid.NewGuid().GetHashCode())
                 Dim high As Integer = ChordsDJList8.Items.Count
-                Dim num As Integer = generator.Next(1, high)
+                Dim num As Integer = generator.Next(1, high + 1)
                 randomnum.Text = num
                 ChordsDJList8.SelectedIndex = CInt(randomnum.Text()) - 1
                 cmplayer8.settings.volume = TrackBar8.Value
