@@ -80,19 +80,12 @@ Partial Public Class CPlayer
                 ' Saved before the player layout is applied, so the choice stays stored even if a
                 ' later step ends the handler early.
                 My.Settings.ConfPlayView2 = "ViewReproductor3" : My.Settings.Save()
-                If Me.OnePicView.CheckState = CheckState.Checked Then
-                    Me.cmplayer3.Size = New System.Drawing.Size(872, 605) 'cuadruplicate size
-                Else
-                    Me.cmplayer3.Size = New System.Drawing.Size(807, 306) 'Original Size
-                End If
-                If Me.EightPicview.CheckState = CheckState.Checked Then
-                    Me.cmplayer3.Size = New System.Drawing.Size(434, 365)
-                Else
-                    Me.cmplayer3.Size = New System.Drawing.Size(807, 306) 'Original Size
-                End If
-
                 If Me.RandomPicView.CheckState = CheckState.Checked Then
                     Me.cmplayer3.Size = New System.Drawing.Size(217, 191)
+                ElseIf Me.EightPicview.CheckState = CheckState.Checked Then
+                    Me.cmplayer3.Size = New System.Drawing.Size(434, 365)
+                ElseIf Me.OnePicView.CheckState = CheckState.Checked Then
+                    Me.cmplayer3.Size = New System.Drawing.Size(872, 605) 'cuadruplicate size
                 Else
                     Me.cmplayer3.Size = New System.Drawing.Size(807, 306) 'Original Size
                 End If
@@ -221,19 +214,12 @@ Partial Public Class CPlayer
                 ' Stored before the layout is applied, so the choice persists even if a later step
                 ' stops the handler.
                 My.Settings.ConfPlayView2 = "ViewReproductor4" : My.Settings.Save()
-                If Me.OnePicView.CheckState = CheckState.Checked Then
-                    Me.cmplayer4.Size = New System.Drawing.Size(872, 605) 'cuadruplicate size
-                Else
-                    Me.cmplayer4.Size = New System.Drawing.Size(807, 306) 'Original Size
-                End If
-                If Me.EightPicview.CheckState = CheckState.Checked Then
-                    Me.cmplayer4.Size = New System.Drawing.Size(434, 365)
-                Else
-                    Me.cmplayer4.Size = New System.Drawing.Size(807, 306) 'Original Size
-                End If
-
                 If Me.RandomPicView.CheckState = CheckState.Checked Then
                     Me.cmplayer4.Size = New System.Drawing.Size(217, 191)
+                ElseIf Me.EightPicview.CheckState = CheckState.Checked Then
+                    Me.cmplayer4.Size = New System.Drawing.Size(434, 365)
+                ElseIf Me.OnePicView.CheckState = CheckState.Checked Then
+                    Me.cmplayer4.Size = New System.Drawing.Size(872, 605) 'cuadruplicate size
                 Else
                     Me.cmplayer4.Size = New System.Drawing.Size(807, 306) 'Original Size
                 End If
