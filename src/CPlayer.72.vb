@@ -68,17 +68,9 @@ Partial Public Class CPlayer
                 ' view is half of 868.
                 If OnePicView.CheckState = CheckState.Checked Then
                     cmplayer5.Size = New System.Drawing.Size(868, 605)
-                Else
-                    cmplayer5.Size = New System.Drawing.Size(807, 306)
-                End If
-
-                If EightPicview.CheckState = CheckState.Checked Then
+                ElseIf EightPicview.CheckState = CheckState.Checked Then
                     cmplayer5.Size = New System.Drawing.Size(434, 365)
-                Else
-                    cmplayer5.Size = New System.Drawing.Size(807, 306)
-                End If
-
-                If RandomPicView.CheckState = CheckState.Checked Then
+                ElseIf RandomPicView.CheckState = CheckState.Checked Then
                     cmplayer5.Size = New System.Drawing.Size(217, 191)
 
                 Else
@@ -223,19 +215,9 @@ Partial Public Class CPlayer
                     ' Width 872 here, against 868 for player 5. The 434 in the eight-picture view
                     ' below is half of 868, not 872.
                     cmplayer6.Size = New System.Drawing.Size(872, 605)
-                Else
-                    cmplayer6.Size = New System.Drawing.Size(807, 306)
-
-                End If
-
-                If EightPicview.CheckState = CheckState.Checked Then
+                ElseIf EightPicview.CheckState = CheckState.Checked Then
                     cmplayer6.Size = New System.Drawing.Size(434, 365)
-                Else
-                    cmplayer6.Size = New System.Drawing.Size(807, 306)
-
-                End If
-
-                If RandomPicView.CheckState = CheckState.Checked Then
+                ElseIf RandomPicView.CheckState = CheckState.Checked Then
                     cmplayer6.Size = New System.Drawing.Size(217, 191)
                 Else
                     cmplayer6.Size = New System.Drawing.Size(807, 306)
