@@ -58,15 +58,9 @@ Partial Public Class CPlayer
                 My.Settings.Save()
                 If OnePicView.CheckState = CheckState.Checked Then
                     cmplayer7.Size = New System.Drawing.Size(872, 605)
-                Else
-                    cmplayer7.Size = New System.Drawing.Size(807, 306)
-                End If
-                If EightPicview.CheckState = CheckState.Checked Then
+                ElseIf EightPicview.CheckState = CheckState.Checked Then
                     cmplayer7.Size = New System.Drawing.Size(434, 365)
-                Else
-                    cmplayer7.Size = New System.Drawing.Size(807, 306)
-                End If
-                If RandomPicView.CheckState = CheckState.Checked Then
+                ElseIf RandomPicView.CheckState = CheckState.Checked Then
                     cmplayer7.Size = New System.Drawing.Size(217, 191)
                 Else
                     cmplayer7.Size = New System.Drawing.Size(807, 306)
@@ -194,15 +188,9 @@ Partial Public Class CPlayer
                 My.Settings.Save()
                 If OnePicView.CheckState = CheckState.Checked Then
                     cmplayer8.Size = New System.Drawing.Size(872, 605)
-                Else
-                    cmplayer8.Size = New System.Drawing.Size(807, 306)
-                End If
-                If EightPicview.CheckState = CheckState.Checked Then
+                ElseIf EightPicview.CheckState = CheckState.Checked Then
                     cmplayer8.Size = New System.Drawing.Size(434, 365)
-                Else
-                    cmplayer8.Size = New System.Drawing.Size(807, 306)
-                End If
-                If RandomPicView.CheckState = CheckState.Checked Then
+                ElseIf RandomPicView.CheckState = CheckState.Checked Then
                     cmplayer8.Size = New System.Drawing.Size(217, 191)
                 Else
                     cmplayer8.Size = New System.Drawing.Size(807, 306)
