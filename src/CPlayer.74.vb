@@ -17,9 +17,9 @@ Partial Public Class CPlayer
             For i = 0 To ChordsDJList4.Items.Count - 1
                 Dim sItem As String = ChordsDJList4.Items(i)
                 If InStr(sItem.ToLower(), search4.Text.ToLower(), vbTextCompare) Then
-                    ' IndexOf returns the first item equal to sItem, not i. With duplicate titles,
-                    ' the earlier copy gets selected even when a later one matched.
-                    ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(sItem)
+                    ' The matched index i is selected directly, so with duplicate titles the copy
+                    ' that matched is the one selected.
+                    ChordsDJList4.SelectedIndex = i
                 End If
                 ' Written on every pass, so it ends as the final selection's 1-based position.
                 ' With no match it keeps the previous selection's number, or 0 if nothing was ever
@@ -160,6 +160,7 @@ Partial Public Class CPlayer
             Timer52.Enabled = True
             GroupUp2.Visible = True
             songsearch2.Visible = False
+            Timer90.Enabled = False
             Timer82.Enabled = True
             songsearcherup2.Visible = True
         Catch : End Try
@@ -230,6 +231,7 @@ Partial Public Class CPlayer
     Sub songsearcherup2_Click(sender As Object, e As EventArgs) Handles songsearcherup2.Click
         Try
             songsearcherup2.Visible = False
+            Timer82.Enabled = False
             Timer90.Enabled = True
             songsearch2.Visible = True
         Catch : End Try
