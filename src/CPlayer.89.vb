@@ -123,25 +123,36 @@ Partial Public Class CPlayer
 
     End Sub
     ''MEGASEARCH
-    Public Sub Timer108_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer108.Tick
+    Public Async Sub Timer108_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer108.Tick
         Try
+            ' The timer stops before the sends, so the sequence runs once per enable even if a
+            ' send throws.
+            Timer108.Enabled = False
             ' SendKeys types into whichever window has focus when the timer fires. Characters such
-            ' as + ^ % ~ ( ) { } in the search text are read as key codes, not typed literally.
-            SendKeys.Send(MFuntSearch.Text)
+            ' as + ^ % ~ ( ) { } in the search text are wrapped in braces so they are typed literally.
+            SendKeys.Send(EscapeSendKeys(MFuntSearch.Text))
             SendKeys.Send("{ENTER}")
-            ' This sleep blocks the UI thread for five seconds, so the form does not repaint and
-            ' no other timer ticks until the second search is sent.
-            Thread.Sleep(5000)
-            SendKeys.Send(MFuntSearch2.Text)
+            ' This wait lasts five seconds without blocking the UI thread, so the form keeps
+            ' repainting and other timers keep ticking until the second search is sent.
+            Await Task.Delay(5000)
+            SendKeys.Send(EscapeSendKeys(MFuntSearch2.Text))
             SendKeys.Send("{ENTER}")
             doMsearch.CheckState = CheckState.Unchecked
-            ' The timer stops only after both sends succeed. If a send throws, the empty catch
-            ' leaves it enabled and the whole sequence runs again on the next tick.
-            Timer108.Enabled = False
         Catch
 
         End Try
     End Sub
+    Private Shared Function EscapeSendKeys(ByVal text As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In text
+            If "+^%~(){}[]".IndexOf(c) >= 0 Then
+                sb.Append("{"c).Append(c).Append("}"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
     Public Sub PictureBox1_Click_12(ByVal sender As Object, ByVal e As System.EventArgs) Handles SongReprogramBtn.Click
 
         Try
@@ -316,7 +327,7 @@ Partial Public Class CPlayer
                         Me.cmplayer3.Visible = True
                     ElseIf PlayerOption.Text = 4 Then
                         Timer36.Enabled = True
-                        ' No volume is set for player 4, so it keeps the volume it last had.
+                        Me.cmplayer4.settings.volume = Me.TrackBar4.Value
                         Me.cmplayer4.URL = Me.ChordsDJList4.SelectedItem
                         Timer4.Start()
                         Timer10.Start()
