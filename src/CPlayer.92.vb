@@ -49,7 +49,7 @@ Partial Public Class CPlayer
                 CreatePic14.AxWindowsMediaPlayer1.URL = Me.CreateListBox6.SelectedItem
 
                 ' Both timers start on every new track and stop together only in the Catch branch
-                ' when the count is zero.
+                ' when the count is zero or no next entry exists.
                 Timer115.Start()
                 Timer123.Start()
 
@@ -67,8 +67,9 @@ Partial Public Class CPlayer
 
         Catch ex As Exception
             ' When starting playback throws, the entry after the current selection is tried if the
-            ' count is above zero. With a zero count, both timers stop instead.
-            If CDbl(SelQty6.Text) > 0 Then
+            ' count is above zero and such an entry exists. Otherwise both timers stop instead. Val
+            ' reads a count that is not yet a number as 0 instead of throwing here.
+            If Val(SelQty6.Text) > 0 AndAlso CreateListBox6.SelectedIndex + 1 < CreateListBox6.Items.Count Then
 
                 CreatePic14.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar6.Value
 
@@ -179,7 +180,7 @@ Partial Public Class CPlayer
             End If
 
         Catch ex As Exception
-            If CDbl(SelQty7.Text) > 0 Then
+            If Val(SelQty7.Text) > 0 AndAlso CreateListBox7.SelectedIndex + 1 < CreateListBox7.Items.Count Then
 
                 CreatePic15.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar7.Value
 
@@ -279,7 +280,7 @@ Partial Public Class CPlayer
 
         Catch ex As Exception
 
-            If CDbl(SelQty8.Text) > 0 Then
+            If Val(SelQty8.Text) > 0 AndAlso CreateListBox8.SelectedIndex + 1 < CreateListBox8.Items.Count Then
 
                 CreatePic16.cmplayer1.settings.volume = SoundMediaTrackBar8.Value
 
