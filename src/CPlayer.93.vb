@@ -233,14 +233,17 @@ Partial Public Class CPlayer
     Public Sub findandplayselection_TextChanged(sender As System.Object, e As System.EventArgs) Handles findandplayselection.TextChanged
         Try
             ' The text is converted to a number for both comparisons, so only values above 0 and
-            ' below 8 pass without the message. For example, "3" passes while "0" and "8" show it.
-            ' Typing "12" shows it once the second digit is entered, and a fraction such as "2.5"
-            ' passes.
-            If findandplayselection.Text <= 0 Or findandplayselection.Text >= 8 Then
+            ' up to 8 pass without the message. For example, "3" and "8" pass while "0" and "9"
+            ' show it. Typing "12" shows it once the second digit is entered, and a fraction such
+            ' as "2.5" passes. Text that is not a number shows it too; an emptied box shows nothing.
+            If findandplayselection.Text <= 0 Or findandplayselection.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When findandplayselection.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
     End Sub
 
     Public Sub OptionsFillClosebtn2_Click(sender As System.Object, e As System.EventArgs) Handles OptionsFillClosebtn2.Click
@@ -254,7 +257,7 @@ Partial Public Class CPlayer
 
     Public Sub webpageplayerselect_TextChanged(sender As System.Object, e As System.EventArgs) Handles webpageplayerselect.TextChanged
         Try
-            If webpageplayerselect.Text <= 0 Or webpageplayerselect.Text >= 8 Then
+            If webpageplayerselect.Text <= 0 Or webpageplayerselect.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
@@ -263,7 +266,7 @@ Partial Public Class CPlayer
 
     Public Sub VolumeLowerInput_TextChanged(sender As System.Object, e As System.EventArgs) Handles VolumeLowerInput.TextChanged
         Try
-            If VolumeLowerInput.Text <= 0 Or VolumeLowerInput.Text >= 8 Then
+            If VolumeLowerInput.Text <= 0 Or VolumeLowerInput.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
@@ -272,7 +275,7 @@ Partial Public Class CPlayer
 
     Public Sub PlayerStartInput_TextChanged(sender As System.Object, e As System.EventArgs) Handles PlayerStartInput.TextChanged
         Try
-            If PlayerStartInput.Text <= 0 Or PlayerStartInput.Text >= 8 Then
+            If PlayerStartInput.Text <= 0 Or PlayerStartInput.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
@@ -282,7 +285,7 @@ Partial Public Class CPlayer
 
     Public Sub PlayerStopInput_TextChanged(sender As System.Object, e As System.EventArgs) Handles PlayerStopInput.TextChanged
         Try
-            If PlayerStopInput.Text <= 0 Or PlayerStopInput.Text >= 8 Then
+            If PlayerStopInput.Text <= 0 Or PlayerStopInput.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
@@ -291,7 +294,7 @@ Partial Public Class CPlayer
 
     Public Sub PlayerOption_TextChanged(sender As System.Object, e As System.EventArgs) Handles PlayerOption.TextChanged
         Try
-            If PlayerOption.Text <= 0 Or PlayerOption.Text >= 8 Then
+            If PlayerOption.Text <= 0 Or PlayerOption.Text > 8 Then
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
@@ -300,12 +303,16 @@ Partial Public Class CPlayer
 
     Public Sub OPTPicBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTPicBox1.TextChanged
         Try
-            ' Only 0 through 15 pass without the message: -1 and 16 show it. If the text does not
-            ' convert to a number, the comparison throws to the outer Catch, and the checkbox
-            ' update below is skipped.
-            If OPTPicBox1.Text < 0 Or OPTPicBox1.Text >= 16 Then
+            ' Only 0 through 15 pass without the message: -1 and 16 show it. Non-empty text that
+            ' does not convert to a number also shows it. Empty text throws to the outer Catch, and
+            ' the checkbox update below is skipped.
+            Try
+                If OPTPicBox1.Text < 0 Or OPTPicBox1.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTPicBox1.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             ' The checkboxes are set even after the range message, so an out-of-range number still
             ' selects the photo group. Exactly one of the four is left checked.
             Try
