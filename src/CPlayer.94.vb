@@ -200,9 +200,9 @@ Partial Public Class CPlayer
 				CreatePic1.CreatePictureBox1.ImageLocation = PictureListBox9.SelectedItem
 				InstantPicBox.ImageLocation = PictureListBox9.SelectedItem
 			Next
-			' The message depends only on whether the search box has text, not on whether the loop
-			' selected anything.
-			If InstPictBox.Text <> "" Then
+			' The message depends on whether the search box has text and the loop selected an
+			' item.
+			If InstPictBox.Text <> "" And PictureListBox9.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -218,8 +218,8 @@ Partial Public Class CPlayer
 		Try
 			Me.ChordsDJList1.SelectedIndex = "0"
 			' The index box is read as a 1-based position. Typing 5 gives 0 + 5 - 1 = 4, the fifth
-			' item. Non-numeric, empty or out-of-range input throws, and the empty Catch ignores
-			' it.
+			' item. Non-numeric, empty or out-of-range input throws, and the Catch shows the
+			' no-match message.
 			Me.ChordsDJList1.SelectedIndex += CInt(InstIndexBox.Text) - 1
 			' Both fields receive the same selected item. If the position is out of range, the
 			' exception is thrown before either field is changed.
@@ -231,6 +231,7 @@ Partial Public Class CPlayer
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 			End If
 		Catch
+			MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 		End Try
 	End Sub
 
@@ -365,7 +366,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList2.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList2.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -386,7 +387,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList3.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList3.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -407,7 +408,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList4.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList4.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -428,7 +429,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList5.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList5.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -449,7 +450,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList6.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList6.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -470,7 +471,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList7.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList7.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
@@ -491,7 +492,7 @@ Partial Public Class CPlayer
 				srchnum.Text = ChordsDJList8.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
 			Next
-			If InstSongBox.Text <> "" Then
+			If InstSongBox.Text <> "" And ChordsDJList8.SelectedIndex <> -1 Then
 				MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 			Else
 				MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
