@@ -43,7 +43,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox10.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox10.SelectedIndex <> -1) Then
 
                 ' Chr(13) puts the English and Spanish halves of each message on separate lines.
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
@@ -205,7 +205,7 @@ Partial Public Class CPlayer
                 End If
                 PictureFound.Text = PictureListBox14.SelectedItem
 
-                CreatePic2.CreatePictureBox1.ImageLocation = PictureListBox14.SelectedItem
+                CreatePic6.CreatePictureBox1.ImageLocation = PictureListBox14.SelectedItem
                 InstantPicBox.ImageLocation = PictureListBox14.SelectedItem
             Next
 
