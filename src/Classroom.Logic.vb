@@ -74,9 +74,8 @@ Partial Public Class CPlayer
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
                     ' Next excludes its upper bound, so a count of 4 picks 0 to 3. The count comes
-                    ' from TextQtyBox2, not from the list itself, so a count larger than the list
-                    ' can pick an index that throws.
-                    r = rng.Next(0, TextQtyBox2.Text)
+                    ' from TextQtyBox2 and is capped at the number of items in the list.
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox2.Text), TextListBox2.Items.Count))
                     TextListBox2.SelectedIndex = r
                 Else
                     Timer206.Interval = CInt(TextTimingox2.Text) * 1000
@@ -85,9 +84,8 @@ Partial Public Class CPlayer
                     TextListBox2.SelectedIndex = TextListBox2.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
-            ' Any failure in the block above lands here, not only the end of the list, so a
-            ' non-numeric timing value also restarts or stops the cycle.
+        Catch ex As ArgumentOutOfRangeException
+            ' Stepping past the end of the list lands here. Other failures are handled below.
             Try
                 ' The text is converted to a number for the comparison. An empty or non-numeric
                 ' count throws, the exception is swallowed, and the timer is left as it was.
@@ -107,6 +105,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer206.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -528,12 +529,12 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText1.BackColor = ColorDialog1.Color
-            End If
-            ' This step also runs after a cancel, and then uses the colour left by Reset.
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                ' Reading My.Forms.CreateText1 creates its default instance if none exists,
-                ' without showing it.
-                My.Forms.CreateText1.Text1.BackColor = ColorDialog1.Color
+                ' This step runs only when a colour was picked.
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    ' Reading My.Forms.CreateText1 creates its default instance if none exists,
+                    ' without showing it.
+                    My.Forms.CreateText1.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
