@@ -243,13 +243,13 @@ Partial Public Class CollagesSaved
     End Sub
 
     ''' <summary>
-    ''' Writes Point (0,0) and an empty Size into every slot of the first collage. These values pass
-    ''' the restore checks, so later loads apply them.
+    ''' Writes Point (-1,-1) and Size (-1,-1) into every slot of the first collage. These values fail
+    ''' the restore checks, so later loads leave the pictures where they are.
     ''' </summary>
     Private Sub ResetCreationRbtn1_Click(sender As Object, e As EventArgs) Handles ResetCreationRbtn1.Click
         Try
             If CreationRbtn1.Checked = True Then
-                Dim NewitemReset As Point
+                Dim NewitemReset As New Point(-1, -1)
                 My.Settings.CollageCP1 = NewitemReset
                 My.Settings.CollageCP2 = NewitemReset
                 My.Settings.CollageCP3 = NewitemReset
@@ -267,7 +267,7 @@ Partial Public Class CollagesSaved
                 My.Settings.CollageCP15 = NewitemReset
                 My.Settings.CollageCP16 = NewitemReset
 
-                Dim NewitemSReset As Size
+                Dim NewitemSReset As New Size(-1, -1)
                 My.Settings.CollageCSP1 = NewitemSReset
                 My.Settings.CollageCSP2 = NewitemSReset
                 My.Settings.CollageCSP3 = NewitemSReset
