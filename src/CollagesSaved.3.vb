@@ -14,7 +14,7 @@ Partial Public Class CollagesSaved
             If CreationRbtn2.Checked = True Then
                 ' A stored location is applied when at least one coordinate is non-negative. For
                 ' example, (-5, 10) moves the window, while (-5, -10) leaves it where it is. A
-                ' slot cleared by Reset holds (0, 0), which passes this test.
+                ' slot cleared by Reset holds (-1, -1), which is skipped.
                 If My.Settings.CollageC2P1.X >= 0 Or My.Settings.CollageC2P1.Y >= 0 Then
                     CreatePic1.Location = My.Settings.CollageC2P1
                 End If
@@ -39,30 +39,30 @@ Partial Public Class CollagesSaved
                 If My.Settings.CollageC2P8.X >= 0 Or My.Settings.CollageC2P8.Y >= 0 Then
                     CreatePic8.Location = My.Settings.CollageC2P8
                 End If
-                ' Sizes follow the same rule: a size is applied when its width or its height is
-                ' non-negative. A cleared slot holds width 0 and height 0, which passes.
-                If My.Settings.CollageC2SP1.Width >= 0 Or My.Settings.CollageC2SP1.Height >= 0 Then
+                ' A size is applied when its width or its height is positive. A cleared slot
+                ' holds width 0 and height 0, which is skipped.
+                If My.Settings.CollageC2SP1.Width > 0 Or My.Settings.CollageC2SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC2SP1
                 End If
-                If My.Settings.CollageC2SP2.Width >= 0 Or My.Settings.CollageC2SP2.Height >= 0 Then
+                If My.Settings.CollageC2SP2.Width > 0 Or My.Settings.CollageC2SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC2SP2
                 End If
-                If My.Settings.CollageC2SP3.Width >= 0 Or My.Settings.CollageC2SP3.Height >= 0 Then
+                If My.Settings.CollageC2SP3.Width > 0 Or My.Settings.CollageC2SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC2SP3
                 End If
-                If My.Settings.CollageC2SP4.Width >= 0 Or My.Settings.CollageC2SP4.Height >= 0 Then
+                If My.Settings.CollageC2SP4.Width > 0 Or My.Settings.CollageC2SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC2SP4
                 End If
-                If My.Settings.CollageC2SP5.Width >= 0 Or My.Settings.CollageC2SP5.Height >= 0 Then
+                If My.Settings.CollageC2SP5.Width > 0 Or My.Settings.CollageC2SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC2SP5
                 End If
-                If My.Settings.CollageC2SP6.Width >= 0 Or My.Settings.CollageC2SP6.Height >= 0 Then
+                If My.Settings.CollageC2SP6.Width > 0 Or My.Settings.CollageC2SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC2SP6
                 End If
-                If My.Settings.CollageC2SP7.Width >= 0 Or My.Settings.CollageC2SP7.Height >= 0 Then
+                If My.Settings.CollageC2SP7.Width > 0 Or My.Settings.CollageC2SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC2SP7
                 End If
-                If My.Settings.CollageC2SP8.Width >= 0 Or My.Settings.CollageC2SP8.Height >= 0 Then
+                If My.Settings.CollageC2SP8.Width > 0 Or My.Settings.CollageC2SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC2SP8
                 End If
             End If
@@ -77,19 +77,19 @@ Partial Public Class CollagesSaved
     Private Sub ResetCreationRbtn2_Click(sender As System.Object, e As System.EventArgs) Handles ResetCreationRbtn2.Click
         Try
             If CreationRbtn2.Checked = True Then
-                ' Assigning Nothing to a Point setting stores Point.Empty, which is (0, 0). The
-                ' setting itself remains.
-                My.Settings.CollageC2P1 = Nothing
-                My.Settings.CollageC2P2 = Nothing
-                My.Settings.CollageC2P3 = Nothing
-                My.Settings.CollageC2P4 = Nothing
-                My.Settings.CollageC2P5 = Nothing
-                My.Settings.CollageC2P6 = Nothing
-                My.Settings.CollageC2P7 = Nothing
-                My.Settings.CollageC2P8 = Nothing
+                ' (-1, -1) fails Load's location check, so a cleared slot leaves the windows where
+                ' they are.
+                My.Settings.CollageC2P1 = New Point(-1, -1)
+                My.Settings.CollageC2P2 = New Point(-1, -1)
+                My.Settings.CollageC2P3 = New Point(-1, -1)
+                My.Settings.CollageC2P4 = New Point(-1, -1)
+                My.Settings.CollageC2P5 = New Point(-1, -1)
+                My.Settings.CollageC2P6 = New Point(-1, -1)
+                My.Settings.CollageC2P7 = New Point(-1, -1)
+                My.Settings.CollageC2P8 = New Point(-1, -1)
 
-                ' Likewise, Nothing for a Size setting stores Size.Empty, with width 0 and height
-                ' 0.
+                ' Nothing for a Size setting stores Size.Empty, with width 0 and height 0, which
+                ' Load's size check skips too.
                 My.Settings.CollageC2SP1 = Nothing
                 My.Settings.CollageC2SP2 = Nothing
                 My.Settings.CollageC2SP3 = Nothing
@@ -178,7 +178,7 @@ Partial Public Class CollagesSaved
         Try
             If CreationRbtn3.Checked = True Then
                 ' This uses the same test as slot 2. Only when both coordinates are negative is
-                ' the stored location skipped; (0, 0) from a cleared slot is applied.
+                ' the stored location skipped, as (-1, -1) from a cleared slot is.
                 If My.Settings.CollageC3P1.X >= 0 Or My.Settings.CollageC3P1.Y >= 0 Then
                     CreatePic1.Location = My.Settings.CollageC3P1
                 End If
@@ -203,29 +203,29 @@ Partial Public Class CollagesSaved
                 If My.Settings.CollageC3P8.X >= 0 Or My.Settings.CollageC3P8.Y >= 0 Then
                     CreatePic8.Location = My.Settings.CollageC3P8
                 End If
-                ' Width or height non-negative is enough for the size to be applied.
-                If My.Settings.CollageC3SP1.Width >= 0 Or My.Settings.CollageC3SP1.Height >= 0 Then
+                ' Width or height positive is enough for the size to be applied.
+                If My.Settings.CollageC3SP1.Width > 0 Or My.Settings.CollageC3SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC3SP1
                 End If
-                If My.Settings.CollageC3SP2.Width >= 0 Or My.Settings.CollageC3SP2.Height >= 0 Then
+                If My.Settings.CollageC3SP2.Width > 0 Or My.Settings.CollageC3SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC3SP2
                 End If
-                If My.Settings.CollageC3SP3.Width >= 0 Or My.Settings.CollageC3SP3.Height >= 0 Then
+                If My.Settings.CollageC3SP3.Width > 0 Or My.Settings.CollageC3SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC3SP3
                 End If
-                If My.Settings.CollageC3SP4.Width >= 0 Or My.Settings.CollageC3SP4.Height >= 0 Then
+                If My.Settings.CollageC3SP4.Width > 0 Or My.Settings.CollageC3SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC3SP4
                 End If
-                If My.Settings.CollageC3SP5.Width >= 0 Or My.Settings.CollageC3SP5.Height >= 0 Then
+                If My.Settings.CollageC3SP5.Width > 0 Or My.Settings.CollageC3SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC3SP5
                 End If
-                If My.Settings.CollageC3SP6.Width >= 0 Or My.Settings.CollageC3SP6.Height >= 0 Then
+                If My.Settings.CollageC3SP6.Width > 0 Or My.Settings.CollageC3SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC3SP6
                 End If
-                If My.Settings.CollageC3SP7.Width >= 0 Or My.Settings.CollageC3SP7.Height >= 0 Then
+                If My.Settings.CollageC3SP7.Width > 0 Or My.Settings.CollageC3SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC3SP7
                 End If
-                If My.Settings.CollageC3SP8.Width >= 0 Or My.Settings.CollageC3SP8.Height >= 0 Then
+                If My.Settings.CollageC3SP8.Width > 0 Or My.Settings.CollageC3SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC3SP8
                 End If
             End If
@@ -242,14 +242,14 @@ Partial Public Class CollagesSaved
             ' With a different slot's radio button checked, the click does nothing, so another
             ' slot cannot be cleared by mistake.
             If CreationRbtn3.Checked = True Then
-                My.Settings.CollageC3P1 = Nothing
-                My.Settings.CollageC3P2 = Nothing
-                My.Settings.CollageC3P3 = Nothing
-                My.Settings.CollageC3P4 = Nothing
-                My.Settings.CollageC3P5 = Nothing
-                My.Settings.CollageC3P6 = Nothing
-                My.Settings.CollageC3P7 = Nothing
-                My.Settings.CollageC3P8 = Nothing
+                My.Settings.CollageC3P1 = New Point(-1, -1)
+                My.Settings.CollageC3P2 = New Point(-1, -1)
+                My.Settings.CollageC3P3 = New Point(-1, -1)
+                My.Settings.CollageC3P4 = New Point(-1, -1)
+                My.Settings.CollageC3P5 = New Point(-1, -1)
+                My.Settings.CollageC3P6 = New Point(-1, -1)
+                My.Settings.CollageC3P7 = New Point(-1, -1)
+                My.Settings.CollageC3P8 = New Point(-1, -1)
 
                 My.Settings.CollageC3SP1 = Nothing
                 My.Settings.CollageC3SP2 = Nothing
@@ -358,29 +358,29 @@ Partial Public Class CollagesSaved
                 If My.Settings.CollageC4P8.X >= 0 Or My.Settings.CollageC4P8.Y >= 0 Then
                     CreatePic8.Location = My.Settings.CollageC4P8
                 End If
-                ' A window keeps its size only when both the stored width and height are negative.
-                If My.Settings.CollageC4SP1.Width >= 0 Or My.Settings.CollageC4SP1.Height >= 0 Then
+                ' A window keeps its size only when neither the stored width nor height is positive.
+                If My.Settings.CollageC4SP1.Width > 0 Or My.Settings.CollageC4SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC4SP1
                 End If
-                If My.Settings.CollageC4SP2.Width >= 0 Or My.Settings.CollageC4SP2.Height >= 0 Then
+                If My.Settings.CollageC4SP2.Width > 0 Or My.Settings.CollageC4SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC4SP2
                 End If
-                If My.Settings.CollageC4SP3.Width >= 0 Or My.Settings.CollageC4SP3.Height >= 0 Then
+                If My.Settings.CollageC4SP3.Width > 0 Or My.Settings.CollageC4SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC4SP3
                 End If
-                If My.Settings.CollageC4SP4.Width >= 0 Or My.Settings.CollageC4SP4.Height >= 0 Then
+                If My.Settings.CollageC4SP4.Width > 0 Or My.Settings.CollageC4SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC4SP4
                 End If
-                If My.Settings.CollageC4SP5.Width >= 0 Or My.Settings.CollageC4SP5.Height >= 0 Then
+                If My.Settings.CollageC4SP5.Width > 0 Or My.Settings.CollageC4SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC4SP5
                 End If
-                If My.Settings.CollageC4SP6.Width >= 0 Or My.Settings.CollageC4SP6.Height >= 0 Then
+                If My.Settings.CollageC4SP6.Width > 0 Or My.Settings.CollageC4SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC4SP6
                 End If
-                If My.Settings.CollageC4SP7.Width >= 0 Or My.Settings.CollageC4SP7.Height >= 0 Then
+                If My.Settings.CollageC4SP7.Width > 0 Or My.Settings.CollageC4SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC4SP7
                 End If
-                If My.Settings.CollageC4SP8.Width >= 0 Or My.Settings.CollageC4SP8.Height >= 0 Then
+                If My.Settings.CollageC4SP8.Width > 0 Or My.Settings.CollageC4SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC4SP8
                 End If
             End If
@@ -389,19 +389,19 @@ Partial Public Class CollagesSaved
     End Sub
 
     ''' <summary>
-    ''' Clears slot 4. Every setting becomes (0, 0), which a later Load applies rather than skips.
+    ''' Clears slot 4. Locations become (-1, -1) and sizes 0 by 0, which a later Load skips.
     ''' </summary>
     Private Sub ResetCreationRbtn4_Click(sender As System.Object, e As System.EventArgs) Handles ResetCreationRbtn4.Click
         Try
             If CreationRbtn4.Checked = True Then
-                My.Settings.CollageC4P1 = Nothing
-                My.Settings.CollageC4P2 = Nothing
-                My.Settings.CollageC4P3 = Nothing
-                My.Settings.CollageC4P4 = Nothing
-                My.Settings.CollageC4P5 = Nothing
-                My.Settings.CollageC4P6 = Nothing
-                My.Settings.CollageC4P7 = Nothing
-                My.Settings.CollageC4P8 = Nothing
+                My.Settings.CollageC4P1 = New Point(-1, -1)
+                My.Settings.CollageC4P2 = New Point(-1, -1)
+                My.Settings.CollageC4P3 = New Point(-1, -1)
+                My.Settings.CollageC4P4 = New Point(-1, -1)
+                My.Settings.CollageC4P5 = New Point(-1, -1)
+                My.Settings.CollageC4P6 = New Point(-1, -1)
+                My.Settings.CollageC4P7 = New Point(-1, -1)
+                My.Settings.CollageC4P8 = New Point(-1, -1)
 
                 My.Settings.CollageC4SP1 = Nothing
                 My.Settings.CollageC4SP2 = Nothing
