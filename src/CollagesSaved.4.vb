@@ -99,30 +99,30 @@ Partial Public Class CollagesSaved
                     CreatePic8.Location = My.Settings.CollageC5P8
                 End If
 
-                ' Sizes follow the same rule: a stored size is applied unless both width and
-                ' height are negative. Locations are all set before any size is.
-                If My.Settings.CollageC5SP1.Width >= 0 Or My.Settings.CollageC5SP1.Height >= 0 Then
+                ' A size is applied when its width or its height is above zero, so a 0 by 0
+                ' value from Reset is skipped. Locations are all set before any size is.
+                If My.Settings.CollageC5SP1.Width > 0 Or My.Settings.CollageC5SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC5SP1
                 End If
-                If My.Settings.CollageC5SP2.Width >= 0 Or My.Settings.CollageC5SP2.Height >= 0 Then
+                If My.Settings.CollageC5SP2.Width > 0 Or My.Settings.CollageC5SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC5SP2
                 End If
-                If My.Settings.CollageC5SP3.Width >= 0 Or My.Settings.CollageC5SP3.Height >= 0 Then
+                If My.Settings.CollageC5SP3.Width > 0 Or My.Settings.CollageC5SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC5SP3
                 End If
-                If My.Settings.CollageC5SP4.Width >= 0 Or My.Settings.CollageC5SP4.Height >= 0 Then
+                If My.Settings.CollageC5SP4.Width > 0 Or My.Settings.CollageC5SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC5SP4
                 End If
-                If My.Settings.CollageC5SP5.Width >= 0 Or My.Settings.CollageC5SP5.Height >= 0 Then
+                If My.Settings.CollageC5SP5.Width > 0 Or My.Settings.CollageC5SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC5SP5
                 End If
-                If My.Settings.CollageC5SP6.Width >= 0 Or My.Settings.CollageC5SP6.Height >= 0 Then
+                If My.Settings.CollageC5SP6.Width > 0 Or My.Settings.CollageC5SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC5SP6
                 End If
-                If My.Settings.CollageC5SP7.Width >= 0 Or My.Settings.CollageC5SP7.Height >= 0 Then
+                If My.Settings.CollageC5SP7.Width > 0 Or My.Settings.CollageC5SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC5SP7
                 End If
-                If My.Settings.CollageC5SP8.Width >= 0 Or My.Settings.CollageC5SP8.Height >= 0 Then
+                If My.Settings.CollageC5SP8.Width > 0 Or My.Settings.CollageC5SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC5SP8
                 End If
             End If
@@ -131,25 +131,25 @@ Partial Public Class CollagesSaved
         End Try
     End Sub
     ''' <summary>
-    ''' Writes zeroed values to layout 5's settings and persists them. The pictures on screen are
+    ''' Writes cleared values to layout 5's settings and persists them. The pictures on screen are
     ''' not moved or resized until Load is clicked.
     ''' </summary>
     Private Sub ResetCreationRbtn5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetCreationRbtn5.Click
         Try
             If CreationRbtn5.Checked Then
-                ' A Point declared without a value is 0,0, and a Size is 0 by 0. Both pass Load's
-                ' checks, so Load after Reset moves every picture to 0,0 and gives it a 0 by 0
-                ' size instead of leaving it alone.
-                Dim zeroLoc As Point
+                ' Both values fail Load's checks: the point (-1,-1) and a Size declared without a
+                ' value, 0 by 0. So Load after Reset leaves every picture where it is, at its
+                ' current size.
+                Dim resetLoc As New Point(-1, -1)
                 Dim zerosize As Size
-                My.Settings.CollageC5P1 = zeroLoc
-                My.Settings.CollageC5P2 = zeroLoc
-                My.Settings.CollageC5P3 = zeroLoc
-                My.Settings.CollageC5P4 = zeroLoc
-                My.Settings.CollageC5P5 = zeroLoc
-                My.Settings.CollageC5P6 = zeroLoc
-                My.Settings.CollageC5P7 = zeroLoc
-                My.Settings.CollageC5P8 = zeroLoc
+                My.Settings.CollageC5P1 = resetLoc
+                My.Settings.CollageC5P2 = resetLoc
+                My.Settings.CollageC5P3 = resetLoc
+                My.Settings.CollageC5P4 = resetLoc
+                My.Settings.CollageC5P5 = resetLoc
+                My.Settings.CollageC5P6 = resetLoc
+                My.Settings.CollageC5P7 = resetLoc
+                My.Settings.CollageC5P8 = resetLoc
 
                 My.Settings.CollageC5SP1 = zerosize
                 My.Settings.CollageC5SP2 = zerosize
@@ -224,7 +224,7 @@ Partial Public Class CollagesSaved
     Private Sub LoadCreationRbtn6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LoadCreationRbtn6.Click
         Try
             ' Same rule as layout 5: a point is applied unless both X and Y are negative, so a
-            ' reset value of 0,0 is applied.
+            ' reset value of -1,-1 is skipped.
             If CreationRbtn6.Checked Then
                 'Get saved positions
                 If My.Settings.CollageC6P1.X >= 0 Or My.Settings.CollageC6P1.Y >= 0 Then
@@ -252,30 +252,30 @@ Partial Public Class CollagesSaved
                     CreatePic8.Location = My.Settings.CollageC6P8
                 End If
 
-                ' A size is applied unless both width and height are negative, so a 0 by 0 value
-                ' from Reset is applied.
-                If My.Settings.CollageC6SP1.Width >= 0 Or My.Settings.CollageC6SP1.Height >= 0 Then
+                ' A size is applied when its width or its height is above zero, so a 0 by 0
+                ' value from Reset is skipped.
+                If My.Settings.CollageC6SP1.Width > 0 Or My.Settings.CollageC6SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC6SP1
                 End If
-                If My.Settings.CollageC6SP2.Width >= 0 Or My.Settings.CollageC6SP2.Height >= 0 Then
+                If My.Settings.CollageC6SP2.Width > 0 Or My.Settings.CollageC6SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC6SP2
                 End If
-                If My.Settings.CollageC6SP3.Width >= 0 Or My.Settings.CollageC6SP3.Height >= 0 Then
+                If My.Settings.CollageC6SP3.Width > 0 Or My.Settings.CollageC6SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC6SP3
                 End If
-                If My.Settings.CollageC6SP4.Width >= 0 Or My.Settings.CollageC6SP4.Height >= 0 Then
+                If My.Settings.CollageC6SP4.Width > 0 Or My.Settings.CollageC6SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC6SP4
                 End If
-                If My.Settings.CollageC6SP5.Width >= 0 Or My.Settings.CollageC6SP5.Height >= 0 Then
+                If My.Settings.CollageC6SP5.Width > 0 Or My.Settings.CollageC6SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC6SP5
                 End If
-                If My.Settings.CollageC6SP6.Width >= 0 Or My.Settings.CollageC6SP6.Height >= 0 Then
+                If My.Settings.CollageC6SP6.Width > 0 Or My.Settings.CollageC6SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC6SP6
                 End If
-                If My.Settings.CollageC6SP7.Width >= 0 Or My.Settings.CollageC6SP7.Height >= 0 Then
+                If My.Settings.CollageC6SP7.Width > 0 Or My.Settings.CollageC6SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC6SP7
                 End If
-                If My.Settings.CollageC6SP8.Width >= 0 Or My.Settings.CollageC6SP8.Height >= 0 Then
+                If My.Settings.CollageC6SP8.Width > 0 Or My.Settings.CollageC6SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC6SP8
                 End If
             End If
@@ -285,19 +285,19 @@ Partial Public Class CollagesSaved
     End Sub
     Private Sub ResetCreationRbtn6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetCreationRbtn6.Click
         Try
-            ' Reset for layout 6 zeroes only the CollageC6 keys. Layouts 5 and 7 keep their stored
+            ' Reset for layout 6 clears only the CollageC6 keys. Layouts 5 and 7 keep their stored
             ' values.
             If CreationRbtn6.Checked Then
-                Dim zeroLoc As Point
+                Dim resetLoc As New Point(-1, -1)
                 Dim zerosize As Size
-                My.Settings.CollageC6P1 = zeroLoc
-                My.Settings.CollageC6P2 = zeroLoc
-                My.Settings.CollageC6P3 = zeroLoc
-                My.Settings.CollageC6P4 = zeroLoc
-                My.Settings.CollageC6P5 = zeroLoc
-                My.Settings.CollageC6P6 = zeroLoc
-                My.Settings.CollageC6P7 = zeroLoc
-                My.Settings.CollageC6P8 = zeroLoc
+                My.Settings.CollageC6P1 = resetLoc
+                My.Settings.CollageC6P2 = resetLoc
+                My.Settings.CollageC6P3 = resetLoc
+                My.Settings.CollageC6P4 = resetLoc
+                My.Settings.CollageC6P5 = resetLoc
+                My.Settings.CollageC6P6 = resetLoc
+                My.Settings.CollageC6P7 = resetLoc
+                My.Settings.CollageC6P8 = resetLoc
 
                 My.Settings.CollageC6SP1 = zerosize
                 My.Settings.CollageC6SP2 = zerosize
