@@ -55,15 +55,17 @@ Partial Public Class CollagesSavedTexts
                 My.Settings.CollageTxtC4P8 = loc8
 
                 ' Writes everything to the user's settings in one call, and the message shows only
-                ' after that call returns. Any exception in this handler is swallowed, so a failed
-                ' save shows no message at all.
+                ' after that call returns. If anything in this handler fails, a message says the
+                ' slot could not be saved instead.
                 My.Settings.Save()
                 MsgBox("Saved - Guardado")
 
             End If
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
     End Sub
 
 
@@ -201,7 +203,9 @@ Partial Public Class CollagesSavedTexts
             End If
 
 
-        Catch : End Try
+        Catch ex As Exception
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
+        End Try
     End Sub
 
 
