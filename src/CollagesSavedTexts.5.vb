@@ -10,8 +10,9 @@ Partial Public Class CollagesSavedTexts
     ''' saves them to the user's settings file.
     ''' </summary>
     Private Sub SaveCreationRbtn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCreationRbtn8.Click
-        ' Any exception ends the handler in the empty Catch with no message. Settings assigned
-        ' before it stay in memory, but Save is not reached, so they are not persisted.
+        ' Any exception ends the handler in the Catch, which says the slot could not be saved.
+        ' Settings assigned before it stay in memory, but Save is not reached, so they are not
+        ' persisted.
         Try
             If CType(CreationRbtn8.Checked, Boolean) = True Then
 
@@ -55,7 +56,8 @@ Partial Public Class CollagesSavedTexts
                 My.Settings.Save()
                 MsgBox("Saved - Guardado")
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
