@@ -17,6 +17,7 @@ Partial Public Class CreatePic12
                         ' throws, and the outer Catch drops the whole cue.
                         If CPlayer.SelQty4.Text >= 2 Then
                             Dim userInput As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If userInput = "" Then Exit Sub
                             CPlayer.search.Text = userInput.ToString 'cue specific selection
                             Dim totalItems As Integer = CPlayer.CreateListBox4.Items.Count - 1
                             Dim FoundItem As String
@@ -25,13 +26,13 @@ Partial Public Class CreatePic12
                                 ' assignment, and the cue stops.
                                 FoundItem = CPlayer.CreateListBox4.Items.Item(i)
                                 ' InStr returns the match position, so any nonzero position counts
-                                ' as found. An empty entry, which is also what a cancelled input
-                                ' box returns, matches every item.
+                                ' as found. An empty entry would match every item, so a cancelled
+                                ' input box ends the cue above.
                                 If InStr(FoundItem.ToLower, CPlayer.search.Text.ToLower) Then
                                     ' Later matches overwrite earlier ones, so the last matching
-                                    ' item is kept. IndexOf returns the first equal item, so with
-                                    ' duplicate names the first copy is selected, not item i.
-                                    CPlayer.CreateListBox4.SelectedIndex = CPlayer.CreateListBox4.Items.IndexOf(FoundItem)
+                                    ' item is kept. Item i itself is selected, so with duplicate
+                                    ' names the matching copy is selected.
+                                    CPlayer.CreateListBox4.SelectedIndex = i
                                 End If
                                 ' Holds the one based position of the current selection, or 0 when
                                 ' nothing is selected.
@@ -131,13 +132,14 @@ Partial Public Class CreatePic12
                     If MessageBox.Show("This action will cue on your Video Sound Design Center." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta acción programará la selección utilizando el módulo del Centro de Diseño de Sonido y Video." & vbCr & vbCr & "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                         If CPlayer.SelQty4.Text >= 2 Then
                             Dim userInput As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If userInput = "" Then Exit Sub
                             CPlayer.search.Text = userInput.ToString 'cue specific selection
                             Dim totalItems As Integer = CPlayer.CreateListBox4.Items.Count - 1
                             Dim FoundItem As String
                             For i As Integer = 0 To totalItems
                                 FoundItem = CPlayer.CreateListBox4.Items.Item(i)
                                 If InStr(FoundItem.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.CreateListBox4.SelectedIndex = CPlayer.CreateListBox4.Items.IndexOf(FoundItem)
+                                    CPlayer.CreateListBox4.SelectedIndex = i
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox4.SelectedIndex + 1
                             Next i
