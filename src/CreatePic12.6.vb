@@ -204,7 +204,7 @@ Partial Public Class CreatePic12
                 ' not a readable image throws, and the empty Catch shows no message.
                 init = MyFiles(0)
 
-                FrontLeftPic.ImageLocation = init
+                FrontLeftPic.Load(init)
 
                 ' Scales to exactly 320x240 without keeping the aspect ratio. A 1920x1080 picture
                 ' is squashed from a 1.78 to a 1.33 width-to-height ratio.
@@ -439,6 +439,8 @@ Partial Public Class CreatePic12
                 CreatePic5.CategorySelection3.Dock = DockStyle.None
                 CreatePic5.CategorySelection4.Visible = False
                 CreatePic5.CategorySelection4.Dock = DockStyle.None
+                CreatePic5.MyPicturesDisplay.Visible = False
+                CreatePic5.MyPicturesDisplay.Dock = DockStyle.None
                 CreatePic5.CategorySelection.Visible = True
                 CreatePic5.CategorySelection.Dock = DockStyle.Fill
 
