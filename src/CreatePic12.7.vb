@@ -70,14 +70,14 @@ Partial Public Class CreatePic12
 
             Try
 
+                OpenFileDialog2.Title = "Pelnelia"
+                OpenFileDialog2.Filter = "All Files |*.*"
+                OpenFileDialog2.Multiselect = True
                 ' On Cancel, the editor stays shown with its picture panel and no files are added.
                 If OpenFileDialog2.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     OpenFileDialog2.Reset()
                     Return
                 End If
-                OpenFileDialog2.Title = "Pelnelia"
-                OpenFileDialog2.Filter = "All Files |*.*"
-                OpenFileDialog2.Multiselect = True
                 Dim stringa As String
                 For Each stringa In OpenFileDialog2.FileNames
                     CPlayer.BackGPictureListbox.Items.Add(stringa)
