@@ -549,9 +549,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText2.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText2.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText2.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -566,9 +566,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText3.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText3.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText3.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -583,9 +583,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText4.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText4.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText4.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -600,9 +600,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText5.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText5.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText5.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -617,9 +617,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText6.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText6.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText6.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -634,9 +634,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText7.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText7.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText7.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
@@ -651,9 +651,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText8.BackColor = ColorDialog1.Color
-            End If
-            If ExtendTextsToPopOuts.CheckState = 1 Then
-                My.Forms.CreateText8.Text1.BackColor = ColorDialog1.Color
+                If ExtendTextsToPopOuts.CheckState = 1 Then
+                    My.Forms.CreateText8.Text1.BackColor = ColorDialog1.Color
+                End If
             End If
         Catch
         End Try
