@@ -570,11 +570,9 @@ Partial Public Class CPlayer
                     Dim randomvalue As Integer
                     Dim r As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
                     ' Next(0, n) returns 0 to n-1, so a count of 4 picks index 0, 1, 2 or 3. The
-                    ' bound comes from TextQtyBox1, not from the list, so it has to match
-                    ' TextListBox1.Items.Count. A larger count can pick an index past the end,
-                    ' which throws into the Catch below. A new Random is created on each tick and
-                    ' seeded from a Guid.
-                    randomvalue = r.Next(0, CInt(TextQtyBox1.Text()))
+                    ' bound comes from TextQtyBox1 and is capped at the number of items in the
+                    ' list. A new Random is created on each tick and seeded from a Guid.
+                    randomvalue = r.Next(0, Math.Min(CInt(TextQtyBox1.Text()), TextListBox1.Items.Count))
                     TextListBox1.SelectedIndex = randomvalue
                 Else
                     Timer205.Interval = CInt(TextTimingox1.Text) * 1000
@@ -586,12 +584,12 @@ Partial Public Class CPlayer
                 End If
             End If
 
-        Catch exp As System.Exception
-            ' Every exception raised in the tick lands here, including one from a non-numeric
-            ' TextTimingox1. With a count above 0 and TextRepetirChk1 checked, rotation restarts
-            ' at index 0; otherwise the timer stops. A count of 0 leaves the timer running and the
-            ' selection unchanged. An empty or non-numeric count makes the comparison throw, and
-            ' the inner Catch then leaves everything as it was.
+        Catch exp As System.ArgumentOutOfRangeException
+            ' Stepping past the end of the list lands here; other failures, such as a non-numeric
+            ' TextTimingox1, are handled below. With a count above 0 and TextRepetirChk1 checked,
+            ' rotation restarts at index 0; otherwise the timer stops. A count of 0 leaves the timer
+            ' running and the selection unchanged. An empty or non-numeric count makes the
+            ' comparison throw, and the inner Catch then leaves everything as it was.
             Try
                 If (TextQtyBox1.Text > 0) Then
                     If (TextRepetirChk1.Checked = True) Then
@@ -606,6 +604,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch exp As System.Exception
+            Timer205.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
 
     End Sub

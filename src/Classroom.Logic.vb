@@ -121,14 +121,14 @@ Partial Public Class CPlayer
                     Timer207.Interval = CInt(TextTimingox3.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox3.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox3.Text), TextListBox3.Items.Count))
                     TextListBox3.SelectedIndex = r
                 Else
                     Timer207.Interval = CInt(TextTimingox3.Text) * 1000
                     TextListBox3.SelectedIndex = TextListBox3.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox3.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -141,6 +141,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer207.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -154,14 +157,14 @@ Partial Public Class CPlayer
                     Timer208.Interval = CInt(TextTimingox4.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox4.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox4.Text), TextListBox4.Items.Count))
                     TextListBox4.SelectedIndex = r
                 Else
                     Timer208.Interval = CInt(TextTimingox4.Text) * 1000
                     TextListBox4.SelectedIndex = TextListBox4.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox4.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -174,6 +177,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer208.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -187,14 +193,14 @@ Partial Public Class CPlayer
                     Timer209.Interval = CInt(TextTimingox5.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox5.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox5.Text), TextListBox5.Items.Count))
                     TextListBox5.SelectedIndex = r
                 Else
                     Timer209.Interval = CInt(TextTimingox5.Text) * 1000
                     TextListBox5.SelectedIndex = TextListBox5.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox5.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -207,6 +213,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer209.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -220,14 +229,14 @@ Partial Public Class CPlayer
                     Timer210.Interval = CInt(TextTimingox6.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox6.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox6.Text), TextListBox6.Items.Count))
                     TextListBox6.SelectedIndex = r
                 Else
                     Timer210.Interval = CInt(TextTimingox6.Text) * 1000
                     TextListBox6.SelectedIndex = TextListBox6.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox6.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -240,6 +249,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer210.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -253,14 +265,14 @@ Partial Public Class CPlayer
                     Timer211.Interval = CInt(TextTimingox7.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox7.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox7.Text), TextListBox7.Items.Count))
                     TextListBox7.SelectedIndex = r
                 Else
                     Timer211.Interval = CInt(TextTimingox7.Text) * 1000
                     TextListBox7.SelectedIndex = TextListBox7.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox7.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -273,6 +285,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer211.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -286,14 +301,14 @@ Partial Public Class CPlayer
                     Timer212.Interval = CInt(TextTimingox8.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
-                    r = rng.Next(0, TextQtyBox8.Text)
+                    r = rng.Next(0, Math.Min(CInt(TextQtyBox8.Text), TextListBox8.Items.Count))
                     TextListBox8.SelectedIndex = r
                 Else
                     Timer212.Interval = CInt(TextTimingox8.Text) * 1000
                     TextListBox8.SelectedIndex = TextListBox8.SelectedIndex + 1
                 End If
             End If
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Try
                 If TextQtyBox8.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -306,6 +321,9 @@ Partial Public Class CPlayer
                 End If
             Catch
             End Try
+        Catch ex As Exception
+            Timer212.Stop()
+            MsgBox("Enter the text time in seconds." & vbCr & vbCr & "Entre el tiempo del texto en segundos.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
