@@ -34,7 +34,7 @@ Partial Public Class CPlayer
 
             Next i
 
-            If InstSongBox.Text <> "" Then
+            If InstSongBox.Text <> "" And ChordsDJList1.SelectedIndex <> -1 Then
                 MsgBox("Your search has been Found." & vbCr & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Pelnelia")
             Else
                 MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")

@@ -86,7 +86,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox11.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox11.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -127,7 +127,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox12.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox12.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -168,7 +168,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox13.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox13.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -209,7 +209,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox14.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox14.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -250,7 +250,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox15.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox15.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -291,7 +291,7 @@ Partial Public Class CPlayer
                 InstantPicBox.ImageLocation = PictureListBox16.SelectedItem
             Next
 
-            If (InstPictBox.Text <> "") Then
+            If (InstPictBox.Text <> "") AndAlso (PictureListBox16.SelectedIndex <> -1) Then
 
                 MsgBox("Your search has been Found." & Chr(13) & "Su búsqueda ha sido encontrado.", MsgBoxStyle.Information, "Pelnelia")
 
