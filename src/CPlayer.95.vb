@@ -311,14 +311,14 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Jumps to the 1-based entry number typed in InstIndexBox within ChordsDJList2. It copies that
-    ''' entry to IndexTransitSaver and CurrentIndex2. Any failure is swallowed without a message.
+    ''' entry to IndexTransitSaver and CurrentIndex2. Any failure shows the no-match message.
     ''' </summary>
     Public Sub indexsearchbtn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indexsearchbtn2.Click
 
         Try
 
             ' Resetting to 0 before adding makes the result absolute: typing 5 gives 0 + 5 - 1 =
-            ' index 4. On an empty list this line throws and the handler exits silently.
+            ' index 4. On an empty list this line throws into the no-match message.
             ChordsDJList2.SelectedIndex = "0"
             ' CInt throws on empty or non-numeric text. Typing 0 gives index -1, which clears the
             ' selection and blanks both boxes. A number past the end throws, which leaves the
@@ -338,6 +338,8 @@ Partial Public Class CPlayer
             End If
 
         Catch
+
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 
         End Try
 
@@ -366,6 +368,8 @@ Partial Public Class CPlayer
 
         Catch
 
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
+
         End Try
 
     End Sub
@@ -392,6 +396,8 @@ Partial Public Class CPlayer
             End If
 
         Catch
+
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 
         End Try
 
@@ -420,6 +426,8 @@ Partial Public Class CPlayer
 
         Catch
 
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
+
         End Try
 
     End Sub
@@ -446,6 +454,8 @@ Partial Public Class CPlayer
             End If
 
         Catch
+
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 
         End Try
 
@@ -474,6 +484,8 @@ Partial Public Class CPlayer
 
         Catch
 
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
+
         End Try
 
     End Sub
@@ -500,6 +512,8 @@ Partial Public Class CPlayer
             End If
 
         Catch
+
+            MsgBox("No Match Found. Please Try Another Selection." & Chr(13) & "No se encontró la Selección.  Favor Intentar con otra Selección", MsgBoxStyle.Information, "Pelnelia")
 
         End Try
 
