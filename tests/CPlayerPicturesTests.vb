@@ -154,6 +154,22 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J24 rule: the picture search of list 14 shows the picture it finds on list 14's own frame,
+    ' CreatePic6.
+    <Fact>
+    Public Sub PictureSearchOnList14ShowsOnItsOwnFrame()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim a = CPlayerStart.MakePng("j24s/sea.png"), b = CPlayerStart.MakePng("j24s/hill.png")
+                   cp.ExtendPicsToPopOuts.Checked = False
+                   cp.PictureListBox14.Items.Clear()
+                   cp.PictureListBox14.Items.AddRange({a, b})
+                   cp.InstPictBox.Text = "hill"
+                   Ui.Raise(cp.picturesearchbtn6, "Click")
+                   Assert.Equal(b, Global.PELNELIA.My.MyProject.Forms.CreatePic6.CreatePictureBox1.ImageLocation)
+               End Sub)
+    End Sub
+
     ' J25: a picture list written through the save dialog's FileOk and read back through the
     ' open dialog's FileOk.
     <Fact>
@@ -264,6 +280,50 @@ Public Class CPlayerPicturesTests
                    Assert.True(cp.Timer209.Enabled)
                    cp.TextSelectBox5.Checked = False
                    Assert.False(cp.Timer209.Enabled)
+               End Sub)
+    End Sub
+
+    ' J26 rule: a time that is not a number, typed while text list 2 runs, stops its timer with a
+    ' notice and keeps the text shown; only the end of the list starts it over.
+    <Fact>
+    Public Sub TextListWithATimeThatIsNotANumberStopsAndSaysSo()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TextRandomChk1.Checked = False
+                   cp.TextRepetirChk1.Checked = True
+                   cp.TextListBox2.Items.Clear()
+                   cp.TextListBox2.Items.AddRange({"one", "two", "three"})
+                   cp.TextQtyBox2.Text = "3"
+                   cp.TextTimingox2.Text = "5"
+                   cp.TextSelectBox2.Checked = True
+                   cp.TextListBox2.SelectedIndex = 1
+                   cp.TextTimingox2.Text = "five"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.Timer206, "Tick")
+                   Assert.Equal(1, cp.TextListBox2.SelectedIndex)
+                   Assert.False(cp.Timer206.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Entre el tiempo del texto"))
+                   cp.TextSelectBox2.Checked = False
+                   cp.TextRepetirChk1.Checked = False
+               End Sub)
+    End Sub
+
+    ' J26 rule: cancelling the background colour dialog of text 1 leaves the pop-out text's
+    ' background as it was.
+    <Fact>
+    Public Sub CancelledBackColourLeavesThePopOutText()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim popOut = Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1
+                   cp.ExtendTextsToPopOuts.CheckState = CheckState.Checked
+                   popOut.BackColor = System.Drawing.Color.Gold
+                   Ui.Answer = DialogResult.Cancel
+                   Try
+                       Ui.Raise(cp.TextBackColor1, "Click")
+                   Finally
+                       Ui.Answer = DialogResult.OK
+                   End Try
+                   Assert.Equal(System.Drawing.Color.Gold, popOut.BackColor)
                End Sub)
     End Sub
 

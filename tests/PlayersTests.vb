@@ -280,6 +280,27 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' J14 rule: a name or a number that finds no track says so, and never that it was found.
+    <Fact>
+    Public Sub J14_SearchThatFindsNothingSaysNoMatch()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ChordsDJList2.Items.Clear()
+                   cp.ChordsDJList2.Items.AddRange(Tracks("j14n-", 2))
+                   cp.InstSongBox.Text = "nowhere"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.searchButton2, "Click")
+                   Assert.Equal(-1, cp.ChordsDJList2.SelectedIndex)
+                   Assert.Equal({"Pelnelia: No Match Found"}, Ui.Shown.Select(Function(t) t.Split("."c)(0)))
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList1.Items.AddRange(Tracks("j14n-", 2))
+                   cp.InstIndexBox.Text = "9"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.indexsearchbtn1, "Click")
+                   Assert.Equal({"Pelnelia: No Match Found"}, Ui.Shown.Select(Function(t) t.Split("."c)(0)))
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J15_SliderMuteAndFadeSetTheVolume()
         Ui.Run(Sub()
