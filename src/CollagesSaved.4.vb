@@ -396,30 +396,31 @@ Partial Public Class CollagesSaved
                     CreatePic8.Location = My.Settings.CollageC7P8
                 End If
 
-                ' A size is applied unless both width and height are negative. As with the other
-                ' layouts, an exception leaves the earlier pictures already changed.
-                If My.Settings.CollageC7SP1.Width >= 0 Or My.Settings.CollageC7SP1.Height >= 0 Then
+                ' A size is applied when its width or its height is above zero, so a 0 by 0 value
+                ' from Reset is skipped. As with the other layouts, an exception leaves the earlier
+                ' pictures already changed.
+                If My.Settings.CollageC7SP1.Width > 0 Or My.Settings.CollageC7SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC7SP1
                 End If
-                If My.Settings.CollageC7SP2.Width >= 0 Or My.Settings.CollageC7SP2.Height >= 0 Then
+                If My.Settings.CollageC7SP2.Width > 0 Or My.Settings.CollageC7SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC7SP2
                 End If
-                If My.Settings.CollageC7SP3.Width >= 0 Or My.Settings.CollageC7SP3.Height >= 0 Then
+                If My.Settings.CollageC7SP3.Width > 0 Or My.Settings.CollageC7SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC7SP3
                 End If
-                If My.Settings.CollageC7SP4.Width >= 0 Or My.Settings.CollageC7SP4.Height >= 0 Then
+                If My.Settings.CollageC7SP4.Width > 0 Or My.Settings.CollageC7SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC7SP4
                 End If
-                If My.Settings.CollageC7SP5.Width >= 0 Or My.Settings.CollageC7SP5.Height >= 0 Then
+                If My.Settings.CollageC7SP5.Width > 0 Or My.Settings.CollageC7SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC7SP5
                 End If
-                If My.Settings.CollageC7SP6.Width >= 0 Or My.Settings.CollageC7SP6.Height >= 0 Then
+                If My.Settings.CollageC7SP6.Width > 0 Or My.Settings.CollageC7SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC7SP6
                 End If
-                If My.Settings.CollageC7SP7.Width >= 0 Or My.Settings.CollageC7SP7.Height >= 0 Then
+                If My.Settings.CollageC7SP7.Width > 0 Or My.Settings.CollageC7SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC7SP7
                 End If
-                If My.Settings.CollageC7SP8.Width >= 0 Or My.Settings.CollageC7SP8.Height >= 0 Then
+                If My.Settings.CollageC7SP8.Width > 0 Or My.Settings.CollageC7SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC7SP8
                 End If
             End If

@@ -13,16 +13,16 @@ Partial Public Class CollagesSaved
         Try
             If CreationRbtn7.Checked = True Then
 
-                ' New Point is (0,0) and New Size is 0 by 0. These are the values a later load of
-                ' this slot will read back.
-                My.Settings.CollageC7P1 = New Point
-                My.Settings.CollageC7P2 = New Point
-                My.Settings.CollageC7P3 = New Point
-                My.Settings.CollageC7P4 = New Point
-                My.Settings.CollageC7P5 = New Point
-                My.Settings.CollageC7P6 = New Point
-                My.Settings.CollageC7P7 = New Point
-                My.Settings.CollageC7P8 = New Point
+                ' Load skips the point (-1,-1) and the size 0 by 0 (New Size), so a later load of
+                ' this slot leaves the pictures as they are.
+                My.Settings.CollageC7P1 = New Point(-1, -1)
+                My.Settings.CollageC7P2 = New Point(-1, -1)
+                My.Settings.CollageC7P3 = New Point(-1, -1)
+                My.Settings.CollageC7P4 = New Point(-1, -1)
+                My.Settings.CollageC7P5 = New Point(-1, -1)
+                My.Settings.CollageC7P6 = New Point(-1, -1)
+                My.Settings.CollageC7P7 = New Point(-1, -1)
+                My.Settings.CollageC7P8 = New Point(-1, -1)
 
                 My.Settings.CollageC7SP1 = New Size
                 My.Settings.CollageC7SP2 = New Size
@@ -108,8 +108,7 @@ Partial Public Class CollagesSaved
         Try
             If CreationRbtn8.Checked = True Then
                 ' A stored point is applied when either coordinate is zero or above. Only a point
-                ' with both coordinates negative is skipped, so a cleared (0,0) point passes and
-                ' moves the picture to the top left.
+                ' with both coordinates negative is skipped, as a cleared (-1,-1) point is.
                 If My.Settings.CollageC8P1.X >= 0 Or My.Settings.CollageC8P1.Y >= 0 Then
                     CreatePic1.Location = My.Settings.CollageC8P1
                 End If
@@ -135,30 +134,30 @@ Partial Public Class CollagesSaved
                     CreatePic8.Location = My.Settings.CollageC8P8
                 End If
 
-                ' The same either-or rule applies to sizes. A cleared 0 by 0 size passes and is
-                ' applied.
-                If My.Settings.CollageC8SP1.Width >= 0 Or My.Settings.CollageC8SP1.Height >= 0 Then
+                ' A size is applied when its width or its height is above zero. A cleared 0 by 0
+                ' size is skipped.
+                If My.Settings.CollageC8SP1.Width > 0 Or My.Settings.CollageC8SP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageC8SP1
                 End If
-                If My.Settings.CollageC8SP2.Width >= 0 Or My.Settings.CollageC8SP2.Height >= 0 Then
+                If My.Settings.CollageC8SP2.Width > 0 Or My.Settings.CollageC8SP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageC8SP2
                 End If
-                If My.Settings.CollageC8SP3.Width >= 0 Or My.Settings.CollageC8SP3.Height >= 0 Then
+                If My.Settings.CollageC8SP3.Width > 0 Or My.Settings.CollageC8SP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageC8SP3
                 End If
-                If My.Settings.CollageC8SP4.Width >= 0 Or My.Settings.CollageC8SP4.Height >= 0 Then
+                If My.Settings.CollageC8SP4.Width > 0 Or My.Settings.CollageC8SP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageC8SP4
                 End If
-                If My.Settings.CollageC8SP5.Width >= 0 Or My.Settings.CollageC8SP5.Height >= 0 Then
+                If My.Settings.CollageC8SP5.Width > 0 Or My.Settings.CollageC8SP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageC8SP5
                 End If
-                If My.Settings.CollageC8SP6.Width >= 0 Or My.Settings.CollageC8SP6.Height >= 0 Then
+                If My.Settings.CollageC8SP6.Width > 0 Or My.Settings.CollageC8SP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageC8SP6
                 End If
-                If My.Settings.CollageC8SP7.Width >= 0 Or My.Settings.CollageC8SP7.Height >= 0 Then
+                If My.Settings.CollageC8SP7.Width > 0 Or My.Settings.CollageC8SP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageC8SP7
                 End If
-                If My.Settings.CollageC8SP8.Width >= 0 Or My.Settings.CollageC8SP8.Height >= 0 Then
+                If My.Settings.CollageC8SP8.Width > 0 Or My.Settings.CollageC8SP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageC8SP8
                 End If
             End If
@@ -168,21 +167,21 @@ Partial Public Class CollagesSaved
     End Sub
 
     ''' <summary>
-    ''' Clears slot eight in the settings. A later load still applies these zero values, because
-    ''' zero passes the either-or checks there.
+    ''' Clears slot eight in the settings. A later load skips these values, because they fail the
+    ''' checks there.
     ''' </summary>
     Private Sub ResetCreationRbtn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetCreationRbtn8.Click
         Try
             If CreationRbtn8.Checked = True Then
 
-                My.Settings.CollageC8P1 = New Point
-                My.Settings.CollageC8P2 = New Point
-                My.Settings.CollageC8P3 = New Point
-                My.Settings.CollageC8P4 = New Point
-                My.Settings.CollageC8P5 = New Point
-                My.Settings.CollageC8P6 = New Point
-                My.Settings.CollageC8P7 = New Point
-                My.Settings.CollageC8P8 = New Point
+                My.Settings.CollageC8P1 = New Point(-1, -1)
+                My.Settings.CollageC8P2 = New Point(-1, -1)
+                My.Settings.CollageC8P3 = New Point(-1, -1)
+                My.Settings.CollageC8P4 = New Point(-1, -1)
+                My.Settings.CollageC8P5 = New Point(-1, -1)
+                My.Settings.CollageC8P6 = New Point(-1, -1)
+                My.Settings.CollageC8P7 = New Point(-1, -1)
+                My.Settings.CollageC8P8 = New Point(-1, -1)
 
                 My.Settings.CollageC8SP1 = New Size
                 My.Settings.CollageC8SP2 = New Size
