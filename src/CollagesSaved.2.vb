@@ -119,11 +119,12 @@ Partial Public Class CollagesSaved
                 My.Settings.CollageCSP16 = NewitemS16
 
                 ' Persists the user settings. A failure before this line leaves the new values in
-                ' memory only, and the empty Catch hides it.
+                ' memory only, and the Catch says the slot could not be saved.
                 My.Settings.Save()
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -416,6 +417,7 @@ Partial Public Class CollagesSaved
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 

@@ -167,6 +167,7 @@ Partial Public Class CollagesSaved
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -323,6 +324,7 @@ Partial Public Class CollagesSaved
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 

@@ -26,7 +26,7 @@ Partial Public Class CollagesSaved
 
                 ' Nothing reaches disk until My.Settings.Save below. If an exception stops the
                 ' method first, the in-memory settings can hold a mix of new and old values, and
-                ' no message appears.
+                ' a message says the layout could not be saved.
                 My.Settings.CollageC5P1 = newLocPic1
                 My.Settings.CollageC5P2 = newLocPic2
                 My.Settings.CollageC5P3 = newLocPic3
@@ -57,12 +57,12 @@ Partial Public Class CollagesSaved
 
                 'Save on settings
                 My.Settings.Save()
-                ' The confirmation shows only after Save returns. A failed save is swallowed by
-                ' the empty Catch, so a missing message is the only sign that nothing was stored.
+                ' The confirmation shows only after Save returns. A failed save goes to the
+                ' Catch, which says the layout could not be saved.
                 MsgBox("Saved - Guardado")
             End If
         Catch
-            'Nothing
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     Private Sub LoadCreationRbtn5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LoadCreationRbtn5.Click
@@ -218,7 +218,7 @@ Partial Public Class CollagesSaved
                 MsgBox("Saved - Guardado")
             End If
         Catch
-            'Nothing
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     Private Sub LoadCreationRbtn6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LoadCreationRbtn6.Click
@@ -363,7 +363,7 @@ Partial Public Class CollagesSaved
                 MsgBox("Saved - Guardado")
             End If
         Catch
-            'Nothing
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     Private Sub LoadCreationRbtn7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles LoadCreationRbtn7.Click

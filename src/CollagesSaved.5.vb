@@ -48,8 +48,8 @@ Partial Public Class CollagesSaved
     ''' to P8 hold locations and CollageC8SP1 to SP8 hold sizes, matched by picture number.
     ''' </summary>
     Private Sub SaveCreationRbtn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCreationRbtn8.Click
-        ' Any exception is swallowed with no message. Settings already assigned before the failure
-        ' stay changed in memory but are not saved by this handler.
+        ' Any exception ends in the Catch, which says the layout could not be saved. Settings
+        ' already assigned before the failure stay changed in memory but are not saved here.
         Try
             If CreationRbtn8.Checked = True Then
                 Dim locationP1C8 As Point = CreatePic1.Location
@@ -89,12 +89,12 @@ Partial Public Class CollagesSaved
                 My.Settings.CollageC8SP8 = sizeP8C8
 
                 ' Save runs once, after all sixteen values are assigned. If it throws, the
-                ' confirmation is skipped and the empty Catch hides the error.
+                ' confirmation is skipped and the Catch reports the failure.
                 My.Settings.Save()
                 MsgBox("Saved - Guardado")
             End If
         Catch
-
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 

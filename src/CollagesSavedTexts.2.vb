@@ -6,8 +6,8 @@ Partial Public Class CollagesSavedTexts
     'Saving Data for Rbtn2
 
     Private Sub SaveCreationRbtn2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveCreationRbtn2.Click
-        ' Any exception ends the handler with no message. Values assigned to My.Settings before it
-        ' stay in memory, but Save is not reached for them.
+        ' Any exception ends the handler with a message that the slot could not be saved. Values
+        ' assigned to My.Settings before it stay in memory, but Save is not reached for them.
         Try
             If CreationRbtn2.Checked = True Then
                 ' Caption n always maps to CreateTextn and to keys CollageTxtC2Tn and
@@ -49,11 +49,11 @@ Partial Public Class CollagesSavedTexts
                 My.Settings.CollageTxtC2P8 = T28
                 ' Save user settings - current values. 
                 My.Settings.Save()
-                ' This is shown only after Save returns, so its absence means something before it
-                ' threw.
+                ' This is shown only after Save returns.
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
@@ -179,6 +179,7 @@ Partial Public Class CollagesSavedTexts
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 

@@ -61,6 +61,7 @@ Partial Public Class CollagesSavedTexts
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
@@ -232,6 +233,7 @@ Partial Public Class CollagesSavedTexts
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     ''' <summary>

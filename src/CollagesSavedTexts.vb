@@ -43,7 +43,7 @@ Partial Public Class CollagesSavedTexts
                 Dim collageTxtCT16 As String = CreateText16.Text1.Text
 
                 ' Settings are assigned only after all sixteen texts have been read. Any exception
-                ' ends the handler silently, and then Save and the message are skipped.
+                ' skips Save and the confirmation, and a message says the slot could not be saved.
                 My.Settings.CollageTxtCT1 = collageTxtCT1
 
                 My.Settings.CollageTxtCT2 = collageTxtCT2
@@ -109,6 +109,7 @@ Partial Public Class CollagesSavedTexts
                 MsgBox("Saved - Guardado")
             End If
         Catch
+            MsgBox("Could not save." & vbCr & vbCr & "No se pudo guardar.", MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
 
