@@ -135,6 +135,38 @@ Public Class CollageTests
                End Sub)
     End Sub
 
+    ' A reset slot holds no layout: loading it leaves the frames where they are, at their size.
+    <Fact>
+    Public Sub ResetCollageSlotLoadsNoLayout()
+        Ui.Run(Sub()
+                   StartCPlayer()
+                   Ui.Raise(Forms.CPlayer.CollageScenesOn, "Click")
+                   Dim s = Forms.CollagesSaved
+                   Dim slots = {s.CreationRbtn1, s.CreationRbtn2, s.CreationRbtn3, s.CreationRbtn4,
+                                s.CreationRbtn5, s.CreationRbtn6, s.CreationRbtn7, s.CreationRbtn8}
+                   Dim resets = {s.ResetCreationRbtn1, s.ResetCreationRbtn2, s.ResetCreationRbtn3, s.ResetCreationRbtn4,
+                                 s.ResetCreationRbtn5, s.ResetCreationRbtn6, s.ResetCreationRbtn7, s.ResetCreationRbtn8}
+                   Dim loads = {s.LoadCreationRbtn1, s.LoadCreationRbtn2, s.LoadCreationRbtn3, s.LoadCreationRbtn4,
+                                s.LoadCreationRbtn5, s.LoadCreationRbtn6, s.LoadCreationRbtn7, s.LoadCreationRbtn8}
+                   Dim frames As Form() = {Forms.CreatePic1, Forms.CreatePic2, Forms.CreatePic3, Forms.CreatePic4,
+                                           Forms.CreatePic5, Forms.CreatePic6, Forms.CreatePic7, Forms.CreatePic8}
+                   For i = 0 To 7
+                       frames(i).Location = New Point(50 + 10 * i, 70)
+                       frames(i).Size = New Size(250, 150 + i)
+                   Next
+                   For n = 0 To 7
+                       slots(n).Checked = True
+                       Ui.Raise(resets(n), "Click")
+                       Global.PELNELIA.My.MySettings.Default.Reload()
+                       Ui.Raise(loads(n), "Click")
+                       For i = 0 To 7
+                           Assert.Equal(New Point(50 + 10 * i, 70), frames(i).Location)
+                           Assert.Equal(New Size(250, 150 + i), frames(i).Size)
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J51_OverlayTextsSlotIsSavedAndRestored()
         Ui.Run(Sub()
