@@ -577,7 +577,7 @@ Partial Public Class CPlayer
                     End If
                 End Try
             Else
-                If (CDbl(PlayStime6.Text) <= CDbl(UserInputSeconds2.Text)) Then
+                If (CDbl(PlayStime6.Text) <= CDbl(UserInputSeconds2.Text)) AndAlso FadeOutInScnds.CheckState = CheckState.Checked Then
 
                     Timer29.Start()
                     Timer46.Stop()
