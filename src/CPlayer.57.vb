@@ -321,6 +321,7 @@ Partial Public Class CPlayer
                         If My.Forms.Player7.Visible = True Then
                             matchPlayersIcons()
                         End If
+                        Exit Sub
                     End If
                 Catch
                 End Try
@@ -363,9 +364,9 @@ Partial Public Class CPlayer
                         End If
                     Else
                         If PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
-                            If SoundFindCheckBox.CheckState = CheckState.Checked Then
-                                ' With sound find checked but SoundFind1 empty, no branch runs and
-                                ' the stopped track is not advanced on this tick.
+                            If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
+                                ' With sound find checked but SoundFind1 empty, the plain advance
+                                ' below runs instead.
                                 If SoundFind1.Text <> "" Then
                                     If SoundFindCheckBox.CheckState = CheckState.Checked Then
                                         ' A saved value of 0 resumes at the item after
