@@ -356,6 +356,7 @@ Partial Public Class CPlayer
                         If PlayerOcho.Visible = True Then
                             matchPlayersIcons()
                         End If
+                        Exit Sub
                     End If
                 Catch
                 End Try
@@ -398,10 +399,9 @@ Partial Public Class CPlayer
                         matchPlayersIcons()
                     End If
                 ElseIf PhotoFunctionsCheckBox.CheckState = CheckState.Checked Then
-                    If SoundFindCheckBox.CheckState = CheckState.Checked Then
+                    If SoundFindCheckBox.CheckState = CheckState.Checked And SoundFind1.Text <> "" Then
 
-                        ' With SoundFind1 empty nothing is started and the branch exits, so player
-                        ' 8 stays stopped.
+                        ' With SoundFind1 empty the plain advance below runs instead.
                         If SoundFind1.Text <> "" Then
                             If SoundFindCheckBox.CheckState = CheckState.Checked Then
                                 ' A saved position of 0 plays the item after searchSavePrev1, and
