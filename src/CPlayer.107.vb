@@ -34,7 +34,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     ' The temp list is appended in folder order: Pictures, then Music, then
                     ' Desktop, then the download folder. That order becomes the order of the
@@ -47,7 +47,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -56,7 +56,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     ' The Desktop search includes all subfolders. Pictures in folders kept on the
                     ' Desktop are gathered too.
@@ -70,7 +70,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     ' The download folder is a fixed path. It is searched only when it exists,
                     ' so without it the list is still filled from the other folders and counted.
@@ -105,7 +105,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -114,7 +114,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -123,7 +123,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -135,7 +135,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -169,7 +169,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -178,7 +178,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -187,7 +187,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -199,7 +199,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -232,7 +232,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -241,7 +241,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -250,7 +250,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -262,7 +262,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -294,7 +294,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -303,7 +303,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -312,7 +312,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -324,7 +324,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -356,7 +356,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -365,7 +365,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -374,7 +374,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -386,7 +386,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -418,7 +418,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -427,7 +427,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -436,7 +436,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -448,7 +448,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -482,7 +482,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyPictures, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -491,7 +491,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.MyMusic, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -500,7 +500,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 My.Computer.FileSystem.SpecialDirectories.Desktop, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 
@@ -512,7 +512,7 @@ Partial Public Class CPlayer
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles( _
                 picdirectory, _
                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, _
-                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                     TransitionList.Items.Add(foundFile)
 

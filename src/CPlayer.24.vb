@@ -141,22 +141,22 @@ Partial Public Class CPlayer
             Me.PictureListBox16.Items.Clear()
             ' Every subfolder is searched, so a large Pictures tree can take a while and can add
             ' many entries.
-            For Each foundFilepic16 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.png")
+            For Each foundFilepic16 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.png")
                 Me.TransitionList.Items.Add(foundFilepic16)
             Next
             ' Paths are appended in a fixed source order: Pictures, then Music, Desktop and
             ' C:\CmPictures.
-            For Each foundFilepic17 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.png")
+            For Each foundFilepic17 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.png")
                 Me.TransitionList.Items.Add(foundFilepic17)
             Next
-            For Each foundFilepic18 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.png")
+            For Each foundFilepic18 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.png")
                 Me.TransitionList.Items.Add(foundFilepic18)
             Next
             ' If this folder does not exist or cannot be read, GetFiles throws and the outer Catch
             ' ends the method. The four lists then stay empty, while TransitionList keeps the
             ' paths found so far, and the counts and check boxes below are not set.
             Dim ht As String = "C:\CmPictures"
-            For Each foundFilepic19 As String In My.Computer.FileSystem.GetFiles(ht, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.png")
+            For Each foundFilepic19 As String In My.Computer.FileSystem.GetFiles(ht, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.png")
                 Me.TransitionList.Items.Add(foundFilepic19)
             Next
             ' With no files found the loop runs zero times (0 To -1), and the four lists stay

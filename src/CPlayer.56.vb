@@ -12,7 +12,7 @@ Partial Public Class CPlayer
             ChordsDJList1.Items.Clear()
             For Each sFile In My.Computer.FileSystem.GetFiles _
                                         (My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, _
-                                            "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                                            "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ' The list is cleared before the scan, so each click shows only the paths found
                 ' this time.
                 ChordsDJList1.Items.Add(sFile)
@@ -20,12 +20,12 @@ Partial Public Class CPlayer
 
             For Each sFileC In My.Computer.FileSystem.GetFiles _
                                         (My.Computer.FileSystem.SpecialDirectories.MyMusic, FileIO.SearchOption.SearchAllSubDirectories, _
-                                            "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                                            "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList1.Items.Add(sFileC)
             Next
             For Each sFileD In My.Computer.FileSystem.GetFiles _
                                              (My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, _
-                                                 "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                                                 "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList1.Items.Add(sFileD)
             Next
 
@@ -36,7 +36,7 @@ Partial Public Class CPlayer
             ' earlier.
             For Each sFileinC In My.Computer.FileSystem.GetFiles _
                                                  (sAbSL, FileIO.SearchOption.SearchAllSubDirectories, _
-                                                     "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+                                                     "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList1.Items.Add(sFileinC)
             Next
 

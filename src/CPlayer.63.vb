@@ -398,7 +398,7 @@ Partial Public Class CPlayer
             ' de-duplicated, so each click appends the whole set again.
             For Each mypicture As String In My.Computer.FileSystem.GetFiles(
     My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories,
-    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                 ChordsDJList8.Items.Add(mypicture)
 
@@ -407,7 +407,7 @@ Partial Public Class CPlayer
 
             For Each mymusic In My.Computer.FileSystem.GetFiles(
     My.Computer.FileSystem.SpecialDirectories.MyMusic, FileIO.SearchOption.SearchAllSubDirectories,
-    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                 ChordsDJList8.Items.Add(mymusic)
 
@@ -415,7 +415,7 @@ Partial Public Class CPlayer
 
             For Each mydesktop In My.Computer.FileSystem.GetFiles(
     My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories,
-    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                 ChordsDJList8.Items.Add(mydesktop)
 
@@ -428,7 +428,7 @@ Partial Public Class CPlayer
 
             For Each CmPictures In My.Computer.FileSystem.GetFiles(
     CmPics, FileIO.SearchOption.SearchAllSubDirectories,
-    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+    "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
 
                 ChordsDJList8.Items.Add(CmPictures)
 

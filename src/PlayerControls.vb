@@ -11,15 +11,15 @@ Partial Public Class PlayerControl
             ' One Try covers all three folder scans, so an exception in an earlier folder skips
             ' the later ones. Files are appended to the list without clearing it, so each click
             ' adds them again.
-            For Each Picfiles1 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            For Each Picfiles1 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles1)
             Next
 
-            For Each Picfiles2 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            For Each Picfiles2 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles2)
             Next
 
-            For Each Picfiles3 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "* .tiff", "*.tif", "*.gif", "*.bmp", "*.png")
+            For Each Picfiles3 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles3)
             Next
 
