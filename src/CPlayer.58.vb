@@ -56,12 +56,13 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles4.Click
         Try
+            ' The list is cleared first, so a new search replaces the entries instead of
+            ' appending them again.
+            ChordsDJList4.Items.Clear()
             ' get the files, including sub-folders
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
-                ' The list is never cleared here, so each click appends the full set again and
-                ' repeats every entry.
                 ChordsDJList4.Items.Add(foundFile)
             Next
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
@@ -128,6 +129,7 @@ Partial Public Class CPlayer
     Public Sub hideCtrlGroupView3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles3.Click
         Try
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList3.
+            ChordsDJList3.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
@@ -156,6 +158,7 @@ Partial Public Class CPlayer
     Public Sub hideCtrlGroupView2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles2.Click
         Try
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList2.
+            ChordsDJList2.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
@@ -185,6 +188,7 @@ Partial Public Class CPlayer
     Public Sub hideCtrlGroupView5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles6.Click
         Try
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList6.
+            ChordsDJList6.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
@@ -213,6 +217,7 @@ Partial Public Class CPlayer
     Public Sub hideCtrlGroupView6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPicfiles7.Click
         Try
             ' Same search order and failure rule as the deck 4 handler, filling ChordsDJList7.
+            ChordsDJList7.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.MyPictures,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")

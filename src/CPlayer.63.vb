@@ -394,8 +394,9 @@ Partial Public Class CPlayer
 
             ' Image paths from Pictures, Music, Desktop and C:\CmPictures are added recursively to
             ' list 8. All four loops share one Try. A missing folder or an unreadable subfolder
-            ' ends that loop and every later one, but items already added stay. Nothing is
-            ' de-duplicated, so each click appends the whole set again.
+            ' ends that loop and every later one, but items already added stay. The list is
+            ' cleared first, so each click replaces the entries instead of appending them again.
+            ChordsDJList8.Items.Clear()
             For Each mypicture As String In My.Computer.FileSystem.GetFiles(
     My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories,
     "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")

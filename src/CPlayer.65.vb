@@ -139,6 +139,7 @@ Partial Public Class CPlayer
             ' Files are appended in a fixed order: Pictures, Music, Desktop, then C:\CmPictures.
             ' If a folder is missing, GetFiles throws there, and only the files from the folders
             ' before it stay in the list.
+            ChordsDJList5.Items.Clear()
             For Each f As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 ChordsDJList5.Items.Add(f)
 
