@@ -41,7 +41,7 @@ Partial Public Class CPlayer
             Next
 
         Catch Ex As Exception
-
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & Ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
 
     End Sub

@@ -435,6 +435,7 @@ Partial Public Class CPlayer
 
             Next
         Catch ex As Exception
+            MsgBox("The search could not finish." & vbCr & vbCr & "La búsqueda no pudo terminar." & vbCr & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Pelnelia")
         End Try
     End Sub
     ''' <summary>
