@@ -107,9 +107,9 @@ Partial Public Class CPlayer
 
     Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec.Click
         Try
-            ' Remove drops the first item equal to the selection, so with duplicate entries an
-            ' earlier copy can go instead of the highlighted row.
-            ChordsDJList1.Items.Remove(ChordsDJList1.SelectedItem)
+            ' RemoveAt takes out the highlighted row, even when the same path was added more
+            ' than once.
+            If ChordsDJList1.SelectedIndex >= 0 Then ChordsDJList1.Items.RemoveAt(ChordsDJList1.SelectedIndex)
 
             trackPlayer1Notplay.Text = ChordsDJList1.Items.Count
             trackPlayer1.Text = ChordsDJList1.Items.Count

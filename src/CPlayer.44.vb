@@ -87,7 +87,7 @@ Partial Public Class CPlayer
 
     Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec2.Click
         Try
-            ChordsDJList2.Items.Remove(Me.ChordsDJList2.SelectedItem)
+            If Me.ChordsDJList2.SelectedIndex >= 0 Then ChordsDJList2.Items.RemoveAt(Me.ChordsDJList2.SelectedIndex)
             trackPlayer2Notplay.Text = ChordsDJList2.Items.Count
             trackPlayer2.Text = ChordsDJList2.Items.Count
             TCount2.Text = ChordsDJList2.Items.Count

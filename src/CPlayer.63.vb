@@ -310,7 +310,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub removeselec8_Click(sender As Object, e As EventArgs) Handles removeselec8.Click
         Try
-            ChordsDJList8.Items.Remove(ChordsDJList8.SelectedItem)
+            If ChordsDJList8.SelectedIndex >= 0 Then ChordsDJList8.Items.RemoveAt(ChordsDJList8.SelectedIndex)
             ' All three count labels are kept equal to the list's item count.
             trackPlayer8Notplay.Text = ChordsDJList8.Items.Count
             trackPlayer8.Text = ChordsDJList8.Items.Count

@@ -535,7 +535,7 @@ Partial Public Class CPlayer
         Try
             ' After removal every counter is set to the remaining count. The played counter is
             ' left as it was.
-            ChordsDJList5.Items.Remove(ChordsDJList5.SelectedItem)
+            If ChordsDJList5.SelectedIndex >= 0 Then ChordsDJList5.Items.RemoveAt(ChordsDJList5.SelectedIndex)
             trackPlayer5Notplay.Text = ChordsDJList5.Items.Count
             trackPlayer5.Text = ChordsDJList5.Items.Count
             TCount5.Text = ChordsDJList5.Items.Count

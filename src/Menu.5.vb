@@ -5,7 +5,7 @@ Partial Public Class Menu
 
     Private Sub removeselec_Click(sender As Object, e As EventArgs) Handles removeselec.Click
         Try
-            CPlayer.ChordsDJList1.Items.Remove(CPlayer.ChordsDJList1.SelectedItem)
+            If CPlayer.ChordsDJList1.SelectedIndex >= 0 Then CPlayer.ChordsDJList1.Items.RemoveAt(CPlayer.ChordsDJList1.SelectedIndex)
             ' All three labels on CPlayer show the same item count and must be updated together
             ' after a removal.
             CPlayer.trackPlayer1Notplay.Text = CPlayer.ChordsDJList1.Items.Count

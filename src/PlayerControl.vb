@@ -418,7 +418,7 @@ Partial Public Class PlayerControl
         Try
             ' All three counters are set to the remaining count. trackPlayer1Played is left
             ' unchanged.
-            CPlayer.ChordsDJList1.Items.Remove(CPlayer.ChordsDJList1.SelectedItem)
+            If CPlayer.ChordsDJList1.SelectedIndex >= 0 Then CPlayer.ChordsDJList1.Items.RemoveAt(CPlayer.ChordsDJList1.SelectedIndex)
             CPlayer.trackPlayer1Notplay.Text = CPlayer.ChordsDJList1.Items.Count
             CPlayer.trackPlayer1.Text = CPlayer.ChordsDJList1.Items.Count
             CPlayer.TCount.Text = CPlayer.ChordsDJList1.Items.Count
