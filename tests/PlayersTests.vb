@@ -167,6 +167,24 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' Each deck's picture search, clicked twice, lists each picture once, tiff files too.
+    <Fact>
+    Public Sub J13_DeckPictureSearchListsEachPictureOnceOnASecondClick()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   UserFoldersWithPictures()
+                   Dim pics = {Ui.MakeFile(Path.Combine("Pictures", "j13-deck.tiff")), Ui.MakeFile(Path.Combine("Desktop", "j13-deck.png"))}
+                   For Each deck In {Tuple.Create(cp.SearchPicfiles1, cp.ChordsDJList1), Tuple.Create(cp.SearchPicfiles4, cp.ChordsDJList4)}
+                       Ui.Raise(deck.Item1, "Click")
+                       Ui.Raise(deck.Item1, "Click")
+                       Dim items = deck.Item2.Items.Cast(Of Object)().Select(Function(x) CStr(x)).ToList()
+                       For Each pic In pics
+                           Assert.Single(items.Where(Function(x) x = pic))
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J13_StartListHoldsADesktopFileOnce()
         Ui.Run(Sub()
@@ -571,6 +589,27 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
+    Public Sub EmptySoundSearchStillMovesDeck7OnToTheNext()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("find7-", 2)
+                   cp.RepeatCB7.Checked = False
+                   cp.ChordsDJList7.Items.Clear()
+                   Drop(cp.ChordsDJList7, t)
+                   Ui.Raise(cp.playselec7, "Click")
+                   cp.PhotoFunctionsCheckBox.Checked = True
+                   cp.SoundFindCheckBox.Checked = True
+                   cp.SoundFind1.Text = ""
+                   cp.cmplayer7.Ctlcontrols.stop()
+                   Ui.Raise(cp.Timer13, "Tick")
+                   cp.SoundFindCheckBox.Checked = False
+                   cp.PhotoFunctionsCheckBox.Checked = False
+                   Assert.Equal(t(1), cp.cmplayer7.URL)
+                   Assert.True(Playing(cp.cmplayer7))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RepeatReplaysTheSameTrack()
         Ui.Run(Sub()
                    Dim cp = Open()
@@ -601,6 +640,32 @@ Public Class PlayersTests
                        Assert.Equal(CStr(cp.ChordsDJList1.SelectedItem), cp.cmplayer1.URL)
                    Next
                    cp.randomItems.Checked = False
+               End Sub)
+    End Sub
+
+    ' Deck 5's random pick on a stop draws from the whole list, the last track too, and loads
+    ' the drawn track even when the last one was selected.
+    <Fact>
+    Public Sub RandomDeckPickDrawsEveryTrackOfTheList()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("pick5-", 3)
+                   cp.ChordsDJList5.Items.Clear()
+                   Drop(cp.ChordsDJList5, t)
+                   cp.trackPlayer5Notplay.Text = "100"
+                   Dim other = Tracks("pick5-other", 1)(0)
+                   Dim drawn As New HashSet(Of Integer)
+                   For i = 1 To 40
+                       cp.ChordsDJList5.SelectedIndex = 2
+                       cp.cmplayer5.URL = other
+                       cp.cmplayer5.Ctlcontrols.stop()
+                       Ui.Raise(cp.Timer69, "Tick")
+                       Assert.Equal(CStr(cp.ChordsDJList5.SelectedItem), cp.cmplayer5.URL)
+                       drawn.Add(cp.ChordsDJList5.SelectedIndex)
+                   Next
+                   cp.Timer77.Stop()
+                   cp.Timer11.Stop()
+                   Assert.Equal({0, 1, 2}, drawn.OrderBy(Function(x) x).ToArray())
                End Sub)
     End Sub
 
