@@ -150,6 +150,7 @@ Partial Public Class CPlayer
 
                     loadl = myStreamReaderi.ReadLine()
                 Loop
+                myStreamReaderi.Close()
                 ' This must stay after the read loop because every list is copied from
                 ' TransferGroupBox. Only TransferGroupBox was cleared, so these lists get the
                 ' saved lines appended to anything they already hold. Each list gets the same
@@ -208,7 +209,7 @@ Partial Public Class CPlayer
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(Scan.TransferPiclistboxLbQty.Text))
                     Scan.TransferGroupBox.SelectedIndex = mynumber1
                 Else
-                    Scan.TransferGroupBox.SelectedIndex = 0
+                    Scan.TransferGroupBox.SelectedIndex = -1
 
                 End If
                 If PlayerControl.PiclistboxLbQty1.Text > 0 Then
@@ -216,157 +217,153 @@ Partial Public Class CPlayer
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQty1.Text))
                     PlayerControl.SenderListBox.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderListBox.SelectedIndex = 0
+                    PlayerControl.SenderListBox.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyA.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyA.Text))
                     PlayerControl.SenderGroupBoxA.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxA.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxA.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyb.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyb.Text))
                     PlayerControl.SenderGroupBoxb.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxb.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxb.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyc.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyc.Text))
                     PlayerControl.SenderGroupBoxc.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxc.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxc.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyd.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyd.Text))
                     PlayerControl.SenderGroupBoxd.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxd.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxd.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtye.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtye.Text))
                     PlayerControl.SenderGroupBoxE.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxE.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxE.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyf.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyf.Text))
                     PlayerControl.SenderGroupBoxF.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxF.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxF.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyg.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber1 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyg.Text))
                     PlayerControl.SenderGroupBoxG.SelectedIndex = mynumber1
                 Else
-                    PlayerControl.SenderGroupBoxG.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxG.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyh.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyh.Text))
                     PlayerControl.SenderGroupBoxH.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxH.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxH.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyi.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyi.Text))
                     PlayerControl.SenderGroupBoxi.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxi.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxi.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyj.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyj.Text))
                     PlayerControl.SenderGroupBoxj.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxj.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxj.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyk.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyk.Text))
                     PlayerControl.SenderGroupBoxk.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxk.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxk.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyl.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyl.Text))
                     PlayerControl.SenderGroupBoxl.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxl.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxl.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtym.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtym.Text))
                     PlayerControl.SenderGroupBoxm.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxm.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxm.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyn.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyn.Text))
                     PlayerControl.SenderGroupBoxn.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxn.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxn.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyo.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyo.Text))
                     PlayerControl.SenderGroupBoxo.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxo.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxo.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyp.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyp.Text))
                     PlayerControl.SenderGroupBoxp.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxp.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxp.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyq.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyq.Text))
                     PlayerControl.SenderGroupBoxq.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxq.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxq.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtyr.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber2 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtyr.Text))
                     PlayerControl.SenderGroupBoxr.SelectedIndex = mynumber2
                 Else
-                    PlayerControl.SenderGroupBoxr.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxr.SelectedIndex = -1
                 End If
                 If PlayerControl.PiclistboxLbQtys.Text > 0 Then
                     Dim rand1 As New System.Random(Guid.NewGuid().GetHashCode())
                     Dim mynumber3 As Integer = rand1.Next(0, CInt(PlayerControl.PiclistboxLbQtys.Text))
                     PlayerControl.SenderGroupBoxs.SelectedIndex = mynumber3
                 Else
-                    PlayerControl.SenderGroupBoxs.SelectedIndex = 0
+                    PlayerControl.SenderGroupBoxs.SelectedIndex = -1
                 End If
-                ' The reader is closed only on this path. It is closed after the selections, not
-                ' straight after the read loop.
-                myStreamReaderi.Close()
-
                 ' This reads SelectedItem from the first eight lists, so it must follow the random
                 ' selection steps above. CreateText1 to CreateText8 take SenderListBox and
                 ' SenderGroupBoxA to SenderGroupBoxG in that order, and the lists after G feed no
                 ' text here.
-                CreateText1.Text1.Text = PlayerControl.SenderListBox.SelectedItem.ToString
-                CreateText2.Text1.Text = PlayerControl.SenderGroupBoxA.SelectedItem.ToString
-                CreateText3.Text1.Text = PlayerControl.SenderGroupBoxb.SelectedItem.ToString
-                CreateText4.Text1.Text = PlayerControl.SenderGroupBoxc.SelectedItem.ToString
-                CreateText5.Text1.Text = PlayerControl.SenderGroupBoxd.SelectedItem.ToString
-                CreateText6.Text1.Text = PlayerControl.SenderGroupBoxE.SelectedItem.ToString
-                CreateText7.Text1.Text = PlayerControl.SenderGroupBoxF.SelectedItem.ToString
-                CreateText8.Text1.Text = PlayerControl.SenderGroupBoxG.SelectedItem.ToString
+                CreateText1.Text1.Text = CStr(PlayerControl.SenderListBox.SelectedItem)
+                CreateText2.Text1.Text = CStr(PlayerControl.SenderGroupBoxA.SelectedItem)
+                CreateText3.Text1.Text = CStr(PlayerControl.SenderGroupBoxb.SelectedItem)
+                CreateText4.Text1.Text = CStr(PlayerControl.SenderGroupBoxc.SelectedItem)
+                CreateText5.Text1.Text = CStr(PlayerControl.SenderGroupBoxd.SelectedItem)
+                CreateText6.Text1.Text = CStr(PlayerControl.SenderGroupBoxE.SelectedItem)
+                CreateText7.Text1.Text = CStr(PlayerControl.SenderGroupBoxF.SelectedItem)
+                CreateText8.Text1.Text = CStr(PlayerControl.SenderGroupBoxG.SelectedItem)
 
             Else
                 ' The online list is fetched only when no saved list path is set. A failure here
