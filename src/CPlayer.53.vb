@@ -42,7 +42,7 @@ Partial Public Class CPlayer
                 If ProgressBar1.Value <= 0 Then
                     InfoBox1.Visible = True
                 End If
-                If TCount.Text >= "9999" Then
+                If CDbl(TCount.Text) >= 9999 Then
                     InfoBox1.Size = New System.Drawing.Size(209, 19)
                 End If
             Catch ex As Exception
