@@ -55,10 +55,10 @@ Partial Public Class CPlayer
             Dim romoveTimeMin4 As Integer = maxGet4 - currentSongStatus
             PlayStime4.Text = romoveTimeMin4
 
-            ' Text fields are subtracted as numbers, so a non-numeric UserInputSeconds throws and
-            ' the outer Catch ends this tick. Example: 120 seconds left and 10 entered gives 110,
+            ' Text fields are subtracted as numbers, and an empty or non-numeric UserInputSeconds
+            ' counts as 0. Example: 120 seconds left and 10 entered gives 110,
             ' and the next deck fires once this reaches 0, i.e. with 10 seconds left.
-            Dim finaltimePLAY4 As Integer = PlayStime4.Text - UserInputSeconds.Text
+            Dim finaltimePLAY4 As Integer = PlayStime4.Text - Val(UserInputSeconds.Text)
             fintimetxt4.Text = finaltimePLAY4
 
             If FadeOutInScnds.CheckState = CheckState.Checked Then
