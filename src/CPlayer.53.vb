@@ -13,7 +13,7 @@ Partial Public Class CPlayer
     Public Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
 
         ' Any failure lands in the empty Catch at the end and skips the rest of this tick.
-        ' Examples are no media loaded, or text in UserInputSeconds that is not a number.
+        ' An example is no media loaded.
         Try
 
             ' Keeps CreatePic5's player muted on every tick of deck 1.
@@ -67,7 +67,7 @@ Partial Public Class CPlayer
             Dim RiDddTimeleft As Integer
             ' Seconds left minus the user's fade lead. For example, 180 left with UserInputSeconds
             ' at 10 gives 170, and this reaches 0 when 10 s remain.
-            RiDddTimeleft = CDbl(PlayStime.Text) - CDbl(UserInputSeconds.Text)
+            RiDddTimeleft = CDbl(PlayStime.Text) - Val(UserInputSeconds.Text)
             fintimetxt.Text = RiDddTimeleft
 
 
@@ -272,7 +272,7 @@ Partial Public Class CPlayer
             PlayStime2.Text = TimeLeft
             Dim RiDddTimeleft As Integer
             ' UserInputSeconds is shared by all decks, so one fade lead applies to each.
-            RiDddTimeleft = CDbl(PlayStime2.Text) - CDbl(UserInputSeconds.Text)
+            RiDddTimeleft = CDbl(PlayStime2.Text) - Val(UserInputSeconds.Text)
             fintimetxt2.Text = RiDddTimeleft
             If FadeOutInScnds.CheckState = CheckState.Checked Then
                 If PlayStime2.Text <= 5 Then
@@ -409,7 +409,7 @@ Partial Public Class CPlayer
             TimeLeft = SmaxSeconds - StiMe
             PlayStime3.Text = TimeLeft
             Dim RiDddTimeleft As Integer
-            RiDddTimeleft = CDbl(PlayStime3.Text) - CDbl(UserInputSeconds.Text)
+            RiDddTimeleft = CDbl(PlayStime3.Text) - Val(UserInputSeconds.Text)
             fintimetxt3.Text = RiDddTimeleft
             If FadeOutInScnds.CheckState = CheckState.Checked Then
                 If PlayStime3.Text <= 5 Then

@@ -245,7 +245,7 @@ Partial Public Class CPlayer
             PlayStime5.Text = romoveTimeMin5
 
             ' Same lead-time rule as deck 4. Example: 60 left and 15 entered gives 45.
-            Dim finaltimePLAY5 As Integer = PlayStime5.Text - UserInputSeconds.Text
+            Dim finaltimePLAY5 As Integer = PlayStime5.Text - Val(UserInputSeconds.Text)
             fintimetxt5.Text = finaltimePLAY5
 
 
@@ -437,7 +437,7 @@ Partial Public Class CPlayer
 
             ' Same lead-time rule as deck 4. Example: 30 left and 30 entered gives 0, which
             ' triggers the hand-off this tick.
-            Dim finaltimePLAY6 As Integer = PlayStime6.Text - UserInputSeconds.Text
+            Dim finaltimePLAY6 As Integer = PlayStime6.Text - Val(UserInputSeconds.Text)
             fintimetxt6.Text = finaltimePLAY6
 
 

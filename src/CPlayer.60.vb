@@ -137,10 +137,9 @@ Partial Public Class CPlayer
             ' This holds the remaining whole seconds, for example 200 - 185 = 15.
             Dim finaltimetolook As Integer = SongsTotalSeconds - SongsStatusSeconds
             PlayStime7.Text = finaltimetolook
-            ' The text is compared as a number. A non-numeric entry in UserInputSeconds throws
-            ' here, which is caught below, so the rest of this tick is skipped but the labels
-            ' above keep their new values.
-            FadeTime = PlayStime7.Text - UserInputSeconds.Text
+            ' The text is subtracted as a number. An empty or non-numeric entry in
+            ' UserInputSeconds counts as 0.
+            FadeTime = PlayStime7.Text - Val(UserInputSeconds.Text)
             fintimetxt7.Text = FadeTime
             ' Handover only happens while FadeOutInScnds is checked.
             If FadeOutInScnds.CheckState = Windows.Forms.CheckState.Checked Then

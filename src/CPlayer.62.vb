@@ -37,10 +37,9 @@ Partial Public Class CPlayer
             PlayStime8.Text = CalculEs8
             Dim tci_minus8 As Integer
             ' Seconds left before the fade should start. Example: 146 s left with UserInputSeconds
-            ' "10" gives 136, so the handover fires once 10 s or less remain. If UserInputSeconds
-            ' is not numeric, this line throws and the outer Catch skips the fade check for that
-            ' tick.
-            tci_minus8 = PlayStime8.Text - (UserInputSeconds.Text)
+            ' "10" gives 136, so the handover fires once 10 s or less remain. An empty or
+            ' non-numeric UserInputSeconds counts as 0.
+            tci_minus8 = PlayStime8.Text - Val(UserInputSeconds.Text)
             fintimetxt8.Text = tci_minus8
 
             If FadeOutInScnds.CheckState = CheckState.Checked Then
