@@ -37,7 +37,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub removeselec5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec6.Click
         Try
-            ChordsDJList6.Items.Remove(Me.ChordsDJList6.SelectedItem)
+            If Me.ChordsDJList6.SelectedIndex <> -1 Then ChordsDJList6.Items.RemoveAt(Me.ChordsDJList6.SelectedIndex)
             trackPlayer6Notplay.Text = Me.ChordsDJList6.Items.Count
             trackPlayer6.Text = Me.ChordsDJList6.Items.Count
             TCount6.Text = Me.ChordsDJList6.Items.Count
@@ -51,7 +51,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub removeselec6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removeselec7.Click
         Try
-            ChordsDJList7.Items.Remove(Me.ChordsDJList7.SelectedItem)
+            If Me.ChordsDJList7.SelectedIndex <> -1 Then ChordsDJList7.Items.RemoveAt(Me.ChordsDJList7.SelectedIndex)
             trackPlayer7Notplay.Text = Me.ChordsDJList7.Items.Count
             trackPlayer7.Text = Me.ChordsDJList7.Items.Count
             TCount7.Text = Me.ChordsDJList7.Items.Count
