@@ -101,6 +101,20 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' A track queued twice: Remove takes the copy that is selected, not the earlier one.
+    <Fact>
+    Public Sub J11_RemoveTakesTheSelectedCopyOfARepeatedTrack()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j11dup-", 2)
+                   cp.ChordsDJList3.Items.Clear()
+                   cp.ChordsDJList3.Items.AddRange(New Object() {t(0), t(1), t(0)})
+                   cp.ChordsDJList3.SelectedIndex = 2
+                   Ui.Raise(cp.removeselec3, "Click")
+                   Assert.Equal(New Object() {t(0), t(1)}, cp.ChordsDJList3.Items.Cast(Of Object)().ToArray())
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J12_SavedPlaylistLoadsBackAppended()
         Ui.Run(Sub()

@@ -41,6 +41,24 @@ Public Class ScanTests
                End Sub)
     End Sub
 
+    ' The file kept for startup is empty: CPlayer's start still runs to its end, where it marks
+    ' the screen loaded (a close clears the mark).
+    <Fact>
+    Public Sub J70_AnEmptySavedFileStillLetsThePlayerStart()
+        Ui.Run(Sub()
+                   Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
+                   Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
+                   Dim settings = Global.PELNELIA.My.MySettings.Default
+                   If Not menu.Visible Then menu.Show()
+                   If Not cp.Visible Then Ui.Raise(menu.DoorUnlock, "Click")
+                   settings.LoadList = Ui.MakeFile("empty-links.txt", "")
+                   settings.LoadScreen = Nothing
+                   cp.CPlayer_Load(cp, EventArgs.Empty)
+                   settings.LoadList = ""
+                   Assert.Equal("Loaded", settings.LoadScreen)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J70_ThePaidVersionButtonsOnlyShowTheirNotice()
         Ui.Run(Sub()
