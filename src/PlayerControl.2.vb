@@ -146,11 +146,10 @@ Partial Public Class PlayerControl
                 intEndTime = CInt(CPlayer.cmplayer1.currentMedia.duration) 'get total track length
                 intCurrPos = CInt(CPlayer.cmplayer1.Ctlcontrols.currentPosition)
 
-                ' Value is assigned before Maximum, and Value must lie within the current
-                ' Minimum..Maximum. A position beyond the old Maximum throws, and the Catch then
-                ' skips the remaining mirrored fields.
-                Me.ProgressBar1.Value = intCurrPos
+                ' Maximum is set before Value, so the position is checked against this track's
+                ' length, not the previous one's.
                 Me.ProgressBar1.Maximum = intEndTime
+                Me.ProgressBar1.Value = intCurrPos
                 Me.fintimetxt.Text = CPlayer.fintimetxt.Text
 
                 Me.TCount.Text = CStr(CPlayer.ChordsDJList1.Items.Count)

@@ -177,14 +177,14 @@ Partial Public Class PlayerControl
             ' gives Maximum 216 and Value 12, and 2.5 s becomes 2.
             lengthsong = CInt(CPlayer.cmplayer1.currentMedia.duration)
             progressbarinstance = CInt(CPlayer.cmplayer1.Ctlcontrols.currentPosition)
-            CPlayer.ProgressBar1.Value = progressbarinstance
             CPlayer.ProgressBar1.Maximum = lengthsong
+            CPlayer.ProgressBar1.Value = progressbarinstance
             If CPlayer.ProgressBar1.Value = 100 Then
                 CPlayer.ProgressBar1.Value = 0
             End If
             fintimetxt.Text = CPlayer.fintimetxt.Text
-            ProgressBar1.Value = progressbarinstance
             ProgressBar1.Maximum = lengthsong
+            ProgressBar1.Value = progressbarinstance
 
         Catch
         End Try
