@@ -260,10 +260,10 @@ Partial Public Class CPlayer
         Catch
 
             ' Reached when anything above throws. Instead of retrying the same item it moves one
-            ' item on, and with an empty list it stops both timers.
+            ' item on, and with an empty list or no next item it stops both timers.
             If PictureFrameSizer.PopOutVideoInt.CheckState = CheckState.Checked Then
 
-                If SelQty1.Text > 0 Then
+                If Val(SelQty1.Text) > 0 AndAlso CreateListBox1.SelectedIndex + 1 < CreateListBox1.Items.Count Then
                     CreateListBox1.SelectedIndex += 1
                     CreatePic1.CoverPageMediaPlayer.settings.volume = SoundMediaTrackBar1.Value
                     CreatePic1.CoverPageMediaPlayer.URL = CreateListBox1.SelectedItem
@@ -274,7 +274,7 @@ Partial Public Class CPlayer
                     Timer118.Stop()
                 End If
 
-            ElseIf SelQty1.Text > 0 Then
+            ElseIf Val(SelQty1.Text) > 0 AndAlso CreateListBox1.SelectedIndex + 1 < CreateListBox1.Items.Count Then
                 CreateListBox1.SelectedIndex += 1
                 Timer110.Start()
                 Timer118.Start()
