@@ -348,9 +348,9 @@ Partial Public Class CPlayer
 
         Catch
 
-            ' If playing fails, this moves one item on and plays it. An empty list stops Timer111
-            ' and Timer119.
-            If SelQty2.Text > 0 Then
+            ' If playing fails, this moves one item on and plays it. An empty list, or no next
+            ' item, stops Timer111 and Timer119.
+            If Val(SelQty2.Text) > 0 AndAlso CreateListBox2.SelectedIndex + 1 < CreateListBox2.Items.Count Then
                 PLAYLISTCOLOR.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar2.Value
                 CreateListBox2.SelectedIndex += +1
                 PLAYLISTCOLOR.AxWindowsMediaPlayer1.URL = CreateListBox2.SelectedItem
@@ -418,8 +418,9 @@ Partial Public Class CPlayer
 
         Catch
 
-            ' If playing fails, this moves one item on. An empty list stops both timers.
-            If SelQty3.Text > 0 Then
+            ' If playing fails, this moves one item on. An empty list, or no next item, stops both
+            ' timers.
+            If Val(SelQty3.Text) > 0 AndAlso CreateListBox3.SelectedIndex + 1 < CreateListBox3.Items.Count Then
                 CreatePic11.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar3.Value
                 CreateListBox3.SelectedIndex += +1
                 CreatePic11.AxWindowsMediaPlayer1.URL = CreateListBox3.SelectedItem
@@ -487,8 +488,9 @@ Partial Public Class CPlayer
 
         Catch
 
-            ' If playing fails, this moves one item on. An empty list stops both timers.
-            If SelQty4.Text > 0 Then
+            ' If playing fails, this moves one item on. An empty list, or no next item, stops both
+            ' timers.
+            If Val(SelQty4.Text) > 0 AndAlso CreateListBox4.SelectedIndex + 1 < CreateListBox4.Items.Count Then
                 CreatePic12.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar4.Value
                 CreateListBox4.SelectedIndex += +1
                 CreatePic12.AxWindowsMediaPlayer1.URL = CreateListBox4.SelectedItem
@@ -556,8 +558,9 @@ Partial Public Class CPlayer
 
         Catch
 
-            ' If playing fails, this moves one item on. An empty list stops both timers.
-            If SelQty5.Text > 0 Then
+            ' If playing fails, this moves one item on. An empty list, or no next item, stops both
+            ' timers.
+            If Val(SelQty5.Text) > 0 AndAlso CreateListBox5.SelectedIndex + 1 < CreateListBox5.Items.Count Then
                 CreatePic13.AxWindowsMediaPlayer1.settings.volume = SoundMediaTrackBar5.Value
                 CreateListBox5.SelectedIndex += +1
                 CreatePic13.AxWindowsMediaPlayer1.URL = CreateListBox5.SelectedItem
