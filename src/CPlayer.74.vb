@@ -152,7 +152,8 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' Swaps the open button for the close button, so only one of songsearch2 and songsearcherup2
-    ''' is visible at a time. Timer82 opens the controls; Timer90 closes them again.
+    ''' is visible at a time. Timer82 opens the controls; Timer90 closes them again. Each button
+    ''' stops the other's timer before starting its own. Decks 3 to 8 do the same.
     ''' </summary>
     Sub songsearch2_Click(sender As Object, e As EventArgs) Handles songsearch2.Click
         Try
@@ -171,6 +172,7 @@ Partial Public Class CPlayer
             Timer54.Enabled = True
             GroupUp3.Visible = True
             songsearch3.Visible = False
+            Timer91.Enabled = False
             Timer83.Enabled = True
             songsearcherup3.Visible = True
         Catch : End Try
@@ -181,6 +183,7 @@ Partial Public Class CPlayer
             Timer56.Enabled = True
             GroupUp4.Visible = True
             songsearch4.Visible = False
+            Timer92.Enabled = False
             Timer84.Enabled = True
             songsearcherup4.Visible = True
         Catch : End Try
@@ -191,6 +194,7 @@ Partial Public Class CPlayer
             Timer58.Enabled = True
             GroupUp5.Visible = True
             songsearch5.Visible = False
+            Timer93.Enabled = False
             Timer85.Enabled = True
             songsearcherup5.Visible = True
         Catch : End Try
@@ -201,6 +205,7 @@ Partial Public Class CPlayer
             Timer60.Enabled = True
             GroupUp6.Visible = True
             songsearch6.Visible = False
+            Timer94.Enabled = False
             Timer86.Enabled = True
             songsearcherup6.Visible = True
         Catch : End Try
@@ -211,6 +216,7 @@ Partial Public Class CPlayer
             Timer62.Enabled = True
             GroupUp7.Visible = True
             songsearch7.Visible = False
+            Timer95.Enabled = False
             Timer87.Enabled = True
             songsearcherup7.Visible = True
         Catch : End Try
@@ -221,6 +227,7 @@ Partial Public Class CPlayer
             Timer64.Enabled = True
             GroupUp8.Visible = True
             songsearch8.Visible = False
+            Timer96.Enabled = False
             Timer88.Enabled = True
             songsearcherup8.Visible = True
         Catch : End Try
@@ -239,6 +246,7 @@ Partial Public Class CPlayer
     Sub songsearcherup3_Click(sender As Object, e As EventArgs) Handles songsearcherup3.Click
         Try
             songsearcherup3.Visible = False
+            Timer83.Enabled = False
             Timer91.Enabled = True
             songsearch3.Visible = True
         Catch : End Try
@@ -246,6 +254,7 @@ Partial Public Class CPlayer
     Sub songsearcherup4_Click(sender As Object, e As EventArgs) Handles songsearcherup4.Click
         Try
             songsearcherup4.Visible = False
+            Timer84.Enabled = False
             Timer92.Enabled = True
             songsearch4.Visible = True
         Catch : End Try
@@ -253,6 +262,7 @@ Partial Public Class CPlayer
     Sub songsearcherup5_Click(sender As Object, e As EventArgs) Handles songsearcherup5.Click
         Try
             songsearcherup5.Visible = False
+            Timer85.Enabled = False
             Timer93.Enabled = True
             songsearch5.Visible = True
         Catch : End Try
@@ -260,6 +270,7 @@ Partial Public Class CPlayer
     Sub songsearcherup6_Click(sender As Object, e As EventArgs) Handles songsearcherup6.Click
         Try
             songsearcherup6.Visible = False
+            Timer86.Enabled = False
             Timer94.Enabled = True
             songsearch6.Visible = True
         Catch : End Try
@@ -267,6 +278,7 @@ Partial Public Class CPlayer
     Sub songsearcherup7_Click(sender As Object, e As EventArgs) Handles songsearcherup7.Click
         Try
             songsearcherup7.Visible = False
+            Timer87.Enabled = False
             Timer95.Enabled = True
             songsearch7.Visible = True
         Catch : End Try
@@ -274,6 +286,7 @@ Partial Public Class CPlayer
     Sub songsearcherup8_Click(sender As Object, e As EventArgs) Handles songsearcherup8.Click
         Try
             songsearcherup8.Visible = False
+            Timer88.Enabled = False
             Timer96.Enabled = True
             songsearch8.Visible = True
         Catch : End Try
