@@ -96,9 +96,9 @@ Partial Public Class CPlayer
             For I = 0 To (ChordsDJList1.Items.Count - 1)
                 Chain = ChordsDJList1.Items(I)
                 If InStr(Chain.ToLower(), search.Text.ToLower(), CompareMethod.Text) Then
-                    ' IndexOf returns the first equal entry, so with duplicate names the earliest
-                    ' copy is selected rather than item I.
-                    ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(Chain)
+                    ' Item I itself is selected, so with duplicate names the copy that matched is
+                    ' the one selected.
+                    ChordsDJList1.SelectedIndex = I
                 End If
                 ' This is rewritten on every pass. It ends as the selected position counted from
                 ' 1, or 0 if nothing is selected.

@@ -384,9 +384,9 @@ Partial Public Class CPlayer
                 ' up selected.
                 If InStr(languageComboBox1.ToLower, search2.Text.ToLower) Then
 
-                    ' IndexOf finds the first item equal to the text, so with duplicate titles the
-                    ' earlier copy is selected even when a later copy matched.
-                    Me.ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(languageComboBox1)
+                    ' The matched index i is selected, so with duplicate titles the copy that
+                    ' matched is the one selected.
+                    Me.ChordsDJList2.SelectedIndex = i
 
                 End If
                 ' This shows the 1-based position, e.g. a match at index 4 shows 5. It shows 0
@@ -424,7 +424,7 @@ Partial Public Class CPlayer
                 Dim languageComboBox1 As String = CStr(ChordsDJList3.Items(i))
                 If InStr(languageComboBox1.ToLower, search3.Text.ToLower) Then
 
-                    Me.ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(languageComboBox1)
+                    Me.ChordsDJList3.SelectedIndex = i
 
                 End If
                 srchnum3.Text = ChordsDJList3.SelectedIndex + 1

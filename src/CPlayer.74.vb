@@ -53,7 +53,7 @@ Partial Public Class CPlayer
             For i = 0 To ChordsDJList5.Items.Count - 1
                 Dim sItem As String = ChordsDJList5.Items(i)
                 If InStr(sItem.ToLower(), search5.Text.ToLower(), vbTextCompare) Then
-                    ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(sItem)
+                    ChordsDJList5.SelectedIndex = i
                 End If
                 srchnum5.Text = ChordsDJList5.SelectedIndex + 1
             Next
@@ -77,7 +77,7 @@ Partial Public Class CPlayer
             For i = 0 To ChordsDJList6.Items.Count - 1
                 Dim sItem As String = ChordsDJList6.Items(i)
                 If InStr(sItem.ToLower(), search6.Text.ToLower(), vbTextCompare) Then
-                    ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(sItem)
+                    ChordsDJList6.SelectedIndex = i
                 End If
                 srchnum6.Text = ChordsDJList6.SelectedIndex + 1
             Next
@@ -101,7 +101,7 @@ Partial Public Class CPlayer
             For i = 0 To ChordsDJList7.Items.Count - 1
                 Dim sItem As String = ChordsDJList7.Items(i)
                 If InStr(sItem.ToLower(), search7.Text.ToLower(), vbTextCompare) Then
-                    ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(sItem)
+                    ChordsDJList7.SelectedIndex = i
                 End If
                 srchnum7.Text = ChordsDJList7.SelectedIndex + 1
             Next
@@ -125,7 +125,7 @@ Partial Public Class CPlayer
             For i = 0 To ChordsDJList8.Items.Count - 1
                 Dim sItem As String = ChordsDJList8.Items(i)
                 If InStr(sItem.ToLower(), search8.Text.ToLower(), vbTextCompare) Then
-                    ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(sItem)
+                    ChordsDJList8.SelectedIndex = i
                 End If
                 srchnum8.Text = ChordsDJList8.SelectedIndex + 1
             Next

@@ -21,9 +21,9 @@ Partial Public Class CPlayer
                 ' InStr returns a 1-based position, or 0 when the text is absent. When the search
                 ' box is empty, InStr returns 1 for every item, so every item counts as a match.
                 If InStr(chordVariable.ToLower(), InstSongBox.Text.ToLower(), CompareMethod.Text) <> 0 Then
-                    ' IndexOf returns the first item equal to this text. With duplicate entries,
-                    ' the earlier copy is selected, not item i.
-                    ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(chordVariable)
+                    ' Item i itself is selected, so with duplicate entries the copy that matched
+                    ' is the one selected.
+                    ChordsDJList1.SelectedIndex = i
 
                 End If
                 ' This shows the 1-based position of the current selection, or 0 when nothing is
