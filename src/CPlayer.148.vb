@@ -287,15 +287,9 @@ Partial Public Class CPlayer
 
                 If OnePicView.CheckState = CheckState.Checked Then
                     cmplayer1.Size = New System.Drawing.Size(872, 605)
-                Else
-                    cmplayer1.Size = New System.Drawing.Size(807, 306)
-                End If
-                If EightPicview.CheckState = CheckState.Checked Then
+                ElseIf EightPicview.CheckState = CheckState.Checked Then
                     cmplayer1.Size = New System.Drawing.Size(434, 365)
-                Else
-                    cmplayer1.Size = New System.Drawing.Size(807, 306)
-                End If
-                If RandomPicView.CheckState = CheckState.Checked Then
+                ElseIf RandomPicView.CheckState = CheckState.Checked Then
                     cmplayer1.Size = New System.Drawing.Size(217, 191)
                 Else
                     cmplayer1.Size = New System.Drawing.Size(807, 306)
