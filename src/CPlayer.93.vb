@@ -261,7 +261,10 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When webpageplayerselect.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
     End Sub
 
     Public Sub VolumeLowerInput_TextChanged(sender As System.Object, e As System.EventArgs) Handles VolumeLowerInput.TextChanged
@@ -270,7 +273,10 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When VolumeLowerInput.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
     End Sub
 
     Public Sub PlayerStartInput_TextChanged(sender As System.Object, e As System.EventArgs) Handles PlayerStartInput.TextChanged
@@ -279,7 +285,10 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When PlayerStartInput.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
 
     End Sub
 
@@ -289,7 +298,10 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When PlayerStopInput.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
     End Sub
 
     Public Sub PlayerOption_TextChanged(sender As System.Object, e As System.EventArgs) Handles PlayerOption.TextChanged
@@ -298,7 +310,10 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch : End Try
+        Catch When PlayerOption.Text.Trim() <> ""
+            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
+        Catch
+        End Try
     End Sub
 
     Public Sub OPTPicBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTPicBox1.TextChanged
@@ -326,9 +341,13 @@ Partial Public Class CPlayer
 
     Public Sub OPTSearchBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTSearchBox1.TextChanged
         Try
-            If OPTSearchBox1.Text < 0 Or OPTSearchBox1.Text >= 16 Then
+            Try
+                If OPTSearchBox1.Text < 0 Or OPTSearchBox1.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTSearchBox1.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             ' Leaves only the song checkbox checked, whether or not the range message was shown.
             Try
                 SongFunctionsCheckBox.CheckState = CheckState.Checked
@@ -341,9 +360,13 @@ Partial Public Class CPlayer
 
     Public Sub OPTIndexBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTIndexBox1.TextChanged
         Try
-            If OPTIndexBox1.Text < 0 Or OPTIndexBox1.Text >= 16 Then
+            Try
+                If OPTIndexBox1.Text < 0 Or OPTIndexBox1.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTIndexBox1.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             ' Leaves only the index checkbox checked, whether or not the range message was shown.
             Try
                 SongFunctionsCheckBox.CheckState = CheckState.Unchecked
@@ -356,9 +379,13 @@ Partial Public Class CPlayer
 
     Public Sub OPTPicBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTPicBox2.TextChanged
         Try
-            If OPTPicBox2.Text < 0 Or OPTPicBox2.Text >= 16 Then
+            Try
+                If OPTPicBox2.Text < 0 Or OPTPicBox2.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTPicBox2.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             Try
                 SongFunctionsCheckBox.CheckState = CheckState.Unchecked
                 PhotoFunctionsCheckBox.CheckState = CheckState.Checked
@@ -371,9 +398,13 @@ Partial Public Class CPlayer
 
     Public Sub OPTSearchBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTSearchBox2.TextChanged
         Try
-            If OPTSearchBox2.Text < 0 Or OPTSearchBox2.Text >= 16 Then
+            Try
+                If OPTSearchBox2.Text < 0 Or OPTSearchBox2.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTSearchBox2.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             Try
                 SongFunctionsCheckBox.CheckState = CheckState.Checked
                 PhotoFunctionsCheckBox.CheckState = CheckState.Unchecked
@@ -385,9 +416,13 @@ Partial Public Class CPlayer
 
     Public Sub OPTIndexBox2_TextChanged(sender As System.Object, e As System.EventArgs) Handles OPTIndexBox2.TextChanged
         Try
-            If OPTIndexBox2.Text < 0 Or OPTIndexBox2.Text >= 16 Then
+            Try
+                If OPTIndexBox2.Text < 0 Or OPTIndexBox2.Text >= 16 Then
+                    MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
+                End If
+            Catch When OPTIndexBox2.Text.Trim() <> ""
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
-            End If
+            End Try
             Try
                 SongFunctionsCheckBox.CheckState = CheckState.Unchecked
                 PhotoFunctionsCheckBox.CheckState = CheckState.Unchecked
