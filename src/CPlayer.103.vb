@@ -556,26 +556,26 @@ Partial Public Class CPlayer
         End Try
 
     End Sub
-    Sub Timer109_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer109.Tick
+    Async Sub Timer109_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer109.Tick
 
 
         Try
-            ' SendKeys sends to whichever window has focus, and it treats + ^ % ~ ( ) { } [ ] in
-            ' the search text as key codes, not literal characters.
-            SendKeys.Send(mousefunctSearch.Text)
+            ' The timer turns itself off before the sends, so the two searches are sent once per
+            ' enable even if a Send throws.
+            Timer109.Enabled = False
+            ' SendKeys sends to whichever window has focus. The characters + ^ % ~ ( ) { } [ ] in
+            ' the search text are wrapped in braces so they are typed literally.
+            SendKeys.Send(EscapeSendKeys(mousefunctSearch.Text))
 
             SendKeys.Send("{ENTER}")
-            ' This sleep blocks the UI thread for 5 seconds between the two searches, so the form
-            ' doesn't repaint or respond meanwhile.
-            System.Threading.Thread.Sleep(5000)
+            ' This wait lasts 5 seconds between the two searches without blocking the UI thread, so
+            ' the form keeps repainting and responding meanwhile.
+            Await Task.Delay(5000)
 
-            SendKeys.Send(mousefunctSearch2.Text)
+            SendKeys.Send(EscapeSendKeys(mousefunctSearch2.Text))
 
             SendKeys.Send("{ENTER}")
             mouseClckProg.CheckState = CheckState.Unchecked
-            ' The timer turns itself off so the two searches are sent once per enable. If a Send
-            ' throws, this line is skipped and the whole sequence is sent again on the next tick.
-            Timer109.Enabled = False
 
         Catch
 
