@@ -80,6 +80,22 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' J33 rule: the find-and-play player box takes player 8 without a notice, warns on letters,
+    ' and can be emptied to type another number.
+    <Fact>
+    Public Sub PlayerBoxTakesPlayer8AndWarnsOnLetters()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Ui.Shown.Clear()
+                   cp.findandplayselection.Text = "8"
+                   Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("de Reproductor desde"))
+                   cp.findandplayselection.Text = ""
+                   cp.findandplayselection.Text = "x"
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("de Reproductor desde"))
+                   cp.findandplayselection.Text = ""
+               End Sub)
+    End Sub
+
     ' J33 rule: each group of player boxes (song b, picture, picture b, index, index b) holds one
     ' choice; ticking another box of the group moves the tick to it.
     <Fact>

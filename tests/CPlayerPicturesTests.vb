@@ -466,6 +466,23 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J29: the same on list 6 through a double-click on its only entry: nothing plays, the
+    ' player's timers stop, and no error escapes.
+    <Fact>
+    Public Sub RandomDoubleClickBeforeTheCountIsShownStopsQuietly()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.PlayInRndmMode.Checked = True
+                   cp.CreateListBox6.Items.Clear()
+                   cp.CreateListBox6.Items.Add(Ui.MakeFile("j29/random6.mp3"))
+                   cp.CreateListBox6.SelectedIndex = 0
+                   cp.SelQty6.Text = ""
+                   Ui.Raise(cp.CreateListBox6, "DoubleClick")
+                   cp.PlayInRndmMode.Checked = False
+                   Assert.False(cp.Timer115.Enabled)
+               End Sub)
+    End Sub
+
     ' J30 and J44: the collage windows open from CPlayer.
     <Fact>
     Public Sub CollageWindowsOpenFromCPlayer()

@@ -333,6 +333,23 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' Closing a deck's search controls while they still open stops the opening, so the panel
+    ' settles closed.
+    <Fact>
+    Public Sub J14_SearchControlsClosedWhileOpeningSettleClosed()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Ui.Raise(cp.songsearch2, "Click")
+                   Ui.Raise(cp.songsearcherup2, "Click")
+                   Assert.False(cp.Timer82.Enabled)
+                   While cp.Timer90.Enabled OrElse cp.Timer52.Enabled
+                       If cp.Timer90.Enabled Then Ui.Raise(cp.Timer90, "Tick")
+                       If cp.Timer52.Enabled Then Ui.Raise(cp.Timer52, "Tick")
+                   End While
+                   Assert.Equal(38, cp.playergrpcontrls2.Height)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J15_SliderMuteAndFadeSetTheVolume()
         Ui.Run(Sub()
@@ -395,6 +412,19 @@ Public Class PlayersTests
                    Next
                    Ui.Raise(cp.SaveAllChngs, "Click")
                    Assert.Equal("Active", Settings().ViewRPlayer8)
+               End Sub)
+    End Sub
+
+    ' A player's view button gives it the size of the picture view ticked (here view 1).
+    <Fact>
+    Public Sub J17_PlayerViewTakesTheTickedPictureViewSize()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.ViewReprod5.Checked = True
+                   cp.OnePicView.Checked = True
+                   Ui.Raise(cp.playbview5, "Click")
+                   cp.OnePicView.Checked = False
+                   Assert.Equal(New Drawing.Size(868, 605), cp.cmplayer5.Size)
                End Sub)
     End Sub
 
