@@ -98,7 +98,7 @@ Public Class CreatePic11
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
 
@@ -220,7 +220,7 @@ Public Class CreatePic11
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
 
@@ -324,13 +324,13 @@ Public Class CreatePic11
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim str As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = str
+                CreatePictureBox1.Load(str)
                 ' This is a fixed 320x240 with no aspect ratio kept; a 1600x900 picture becomes
                 ' 320x240.
                 Dim NewSizeimg As New Size(320, 240)
-                ' The resize reads CreatePictureBox1.Image, so it scales whatever image the
-                ' picture box holds after the ImageLocation assignment. A file that cannot be read
-                ' as an image throws here, and the exception is swallowed.
+                ' The resize reads CreatePictureBox1.Image, which Load has just filled from the
+                ' dropped file. A file that cannot be read as an image throws in Load, and the
+                ' exception is swallowed.
                 Dim imgtoresize As New Bitmap(CreatePictureBox1.Image, NewSizeimg)
                 ' This sets the DPI metadata to 320 horizontal and 240 vertical. The pixel size
                 ' stays 320x240.
@@ -354,7 +354,7 @@ Public Class CreatePic11
                 files = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = str
+                CreatePictureBox1.Load(str)
                 Dim NewSizeimg As New Size(320, 240)
                 Dim imgtoresize As New Bitmap(CreatePictureBox1.Image, NewSizeimg)
                 imgtoresize.SetResolution(320, 240)
@@ -400,14 +400,15 @@ Public Class CreatePic11
 
                             Dim message As String
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
                             For x = 0 To CPlayer.CreateListBox3.Items.Count - 1
                                 Dim strName As String = CPlayer.CreateListBox3.Items(x)
 
                                 ' The match is a case-insensitive substring test. Later matches
                                 ' overwrite earlier ones, so the last matching item wins. An empty
-                                ' search, which is also what InputBox returns on Cancel, matches
-                                ' every item, so the last item is selected.
+                                ' search would match every item, so a Cancel, which gives one,
+                                ' ends the cue above.
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
                                     ' IndexOf returns the first item with equal text, so among
                                     ' duplicate names the earliest one is selected.
@@ -568,6 +569,7 @@ Public Class CreatePic11
 
                             Dim message As String
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
                             For x = 0 To CPlayer.CreateListBox3.Items.Count - 1
                                 Dim strName As String = CPlayer.CreateListBox3.Items(x)
@@ -876,6 +878,7 @@ Public Class CreatePic11
 
                             Dim message As String
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
                             For x = 0 To CPlayer.CreateListBox3.Items.Count - 1
                                 Dim strName As String = CPlayer.CreateListBox3.Items(x)
