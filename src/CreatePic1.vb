@@ -630,6 +630,7 @@ Public Class CreatePic1
                                 Dim indexnumber As Integer
                                 Dim countstart As Integer
                                 cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                                If cueword = "" Then Exit Sub
                                 CPlayer.search.Text = cueword.ToString()
                                 indexnumber = CPlayer.ChordsDJList1.Items.Count - 1
 
@@ -641,9 +642,8 @@ Public Class CreatePic1
                                     searchword = CPlayer.ChordsDJList1.Items.Item(countstart)
                                     ' A non-zero InStr position counts as True. Both sides are
                                     ' lowered and compared as text, so matching ignores case. An
-                                    ' empty entry, such as a cancelled InputBox, is found at
-                                    ' position 1 in every item, so every item matches and the last
-                                    ' one stays selected.
+                                    ' empty entry would be found at position 1 in every item, so a
+                                    ' cancelled InputBox ends the cue above.
                                     If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         'shows player they are plying
                                         CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(searchword)
@@ -683,6 +683,7 @@ Public Class CreatePic1
                             Dim indexnumber As Integer
                             Dim countstart As Integer
                             cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If cueword = "" Then Exit Sub
                             CPlayer.search.Text = cueword.ToString()
                             indexnumber = CPlayer.ChordsDJList1.Items.Count - 1
 

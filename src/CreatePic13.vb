@@ -603,6 +603,7 @@ Public Class CreatePic13
                             Dim Variable As String
                             Variable = InputBox("Enter Selection to Cue for Play." + Chr(13) + Chr(13) + _
                                                 "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If Variable = "" Then Exit Sub
                             CPlayer.search.Text = Variable.ToString
                             Dim listctBox As Integer = CPlayer.CreateListBox5.Items.Count - 1
                             Dim li As Integer
@@ -612,8 +613,8 @@ Public Class CreatePic13
 
                                 ' InStr returns 0 when the text is absent, and any non-zero
                                 ' position counts as True. The loop keeps going, so the last
-                                ' matching item wins. An empty or cancelled InputBox matches every
-                                ' item, because InStr of "" returns 1.
+                                ' matching item wins. An empty InputBox would match every item,
+                                ' because InStr of "" returns 1, so it ends the cue above.
                                 If InStr(srh.ToLower, CPlayer.search.Text.ToLower) Then
 
                                     CPlayer.CreateListBox5.SelectedIndex = CPlayer.CreateListBox5.Items.IndexOf(srh)

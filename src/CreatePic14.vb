@@ -505,13 +505,14 @@ Partial Public Class CreatePic14
                         ' throws, and the surrounding Catch drops the double-click.
                         If CPlayer.SelQty6.Text >= 2 Then
                             Dim SelName As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If SelName = "" Then Exit Sub
                             CPlayer.search.Text = SelName.ToString
                             Dim x As Integer = CPlayer.CreateListBox6.Items.Count - 1
                             Dim cnt4 As Integer
                             For cnt4 = 0 To x
                                 Dim y As String = CPlayer.CreateListBox6.Items(cnt4)
                                 ' InStr returns 1 when the search text is empty, so an empty or
-                                ' cancelled InputBox matches every item. Each match overwrites the
+                                ' cancelled InputBox ends the cue above. Each match overwrites the
                                 ' selection, so the last matching item in the list wins.
                                 If InStr(y.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     CPlayer.CreateListBox6.SelectedIndex = CPlayer.CreateListBox6.Items.IndexOf(y)

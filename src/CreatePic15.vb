@@ -591,8 +591,9 @@ Public Class CreatePic15
 
                             Dim sInput As String
                             sInput = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
-                            ' Cancel returns an empty string, which InStr finds in every item, so
-                            ' the last item ends up selected.
+                            ' Cancel returns an empty string, which InStr would find in every item,
+                            ' so it ends the cue.
+                            If sInput = "" Then Exit Sub
                             CPlayer.search.Text = sInput.ToString
 
                             Dim Ct1 As Integer

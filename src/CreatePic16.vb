@@ -521,10 +521,11 @@ Public Class CreatePic16
                         ' throws and the Catch drops the cue without a message.
                         If CPlayer.SelQty8.Text >= 2 Then
 
-                            ' Cancel returns an empty string. InStr finds an empty search at
-                            ' position 1 in every item, so the loop then selects the last item.
+                            ' Cancel returns an empty string. InStr would find an empty search at
+                            ' position 1 in every item, so it ends the cue.
                             find = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & _
                                             "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If find = "" Then Exit Sub
                             CPlayer.search.Text = (find.ToString)
                             ' getit is the last index; an empty list gives -1 and the loop does
                             ' not run.

@@ -47,6 +47,7 @@ Partial Public Class CreatePic5
                                 Dim I As Integer
                                 Response = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr &
                                             "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                                If Response = "" Then Exit Sub
                                 CPlayer.search.Text = Response.ToString
                                 ' Every match overwrites the selection, so the last matching item
                                 ' wins. IndexOf returns the first equal string, so a duplicated
@@ -89,6 +90,7 @@ Partial Public Class CreatePic5
                             Dim I As Integer
                             Response = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr &
                                             "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If Response = "" Then Exit Sub
                             CPlayer.search.Text = Response.ToString
                             For I = 0 To CPlayer.ChordsDJList5.Items.Count - 1
                                 Dim Item As String = CPlayer.ChordsDJList5.Items(I)

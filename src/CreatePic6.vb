@@ -505,6 +505,7 @@ Public Class CreatePic6
                             If CPlayer.ViewReprod6.CheckState = CheckState.Checked Then
                                 Dim searchresult As String = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", _
                                              "Collage Music Cue", "")
+                                If searchresult = "" Then Exit Sub
                                 CPlayer.search.Text = searchresult.ToString
                                 Dim RC As Integer
                                 RC = CPlayer.ChordsDJList6.Items.Count - 1
@@ -514,8 +515,8 @@ Public Class CreatePic6
                                     ' InStr returns the match position, and any non-zero position
                                     ' counts as True. The loop keeps the last matching row because
                                     ' later matches overwrite earlier ones. An empty search,
-                                    ' including a cancelled InputBox, matches every row, so the
-                                    ' last row is picked.
+                                    ' including a cancelled InputBox, would match every row, so it
+                                    ' ends the cue above.
                                     If InStr(T.ToLower, CPlayer.search.Text.ToLower) Then
                                         CPlayer.ChordsDJList6.SelectedIndex = CPlayer.ChordsDJList6.Items.IndexOf(T)
                                     End If
@@ -549,6 +550,7 @@ Public Class CreatePic6
                         If CPlayer.ViewReprod6.CheckState = CheckState.Checked Then
                             Dim searchresult As String = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", _
                                              "Collage Music Cue", "")
+                            If searchresult = "" Then Exit Sub
                             CPlayer.search.Text = searchresult.ToString
                             Dim RC As Integer
                             RC = CPlayer.ChordsDJList6.Items.Count - 1

@@ -507,9 +507,10 @@ Public Class CreatePic7
                             CPlayer.FadeOutInScnds.CheckState = CheckState.Unchecked
                             If CPlayer.ViewReprod7.CheckState = CheckState.Checked Then
                                 Dim srch As String
-                                ' Cancel returns an empty string. InStr finds an empty string in
-                                ' every item, so the loop ends on the last item.
+                                ' Cancel returns an empty string. InStr would find an empty string
+                                ' in every item, so it ends the cue.
                                 srch = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                                If srch = "" Then Exit Sub
                                 CPlayer.search.Text = srch.ToString
                                 ' The loop keeps going after a match, so the last matching item is
                                 ' selected. IndexOf returns the first item equal to the text, so
@@ -545,6 +546,7 @@ Public Class CreatePic7
                         If CPlayer.ViewReprod7.CheckState = CheckState.Checked Then
                             Dim srch As String
                             srch = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If srch = "" Then Exit Sub
                             CPlayer.search.Text = srch.ToString
                             For i = 0 To CPlayer.ChordsDJList7.Items.Count - 1
                                 Dim caller As String = CStr(CPlayer.ChordsDJList7.Items(i))

@@ -26,9 +26,10 @@ Partial Public Class CreatePic9
                         If CPlayer.SelQty1.Text >= 2 Then
                             Dim str As Integer
                             Dim g, f As String
-                            ' If the prompt is cancelled or left blank, g is empty. InStr then
-                            ' reports a match for every item, so the last item ends up selected.
+                            ' If the prompt is cancelled or left blank, g is empty. InStr would
+                            ' report a match for every item, so it ends the cue.
                             g = InputBox("Enter Selection to Cue for Play." + vbCr + vbCr + "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                            If g = "" Then Exit Sub
                             CPlayer.search.Text = g.ToString
                             ' On an empty list this is -1, so the loop body never runs.
                             Dim length As Integer = CPlayer.CreateListBox1.Items.Count - 1

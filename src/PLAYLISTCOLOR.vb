@@ -341,6 +341,7 @@ Public Class PLAYLISTCOLOR
                         ' numeric throws, and the surrounding Try ends the cue silently.
                         If CPlayer.SelQty2.Text >= 2 Then
                             ss = InputBox("Enter Selection to Cue for Play." & vbCr + vbCr + "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                            If ss = "" Then Exit Sub
                             CPlayer.search.Text = ss.ToString
 
                             Dim strRow As String
@@ -348,9 +349,9 @@ Public Class PLAYLISTCOLOR
                             For i As Integer = 0 To upperLimit
                                 strRow = CStr(CPlayer.CreateListBox2.Items(i))
                                 ' InStr returns a nonzero position on a match, which counts as
-                                ' True. An empty search text, as InputBox returns on Cancel, makes
-                                ' InStr return 1 for every row that has text, so every such row
-                                ' matches.
+                                ' True. An empty search text, as InputBox returns on Cancel, would
+                                ' make InStr return 1 for every row that has text, so it ends the
+                                ' cue above.
                                 If InStr(strRow.ToLower, CPlayer.search.Text.ToLower) Then
                                     ' Each match overwrites the selection, so the last matching
                                     ' row wins. IndexOf returns the first equal row, so a
