@@ -646,7 +646,7 @@ Public Class CreatePic1
                                     ' cancelled InputBox ends the cue above.
                                     If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         'shows player they are plying
-                                        CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(searchword)
+                                        CPlayer.ChordsDJList1.SelectedIndex = countstart
                                     End If
                                     CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList1.SelectedIndex + 1)
 
@@ -692,7 +692,7 @@ Public Class CreatePic1
                                 searchword = CPlayer.ChordsDJList1.Items.Item(countstart)
                                 If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     'shows player they are plying
-                                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(searchword)
+                                    CPlayer.ChordsDJList1.SelectedIndex = countstart
                                 End If
                                 CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList1.SelectedIndex + 1)
 

@@ -410,9 +410,9 @@ Public Class CreatePic11
                                 ' search would match every item, so a Cancel, which gives one,
                                 ' ends the cue above.
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
-                                    ' IndexOf returns the first item with equal text, so among
-                                    ' duplicate names the earliest one is selected.
-                                    CPlayer.CreateListBox3.SelectedIndex = CPlayer.CreateListBox3.Items.IndexOf(strName)
+                                    ' Item x itself is selected, so among duplicate names the
+                                    ' matching copy is selected.
+                                    CPlayer.CreateListBox3.SelectedIndex = x
                                 End If
                                 ' This is rewritten on every pass, so after the loop it holds the
                                 ' final selection as a 1-based number, or 0 when nothing is
@@ -575,7 +575,7 @@ Public Class CreatePic11
                                 Dim strName As String = CPlayer.CreateListBox3.Items(x)
 
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.CreateListBox3.SelectedIndex = CPlayer.CreateListBox3.Items.IndexOf(strName)
+                                    CPlayer.CreateListBox3.SelectedIndex = x
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox3.SelectedIndex + 1
                             Next
@@ -884,7 +884,7 @@ Public Class CreatePic11
                                 Dim strName As String = CPlayer.CreateListBox3.Items(x)
 
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.CreateListBox3.SelectedIndex = CPlayer.CreateListBox3.Items.IndexOf(strName)
+                                    CPlayer.CreateListBox3.SelectedIndex = x
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox3.SelectedIndex + 1
                             Next

@@ -617,7 +617,7 @@ Public Class CreatePic13
                                 ' because InStr of "" returns 1, so it ends the cue above.
                                 If InStr(srh.ToLower, CPlayer.search.Text.ToLower) Then
 
-                                    CPlayer.CreateListBox5.SelectedIndex = CPlayer.CreateListBox5.Items.IndexOf(srh)
+                                    CPlayer.CreateListBox5.SelectedIndex = li
                                 End If
                                 ' srchnum holds the 1-based position of the current selection, or
                                 ' "0" when nothing is selected.

@@ -515,7 +515,7 @@ Partial Public Class CreatePic14
                                 ' cancelled InputBox ends the cue above. Each match overwrites the
                                 ' selection, so the last matching item in the list wins.
                                 If InStr(y.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
-                                    CPlayer.CreateListBox6.SelectedIndex = CPlayer.CreateListBox6.Items.IndexOf(y)
+                                    CPlayer.CreateListBox6.SelectedIndex = cnt4
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox6.SelectedIndex + 1
                             Next

@@ -603,8 +603,7 @@ Public Class CreatePic15
                             For Ct1 = 0 To CPlayer.CreateListBox7.Items.Count - 1
                                 strOut = CPlayer.CreateListBox7.Items(Ct1)
                                 If InStr(strOut.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.CreateListBox7.SelectedIndex =
-                                    CPlayer.CreateListBox7.Items.IndexOf(strOut)
+                                    CPlayer.CreateListBox7.SelectedIndex = Ct1
                                 End If
                                 ' srchnum is the 1-based position of the selection, 0 when nothing
                                 ' is selected.

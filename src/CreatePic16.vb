@@ -535,10 +535,10 @@ Public Class CreatePic16
                             For i As Integer = 0 To getit
                                 found = CPlayer.CreateListBox8.Items(i)
                                 ' Each match overwrites the selection, so the last matching item
-                                ' wins. IndexOf returns the first item with equal text, so
-                                ' duplicates resolve to the earliest.
+                                ' wins. Item i itself is selected, so duplicates resolve to the
+                                ' matching copy.
                                 If InStr(found.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.CreateListBox8.SelectedIndex = CPlayer.CreateListBox8.Items.IndexOf(found)
+                                    CPlayer.CreateListBox8.SelectedIndex = i
                                 End If
                                 ' After the loop srchnum holds the 1-based index of the selection.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox8.SelectedIndex + 1

@@ -50,12 +50,12 @@ Partial Public Class CreatePic5
                                 If Response = "" Then Exit Sub
                                 CPlayer.search.Text = Response.ToString
                                 ' Every match overwrites the selection, so the last matching item
-                                ' wins. IndexOf returns the first equal string, so a duplicated
-                                ' title selects its first copy.
+                                ' wins. Item I itself is selected, so a duplicated title selects
+                                ' the matching copy.
                                 For I = 0 To CPlayer.ChordsDJList5.Items.Count - 1
                                     Dim Item As String = CPlayer.ChordsDJList5.Items(I)
                                     If InStr(Item.ToLower, CPlayer.search.Text.ToLower) Then
-                                        CPlayer.ChordsDJList5.SelectedIndex = CPlayer.ChordsDJList5.Items.IndexOf(Item)
+                                        CPlayer.ChordsDJList5.SelectedIndex = I
                                     End If
                                     ' After the loop this holds the 1-based position of the final
                                     ' selection. A match at index 2 gives "3".
@@ -95,7 +95,7 @@ Partial Public Class CreatePic5
                             For I = 0 To CPlayer.ChordsDJList5.Items.Count - 1
                                 Dim Item As String = CPlayer.ChordsDJList5.Items(I)
                                 If InStr(Item.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.ChordsDJList5.SelectedIndex = CPlayer.ChordsDJList5.Items.IndexOf(Item)
+                                    CPlayer.ChordsDJList5.SelectedIndex = I
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.ChordsDJList5.SelectedIndex + 1
                             Next

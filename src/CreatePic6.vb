@@ -518,7 +518,7 @@ Public Class CreatePic6
                                     ' including a cancelled InputBox, would match every row, so it
                                     ' ends the cue above.
                                     If InStr(T.ToLower, CPlayer.search.Text.ToLower) Then
-                                        CPlayer.ChordsDJList6.SelectedIndex = CPlayer.ChordsDJList6.Items.IndexOf(T)
+                                        CPlayer.ChordsDJList6.SelectedIndex = c
                                     End If
                                     ' srchnum holds SelectedIndex + 1 after each row. Example:
                                     ' matches at rows 2 and 5 leave row 5 selected and srchnum
@@ -558,7 +558,7 @@ Public Class CreatePic6
                                 Dim T As String
                                 T = CPlayer.ChordsDJList6.Items(c)
                                 If InStr(T.ToLower, CPlayer.search.Text.ToLower) Then
-                                    CPlayer.ChordsDJList6.SelectedIndex = CPlayer.ChordsDJList6.Items.IndexOf(T)
+                                    CPlayer.ChordsDJList6.SelectedIndex = c
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.ChordsDJList6.SelectedIndex + 1
                             Next

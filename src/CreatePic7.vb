@@ -513,12 +513,12 @@ Public Class CreatePic7
                                 If srch = "" Then Exit Sub
                                 CPlayer.search.Text = srch.ToString
                                 ' The loop keeps going after a match, so the last matching item is
-                                ' selected. IndexOf returns the first item equal to the text, so
-                                ' with duplicate names the earliest copy wins.
+                                ' selected. Item i itself is selected, so with duplicate names the
+                                ' matching copy wins.
                                 For i = 0 To CPlayer.ChordsDJList7.Items.Count - 1
                                     Dim caller As String = CStr(CPlayer.ChordsDJList7.Items(i))
                                     If InStr(caller.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
-                                        CPlayer.ChordsDJList7.SelectedIndex = CPlayer.ChordsDJList7.Items.IndexOf(caller)
+                                        CPlayer.ChordsDJList7.SelectedIndex = i
                                     End If
                                     ' Left as the 1-based position of the final selection. With no
                                     ' match it reflects whatever was selected before the search.
@@ -551,7 +551,7 @@ Public Class CreatePic7
                             For i = 0 To CPlayer.ChordsDJList7.Items.Count - 1
                                 Dim caller As String = CStr(CPlayer.ChordsDJList7.Items(i))
                                 If InStr(caller.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
-                                    CPlayer.ChordsDJList7.SelectedIndex = CPlayer.ChordsDJList7.Items.IndexOf(caller)
+                                    CPlayer.ChordsDJList7.SelectedIndex = i
                                 End If
                                 CPlayer.srchnum.Text = (CPlayer.ChordsDJList7.SelectedIndex + 1)
                             Next

@@ -672,7 +672,7 @@ Public Class CreatePic8
                                     ' cancelled InputBox ends the cue above.
                                     If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         'shows player they are plying
-                                        CPlayer.ChordsDJList8.SelectedIndex = CPlayer.ChordsDJList8.Items.IndexOf(searchword)
+                                        CPlayer.ChordsDJList8.SelectedIndex = countstart
                                     End If
                                     CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList8.SelectedIndex + 1)
 
@@ -718,7 +718,7 @@ Public Class CreatePic8
                                 searchword = CPlayer.ChordsDJList8.Items.Item(countstart)
                                 If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     'shows player they are plying
-                                    CPlayer.ChordsDJList8.SelectedIndex = CPlayer.ChordsDJList8.Items.IndexOf(searchword)
+                                    CPlayer.ChordsDJList8.SelectedIndex = countstart
                                 End If
                                 CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList8.SelectedIndex + 1)
 

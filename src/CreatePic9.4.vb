@@ -37,9 +37,9 @@ Partial Public Class CreatePic9
                             For str = 0 To length
                                 f = CPlayer.CreateListBox1.Items(str)
                                 ' Every matching item is selected in turn, so the last match wins.
-                                ' IndexOf returns the first equal item, so with duplicate entries
-                                ' the earliest copy is selected.
-                                If InStr(f.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then CPlayer.CreateListBox1.SelectedIndex = CPlayer.CreateListBox1.Items.IndexOf(f)
+                                ' Item str itself is selected, so with duplicate entries the
+                                ' matching copy is selected.
+                                If InStr(f.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then CPlayer.CreateListBox1.SelectedIndex = str
 
                                 ' Holds the 1-based position of the current selection, or 0 when
                                 ' nothing is selected.

@@ -354,9 +354,9 @@ Public Class PLAYLISTCOLOR
                                 ' cue above.
                                 If InStr(strRow.ToLower, CPlayer.search.Text.ToLower) Then
                                     ' Each match overwrites the selection, so the last matching
-                                    ' row wins. IndexOf returns the first equal row, so a
-                                    ' duplicate entry resolves to its earliest copy.
-                                    CPlayer.CreateListBox2.SelectedIndex = CPlayer.CreateListBox2.Items.IndexOf(strRow)
+                                    ' row wins. Row i itself is selected, so a duplicate entry
+                                    ' resolves to the matching copy.
+                                    CPlayer.CreateListBox2.SelectedIndex = i
                                 End If
                                 ' Ends holding the 1-based position of the selection, or 0 when
                                 ' nothing is selected.
