@@ -82,7 +82,7 @@ Public Class CreatePic1
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
 

@@ -87,7 +87,7 @@ Partial Public Class CreatePic12
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown = True Then

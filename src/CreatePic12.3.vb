@@ -302,7 +302,7 @@ Partial Public Class CreatePic12
                 ElseIf e.X >= Me.Width - 3 Then ' allow for form border
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
                 If _mouseDown = True Then

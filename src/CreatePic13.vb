@@ -85,7 +85,7 @@ Public Class CreatePic13
                 ElseIf e.X >= Me.Width - 3 Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
                 If _mouseDown = True Then
                     Me.Height = e.Y
@@ -454,7 +454,7 @@ Public Class CreatePic13
                 ElseIf e.X >= Me.Width - 3 Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
                 If _mouseDown = True Then
                     Me.Height = e.Y

@@ -76,7 +76,7 @@ Partial Public Class CreatePic14
                     If e.X >= (Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown Then
@@ -391,7 +391,7 @@ Partial Public Class CreatePic14
                     If e.X >= (Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown Then

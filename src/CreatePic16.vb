@@ -92,9 +92,9 @@ Public Class CreatePic16
             If PictureFrameSizer.ChangeFrameSize.Checked = True Then
                 ' In resize mode the pointer position inside the form becomes its size: a pointer
                 ' at (300, 60) makes the form 300 wide and 60 high. With no button held, the
-                ' cursor changes only within 3 pixels of the right or bottom edge; the bottom
+                ' cursor is a splitter only within 3 pixels of the right or bottom edge; the bottom
                 ' check runs second, so HSplit wins near the corner.
-                If _mouseDown Then Me.Width = e.X Else If e.X >= Me.Width - 3 Then Me.Cursor = Cursors.VSplit Else Me.Cursor = Me.Cursor
+                If _mouseDown Then Me.Width = e.X Else If e.X >= Me.Width - 3 Then Me.Cursor = Cursors.VSplit Else Me.Cursor = Cursors.Default
                 If _mouseDown Then Me.Height = e.Y Else If e.Y >= Me.Height - 3 Then Me.Cursor = Cursors.HSplit Else Me.Cursor = Me.Cursor
                 ' Resize mode never falls through to dragging the form.
                 Exit Sub
@@ -397,7 +397,7 @@ Public Class CreatePic16
     Private Sub CreatePictureBox1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CreatePictureBox1.MouseMove
         Try
             If PictureFrameSizer.ChangeFrameSize.Checked = True Then
-                If _mouseDown Then Me.Width = e.X Else If e.X >= Me.Width - 3 Then Me.Cursor = Cursors.VSplit Else Me.Cursor = Me.Cursor
+                If _mouseDown Then Me.Width = e.X Else If e.X >= Me.Width - 3 Then Me.Cursor = Cursors.VSplit Else Me.Cursor = Cursors.Default
                 If _mouseDown Then Me.Height = e.Y Else If e.Y >= Me.Height - 3 Then Me.Cursor = Cursors.HSplit Else Me.Cursor = Me.Cursor
                 Exit Sub
             End If

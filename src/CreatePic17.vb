@@ -51,7 +51,7 @@ Public Class CreatePic17
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown Then
@@ -132,7 +132,7 @@ Public Class CreatePic17
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown Then

@@ -140,7 +140,7 @@ Public Class CreatePic2
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = System.Windows.Forms.Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = System.Windows.Forms.Cursors.Default
                     End If
                 End If
                 ' Runs after the width check, so near the bottom-right corner the height cursor

@@ -73,7 +73,7 @@ Public Class CreatePic3
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = System.Windows.Forms.Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = System.Windows.Forms.Cursors.Default
                     End If
                 End If
                 If _mouseDown Then

@@ -96,7 +96,7 @@ Public Class CreatePic4
                     ' The last 3 pixels at the right edge act as a resize hot zone.
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
                 If _mouseDown Then
@@ -531,7 +531,7 @@ Public Class CreatePic4
                 ElseIf e.X >= Me.Width - 3 Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
                 If _mouseDown Then

@@ -17,7 +17,7 @@ Partial Public Class CreatePic5
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
 

@@ -352,7 +352,7 @@ Partial Public Class CreatePic5
                     ' VSplit.
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
 

@@ -74,7 +74,7 @@ Public Class CreatePic6
                 ElseIf (e.X >= Me.Width - 3) Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
                 If _mouseDown Then
@@ -382,7 +382,7 @@ Public Class CreatePic6
                 ElseIf (e.X >= Me.Width - 3) Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
 
                 If _mouseDown Then

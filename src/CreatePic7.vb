@@ -85,7 +85,7 @@ Public Class CreatePic7
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown = True Then
@@ -387,7 +387,7 @@ Public Class CreatePic7
                     If e.X >= Me.Width - 3 Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 If _mouseDown = True Then

@@ -76,7 +76,7 @@ Partial Public Class CreatePic9
                     If e.X >= (Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 ' Vertical Resize
@@ -389,7 +389,7 @@ Partial Public Class CreatePic9
                     If e.X >= (Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
                 End If
                 ' Vertical Resize

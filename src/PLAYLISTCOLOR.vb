@@ -73,7 +73,7 @@ Public Class PLAYLISTCOLOR
                 ElseIf e.X >= Me.Width - 3 Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
                 If _mouseDown Then
                     Me.Height = e.Y
@@ -157,7 +157,7 @@ Public Class PLAYLISTCOLOR
                 ElseIf e.X >= Me.Width - 3 Then
                     Me.Cursor = Cursors.VSplit
                 Else
-                    Me.Cursor = Me.Cursor
+                    Me.Cursor = Cursors.Default
                 End If
                 If _mouseDown Then
                     Me.Height = e.Y
