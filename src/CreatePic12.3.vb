@@ -391,7 +391,7 @@ Partial Public Class CreatePic12
                 Dim path As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myfile As String = path(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = myfile
+                CreatePictureBox1.Load(myfile)
                 Dim OurSize As New Size(320, 240)
                 ' Redraws the image as a 320x240 copy whatever its aspect ratio, so a 1000x500
                 ' picture is stretched vertically.
@@ -428,7 +428,7 @@ Partial Public Class CreatePic12
                 Dim path As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myfile As String = path(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = myfile
+                CreatePictureBox1.Load(myfile)
                 Dim OurSize As New Size(320, 240)
                 Dim cloneImage As New Bitmap(CreatePictureBox1.Image, OurSize)
                 cloneImage.SetResolution(320, 240)

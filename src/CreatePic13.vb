@@ -559,7 +559,7 @@ Public Class CreatePic13
                 ' before the Bitmap constructor reads it. A file that is not an image ends in the
                 ' Catch.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = FileNames
+                CreatePictureBox1.Load(FileNames)
 
                 Dim size1 As New Size(320, 240)
                 Dim bmp4 As New Bitmap(CreatePictureBox1.Image, size1)
@@ -671,7 +671,7 @@ Public Class CreatePic13
                 Dim files As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim FileNames As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = FileNames
+                CreatePictureBox1.Load(FileNames)
 
                 Dim size1 As New Size(320, 240)
                 Dim bmp4 As New Bitmap(CreatePictureBox1.Image, size1)

@@ -468,7 +468,7 @@ Partial Public Class CreatePic14
                 Dim s() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim z As String = s(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = z
+                CreatePictureBox1.Load(z)
                 ' A 320×240 copy replaces the loaded image. SetResolution changes only the DPI
                 ' stored with the bitmap, not its pixel size. If no image is loaded at this point,
                 ' or the file is not an image, the Bitmap constructor throws and the drop is
@@ -556,7 +556,7 @@ Partial Public Class CreatePic14
                 Dim s() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim z As String = s(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = z
+                CreatePictureBox1.Load(z)
                 Dim d As New Size(320, 240)
                 Dim abmp As New Bitmap(CreatePictureBox1.Image, d)
                 abmp.SetResolution(320, 240)

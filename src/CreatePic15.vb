@@ -552,7 +552,7 @@ Public Class CreatePic15
                 ' Only the first dropped file is used.
                 Dim myimage As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = myimage
+                CreatePictureBox1.Load(myimage)
 
                 ' The image is copied at 320 x 240; StretchImage then scales that copy to the box.
                 Dim s As New Size(320, 240)
@@ -647,7 +647,7 @@ Public Class CreatePic15
                 Dim files() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim myimage As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = myimage
+                CreatePictureBox1.Load(myimage)
 
                 Dim s As New Size(320, 240)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, s)

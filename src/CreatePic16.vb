@@ -476,7 +476,7 @@ Public Class CreatePic16
                 ' Only the first dropped file is used.
                 MyF = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyF
+                CreatePictureBox1.Load(MyF)
                 ' The image is copied into a 320x240 bitmap. SetResolution then sets DPI metadata
                 ' of 320 by 240 and leaves the pixel size as it is. A load failure is dropped by
                 ' the Catch.
@@ -580,7 +580,7 @@ Public Class CreatePic16
                 Dim MyF As String
                 MyF = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyF
+                CreatePictureBox1.Load(MyF)
                 Dim ImageS As System.Drawing.Size = New Size(320, 240)
                 Dim Decoded As New Bitmap(CreatePictureBox1.Image, ImageS)
                 Decoded.SetResolution(320.0, 240.0)

@@ -167,7 +167,7 @@ Public Class CreatePic17
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim MyFile1 As String = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyFile1
+                CreatePictureBox1.Load(MyFile1)
                 ' A file that is not an image throws here or in the lines above, and the catch
                 ' leaves the picture as it was.
                 Dim ImgSize As New Size(320, 240)

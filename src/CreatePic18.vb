@@ -617,7 +617,7 @@ Public Class CreatePic18
                 ' Only the first dropped file is used, even when several are dropped.
                 Dim strFram As String = FileName(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = strFram
+                CreatePictureBox1.Load(strFram)
 
                 Dim img As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 ' SetResolution sets DPI metadata only. The pixel size stays 320 x 240 from the

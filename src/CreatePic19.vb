@@ -318,7 +318,7 @@ Public Class CreatePic19
                 ' Only the first dropped file is used; any others are ignored.
                 MyFile = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyFile
+                CreatePictureBox1.Load(MyFile)
                 'CREATE IMAGE
                 Dim Size1 As Size = New Size(320, 240)
                 ' Rescales whatever image the PictureBox holds after loading to 320x240 pixels.

@@ -234,7 +234,7 @@ Public Class CreatePic2
                 ' Only the first dropped file is used.
                 Dim Name As String = paths(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = Name
+                Me.CreatePictureBox1.Load(Name)
                 Dim newSize As New Size(320, 240)
                 ' Whatever file is dropped, the picture is redrawn as a 320x240 bitmap.
                 ' SetResolution only changes the DPI metadata, not the pixel size. A file that is
@@ -279,7 +279,7 @@ Public Class CreatePic2
                 ' 320x240.
                 Dim Name As String = paths(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = Name
+                Me.CreatePictureBox1.Load(Name)
                 Dim newSize As New Size(320, 240)
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)

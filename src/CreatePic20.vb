@@ -357,7 +357,7 @@ Public Class CreatePic20
                 Dim txtFiletoRead As String = filePath(0)
 
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = txtFiletoRead
+                CreatePictureBox1.Load(txtFiletoRead)
                 ' The bitmap is scaled to 320x240 whatever the source aspect ratio.
                 Dim objBitmap As New Bitmap(Me.CreatePictureBox1.Image, New Size(320, 240))
                 ' SetResolution changes only the dots-per-inch metadata; the pixel size stays

@@ -859,7 +859,7 @@ Public Class CreatePic21
                 ' Only the first file is used. An empty list throws, and the Catch ignores it.
                 FirstFile = FileList(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = FirstFile
+                CreatePictureBox1.Load(FirstFile)
                 Dim userImage As Bitmap
                 ' Stretches to 320 x 240 whatever the source's aspect ratio; StretchImage on the
                 ' box then scales it again to the frame size.

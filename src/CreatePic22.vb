@@ -375,7 +375,7 @@ Public Class CreatePic22
                 ' Only the first dropped file is used. Any others are ignored.
                 Dim DragDrop As String = files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = DragDrop
+                CreatePictureBox1.Load(DragDrop)
                 ' Every image is forced to 320 by 240 whatever its shape. A 640x480 photo is
                 ' halved; a 1920x1080 one is also squashed vertically.
                 Dim imageSize As New Size(320, 240)

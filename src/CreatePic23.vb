@@ -334,7 +334,7 @@ Public Class CreatePic23
                 ' picture.
                 Dim oneFilePath As String = pathArray(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = oneFilePath
+                Me.CreatePictureBox1.Load(oneFilePath)
                 ' The picture is rebuilt at a fixed 320 x 240 pixels whatever the source
                 ' dimensions.
                 Dim newsize As New Size(320, 240)

@@ -286,7 +286,7 @@ Public Class CreatePic24
                 ' Only the first dropped file is used; any further files are ignored.
                 Dim path As String = paths(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = path
+                CreatePictureBox1.Load(path)
 
                 Dim bm As System.Drawing.Bitmap
                 Dim sz As Size

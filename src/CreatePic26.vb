@@ -357,7 +357,7 @@ Public Class CreatePic26
                 Dim lol2 As String = dropped
 
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = lol2
+                Me.CreatePictureBox1.Load(lol2)
                 Dim SizeA As New Size(320, 240)
                 Dim bm As New Bitmap(CreatePictureBox1.Image, SizeA)
                 ' Changes only the DPI metadata (320 horizontal, 240 vertical); the bitmap stays

@@ -145,7 +145,7 @@ Public Class CreatePic3
                 ' Only the first dropped file is used, redrawn as a 320x240 bitmap.
                 Dim Name As String = paths(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = Name
+                Me.CreatePictureBox1.Load(Name)
                 Dim newSize As New Size(320, 240)
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)

@@ -646,7 +646,7 @@ Public Class CreatePic4
                 s = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = s(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = str
+                CreatePictureBox1.Load(str)
                 ' Only the first dropped file is used, and the current Image is scaled to 320x240.
                 Dim NewSize As New Size(320, 240)
                 Dim resizeit As New Bitmap(CreatePictureBox1.Image, NewSize)
@@ -690,7 +690,7 @@ Public Class CreatePic4
                 s = e.Data.GetData(DataFormats.FileDrop)
                 Dim str As String = s(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = str
+                CreatePictureBox1.Load(str)
                 Dim NewSize As New Size(320, 240)
                 Dim resizeit As New Bitmap(CreatePictureBox1.Image, NewSize)
 

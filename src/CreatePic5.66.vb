@@ -447,7 +447,7 @@ Partial Public Class CreatePic5
                 Dim FileList As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim sFileName As String = FileList(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = sFileName
+                CreatePictureBox1.Load(sFileName)
                 ' The preview is stretched to 320 x 240 pixels whatever its aspect ratio.
                 ' SetResolution only changes the stored DPI, not the pixel size. An exception in
                 ' this block reaches the outer Catch, so no path from this drop is added.

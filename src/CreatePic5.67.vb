@@ -133,7 +133,7 @@ Partial Public Class CreatePic5
                 Dim arrFilePaths() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 ' Only the first dropped file is used; the rest are ignored.
                 Dim strTempPath As String = arrFilePaths(0)
-                CreatePictureBox1.ImageLocation = strTempPath
+                CreatePictureBox1.Load(strTempPath)
                 Dim sz As New Size(320, 240)
                 ' Scales to exactly 320x240 pixels whatever the source aspect. SetResolution below
                 ' changes only the DPI metadata, not the pixel size. A file that can't be read as

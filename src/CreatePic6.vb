@@ -455,7 +455,7 @@ Public Class CreatePic6
                 Dim filedirectory As String() = CType((e.Data.GetData(DataFormats.FileDrop)), String())
                 Dim filedirectoryin1 As String = filedirectory(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = filedirectoryin1
+                CreatePictureBox1.Load(filedirectoryin1)
                 ' Stretches to 320x240 whatever the source aspect ratio.
                 Dim newImageSize As New Size(320, 240)
                 resizedImage = New Bitmap(CreatePictureBox1.Image, newImageSize)
@@ -592,7 +592,7 @@ Public Class CreatePic6
                 Dim filedirectory As String() = CType((e.Data.GetData(DataFormats.FileDrop)), String())
                 Dim filedirectoryin1 As String = filedirectory(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = filedirectoryin1
+                CreatePictureBox1.Load(filedirectoryin1)
                 Dim newImageSize As New Size(320, 240)
                 Dim resizedImage As New Bitmap(CreatePictureBox1.Image, newImageSize)
                 ' Changes only the DPI metadata (320 horizontal, 240 vertical). The pixel size

@@ -457,10 +457,10 @@ Public Class CreatePic7
                 'sets the location of selected picture 
                 Dim ofiles() As String = e.Data.GetData(DataFormats.FileDrop),
                     fileread As String = ofiles(0)
-                ' Only the first dropped file is used. Setting ImageLocation loads it into Image,
-                ' which the next lines read.
+                ' Only the first dropped file is used. Load reads it into Image, which the next
+                ' lines read.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fileread
+                CreatePictureBox1.Load(fileread)
                 Dim Resizezer As New Size(320, 240) 'Sets image size
                 ' Scales a copy to 320x240 pixels, and SetResolution marks it 320 DPI horizontal
                 ' and 240 DPI vertical.
@@ -582,7 +582,7 @@ Public Class CreatePic7
                     fileread As String = ofiles(0)
                 ' Same handling as a drop on the picture box, for drops on the form itself.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fileread
+                CreatePictureBox1.Load(fileread)
                 Dim Resizezer As New Size(320, 240) 'Sets image size
                 Dim charge As New Bitmap(CreatePictureBox1.Image, Resizezer)
                 charge.SetResolution(320, 240) ' Sets image Resolution.

@@ -593,7 +593,7 @@ Public Class CreatePic8
                 Dim ImageLocation As String
                 ImageLocation = astra(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = ImageLocation
+                CreatePictureBox1.Load(ImageLocation)
                 Dim resizebit As New Size(320, 240)
                 Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
                 img.SetResolution(320, 240)
@@ -763,7 +763,7 @@ Public Class CreatePic8
                 Dim ImageLocation As String
                 ImageLocation = astra(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = ImageLocation
+                CreatePictureBox1.Load(ImageLocation)
                 Dim resizebit As New Size(320, 240)
                 Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
                 img.SetResolution(320, 240)

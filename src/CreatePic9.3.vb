@@ -480,7 +480,7 @@ Partial Public Class CreatePic9
                 strParam = MyFiles(0)
 
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = strParam
+                CreatePictureBox1.Load(strParam)
                 Dim intImgWidth As Integer = 320
                 Dim intImgHeight As Integer = 240
 

@@ -82,7 +82,7 @@ Partial Public Class CreatePic9
                 Dim dc As String = fls(0)
 
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = dc
+                CreatePictureBox1.Load(dc)
 
 
                 Dim tam As New Size(320, 240)

@@ -241,7 +241,7 @@ Public Class PLAYLISTCOLOR
                 ' below, the exception is swallowed, and the previous picture stays.
                 Dim File As String = FileList(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = File
+                CreatePictureBox1.Load(File)
                 Dim sz As New Size(320, 240) ' size you prefer
                 Dim oldbmp As New Bitmap(CreatePictureBox1.Image, sz)
                 ' SetResolution sets DPI metadata, 320 horizontal and 240 vertical. The pixel size
@@ -294,7 +294,7 @@ Public Class PLAYLISTCOLOR
                 Dim FileList As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim File As String = FileList(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = File
+                CreatePictureBox1.Load(File)
                 Dim sz As New Size(320, 240) ' size you prefer
                 Dim oldbmp As New Bitmap(CreatePictureBox1.Image, sz)
                 oldbmp.SetResolution(320, 240) ' resolution you prefer
