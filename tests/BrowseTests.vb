@@ -219,6 +219,34 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
+    Public Sub J66_PicturesChosenAfterACancelAreAllAddedAndTheCategoriesReplaceThem()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
+                   Dim menu = Global.PELNELIA.My.MyProject.Forms.CreatePic12
+                   Dim list = Global.PELNELIA.My.MyProject.Forms.CPlayer.BackGPictureListbox
+                   f.Show()
+                   Ui.Raise(menu.Pics, "Click")                     ' its file dialog closed: Cancel
+                   Assert.True(f.MyPicturesDisplay.Visible)
+                   Dim a = CPlayerStart.MakePng("menu-pics/a.png"), b = CPlayerStart.MakePng("menu-pics/b.png")
+                   Dim count = list.Items.Count
+                   ' Two names are typed only into a dialog that takes several (one that takes a
+                   ' single file would hold them up as one missing file).
+                   Dim picker As New Timer With {.Interval = 100, .Enabled = True}
+                   AddHandler picker.Tick, Sub()
+                                               If Not Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Modal) Then Return
+                                               picker.Stop()
+                                               If menu.OpenFileDialog2.Multiselect Then Ui.Files.Enqueue("""" & a & """ """ & b & """")
+                                           End Sub
+                   Ui.Raise(menu.Pics, "Click")
+                   picker.Dispose()
+                   Assert.Equal(count + 2, list.Items.Count)
+                   Ui.Raise(menu.CategorySelector, "Click")
+                   Assert.True(f.CategorySelection.Visible)
+                   Assert.False(f.MyPicturesDisplay.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J67_ATypedTextIsReadAloudAndCleared()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5

@@ -124,6 +124,44 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
+    Public Sub J52_APictureDroppedOnAPopOutFrameIsShownScaled()
+        Ui.Run(Sub()
+                   Start()
+                   Dim frame = Global.PELNELIA.My.MyProject.Forms.CreatePic11
+                   frame.Show()
+                   frame.CreatePictureBox1.Image = New Bitmap(8, 8)      ' the picture it held before
+                   Dim red = Ui.MakeFile("frame11/red.png")
+                   Using b As New Bitmap(40, 30), g = Graphics.FromImage(b)
+                       g.Clear(Color.Red)
+                       b.Save(red, System.Drawing.Imaging.ImageFormat.Png)
+                   End Using
+                   Ui.Raise(frame.CreatePictureBox1, "DragDrop", CPlayerStart.Drop(red))
+                   Dim shown = CType(frame.CreatePictureBox1.Image, Bitmap)
+                   Assert.Equal(New Size(320, 240), shown.Size)
+                   Assert.Equal(Color.Red.ToArgb(), shown.GetPixel(160, 120).ToArgb())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J52_ACancelledMusicCueLeavesThePlaylistSelection()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   Dim list = f.CPlayer.CreateListBox3
+                   list.Items.Clear()
+                   list.Items.AddRange({"one.mp3", "two.mp3", "three.mp3"})
+                   list.SelectedIndex = 0
+                   f.CPlayer.SelQty3.Text = "3"
+                   s.MusicCue.Checked = True
+                   Ui.Answer = DialogResult.Yes               ' Yes to the cue; its text box closes without OK
+                   Ui.Raise(f.CreatePic11.Panel1, "MouseDoubleClick", Press)
+                   Ui.Answer = DialogResult.OK
+                   s.MusicCue.Checked = False
+                   Assert.Equal(0, list.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J53_ColourStyleAndBorderGoToTheNumberedFramesPanels()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
