@@ -395,6 +395,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls2.Height <> 38 Then
                 songsearcherup2.Visible = False
+                Timer82.Enabled = False
                 Timer90.Enabled = True
                 songsearch2.Visible = True
             End If
@@ -412,6 +413,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls3.Height <> 38 Then
                 songsearcherup3.Visible = False
+                Timer83.Enabled = False
                 Timer91.Enabled = True
                 songsearch3.Visible = True
             End If
@@ -428,6 +430,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls4.Height <> 38 Then
                 songsearcherup4.Visible = False
+                Timer84.Enabled = False
                 Timer92.Enabled = True
                 songsearch4.Visible = True
             End If
@@ -444,6 +447,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls5.Height <> 38 Then
                 songsearcherup5.Visible = False
+                Timer85.Enabled = False
                 Timer93.Enabled = True
                 songsearch5.Visible = True
             End If
@@ -460,6 +464,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls6.Height <> 38 Then
                 songsearcherup6.Visible = False
+                Timer86.Enabled = False
                 Timer94.Enabled = True
                 songsearch6.Visible = True
             End If
@@ -476,6 +481,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls7.Height <> 38 Then
                 songsearcherup7.Visible = False
+                Timer87.Enabled = False
                 Timer95.Enabled = True
                 songsearch7.Visible = True
             End If
@@ -492,6 +498,7 @@ Partial Public Class CPlayer
         Try
             If playergrpcontrls8.Height <> 38 Then
                 songsearcherup8.Visible = False
+                Timer88.Enabled = False
                 Timer96.Enabled = True
                 songsearch8.Visible = True
             End If
