@@ -240,9 +240,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When findandplayselection.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If findandplayselection.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
     End Sub
 
@@ -261,9 +260,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When webpageplayerselect.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If webpageplayerselect.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
     End Sub
 
@@ -273,9 +271,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When VolumeLowerInput.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If VolumeLowerInput.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
     End Sub
 
@@ -285,9 +282,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When PlayerStartInput.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If PlayerStartInput.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
 
     End Sub
@@ -298,9 +294,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When PlayerStopInput.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If PlayerStopInput.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
     End Sub
 
@@ -310,9 +305,8 @@ Partial Public Class CPlayer
                 MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
 
             End If
-        Catch When PlayerOption.Text.Trim() <> ""
-            MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         Catch
+            If PlayerOption.Text.Trim() <> "" Then MsgBox("Enter a player number from: 0 - 8" & vbCr & "Entre un número de Reproductor desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         End Try
     End Sub
 
