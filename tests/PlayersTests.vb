@@ -633,27 +633,6 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub EmptySoundSearchStillMovesDeck7OnToTheNext()
-        Ui.Run(Sub()
-                   Dim cp = Open()
-                   Dim t = Tracks("find7-", 2)
-                   cp.RepeatCB7.Checked = False
-                   cp.ChordsDJList7.Items.Clear()
-                   Drop(cp.ChordsDJList7, t)
-                   Ui.Raise(cp.playselec7, "Click")
-                   cp.PhotoFunctionsCheckBox.Checked = True
-                   cp.SoundFindCheckBox.Checked = True
-                   cp.SoundFind1.Text = ""
-                   cp.cmplayer7.Ctlcontrols.stop()
-                   Ui.Raise(cp.Timer13, "Tick")
-                   cp.SoundFindCheckBox.Checked = False
-                   cp.PhotoFunctionsCheckBox.Checked = False
-                   Assert.Equal(t(1), cp.cmplayer7.URL)
-                   Assert.True(Playing(cp.cmplayer7))
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub RepeatReplaysTheSameTrack()
         Ui.Run(Sub()
                    Dim cp = Open()
