@@ -143,15 +143,8 @@ Partial Public Class CPlayer
         End Try
     End Sub
     Private Shared Function EscapeSendKeys(ByVal text As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In text
-            If "+^%~(){}[]".IndexOf(c) >= 0 Then
-                sb.Append("{"c).Append(c).Append("}"c)
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
+        ' Each of + ^ % ~ ( ) { } [ ] is wrapped in braces, which SendKeys types as the character.
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[+^%~(){}\[\]]", "{$0}")
     End Function
     Public Sub PictureBox1_Click_12(ByVal sender As Object, ByVal e As System.EventArgs) Handles SongReprogramBtn.Click
 
