@@ -28,10 +28,10 @@ Partial Public Class CreatePic12
             ' A new Random is created on each tick and seeded from a Guid.
             Dim rnd As New Random(Guid.NewGuid().GetHashCode())
             Dim num As Integer
-            ' Random.Next excludes its upper bound, so Next(1, 30) gives num a value from 1
-            ' through 29, each equally likely. A branch is reached only if its number is below the
+            ' Random.Next excludes its upper bound, so Next(1, 31) gives num a value from 1
+            ' through 30, each equally likely. A branch is reached only if its number is below the
             ' upper bound passed here.
-            num = rnd.Next(1, 30)
+            num = rnd.Next(1, 31)
 
             ' The branches differ only in their file numbers. Branch 1 reads covers 1 and 2 and
             ' message 1. In general, branch n reads covers 2n-1 and 2n and message n.
@@ -101,26 +101,27 @@ Partial Public Class CreatePic12
                             ' GetResponse throws a WebException for a non-success status such as
                             ' 404. So a missing message file lands in the Catch of this inner Try,
                             ' and the assignments below are skipped.
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            ' A StreamReader built without an encoding reads the body as UTF-8. It
-                            ' switches encoding if the body starts with a byte order mark.
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                ' A StreamReader built without an encoding reads the body as UTF-8. It
+                                ' switches encoding if the body starts with a byte order mark.
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            ' Option Compare Text governs this comparison, but only a body of zero
-                            ' characters equals "". A body of only spaces or line breaks is not
-                            ' empty and is shown as it is. An empty body falls back to the same
-                            ' literal the offline path uses.
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                ' Option Compare Text governs this comparison, but only a body of zero
+                                ' characters equals "". A body of only spaces or line breaks is not
+                                ' empty and is shown as it is. An empty body falls back to the same
+                                ' literal the offline path uses.
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -179,20 +180,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg2.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -249,20 +251,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg3.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -319,20 +322,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg4.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -386,20 +390,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg5.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -453,20 +458,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg6.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -520,20 +526,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg7.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -590,20 +597,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg8.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -656,20 +664,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg9.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -723,20 +732,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg10.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -790,20 +800,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg11.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -858,20 +869,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg12.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -924,20 +936,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg13.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -990,20 +1003,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg14.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1056,20 +1070,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg15.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1122,20 +1137,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg16.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1188,20 +1204,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg17.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1254,21 +1271,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg18.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1320,20 +1338,21 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg19.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1385,21 +1404,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg20.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1451,21 +1471,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg21.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1518,21 +1539,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg22.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1585,21 +1607,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg23.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1652,21 +1675,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg24.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1719,21 +1743,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg25.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1786,21 +1811,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg26.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1853,21 +1879,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg27.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1920,21 +1947,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg28.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -1988,21 +2016,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg29.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
@@ -2055,21 +2084,22 @@ Partial Public Class CreatePic12
                             Dim reader As IO.StreamReader
                             Dim strTextFromFile As String
                             Dim myHttpWebRequest1 As HttpWebRequest = CType(WebRequest.Create("https://content.example/PelneliaBrowse/BODY/Messages/NewsPelneliaFrontMsg30.txt"), HttpWebRequest)
-                            Dim myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
-                            readStream = myHttpWebResponse1.GetResponseStream
-                            reader = New IO.StreamReader(readStream)
-                            strTextFromFile = reader.ReadToEnd
+                            Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
+                                readStream = myHttpWebResponse1.GetResponseStream
+                                reader = New IO.StreamReader(readStream)
+                                strTextFromFile = reader.ReadToEnd
 
-                            If strTextFromFile.ToString = "" Then
-                                RollingText.Text = "C  L  I  C"
+                                If strTextFromFile.ToString = "" Then
+                                    RollingText.Text = "C  L  I  C"
 
-                            Else
-                                RollingText.Text = strTextFromFile.ToString
+                                Else
+                                    RollingText.Text = strTextFromFile.ToString
 
 
-                            End If
-                            myHttpWebResponse1.Close()
-                            readStream.Close()
+                                End If
+                                myHttpWebResponse1.Close()
+                                readStream.Close()
+                            End Using
                         Catch ex As Exception
 
                         End Try
