@@ -399,7 +399,7 @@ Partial Class CreatePic12
         Me.TableLayoutPanel1.Controls.Add(Me.TranspOn, 8, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.ActvtSpeech, 4, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Pics, 3, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.ToOpenPDF, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ToOpenPDF, 2, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.CategorySelector, 6, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.WinFileExlporer, 5, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Bottom
