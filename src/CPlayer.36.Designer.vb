@@ -640,8 +640,8 @@ Partial Class CPlayer
         Me.TableLayoutPanel13.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.TableLayoutPanel13.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.TableLayoutPanel13.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-        Me.TableLayoutPanel13.Controls.Add(Me.HideAllListPlyView, 0, 0)
-        Me.TableLayoutPanel13.Controls.Add(Me.ViewHideLists, 1, 0)
+        Me.TableLayoutPanel13.Controls.Add(Me.HideAllListPlyView, 1, 0)
+        Me.TableLayoutPanel13.Controls.Add(Me.ViewHideLists, 2, 0)
         Me.TableLayoutPanel13.Controls.Add(Me.ViewHidePlayers, 0, 0)
         Me.TableLayoutPanel13.Location = New System.Drawing.Point(8, 6)
         Me.TableLayoutPanel13.Name = "TableLayoutPanel13"
