@@ -130,10 +130,12 @@ Public Class ANIMALS
                         ' to the same CreateText/LinkWeek choice.
                         WebReq = DirectCast(HttpWebRequest.Create("https://links.example/news/PageLink.txt"), HttpWebRequest)
                         WebRes = DirectCast(WebReq.GetResponse(), HttpWebResponse)
-                        Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
-                        result = srea.ReadToEnd
-                        srea.Close()
-                        WebRes.Close()
+                        Using WebRes
+                            Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
+                            result = srea.ReadToEnd
+                            srea.Close()
+                            WebRes.Close()
+                        End Using
 
                         If result.ToString = "" Then
                             Try
@@ -190,10 +192,12 @@ Public Class ANIMALS
                         Dim result As String
                         WebReq = DirectCast(HttpWebRequest.Create("https://links.example/news/PageLink2.txt"), HttpWebRequest)
                         WebRes = DirectCast(WebReq.GetResponse(), HttpWebResponse)
-                        Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
-                        result = srea.ReadToEnd
-                        srea.Close()
-                        WebRes.Close()
+                        Using WebRes
+                            Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
+                            result = srea.ReadToEnd
+                            srea.Close()
+                            WebRes.Close()
+                        End Using
 
                         If result.ToString = "" Then
                             Try
@@ -250,8 +254,10 @@ Public Class ANIMALS
                         Dim result As String
                         WebReq = DirectCast(HttpWebRequest.Create("https://links.example/news/PageLink3.txt"), HttpWebRequest)
                         WebRes = DirectCast(WebReq.GetResponse(), HttpWebResponse)
-                        Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
-                        result = srea.ReadToEnd
+                        Using WebRes
+                            Dim srea As StreamReader = New StreamReader(WebRes.GetResponseStream())
+                            result = srea.ReadToEnd
+                        End Using
 
                         If result.ToString = "" Then
                             Try
