@@ -145,16 +145,18 @@ Public Class EDUCATION
 
                         Dim request3 As HttpWebRequest = WebRequest.Create( _
                           "https://files.example/links/NewsPageLink.txt")
+                        Dim txt3 As String
                         ' GetResponse blocks the UI thread until the server answers or the default
                         ' 100-second timeout passes. If it fails, the Catch below falls back to
                         ' the same CreateText/LinkWeek choice.
-                        Dim response3 As HttpWebResponse = request3.GetResponse()
-                        Dim sr3 As System.IO.StreamReader = _
-                             New System.IO.StreamReader(response3.GetResponseStream())
+                        Using response3 As HttpWebResponse = request3.GetResponse()
+                            Dim sr3 As System.IO.StreamReader = _
+                                 New System.IO.StreamReader(response3.GetResponseStream())
 
-                        Dim txt3 As String = sr3.ReadToEnd
-                        sr3.Close()
-                        response3.Close()
+                            txt3 = sr3.ReadToEnd
+                            sr3.Close()
+                            response3.Close()
+                        End Using
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -205,12 +207,14 @@ Public Class EDUCATION
                     Try
                         Dim request3 As HttpWebRequest = WebRequest.Create( _
                           "https://files.example/links/NewsPageLink2.txt")
-                        Dim response3 As HttpWebResponse = request3.GetResponse()
-                        Dim sr3 As System.IO.StreamReader = _
-                             New System.IO.StreamReader(response3.GetResponseStream())
-                        Dim txt3 As String = sr3.ReadToEnd
-                        sr3.Close()
-                        response3.Close()
+                        Dim txt3 As String
+                        Using response3 As HttpWebResponse = request3.GetResponse()
+                            Dim sr3 As System.IO.StreamReader = _
+                                 New System.IO.StreamReader(response3.GetResponseStream())
+                            txt3 = sr3.ReadToEnd
+                            sr3.Close()
+                            response3.Close()
+                        End Using
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -260,12 +264,14 @@ Public Class EDUCATION
                     Try
                         Dim request3 As HttpWebRequest = WebRequest.Create( _
                           "https://files.example/links/NewsPageLink3.txt")
-                        Dim response3 As HttpWebResponse = request3.GetResponse()
-                        Dim sr3 As System.IO.StreamReader = _
-                             New System.IO.StreamReader(response3.GetResponseStream())
-                        Dim txt3 As String = sr3.ReadToEnd
-                        sr3.Close()
-                        response3.Close()
+                        Dim txt3 As String
+                        Using response3 As HttpWebResponse = request3.GetResponse()
+                            Dim sr3 As System.IO.StreamReader = _
+                                 New System.IO.StreamReader(response3.GetResponseStream())
+                            txt3 = sr3.ReadToEnd
+                            sr3.Close()
+                            response3.Close()
+                        End Using
                         If txt3.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
