@@ -113,12 +113,13 @@ Public Class FOOD
                     Try
                         Dim url As String = "https://files.example/links/NewsPageLink.txt"
                         Dim request As HttpWebRequest = HttpWebRequest.Create(url)
-                        Dim response As HttpWebResponse = request.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
-                        t = sr.ReadToEnd
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = request.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
+                            t = sr.ReadToEnd
+                            sr.Close()
+                            response.Close()
+                        End Using
                         If t.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -168,12 +169,13 @@ Public Class FOOD
                     Try
                         Dim url As String = "https://files.example/links/NewsPageLink2.txt"
                         Dim request As HttpWebRequest = HttpWebRequest.Create(url)
-                        Dim response As HttpWebResponse = request.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
-                        t = sr.ReadToEnd
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = request.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
+                            t = sr.ReadToEnd
+                            sr.Close()
+                            response.Close()
+                        End Using
                         If t.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -223,12 +225,13 @@ Public Class FOOD
                     Try
                         Dim url As String = "https://files.example/links/NewsPageLink3.txt"
                         Dim request As HttpWebRequest = HttpWebRequest.Create(url)
-                        Dim response As HttpWebResponse = request.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
                         Dim t As String
-                        t = sr.ReadToEnd
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = request.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(response.GetResponseStream)
+                            t = sr.ReadToEnd
+                            sr.Close()
+                            response.Close()
+                        End Using
                         If t.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
