@@ -134,12 +134,13 @@ Public Class SPORTS
                 ' the Catch, which falls back to the same CreateText/LinkWeek choice.
                 Try
                     Dim myRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.example/news/PageLink.txt"), System.Net.HttpWebRequest)
-                    Dim myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
-                    Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent As String
-                    myContent = sr.ReadToEnd
-                    sr.Close()
-                    myResponce.Close()
+                    Using myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
+                        Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
+                        myContent = sr.ReadToEnd
+                        sr.Close()
+                        myResponce.Close()
+                    End Using
                     If myContent.ToString = "" Then
                         Try
                             If CreateText1.Text1.Text = "" Then
@@ -188,12 +189,13 @@ Public Class SPORTS
                 End If
                 Try
                     Dim myRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.example/news/PageLink2.txt"), System.Net.HttpWebRequest)
-                    Dim myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
-                    Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent2 As String
-                    myContent2 = sr.ReadToEnd
-                    sr.Close()
-                    myResponce.Close()
+                    Using myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
+                        Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
+                        myContent2 = sr.ReadToEnd
+                        sr.Close()
+                        myResponce.Close()
+                    End Using
                     If myContent2.ToString = "" Then
                         Try
                             If CreateText2.Text1.Text = "" Then
@@ -241,12 +243,13 @@ Public Class SPORTS
                 End If
                 Try
                     Dim myRequest As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.example/news/PageLink3.txt"), System.Net.HttpWebRequest)
-                    Dim myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
-                    Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
                     Dim myContent3 As String
-                    myContent3 = sr.ReadToEnd
-                    sr.Close()
-                    myResponce.Close()
+                    Using myResponce As System.Net.HttpWebResponse = CType(myRequest.GetResponse(), System.Net.HttpWebResponse)
+                        Dim sr As IO.StreamReader = New IO.StreamReader(myResponce.GetResponseStream)
+                        myContent3 = sr.ReadToEnd
+                        sr.Close()
+                        myResponce.Close()
+                    End Using
                     If myContent3.ToString = "" Then
                         Try
                             If CreateText3.Text1.Text = "" Then
