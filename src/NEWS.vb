@@ -161,8 +161,10 @@ Public Class NEWS
                         ' times out.
                         objrequest = DirectCast(WebRequest.Create("https://downloads.example/feeds/NewsPageLink.txt"), HttpWebRequest)
                         objresponse = DirectCast(objrequest.GetResponse, HttpWebResponse)
-                        objstreamreader = New StreamReader(objresponse.GetResponseStream)
-                        result = objstreamreader.ReadToEnd()
+                        Using objresponse
+                            objstreamreader = New StreamReader(objresponse.GetResponseStream)
+                            result = objstreamreader.ReadToEnd()
+                        End Using
                         ' Both branches open the same CreateText1 link, so the downloaded text
                         ' does not change which page opens.
                         If result.ToString = "" Then
@@ -216,8 +218,10 @@ Public Class NEWS
                         Dim result2 As String
                         objrequest = DirectCast(WebRequest.Create("https://downloads.example/feeds/NewsPageLink2.txt"), HttpWebRequest)
                         objresponse = DirectCast(objrequest.GetResponse, HttpWebResponse)
-                        objstreamreader = New StreamReader(objresponse.GetResponseStream)
-                        result2 = objstreamreader.ReadToEnd()
+                        Using objresponse
+                            objstreamreader = New StreamReader(objresponse.GetResponseStream)
+                            result2 = objstreamreader.ReadToEnd()
+                        End Using
                         If result2.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -267,8 +271,10 @@ Public Class NEWS
                         Dim result3 As String
                         objrequest = DirectCast(WebRequest.Create("https://downloads.example/feeds/NewsPageLink3.txt"), HttpWebRequest)
                         objresponse = DirectCast(objrequest.GetResponse, HttpWebResponse)
-                        objstreamreader = New StreamReader(objresponse.GetResponseStream)
-                        result3 = objstreamreader.ReadToEnd()
+                        Using objresponse
+                            objstreamreader = New StreamReader(objresponse.GetResponseStream)
+                            result3 = objstreamreader.ReadToEnd()
+                        End Using
                         If result3.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
