@@ -153,9 +153,11 @@ Public Class SocialMedias
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() = True Then
                     Try
                         Dim HTTP_Request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.portal.example/NewsPageLink.txt"), System.Net.HttpWebRequest)
-                        Dim HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
-                        Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
-                        Dim res As String = streamReader.ReadToEnd()
+                        Dim res As String
+                        Using HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
+                            Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
+                            res = streamReader.ReadToEnd()
+                        End Using
                         If res.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -212,9 +214,11 @@ Public Class SocialMedias
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() = True Then
                     Try
                         Dim HTTP_Request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.portal.example/NewsPageLink2.txt"), System.Net.HttpWebRequest)
-                        Dim HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
-                        Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
-                        Dim res As String = streamReader.ReadToEnd()
+                        Dim res As String
+                        Using HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
+                            Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
+                            res = streamReader.ReadToEnd()
+                        End Using
                         If res.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -271,9 +275,11 @@ Public Class SocialMedias
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() = True Then
                     Try
                         Dim HTTP_Request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create("https://files.portal.example/NewsPageLink3.txt"), System.Net.HttpWebRequest)
-                        Dim HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
-                        Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
-                        Dim res As String = streamReader.ReadToEnd()
+                        Dim res As String
+                        Using HTTP_Response As System.Net.HttpWebResponse = CType(HTTP_Request.GetResponse, System.Net.HttpWebResponse)
+                            Dim streamReader As StreamReader = New StreamReader(HTTP_Response.GetResponseStream())
+                            res = streamReader.ReadToEnd()
+                        End Using
 
                         If res.ToString = "" Then
                             Try
