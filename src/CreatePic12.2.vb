@@ -181,10 +181,11 @@ Partial Public Class CreatePic12
 
 
                         Dim wr As HttpWebRequest = CType(WebRequest.Create("https://media.example/front/message.txt"), HttpWebRequest)
-                        Dim wres As HttpWebResponse = CType(wr.GetResponse, HttpWebResponse)
-                        Dim mStream As New StreamReader(wres.GetResponseStream)
                         Dim line As String
-                        line = mStream.ReadToEnd
+                        Using wres As HttpWebResponse = CType(wr.GetResponse, HttpWebResponse)
+                            Dim mStream As New StreamReader(wres.GetResponseStream)
+                            line = mStream.ReadToEnd
+                        End Using
 
                         ' An empty message falls back to the same text used when offline.
                         If line.ToString = "" Then
