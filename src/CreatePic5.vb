@@ -55,12 +55,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/MIX/MIX.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     ' This test is true only when the file has no characters at all. Lowercasing
                     ' cannot make a non-empty string empty, and Option Compare Text only changes
                     ' how case is weighed. A file holding only spaces or a line break is not empty
@@ -101,12 +103,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/NewsPelnelia/CatNews.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton2.Text = ""
                     Else
@@ -133,12 +137,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL1/CATL1.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton3.Text = ""
                     Else
@@ -163,12 +169,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL2/CATL2.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton4.Text = ""
                     Else
@@ -189,12 +197,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL3/CATL3.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton5.Text = ""
                     Else
@@ -215,12 +225,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL4/CATL4.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton6.Text = ""
                     Else
@@ -243,12 +255,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL5/CATL5.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton7.Text = ""
                     Else
@@ -269,12 +283,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL6/CATL6.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton8.Text = ""
                     Else
@@ -297,12 +313,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL7/CATL7.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton9.Text = ""
                     Else
@@ -323,12 +341,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL8/CATL8.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton10.Text = ""
                     Else
@@ -349,12 +369,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL9/CATL9.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton11.Text = ""
                     Else
@@ -378,12 +400,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL10/CATL10.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton12.Text = ""
                     Else
@@ -404,12 +428,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL11/CATL11.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton13.Text = ""
                     Else
@@ -430,12 +456,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL12/CATL12.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton14.Text = ""
                     Else
@@ -456,12 +484,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL13/CATL13.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton15.Text = ""
                     Else
@@ -482,12 +512,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL14/CATL14.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton16.Text = ""
                     Else
@@ -508,12 +540,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL15/CATL15.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton17.Text = ""
                     Else
@@ -534,12 +568,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL16/CATL16.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton18.Text = ""
                     Else
@@ -560,12 +596,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL17/CATL17.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton19.Text = ""
                     Else
@@ -586,12 +624,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL18/CATL18.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton20.Text = ""
                     Else
@@ -614,12 +654,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT1/CAT1.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton21.Text = ""
                     Else
@@ -640,12 +682,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT2/CAT2.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton22.Text = ""
                     Else
@@ -666,12 +710,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT3/CAT3.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton23.Text = ""
                     Else
@@ -692,12 +738,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT4/CAT4.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton24.Text = ""
                     Else
@@ -718,12 +766,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT5/CAT5.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton25.Text = ""
                     Else
@@ -744,12 +794,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT6/CAT6.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton26.Text = ""
                     Else
@@ -770,12 +822,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT7/CAT7.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton27.Text = ""
                     Else
@@ -796,12 +850,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT8/CAT8.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton28.Text = ""
                     Else
@@ -822,12 +878,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT9/CAT9.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton29.Text = ""
                     Else
@@ -848,12 +906,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT10/CAT10.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton30.Text = ""
                     Else
@@ -877,12 +937,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB1/CATB1.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton31.Text = ""
                     Else
@@ -903,12 +965,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB2/CATB2.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton32.Text = ""
                     Else
@@ -929,12 +993,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton33.Text = ""
                     Else
@@ -955,12 +1021,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB4/CATB4.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton34.Text = ""
                     Else
@@ -981,12 +1049,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB5/CATB5.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton35.Text = ""
                     Else
@@ -1007,12 +1077,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB6/CATB6.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton36.Text = ""
                     Else
@@ -1033,12 +1105,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB7/CATB7.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton37.Text = ""
                     Else
@@ -1059,12 +1133,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB8/CATB8.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton38.Text = ""
                     Else
@@ -1085,12 +1161,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB9/CATB9.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton39.Text = ""
                     Else
@@ -1111,12 +1189,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB10/CATB10.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton40.Text = ""
                     Else
@@ -1137,12 +1217,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB11/CATB11.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton41.Text = ""
                     Else
@@ -1166,12 +1248,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB12/CATB12.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton42.Text = ""
                     Else
@@ -1192,12 +1276,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton43.Text = ""
                     Else
@@ -1218,12 +1304,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB14/CATB14.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton44.Text = ""
                     Else
@@ -1244,12 +1332,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB15/CATB15.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton45.Text = ""
                     Else
@@ -1270,12 +1360,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB16/CATB16.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton46.Text = ""
                     Else
@@ -1296,12 +1388,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB17/CATB17.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton47.Text = ""
                     Else
@@ -1322,12 +1416,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB18/CATB18.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton48.Text = ""
                     Else
@@ -1348,12 +1444,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB19/CATB19.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton49.Text = ""
                     Else
@@ -1374,12 +1472,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB20/CATB20.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton50.Text = ""
                     Else
@@ -1400,12 +1500,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB21/CATB21.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton51.Text = ""
                     Else
@@ -1426,12 +1528,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB22/CATB22.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton52.Text = ""
                     Else
@@ -1452,12 +1556,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB23/CATB23.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton53.Text = ""
                     Else
@@ -1478,12 +1584,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB24/CATB24.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton54.Text = ""
                     Else
@@ -1504,12 +1612,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB25/CATB25.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton55.Text = ""
                     Else
@@ -1530,12 +1640,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB26/CATB26.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton56.Text = ""
                     Else
@@ -1556,12 +1668,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB27/CATB27.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton57.Text = ""
                     Else
@@ -1582,12 +1696,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton58.Text = ""
                     Else
@@ -1608,12 +1724,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB29/CATB29.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton59.Text = ""
                     Else
@@ -1636,12 +1754,14 @@ Partial Public Class CreatePic5
                     MyWebRequest = HttpWebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB30/CATB30.txt")
                     'Create Response
                     MyWebResponse = MyWebRequest.GetResponse()
-                    'Get Stream
-                    MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
-                    'Read Stream
-                    Result = MyStreamReader.ReadToEnd()
-                    MyStreamReader.Close()
-                    MyWebResponse.Close()
+                    Using MyWebResponse
+                        'Get Stream
+                        MyStreamReader = New StreamReader(MyWebResponse.GetResponseStream())
+                        'Read Stream
+                        Result = MyStreamReader.ReadToEnd()
+                        MyStreamReader.Close()
+                        MyWebResponse.Close()
+                    End Using
                     If Result.ToLower = "" Then
                         Me.RadioButton60.Text = ""
                         ' Exit Try leaves only this inner Try and continues after its End Try,
