@@ -63,16 +63,19 @@ Partial Public Class CreatePic5
                     ' such as 404, for a name or connection failure, and for a timeout (Timeout is
                     ' 100 seconds unless set). All of these land in the Catch below.
                     Request = DirectCast(WebRequest.Create("https://files.example/NewsPelnelia/PelneliaNewsWeekLink.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    ' StreamReader with no encoding argument decodes as UTF-8 unless the body
-                    ' starts with a byte order mark. A charset in the response headers is not
-                    ' consulted.
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    ' ReadToEnd returns the whole body, so a trailing line break or any further
-                    ' lines stay in the text.
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        ' StreamReader with no encoding argument decodes as UTF-8 unless the body
+                        ' starts with a byte order mark. A charset in the response headers is not
+                        ' consulted.
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        ' ReadToEnd returns the whole body, so a trailing line break or any further
+                        ' lines stay in the text.
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     ' With Option Compare Text this is still only an emptiness test, because
                     ' ToLower cannot make a non-empty string empty. A body of only spaces or a
                     ' line break counts as non-empty and goes to the Else branch.
@@ -109,11 +112,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/MIX/MIX.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     ' An empty body and a failed request both give an empty Text. Nothing here
                     ' changes the button's visibility, so it stays with no caption.
                     If nextline.ToLower = "" Then
@@ -134,11 +140,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/NewsPelnelia/CatNews.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton2.Text = ""
                     Else
@@ -153,11 +162,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL1/CATL1.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton3.Text = ""
                     Else
@@ -171,11 +183,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL2/CATL2.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton4.Text = ""
                     Else
@@ -189,11 +204,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL3/CATL3.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton5.Text = ""
                     Else
@@ -207,11 +225,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL4/CATL4.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton6.Text = ""
                     Else
@@ -225,11 +246,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL5/CATL5.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton7.Text = ""
                     Else
@@ -243,11 +267,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL6/CATL6.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton8.Text = ""
                     Else
@@ -261,11 +288,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL7/CATL7.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton9.Text = ""
                     Else
@@ -279,11 +309,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL8/CATL8.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton10.Text = ""
                     Else
@@ -297,11 +330,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL9/CATL9.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton11.Text = ""
                     Else
@@ -315,11 +351,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL10/CATL10.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton12.Text = ""
                     Else
@@ -333,11 +372,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL11/CATL11.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton13.Text = ""
                     Else
@@ -351,11 +393,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL12/CATL12.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton14.Text = ""
                     Else
@@ -369,11 +414,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL13/CATL13.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton15.Text = ""
                     Else
@@ -387,11 +435,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL14/CATL14.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton16.Text = ""
                     Else
@@ -405,11 +456,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL15/CATL15.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton17.Text = ""
                     Else
@@ -423,11 +477,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL16/CATL16.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton18.Text = ""
                     Else
@@ -441,11 +498,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL17/CATL17.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton19.Text = ""
                     Else
@@ -459,11 +519,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL18/CATL18.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton20.Text = ""
                     Else
@@ -478,11 +541,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT1/CAT1.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton21.Text = ""
                     Else
@@ -496,11 +562,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT2/CAT2.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton22.Text = ""
                     Else
@@ -514,11 +583,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT3/CAT3.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton23.Text = ""
                     Else
@@ -532,11 +604,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT4/CAT4.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton24.Text = ""
                     Else
@@ -550,11 +625,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT5/CAT5.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton25.Text = ""
                     Else
@@ -568,11 +646,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT6/CAT6.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton26.Text = ""
                     Else
@@ -586,11 +667,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT7/CAT7.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton27.Text = ""
                     Else
@@ -604,11 +688,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT8/CAT8.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton28.Text = ""
                     Else
@@ -622,11 +709,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT9/CAT9.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton29.Text = ""
                     Else
@@ -640,11 +730,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT10/CAT10.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton30.Text = ""
                     Else
@@ -659,11 +752,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB1/CATB1.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton31.Text = ""
                     Else
@@ -677,11 +773,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB2/CATB2.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton32.Text = ""
                     Else
@@ -695,11 +794,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton33.Text = ""
                     Else
@@ -713,11 +815,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB4/CATB4.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton34.Text = ""
                     Else
@@ -731,11 +836,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB5/CATB5.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton35.Text = ""
                     Else
@@ -749,11 +857,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB6/CATB6.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton36.Text = ""
                     Else
@@ -767,11 +878,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB7/CATB7.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton37.Text = ""
                     Else
@@ -785,11 +899,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB8/CATB8.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton38.Text = ""
                     Else
@@ -803,11 +920,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB9/CATB9.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton39.Text = ""
                     Else
@@ -821,11 +941,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB10/CATB10.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton40.Text = ""
                     Else
@@ -839,11 +962,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB11/CATB11.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton41.Text = ""
                     Else
@@ -857,11 +983,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB12/CATB12.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton42.Text = ""
                     Else
@@ -875,11 +1004,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton43.Text = ""
                     Else
@@ -893,11 +1025,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB14/CATB14.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton44.Text = ""
                     Else
@@ -911,11 +1046,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB15/CATB15.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton45.Text = ""
                     Else
@@ -929,11 +1067,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB16/CATB16.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton46.Text = ""
                     Else
@@ -947,11 +1088,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB17/CATB17.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton47.Text = ""
                     Else
@@ -965,11 +1109,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB18/CATB18.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton48.Text = ""
                     Else
@@ -983,11 +1130,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB19/CATB19.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton49.Text = ""
                     Else
@@ -1001,11 +1151,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB20/CATB20.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton50.Text = ""
                     Else
@@ -1019,11 +1172,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB21/CATB21.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton51.Text = ""
                     Else
@@ -1037,11 +1193,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB22/CATB22.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton52.Text = ""
                     Else
@@ -1055,11 +1214,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB23/CATB23.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton53.Text = ""
                     Else
@@ -1073,11 +1235,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB24/CATB24.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton54.Text = ""
                     Else
@@ -1091,11 +1256,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB25/CATB25.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton55.Text = ""
                     Else
@@ -1109,11 +1277,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB26/CATB26.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton56.Text = ""
                     Else
@@ -1127,11 +1298,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB27/CATB27.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton57.Text = ""
                     Else
@@ -1145,11 +1319,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton58.Text = ""
                     Else
@@ -1163,11 +1340,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB29/CATB29.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton59.Text = ""
                     Else
@@ -1184,11 +1364,14 @@ Partial Public Class CreatePic5
                     Dim Response As System.Net.HttpWebResponse = Nothing
                     Dim Reader As StreamReader
                     Request = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB30/CATB30.txt"), HttpWebRequest)
+                    Dim nextline As String
                     Response = DirectCast(Request.GetResponse(), HttpWebResponse)
-                    Reader = New StreamReader(Response.GetResponseStream)
-                    Dim nextline As String = Reader.ReadToEnd()
-                    Reader.Close()
-                    Response.Close()
+                    Using Response
+                        Reader = New StreamReader(Response.GetResponseStream)
+                        nextline = Reader.ReadToEnd()
+                        Reader.Close()
+                        Response.Close()
+                    End Using
                     If nextline.ToLower = "" Then
                         Me.RadioButton60.Text = ""
                     Else
