@@ -43,21 +43,23 @@ Partial Public Class CreatePic5
                     ' respond until the last one has returned or timed out, and a request left at
                     ' its default Timeout can wait up to 100 seconds.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/MIX/MIX.txt"), HttpWebRequest)
+                    Dim contenidos As String
                     ' GetResponse throws a WebException for a non-success status such as a missing
                     ' file. It does the same for a timeout or a refused connection. All of these
                     ' land in the Catch and never reach the text assignment.
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    ' This StreamReader constructor decodes as UTF-8 unless the body starts with a
-                    ' byte order mark for another encoding. A charset given in the response
-                    ' headers is not consulted, so a file saved in another code page shows wrong
-                    ' characters for accented letters.
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    ' ReadToEnd returns the whole body untouched. Nothing trims it, so a trailing
-                    ' line break or spaces in the file end up in the button text. A file holding
-                    ' more than one line shows all of its lines.
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        ' This StreamReader constructor decodes as UTF-8 unless the body starts with a
+                        ' byte order mark for another encoding. A charset given in the response
+                        ' headers is not consulted, so a file saved in another code page shows wrong
+                        ' characters for accented letters.
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        ' ReadToEnd returns the whole body untouched. Nothing trims it, so a trailing
+                        ' line break or spaces in the file end up in the button text. A file holding
+                        ' more than one line shows all of its lines.
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     ' Lowercasing cannot make a non-empty string empty. Option Compare Text at the
                     ' top of the file also makes this "=" a case-insensitive comparison. Together
                     ' these mean the test is true only for a zero-length body; a body of only
@@ -88,11 +90,13 @@ Partial Public Class CreatePic5
                     ' block. Each Try is its own scope, so the names do not clash and nothing from
                     ' one download is visible to the next.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/NewsPelnelia/CatNews.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton2.Text = ""
                     Else
@@ -109,11 +113,13 @@ Partial Public Class CreatePic5
                     ' so this offset is a pattern of the current list, not something the code
                     ' computes. Moving a block to another button means changing both names in it.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL1/CATL1.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton3.Text = ""
                     Else
@@ -125,11 +131,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL2/CATL2.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton4.Text = ""
                     Else
@@ -141,11 +149,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL3/CATL3.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton5.Text = ""
                     Else
@@ -158,11 +168,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL4/CATL4.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton6.Text = ""
                     Else
@@ -174,11 +186,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL5/CATL5.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton7.Text = ""
                     Else
@@ -190,11 +204,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL6/CATL6.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton8.Text = ""
                     Else
@@ -206,11 +222,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL7/CATL7.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton9.Text = ""
                     Else
@@ -222,11 +240,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL8/CATL8.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton10.Text = ""
                     Else
@@ -238,11 +258,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL9/CATL9.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton11.Text = ""
                     Else
@@ -256,11 +278,13 @@ Partial Public Class CreatePic5
                     ' RadioButton12 reads CATL10, since 12 − 2 = 10, matching the offset of this
                     ' group.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL10/CATL10.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton12.Text = ""
                     Else
@@ -272,11 +296,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL11/CATL11.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton13.Text = ""
                     Else
@@ -288,11 +314,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL12/CATL12.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton14.Text = ""
                     Else
@@ -304,11 +332,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL13/CATL13.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton15.Text = ""
                     Else
@@ -320,11 +350,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL14/CATL14.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton16.Text = ""
                     Else
@@ -336,11 +368,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL15/CATL15.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton17.Text = ""
                     Else
@@ -352,11 +386,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL16/CATL16.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton18.Text = ""
                     Else
@@ -368,11 +404,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL17/CATL17.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton19.Text = ""
                     Else
@@ -384,11 +422,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATL18/CATL18.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton20.Text = ""
                     Else
@@ -402,11 +442,13 @@ Partial Public Class CreatePic5
                     ' The CAT group starts here with an offset of twenty: RadioButton21 reads CAT1
                     ' and RadioButton30 reads CAT10, ten files in all.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT1/CAT1.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton21.Text = ""
                     Else
@@ -418,11 +460,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT2/CAT2.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton22.Text = ""
                     Else
@@ -434,11 +478,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT3/CAT3.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton23.Text = ""
                     Else
@@ -450,11 +496,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT4/CAT4.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton24.Text = ""
                     Else
@@ -466,11 +514,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT5/CAT5.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton25.Text = ""
                     Else
@@ -482,11 +532,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT6/CAT6.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton26.Text = ""
                     Else
@@ -498,11 +550,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT7/CAT7.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton27.Text = ""
                     Else
@@ -514,11 +568,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT8/CAT8.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton28.Text = ""
                     Else
@@ -530,11 +586,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT9/CAT9.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton29.Text = ""
                     Else
@@ -548,11 +606,13 @@ Partial Public Class CreatePic5
                     ' Last block of the CAT group. The next block starts the CATB files at
                     ' RadioButton31.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CAT10/CAT10.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton30.Text = ""
                     Else
@@ -568,11 +628,13 @@ Partial Public Class CreatePic5
                     ' reads CATB30. Across the groups that gives 2 + 18 + 10 + 30 = 60 buttons,
                     ' one request each.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB1/CATB1.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton31.Text = ""
                     Else
@@ -584,11 +646,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB2/CATB2.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton32.Text = ""
                     Else
@@ -600,11 +664,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB3/CATB3.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton33.Text = ""
                     Else
@@ -617,11 +683,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB4/CATB4.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton34.Text = ""
                     Else
@@ -633,11 +701,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB5/CATB5.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton35.Text = ""
                     Else
@@ -649,11 +719,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB6/CATB6.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton36.Text = ""
                     Else
@@ -665,11 +737,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB7/CATB7.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton37.Text = ""
                     Else
@@ -681,11 +755,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB8/CATB8.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton38.Text = ""
                     Else
@@ -697,11 +773,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB9/CATB9.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton39.Text = ""
                     Else
@@ -714,11 +792,13 @@ Partial Public Class CreatePic5
                 Try
                     ' RadioButton40 reads CATB10, since 40 − 30 = 10.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB10/CATB10.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton40.Text = ""
                     Else
@@ -731,11 +811,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB11/CATB11.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton41.Text = ""
                     Else
@@ -747,11 +829,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB12/CATB12.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton42.Text = ""
                     Else
@@ -763,11 +847,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB13/CATB13.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton43.Text = ""
                     Else
@@ -779,11 +865,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB14/CATB14.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton44.Text = ""
                     Else
@@ -796,11 +884,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB15/CATB15.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton45.Text = ""
                     Else
@@ -812,11 +902,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB16/CATB16.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton46.Text = ""
                     Else
@@ -829,11 +921,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB17/CATB17.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton47.Text = ""
                     Else
@@ -845,11 +939,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB18/CATB18.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton48.Text = ""
                     Else
@@ -861,11 +957,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB19/CATB19.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton49.Text = ""
                     Else
@@ -877,11 +975,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB20/CATB20.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton50.Text = ""
                     Else
@@ -894,11 +994,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB21/CATB21.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton51.Text = ""
                     Else
@@ -910,11 +1012,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB22/CATB22.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton52.Text = ""
                     Else
@@ -927,11 +1031,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB23/CATB23.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton53.Text = ""
                     Else
@@ -943,11 +1049,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB24/CATB24.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton54.Text = ""
                     Else
@@ -960,11 +1068,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB25/CATB25.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton55.Text = ""
                     Else
@@ -976,11 +1086,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB26/CATB26.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton56.Text = ""
                     Else
@@ -992,11 +1104,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB27/CATB27.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton57.Text = ""
                     Else
@@ -1009,11 +1123,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB28/CATB28.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton58.Text = ""
                     Else
@@ -1025,11 +1141,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB29/CATB29.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton59.Text = ""
                     Else
@@ -1043,11 +1161,13 @@ Partial Public Class CreatePic5
                     ' Last download. RadioButton60 is the highest-numbered button this handler
                     ' writes.
                     Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/PelneliaBrowse/CATEGORIES/CATB30/CATB30.txt"), HttpWebRequest)
-                    Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                    Dim objReader As New StreamReader(response.GetResponseStream())
-                    Dim contenidos As String = objReader.ReadToEnd()
-                    objReader.Close()
-                    response.Close()
+                    Dim contenidos As String
+                    Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                        Dim objReader As New StreamReader(response.GetResponseStream())
+                        contenidos = objReader.ReadToEnd()
+                        objReader.Close()
+                        response.Close()
+                    End Using
                     If contenidos.ToLower = "" Then
                         RadioButton60.Text = ""
                     Else
