@@ -35,19 +35,21 @@ Partial Public Class CreatePic5
                     ' WebRequest.Create to HttpWebRequest relies on the https scheme producing an
                     ' HTTP request object and on implicit narrowing being allowed in this file.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/MIX/MIX.txt")
+                    Dim newstext As String
                     ' GetResponse throws WebException for a non-success status such as a missing
                     ' file, and also for timeouts and name resolution failures. All of these land
                     ' in the Catch below and blank the caption.
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    ' StreamReader with no encoding argument reads as UTF-8 unless a byte order
-                    ' mark says otherwise. A file saved in another encoding therefore shows
-                    ' altered accented characters rather than failing.
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    ' The whole body becomes the caption as it stands, including any trailing line
-                    ' break or spaces. Only a body of length zero is treated as empty.
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Using response As HttpWebResponse = request.GetResponse()
+                        ' StreamReader with no encoding argument reads as UTF-8 unless a byte order
+                        ' mark says otherwise. A file saved in another encoding therefore shows
+                        ' altered accented characters rather than failing.
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        ' The whole body becomes the caption as it stands, including any trailing line
+                        ' break or spaces. Only a body of length zero is treated as empty.
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     ' ToLower cannot turn non-empty text into an empty string, so this branch
@@ -70,11 +72,13 @@ Partial Public Class CreatePic5
                     ' RadioButton2 is the only button whose file lies outside the CATEGORIES
                     ' folder. Moving or renaming that file affects this button alone.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/NewsPelnelia/CatNews.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -92,11 +96,13 @@ Partial Public Class CreatePic5
                     ' the middle means shifting every later button in this group and in the groups
                     ' after it.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL1/CATL1.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -108,11 +114,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL2/CATL2.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -124,11 +132,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL3/CATL3.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -141,11 +151,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL4/CATL4.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -157,11 +169,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL5/CATL5.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -175,11 +189,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL6/CATL6.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -192,11 +208,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL7/CATL7.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -208,11 +226,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL8/CATL8.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -225,11 +245,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL9/CATL9.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -242,11 +264,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL10/CATL10.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -260,11 +284,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL11/CATL11.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -277,11 +303,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL12/CATL12.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -294,11 +322,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL13/CATL13.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -310,11 +340,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL14/CATL14.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -327,11 +359,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL15/CATL15.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -343,11 +377,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL16/CATL16.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -360,11 +396,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL17/CATL17.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -377,11 +415,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATL18/CATL18.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -397,11 +437,13 @@ Partial Public Class CreatePic5
                     ' button number equal to the CAT number plus 20. For example, CAT1 feeds
                     ' RadioButton21 and CAT10 feeds RadioButton30.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT1/CAT1.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -413,11 +455,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT2/CAT2.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -429,11 +473,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT3/CAT3.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -446,11 +492,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT4/CAT4.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -463,11 +511,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT5/CAT5.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -480,11 +530,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT6/CAT6.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -497,11 +549,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT7/CAT7.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -514,11 +568,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT8/CAT8.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -531,11 +587,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT9/CAT9.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -548,11 +606,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CAT10/CAT10.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -569,11 +629,13 @@ Partial Public Class CreatePic5
                     ' button number equal to the CATB number plus 30. For example, CATB1 feeds
                     ' RadioButton31 and CATB30 feeds RadioButton60.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB1/CATB1.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -585,11 +647,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB2/CATB2.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -601,11 +665,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB3/CATB3.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -617,11 +683,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB4/CATB4.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -633,11 +701,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB5/CATB5.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -649,11 +719,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB6/CATB6.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -665,11 +737,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB7/CATB7.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -681,11 +755,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB8/CATB8.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -698,11 +774,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB9/CATB9.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -714,11 +792,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB10/CATB10.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -731,11 +811,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB11/CATB11.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -747,11 +829,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB12/CATB12.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -764,11 +848,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB13/CATB13.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -781,11 +867,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB14/CATB14.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -798,11 +886,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB15/CATB15.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -814,11 +904,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB16/CATB16.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -830,11 +922,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB17/CATB17.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -846,11 +940,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB18/CATB18.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -862,11 +958,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB19/CATB19.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -878,11 +976,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB20/CATB20.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -894,11 +994,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB21/CATB21.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -910,11 +1012,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB22/CATB22.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -926,11 +1030,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB23/CATB23.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -944,11 +1050,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB24/CATB24.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -960,11 +1068,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB25/CATB25.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -976,11 +1086,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB26/CATB26.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -993,11 +1105,13 @@ Partial Public Class CreatePic5
 
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB27/CATB27.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -1009,11 +1123,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB28/CATB28.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -1025,11 +1141,13 @@ Partial Public Class CreatePic5
                 End Try
                 Try
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB29/CATB29.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
@@ -1044,11 +1162,13 @@ Partial Public Class CreatePic5
                     ' full timeout when the host is unreachable, the total wait before the message
                     ' below is sixty times that timeout.
                     Dim request As HttpWebRequest = WebRequest.Create("https://dl.dropboxusercontent.com/u/00000000/PelneliaBrowse/CATEGORIES/CATB30/CATB30.txt")
-                    Dim response As HttpWebResponse = request.GetResponse()
-                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim newstext As String = sr.ReadToEnd()
-                    sr.Close()
-                    response.Close()
+                    Dim newstext As String
+                    Using response As HttpWebResponse = request.GetResponse()
+                        Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                        newstext = sr.ReadToEnd()
+                        sr.Close()
+                        response.Close()
+                    End Using
 
 
                     If newstext.ToLower = "" Then
