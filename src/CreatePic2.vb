@@ -175,9 +175,12 @@ Public Class CreatePic2
             Dim rndx As Integer
             Dim rndY As Integer
             ' The text box holds seconds; Interval wants milliseconds. Example: "5" gives 5000.
-            ' Non-numeric text, or 0 (Interval must be at least 1), throws, and the rest of the
-            ' tick is skipped.
-            Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
+            ' Non-numeric text, or 0 (Interval must be at least 1), throws; the interval is then
+            ' left as it was and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
+            Catch
+            End Try
 
 
             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
