@@ -499,12 +499,15 @@ Public Class CreatePic1
 
     ''' <summary>
     ''' The interval is re-read on every tick, so a new PicListTime9 value takes effect from the
-    ''' next tick. Text that is not a number, or a value below 1 second, throws here, and that whole
-    ''' tick does nothing.
+    ''' next tick. Text that is not a number, or a value below 1 second, throws here, the interval
+    ''' is left as it was and the rest of the tick still runs.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            Catch
+            End Try
 
             ' Each Random gets its own seed from a Guid, so these generators give independent
             ' sequences.

@@ -267,8 +267,12 @@ Public Class CreatePic11
 
             ' The interval is PicListTime11 in seconds; for example, "5" becomes 5000 ms, starting
             ' from the next tick. Non-numeric text makes CInt throw, and 0 is rejected by
-            ' Timer.Interval. Either way the whole tick is skipped, because this line runs first.
-            Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
+            ' Timer.Interval. Either way the interval stays as it was and the rest of the tick
+            ' still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
+            Catch
+            End Try
 
             Dim moveR As New Random(Guid.NewGuid().GetHashCode())
             Dim moveR2 As New Random(Guid.NewGuid().GetHashCode())

@@ -106,7 +106,10 @@ Public Class CreatePic3
             Dim rndx As Integer
             Dim rndY As Integer
             ' The text box holds seconds; Interval wants milliseconds. Example: "5" gives 5000.
-            Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime11.Text) * 1000
+            Catch
+            End Try
 
             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             Dim rndwdth As Random = New Random(Guid.NewGuid().GetHashCode())

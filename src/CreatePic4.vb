@@ -589,9 +589,12 @@ Public Class CreatePic4
         Try
 
             ' The interval is taken from PicListTime12 in seconds. Non-numeric text makes CInt
-            ' throw, and a value below 1 gives an interval Timer rejects. Either way the catch
-            ' skips the rest of this tick and the interval stays as it was.
-            Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
+            ' throw, and a value below 1 gives an interval Timer rejects. Either way the interval
+            ' stays as it was and the rest of this tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
+            Catch
+            End Try
 
             ' Each Random gets its own seed from a Guid, so these generators give independent
             ' sequences.

@@ -414,9 +414,12 @@ Public Class CreatePic7
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Try
             ' PicListTime15 holds seconds; "15" gives 15000 ms. Text that is not a number, or a
-            ' value of 0 or less, throws (Interval must be at least 1). The catch then skips the
-            ' whole tick.
-            Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
+            ' value of 0 or less, throws (Interval must be at least 1). The interval is then left
+            ' as it was and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
+            Catch
+            End Try
             Dim x, y, z, w As Integer
             Dim dx, dy As Integer
             Dim runx = New Random(Guid.NewGuid().GetHashCode())

@@ -189,8 +189,11 @@ Public Class PLAYLISTCOLOR
             Dim y1 As Integer
             ' The interval is reread from CPlayer.PicListTime10 in seconds on every tick: "5"
             ' gives 5000 ms. Text that is not a number, zero or a negative throws here, which
-            ' skips the whole tick and keeps the previous interval.
-            Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
+            ' keeps the previous interval, and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime10.Text) * 1000
+            Catch
+            End Try
             Dim ran As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             Dim ran2 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
             Dim ran3 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())
