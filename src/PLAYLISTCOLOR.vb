@@ -274,7 +274,7 @@ Public Class PLAYLISTCOLOR
             Opacity = 100
 
 
-            CreatePic1.CreatePictureBox1.Image = My.Resources.FinalArt2
+            CreatePictureBox1.Image = My.Resources.FinalArt2
 
             If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                 ' Cancel resets the dialog's colour and custom colours to their defaults and
