@@ -741,10 +741,10 @@ Public Class CreatePic2
             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             ' Triggered by a media error: another playlist entry is chosen and loaded.
             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
-            ' Next's upper bound is exclusive, so value runs from 1 to Count-1 and the index from
-            ' 0 to Count-2. Example: 5 items give indexes 0 to 3. With an empty list Next(1, 0)
-            ' throws, the Catch swallows it and nothing is loaded.
-            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+            ' Next's upper bound is exclusive, so value runs from 1 to Count and the index from
+            ' 0 to Count-1. Example: 5 items give indexes 0 to 4. With an empty list setting the
+            ' index throws, the Catch swallows it and nothing is loaded.
+            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
             PlayerControl.ListBox1.SelectedIndex = value - 1
             cmplayer1.URL = PlayerControl.ListBox1.SelectedItem
             cmplayer1.Visible = True
@@ -773,9 +773,9 @@ Public Class CreatePic2
                         Try
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
-                            ' Same pick as in MediaError: with 5 items the index is 0 to 3; one
+                            ' Same pick as in MediaError: with 5 items the index is 0 to 4; one
                             ' item gives index 0.
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
                             PlayerControl.ListBox1.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox1.SelectedItem
                             cmplayer1.Visible = True
@@ -785,7 +785,7 @@ Public Class CreatePic2
                             cmplayer1.Refresh()
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox1.Items.Count)
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
                             PlayerControl.ListBox1.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox1.SelectedItem
                             cmplayer1.Visible = True
