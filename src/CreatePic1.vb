@@ -290,11 +290,11 @@ Public Class CreatePic1
                         predictableAL = CPlayer.ChordsDJList1.SelectedIndex
                         predictableAL = CPlayer.ChordsDJList1.SelectedIndex
                         Dim randPl As New Random(Guid.NewGuid().GetHashCode())
-                        ' Random.Next excludes its upper bound, so the value is 1 to Count - 1 and
-                        ' the index 0 to Count - 2. With one item, Next(1, 1) returns 1 and index
+                        ' Random.Next excludes its upper bound, so the value is 1 to Count and
+                        ' the index 0 to Count - 1. With one item, Next(1, 2) returns 1 and index
                         ' 0 is selected. An empty list throws, and the outer handler skips the
                         ' rest of the key handling.
-                        CPlayer.randomnum.Text = randPl.Next(1, CStr(CPlayer.ChordsDJList1.Items.Count))
+                        CPlayer.randomnum.Text = randPl.Next(1, CStr(CPlayer.ChordsDJList1.Items.Count + 1))
                         CPlayer.ChordsDJList1.SelectedIndex = CInt(CPlayer.randomnum.Text) - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True

@@ -187,7 +187,7 @@ Public Class CreatePic3
             ' A media error picks another entry of the second selection list and loads it.
             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
             PlayerControl.ListBox2.SelectedIndex = value - 1
             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
             cmplayer1.Visible = True
@@ -210,7 +210,7 @@ Public Class CreatePic3
                         Try
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
                             PlayerControl.ListBox2.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
                             cmplayer1.Visible = True
@@ -218,7 +218,7 @@ Public Class CreatePic3
                             cmplayer1.Refresh()
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
                             Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB)))
+                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
                             PlayerControl.ListBox2.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
                             cmplayer1.Visible = True
