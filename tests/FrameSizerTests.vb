@@ -162,6 +162,29 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
+    Public Sub J52_ScreenOnesAutoPlayCanPickTheLastVideoOfItsList()
+        Ui.Run(Sub()
+                   Start()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim screen = f.CreatePic2
+                   Dim list = f.PlayerControl.ListBox1
+                   list.Items.Clear()
+                   list.Items.AddRange({Ui.MakeFile("screen1/a.avi"), Ui.MakeFile("screen1/b.avi")})
+                   f.PelneliaSelect.RepeatVid.Checked = False
+                   screen.cmplayer1.URL = CStr(list.Items(0))
+                   Dim picked As New SortedSet(Of Integer)
+                   For i = 1 To 40
+                       screen.cmplayer1.Ctlcontrols.stop()      ' the video ends; the next tick picks another
+                       Ui.Raise(screen.Timer5, "Tick")
+                       picked.Add(list.SelectedIndex)
+                   Next
+                   screen.cmplayer1.URL = Nothing
+                   list.Items.Clear()
+                   Assert.Equal({0, 1}, picked.ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J53_ColourStyleAndBorderGoToTheNumberedFramesPanels()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
