@@ -152,15 +152,16 @@ Public Class CreatePic20
                 If NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink.txt"), HttpWebRequest)
+                        Dim newstext As String
                         ' GetResponse blocks the UI thread until the server answers or the request
                         ' times out. An error status or a failed request is caught by the Catch
                         ' below, which falls back to the same CreateText/LinkWeek choice.
-                        Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                        Dim sr As New StreamReader(response.GetResponseStream())
-                        Dim newstext As String
-                        newstext = sr.ReadToEnd()
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                            Dim sr As New StreamReader(response.GetResponseStream())
+                            newstext = sr.ReadToEnd()
+                            sr.Close()
+                            response.Close()
+                        End Using
 
                         If newstext.ToString = "" Then
                             Try
@@ -217,14 +218,15 @@ Public Class CreatePic20
                 If NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink2.txt"), HttpWebRequest)
+                        Dim newstext2 As String
                         ' Same request and blocking behaviour as value 8, using slot 2 for the
                         ' launch.
-                        Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                        Dim sr As New StreamReader(response.GetResponseStream())
-                        Dim newstext2 As String
-                        newstext2 = sr.ReadToEnd()
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                            Dim sr As New StreamReader(response.GetResponseStream())
+                            newstext2 = sr.ReadToEnd()
+                            sr.Close()
+                            response.Close()
+                        End Using
 
                         If newstext2.ToString = "" Then
                             Try
@@ -279,14 +281,15 @@ Public Class CreatePic20
                 If NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink3.txt"), HttpWebRequest)
+                        Dim newstext3 As String
                         ' Same request and blocking behaviour as value 8, using slot 3 for the
                         ' launch.
-                        Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                        Dim sr As New StreamReader(response.GetResponseStream())
-                        Dim newstext3 As String
-                        newstext3 = sr.ReadToEnd()
-                        sr.Close()
-                        response.Close()
+                        Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+                            Dim sr As New StreamReader(response.GetResponseStream())
+                            newstext3 = sr.ReadToEnd()
+                            sr.Close()
+                            response.Close()
+                        End Using
 
                         If newstext3.ToString = "" Then
                             Try
