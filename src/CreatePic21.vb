@@ -56,12 +56,13 @@ Public Class CreatePic21
                         ' GetResponse throws a WebException for error statuses such as 404 and for
                         ' timeouts. The Catch below swallows it, and the frame keeps the picture
                         ' it already had rather than going back to Me10.
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        ' Only whether the body is empty matters; its text is never used. A body
-                        ' of just spaces or a line break counts as non-empty and goes on to
-                        ' download the picture.
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            ' Only whether the body is empty matters; its text is never used. A body
+                            ' of just spaces or a line break counts as non-empty and goes on to
+                            ' download the picture.
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             ' An empty text body means there is no online face, so the built-in
@@ -92,9 +93,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -117,9 +119,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 2 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink2.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -142,9 +145,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -167,9 +171,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 2 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink2.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -192,9 +197,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 3 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink3.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -217,9 +223,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -242,9 +249,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -267,9 +275,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 4 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink4.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -292,9 +301,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 3 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink3.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -317,9 +327,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -342,9 +353,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 5 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink5.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -367,9 +379,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -392,9 +405,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -417,9 +431,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 4 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink4.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -442,9 +457,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -467,9 +483,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -492,9 +509,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 7 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink7.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -517,9 +535,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -542,9 +561,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 5 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink5.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -567,9 +587,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 8 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink8.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -592,9 +613,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -617,9 +639,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -642,9 +665,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 9 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink9.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -667,9 +691,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 6 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink6.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -692,9 +717,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -717,9 +743,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 10 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink10.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -742,9 +769,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -767,9 +795,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
@@ -792,9 +821,10 @@ Public Class CreatePic21
                     Try
                         ' Create a request to CHECK IF FACE IMAGE 1 EXIST for this copy of PELNELIA
                         Dim request As HttpWebRequest = WebRequest.Create("https://files.example/Facelinks/Facelink1.txt")
-                        Dim response As HttpWebResponse = request.GetResponse
-                        Dim sr As New StreamReader(response.GetResponseStream)
-                        strLine = sr.ReadToEnd
+                        Using response As HttpWebResponse = request.GetResponse
+                            Dim sr As New StreamReader(response.GetResponseStream)
+                            strLine = sr.ReadToEnd
+                        End Using
                         ' Check if the text-file containing the EXIST IMAGE FACE URL Header exist, otherwise use picture installed with PELNELIA
                         If (strLine.ToString() = "") Then
                             CreatePictureBox1.Image = My.Resources.Me10
