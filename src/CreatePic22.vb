@@ -156,11 +156,13 @@ Public Class CreatePic22
                         ' or read throws, the Catch falls back to the same CreateText/LinkWeek
                         ' choice.
                         Dim hwr As HttpWebRequest = HttpWebRequest.Create("https://files.example/links/NewsPageLink.txt")
-                        Dim hwr2 As HttpWebResponse = hwr.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
-                        Dim HTMLCODE As String = sr.ReadToEnd()
-                        sr.Close()
-                        hwr2.Close()
+                        Dim HTMLCODE As String
+                        Using hwr2 As HttpWebResponse = hwr.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
+                            HTMLCODE = sr.ReadToEnd()
+                            sr.Close()
+                            hwr2.Close()
+                        End Using
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -219,11 +221,13 @@ Public Class CreatePic22
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                     Try
                         Dim hwr As HttpWebRequest = HttpWebRequest.Create("https://files.example/links/NewsPageLink2.txt")
-                        Dim hwr2 As HttpWebResponse = hwr.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
-                        Dim HTMLCODE As String = sr.ReadToEnd()
-                        sr.Close()
-                        hwr2.Close()
+                        Dim HTMLCODE As String
+                        Using hwr2 As HttpWebResponse = hwr.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
+                            HTMLCODE = sr.ReadToEnd()
+                            sr.Close()
+                            hwr2.Close()
+                        End Using
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -282,11 +286,13 @@ Public Class CreatePic22
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                     Try
                         Dim hwr As HttpWebRequest = HttpWebRequest.Create("https://files.example/links/NewsPageLink3.txt")
-                        Dim hwr2 As HttpWebResponse = hwr.GetResponse()
-                        Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
-                        Dim HTMLCODE As String = sr.ReadToEnd()
-                        sr.Close()
-                        hwr2.Close()
+                        Dim HTMLCODE As String
+                        Using hwr2 As HttpWebResponse = hwr.GetResponse()
+                            Dim sr As StreamReader = New StreamReader(hwr2.GetResponseStream())
+                            HTMLCODE = sr.ReadToEnd()
+                            sr.Close()
+                            hwr2.Close()
+                        End Using
                         If HTMLCODE.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
