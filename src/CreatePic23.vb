@@ -125,11 +125,13 @@ Public Class CreatePic23
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://files.example/newslinks/NewsPageLink.txt")
-                        Dim response As System.Net.HttpWebResponse = request.GetResponse()
-                        Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
-                        Dim newspageText As String = reader.ReadToEnd()
-                        reader.Close()
-                        response.Close()
+                        Dim newspageText As String
+                        Using response As System.Net.HttpWebResponse = request.GetResponse()
+                            Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+                            newspageText = reader.ReadToEnd()
+                            reader.Close()
+                            response.Close()
+                        End Using
 
                         If newspageText.ToString = "" Then
                             Try
@@ -181,11 +183,13 @@ Public Class CreatePic23
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://files.example/newslinks/NewsPageLink2.txt")
-                        Dim response As System.Net.HttpWebResponse = request.GetResponse()
-                        Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
-                        Dim newspageText As String = reader.ReadToEnd()
-                        reader.Close()
-                        response.Close()
+                        Dim newspageText As String
+                        Using response As System.Net.HttpWebResponse = request.GetResponse()
+                            Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+                            newspageText = reader.ReadToEnd()
+                            reader.Close()
+                            response.Close()
+                        End Using
                         If newspageText.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -234,11 +238,13 @@ Public Class CreatePic23
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://files.example/newslinks/NewsPageLink3.txt")
-                        Dim response As System.Net.HttpWebResponse = request.GetResponse()
-                        Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
-                        Dim newspageText As String = reader.ReadToEnd()
-                        reader.Close()
-                        response.Close()
+                        Dim newspageText As String
+                        Using response As System.Net.HttpWebResponse = request.GetResponse()
+                            Dim reader As System.IO.StreamReader = New System.IO.StreamReader(response.GetResponseStream())
+                            newspageText = reader.ReadToEnd()
+                            reader.Close()
+                            response.Close()
+                        End Using
 
                         If newspageText.ToString = "" Then
                             Try
