@@ -127,10 +127,13 @@ Public Class CreatePic24
 
                         Dim HttpWebRequest1 As System.Net.HttpWebRequest
                         Dim HttpWebResponse1 As System.Net.HttpWebResponse
+                        Dim text As String
                         HttpWebRequest1 = System.Net.HttpWebRequest.Create("https://files.example/frames/NewsPageLink.txt")
                         HttpWebResponse1 = HttpWebRequest1.GetResponse
-                        Dim StreamReader1 As New System.IO.StreamReader(HttpWebResponse1.GetResponseStream)
-                        Dim text As String = StreamReader1.ReadToEnd
+                        Using HttpWebResponse1
+                            Dim StreamReader1 As New System.IO.StreamReader(HttpWebResponse1.GetResponseStream)
+                            text = StreamReader1.ReadToEnd
+                        End Using
 
                         If text.ToString = "" Then
                             Try
@@ -176,10 +179,13 @@ Public Class CreatePic24
                     Try
                         Dim HttpWebRequest2 As System.Net.HttpWebRequest
                         Dim HttpWebResponse2 As System.Net.HttpWebResponse
+                        Dim text2 As String
                         HttpWebRequest2 = System.Net.HttpWebRequest.Create("https://files.example/frames/NewsPageLink2.txt")
                         HttpWebResponse2 = HttpWebRequest2.GetResponse
-                        Dim StreamReader2 As New System.IO.StreamReader(HttpWebResponse2.GetResponseStream)
-                        Dim text2 As String = StreamReader2.ReadToEnd
+                        Using HttpWebResponse2
+                            Dim StreamReader2 As New System.IO.StreamReader(HttpWebResponse2.GetResponseStream)
+                            text2 = StreamReader2.ReadToEnd
+                        End Using
                         If text2.ToString = "" Then
                             Try
                                 If CreateText2.Text1.Text = "" Then
@@ -220,10 +226,13 @@ Public Class CreatePic24
                     Try
                         Dim HttpWebRequest3 As System.Net.HttpWebRequest
                         Dim HttpWebResponse3 As System.Net.HttpWebResponse
+                        Dim text3 As String
                         HttpWebRequest3 = System.Net.HttpWebRequest.Create("https://files.example/frames/NewsPageLink3.txt")
                         HttpWebResponse3 = HttpWebRequest3.GetResponse
-                        Dim StreamReader3 As New System.IO.StreamReader(HttpWebResponse3.GetResponseStream)
-                        Dim text3 As String = StreamReader3.ReadToEnd
+                        Using HttpWebResponse3
+                            Dim StreamReader3 As New System.IO.StreamReader(HttpWebResponse3.GetResponseStream)
+                            text3 = StreamReader3.ReadToEnd
+                        End Using
                         If text3.ToString = "" Then
                             Try
                                 If CreateText3.Text1.Text = "" Then
