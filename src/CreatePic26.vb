@@ -143,12 +143,13 @@ Public Class CreatePic26
                     Try
                         Dim LocalString As String
                         Dim WR As System.Net.HttpWebRequest = Net.WebRequest.Create("https://downloads.example/links/NewsPageLink.txt")
-                        Dim WResp As System.Net.HttpWebResponse = WR.GetResponse()
-                        Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
+                        Using WResp As System.Net.HttpWebResponse = WR.GetResponse()
+                            Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
-                        LocalString = SR.ReadToEnd()
-                        SR.Close()
-                        WResp.Close()
+                            LocalString = SR.ReadToEnd()
+                            SR.Close()
+                            WResp.Close()
+                        End Using
                         If LocalString.ToString = "" Then
 
                             Try
@@ -205,12 +206,13 @@ Public Class CreatePic26
                     Try
                         Dim LocalString2 As String
                         Dim WR As System.Net.HttpWebRequest = Net.WebRequest.Create("https://downloads.example/links/NewsPageLink2.txt")
-                        Dim WResp As System.Net.HttpWebResponse = WR.GetResponse()
-                        Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
+                        Using WResp As System.Net.HttpWebResponse = WR.GetResponse()
+                            Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
-                        LocalString2 = SR.ReadToEnd()
-                        SR.Close()
-                        WResp.Close()
+                            LocalString2 = SR.ReadToEnd()
+                            SR.Close()
+                            WResp.Close()
+                        End Using
                         If LocalString2.ToString = "" Then
 
                             Try
@@ -268,12 +270,13 @@ Public Class CreatePic26
                     Try
                         Dim LocalString3 As String
                         Dim WR As System.Net.HttpWebRequest = Net.WebRequest.Create("https://downloads.example/links/NewsPageLink3.txt")
-                        Dim WResp As System.Net.HttpWebResponse = WR.GetResponse()
-                        Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
+                        Using WResp As System.Net.HttpWebResponse = WR.GetResponse()
+                            Dim SR As System.IO.StreamReader = New System.IO.StreamReader(WResp.GetResponseStream())
 
-                        LocalString3 = SR.ReadToEnd()
-                        SR.Close()
-                        WResp.Close()
+                            LocalString3 = SR.ReadToEnd()
+                            SR.Close()
+                            WResp.Close()
+                        End Using
 
                         If LocalString3.ToString = "" Then
 
