@@ -155,7 +155,7 @@ Public Class CreatePic21
                         Else
                             'FACE SEEM TO EXIST
                             Dim imageReceived As System.Drawing.Bitmap
-                            imageReceived = New System.Drawing.Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://files.example/Facelinks/Facelink2.png")))
+                            imageReceived = New System.Drawing.Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://files.example/Facelinks/Facelink1.png")))
                             CreatePictureBox1.Image = imageReceived
                         End If
                     Catch ex As Exception
@@ -181,7 +181,7 @@ Public Class CreatePic21
                         Else
                             'FACE SEEM TO EXIST
                             Dim imageReceived As System.Drawing.Bitmap
-                            imageReceived = New System.Drawing.Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://files.example/Facelinks/Facelink1.png")))
+                            imageReceived = New System.Drawing.Bitmap(New IO.MemoryStream(New WebClient().DownloadData("https://files.example/Facelinks/Facelink2.png")))
                             CreatePictureBox1.Image = imageReceived
                         End If
                     Catch ex As Exception
