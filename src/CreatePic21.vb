@@ -37,10 +37,10 @@ Public Class CreatePic21
             Dim vrFac As Integer
             Dim nRand As New Random(Guid.NewGuid().GetHashCode())
             Dim nNum As New Random(Guid.NewGuid().GetHashCode())
-            ' Next(1, 30) excludes the upper bound, so vrFac is 1 to 29. Each value picks which
-            ' Facelink text and picture files to request; 16 of the 29 values check Facelink1.txt,
+            ' Next(1, 31) excludes the upper bound, so vrFac is 1 to 30. Each value picks which
+            ' Facelink text and picture files to request; 17 of the 30 values check Facelink1.txt,
             ' so that face comes up most often.
-            vrFac = nRand.Next(1, 30)
+            vrFac = nRand.Next(1, 31)
             If vrFac = 1 Then
                 ' True when any interface other than loopback or tunnel is up. It says nothing
                 ' about reaching the server; a connected machine that cannot reach it ends in the
