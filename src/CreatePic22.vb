@@ -42,8 +42,8 @@ Public Class CreatePic22
         Try
             Dim THOITEM As New Random(Guid.NewGuid().GetHashCode())
             Dim ITEM As Integer
-            ' Next excludes its upper bound, so ITEM is an integer from 1 through 9.
-            ITEM = THOITEM.Next(1, 10)
+            ' Next excludes its upper bound, so ITEM is an integer from 1 through 10.
+            ITEM = THOITEM.Next(1, 11)
             If ITEM = 1 Then
                 Try
                     ' An empty slot falls back to CreatePic14.LinkWeek. The Catch falls back the

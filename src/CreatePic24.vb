@@ -43,8 +43,8 @@ Public Class CreatePic24
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim generator As Random = New Random(Guid.NewGuid().GetHashCode())
-            ' Next(1, 10) returns 1 through 9; the upper bound is exclusive.
-            Dim value As Integer = generator.Next(1, 10)
+            ' Next(1, 11) returns 1 through 10; the upper bound is exclusive.
+            Dim value As Integer = generator.Next(1, 11)
             If value = 1 Then
                 Try
                     If CreateText1.Text1.Text = "" Then

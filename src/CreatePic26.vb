@@ -47,8 +47,8 @@ Public Class CreatePic26
             Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
 
             Dim W As Integer
-            ' Random.Next's upper bound is exclusive, so W is 1 through 9.
-            W = RandomClass.Next(1, 10)
+            ' Random.Next's upper bound is exclusive, so W is 1 through 10.
+            W = RandomClass.Next(1, 11)
 
             ' Branches 1 to 7 open the link saved in CreateText1 to CreateText7. An empty text, or
             ' any exception while reading or starting it, falls back to CreatePic14.LinkWeek.
