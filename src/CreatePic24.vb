@@ -121,8 +121,8 @@ Public Class CreatePic24
                 ' GetIsNetworkAvailable only reports that some interface is up; the request below
                 ' can still fail.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
-                    ' If the download or a launch below throws, the empty catch means no link
-                    ' opens on this tick.
+                    ' If the download or a launch below throws, the Catch falls back to the same
+                    ' CreateText/LinkWeek choice.
                     Try
 
                         Dim HttpWebRequest1 As System.Net.HttpWebRequest
@@ -159,7 +159,15 @@ Public Class CreatePic24
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     ' Without a network, the saved link of CreateText1 or the week link is opened
@@ -208,7 +216,15 @@ Public Class CreatePic24
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -256,7 +272,15 @@ Public Class CreatePic24
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
