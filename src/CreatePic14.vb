@@ -200,11 +200,11 @@ Partial Public Class CreatePic14
                         indexCount = CPlayer.ChordsDJList1.SelectedIndex
                         Dim randomImg As New Random(Guid.NewGuid().GetHashCode())
                         Dim randomItem As Integer = CPlayer.ChordsDJList1.Items.Count
-                        ' Random.Next excludes its upper bound. With 5 items it returns 1 to 4, so
-                        ' the index set below is 0 to 3. With 1 item, Next(1, 1) returns 1, giving
-                        ' index 0. With an empty list Next throws, and the outer Catch ends the
-                        ' rest of the key handling.
-                        CPlayer.randomnum.Text = randomImg.Next(1, randomItem)
+                        ' Random.Next excludes its upper bound. With 5 items it returns 1 to 5, so
+                        ' the index set below is 0 to 4. With 1 item, Next(1, 2) returns 1, giving
+                        ' index 0. With an empty list setting the index throws, and the outer Catch
+                        ' ends the rest of the key handling.
+                        CPlayer.randomnum.Text = randomImg.Next(1, randomItem + 1)
                         CPlayer.ChordsDJList1.SelectedIndex = CInt(CPlayer.randomnum.Text) - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True

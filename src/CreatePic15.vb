@@ -233,9 +233,10 @@ Public Class CreatePic15
                         Dim c As New Random(Guid.NewGuid().GetHashCode())
 
                         Dim Qs1 = CPlayer.ChordsDJList1.Items.Count
-                        ' randomnum holds a 1-based position, so 1 is taken off for SelectedIndex;
-                        ' an empty list makes Next throw, which ends the handler.
-                        CPlayer.randomnum.Text = c.Next(1, Qs1)
+                        ' randomnum holds a 1-based position, 1 to Count, so 1 is taken off for
+                        ' SelectedIndex; an empty list makes setting the index throw, which ends
+                        ' the handler.
+                        CPlayer.randomnum.Text = c.Next(1, Qs1 + 1)
                         CPlayer.ChordsDJList1.SelectedIndex = CPlayer.randomnum.Text - 1
 
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True

@@ -38,10 +38,10 @@ Partial Public Class PelneliaSelect
                 Else
                     Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim gg = PlayerControl.ListBox3.Items.Count
-                    ' Random.Next excludes its upper bound. With 5 items, Next(1, 5) returns 1 to
-                    ' 4, so the index set below is 0 to 3. With 1 item it is always 1, giving
-                    ' index 0. With 0 items Next(1, 0) throws, and the Catch block runs.
-                    Dim aa = rnd.Next(1, gg)
+                    ' Random.Next excludes its upper bound. With 5 items, Next(1, 6) returns 1 to
+                    ' 5, so the index set below is 0 to 4. With 1 item it is always 1, giving
+                    ' index 0. With 0 items setting index 0 throws, and the Catch block runs.
+                    Dim aa = rnd.Next(1, gg + 1)
                     PlayerControl.ListBox3.SelectedIndex = aa - 1
                     CreatePic17.cmplayer1.URL = PlayerControl.ListBox3.SelectedItem
                     CreatePic17.cmplayer1.settings.volume = TrackBar3.Value
@@ -121,9 +121,9 @@ Partial Public Class PelneliaSelect
                 Else
                     Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                     Dim gg = PlayerControl.ListBox4.Items.Count
-                    ' Same range as for list 3. With 5 items, aa is 1 to 4 and the selected index
-                    ' is 0 to 3.
-                    Dim aa = rnd.Next(1, gg)
+                    ' Same range as for list 3. With 5 items, aa is 1 to 5 and the selected index
+                    ' is 0 to 4.
+                    Dim aa = rnd.Next(1, gg + 1)
                     PlayerControl.ListBox4.SelectedIndex = aa - 1
                     PLAYLISTCOLOR.cmplayer1.URL = PlayerControl.ListBox4.SelectedItem
                     PLAYLISTCOLOR.cmplayer1.settings.volume = TrackBar4.Value
@@ -152,7 +152,7 @@ Partial Public Class PelneliaSelect
             Else
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox4.Items.Count
-                Dim aa = rnd.Next(1, gg)
+                Dim aa = rnd.Next(1, gg + 1)
                 PlayerControl.ListBox4.SelectedIndex = aa - 1
                 PLAYLISTCOLOR.cmplayer1.URL = PlayerControl.ListBox4.SelectedItem
                 PLAYLISTCOLOR.cmplayer1.settings.volume = TrackBar4.Value

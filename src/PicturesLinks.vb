@@ -272,10 +272,10 @@ Public Class PicturesLinks
                         Dim rdm As New Random(Guid.NewGuid().GetHashCode())
                         Dim max As Integer
                         max = CInt(CPlayer.ChordsDJList1.Items.Count)
-                        ' Random.Next excludes its upper bound. With 5 items it returns 1 to 4,
-                        ' giving index 0 to 3. With one item it returns 1, index 0. With no items
-                        ' Next throws and the outer Catch ends the key handler.
-                        CPlayer.randomnum.Text = rdm.Next(1, max)
+                        ' Random.Next excludes its upper bound. With 5 items it returns 1 to 5,
+                        ' giving index 0 to 4. With one item it returns 1, index 0. With no items
+                        ' setting the index throws and the outer Catch ends the key handler.
+                        CPlayer.randomnum.Text = rdm.Next(1, max + 1)
                         CPlayer.ChordsDJList1.SelectedIndex = CInt(CPlayer.randomnum.Text) - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True

@@ -270,9 +270,9 @@ Public Class SelectionsLinks
                         ' A new Random is made on each key press, seeded from a Guid.
                         Dim rndnum As New Random(Guid.NewGuid().GetHashCode())
                         Dim count As Integer = CStr(CPlayer.ChordsDJList1.Items.Count)
-                        ' randomnum keeps a 1-based position; the selected index is that value
-                        ' minus one.
-                        CPlayer.randomnum.Text = rndnum.Next(1, count)
+                        ' randomnum keeps a 1-based position, 1 to count; the selected index is
+                        ' that value minus one.
+                        CPlayer.randomnum.Text = rndnum.Next(1, count + 1)
                         CPlayer.ChordsDJList1.SelectedIndex = CInt((CInt(CPlayer.randomnum.Text) - 1))
 
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
