@@ -37,9 +37,9 @@ Public Class AlronexLogo
         Dim number As Integer
         Dim randclass As New Random(Guid.NewGuid().GetHashCode())
         Try
-            ' The upper bound of Random.Next is exclusive, so number runs from 1 through 29. A new
+            ' The upper bound of Random.Next is exclusive, so number runs from 1 through 30. A new
             ' Guid-seeded Random is built on every tick.
-            number = randclass.Next(1, 30)
+            number = randclass.Next(1, 31)
 
             ' Numbers 1 to 6 and 20 open fixed links. The remaining numbers prefer the user's text
             ' on the matching CreateTextN form.

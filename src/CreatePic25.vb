@@ -38,7 +38,7 @@ Public Class CreatePic25
             Dim valor As Integer
             Dim numRandom As New Random(Guid.NewGuid().GetHashCode())
             ' A new Random is seeded from a Guid on every tick.
-            valor = numRandom.Next(1, 30)
+            valor = numRandom.Next(1, 31)
             If valor = 1 Then
                 Diagnostics.Process.Start("https://files.example/Lornerix/PromoPics/Promo1.jpg")
             ElseIf valor = 2 Then

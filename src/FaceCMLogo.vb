@@ -34,8 +34,8 @@ Public Class FaceCMLogo
         Try
             ' A new Random is seeded from a Guid on each tick. The timer runs once per Start.
             Dim R As Random = New Random(Guid.NewGuid().GetHashCode())
-            ' Random.Next excludes the upper bound, so the values drawn run from 1 to 29.
-            nails = R.Next(1, 30)
+            ' Random.Next excludes the upper bound, so the values drawn run from 1 to 30.
+            nails = R.Next(1, 31)
             If nails = 1 Then
                 Process.Start("https://files.example/promo/PromoPics/Promo1.jpg")
             ElseIf nails = 2 Then
