@@ -59,8 +59,11 @@ Partial Public Class CPlayer
         Try
             ' The interval comes from PicListTime9 in seconds and is reread on every tick. Text
             ' CInt cannot convert, a value below 1, or one that overflows after multiplying by
-            ' 1000 throws, and both the interval and the size then stay unchanged.
-            Timer315.Interval = CInt(PicListTime9.Text) * 1000
+            ' 1000 throws; the interval then stays unchanged and the size is still drawn.
+            Try
+                Timer315.Interval = CInt(PicListTime9.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -90,7 +93,10 @@ Partial Public Class CPlayer
     Private Sub Timer316_Tick(sender As System.Object, e As System.EventArgs) Handles Timer316.Tick
         Try
             ' Same scheme as Timer315, reading PicListTime10 and resizing PictureBox2.
-            Timer316.Interval = CInt(PicListTime10.Text) * 1000
+            Try
+                Timer316.Interval = CInt(PicListTime10.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -104,7 +110,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer317_Tick(sender As System.Object, e As System.EventArgs) Handles Timer317.Tick
         Try
-            Timer317.Interval = CInt(PicListTime11.Text) * 1000
+            Try
+                Timer317.Interval = CInt(PicListTime11.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -118,7 +127,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer318_Tick(sender As System.Object, e As System.EventArgs) Handles Timer318.Tick
         Try
-            Timer318.Interval = CInt(PicListTime12.Text) * 1000
+            Try
+                Timer318.Interval = CInt(PicListTime12.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -132,7 +144,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer319_Tick(sender As System.Object, e As System.EventArgs) Handles Timer319.Tick
         Try
-            Timer319.Interval = CInt(PicListTime13.Text) * 1000
+            Try
+                Timer319.Interval = CInt(PicListTime13.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -146,7 +161,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer320_Tick(sender As System.Object, e As System.EventArgs) Handles Timer320.Tick
         Try
-            Timer320.Interval = CInt(PicListTime14.Text) * 1000
+            Try
+                Timer320.Interval = CInt(PicListTime14.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -160,7 +178,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer321_Tick(sender As System.Object, e As System.EventArgs) Handles Timer321.Tick
         Try
-            Timer321.Interval = CInt(PicListTime15.Text) * 1000
+            Try
+                Timer321.Interval = CInt(PicListTime15.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -174,7 +195,10 @@ Partial Public Class CPlayer
 
     Private Sub Timer322_Tick(sender As System.Object, e As System.EventArgs) Handles Timer322.Tick
         Try
-            Timer322.Interval = CInt(PicListTime16.Text) * 1000
+            Try
+                Timer322.Interval = CInt(PicListTime16.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())

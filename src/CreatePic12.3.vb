@@ -340,9 +340,12 @@ Partial Public Class CreatePic12
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' The interval comes from PicListTime12 in seconds: "5" gives 5000 ms. Non-numeric
-            ' text, or a value whose product is below 1, throws here. The Catch then skips this
-            ' tick's moves and leaves the interval as it was.
-            Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
+            ' text, or a value whose product is below 1, throws here. The interval is then left
+            ' as it was and this tick's moves still run.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime12.Text) * 1000
+            Catch
+            End Try
 
             Dim random As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim random1 As Random = New Random(Guid.NewGuid().GetHashCode())

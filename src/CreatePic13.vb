@@ -485,9 +485,12 @@ Public Class CreatePic13
 
         Try
             ' The list time is in seconds, for example "5" gives 5000 ms, and takes effect from
-            ' the next tick. Non-numeric text, or a value below 1 that the Timer rejects, ends the
-            ' tick before anything moves.
-            Timer1.Interval = CInt(CPlayer.PicListTime13.Text) * 1000
+            ' the next tick. Non-numeric text, or a value below 1 that the Timer rejects, leaves
+            ' the interval as it was and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime13.Text) * 1000
+            Catch
+            End Try
 
             Dim xn1 As Integer
             Dim yn1 As Integer

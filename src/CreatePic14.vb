@@ -419,9 +419,12 @@ Partial Public Class CreatePic14
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' The interval is re-read on every tick from PicListTime14, in seconds; "5" gives 5000
-            ' ms for the next tick. Non-numeric text throws, and the whole tick is skipped with
-            ' the old interval kept.
-            Timer1.Interval = (CInt(CPlayer.PicListTime14.Text) * 1000)
+            ' ms for the next tick. Non-numeric text throws, and the old interval is kept while
+            ' the rest of the tick still runs.
+            Try
+                Timer1.Interval = (CInt(CPlayer.PicListTime14.Text) * 1000)
+            Catch
+            End Try
             Dim randomFirstNum As New Random(Guid.NewGuid().GetHashCode())
             Dim randomSecondNum As New Random(Guid.NewGuid().GetHashCode())
             Dim randomFirstNumWidth As New Random(Guid.NewGuid().GetHashCode())

@@ -494,8 +494,12 @@ Public Class CreatePic15
         Try
 
             ' Interval comes from PicListTime15 in seconds, e.g. "5" gives 5000 ms and applies to
-            ' the following wait; text that is not a number throws and the whole tick is skipped.
-            Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
+            ' the following wait; text that is not a number throws, the interval is left as it
+            ' was and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime15.Text) * 1000
+            Catch
+            End Try
             Dim offsetX As Integer
             Dim offsetY As Integer
             Dim RandomNumberGeneratorX As Random = New Random(Guid.NewGuid().GetHashCode())

@@ -418,9 +418,13 @@ Public Class CreatePic16
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' Each tick resets the interval from PicListTime16 in seconds: "5" gives 5000 ms. Text
-            ' that is not a number, or 0, which Timer rejects, throws and the Catch skips the
-            ' whole tick. The first tick comes after the designer's 1000 ms.
-            Timer1.Interval = CInt(CPlayer.PicListTime16.Text) * 1000
+            ' that is not a number, or 0, which Timer rejects, throws; the interval is then left
+            ' as it was and the rest of the tick still runs. The first tick comes after the
+            ' designer's 1000 ms.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime16.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer
             Dim y As Integer
             Dim x2 As Integer

@@ -391,8 +391,12 @@ Partial Public Class CreatePic5
         Try
 
             ' The box holds seconds: "5" gives 5000 ms. A non-numeric value, or 0 (an interval
-            ' must be at least 1), throws here, so the whole tick does nothing.
-            Timer1.Interval = CInt(CPlayer.PicListTime13.Text) * 1000
+            ' must be at least 1), throws here; the interval is then left as it was and the rest
+            ' of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime13.Text) * 1000
+            Catch
+            End Try
 
             Dim x, y, w, e1, f, g As Integer
             Dim ran As System.Random = New System.Random(Guid.NewGuid().GetHashCode())

@@ -421,7 +421,10 @@ Partial Public Class CreatePic9
             Dim Y, X As Integer
             Dim FrameLeft, FrameWidth As Integer
             'Start Your Timer
-            Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            Catch
+            End Try
             'Declare variables 
             Dim rand As New Random(Guid.NewGuid().GetHashCode())
             Dim rand2 As New Random(Guid.NewGuid().GetHashCode())
