@@ -276,9 +276,12 @@ Partial Public Class CPlayer
         Try
             ' The timing is read again on every tick, so an edited value takes effect from the
             ' next tick. Empty or non-numeric text, a value below 1, or a number that overflows
-            ' when multiplied by 1000 makes this line throw. The catch then skips the move, and
-            ' the timer keeps its previous interval.
-            Timer323.Interval = CInt(FrontPicTimng1.Text) * 1000
+            ' when multiplied by 1000 makes this line throw. The timer then keeps its previous
+            ' interval, and the move still runs.
+            Try
+                Timer323.Interval = CInt(FrontPicTimng1.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -319,7 +322,10 @@ Partial Public Class CPlayer
         Try
             ' Same scheme as Timer323, reading FrontPicTimng2 and moving Pic2. Only the size
             ' formula differs.
-            Timer324.Interval = CInt(FrontPicTimng2.Text) * 1000
+            Try
+                Timer324.Interval = CInt(FrontPicTimng2.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -351,7 +357,10 @@ Partial Public Class CPlayer
     Private Sub Timer325_Tick(sender As System.Object, e As System.EventArgs) Handles Timer325.Tick
 
         Try
-            Timer325.Interval = CInt(FrontPicTimng3.Text) * 1000
+            Try
+                Timer325.Interval = CInt(FrontPicTimng3.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -382,7 +391,10 @@ Partial Public Class CPlayer
     Private Sub Timer326_Tick(sender As System.Object, e As System.EventArgs) Handles Timer326.Tick
 
         Try
-            Timer326.Interval = CInt(FrontPicTimng4.Text) * 1000
+            Try
+                Timer326.Interval = CInt(FrontPicTimng4.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -413,7 +425,10 @@ Partial Public Class CPlayer
     Private Sub Timer327_Tick(sender As System.Object, e As System.EventArgs) Handles Timer327.Tick
 
         Try
-            Timer327.Interval = CInt(FrontPicTimng5.Text) * 1000
+            Try
+                Timer327.Interval = CInt(FrontPicTimng5.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -448,7 +463,10 @@ Partial Public Class CPlayer
     Private Sub Timer328_Tick(sender As System.Object, e As System.EventArgs) Handles Timer328.Tick
 
         Try
-            Timer328.Interval = CInt(FrontPicTimng6.Text) * 1000
+            Try
+                Timer328.Interval = CInt(FrontPicTimng6.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -479,7 +497,10 @@ Partial Public Class CPlayer
     Private Sub Timer329_Tick(sender As System.Object, e As System.EventArgs) Handles Timer329.Tick
 
         Try
-            Timer329.Interval = CInt(FrontPicTimng7.Text) * 1000
+            Try
+                Timer329.Interval = CInt(FrontPicTimng7.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
@@ -512,7 +533,10 @@ Partial Public Class CPlayer
     Private Sub Timer330_Tick(sender As System.Object, e As System.EventArgs) Handles Timer330.Tick
 
         Try
-            Timer330.Interval = CInt(FrontPicTimng8.Text) * 1000
+            Try
+                Timer330.Interval = CInt(FrontPicTimng8.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer, a As Integer, b As Integer, c As Integer, d As Integer
             Dim a1 As New Random(Guid.NewGuid().GetHashCode())
             Dim a2 As New Random(Guid.NewGuid().GetHashCode())
