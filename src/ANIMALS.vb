@@ -282,7 +282,15 @@ Public Class ANIMALS
                         End If
 
                     Catch ex As Exception
-
+                        Try
+                            If CreateText3.Text1.Text = ("") Then
+                                System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                            Else
+                                System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
