@@ -27,7 +27,7 @@ Public Class CreatePic17
             Next
             ' Opacity is capped at 1.0, so this makes the form fully opaque again.
             Me.Opacity = 100
-            CreatePic1.CreatePictureBox1.Image = My.Resources.FinalArt2
+            CreatePictureBox1.Image = My.Resources.FinalArt2
             ' Cancel resets the dialog, so the next open starts from its defaults. Only OK applies
             ' the chosen font to ChordsDJList1.
             If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
