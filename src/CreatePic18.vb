@@ -143,11 +143,10 @@ Public Class CreatePic18
 
             If e.KeyCode = Keys.F1 Then
                 Try
-                    ' The guide is rewritten on every F1 press. If saving fails, opening the PDF
-                    ' throws too, and the product site is then skipped because it is in the same
-                    ' Try.
+                    ' The guide is rewritten on every F1 press. If saving fails and no earlier copy
+                    ' exists, the PDF is not opened and the product site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.productsite.example")
                 Catch
                 End Try
