@@ -152,15 +152,14 @@ Public Class CreatePic18
                 End Try
             End If
 
-            ' Another F7 block further down runs on every F7 press after this one, whatever
-            ' ViewReprod1 is.
+            ' This is the only F7 block, and it plays only when ViewReprod1 is checked.
             If e.KeyCode = Keys.F7 Then
 
                 If cplayer.ViewReprod1.CheckState = CheckState.Checked Then
 
 
-                    ' This Repeat block is independent of the randomItems If/Else below, so both
-                    ' can run on one F7 press, and player1 is called once in each.
+                    ' This Repeat block heads the If/ElseIf/Else below, so only one branch runs on
+                    ' an F7 press and player1 is called once.
                     If cplayer.RepeatCB1.Checked = True Then
                         ' FormatNumber with 0 decimals adds group separators under cultures that
                         ' use them, e.g. 1234 becomes "1,234".
@@ -181,10 +180,9 @@ Public Class CreatePic18
                             cplayer.Timer1.Start()
                             cplayer.Timer7.Start()
                         End If
-                    End If
 
 
-                    If cplayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf cplayer.randomItems.CheckState = CheckState.Checked Then
                         Dim x As Integer = cplayer.ChordsDJList1.SelectedIndex
                         x = cplayer.ChordsDJList1.SelectedIndex
 
@@ -192,11 +190,11 @@ Public Class CreatePic18
                         Dim intcontrol As New Random(Guid.NewGuid().GetHashCode())
                         Dim Max1 As Integer = cplayer.ChordsDJList1.Items.Count
 
-                        ' Next(1, Max1) returns 1 up to Max1 - 1, so after the -1 below the index
-                        ' is 0 to Max1 - 2. With 5 items the index is 0 to 3. With 1 item it is
-                        ' always 0. With 0 items Next throws because the minimum exceeds the
-                        ' maximum, and the outer Catch swallows it, so nothing plays.
-                        cplayer.randomnum.Text = intcontrol.Next(1, Max1)
+                        ' Next(1, Max1 + 1) returns 1 up to Max1, so after the -1 below the index
+                        ' is 0 to Max1 - 1. With 5 items the index is 0 to 4. With 1 item it is
+                        ' always 0. With 0 items the index 0 throws, and the outer Catch swallows
+                        ' it, so nothing plays.
+                        cplayer.randomnum.Text = intcontrol.Next(1, Max1 + 1)
 
                         cplayer.ChordsDJList1.SelectedIndex = CInt(cplayer.randomnum.Text) - 1
 
@@ -354,23 +352,6 @@ Public Class CreatePic18
                 End If
             End If
 
-            If e.KeyCode = Keys.F7 Then
-
-                Try
-
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    cplayer.Unpause1.Enabled = True
-                    cplayer.player1()
-                    cplayer.cmplayer1.Visible = True
-                    cplayer.Unpause1.Enabled = True
-                    cplayer.Unpause1.Visible = False
-                    cplayer.backselec1.Enabled = True
-                    cplayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
-            End If
             If e.KeyCode = Keys.F8 Then
 
                 If cplayer.ViewReprod1.CheckState = CheckState.Checked Then
