@@ -856,4 +856,26 @@ Public Class PlayersTests
                    Assert.Equal("", cp.cmplayer4.URL)
                End Sub)
     End Sub
+
+    ' F7 on the globe widget (CreatePic18) plays deck 1 only while the deck is shown.
+    <Fact>
+    Public Sub F7OnTheGlobePlaysDeck1OnlyWhileItIsShown()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim globe = Global.PELNELIA.My.MyProject.Forms.CreatePic18
+                   globe.Timer1.Stop()
+                   Dim t = Tracks("f7-", 2)
+                   cp.RepeatCB1.Checked = False
+                   cp.ChordsDJList1.Items.Clear()
+                   Drop(cp.ChordsDJList1, t)
+                   cp.ChordsDJList1.SelectedIndex = 1
+                   cp.ViewReprod1.Checked = False
+                   Ui.Raise(globe, "KeyDown", New KeyEventArgs(Keys.F7))
+                   Assert.False(Playing(cp.cmplayer1))
+                   cp.ViewReprod1.Checked = True
+                   Ui.Raise(globe, "KeyDown", New KeyEventArgs(Keys.F7))
+                   Assert.Equal(t(1), cp.cmplayer1.URL)
+                   Assert.True(Playing(cp.cmplayer1))
+               End Sub)
+    End Sub
 End Class
