@@ -250,10 +250,10 @@ Partial Public Class CPlayer
             If e.KeyCode = Keys.F1 Then
                 Try
                     ' The guide is written out from the embedded resource before it is opened. If
-                    ' writing or the first Process.Start fails, the Catch also skips the second
-                    ' start.
+                    ' writing fails and no earlier copy exists, the PDF is not opened and the help
+                    ' site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.help.example")
                 Catch
                 End Try

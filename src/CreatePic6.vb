@@ -165,10 +165,10 @@ Public Class CreatePic6
             End If
             If (e.KeyCode = Keys.F1) Then
                 Try
-                    ' If writing the guide fails, opening the PDF throws, and the web page on the
-                    ' next line is not opened.
+                    ' If writing the guide fails and no earlier copy exists, the PDF is not opened,
+                    ' and the web page on the next line still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.productlinks.example")
                 Catch
                 End Try

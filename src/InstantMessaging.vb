@@ -177,9 +177,10 @@ Public Class InstantMessaging
             If e.KeyCode = Keys.F1 Then
                 Try
                     ' A failed write is swallowed inside SaveResources, so the PDF open below
-                    ' still runs on whatever file is already there.
+                    ' runs on whatever file is already there, and with none the web page still
+                    ' opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.userguide.example")
                 Catch
                     'Returns Nothing.

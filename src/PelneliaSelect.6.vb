@@ -39,10 +39,10 @@ Partial Public Class PelneliaSelect
 
             If e.KeyCode = Keys.F1 Then
                 Try
-                    ' The guide is written to a fixed path before it is opened. If writing fails,
-                    ' neither the guide nor the site opens, because both share this Try.
+                    ' The guide is written to a fixed path before it is opened. If writing fails
+                    ' and no earlier copy exists, the guide is not opened and the site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.product-site.example")
                 Catch
                 End Try

@@ -48,10 +48,11 @@ Partial Public Class Scan
             If e.KeyCode = Keys.F1 Then
                 Try
                     ' The embedded guide is written to a fixed path each time. If that write
-                    ' throws, neither Process.Start below runs, including the website.
+                    ' fails and no earlier copy exists, the guide is not opened and the website
+                    ' still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
 
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.productsite.example")
                 Catch ex As Exception
 
