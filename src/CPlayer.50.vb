@@ -282,8 +282,7 @@ Partial Public Class CPlayer
                         Timer7.Start()
 
                     End If
-                End If
-                If Me.randomItems.CheckState = CheckState.Checked Then
+                ElseIf Me.randomItems.CheckState = CheckState.Checked Then
                     ' RndNum is assigned but not read again in this block.
                     Dim RndNum As Integer = ChordsDJList1.SelectedIndex
                     RndNum = ChordsDJList1.SelectedIndex
@@ -427,24 +426,6 @@ Partial Public Class CPlayer
                     CreatePic5.cmplayer1.URL = ""
                 Catch
 
-                End Try
-            End If
-
-
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    Unpause1.Enabled = True
-                    player1()
-                    cmplayer1.Visible = True
-                    Unpause1.Enabled = True
-                    Unpause1.Visible = False
-                    backselec1.Enabled = True
-                    fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-
-                Catch
                 End Try
             End If
 

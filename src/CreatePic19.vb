@@ -75,8 +75,8 @@ Public Class CreatePic19
                 End Try
             End If
 
-            ' F7 is also handled at the later unconditional block, so with the playlist view
-            ' checked both blocks run on one key press, in this order.
+            ' F7 is handled only in this block, with the playlist view checked, and one key
+            ' press runs one of its branches.
             If e.KeyCode = Keys.F7 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
 
                 If CPlayer.RepeatCB1.Checked = True Then
@@ -100,9 +100,8 @@ Public Class CreatePic19
                         CPlayer.Timer1.Start()
                         CPlayer.Timer7.Start()
                     End If
-                End If
 
-                If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                     Dim tAnt As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     tAnt = CPlayer.ChordsDJList1.SelectedIndex
                     Dim generater1 = New Random(Guid.NewGuid().GetHashCode())
@@ -228,22 +227,6 @@ Public Class CreatePic19
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
 
-                Catch
-                End Try
-            End If
-
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
                 Catch
                 End Try
             End If

@@ -193,8 +193,7 @@ Public Class CreatePic6
                         CPlayer.Timer1.Start()
                         CPlayer.Timer7.Start()
                     End If
-                End If
-                If (CPlayer.randomItems.CheckState = CheckState.Checked) Then
+                ElseIf (CPlayer.randomItems.CheckState = CheckState.Checked) Then
                     Dim i As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     i = CPlayer.ChordsDJList1.SelectedIndex
                     Dim rn As New Random(Guid.NewGuid().GetHashCode())
@@ -316,23 +315,6 @@ Public Class CreatePic6
                     ' Clearing URL stops the player. The player on CreatePic5 is cleared as well.
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
-                Catch
-                End Try
-            End If
-            ' This F7 block runs on every F7 press, after the ViewReprod1-gated F7 block above, so
-            ' player1 can run twice for one key press.
-            If (e.KeyCode = Keys.F7) Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
                 Catch
                 End Try
             End If

@@ -187,7 +187,7 @@ Public Class InstantMessaging
                 End Try
             End If
             ' Any error in this block goes to the outer Catch and skips every later key check. F7
-            ' also reaches the F7 block further down, so player1 runs again there.
+            ' is handled only here, so player1 runs once per press.
             If e.KeyCode = Keys.F7 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 If CPlayer.RepeatCB1.Checked = True Then
                     CPlayer.TCount.Text = FormatNumber(CStr(CPlayer.ChordsDJList1.Items.Count), 0)
@@ -208,9 +208,8 @@ Public Class InstantMessaging
                         CPlayer.Timer1.Start()
                         CPlayer.Timer7.Start()
                     End If
-                End If
 
-                If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
                     Dim selID As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     selID = CPlayer.ChordsDJList1.SelectedIndex
@@ -354,25 +353,6 @@ Public Class InstantMessaging
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
-
-                Catch
-                    'Returns Nothing.
-                End Try
-            End If
-            If e.KeyCode = Keys.F7 Then
-                Try
-
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
 
                 Catch
                     'Returns Nothing.

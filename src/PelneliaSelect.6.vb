@@ -48,8 +48,8 @@ Partial Public Class PelneliaSelect
                 End Try
             End If
 
-            ' F7 also reaches the second F7 block further down, so player1 can run twice on one
-            ' press, and that second block ignores ViewReprod1.
+            ' F7 is handled only in this block, so player1 runs once per press and only when
+            ' ViewReprod1 is checked.
             If e.KeyCode = Keys.F7 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked = True Then
@@ -70,9 +70,8 @@ Partial Public Class PelneliaSelect
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
 
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim currentindex As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         currentindex = CPlayer.ChordsDJList1.SelectedIndex
                         Dim randomitem As New Random(Guid.NewGuid().GetHashCode())
@@ -211,23 +210,6 @@ Partial Public Class PelneliaSelect
                     Catch
                     End Try
                 End If
-            End If
-
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-
-                Catch
-                End Try
             End If
 
             If e.KeyCode = Keys.F8 Then

@@ -90,9 +90,8 @@ Partial Public Class Scan
 
                             CPlayer.Timer7.Start()
                         End If
-                    End If
 
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim Saveitem As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         Saveitem = CPlayer.ChordsDJList1.SelectedIndex
                         ' A new Random is created on each key press, seeded from a Guid.
@@ -277,24 +276,6 @@ Partial Public Class Scan
                 End If
             End If
 
-            If e.KeyCode = Keys.F7 Then
-
-                Try
-
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-
-                Catch ex As Exception
-                End Try
-            End If
             If e.KeyCode = Keys.F8 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try 'F8 -Forward next track
