@@ -318,9 +318,8 @@ Public Class InstantMessaging
             End If
             If e.KeyCode = Keys.F5 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 Try
-                    ' At index 0 this clears the selection (-1). With nothing selected, -2 throws
-                    ' and the Catch drops the whole step.
-                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                    ' At the first item the index stays, and player1 plays that item again.
+                    If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
                     REVERSEPLAYER.CreatePictureBox1.Enabled = True
                     FOWARDPLAYER.CreatePictureBox1.Enabled = True
                     CPlayer.Unpause1.Enabled = True

@@ -172,9 +172,8 @@ Partial Public Class PelneliaSelect
             If e.KeyCode = Keys.F5 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try
-                        ' On the first item the index becomes -1, which a ListBox accepts as no
-                        ' selection, so SelectedItem below is Nothing.
-                        CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                        ' At the first item the index stays, and player1 plays that item again.
+                        If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
