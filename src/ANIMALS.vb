@@ -334,10 +334,10 @@ Public Class ANIMALS
                 Dim fileList() As String = e.Data.GetData(DataFormats.FileDrop)
                 Dim path As String = fileList(0)
 
-                ' Setting ImageLocation loads the file straight away, so Image already holds it on
-                ' the next line. Any failure to load or scale is swallowed by the empty Catch.
+                ' Load reads the file straight away, so Image already holds it on the next line.
+                ' Any failure to load or scale is swallowed by the empty Catch.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = path
+                CreatePictureBox1.Load(path)
 
                 ' Every image is rescaled to 320x240 pixels whatever its aspect ratio, e.g. a
                 ' 1920x1080 photo becomes 320x240. StretchImage then stretches it again to the

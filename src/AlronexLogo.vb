@@ -293,7 +293,7 @@ Public Class AlronexLogo
                 ' Only the first dropped file is used. Any other files are ignored.
                 fileName = data(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fileName
+                CreatePictureBox1.Load(fileName)
 
                 ' Scales to a fixed 320×240 whatever the source aspect ratio. StretchImage then
                 ' fits it to the box.

@@ -32,7 +32,7 @@ Public Class BIBLE
                 Dim fileList() As String = e.Data.GetData(DataFormats.FileDrop)
                 Dim path As String = fileList(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = path
+                CreatePictureBox1.Load(path)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 bmp.SetResolution(320, 240)
                 CreatePictureBox1.Image = bmp

@@ -340,10 +340,10 @@ Public Class EDUCATION
                 ' Only the first dropped file is used; any extra files are ignored.
                 Dim myString As String = strFiles(0)
 
-                ' The resize below reads Image, so it depends on this assignment having loaded the
-                ' dropped file. If the file cannot be used, the exception is swallowed.
+                ' The resize below reads Image, so Load reads the dropped file into it first. If
+                ' the file cannot be used, the exception is swallowed.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = myString
+                CreatePictureBox1.Load(myString)
                 Dim NewSize As New Size(320, 240)
                 ' Pixel size comes from NewSize, and SetResolution below only changes the DPI
                 ' stored with the bitmap. StretchImage then scales these 320x240 pixels to the

@@ -305,7 +305,7 @@ Public Class FOOD
                 ' Only the first dropped file is shown; the others are ignored.
                 Dim MyFile As String = Files(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyFile
+                CreatePictureBox1.Load(MyFile)
                 ' Resamples to a fixed 320 x 240 whatever the source aspect, so the stretched
                 ' picture box draws a small fixed bitmap.
                 Dim grDownSampled = New Bitmap(CreatePictureBox1.Image, New Size(320, 240))

@@ -234,7 +234,7 @@ Public Class FOWARDPLAYER
                 ' Only the first dropped path is used; any other files are ignored.
                 Dim fil As String = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fil
+                CreatePictureBox1.Load(fil)
                 ' Scales to a fixed 320×240 copy whatever the source size. The frame itself keeps
                 ' its current size.
                 Dim mySize As New Size(320, 240)

@@ -224,7 +224,7 @@ Public Class FaceCMLogo
                 ' When several files are dropped, only the first is used.
                 Dim MyFile As String = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = (MyFile)
+                CreatePictureBox1.Load(MyFile)
 
                 Dim resizedImagee As New Size(320, 240)
                 ' The Bitmap(Image, Size) constructor stretches the picture to exactly 320x240,

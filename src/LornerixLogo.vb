@@ -247,7 +247,7 @@ Public Class LornerixLogo
 
                 'Load Logo Image into Picture Box & Resize to No Skew to Stretch
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = imagefile
+                CreatePictureBox1.Load(imagefile)
                 ' The copy is always 320 by 240 whatever the source proportions are. StretchImage
                 ' then scales it again to the form's current size.
                 Dim bmp__1 As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))

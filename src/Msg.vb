@@ -57,7 +57,7 @@ Public Class Msg
                 ' Only the first dropped file is used; any others are ignored.
                 Dim fn1 As String = FileNames(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fn1
+                CreatePictureBox1.Load(fn1)
                 ' Bitmap(image, size) rescales to exactly 320 by 240 pixels whatever the source
                 ' aspect. SetResolution only changes the DPI metadata, not the pixel count.
                 Dim siize As New Size(320, 240)

@@ -346,10 +346,9 @@ Public Class NEWS
                 len = e.Data.GetData(DataFormats.FileDrop)
                 ' Only the first dropped path is used, and any other files are ignored.
                 Dim s As String = len(0)
-                ' Setting ImageLocation loads the file into Image, and the next line reads that
-                ' loaded Image.
+                ' Load reads the file into Image, and the next line reads that loaded Image.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = s
+                CreatePictureBox1.Load(s)
                 ' The picture is scaled to 320x240 without keeping its aspect ratio. A 640x360
                 ' photo becomes 320x240, squeezed vertically.
                 Dim newBM As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))

@@ -343,7 +343,7 @@ Public Class PLAY
                 Dim file As String
                 file = path(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = file
+                CreatePictureBox1.Load(file)
 
                 'Resize it
 

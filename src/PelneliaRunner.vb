@@ -233,7 +233,7 @@ Public Class PelneliaRunner
                 ' The PictureBox loads from this path. Image is read back on the next line, so the
                 ' load has to have produced an image; otherwise the exception is swallowed below.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = txt
+                CreatePictureBox1.Load(txt)
                 Dim size2 As Size
                 ' The dropped picture is stretched to 320x240 whatever its aspect ratio.
                 size2 = New Size(320, 240)

@@ -224,7 +224,7 @@ Public Class REVERSEPLAYER
                 ' Only the first dropped file is used; the rest are ignored.
                 Dim filesa As String = files(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = filesa
+                Me.CreatePictureBox1.Load(filesa)
                 Dim ReSize As New Size(320, 240)
                 ' The image is copied at a fixed 320 x 240, whatever its aspect ratio, so later
                 ' stretching works from a known size.

@@ -315,10 +315,10 @@ Public Class SPORTS
                 myFiles = e.Data.GetData(DataFormats.FileDrop)
                 Dim MyFiles1 As String
                 MyFiles1 = myFiles(0)
-                ' A file that can't be read as an image makes the PictureBox show its ErrorImage,
-                ' the black background.
+                ' A file that can't be read as an image throws here, and the catch leaves the
+                ' picture as it was.
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = MyFiles1
+                CreatePictureBox1.Load(MyFiles1)
                 ' Every picture is scaled to a fixed 320 x 240 bitmap regardless of its aspect
                 ' ratio. StretchImage then fits that bitmap to the tile.
                 Dim SizeForPic As Size = New Size(320, 240)

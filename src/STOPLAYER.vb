@@ -222,7 +222,7 @@ Public Class STOPLAYER
                 ' Only the first of several dropped files is used.
                 Dim _Current As String = _FilesStr(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = _Current
+                CreatePictureBox1.Load(_Current)
                 Dim newsize As New Size(320, 240)
                 ' Copies the current image into a new 320x240 bitmap, stretched without keeping
                 ' its aspect ratio.

@@ -382,7 +382,7 @@ noError:
                 Dim fil As String
                 fil = MyFiles(0)
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = fil
+                CreatePictureBox1.Load(fil)
                 ' The image is copied into a new 320x240 bitmap. SetResolution below changes only
                 ' the DPI values, so the pixel size stays 320x240.
                 Dim loadedimage As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))

@@ -38,7 +38,7 @@ Public Class TimeConfig
                 Dim folderName As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 Dim Folder As String = folderName(0)
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = Folder
+                Me.CreatePictureBox1.Load(Folder)
                 ' Resamples to a fixed 320 × 240 whatever the source aspect ratio. StretchImage
                 ' then fits it to the frame.
                 Dim myImage = New Bitmap(Me.CreatePictureBox1.Image, New Size(320, 240))

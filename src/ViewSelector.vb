@@ -208,7 +208,7 @@ Public Class ViewSelector
                 ImageLocation = files(0)
                 'Set Picture Background
                 Dim oldImage As Image = Me.CreatePictureBox1.Image
-                Me.CreatePictureBox1.ImageLocation = ImageLocation
+                Me.CreatePictureBox1.Load(ImageLocation)
                 'For 640x480 pixel picture
                 Dim newsize As New Size(320, 240)
                 ' The Bitmap constructor draws a scaled copy at exactly 320x240 pixels, whatever

@@ -292,7 +292,7 @@ Public Class VoiceWidget
                 strDropFile = strPath(0)
 
                 Dim oldImage As Image = CreatePictureBox1.Image
-                CreatePictureBox1.ImageLocation = strDropFile
+                CreatePictureBox1.Load(strDropFile)
 
 
                 Dim imgSize As New Size(320, 240)
