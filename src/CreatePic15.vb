@@ -87,7 +87,7 @@ Public Class CreatePic15
                     If e.X >= Width - 3 Then
                         Cursor = Cursors.VSplit
                     Else
-                        Cursor = Cursor
+                        Cursor = Cursors.Default
                     End If
                 End If
 
@@ -447,7 +447,7 @@ Public Class CreatePic15
                     If e.X >= Width - 3 Then
                         Cursor = Cursors.VSplit
                     Else
-                        Cursor = Cursor
+                        Cursor = Cursors.Default
                     End If
                 End If
 

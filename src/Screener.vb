@@ -998,7 +998,7 @@ Partial Public Class Screener
         ElseIf e.X >= Me.Width - 3 Then
           Me.Cursor = Cursors.VSplit
         Else
-          Me.Cursor = Me.Cursor
+          Me.Cursor = Cursors.Default
         End If
 
         If _mouseDown Then

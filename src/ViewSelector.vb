@@ -58,7 +58,7 @@ Public Class ViewSelector
                     If (e.X >= Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
 
                 End If
@@ -162,7 +162,7 @@ Public Class ViewSelector
                     If (e.X >= Me.Width - 3) Then
                         Me.Cursor = Cursors.VSplit
                     Else
-                        Me.Cursor = Me.Cursor
+                        Me.Cursor = Cursors.Default
                     End If
 
                 End If
