@@ -188,11 +188,19 @@ Public Class NEWS
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
                         End If
-                        ' If the request or the read throws, the empty Catch below swallows it and
-                        ' no page opens on this tick.
+                        ' If the request or the read throws, the Catch below falls back to the same
+                        ' CreateText1/LinkWeek choice.
                         Exit Try
                     Catch ex As Exception
-
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -244,11 +252,19 @@ Public Class NEWS
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
                         End If
-                        ' Same pattern as branch 8: a failed download opens nothing, and an empty
-                        ' or non-empty reply both open CreateText2's link.
+                        ' Same pattern as branch 8: a failed download falls back to the same choice, and
+                        ' an empty or non-empty reply both open CreateText2's link.
                         Exit Try
                     Catch ex As Exception
-
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try
@@ -301,7 +317,15 @@ Public Class NEWS
                         ' Same pattern as branch 8, using NewsPageLink3 and CreateText3.
                         Exit Try
                     Catch ex As Exception
-
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                     End Try
                 Else
                     Try

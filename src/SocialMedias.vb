@@ -189,7 +189,17 @@ Public Class SocialMedias
                         End If
 
                     Catch ex As Exception
-                        ' A failed request or read lands here and opens no link.
+                        ' A failed request or read lands here and falls back to the same Text1/LinkWeek
+                        ' choice.
+                        Try
+                            If CreateText1.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText1.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                         GoTo noError
 
                     End Try
@@ -250,6 +260,15 @@ Public Class SocialMedias
                         End If
 
                     Catch ex As Exception
+                        Try
+                            If CreateText2.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText2.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                         GoTo noError
 
                     End Try
@@ -311,6 +330,15 @@ Public Class SocialMedias
                             GoTo noError
                         End If
                     Catch ex As Exception
+                        Try
+                            If CreateText3.Text1.Text = "" Then
+                                Process.Start("www." + CreatePic14.LinkWeek.Text)
+                            Else
+                                Process.Start("www." + CreateText3.Text1.Text)
+                            End If
+                        Catch ex2 As Exception
+                            Process.Start("www." + CreatePic14.LinkWeek.Text)
+                        End Try
                         GoTo noError
                     End Try
                 Else
