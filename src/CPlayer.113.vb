@@ -151,8 +151,7 @@ Partial Public Class CPlayer
 
     '''''''''TEST MOVING BG SCREENS FOR EACH PLAYER'''''''''
     Sub Timer164_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer164.Tick
-        ' If the interval step throws, the panel has already been made visible but keeps its old
-        ' location.
+        ' If the interval step throws, the interval stays as it was and the panel still moves.
         Try
             ' With movingP1 unchecked the tick does nothing, leaving visibility and position as
             ' they were.
@@ -166,8 +165,11 @@ Partial Public Class CPlayer
                     ' PlayerScrn1 holds seconds, so "5" gives 5000 ms. The new interval governs
                     ' the following ticks, not the current one. Text CInt cannot convert, a value
                     ' above 2147483 (the product overflows), or a result below 1 (the timer
-                    ' rejects it) ends the tick before the move.
-                    Timer164.Interval = CInt(PlayerScrn1.Text) * 1000
+                    ' rejects it) leaves the interval as it was, and the move still happens.
+                    Try
+                        Timer164.Interval = CInt(PlayerScrn1.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer
@@ -208,7 +210,10 @@ Partial Public Class CPlayer
                     cmplayer2.Visible = True
                     ' Seconds are read from PlayerScrn2, with the same conversion and limits as
                     ' player 1.
-                    Timer165.Interval = CInt(PlayerScrn2.Text) * 1000
+                    Try
+                        Timer165.Interval = CInt(PlayerScrn2.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer
@@ -245,7 +250,10 @@ Partial Public Class CPlayer
                 If cmplayer3.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer3.Visible = True
-                    Timer166.Interval = CInt(PlayerScrn3.Text) * 1000
+                    Try
+                        Timer166.Interval = CInt(PlayerScrn3.Text) * 1000
+                    Catch
+                    End Try
                     Dim y2 As Integer
                     Dim x2 As Integer
                     Dim y As Integer
@@ -280,7 +288,10 @@ Partial Public Class CPlayer
                 If cmplayer4.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer4.Visible = True
-                    Timer167.Interval = CInt(PlayerScrn4.Text) * 1000
+                    Try
+                        Timer167.Interval = CInt(PlayerScrn4.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim y As Integer
@@ -316,7 +327,10 @@ Partial Public Class CPlayer
                 If cmplayer5.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer5.Visible = True
-                    Timer168.Interval = CInt(PlayerScrn5.Text) * 1000
+                    Try
+                        Timer168.Interval = CInt(PlayerScrn5.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer
@@ -351,7 +365,10 @@ Partial Public Class CPlayer
                 If cmplayer6.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer6.Visible = True
-                    Timer169.Interval = CInt(PlayerScrn6.Text) * 1000
+                    Try
+                        Timer169.Interval = CInt(PlayerScrn6.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer
@@ -386,7 +403,10 @@ Partial Public Class CPlayer
                 If cmplayer7.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer7.Visible = True
-                    Timer170.Interval = CInt(PlayerScrn7.Text) * 1000
+                    Try
+                        Timer170.Interval = CInt(PlayerScrn7.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer
@@ -422,7 +442,10 @@ Partial Public Class CPlayer
                 If cmplayer8.playState = WMPPlayState.wmppsPlaying Then
                     'MAKE THE PNEL VISIBLE'
                     cmplayer8.Visible = True
-                    Timer171.Interval = CInt(PlayerScrn8.Text) * 1000
+                    Try
+                        Timer171.Interval = CInt(PlayerScrn8.Text) * 1000
+                    Catch
+                    End Try
                     Dim x2 As Integer
                     Dim y2 As Integer
                     Dim x As Integer

@@ -19,11 +19,14 @@ Partial Public Class CPlayer
             ' Only a checked BouncingT1 moves the caption; otherwise the timer keeps firing, doing
             ' nothing, and the interval is not re-read. Text that CInt cannot convert, a value of
             ' 0 or less (Interval must be at least 1), or more than 2147483 seconds (Integer
-            ' overflow on the multiply) throws before the move. The empty Catch then skips this
-            ' move and keeps the old interval.
+            ' overflow on the multiply) throws; the old interval is then kept and the caption
+            ' still moves.
             If BouncingT1.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer172.Interval = CInt(mTextTime1.Text) * 1000
+                Try
+                    Timer172.Interval = CInt(mTextTime1.Text) * 1000
+                Catch
+                End Try
 
                 ' Next(0, 900) returns 0 to 899, so each coordinate below has the form a + b - c
                 ' and ranges from -899 to 1798; for example, 400 + 300 - 500 gives 200. Negative
@@ -54,7 +57,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT2.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer173.Interval = CInt(mTextTime2.Text) * 1000
+                Try
+                    Timer173.Interval = CInt(mTextTime2.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -81,7 +87,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT3.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer174.Interval = CInt(mTextTime3.Text) * 1000
+                Try
+                    Timer174.Interval = CInt(mTextTime3.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -108,7 +117,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT4.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer175.Interval = CInt(mTextTime4.Text) * 1000
+                Try
+                    Timer175.Interval = CInt(mTextTime4.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -414,7 +426,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT5.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer176.Interval = CInt(mTextTime5.Text) * 1000
+                Try
+                    Timer176.Interval = CInt(mTextTime5.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -441,7 +456,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT6.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer177.Interval = CInt(mTextTime6.Text) * 1000
+                Try
+                    Timer177.Interval = CInt(mTextTime6.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -468,7 +486,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT7.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer178.Interval = CInt(mTextTime7.Text) * 1000
+                Try
+                    Timer178.Interval = CInt(mTextTime7.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random
@@ -495,7 +516,10 @@ Partial Public Class CPlayer
         Try
             If BouncingT8.CheckState = CheckState.Checked Then
                 'When all conditions are met, we set the timer to the entered interval
-                Timer179.Interval = CInt(mTextTime8.Text) * 1000
+                Try
+                    Timer179.Interval = CInt(mTextTime8.Text) * 1000
+                Catch
+                End Try
 
                 Dim trnd1, trnd2, trnd3, trnd4, trnd5, trnd6 As Integer 'Number innitiator
                 Dim rnd11, rnd12, rnd13, rnd14, rnd15, rnd16 As New Random(Guid.NewGuid().GetHashCode()) 'You need more than 1 new random

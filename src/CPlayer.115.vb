@@ -542,9 +542,12 @@ Partial Public Class CPlayer
 
                 ' The timing box holds seconds, so "4" gives 4000 ms, and the new interval applies
                 ' from the next tick. Empty or non-numeric text makes CInt throw, and "0" or a
-                ' negative value is refused by Timer.Interval. In those cases the catch skips the
-                ' whole tick and nothing moves.
-                Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
+                ' negative value is refused by Timer.Interval. In those cases the interval is left
+                ' as it was and the rest of the tick still runs.
+                Try
+                    Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
+                Catch
+                End Try
                 Dim rndWidth1 As New Random(Guid.NewGuid().GetHashCode())
 
                 Dim rndHeight1 As New Random(Guid.NewGuid().GetHashCode())
@@ -590,7 +593,10 @@ Partial Public Class CPlayer
 
                 ' Same steps as the normal-window branch, but each draw is 0 to 899, so each
                 ' combined value lies between -899 and 1798.
-                Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
+                Try
+                    Timer180.Interval = CInt(FrontPicTimng1.Text) * 1000
+                Catch
+                End Try
                 Dim rndWidth21 As New Random(Guid.NewGuid().GetHashCode())
 
                 Dim rndHeight21 As New Random(Guid.NewGuid().GetHashCode())

@@ -21,9 +21,12 @@ Partial Public Class CPlayer
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
                 ' The interval is reread from the text box on every tick, so a new timing applies
                 ' without restarting the timer. For example, "5" gives 5000 ms. Text that is not a
-                ' number, or a value of 0 or less, throws here, so the catch ends the tick before
-                ' anything moves.
-                Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
+                ' number, or a value of 0 or less, throws here; the interval is then left as it was
+                ' and the rest of the tick still runs.
+                Try
+                    Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
+                Catch
+                End Try
 
                 Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
@@ -57,7 +60,10 @@ Partial Public Class CPlayer
                 End If
             Else
                 ' This branch is reached for Maximized. The interval rule is the same as above.
-                Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
+                Try
+                    Timer181.Interval = CInt(FrontPicTimng2.Text) * 1000
+                Catch
+                End Try
 
                 Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
@@ -101,7 +107,10 @@ Partial Public Class CPlayer
         Try
 
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
-                Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
+                Try
+                    Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
+                Catch
+                End Try
 
                 Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
@@ -128,7 +137,10 @@ Partial Public Class CPlayer
                     Screener.Widget3.Location = New Point(zb + za - yb, ya - xa + xb)
                 End If
             Else
-                Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
+                Try
+                    Timer182.Interval = CInt(FrontPicTimng3.Text) * 1000
+                Catch
+                End Try
 
                 Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
@@ -171,7 +183,10 @@ Partial Public Class CPlayer
 
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
 
-                Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
+                Try
+                    Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
+                Catch
+                End Try
 
                 Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
@@ -199,7 +214,10 @@ Partial Public Class CPlayer
                 End If
             Else
 
-                Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
+                Try
+                    Timer183.Interval = CInt(FrontPicTimng4.Text) * 1000
+                Catch
+                End Try
 
                 Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
@@ -626,7 +644,10 @@ Partial Public Class CPlayer
         Try
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
 
-                Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
+                Try
+                    Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
+                Catch
+                End Try
 
                 Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
@@ -655,7 +676,10 @@ Partial Public Class CPlayer
                     Screener.Widget5.Location = New Point(zb + za - yb, ya - xa + xb)
                 End If
             Else
-                Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
+                Try
+                    Timer184.Interval = CInt(FrontPicTimng5.Text) * 1000
+                Catch
+                End Try
 
                 Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())
@@ -700,7 +724,10 @@ Partial Public Class CPlayer
         Try
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
 
-                Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
+                Try
+                    Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
+                Catch
+                End Try
 
                 Dim rxa As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rxb As New System.Random(Guid.NewGuid().GetHashCode())
@@ -732,7 +759,10 @@ Partial Public Class CPlayer
                     Screener.Widget6.Location = New Point(zb + za - yb, ya - xa + xb)
                 End If
             Else
-                Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
+                Try
+                    Timer185.Interval = CInt(FrontPicTimng6.Text) * 1000
+                Catch
+                End Try
 
                 Dim rx As New System.Random(Guid.NewGuid().GetHashCode())
                 Dim rx1 As New System.Random(Guid.NewGuid().GetHashCode())

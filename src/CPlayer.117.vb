@@ -17,8 +17,11 @@ Partial Public Class CPlayer
 
                 ' The interval is read again on every tick, so a new value in FrontPicTimng7
                 ' applies from the next tick on; "5" gives 5000 ms. Text that CInt cannot convert
-                ' throws here, before anything moves, and the empty Catch keeps the old interval.
-                Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
+                ' throws here; the old interval is then kept and the rest of the tick still runs.
+                Try
+                    Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
+                Catch
+                End Try
 
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
@@ -61,7 +64,10 @@ Partial Public Class CPlayer
 
             Else
 
-                Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
+                Try
+                    Timer186.Interval = (CInt(FrontPicTimng7.Text)) * 1000
+                Catch
+                End Try
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())
@@ -110,7 +116,10 @@ Partial Public Class CPlayer
             If Me.WindowState = FormWindowState.Normal Or Me.WindowState = FormWindowState.Minimized Then
 
 
-                Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
+                Try
+                    Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
+                Catch
+                End Try
 
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
@@ -147,7 +156,10 @@ Partial Public Class CPlayer
 
             Else
 
-                Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
+                Try
+                    Timer187.Interval = (CInt(FrontPicTimng8.Text)) * 1000
+                Catch
+                End Try
 
                 Dim xA As New Random(Guid.NewGuid().GetHashCode())
                 Dim yA As New Random(Guid.NewGuid().GetHashCode())

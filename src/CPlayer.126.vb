@@ -216,16 +216,18 @@ Partial Public Class CPlayer
 
             Dim PictureXDistance As Integer
 
-            ' The text is converted to Integer implicitly. Empty or non-numeric text throws, the
-            ' Catch swallows it, and the picture stays put for that tick while the timer keeps
-            ' running.
+            ' The text is converted to Integer implicitly. Empty or non-numeric speed text throws,
+            ' the Catch swallows it, and the picture stays put for that tick while the timer keeps
+            ' running. Timing text that does not convert leaves the interval as it was.
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            ' The timing input counts in tens of milliseconds: 5 gives a 50 ms interval. Zero or
-            ' less makes the Interval setter throw, so no move happens on that tick. The new
-            ' interval only affects later ticks.
-            Timer237.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                ' The timing input counts in tens of milliseconds: 5 gives a 50 ms interval. Zero
+                ' or less makes the Interval setter throw; the interval then stays as it was and
+                ' the move still happens. The new interval only affects later ticks.
+                Timer237.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox1.Left = DjPicbox1.Left - PictureEnterSpeed
             ' Wraps once the picture is a full form width past the left edge, then re-enters at
@@ -494,9 +496,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer238.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer238.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox2.Left = DjPicbox2.Left - PictureEnterSpeed
             If DjPicbox2.Left <= -(Me.Width) Then
@@ -515,9 +519,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer239.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer239.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox3.Left = DjPicbox3.Left - PictureEnterSpeed
             If DjPicbox3.Left <= -(Me.Width) Then
@@ -535,9 +541,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer240.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer240.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox4.Left = DjPicbox4.Left - PictureEnterSpeed
             If DjPicbox4.Left <= -(Me.Width) Then
@@ -555,9 +563,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer241.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer241.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox5.Left = DjPicbox5.Left - PictureEnterSpeed
             If DjPicbox5.Left <= -(Me.Width) Then
@@ -575,9 +585,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer242.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer242.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox6.Left = DjPicbox6.Left - PictureEnterSpeed
             If DjPicbox6.Left <= -(Me.Width) Then
@@ -595,9 +607,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer243.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer243.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox7.Left = DjPicbox7.Left - PictureEnterSpeed
             If DjPicbox7.Left <= -(Me.Width) Then
@@ -615,9 +629,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross1.Text
-            PictureXDistance = PicScrollTimingInput1.Text
-
-            Timer244.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput1.Text
+                Timer244.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             DjPicbox8.Left = DjPicbox8.Left - PictureEnterSpeed
             If DjPicbox8.Left <= -(Me.Width) Then
@@ -639,9 +655,11 @@ Partial Public Class CPlayer
             Dim PictureXDistance As Integer
 
             PictureEnterSpeed = PicScrollTInputAcross2.Text
-            PictureXDistance = PicScrollTimingInput2.Text
-
-            Timer245.Interval = PictureXDistance * 10
+            Try
+                PictureXDistance = PicScrollTimingInput2.Text
+                Timer245.Interval = PictureXDistance * 10
+            Catch
+            End Try
 
             CreatePic1.Left = CreatePic1.Left - PictureEnterSpeed
             If CreatePic1.Left <= -(Me.Width) Then
@@ -667,9 +685,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer246.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer246.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic2.Left = CreatePic2.Left - PictureEnterSpeed
                 If CreatePic2.Left <= -(Me.Width) Then
@@ -702,9 +722,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer247.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer247.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic3.Left = CreatePic3.Left - PictureEnterSpeed
                 If CreatePic3.Left <= -(Me.Width) Then
@@ -735,9 +757,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer248.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer248.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic4.Left = CreatePic4.Left - PictureEnterSpeed
                 If CreatePic4.Left <= -(Me.Width) Then
@@ -768,9 +792,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer249.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer249.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic5.Left = CreatePic5.Left - PictureEnterSpeed
                 If CreatePic5.Left <= -(Me.Width) Then
@@ -801,9 +827,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer250.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer250.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic6.Left = CreatePic6.Left - PictureEnterSpeed
                 If CreatePic6.Left <= -(Me.Width) Then
@@ -834,9 +862,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer251.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer251.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic7.Left = CreatePic7.Left - PictureEnterSpeed
                 If CreatePic7.Left <= -(Me.Width) Then
@@ -867,9 +897,11 @@ Partial Public Class CPlayer
                 Dim PictureXDistance As Integer
 
                 PictureEnterSpeed = PicScrollTInputAcross2.Text
-                PictureXDistance = PicScrollTimingInput2.Text
-
-                Timer252.Interval = PictureXDistance * 10
+                Try
+                    PictureXDistance = PicScrollTimingInput2.Text
+                    Timer252.Interval = PictureXDistance * 10
+                Catch
+                End Try
 
                 CreatePic8.Left = CreatePic8.Left - PictureEnterSpeed
                 If CreatePic8.Left <= -(Me.Width) Then

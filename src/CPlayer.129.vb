@@ -463,8 +463,11 @@ Partial Public Class CPlayer
     Public Sub Timer301_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer301.Tick
         Try
             ' The same seconds rule as the slot timers applies, so "3" gives 3000 ms. Text that
-            ' CInt cannot read ends the tick here, before the text or Screener moves.
-            Timer301.Interval = CInt(ExtTextTiming.Text) * 1000
+            ' CInt cannot read leaves the interval as it was, and the text and Screener still move.
+            Try
+                Timer301.Interval = CInt(ExtTextTiming.Text) * 1000
+            Catch
+            End Try
             Dim TZAY2X As Integer
             Dim TZAY2Y As Integer
             Dim TZAMX1 As Integer
@@ -502,9 +505,12 @@ Partial Public Class CPlayer
     End Sub
     Public Sub Timer302_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer302.Tick
         Try
-            ' If CInt cannot read the text it throws here, so on that tick the picture does not
-            ' move and ScreenPictureCall is not cleared.
-            Timer302.Interval = CInt(ExtrnalPicTiming.Text) * 1000
+            ' If CInt cannot read the text it throws here; the interval is then left as it was,
+            ' and the picture still moves and ScreenPictureCall is still cleared.
+            Try
+                Timer302.Interval = CInt(ExtrnalPicTiming.Text) * 1000
+            Catch
+            End Try
             Dim GZAY2X As Integer
             Dim GZAY2Y As Integer
             Dim GZAMX1 As Integer

@@ -107,18 +107,22 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Moves the banner one step per tick. Both settings are read from their text boxes on every
-    ''' tick, so edits take effect at once. Text that cannot convert to Integer throws, and the
-    ''' catch skips that tick with the banner unmoved.
+    ''' tick, so edits take effect at once. Speed text that cannot convert to Integer throws, and
+    ''' the catch skips that tick with the banner unmoved; timing text that cannot convert, or 0,
+    ''' leaves the interval as it was.
     ''' </summary>
     Public Sub Timer304_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer304.Tick
         Dim ScrollSpeed As Integer
         Dim XInterval As Integer
         Try
             ScrollSpeed = ExtTextScrollWTime.Text
-            XInterval = ExtTextScrollingTime.Text
-            ' The box holds tens of milliseconds: 5 gives an interval of 50 ms. The new interval
-            ' applies from the next tick.
-            Timer304.Interval = XInterval * 10
+            Try
+                XInterval = ExtTextScrollingTime.Text
+                ' The box holds tens of milliseconds: 5 gives an interval of 50 ms. The new
+                ' interval applies from the next tick.
+                Timer304.Interval = XInterval * 10
+            Catch
+            End Try
             ' Speed is in pixels per tick. A negative value moves the text right, and the wrap
             ' test below then never fires.
             Screener.scrnMovText.Left -= ScrollSpeed

@@ -532,8 +532,11 @@ Partial Public Class CPlayer
         Try
             ' The interval is read again on every tick, so editing VolumeSliderTime changes the
             ' pace mid-fade. For example, "2" gives 2000 ms per one-step drop. A non-numeric value
-            ' throws here, before the decrement, so that tick changes nothing.
-            Timer305.Interval = CInt(VolumeSliderTime.Text) * 1000
+            ' throws here; the interval is then left as it was and the decrement still runs.
+            Try
+                Timer305.Interval = CInt(VolumeSliderTime.Text) * 1000
+            Catch
+            End Try
             ' The fade lowers volume by one step per tick. From 50 it takes 47 ticks to reach 3,
             ' about 94 seconds at a 2-second interval.
             MainTrackBar.Value -= 1

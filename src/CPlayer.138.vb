@@ -12,8 +12,12 @@ Partial Public Class CPlayer
             If AutmSearchDJChk.CheckState = CheckState.Checked Then
                 ' The text box holds seconds and the interval is in milliseconds, so "30" gives
                 ' 30000. A new value takes effect only from the next tick. Non-numeric text throws
-                ' here, and so does 0, since a Timer interval must be positive.
-                Timer306.Interval = CInt(AutmSrchTimeSync.Text) * 1000
+                ' here, and so does 0, since a Timer interval must be positive; the interval then
+                ' stays as it was and the scan still runs.
+                Try
+                    Timer306.Interval = CInt(AutmSrchTimeSync.Text) * 1000
+                Catch
+                End Try
                 If playchk1.CheckState = CheckState.Checked Then
                     ' The selection is saved before Clear because clearing a ListBox resets
                     ' SelectedIndex to -1.

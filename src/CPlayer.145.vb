@@ -72,14 +72,17 @@ Partial Public Class CPlayer
         Try
             If ActvSmartCollage.CheckState = CheckState.Checked Then
                 ' The box holds seconds; for example "5" gives 5000 ms. Text that isn't a number,
-                ' "0", or a value past Integer range when multiplied by 1000 throws before
-                ' CollageAutomationI runs.
-                Timer331.Interval = CInt(SmartCollageInp.Text) * 1000
+                ' "0", or a value past Integer range when multiplied by 1000 throws; the interval
+                ' then stays as it was and CollageAutomationI still runs.
+                Try
+                    Timer331.Interval = CInt(SmartCollageInp.Text) * 1000
+                Catch
+                End Try
                 CollageAutomationI()
             End If
         Catch
-            ' This is reached when the interval text is invalid or CollageAutomationI throws. The
-            ' timer keeps running only while the smart collage box is checked.
+            ' This is reached when CollageAutomationI throws. The timer keeps running only while
+            ' the smart collage box is checked.
             If ActvSmartCollage.CheckState = CheckState.Checked Then
                 Timer331.Start()
             Else

@@ -11,9 +11,12 @@ Partial Public Class CPlayer
 	Private Sub Timer352_Tick(sender As System.Object, e As System.EventArgs) Handles Timer352.Tick
 		Try
 			' The interval is in whole seconds and applies only from this timer's next start; "10"
-			' gives 10000 ms. A non-number, zero, or a value above 2147483 throws before Stop.
-			' This timer then keeps ticking at its old interval and tries again.
-			Timer352.Interval = CInt(VolumeSliderTime.Text) * 1000
+			' gives 10000 ms. A non-number, zero, or a value above 2147483 throws; the interval
+			' then stays as it was and the next step still starts.
+			Try
+				Timer352.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer341.Start()
 			Timer34.Start()
 			Timer352.Stop()
@@ -22,7 +25,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer353_Tick(sender As System.Object, e As System.EventArgs) Handles Timer353.Tick
 		Try
-			Timer353.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer353.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer342.Start()
 			Timer35.Start()
 			Timer353.Stop()
@@ -31,7 +37,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer354_Tick(sender As System.Object, e As System.EventArgs) Handles Timer354.Tick
 		Try
-			Timer354.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer354.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer343.Start()
 			Timer36.Start()
 			Timer354.Stop()
@@ -40,7 +49,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer355_Tick(sender As System.Object, e As System.EventArgs) Handles Timer355.Tick
 		Try
-			Timer355.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer355.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer344.Start()
 			Timer37.Start()
 			Timer355.Stop()
@@ -49,7 +61,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer356_Tick(sender As System.Object, e As System.EventArgs) Handles Timer356.Tick
 		Try
-			Timer356.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer356.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer345.Start()
 			Timer38.Start()
 			Timer356.Stop()
@@ -58,7 +73,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer357_Tick(sender As System.Object, e As System.EventArgs) Handles Timer357.Tick
 		Try
-			Timer357.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer357.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer346.Start()
 			Timer39.Start()
 			Timer357.Stop()
@@ -67,7 +85,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer358_Tick(sender As System.Object, e As System.EventArgs) Handles Timer358.Tick
 		Try
-			Timer358.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer358.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer347.Start()
 			Timer40.Start()
 			Timer358.Stop()
@@ -76,7 +97,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer359_Tick(sender As System.Object, e As System.EventArgs) Handles Timer359.Tick
 		Try
-			Timer359.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer359.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer348.Start()
 			Timer33.Start()
 			Timer359.Stop()
@@ -85,7 +109,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer360_Tick(sender As System.Object, e As System.EventArgs) Handles Timer360.Tick
 		Try
-			Timer360.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer360.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer349.Start()
 			Timer34.Start()
 			Timer360.Stop()
@@ -94,7 +121,10 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub Timer361_Tick(sender As System.Object, e As System.EventArgs) Handles Timer361.Tick
 		Try
-			Timer361.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer361.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer350.Start()
 			Timer33.Start()
 			Timer361.Stop()
@@ -151,7 +181,10 @@ Partial Public Class CPlayer
 	Private Sub Timer362_Tick(sender As System.Object, e As System.EventArgs) Handles Timer362.Tick
 		Try
 			' Same one-shot wait as Timer352, but it starts the fade down in Timer363.
-			Timer362.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Try
+				Timer362.Interval = CInt(VolumeSliderTime.Text) * 1000
+			Catch
+			End Try
 			Timer363.Start()
 			Timer362.Stop()
 		Catch

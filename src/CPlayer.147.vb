@@ -83,7 +83,10 @@ Partial Public Class CPlayer
             If MainPicTimmingSel.CheckState = CheckState.Checked Then
                 ' The interval is read again on every tick, so a new seconds value applies from
                 ' the next tick. For example, "8" gives 8000 ms.
-                Timer365.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                Try
+                    Timer365.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                Catch
+                End Try
                 ' Stepping past the last item throws, and the Catch below handles it by going back
                 ' to index 0, so the sequence wraps around by exception.
                 BackGPictureListbox.SelectedIndex += 1
@@ -91,7 +94,10 @@ Partial Public Class CPlayer
             Else
             End If
             If MainPicRandomChk.CheckState = CheckState.Checked Then
-                Timer365.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                Try
+                    Timer365.Interval = CInt(MainPicTimmingTxt.Text) * 1000
+                Catch
+                End Try
                 Dim Randomnum2 As Integer
                 Dim rnd2 As New Random(Guid.NewGuid().GetHashCode())
                 ' The upper bound of Next is exclusive, so a quantity equal to the item count
@@ -103,9 +109,9 @@ Partial Public Class CPlayer
             Else
             End If
         Catch
-            ' This recovery also runs when the seconds text or the quantity label does not parse.
-            ' It moves to the first picture, refreshes the quantity from the real item count,
-            ' keeps one mode checked and starts Timer196.
+            ' This recovery also runs when the quantity label does not parse. It moves to the
+            ' first picture, refreshes the quantity from the real item count, keeps one mode
+            ' checked and starts Timer196.
             Try
                 BackGPictureListbox.SelectedIndex = CInt("0")
                 BAckGMainPicLbQty.Text = BackGPictureListbox.Items.Count
@@ -270,9 +276,12 @@ Partial Public Class CPlayer
             If AutmSearchPicChk.CheckState = CheckState.Checked Then
                 ' The interval only takes effect from the second tick on, so the first search runs
                 ' after the interval the timer already had. For example, "3600" gives 3,600,000
-                ' ms. Text that does not parse, or a value of zero or less, throws before any
-                ' toggling, so no search runs on that tick.
-                Timer366.Interval = CInt(AutmSrchTimeSync.Text) * 1000
+                ' ms. Text that does not parse, or a value of zero or less, throws; the interval
+                ' then stays as it was and the search still runs.
+                Try
+                    Timer366.Interval = CInt(AutmSrchTimeSync.Text) * 1000
+                Catch
+                End Try
                 ' Setting a box to the state it already has raises no CheckedChanged. Unchecking
                 ' everything and then checking it again makes each selector's handler run again on
                 ' every tick.

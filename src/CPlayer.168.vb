@@ -144,9 +144,12 @@ Partial Public Class CPlayer
             ' The interval is changed here, but Timer374 stops below, so the new value only
             ' applies the next time Timer377 restarts it. The first wait uses the designer
             ' interval. For example, "4" in VolumeSliderTime gives a 4000 ms wait. If the text
-            ' does not parse, CInt throws before Stop, so Timer374 keeps ticking at its old
-            ' interval and retries until the text is numeric.
-            Timer374.Interval = CInt(VolumeSliderTime.Text) * 1000
+            ' does not parse, CInt throws; the interval then stays as it was and the next step
+            ' still starts.
+            Try
+                Timer374.Interval = CInt(VolumeSliderTime.Text) * 1000
+            Catch
+            End Try
             Timer375.Start()
             Timer368.Start()
             Timer374.Stop()
@@ -260,8 +263,11 @@ Partial Public Class CPlayer
     Private Sub Timer376_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer376.Tick
         Try
             ' This follows the same pattern as Timer374. The interval applies from the next start,
-            ' and unparsable text leaves Timer376 running so it retries.
-            Timer376.Interval = CInt(VolumeSliderTime.Text) * 1000
+            ' and unparsable text leaves the interval as it was.
+            Try
+                Timer376.Interval = CInt(VolumeSliderTime.Text) * 1000
+            Catch
+            End Try
             Timer377.Start()
             Timer33.Start()
             Timer376.Stop()

@@ -64,8 +64,12 @@ Public Class ChordsDJList1
         Try
 
             ' The new interval, in seconds from the player's field, applies from the next tick.
-            ' Non-numeric text, or a value of 0 or less, throws, and the whole tick is skipped.
-            Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            ' Non-numeric text, or a value of 0 or less, throws; the interval is then left as it
+            ' was and the rest of the tick still runs.
+            Try
+                Timer1.Interval = CInt(CPlayer.PicListTime9.Text) * 1000
+            Catch
+            End Try
 
 
             Dim jj1 As System.Random = New System.Random(Guid.NewGuid().GetHashCode())

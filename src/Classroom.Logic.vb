@@ -334,9 +334,13 @@ Partial Public Class CPlayer
     Public Sub Timer221_Tick(sender As Object, e As EventArgs) Handles Timer221.Tick
         Dim movePixels As Integer
         Try
-            ' Non-numeric text throws here, and the banner stays put for that tick.
+            ' Non-numeric speed text throws here, and the banner stays put for that tick. Timing
+            ' text that does not convert leaves the interval as it was.
             movePixels = ScrollTInputAcross1.Text
-            Timer221.Interval = CInt(ScrollTimingInput1.Text) * 10
+            Try
+                Timer221.Interval = CInt(ScrollTimingInput1.Text) * 10
+            Catch
+            End Try
             MovingText1.Left = MovingText1.Left - movePixels
             ' The wrap test uses the form width, not the banner width. On an 800-pixel form, the
             ' banner jumps back to x = 800 once its left edge reaches -800.

@@ -389,9 +389,12 @@ Public Class CreatePic6
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            ' The text is read as seconds. Example: "5" gives 5000 ms. Non-numeric text throws
-            ' before anything moves.
-            Timer1.Interval = CPlayer.PicListTime14.Text * 1000
+            ' The text is read as seconds. Example: "5" gives 5000 ms. Non-numeric text throws;
+            ' the interval is then left as it was and the frame still moves.
+            Try
+                Timer1.Interval = CPlayer.PicListTime14.Text * 1000
+            Catch
+            End Try
             Dim rnd As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim rnd1 As Random = New Random(Guid.NewGuid().GetHashCode())
             Dim rnd2 As Random = New Random(Guid.NewGuid().GetHashCode())

@@ -271,7 +271,10 @@ Partial Public Class PelneliaSelect
             ' The new Interval takes effect from the next Start, because this timer stops below.
             ' The first hold uses the designer interval, and later holds use VolumeSliderTime
             ' seconds, for example "10" gives 10000 ms.
-            Timer352.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Try
+                Timer352.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Catch
+            End Try
 
             Timer341.Start()
             Timer34.Start()
@@ -288,7 +291,10 @@ Partial Public Class PelneliaSelect
         Try
 
 
-            Timer353.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Try
+                Timer353.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Catch
+            End Try
 
             Timer342.Start()
             Timer35.Start()
@@ -305,7 +311,10 @@ Partial Public Class PelneliaSelect
         Try
 
 
-            Timer354.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Try
+                Timer354.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Catch
+            End Try
             Timer343.Start()
             Timer36.Start()
             Timer354.Stop()
@@ -321,7 +330,10 @@ Partial Public Class PelneliaSelect
         Try
 
 
-            Timer355.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Try
+                Timer355.Interval = (CInt(VolumeSliderTime.Text) * 1000)
+            Catch
+            End Try
 
             Timer344.Start()
             Timer33.Start()

@@ -1670,7 +1670,10 @@ Partial Public Class collage
 
     Private Sub Timer315_Tick(sender As System.Object, e As System.EventArgs) Handles Timer315.Tick
         Try
-            Timer315.Interval = CInt(PicListTime9.Text) * 1000
+            Try
+                Timer315.Interval = CInt(PicListTime9.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1683,7 +1686,10 @@ Partial Public Class collage
 
     Private Sub Timer316_Tick(sender As System.Object, e As System.EventArgs) Handles Timer316.Tick
         Try
-            Timer316.Interval = CInt(PicListTime10.Text) * 1000
+            Try
+                Timer316.Interval = CInt(PicListTime10.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1696,7 +1702,10 @@ Partial Public Class collage
 
     Private Sub Timer317_Tick(sender As System.Object, e As System.EventArgs) Handles Timer317.Tick
         Try
-            Timer317.Interval = CInt(PicListTime11.Text) * 1000
+            Try
+                Timer317.Interval = CInt(PicListTime11.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1709,7 +1718,10 @@ Partial Public Class collage
 
     Private Sub Timer318_Tick(sender As System.Object, e As System.EventArgs) Handles Timer318.Tick
         Try
-            Timer318.Interval = CInt(PicListTime12.Text) * 1000
+            Try
+                Timer318.Interval = CInt(PicListTime12.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1722,7 +1734,10 @@ Partial Public Class collage
 
     Private Sub Timer319_Tick(sender As System.Object, e As System.EventArgs) Handles Timer319.Tick
         Try
-            Timer319.Interval = CInt(PicListTime13.Text) * 1000
+            Try
+                Timer319.Interval = CInt(PicListTime13.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1735,7 +1750,10 @@ Partial Public Class collage
 
     Private Sub Timer320_Tick(sender As System.Object, e As System.EventArgs) Handles Timer320.Tick
         Try
-            Timer320.Interval = CInt(PicListTime14.Text) * 1000
+            Try
+                Timer320.Interval = CInt(PicListTime14.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1748,7 +1766,10 @@ Partial Public Class collage
 
     Private Sub Timer321_Tick(sender As System.Object, e As System.EventArgs) Handles Timer321.Tick
         Try
-            Timer321.Interval = CInt(PicListTime15.Text) * 1000
+            Try
+                Timer321.Interval = CInt(PicListTime15.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1761,7 +1782,10 @@ Partial Public Class collage
 
     Private Sub Timer322_Tick(sender As System.Object, e As System.EventArgs) Handles Timer322.Tick
         Try
-            Timer322.Interval = CInt(PicListTime16.Text) * 1000
+            Try
+                Timer322.Interval = CInt(PicListTime16.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1774,7 +1798,10 @@ Partial Public Class collage
 
     Private Sub Timer323_Tick(sender As System.Object, e As System.EventArgs) Handles Timer323.Tick
         Try
-            Timer323.Interval = CInt(PicListTime1.Text) * 1000
+            Try
+                Timer323.Interval = CInt(PicListTime1.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1787,7 +1814,10 @@ Partial Public Class collage
 
     Private Sub Timer324_Tick(sender As System.Object, e As System.EventArgs) Handles Timer324.Tick
         Try
-            Timer324.Interval = CInt(PicListTime2.Text) * 1000
+            Try
+                Timer324.Interval = CInt(PicListTime2.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1800,7 +1830,10 @@ Partial Public Class collage
 
     Private Sub Timer325_Tick(sender As System.Object, e As System.EventArgs) Handles Timer325.Tick
         Try
-            Timer325.Interval = CInt(PicListTime3.Text) * 1000
+            Try
+                Timer325.Interval = CInt(PicListTime3.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1813,7 +1846,10 @@ Partial Public Class collage
 
     Private Sub Timer326_Tick(sender As System.Object, e As System.EventArgs) Handles Timer326.Tick
         Try
-            Timer326.Interval = CInt(PicListTime4.Text) * 1000
+            Try
+                Timer326.Interval = CInt(PicListTime4.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1826,7 +1862,10 @@ Partial Public Class collage
 
     Private Sub Timer327_Tick(sender As System.Object, e As System.EventArgs) Handles Timer327.Tick
         Try
-            Timer327.Interval = CInt(PicListTime5.Text) * 1000
+            Try
+                Timer327.Interval = CInt(PicListTime5.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1839,7 +1878,10 @@ Partial Public Class collage
 
     Private Sub Timer328_Tick(sender As System.Object, e As System.EventArgs) Handles Timer328.Tick
         Try
-            Timer328.Interval = CInt(PicListTime6.Text) * 1000
+            Try
+                Timer328.Interval = CInt(PicListTime6.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1852,7 +1894,10 @@ Partial Public Class collage
 
     Private Sub Timer329_Tick(sender As System.Object, e As System.EventArgs) Handles Timer329.Tick
         Try
-            Timer329.Interval = CInt(PicListTime7.Text) * 1000
+            Try
+                Timer329.Interval = CInt(PicListTime7.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())
@@ -1865,7 +1910,10 @@ Partial Public Class collage
 
     Private Sub Timer330_Tick(sender As System.Object, e As System.EventArgs) Handles Timer330.Tick
         Try
-            Timer330.Interval = CInt(PicListTime8.Text) * 1000
+            Try
+                Timer330.Interval = CInt(PicListTime8.Text) * 1000
+            Catch
+            End Try
             Dim x As Integer, y As Integer
             Dim r1 As New Random(Guid.NewGuid().GetHashCode())
             Dim r2 As New Random(Guid.NewGuid().GetHashCode())

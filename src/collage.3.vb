@@ -12,7 +12,10 @@ Partial Public Class collage
         Try
             If PicChngeSel1.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    Try
+                        Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty1.Text)
@@ -21,7 +24,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    Try
+                        Timer188.Interval = CInt(PicListTime1.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox1.SelectedIndex = PictureListBox1.SelectedIndex + 1
                     TimesMoved1.Text = TimesMoved1.Text + 1
                 End If
@@ -54,7 +60,10 @@ Partial Public Class collage
         Try
             If PicChngeSel2.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    Try
+                        Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty2.Text)
@@ -63,7 +72,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    Try
+                        Timer189.Interval = CInt(PicListTime2.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox2.SelectedIndex = PictureListBox2.SelectedIndex + 1
                     TimesMoved2.Text = TimesMoved2.Text + 1
                 End If
@@ -96,7 +108,10 @@ Partial Public Class collage
         Try
             If PicChngeSel3.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    Try
+                        Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty3.Text)
@@ -105,7 +120,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    Try
+                        Timer190.Interval = CInt(PicListTime3.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox3.SelectedIndex = PictureListBox3.SelectedIndex + 1
                     TimesMoved3.Text = TimesMoved3.Text + 1
                 End If
@@ -138,7 +156,10 @@ Partial Public Class collage
         Try
             If PicChngeSel4.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    Try
+                        Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty4.Text)
@@ -147,7 +168,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    Try
+                        Timer191.Interval = CInt(PicListTime4.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox4.SelectedIndex = PictureListBox4.SelectedIndex + 1
                     TimesMoved4.Text = TimesMoved4.Text + 1
                 End If
@@ -188,7 +212,10 @@ Partial Public Class collage
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
                     ' Interval is read from the text only here, so an edited time takes effect
                     ' from the wait after this tick. For example, "5" gives 5000 ms.
-                    Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    Try
+                        Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
 
@@ -203,7 +230,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    Try
+                        Timer192.Interval = CInt(PicListTime5.Text) * 1000
+                    Catch
+                    End Try
                     ' Nothing selected gives SelectedIndex -1, so the first tick lands on the
                     ' first entry. Stepping past the last entry throws, and that exception is what
                     ' sends control to the Catch below, where the list wraps or stops.
@@ -249,7 +279,10 @@ Partial Public Class collage
         Try
             If PicChngeSel6.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    Try
+                        Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty6.Text)
@@ -258,7 +291,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    Try
+                        Timer193.Interval = CInt(PicListTime6.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox6.SelectedIndex = PictureListBox6.SelectedIndex + 1
                     TimesMoved6.Text = TimesMoved6.Text + 1
                 End If
@@ -294,7 +330,10 @@ Partial Public Class collage
         Try
             If PicChngeSel7.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    Try
+                        Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty7.Text)
@@ -303,7 +342,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    Try
+                        Timer194.Interval = CInt(PicListTime7.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox7.SelectedIndex = PictureListBox7.SelectedIndex + 1
                     TimesMoved7.Text = TimesMoved7.Text + 1
                 End If
@@ -338,7 +380,10 @@ Partial Public Class collage
         Try
             If PicChngeSel8.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts1.CheckState = CheckState.Checked Then
-                    Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    Try
+                        Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty8.Text)
@@ -347,7 +392,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    Try
+                        Timer195.Interval = CInt(PicListTime8.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox8.SelectedIndex = PictureListBox8.SelectedIndex + 1
                     TimesMoved8.Text = TimesMoved8.Text + 1
                 End If
@@ -382,7 +430,10 @@ Partial Public Class collage
         Try
             If PicChngeSel9.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    Try
+                        Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty9.Text)
@@ -391,7 +442,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    Try
+                        Timer197.Interval = CInt(PicListTime9.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox9.SelectedIndex = PictureListBox9.SelectedIndex + 1
                     TimesMovedb1.Text = TimesMovedb1.Text + 1
                 End If
@@ -424,7 +478,10 @@ Partial Public Class collage
         Try
             If PicChngeSel10.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    Try
+                        Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty10.Text)
@@ -433,7 +490,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    Try
+                        Timer198.Interval = CInt(PicListTime10.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox10.SelectedIndex = PictureListBox10.SelectedIndex + 1
                     TimesMovedb2.Text = TimesMovedb2.Text + 1
                 End If
@@ -466,7 +526,10 @@ Partial Public Class collage
         Try
             If PicChngeSel11.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    Try
+                        Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty11.Text)
@@ -475,7 +538,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    Try
+                        Timer199.Interval = CInt(PicListTime11.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox11.SelectedIndex = PictureListBox11.SelectedIndex + 1
                     TimesMovedb3.Text = TimesMovedb3.Text + 1
                 End If
@@ -508,7 +574,10 @@ Partial Public Class collage
         Try
             If PicChngeSel12.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    Try
+                        Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty12.Text)
@@ -517,7 +586,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    Try
+                        Timer200.Interval = CInt(PicListTime12.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox12.SelectedIndex = PictureListBox12.SelectedIndex + 1
                     TimesMovedb4.Text = TimesMovedb4.Text + 1
                 End If
@@ -550,7 +622,10 @@ Partial Public Class collage
         Try
             If PicChngeSel13.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    Try
+                        Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty13.Text)
@@ -559,7 +634,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    Try
+                        Timer201.Interval = CInt(PicListTime13.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox13.SelectedIndex = PictureListBox13.SelectedIndex + 1
                     TimesMovedb5.Text = TimesMovedb5.Text + 1
                 End If
@@ -592,7 +670,10 @@ Partial Public Class collage
         Try
             If PicChngeSel14.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    Try
+                        Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty14.Text)
@@ -601,7 +682,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    Try
+                        Timer202.Interval = CInt(PicListTime14.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox14.SelectedIndex = PictureListBox14.SelectedIndex + 1
                     TimesMovedb6.Text = TimesMovedb6.Text + 1
                 End If
@@ -634,7 +718,10 @@ Partial Public Class collage
         Try
             If PicChngeSel15.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    Try
+                        Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty15.Text)
@@ -643,7 +730,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    Try
+                        Timer203.Interval = CInt(PicListTime15.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox15.SelectedIndex = PictureListBox15.SelectedIndex + 1
                     TimesMovedb7.Text = TimesMovedb7.Text + 1
                 End If
@@ -676,7 +766,10 @@ Partial Public Class collage
         Try
             If PicChngeSel16.CheckState = CheckState.Checked Then
                 If RandomPicMvmnts2.CheckState = CheckState.Checked Then
-                    Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    Try
+                        Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    Catch
+                    End Try
                     Dim num As Int32
                     Dim myObject As New Random(Guid.NewGuid().GetHashCode()) 'Declaring the object
                     num = myObject.Next(0, PiclistboxLbQty16.Text)
@@ -685,7 +778,10 @@ Partial Public Class collage
 
                 Else
 
-                    Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    Try
+                        Timer204.Interval = CInt(PicListTime16.Text) * 1000
+                    Catch
+                    End Try
                     PictureListBox16.SelectedIndex = PictureListBox16.SelectedIndex + 1
                     TimesMovedb8.Text = TimesMovedb8.Text + 1
                 End If
