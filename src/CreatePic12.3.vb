@@ -50,7 +50,7 @@ Partial Public Class CreatePic12
                     ' The embedded guide is written to the fixed path first, so the next line can
                     ' open it through its file association.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.vendor-site.example")
                 Catch
                 End Try

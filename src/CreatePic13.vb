@@ -191,10 +191,10 @@ Public Class CreatePic13
             If e.KeyCode = Keys.F1 Then
 
                 Try
-                    ' If writing failed, for example because C:\CmFiles does not exist, opening
-                    ' the PDF throws. The site line is then skipped.
+                    ' If writing failed, for example because C:\CmFiles does not exist, and no
+                    ' earlier copy exists, the PDF is not opened and the site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.product-site.example")
                 Catch ex As Exception
                 End Try

@@ -161,10 +161,10 @@ Partial Public Class CreatePic14
             If e.KeyCode = Keys.F1 Then
                 Try
                     ' Both documents share one Try. If opening the guide fails, the site is not
-                    ' opened either. SaveResources swallows write errors, so a failed write shows
-                    ' up only as a failed open.
+                    ' opened either. SaveResources swallows write errors, so after a failed write
+                    ' with no earlier copy the guide is not opened and the site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.siteoftheweek.example")
                 Catch
                 End Try

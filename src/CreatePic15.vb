@@ -195,7 +195,7 @@ Public Class CreatePic15
                     ' The guide is written to disk first so Process.Start can open it with the
                     ' program Windows associates with PDF files.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.player-home.example")
                 Catch
                 End Try

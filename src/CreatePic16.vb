@@ -154,11 +154,11 @@ Public Class CreatePic16
 
             If e.KeyCode = Keys.F1 Then
                 Try
-                    ' SaveResources swallows its own errors, so the PDF is opened even when
-                    ' writing it failed.
+                    ' SaveResources swallows its own errors. If writing failed and no earlier
+                    ' copy exists, the PDF is not opened and the site still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
 
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.sample-links.example")
 
                 Catch

@@ -286,10 +286,10 @@ Public Class CreatePic4
             If e.KeyCode = Keys.F1 Then
                 'user guide
                 Try
-                    ' Errors in SaveResources are swallowed, so the PDF is opened even if the
-                    ' write failed. If the PDF cannot be started, the web guide line is skipped.
+                    ' Errors in SaveResources are swallowed. If the write failed and no earlier
+                    ' copy exists, the PDF is not opened and the web guide still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.guide.example")
                 Catch ex As Exception
                 End Try

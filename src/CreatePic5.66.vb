@@ -50,9 +50,10 @@ Partial Public Class CreatePic5
 
                 Try
                     ' The guide is written to this fixed path first so Process.Start can open it
-                    ' with the PDF handler. If any step throws, the launches after it are skipped.
+                    ' with the PDF handler. If writing failed and no earlier copy exists, the PDF
+                    ' is not opened and the web page still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.userhelp.example")
                 Catch
                 End Try

@@ -219,10 +219,10 @@ Public Class CreatePic8
 
             If e.KeyCode = Keys.F1 Then
                 Try
-                    ' SaveResources swallows its own failures, so the guide is opened even when
-                    ' writing failed. If opening the PDF throws, the web page is not opened.
+                    ' SaveResources swallows its own failures. If writing failed and no earlier
+                    ' copy exists, the guide is not opened and the web page still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.userguide-site.example")
 
 

@@ -140,10 +140,10 @@ Partial Public Class CreatePic9
             If (e.KeyCode = Keys.F1) Then
                 Try
                     ' F1 rewrites the embedded guide to a fixed path, then opens it with the
-                    ' associated program and the web guide. If the write or the first open throws,
-                    ' the Catch skips whatever follows.
+                    ' associated program and the web guide. If the write failed and no earlier
+                    ' copy exists, the guide is not opened and the web guide still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then System.Diagnostics.Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     System.Diagnostics.Process.Start("www.userguide.example")
                 Catch : End Try
             End If

@@ -231,10 +231,10 @@ Public Class PicturesLinks
             If e.KeyCode = Keys.F1 Then
                 Try
                     ' F1 writes the embedded guide to a fixed path and opens it with the default
-                    ' handler for PDF files, then opens a web page. A failure at any step skips
-                    ' the rest.
+                    ' handler for PDF files, then opens a web page. If the write failed and no
+                    ' earlier copy exists, the guide is not opened and the web page still opens.
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.productsite.example")
                 Catch
                 End Try

@@ -227,7 +227,7 @@ Public Class SelectionsLinks
             If e.KeyCode = Keys.F1 Then
                 Try
                     SaveResources("C:\CmFiles\PelneliaUserGuide.pdf", My.Resources.PelneliaUsersGuide)
-                    Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
+                    If My.Computer.FileSystem.FileExists("C:\CmFiles\PelneliaUserGuide.pdf") Then Process.Start("C:\CmFiles\PelneliaUserGuide.pdf")
                     Process.Start("www.mediaselector.example")
                 Catch
                 End Try
