@@ -212,8 +212,8 @@ Public Class CreatePic1
 
     ''' <summary>
     ''' KeyPreview is on, so this handler sees keys before the child controls. Each If is tested in
-    ''' turn on the same press. F6 runs its start block and then its stop block, and F7 runs its
-    ''' checked-player block and then the unconditional one, so player1 can run twice per press.
+    ''' turn on the same press. F6 runs its start block and then its stop block, and F7 runs only
+    ''' its checked-player block, so player1 runs once per press.
     ''' </summary>
     Private Sub CreatePic1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
@@ -281,10 +281,9 @@ Public Class CreatePic1
                             CPlayer.Timer7.Start()
                         End If
 
-                    End If
                     ' Random mode picks a track itself and refreshes the labels. Otherwise the
                     ' current selection is played as it stands.
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
                         Dim predictableAL As Integer
                         predictableAL = CPlayer.ChordsDJList1.SelectedIndex
@@ -431,21 +430,6 @@ Public Class CreatePic1
 
             End If
 
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
-            End If
             If e.KeyCode = Keys.F8 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try

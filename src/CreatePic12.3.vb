@@ -56,8 +56,8 @@ Partial Public Class CreatePic12
                 End Try
             End If
 
-            ' This block runs only with ViewReprod1 checked. The unconditional F7 block further
-            ' down runs as well, so in that case player1 is called twice per press.
+            ' This block runs only with ViewReprod1 checked. It is the only F7 block, so player1
+            ' is called once per press.
             If e.KeyCode = Keys.F7 Then
 
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
@@ -81,9 +81,8 @@ Partial Public Class CreatePic12
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
                     ' Random mode picks an index instead of keeping the current selection.
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim dd As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         dd = CPlayer.ChordsDJList1.SelectedIndex
                         Dim r As New Random(Guid.NewGuid().GetHashCode())
@@ -223,23 +222,6 @@ Partial Public Class CreatePic12
                     End Try
 
                 End If
-            End If
-            If e.KeyCode = Keys.F7 Then
-                Try
-
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
             End If
 
             If e.KeyCode = Keys.F8 Then

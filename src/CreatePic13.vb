@@ -148,7 +148,7 @@ Public Class CreatePic13
     ''' <summary>
     ''' KeyPreview is on, so these hotkeys fire even while WebPage or ToLookFor has focus. The
     ''' blocks are separate Ifs, not ElseIf, so one key can run several blocks. F6 runs Play and
-    ''' then Stop, and F7 runs both F7 blocks, whenever ViewReprod1 is checked.
+    ''' then Stop whenever ViewReprod1 is checked, and F7 runs its one block only then.
     ''' </summary>
     Private Sub CreatePic13_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
@@ -228,8 +228,7 @@ Public Class CreatePic13
                         CPlayer.Timer7.Start()
 
                     End If
-                End If
-                If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
                     Dim ind As Integer
                     ind = CPlayer.ChordsDJList1.SelectedIndex
@@ -376,24 +375,6 @@ Public Class CreatePic13
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
-                Catch ex As Exception
-                End Try
-            End If
-            'f7 Play
-            If e.KeyCode = Keys.F7 Then
-
-                Try
-
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
                 Catch ex As Exception
                 End Try
             End If

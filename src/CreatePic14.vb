@@ -172,8 +172,8 @@ Partial Public Class CreatePic14
             ''''''''''''''''''''''''''''''
             'Picture Repeat   
             If e.KeyCode = Keys.F7 Then
-                ' F7 is handled here and again in the block further down. Both run, in this order,
-                ' so player1 is called a second time on the same key press.
+                ' F7 is handled only here, so player1 is called once on a key press, and only
+                ' with ViewReprod1 checked.
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked Then
                         CPlayer.TCount.Text = FormatNumber(CStr(CPlayer.ChordsDJList1.Items.Count), 0)
@@ -194,8 +194,7 @@ Partial Public Class CreatePic14
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim indexCount As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         indexCount = CPlayer.ChordsDJList1.SelectedIndex
                         Dim randomImg As New Random(Guid.NewGuid().GetHashCode())
@@ -324,21 +323,6 @@ Partial Public Class CreatePic14
                     Catch
                     End Try
                 End If
-            End If
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
             End If
             If e.KeyCode = Keys.F8 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then

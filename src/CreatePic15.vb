@@ -224,9 +224,8 @@ Public Class CreatePic15
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
 
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim g As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         g = CPlayer.ChordsDJList1.SelectedIndex
 
@@ -365,24 +364,6 @@ Public Class CreatePic15
                     Catch
                     End Try
                 End If
-            End If
-
-            ' F7 also reaches this unguarded block after the one above, so with ViewReprod1
-            ' checked player1 is called a second time.
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
             End If
 
             If e.KeyCode = Keys.F8 Then

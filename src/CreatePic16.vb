@@ -186,8 +186,7 @@ Public Class CreatePic16
                             CPlayer.Timer7.Start()
                         Else
                         End If
-                    End If
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
                         Dim RanIndex As Integer = CPlayer.ChordsDJList1.SelectedIndex
 
@@ -334,22 +333,6 @@ Public Class CreatePic16
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
                 Catch
-                End Try
-            End If
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-
                 End Try
             End If
 

@@ -316,9 +316,8 @@ Public Class CreatePic4
                         CPlayer.Timer7.Start()
 
                     End If
-                End If
                 '*************IF RANDOM PLAY IS CHECKED THEN ***************'
-                If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                     ' The selected index before the random pick.
                     Dim rr = CPlayer.ChordsDJList1.SelectedIndex 'sending variables through the proccese
                     rr = CPlayer.ChordsDJList1.SelectedIndex
@@ -450,25 +449,6 @@ Public Class CreatePic4
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
-                Catch ex As Exception
-                End Try
-            End If
-
-            ' This block runs on every F7 whatever ViewReprod1 is. When ViewReprod1 is checked,
-            ' player1 is therefore called here as well as in the F7 block above.
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-
                 Catch ex As Exception
                 End Try
             End If

@@ -59,8 +59,8 @@ Partial Public Class CreatePic5
                 End Try
             End If
 
-            ' F7 also reaches the second F7 block further down, which runs after this one in the
-            ' same key press.
+            ' F7 is handled only in this block, so player1 runs once per press and only with
+            ' ViewReprod1 checked.
             If e.KeyCode = Keys.F7 Then
 
 
@@ -93,11 +93,10 @@ Partial Public Class CreatePic5
                         End If
 
 
-                    End If
 
-                    ' This check does not depend on the repeat check above, so with both options
-                    ' set, the repeat block starts playback and then this block starts it again.
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ' This check runs only when the repeat check above is off, so with both
+                    ' options set the repeat block alone starts playback.
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
                         Dim Indexlist = CPlayer.ChordsDJList1.SelectedIndex
                         Indexlist = CPlayer.ChordsDJList1.SelectedIndex
@@ -264,28 +263,6 @@ Partial Public Class CreatePic5
 
                     End Try
                 End If
-            End If
-
-            If e.KeyCode = Keys.F7 Then
-
-
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-
-                Catch
-                End Try
-
-
             End If
 
             If e.KeyCode = Keys.F8 Then

@@ -205,8 +205,7 @@ Public Class CreatePic7
                         CPlayer.Timer1.Start()
                         CPlayer.Timer7.Start()
                     End If
-                End If
-                If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                     Dim cmd As Integer = CPlayer.ChordsDJList1.SelectedIndex
                     cmd = CPlayer.ChordsDJList1.SelectedIndex
                     Dim rnum As New Random(Guid.NewGuid().GetHashCode())
@@ -324,22 +323,6 @@ Public Class CreatePic7
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
-                Catch : End Try
-            End If
-            ' F7 also reaches this block, so with ViewReprod1 checked player1 runs a second time
-            ' after the block above.
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
                 Catch : End Try
             End If
             If e.KeyCode = Keys.F8 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then

@@ -147,8 +147,8 @@ Partial Public Class CreatePic9
                     System.Diagnostics.Process.Start("www.userguide.example")
                 Catch : End Try
             End If
-            ' F7 is matched again further down, so one press runs both blocks and calls player1 in
-            ' each.
+            ' F7 is matched only here, so one press calls player1 once, and only with ViewReprod1
+            ' checked.
             If (e.KeyCode = Keys.F7) Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked = True Then
@@ -170,8 +170,7 @@ Partial Public Class CreatePic9
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
-                    If (CPlayer.randomItems.CheckState) = CheckState.Checked Then
+                    ElseIf (CPlayer.randomItems.CheckState) = CheckState.Checked Then
                         Dim CircleLast As Integer
                         CircleLast = CPlayer.ChordsDJList1.SelectedIndex
                         CircleLast = CPlayer.ChordsDJList1.SelectedIndex
@@ -313,20 +312,6 @@ Partial Public Class CreatePic9
                         CreatePic5.cmplayer1.URL = "" 'Queried files
                     Catch : End Try
                 End If
-            End If
-            If (e.KeyCode = Keys.F7) Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch : End Try
             End If
             If (e.KeyCode = Keys.F8) Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then

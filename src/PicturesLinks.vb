@@ -194,7 +194,7 @@ Public Class PicturesLinks
     Private Sub PicturesLinks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' Each shortcut is tested separately, so one key event can match more than one block,
-            ' as F6 and F7 do below.
+            ' as F6 does below.
             If My.Computer.Keyboard.CtrlKeyDown = True Then
                 If e.KeyCode = Keys.T Then
                     Try
@@ -241,8 +241,7 @@ Public Class PicturesLinks
             End If
             If e.KeyCode = Keys.F7 Then
                 ' Playback keys act on ChordsDJList1 only while ViewReprod1 is checked. With
-                ' RepeatCB1 on, this section runs and then one of the randomItems branches below
-                ' also runs.
+                ' RepeatCB1 on, this section runs instead of the randomItems branches below.
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked = True Then
                         CPlayer.TCount.Text = FormatNumber(CPlayer.ChordsDJList1.Items.Count, 0)
@@ -262,10 +261,9 @@ Public Class PicturesLinks
                             CPlayer.Timer1.Start()
                             CPlayer.Timer7.Start()
                         End If
-                    End If
                     ' The random branch picks a new index first. The other branch plays whatever
                     ' is selected now.
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim selec As Integer
                         selec = CPlayer.ChordsDJList1.SelectedIndex
                         selec = CPlayer.ChordsDJList1.SelectedIndex
@@ -398,23 +396,6 @@ Public Class PicturesLinks
                     Catch
                     End Try
                 End If
-            End If
-            ' Runs on every F7, after the first F7 block and whether or not ViewReprod1 is
-            ' checked.
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
             End If
             If e.KeyCode = Keys.F8 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then

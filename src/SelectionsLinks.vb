@@ -233,7 +233,7 @@ Public Class SelectionsLinks
                 End Try
             End If
 
-            ' F7 is handled again further down; both blocks run on one press, this one first.
+            ' F7 is handled only here, and only while ViewReprod1 is checked.
             If e.KeyCode = Keys.F7 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked = True Then
@@ -261,10 +261,9 @@ Public Class SelectionsLinks
                             CPlayer.Timer7.Start()
 
                         End If
-                    End If
                     ' Random mode picks the item itself; the Else branch plays whatever is already
                     ' selected.
-                    If CPlayer.randomItems.CheckState = CheckState.Checked Then
+                    ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
                         Dim lValue As Integer = CPlayer.ChordsDJList1.SelectedIndex
                         lValue = CPlayer.ChordsDJList1.SelectedIndex
                         ' A new Random is made on each key press, seeded from a Guid.
@@ -411,23 +410,6 @@ Public Class SelectionsLinks
                     Catch
                     End Try
                 End If
-            End If
-
-            If e.KeyCode = Keys.F7 Then
-                Try
-                    REVERSEPLAYER.CreatePictureBox1.Enabled = True
-                    FOWARDPLAYER.CreatePictureBox1.Enabled = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.player1()
-
-                    CPlayer.cmplayer1.Visible = True
-                    CPlayer.Unpause1.Enabled = True
-                    CPlayer.Unpause1.Visible = False
-                    CPlayer.backselec1.Enabled = True
-                    CPlayer.fowardselec1.Enabled = True
-                    My.Forms.Menu.Unpause.Enabled = True
-                Catch
-                End Try
             End If
 
             If e.KeyCode = Keys.F8 Then
