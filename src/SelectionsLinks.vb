@@ -371,9 +371,8 @@ Public Class SelectionsLinks
             If e.KeyCode = Keys.F5 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try
-                        ' At index 0 this sets -1, which clears the selection rather than wrapping
-                        ' to the end.
-                        CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
+                        ' At the first item the index stays, and player1 plays that item again.
+                        If CPlayer.ChordsDJList1.SelectedIndex > 0 Then CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.SelectedIndex - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
