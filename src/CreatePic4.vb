@@ -196,9 +196,9 @@ Public Class CreatePic4
 
                 End Try
             Else
-                ' Next(1, 7) returns 1 through 6, because the upper bound is exclusive.
+                ' Next(1, 8) returns 1 through 7, because the upper bound is exclusive.
                 Dim rand As New Random(Guid.NewGuid().GetHashCode())
-                Dim bdr As Integer = rand.Next(1, 7)
+                Dim bdr As Integer = rand.Next(1, 8)
 
                 If bdr = 1 Then
                     Me.CreatePictureBox1.BackgroundImage = My.Resources.Border5
