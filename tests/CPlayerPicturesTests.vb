@@ -442,6 +442,23 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J29: a pop-out frame set to move on its own still moves while its list's time box reads 0.
+    <Fact>
+    Public Sub AutoMovingFrameStillMovesWithATimeOfZero()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim frame = Global.PELNELIA.My.MyProject.Forms.CreatePic2
+                   frame.Show()
+                   frame.Location = New System.Drawing.Point(-500, -500)
+                   cp.PicListTime10.Text = "0"
+                   cp.PopOutAutoMovmnt.Checked = True
+                   Ui.Raise(frame.Timer1, "Tick")
+                   cp.PopOutAutoMovmnt.Checked = False
+                   cp.PicListTime10.Text = "5"
+                   Assert.NotEqual(New System.Drawing.Point(-500, -500), frame.Location)
+               End Sub)
+    End Sub
+
     ' J29: Play in random mode before the list's count is shown (quantity label still empty)
     ' plays nothing and stops the player's timers, on players 1 and 2.
     <Fact>
