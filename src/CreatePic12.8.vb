@@ -103,15 +103,15 @@ Partial Public Class CreatePic12
                             ' and the assignments below are skipped.
                             Using myHttpWebResponse1 As HttpWebResponse = CType(myHttpWebRequest1.GetResponse(), HttpWebResponse)
                                 readStream = myHttpWebResponse1.GetResponseStream
-                                ' A StreamReader built without an encoding reads the body as UTF-8. It
-                                ' switches encoding if the body starts with a byte order mark.
+                                ' A StreamReader built without an encoding reads the body as UTF-8.
+                                ' It switches encoding if the body starts with a byte order mark.
                                 reader = New IO.StreamReader(readStream)
                                 strTextFromFile = reader.ReadToEnd
 
-                                ' Option Compare Text governs this comparison, but only a body of zero
-                                ' characters equals "". A body of only spaces or line breaks is not
-                                ' empty and is shown as it is. An empty body falls back to the same
-                                ' literal the offline path uses.
+                                ' Option Compare Text governs this comparison, but only a body of
+                                ' zero characters equals "". A body of only spaces or line breaks is
+                                ' not empty and is shown as it is. An empty body falls back to the
+                                ' same literal the offline path uses.
                                 If strTextFromFile.ToString = "" Then
                                     RollingText.Text = "C  L  I  C"
 

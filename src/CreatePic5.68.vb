@@ -48,14 +48,14 @@ Partial Public Class CreatePic5
                     ' file. It does the same for a timeout or a refused connection. All of these
                     ' land in the Catch and never reach the text assignment.
                     Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-                        ' This StreamReader constructor decodes as UTF-8 unless the body starts with a
-                        ' byte order mark for another encoding. A charset given in the response
+                        ' This StreamReader constructor decodes as UTF-8 unless the body starts with
+                        ' a byte order mark for another encoding. A charset given in the response
                         ' headers is not consulted, so a file saved in another code page shows wrong
                         ' characters for accented letters.
                         Dim objReader As New StreamReader(response.GetResponseStream())
-                        ' ReadToEnd returns the whole body untouched. Nothing trims it, so a trailing
-                        ' line break or spaces in the file end up in the button text. A file holding
-                        ' more than one line shows all of its lines.
+                        ' ReadToEnd returns the whole body untouched. Nothing trims it, so a
+                        ' trailing line break or spaces in the file end up in the button text. A
+                        ' file holding more than one line shows all of its lines.
                         contenidos = objReader.ReadToEnd()
                         objReader.Close()
                         response.Close()

@@ -44,8 +44,8 @@ Partial Public Class CreatePic5
                         ' mark says otherwise. A file saved in another encoding therefore shows
                         ' altered accented characters rather than failing.
                         Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                        ' The whole body becomes the caption as it stands, including any trailing line
-                        ' break or spaces. Only a body of length zero is treated as empty.
+                        ' The whole body becomes the caption as it stands, including any trailing
+                        ' line break or spaces. Only a body of length zero is treated as empty.
                         newstext = sr.ReadToEnd()
                         sr.Close()
                         response.Close()

@@ -252,8 +252,8 @@ Public Class NEWS
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
                         End If
-                        ' Same pattern as branch 8: a failed download falls back to the same choice, and
-                        ' an empty or non-empty reply both open CreateText2's link.
+                        ' Same pattern as branch 8: a failed download falls back to the same choice,
+                        ' and an empty or non-empty reply both open CreateText2's link.
                         Exit Try
                     Catch ex As Exception
                         Try

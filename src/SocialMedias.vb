@@ -189,8 +189,8 @@ Public Class SocialMedias
                         End If
 
                     Catch ex As Exception
-                        ' A failed request or read lands here and falls back to the same Text1/LinkWeek
-                        ' choice.
+                        ' A failed request or read lands here and falls back to the same
+                        ' Text1/LinkWeek choice.
                         Try
                             If CreateText1.Text1.Text = "" Then
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
