@@ -54,6 +54,9 @@ Public Class ScanTests
                    settings.LoadList = Ui.MakeFile("empty-links.txt", "")
                    settings.LoadScreen = Nothing
                    cp.CPlayer_Load(cp, EventArgs.Empty)
+                   ' Run on a window already shown, the start hides it (Show does not follow as
+                   ' on a first opening), and the later tests need it shown.
+                   cp.Show()
                    settings.LoadList = ""
                    Assert.Equal("Loaded", settings.LoadScreen)
                End Sub)
