@@ -22,8 +22,8 @@ Partial Public Class CreatePic5
             ' independently.
             Dim linink As New Random(Guid.NewGuid().GetHashCode())
             Dim liniife As Integer
-            ' The upper bound of Next is exclusive, so the value is 1 through 59.
-            liniife = linink.Next(1, 60)
+            ' The upper bound of Next is exclusive, so the value is 1 through 60.
+            liniife = linink.Next(1, 61)
 
             ' Each branch runs radioOff first, then checks one button and copies its text into
             ' Scan.NowPlayingCat, so the label always names the button that was chosen here.
