@@ -37,8 +37,8 @@ Public Class ANIMALS
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
             Dim Random As New Random(Guid.NewGuid().GetHashCode())
-            ' The upper bound of Next is exclusive, so value is 1 through 9, each equally likely.
-            Dim value As Integer = Random.Next(1, 10)
+            ' The upper bound of Next is exclusive, so value is 1 through 10, each equally likely.
+            Dim value As Integer = Random.Next(1, 11)
 
             If value = 1 Then
                 Try

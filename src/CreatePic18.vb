@@ -420,8 +420,8 @@ Public Class CreatePic18
             Dim sngMax As Integer
             Dim intcontrol As New Random(Guid.NewGuid().GetHashCode())
             sngMin = Int(1)
-            sngMax = Int(30)
-            ' Next(1, 30) returns 1 to 29.
+            sngMax = Int(31)
+            ' Next(1, 31) returns 1 to 30.
             Dim x As Integer = intcontrol.Next(sngMin, sngMax)
             If x = 1 Then
                 System.Diagnostics.Process.Start("https://files.example/PromoPics/Promo6.jpg")

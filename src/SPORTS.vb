@@ -36,9 +36,9 @@ Public Class SPORTS
         Try
             Dim numero As Integer
             Dim aleatorio As New Random(Guid.NewGuid().GetHashCode())
-            ' Next excludes its upper bound, so numero falls in 1 to 9. Values 1 to 7 open a saved
-            ' link directly, and 8 and 9 check the network first.
-            numero = aleatorio.Next(1, 10)
+            ' Next excludes its upper bound, so numero falls in 1 to 10. Values 1 to 7 open a saved
+            ' link directly, and 8 to 10 check the network first.
+            numero = aleatorio.Next(1, 11)
             If numero = 1 Then
                 Try
                     ' An empty saved link falls back to CreatePic14.LinkWeek. Exit Try leaves only
