@@ -584,12 +584,13 @@ Partial Public Class CPlayer
                 End If
             End If
 
-        Catch exp As System.ArgumentOutOfRangeException
+        Catch exp As System.ArgumentOutOfRangeException When CInt(TextTimingox1.Text) > 0
             ' Stepping past the end of the list lands here; other failures, such as a non-numeric
-            ' TextTimingox1, are handled below. With a count above 0 and TextRepetirChk1 checked,
-            ' rotation restarts at index 0; otherwise the timer stops. A count of 0 leaves the timer
-            ' running and the selection unchanged. An empty or non-numeric count makes the
-            ' comparison throw, and the inner Catch then leaves everything as it was.
+            ' TextTimingox1 or a time below 1 s, which Interval refuses, are handled below. With a
+            ' count above 0 and TextRepetirChk1 checked, rotation restarts at index 0; otherwise
+            ' the timer stops. A count of 0 leaves the timer running and the selection unchanged.
+            ' An empty or non-numeric count makes the comparison throw, and the inner Catch then
+            ' leaves everything as it was.
             Try
                 If (TextQtyBox1.Text > 0) Then
                     If (TextRepetirChk1.Checked = True) Then

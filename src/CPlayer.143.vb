@@ -65,7 +65,8 @@ Partial Public Class CPlayer
                   If WidgSelectRndmChk.CheckState = CheckState.Checked Then
                       ' The new interval applies from the next tick onward, so edits to widgtme1
                       ' take effect one tick late. For example, "12" gives 12000 ms. Text that is
-                      ' not a number throws here, and the last Catch stops the timer and says so.
+                      ' not a number, or a time below 1 s, throws here, and the last Catch stops the
+                      ' timer and says so.
                       Timer307.Interval = (CInt(widgtme1.Text) * 1000)
                       Dim RandomClass As New Random(Guid.NewGuid().GetHashCode())
                       Dim RandomNumber As Integer
@@ -85,7 +86,7 @@ Partial Public Class CPlayer
                       TimesWidgMoved1.Text = TimesWidgMoved1.Text + 1
                   End If
               End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme1.Text) > 0
             ' A nested Try is needed because the recovery code can throw as well, for example when
             ' WidgCount1 is empty or not numeric. Any such error is discarded.
             Try
@@ -135,7 +136,7 @@ Partial Public Class CPlayer
                       TimesWidgMoved2.Text = TimesWidgMoved2.Text + 1
                   End If
               End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme2.Text) > 0
             Try
                 If WidgCount2.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -175,7 +176,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved3.Text = TimesWidgMoved3.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme3.Text) > 0
             Try
                 If WidgCount3.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -215,7 +216,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved4.Text = TimesWidgMoved4.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme4.Text) > 0
             Try
                 If WidgCount4.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -254,7 +255,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved5.Text = TimesWidgMoved5.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme5.Text) > 0
             Try
                 If WidgCount5.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -294,7 +295,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved6.Text = TimesWidgMoved6.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme6.Text) > 0
             Try
                 If WidgCount6.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -333,7 +334,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved7.Text = TimesWidgMoved7.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme7.Text) > 0
             Try
                 If WidgCount7.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then
@@ -374,7 +375,7 @@ Partial Public Class CPlayer
                     TimesWidgMoved8.Text = TimesWidgMoved8.Text + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(widgtme8.Text) > 0
             Try
                 If WidgCount8.Text > 0 Then
                     If WidgSelectRepeat.CheckState = CheckState.Checked Then

@@ -84,8 +84,9 @@ Partial Public Class CPlayer
                     TextListBox2.SelectedIndex = TextListBox2.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
-            ' Stepping past the end of the list lands here. Other failures are handled below.
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox2.Text) > 0
+            ' Stepping past the end of the list lands here. Other failures, such as a time below
+            ' 1 s, which Interval refuses with the same exception, are handled below.
             Try
                 ' The text is converted to a number for the comparison. An empty or non-numeric
                 ' count throws, the exception is swallowed, and the timer is left as it was.
@@ -128,7 +129,7 @@ Partial Public Class CPlayer
                     TextListBox3.SelectedIndex = TextListBox3.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox3.Text) > 0
             Try
                 If TextQtyBox3.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -164,7 +165,7 @@ Partial Public Class CPlayer
                     TextListBox4.SelectedIndex = TextListBox4.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox4.Text) > 0
             Try
                 If TextQtyBox4.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -200,7 +201,7 @@ Partial Public Class CPlayer
                     TextListBox5.SelectedIndex = TextListBox5.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox5.Text) > 0
             Try
                 If TextQtyBox5.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -236,7 +237,7 @@ Partial Public Class CPlayer
                     TextListBox6.SelectedIndex = TextListBox6.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox6.Text) > 0
             Try
                 If TextQtyBox6.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -272,7 +273,7 @@ Partial Public Class CPlayer
                     TextListBox7.SelectedIndex = TextListBox7.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox7.Text) > 0
             Try
                 If TextQtyBox7.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
@@ -308,7 +309,7 @@ Partial Public Class CPlayer
                     TextListBox8.SelectedIndex = TextListBox8.SelectedIndex + 1
                 End If
             End If
-        Catch ex As ArgumentOutOfRangeException
+        Catch ex As ArgumentOutOfRangeException When CInt(TextTimingox8.Text) > 0
             Try
                 If TextQtyBox8.Text > 0 Then
                     If TextRepetirChk1.Checked = True Then
