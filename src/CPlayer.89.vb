@@ -1,7 +1,6 @@
 Option Compare Text
 
 Imports System.IO.Compression
-Imports System.Threading
 Imports System.Security.Cryptography
 Imports WMPLib
 Imports AxWMPLib
@@ -129,7 +128,8 @@ Partial Public Class CPlayer
             ' send throws.
             Timer108.Enabled = False
             ' SendKeys types into whichever window has focus when the timer fires. Characters such
-            ' as + ^ % ~ ( ) { } in the search text are wrapped in braces so they are typed literally.
+            ' as + ^ % ~ ( ) { } in the search text are wrapped in braces so they are typed
+            ' literally.
             SendKeys.Send(EscapeSendKeys(MFuntSearch.Text))
             SendKeys.Send("{ENTER}")
             ' This wait lasts five seconds without blocking the UI thread, so the form keeps

@@ -43,7 +43,7 @@ Public Class ChordsDJList1
         End Try
     End Sub
 
-    Private Sub ChordsDJList1_Load(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub ChordsDJList1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
 
         Try
             ' The 1.1 bound lets the loop reach full opacity even though repeated 0.1 additions

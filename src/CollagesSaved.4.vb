@@ -159,7 +159,7 @@ Partial Public Class CollagesSaved
                 My.Settings.CollageC5SP6 = zerosize
                 My.Settings.CollageC5SP7 = zerosize
                 My.Settings.CollageC5SP8 = zerosize
-                ' Persists the zeroed values at once, so the earlier saved layout cannot be
+                ' Persists the cleared values at once, so the earlier saved layout cannot be
                 ' recovered after this line.
                 My.Settings.Save()
                 MsgBox("Resetted - Reseteado")

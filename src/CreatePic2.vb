@@ -267,7 +267,6 @@ Public Class CreatePic2
             Loop Until x < 10
             ' Opacity is clamped to the 0 to 1 range, so 100 means fully opaque.
             Me.Opacity = 100
-            ' This sets the picture on this form.
             CreatePictureBox1.Image = My.Resources.FinalArt2
             PictureFrameSizer.AutomfrmColor.CheckState = CheckState.Checked
 
