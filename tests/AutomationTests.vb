@@ -90,6 +90,7 @@ Public Class AutomationTests
                    cp.findandplayselection.Text = "8"
                    Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("de Reproductor desde"))
                    cp.findandplayselection.Text = ""
+                   Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("de Reproductor desde"))
                    cp.findandplayselection.Text = "x"
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("de Reproductor desde"))
                    cp.findandplayselection.Text = ""

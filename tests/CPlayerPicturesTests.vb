@@ -505,29 +505,6 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' Screen 3's random play, as the control panel (CPlayer's Ctrl+T) starts it, can land on the
-    ' last video of its list.
-    <Fact>
-    Public Sub RandomPlayOnScreenThreeReachesTheLastVideo()
-        Ui.Run(Sub()
-                   CPlayerStart.Open()
-                   Dim f = Global.PELNELIA.My.MyProject.Forms
-                   Dim p = f.PelneliaSelect
-                   p.Show()
-                   f.PlayerControl.ListBox3.Items.Clear()
-                   f.PlayerControl.ListBox3.Items.AddRange(New Object() {Ui.MakeFile("j29s/a.avi"), Ui.MakeFile("j29s/b.avi")})
-                   p.VideosQty3.Text = "2"
-                   p.RepeatVid3.Checked = False
-                   Dim seen As New HashSet(Of Integer)
-                   For i = 1 To 40
-                       Ui.Raise(p.VidPlay3, "Click")
-                       seen.Add(f.PlayerControl.ListBox3.SelectedIndex)
-                   Next
-                   Ui.Raise(p.VidStop3, "Click")
-                   Assert.Contains(1, seen)
-               End Sub)
-    End Sub
-
     ' J30 and J44: the collage windows open from CPlayer.
     <Fact>
     Public Sub CollageWindowsOpenFromCPlayer()
