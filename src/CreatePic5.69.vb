@@ -102,10 +102,10 @@ Partial Public Class CreatePic5
 
     Private Sub NextPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPic.Click
         Try
-            ' This moves the selection forward by two entries, for example from 3 to 5. An index
+            ' This moves the selection forward by one entry, for example from 3 to 4. An index
             ' at or past Items.Count makes the ListBox throw, and the catch then leaves the
             ' selection unchanged.
-            CPlayer.BackGPictureListbox.SelectedIndex = CPlayer.BackGPictureListbox.SelectedIndex + 1 + 1
+            CPlayer.BackGPictureListbox.SelectedIndex = CPlayer.BackGPictureListbox.SelectedIndex + 1
         Catch ex As Exception
 
         End Try
@@ -113,9 +113,8 @@ Partial Public Class CreatePic5
 
     Private Sub PreviousPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousPic.Click
         Try
-            ' This moves the selection back by two entries. From index 1 it lands on -1, which
-            ' clears the selection. From index 0 it would be -2, which throws, so nothing changes.
-            CPlayer.BackGPictureListbox.SelectedIndex = CPlayer.BackGPictureListbox.SelectedIndex - 1 - 1
+            ' This moves the selection back by one entry. At the first entry nothing changes.
+            If CPlayer.BackGPictureListbox.SelectedIndex > 0 Then CPlayer.BackGPictureListbox.SelectedIndex = CPlayer.BackGPictureListbox.SelectedIndex - 1
         Catch ex As Exception
 
         End Try
@@ -124,9 +123,8 @@ Partial Public Class CreatePic5
     Private Sub RemoveOnePic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveOnePic.Click
 
         Try
-            ' Remove takes out the first item equal to the selected one. With duplicate entries,
-            ' this can be an earlier copy rather than the selected row.
-            CPlayer.BackGPictureListbox.Items.Remove(CPlayer.BackGPictureListbox.SelectedItem)
+            ' RemoveAt takes out the selected row itself, even when duplicate entries exist.
+            If CPlayer.BackGPictureListbox.SelectedIndex >= 0 Then CPlayer.BackGPictureListbox.Items.RemoveAt(CPlayer.BackGPictureListbox.SelectedIndex)
             ' The quantity label holds the count as text, and the slide label is built from it
             ' below. That label must therefore be written first.
             CPlayer.BAckGMainPicLbQty.Text = CPlayer.BackGPictureListbox.Items.Count
