@@ -429,7 +429,7 @@ Partial Public Class CPlayer
         Try
 
 
-            MainListBox1.Items.Remove(MainListBox1.SelectedItem)
+            If MainListBox1.SelectedIndex >= 0 Then MainListBox1.Items.RemoveAt(MainListBox1.SelectedIndex)
             MainListBoxQty.Text = (MainListBox1.Items.Count)
 
 

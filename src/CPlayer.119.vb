@@ -88,9 +88,8 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr1_Click(sender As Object, e As EventArgs) Handles PicSelSubtr1.Click
         Try
 
-            ' Items.Remove drops the first entry equal to the selected path. If the same file was
-            ' added twice, the earlier copy goes, which may not be the highlighted one.
-            PictureListBox1.Items.Remove(PictureListBox1.SelectedItem)
+            ' RemoveAt drops the highlighted row itself, even when the same file was added twice.
+            If PictureListBox1.SelectedIndex >= 0 Then PictureListBox1.Items.RemoveAt(PictureListBox1.SelectedIndex)
             PiclistboxLbQty1.Text = PictureListBox1.Items.Count
 
         Catch ex As Exception
@@ -99,7 +98,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr2_Click(sender As Object, e As EventArgs) Handles PicSelSubtr2.Click
         Try
 
-            PictureListBox2.Items.Remove(PictureListBox2.SelectedItem)
+            If PictureListBox2.SelectedIndex >= 0 Then PictureListBox2.Items.RemoveAt(PictureListBox2.SelectedIndex)
             PiclistboxLbQty2.Text = PictureListBox2.Items.Count
 
         Catch ex As Exception
@@ -108,7 +107,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr3_Click(sender As Object, e As EventArgs) Handles PicSelSubtr3.Click
         Try
 
-            PictureListBox3.Items.Remove(PictureListBox3.SelectedItem)
+            If PictureListBox3.SelectedIndex >= 0 Then PictureListBox3.Items.RemoveAt(PictureListBox3.SelectedIndex)
             PiclistboxLbQty3.Text = PictureListBox3.Items.Count
 
         Catch ex As Exception
@@ -117,7 +116,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr4_Click(sender As Object, e As EventArgs) Handles PicSelSubtr4.Click
         Try
 
-            PictureListBox4.Items.Remove(PictureListBox4.SelectedItem)
+            If PictureListBox4.SelectedIndex >= 0 Then PictureListBox4.Items.RemoveAt(PictureListBox4.SelectedIndex)
             PiclistboxLbQty4.Text = PictureListBox4.Items.Count
 
         Catch ex As Exception
@@ -126,7 +125,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr5_Click(sender As Object, e As EventArgs) Handles PicSelSubtr5.Click
         Try
 
-            PictureListBox5.Items.Remove(PictureListBox5.SelectedItem)
+            If PictureListBox5.SelectedIndex >= 0 Then PictureListBox5.Items.RemoveAt(PictureListBox5.SelectedIndex)
             PiclistboxLbQty5.Text = PictureListBox5.Items.Count
 
         Catch ex As Exception
@@ -135,7 +134,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr6_Click(sender As Object, e As EventArgs) Handles PicSelSubtr6.Click
         Try
 
-            PictureListBox6.Items.Remove(PictureListBox6.SelectedItem)
+            If PictureListBox6.SelectedIndex >= 0 Then PictureListBox6.Items.RemoveAt(PictureListBox6.SelectedIndex)
             PiclistboxLbQty6.Text = PictureListBox6.Items.Count
 
         Catch ex As Exception
@@ -144,7 +143,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr7_Click(sender As Object, e As EventArgs) Handles PicSelSubtr7.Click
         Try
 
-            PictureListBox7.Items.Remove(PictureListBox7.SelectedItem)
+            If PictureListBox7.SelectedIndex >= 0 Then PictureListBox7.Items.RemoveAt(PictureListBox7.SelectedIndex)
             PiclistboxLbQty7.Text = PictureListBox7.Items.Count
 
         Catch ex As Exception
@@ -153,7 +152,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr8_Click(sender As Object, e As EventArgs) Handles PicSelSubtr8.Click
         Try
 
-            PictureListBox8.Items.Remove(PictureListBox8.SelectedItem)
+            If PictureListBox8.SelectedIndex >= 0 Then PictureListBox8.Items.RemoveAt(PictureListBox8.SelectedIndex)
             PiclistboxLbQty8.Text = PictureListBox8.Items.Count
 
         Catch ex As Exception

@@ -372,13 +372,13 @@ Partial Public Class CPlayer
 #Region "Subtracts From Pic Column 9"
 
     ''' <summary>
-    ''' Removes the highlighted entry from list 9 and recounts. Remove matches by value, so when the
-    ''' same path is listed twice, the first equal entry is the one removed.
+    ''' Removes the highlighted entry from list 9 and recounts, even when the same path is listed
+    ''' twice.
     ''' </summary>
     Public Sub PicSelSubtr9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr9.Click
         Try
 
-            PictureListBox9.Items.Remove(PictureListBox9.SelectedItem)
+            If PictureListBox9.SelectedIndex >= 0 Then PictureListBox9.Items.RemoveAt(PictureListBox9.SelectedIndex)
             ' Counting after the removal keeps the label equal to the list length, so 4 entries
             ' become "3".
             PiclistboxLbQty9.Text = PictureListBox9.Items.Count()
@@ -392,7 +392,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr10.Click
         Try
 
-            PictureListBox10.Items.Remove(PictureListBox10.SelectedItem)
+            If PictureListBox10.SelectedIndex >= 0 Then PictureListBox10.Items.RemoveAt(PictureListBox10.SelectedIndex)
             PiclistboxLbQty10.Text = PictureListBox10.Items.Count()
 
         Catch ex As Exception : End Try
@@ -404,7 +404,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr11.Click
         Try
 
-            PictureListBox11.Items.Remove(PictureListBox11.SelectedItem)
+            If PictureListBox11.SelectedIndex >= 0 Then PictureListBox11.Items.RemoveAt(PictureListBox11.SelectedIndex)
             PiclistboxLbQty11.Text = PictureListBox11.Items.Count()
 
         Catch ex As Exception : End Try
@@ -416,7 +416,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr12.Click
         Try
 
-            PictureListBox12.Items.Remove(PictureListBox12.SelectedItem)
+            If PictureListBox12.SelectedIndex >= 0 Then PictureListBox12.Items.RemoveAt(PictureListBox12.SelectedIndex)
             PiclistboxLbQty12.Text = PictureListBox12.Items.Count()
 
         Catch ex As Exception : End Try
@@ -428,7 +428,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr13.Click
         Try
 
-            PictureListBox13.Items.Remove(PictureListBox13.SelectedItem)
+            If PictureListBox13.SelectedIndex >= 0 Then PictureListBox13.Items.RemoveAt(PictureListBox13.SelectedIndex)
             PiclistboxLbQty13.Text = PictureListBox13.Items.Count()
 
         Catch ex As Exception : End Try
@@ -440,7 +440,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr14.Click
         Try
 
-            PictureListBox14.Items.Remove(PictureListBox14.SelectedItem)
+            If PictureListBox14.SelectedIndex >= 0 Then PictureListBox14.Items.RemoveAt(PictureListBox14.SelectedIndex)
             PiclistboxLbQty14.Text = PictureListBox14.Items.Count()
 
         Catch ex As Exception : End Try
@@ -452,7 +452,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr15.Click
         Try
 
-            PictureListBox15.Items.Remove(PictureListBox15.SelectedItem)
+            If PictureListBox15.SelectedIndex >= 0 Then PictureListBox15.Items.RemoveAt(PictureListBox15.SelectedIndex)
             PiclistboxLbQty15.Text = PictureListBox15.Items.Count()
 
         Catch ex As Exception : End Try
@@ -464,7 +464,7 @@ Partial Public Class CPlayer
     Public Sub PicSelSubtr16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSelSubtr16.Click
         Try
 
-            PictureListBox16.Items.Remove(PictureListBox16.SelectedItem)
+            If PictureListBox16.SelectedIndex >= 0 Then PictureListBox16.Items.RemoveAt(PictureListBox16.SelectedIndex)
             PiclistboxLbQty16.Text = PictureListBox16.Items.Count()
 
         Catch ex As Exception : End Try

@@ -411,7 +411,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr1_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr1.Click
 		Try
-			Me.WidgListBox1.Items.Remove(Me.WidgListBox1.SelectedItem)
+			If Me.WidgListBox1.SelectedIndex >= 0 Then Me.WidgListBox1.Items.RemoveAt(Me.WidgListBox1.SelectedIndex)
 			Me.WidgCount1.Text = Me.WidgListBox1.Items.Count
 		Catch
 		End Try
@@ -426,7 +426,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr2_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr2.Click
 		Try
-			Me.WidgListBox2.Items.Remove(Me.WidgListBox2.SelectedItem)
+			If Me.WidgListBox2.SelectedIndex >= 0 Then Me.WidgListBox2.Items.RemoveAt(Me.WidgListBox2.SelectedIndex)
 			Me.WidgCount2.Text = Me.WidgListBox2.Items.Count
 		Catch
 		End Try
@@ -441,7 +441,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr3_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr3.Click
 		Try
-			Me.WidgListBox3.Items.Remove(Me.WidgListBox3.SelectedItem)
+			If Me.WidgListBox3.SelectedIndex >= 0 Then Me.WidgListBox3.Items.RemoveAt(Me.WidgListBox3.SelectedIndex)
 			Me.WidgCount3.Text = Me.WidgListBox3.Items.Count
 		Catch
 		End Try
@@ -456,7 +456,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr4_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr4.Click
 		Try
-			Me.WidgListBox4.Items.Remove(Me.WidgListBox4.SelectedItem)
+			If Me.WidgListBox4.SelectedIndex >= 0 Then Me.WidgListBox4.Items.RemoveAt(Me.WidgListBox4.SelectedIndex)
 			Me.WidgCount4.Text = Me.WidgListBox4.Items.Count
 		Catch
 		End Try
@@ -471,7 +471,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr5_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr5.Click
 		Try
-			Me.WidgListBox5.Items.Remove(Me.WidgListBox5.SelectedItem)
+			If Me.WidgListBox5.SelectedIndex >= 0 Then Me.WidgListBox5.Items.RemoveAt(Me.WidgListBox5.SelectedIndex)
 			Me.WidgCount5.Text = Me.WidgListBox5.Items.Count
 		Catch
 		End Try
@@ -486,7 +486,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr6_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr6.Click
 		Try
-			Me.WidgListBox6.Items.Remove(Me.WidgListBox6.SelectedItem)
+			If Me.WidgListBox6.SelectedIndex >= 0 Then Me.WidgListBox6.Items.RemoveAt(Me.WidgListBox6.SelectedIndex)
 			Me.WidgCount6.Text = Me.WidgListBox6.Items.Count
 		Catch
 		End Try
@@ -501,7 +501,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr7_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr7.Click
 		Try
-			Me.WidgListBox7.Items.Remove(Me.WidgListBox7.SelectedItem)
+			If Me.WidgListBox7.SelectedIndex >= 0 Then Me.WidgListBox7.Items.RemoveAt(Me.WidgListBox7.SelectedIndex)
 			Me.WidgCount7.Text = Me.WidgListBox7.Items.Count
 		Catch
 		End Try
@@ -516,7 +516,7 @@ Partial Public Class CPlayer
 	End Sub
 	Private Sub WidgPicSubtr8_Click(sender As System.Object, e As System.EventArgs) Handles WidgPicSubtr8.Click
 		Try
-			Me.WidgListBox8.Items.Remove(Me.WidgListBox8.SelectedItem)
+			If Me.WidgListBox8.SelectedIndex >= 0 Then Me.WidgListBox8.Items.RemoveAt(Me.WidgListBox8.SelectedIndex)
 			Me.WidgCount8.Text = Me.WidgListBox8.Items.Count
 		Catch
 		End Try

@@ -86,9 +86,9 @@ Partial Public Class CPlayer
     Private Sub MainPicSubtr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainPicSubtr.Click
         Try
 
-            ' The count label is refreshed after the removal. With nothing selected, any exception
-            ' is swallowed and the list stays as it was.
-            BackGPictureListbox.Items.Remove(BackGPictureListbox.SelectedItem)
+            ' The count label is refreshed after the removal. With nothing selected, the list stays
+            ' as it was.
+            If BackGPictureListbox.SelectedIndex >= 0 Then BackGPictureListbox.Items.RemoveAt(BackGPictureListbox.SelectedIndex)
             BAckGMainPicLbQty.Text = BackGPictureListbox.Items.Count
 
         Catch ex As Exception

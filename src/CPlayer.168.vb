@@ -501,9 +501,8 @@ Partial Public Class CPlayer
     End Sub
     Private Sub flshEliminatebtn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles flshEliminatebtn.Click
         Try
-            ' Remove deletes the first item equal to the selected path. With duplicate entries, an
-            ' earlier copy may be removed instead of the highlighted row.
-            FlashListBox.Items.Remove(FlashListBox.SelectedItem)
+            ' RemoveAt deletes the highlighted row itself, even with duplicate entries.
+            If FlashListBox.SelectedIndex >= 0 Then FlashListBox.Items.RemoveAt(FlashListBox.SelectedIndex)
             FlsQty.Text = FlashListBox.Items.Count
         Catch ex As Exception
         End Try

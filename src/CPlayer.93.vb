@@ -69,9 +69,8 @@ Partial Public Class CPlayer
     End Sub
     Public Sub SoundMediaSubtr1_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr1.Click
         Try
-            ' Remove takes out the first item equal to the selected one. If the same path was
-            ' added twice and the later copy is selected, the earlier copy is the one removed.
-            CreateListBox1.Items.Remove(CreateListBox1.SelectedItem)
+            ' RemoveAt takes out the selected row itself, even when the same path was added twice.
+            If CreateListBox1.SelectedIndex >= 0 Then CreateListBox1.Items.RemoveAt(CreateListBox1.SelectedIndex)
             ' The count is reread after removal, so it stays correct when nothing was removed.
             SelQty1.Text = CStr(CreateListBox1.Items.Count)
 
@@ -81,7 +80,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub SoundMediaSubtr2_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr2.Click
         Try
-            CreateListBox2.Items.Remove(CreateListBox2.SelectedItem)
+            If CreateListBox2.SelectedIndex >= 0 Then CreateListBox2.Items.RemoveAt(CreateListBox2.SelectedIndex)
             SelQty2.Text = CStr(CreateListBox2.Items.Count)
 
         Catch ex As Exception
@@ -90,7 +89,7 @@ Partial Public Class CPlayer
 
     Public Sub SoundMediaSubtr3_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr3.Click
         Try
-            CreateListBox3.Items.Remove(CreateListBox3.SelectedItem)
+            If CreateListBox3.SelectedIndex >= 0 Then CreateListBox3.Items.RemoveAt(CreateListBox3.SelectedIndex)
             SelQty3.Text = CStr(CreateListBox3.Items.Count)
 
         Catch ex As Exception
@@ -99,7 +98,7 @@ Partial Public Class CPlayer
 
     Public Sub SoundMediaSubtr4_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr4.Click
         Try
-            CreateListBox4.Items.Remove(CreateListBox4.SelectedItem)
+            If CreateListBox4.SelectedIndex >= 0 Then CreateListBox4.Items.RemoveAt(CreateListBox4.SelectedIndex)
             SelQty4.Text = CStr(CreateListBox4.Items.Count)
 
         Catch ex As Exception
@@ -108,7 +107,7 @@ Partial Public Class CPlayer
 
     Public Sub SoundMediaSubtr5_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr5.Click
         Try
-            CreateListBox5.Items.Remove(CreateListBox5.SelectedItem)
+            If CreateListBox5.SelectedIndex >= 0 Then CreateListBox5.Items.RemoveAt(CreateListBox5.SelectedIndex)
             SelQty5.Text = CStr(CreateListBox5.Items.Count)
 
         Catch ex As Exception
@@ -117,7 +116,7 @@ Partial Public Class CPlayer
 
     Public Sub SoundMediaSubtr6_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr6.Click
         Try
-            CreateListBox6.Items.Remove(CreateListBox6.SelectedItem)
+            If CreateListBox6.SelectedIndex >= 0 Then CreateListBox6.Items.RemoveAt(CreateListBox6.SelectedIndex)
             SelQty6.Text = CStr(CreateListBox6.Items.Count)
 
         Catch ex As Exception
@@ -126,7 +125,7 @@ Partial Public Class CPlayer
 
     Public Sub SoundMediaSubtr7_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr7.Click
         Try
-            CreateListBox7.Items.Remove(CreateListBox7.SelectedItem)
+            If CreateListBox7.SelectedIndex >= 0 Then CreateListBox7.Items.RemoveAt(CreateListBox7.SelectedIndex)
             SelQty7.Text = CStr(CreateListBox7.Items.Count)
 
         Catch ex As Exception
@@ -134,7 +133,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub SoundMediaSubtr8_Click(sender As System.Object, e As System.EventArgs) Handles SoundMediaSubtr8.Click
         Try
-            CreateListBox8.Items.Remove(CreateListBox8.SelectedItem)
+            If CreateListBox8.SelectedIndex >= 0 Then CreateListBox8.Items.RemoveAt(CreateListBox8.SelectedIndex)
             SelQty8.Text = CStr(CreateListBox8.Items.Count)
 
         Catch ex As Exception

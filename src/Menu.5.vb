@@ -248,7 +248,7 @@ Partial Public Class Menu
     Private Sub removeselec2_Click(sender As Object, e As EventArgs) Handles removeselec2.Click
         Try
 
-            CPlayer.MainListBox1.Items.Remove(CPlayer.MainListBox1.SelectedItem)
+            If CPlayer.MainListBox1.SelectedIndex >= 0 Then CPlayer.MainListBox1.Items.RemoveAt(CPlayer.MainListBox1.SelectedIndex)
             CPlayer.MainListBoxQty.Text = CPlayer.MainListBox1.Items.Count
 
 

@@ -723,7 +723,7 @@ Partial Public Class PlayerControl
 
     Private Sub PicSelSubtr1_Click(sender As System.Object, e As System.EventArgs) Handles PicSelSubtr1.Click
         Try
-            SenderListBox.Items.Remove(SenderListBox.SelectedItem)
+            If SenderListBox.SelectedIndex >= 0 Then SenderListBox.Items.RemoveAt(SenderListBox.SelectedIndex)
             Me.PiclistboxLbQty1.Text = CStr(SenderListBox.Items.Count)
 
         Catch ex As Exception

@@ -716,7 +716,7 @@ Partial Public Class Screener
     Try
       ' Removing the item also drops the selection, so the next Timer154 pass reads whatever index
       ' the ListBox reports afterwards.
-      MainListBox1.Items.Remove(MainListBox1.SelectedItem)
+      If MainListBox1.SelectedIndex >= 0 Then MainListBox1.Items.RemoveAt(MainListBox1.SelectedIndex)
       ' The count label must follow every removal, because the shuffle range and the end-of-list
       ' test read it.
       MainListBoxQty.Text = MainListBox1.Items.Count

@@ -376,7 +376,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr1.Click
         Try
-            PictureListBox1.Items.Remove(PictureListBox1.SelectedItem)
+            If PictureListBox1.SelectedIndex >= 0 Then PictureListBox1.Items.RemoveAt(PictureListBox1.SelectedIndex)
             PiclistboxLbQty1.Text = PictureListBox1.Items.Count
         Catch ex As Exception
         End Try
@@ -384,7 +384,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr2.Click
         Try
-            PictureListBox2.Items.Remove(PictureListBox2.SelectedItem)
+            If PictureListBox2.SelectedIndex >= 0 Then PictureListBox2.Items.RemoveAt(PictureListBox2.SelectedIndex)
             PiclistboxLbQty2.Text = PictureListBox2.Items.Count
         Catch ex As Exception
         End Try
@@ -392,7 +392,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr3.Click
         Try
-            PictureListBox3.Items.Remove(PictureListBox3.SelectedItem)
+            If PictureListBox3.SelectedIndex >= 0 Then PictureListBox3.Items.RemoveAt(PictureListBox3.SelectedIndex)
             PiclistboxLbQty3.Text = PictureListBox3.Items.Count
         Catch ex As Exception
         End Try
@@ -400,7 +400,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr4.Click
         Try
-            PictureListBox4.Items.Remove(PictureListBox4.SelectedItem)
+            If PictureListBox4.SelectedIndex >= 0 Then PictureListBox4.Items.RemoveAt(PictureListBox4.SelectedIndex)
             PiclistboxLbQty4.Text = PictureListBox4.Items.Count
         Catch ex As Exception
         End Try
@@ -408,7 +408,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr5.Click
         Try
-            PictureListBox5.Items.Remove(PictureListBox5.SelectedItem)
+            If PictureListBox5.SelectedIndex >= 0 Then PictureListBox5.Items.RemoveAt(PictureListBox5.SelectedIndex)
             PiclistboxLbQty5.Text = PictureListBox5.Items.Count
         Catch ex As Exception
         End Try
@@ -416,7 +416,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr6.Click
         Try
-            PictureListBox6.Items.Remove(PictureListBox6.SelectedItem)
+            If PictureListBox6.SelectedIndex >= 0 Then PictureListBox6.Items.RemoveAt(PictureListBox6.SelectedIndex)
             PiclistboxLbQty6.Text = PictureListBox6.Items.Count
         Catch ex As Exception
         End Try
@@ -424,7 +424,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr7.Click
         Try
-            PictureListBox7.Items.Remove(PictureListBox7.SelectedItem)
+            If PictureListBox7.SelectedIndex >= 0 Then PictureListBox7.Items.RemoveAt(PictureListBox7.SelectedIndex)
             PiclistboxLbQty7.Text = PictureListBox7.Items.Count
         Catch ex As Exception
         End Try
@@ -432,7 +432,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr8.Click
         Try
-            PictureListBox8.Items.Remove(PictureListBox8.SelectedItem)
+            If PictureListBox8.SelectedIndex >= 0 Then PictureListBox8.Items.RemoveAt(PictureListBox8.SelectedIndex)
             PiclistboxLbQty8.Text = PictureListBox8.Items.Count
         Catch ex As Exception
         End Try
@@ -440,7 +440,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr9.Click
         Try
-            PictureListBox9.Items.Remove(PictureListBox9.SelectedItem)
+            If PictureListBox9.SelectedIndex >= 0 Then PictureListBox9.Items.RemoveAt(PictureListBox9.SelectedIndex)
             PiclistboxLbQty9.Text = PictureListBox9.Items.Count
         Catch ex As Exception
         End Try
@@ -448,7 +448,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr10.Click
         Try
-            PictureListBox10.Items.Remove(PictureListBox10.SelectedItem)
+            If PictureListBox10.SelectedIndex >= 0 Then PictureListBox10.Items.RemoveAt(PictureListBox10.SelectedIndex)
             PiclistboxLbQty10.Text = PictureListBox10.Items.Count
         Catch ex As Exception
         End Try
@@ -456,7 +456,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr11.Click
         Try
-            PictureListBox11.Items.Remove(PictureListBox11.SelectedItem)
+            If PictureListBox11.SelectedIndex >= 0 Then PictureListBox11.Items.RemoveAt(PictureListBox11.SelectedIndex)
             PiclistboxLbQty11.Text = PictureListBox11.Items.Count
         Catch ex As Exception
         End Try
@@ -464,7 +464,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr12.Click
         Try
-            PictureListBox12.Items.Remove(PictureListBox12.SelectedItem)
+            If PictureListBox12.SelectedIndex >= 0 Then PictureListBox12.Items.RemoveAt(PictureListBox12.SelectedIndex)
             PiclistboxLbQty12.Text = PictureListBox12.Items.Count
         Catch ex As Exception
         End Try
@@ -472,7 +472,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr13.Click
         Try
-            PictureListBox13.Items.Remove(PictureListBox13.SelectedItem)
+            If PictureListBox13.SelectedIndex >= 0 Then PictureListBox13.Items.RemoveAt(PictureListBox13.SelectedIndex)
             PiclistboxLbQty13.Text = PictureListBox13.Items.Count
         Catch ex As Exception
         End Try
@@ -480,7 +480,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr14.Click
         Try
-            PictureListBox14.Items.Remove(PictureListBox14.SelectedItem)
+            If PictureListBox14.SelectedIndex >= 0 Then PictureListBox14.Items.RemoveAt(PictureListBox14.SelectedIndex)
             PiclistboxLbQty14.Text = PictureListBox14.Items.Count
         Catch ex As Exception
         End Try
@@ -488,7 +488,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr15.Click
         Try
-            PictureListBox15.Items.Remove(PictureListBox15.SelectedItem)
+            If PictureListBox15.SelectedIndex >= 0 Then PictureListBox15.Items.RemoveAt(PictureListBox15.SelectedIndex)
             PiclistboxLbQty15.Text = PictureListBox15.Items.Count
         Catch ex As Exception
         End Try
@@ -496,7 +496,7 @@ Partial Public Class collage
 
     Private Sub PicSelSubtr16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicSelSubtr16.Click
         Try
-            PictureListBox16.Items.Remove(PictureListBox16.SelectedItem)
+            If PictureListBox16.SelectedIndex >= 0 Then PictureListBox16.Items.RemoveAt(PictureListBox16.SelectedIndex)
             PiclistboxLbQty16.Text = PictureListBox16.Items.Count
         Catch ex As Exception
         End Try
