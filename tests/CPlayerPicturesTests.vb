@@ -370,6 +370,28 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' J27 rule: the preview frame's arrows step one picture and stop at the first, and removing
+    ' takes out the highlighted row even when the same picture is listed twice.
+    <Fact>
+    Public Sub BackgroundListStepsOneAndRemovesTheHighlightedRow()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim frame = Global.PELNELIA.My.MyProject.Forms.CreatePic5
+                   Dim a = CPlayerStart.MakePng("j27s/a.png"), b = CPlayerStart.MakePng("j27s/b.png")
+                   cp.BackGPictureListbox.Items.Clear()
+                   cp.BackGPictureListbox.Items.AddRange(New Object() {a, b, a})
+                   cp.BackGPictureListbox.SelectedIndex = 0
+                   Ui.Raise(frame.NextPic, "Click")
+                   Assert.Equal(1, cp.BackGPictureListbox.SelectedIndex)
+                   Ui.Raise(frame.PreviousPic, "Click")
+                   Ui.Raise(frame.PreviousPic, "Click")
+                   Assert.Equal(0, cp.BackGPictureListbox.SelectedIndex)
+                   cp.BackGPictureListbox.SelectedIndex = 2
+                   Ui.Raise(cp.MainPicSubtr, "Click")
+                   Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.BackGPictureListbox))
+               End Sub)
+    End Sub
+
     ' J28: widget list 1 loaded through WidgPicAdd1's dialog, one item removed, one saved.
     <Fact>
     Public Sub WidgetListIsLoadedTrimmedAndItsPictureSaved()
