@@ -63,9 +63,9 @@ Public Class EDUCATION
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             Dim rndClick As New Random(Guid.NewGuid().GetHashCode())
-            ' Next excludes its upper bound, so rndNum is 1 through 9. Each value is equally
+            ' Next excludes its upper bound, so rndNum is 1 through 10. Each value is equally
             ' likely.
-            Dim rndNum As Integer = rndClick.Next(1, 10)
+            Dim rndNum As Integer = rndClick.Next(1, 11)
             If rndNum = 1 Then
                 Try
                     If CreateText1.Text1.Text = "" Then

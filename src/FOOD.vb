@@ -33,7 +33,7 @@ Public Class FOOD
         Try
             Dim num As Integer
             Dim newr As New Random(Guid.NewGuid().GetHashCode())
-            num = newr.Next(1, 10)
+            num = newr.Next(1, 11)
             If num = 1 Then
                 Try
                     ' The Catch covers a failure reading the text box as well as a failed launch.
