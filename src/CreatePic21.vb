@@ -42,7 +42,7 @@ Public Class CreatePic21
             ' so that face comes up most often.
             vrFac = nRand.Next(1, 31)
             ' The face shown before this tick, disposed after the rolls below if one replaced it.
-            Dim previousFace As System.Drawing.Image = CreatePictureBox1.Image
+            Dim oldImage As Image = CreatePictureBox1.Image
             If vrFac = 1 Then
                 ' True when any interface other than loopback or tunnel is up. It says nothing
                 ' about reaching the server; a connected machine that cannot reach it ends in the
@@ -845,8 +845,8 @@ Public Class CreatePic21
             End If
             ' A face replaced on this tick, downloaded or built in, is disposed. The picture box's
             ' loading and error pictures are kept for later loads, so they are not disposed.
-            If previousFace IsNot Nothing AndAlso previousFace IsNot CreatePictureBox1.Image AndAlso previousFace IsNot CreatePictureBox1.InitialImage AndAlso previousFace IsNot CreatePictureBox1.ErrorImage Then
-                previousFace.Dispose()
+            If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.Image AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                oldImage.Dispose()
             End If
         Catch ex As Exception
             ' Reached only by exceptions outside the inner Try blocks, since those swallow every
