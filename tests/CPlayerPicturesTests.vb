@@ -305,9 +305,11 @@ Public Class CPlayerPicturesTests
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("Entre el tiempo del texto"))
                    cp.TextTimingox2.Text = "0"
                    cp.Timer206.Start()
+                   Ui.Shown.Clear()
                    Ui.Raise(cp.Timer206, "Tick")
                    Assert.Equal(1, cp.TextListBox2.SelectedIndex)
                    Assert.False(cp.Timer206.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Entre el tiempo del texto"))
                    cp.TextSelectBox2.Checked = False
                    cp.TextRepetirChk1.Checked = False
                End Sub)

@@ -340,13 +340,14 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.Raise(cp.songsearch2, "Click")
+                   Ui.Raise(cp.Timer82, "Tick")
                    Ui.Raise(cp.songsearcherup2, "Click")
                    Assert.False(cp.Timer82.Enabled)
                    cp.Timer52.Stop()
                    While cp.Timer90.Enabled
                        Ui.Raise(cp.Timer90, "Tick")
                    End While
-                   Assert.True(cp.playergrpcontrls2.Height <= 38)
+                   Assert.Equal(38, cp.playergrpcontrls2.Height)
                End Sub)
     End Sub
 
