@@ -185,7 +185,7 @@ Partial Public Class CreatePic9
                 CreatePic8.Visible = True
                 PLAYLISTCOLOR.Visible = True
 
-                CreatePic12.Visible = True
+                CreatePic12.Visible = Not CreatePic5.Visible
                 CreatePic13.Visible = True
                 CreatePic14.Visible = True
                 CreatePic15.Visible = True
