@@ -107,7 +107,8 @@ Partial Public Class CreatePic9
                 System.Threading.Thread.Sleep(100)
             Next
             Me.Opacity = 100
-            StartOperations.Visible = True
+            StartOperations.Visible = False
+            StopOperations.Visible = True
             PlayerControl.AddMovToTxtPopOuts.CheckState = CheckState.Checked
             CreatePic16.WebPreview.CheckState = CheckState.Checked
         Catch ex As Exception
@@ -123,6 +124,7 @@ Partial Public Class CreatePic9
             Next
             Me.Opacity = 100
             ' Closing these windows discards them. LinksVisible shows them again.
+            CreatePic18.Close()
             CreatePic19.Close()
             CreatePic20.Close()
             CreatePic21.Close()
@@ -265,6 +267,8 @@ Partial Public Class CreatePic9
 
                 If ExtWebTimming.CheckState = CheckState.Checked Then
 
+                    If Not IsNumeric(PelneliaSelect.TimedWebInp.Text) Then Exit Sub
+
                     ' Both timers stop before the count changes, so no tick runs against a
                     ' half-updated value.
                     CreateText16.Timer3.Stop()
@@ -273,7 +277,7 @@ Partial Public Class CreatePic9
                     My.Settings.PelneliaWeb = PelneliaSelect.TimedWebInp.Text
                     My.Settings.Save()
                     ' The saved text is converted to the count implicitly. Non-numeric input
-                    ' throws after the setting is saved, and Timer3 is then never restarted.
+                    ' was turned away above, before the timers stopped or the setting was saved.
                     CreateText16.timercount2 = My.Settings.PelneliaWeb
 
                     CreateText16.Timer3.Start()
