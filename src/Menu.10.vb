@@ -287,7 +287,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList2.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotG
                         Dim lastfoundfile As String = foundFile
@@ -365,7 +365,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList3.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotI
                         Dim lastfoundfile As String = foundFile
@@ -443,7 +443,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList4.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotK
                         Dim lastfoundfile As String = foundFile
@@ -521,7 +521,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList5.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotM
                         Dim lastfoundfile As String = foundFile
@@ -599,7 +599,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList6.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotO
                         Dim lastfoundfile As String = foundFile
@@ -677,7 +677,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList7.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotQ
                         Dim lastfoundfile As String = foundFile
@@ -754,7 +754,7 @@ Partial Public Class Menu
                     If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                     Else
                         Dim Total As Integer = 0
-                        Total = CPlayer.ChordsDJList1.Items.Count
+                        Total = CPlayer.ChordsDJList8.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         progressload.ProgressBar1.Value = progresstotN
                         Dim lastfoundfile As String = foundFile
