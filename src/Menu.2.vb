@@ -106,12 +106,12 @@ Partial Public Class Menu
 
         Try
 
-            ' The dialog result is not checked. Cancelling still applies ColorDialog1.Color, which
-            ' holds the last colour chosen, or black before any choice.
-            Me.ColorDialog1.ShowDialog()
+            ' The colour is applied only when the dialog is confirmed with OK.
+            If Me.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            rsbox.ForeColor = Me.ColorDialog1.Color
-            lsbox.ForeColor = Me.ColorDialog1.Color
+                rsbox.ForeColor = Me.ColorDialog1.Color
+                lsbox.ForeColor = Me.ColorDialog1.Color
+            End If
 
         Catch
         End Try
@@ -134,15 +134,20 @@ Partial Public Class Menu
 
             Else
 
+                ' Any file can be picked. Image.FromFile throws OutOfMemoryException for a file
+                ' that is not a supported image, and it keeps the file locked while the image is
+                ' in use. The image is loaded before Screener is shown, so a failed load leaves
+                ' Screener as it was; the empty Catch below shows no message, as the menu's other
+                ' picture buttons do.
+                Dim pic As System.Drawing.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+
                 Screener.Show()
                 Screener.WindowState = FormWindowState.Maximized
                 Screener.FormBorderStyle = FormBorderStyle.None
                 Screener.ScreenPic.Visible = True
-                ' Any file can be picked. Image.FromFile throws OutOfMemoryException for a file
-                ' that is not a supported image, and it keeps the file locked while the image is
-                ' in use. Screener is already shown maximized and borderless by this point, so a
-                ' failed load leaves it open without a picture.
-                Screener.ScreenPic.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                Dim oldPic As System.Drawing.Image = Screener.ScreenPic.Image
+                Screener.ScreenPic.Image = pic
+                If oldPic IsNot Nothing AndAlso oldPic IsNot Screener.ScreenPic.InitialImage AndAlso oldPic IsNot Screener.ScreenPic.ErrorImage Then oldPic.Dispose()
 
             End If
 
