@@ -101,23 +101,23 @@ Partial Public Class Menu
     ''' minimized.
     ''' </summary>
     Private Sub CAOption4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollageWweb.CheckedChanged
-        ' Each assignment that changes a box raises that box's CheckedChanged handler. The
-        ' CollageWVideo handler below unchecks CollageWweb in turn, so CollageWweb's state is read
-        ' again below, after those handlers have run.
+        ' Each assignment that changes a box raises that box's CheckedChanged handler. Like this
+        ' one, the CollageWVideo handler below clears the other boxes only while its own box is
+        ' checked, so unchecking it here leaves CollageWweb checked.
         Try
-            CollageI.CheckState = CheckState.Unchecked
-            CollageII.CheckState = CheckState.Unchecked
-            CollageWtext.CheckState = CheckState.Unchecked
-            CollageWVideo.CheckState = CheckState.Unchecked
-            CollageIII.CheckState = CheckState.Unchecked
-            YouCreateCol.CheckState = CheckState.Unchecked
-            SelecMusicCol.CheckState = CheckState.Unchecked
-            RdomPresentations.CheckState = CheckState.Unchecked
-            FilesCollage.CheckState = CheckState.Unchecked
-
-            ' Unlike the video option, this path leaves FadeOutOpt and SelectionsTiming as the
-            ' user set them, so a time limit chosen beforehand starts Timer2 below.
             If CollageWweb.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+
+                ' Unlike the video option, this path leaves FadeOutOpt and SelectionsTiming as the
+                ' user set them, so a time limit chosen beforehand starts Timer2 below.
                 ' The DialogResult is stored in a MsgBoxResult. Comparing it with MsgBoxResult.Yes
                 ' works because both enums give Yes the value 6.
                 Dim w As MsgBoxResult = MessageBox.Show("This automated option may take several minutes depending on the Pictures or Selections you have on your Computer." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta opción automatizada podría tardar unos minutos dependiendo de las Fotografías o Selecciones que tengas en su Computador. " & vbCr & vbCr & "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -149,11 +149,12 @@ Partial Public Class Menu
                     AccessCMdia.Image = My.Resources.lock
                     AccessCMdia.Enabled = False
 
-                    ' The captions cross over: rsbox takes lsTextInp and lsbox takes rstextInp. An
-                    ' empty lsTextInp makes the second block set both boxes to the loading
-                    ' captions. For example, rstextInp "A" with lsTextInp "" ends with both boxes
-                    ' showing loading text.
-                    If rstextInp.Text <> "" Then
+                    ' Each caption takes the input laid over it: lsbox takes rstextInp and rsbox takes
+                    ' lsTextInp, as DoText and the captions' MouseLeave handlers do. An empty
+                    ' lsTextInp makes the first block, and an empty rstextInp the second, set both
+                    ' boxes to the loading captions. For example, rstextInp "A" with lsTextInp ""
+                    ' ends with lsbox showing "A" and rsbox showing loading text.
+                    If lsTextInp.Text <> "" Then
                         rsbox.Text = lsTextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -163,7 +164,7 @@ Partial Public Class Menu
                     lsbox.Size = New Size(265, 38)
                     rsbox.Size = New Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
                         lsbox.Text = rstextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -179,7 +180,7 @@ Partial Public Class Menu
                     AccessCMdia.Image = My.Resources.lock
                     AccessCMdia.Enabled = False
 
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
                         rsbox.Text = lsTextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -189,7 +190,7 @@ Partial Public Class Menu
                     lsbox.Size = New Size(265, 38)
                     rsbox.Size = New Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
                         lsbox.Text = rstextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -381,22 +382,21 @@ Partial Public Class Menu
     ''' </summary>
     Private Sub CAOption3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollageWVideo.CheckedChanged
         Try
-            CollageI.CheckState = CheckState.Unchecked
-            CollageII.CheckState = CheckState.Unchecked
-            CollageWtext.CheckState = CheckState.Unchecked
-            CollageWweb.CheckState = CheckState.Unchecked
-            CollageIII.CheckState = CheckState.Unchecked
-            YouCreateCol.CheckState = CheckState.Unchecked
-            SelecMusicCol.CheckState = CheckState.Unchecked
-            RdomPresentations.CheckState = CheckState.Unchecked
-            FilesCollage.CheckState = CheckState.Unchecked
-            FadeOutOpt.CheckState = CheckState.Unchecked
-            ' SelectionsTiming is cleared before its test below, so in this path Timer2 is stopped
-            ' rather than started unless the box is checked again in between.
-            SelectionsTiming.CheckState = CheckState.Unchecked
-
-
             If CollageWVideo.CheckState = CheckState.Checked Then
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
+                FadeOutOpt.CheckState = CheckState.Unchecked
+                ' SelectionsTiming is cleared before its test below, so in this path Timer2 is stopped
+                ' rather than started unless the box is checked again in between.
+                SelectionsTiming.CheckState = CheckState.Unchecked
+
                 Dim w As MsgBoxResult = MessageBox.Show("This automated option may take several minutes depending on the Pictures or Selections you have on your Computer." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta opción automatizada podría tardar unos minutos dependiendo de las Fotografías o Selecciones que tengas en su Computador. " & vbCr & vbCr & "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If w = MsgBoxResult.Yes Then
                     For q As Integer = 90 To 10 Step -10     'Fade OUT b4 showing everything
@@ -418,9 +418,9 @@ Partial Public Class Menu
                     AccessCMdia.Image = My.Resources.lock
                     AccessCMdia.Enabled = False
 
-                    ' The caption rules are the same as in the CollageWweb handler: crossed
-                    ' inputs, and loading captions on both boxes when lsTextInp is empty.
-                    If rstextInp.Text <> "" Then
+                    ' The caption rules are the same as in the CollageWweb handler: each box takes
+                    ' the input laid over it, and an empty input sets both to the loading captions.
+                    If lsTextInp.Text <> "" Then
                         rsbox.Text = lsTextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -429,7 +429,7 @@ Partial Public Class Menu
                     lsbox.Size = New Size(265, 38)
                     rsbox.Size = New Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
                         lsbox.Text = rstextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -445,7 +445,7 @@ Partial Public Class Menu
                     AccessCMdia.Image = My.Resources.lock
                     AccessCMdia.Enabled = False
 
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
                         rsbox.Text = lsTextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
@@ -454,7 +454,7 @@ Partial Public Class Menu
                     lsbox.Size = New Size(265, 38)
                     rsbox.Size = New Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
                         lsbox.Text = rstextInp.Text
                     Else
                         lsbox.Text = "L   O   A   D   I   N   G"
