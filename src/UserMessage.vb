@@ -34,10 +34,11 @@ Public Class UserMessage
             Next
 
             Me.Size = New System.Drawing.Size(678, 70)
-            ' The text is converted implicitly, so "300" shows "5 Minute(s)." and "90" shows
-            ' "1.5". Non-numeric text throws here, so the countdown never starts.
-            Label1.Text = CStr(PelneliaSelect.TimedWebInp.Text / 60) & " Minute(s)."
             Timer2.Enabled = True
+            ' The text is converted implicitly, so "300" shows "5 Minute(s)." and "90" shows
+            ' "1.5". Non-numeric text throws here and leaves Label1 as it was; the countdown has
+            ' already started.
+            Label1.Text = CStr(PelneliaSelect.TimedWebInp.Text / 60) & " Minute(s)."
         Catch ex As Exception
 
         End Try
