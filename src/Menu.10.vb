@@ -53,14 +53,14 @@ Partial Public Class Menu
                     Timer2.Stop()
                 End If
 
-                If rstextInp.Text <> "" Then
+                If lsTextInp.Text <> "" Then
                     rsbox.Text = lsTextInp.Text
                 Else
                     lsbox.Text = "C   O   L   L   A   G   E"
                     rsbox.Text = "M   A   N   I   A"
                 End If
 
-                If lsTextInp.Text <> "" Then
+                If rstextInp.Text <> "" Then
                     lsbox.Text = rstextInp.Text
                 Else
                     lsbox.Text = "C   O   L   L   A   G   E"

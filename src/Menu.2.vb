@@ -216,10 +216,9 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    ' The test is on rstextInp, but rsbox takes lsTextInp. When rstextInp is
-                    ' empty, both captions get the loading words, English on lsbox and Spanish on
-                    ' rsbox.
-                    If rstextInp.Text <> "" Then
+                    ' rsbox takes lsTextInp, the input laid over it. When lsTextInp is empty,
+                    ' both captions get the loading words, English on lsbox and Spanish on rsbox.
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -234,9 +233,9 @@ Partial Public Class Menu
 
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
-                    ' A filled lsTextInp gives lsbox the text of rstextInp, replacing any loading
-                    ' word set above. An empty one puts both loading words back.
-                    If lsTextInp.Text <> "" Then
+                    ' A filled rstextInp gives lsbox its text, replacing any loading word set
+                    ' above. An empty one puts both loading words back.
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 
@@ -260,7 +259,7 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -275,7 +274,7 @@ Partial Public Class Menu
 
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 
@@ -377,7 +376,7 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -392,7 +391,7 @@ Partial Public Class Menu
 
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 
@@ -414,7 +413,7 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -429,7 +428,7 @@ Partial Public Class Menu
 
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 
@@ -521,7 +520,7 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -535,7 +534,7 @@ Partial Public Class Menu
                     lsbox.Size = New System.Drawing.Size(265, 38)
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 
@@ -559,7 +558,7 @@ Partial Public Class Menu
 
                     Me.AccessCMdia.Image = My.Resources.lock
                     Me.AccessCMdia.Enabled = False
-                    If rstextInp.Text <> "" Then
+                    If lsTextInp.Text <> "" Then
 
                         rsbox.Text = lsTextInp.Text
 
@@ -574,7 +573,7 @@ Partial Public Class Menu
                     rsbox.Size = New System.Drawing.Size(258, 38)
 
 
-                    If lsTextInp.Text <> "" Then
+                    If rstextInp.Text <> "" Then
 
                         lsbox.Text = rstextInp.Text
 

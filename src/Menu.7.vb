@@ -74,7 +74,7 @@ Partial Public Class Menu
 
                 End If
 
-                If rstextInp.Text <> "" Then
+                If lsTextInp.Text <> "" Then
 
                     rsbox.Text = lsTextInp.Text
 
@@ -86,7 +86,7 @@ Partial Public Class Menu
 
                 End If
 
-                If lsTextInp.Text <> "" Then
+                If rstextInp.Text <> "" Then
 
                     lsbox.Text = rstextInp.Text
 

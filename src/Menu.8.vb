@@ -66,17 +66,17 @@ Partial Public Class Menu
                     Timer2.Stop()
                 End If
 
-                ' These two blocks run in this order, and the second one writes both boxes. When
-                ' lsTextInp is empty it resets rsbox to the default even if the first block had
-                ' just set it.
-                If rstextInp.Text <> "" Then
+                ' These two blocks run in this order, and each caption takes the input laid over
+                ' it. When rstextInp is empty the second block resets rsbox to the default even if
+                ' the first block had just set it.
+                If lsTextInp.Text <> "" Then
                     rsbox.Text = lsTextInp.Text
                 Else
                     lsbox.Text = "C   O   L   L   A   G   E"
                     rsbox.Text = "M   A   N   I   A"
                 End If
 
-                If lsTextInp.Text <> "" Then
+                If rstextInp.Text <> "" Then
                     lsbox.Text = rstextInp.Text
                 Else
                     lsbox.Text = "C   O   L   L   A   G   E"

@@ -141,7 +141,7 @@ Partial Public Class Menu
             AccessCMdia.Image = My.Resources.Ph7
             ' With no custom text typed, both boxes show the bilingual loading caption in English
             ' and Spanish.
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -151,7 +151,7 @@ Partial Public Class Menu
             ' click handlers resize the boxes, so the widths are set again here.
             lsbox.Size = New Size(265, 38)
             rsbox.Size = New Size(258, 38)
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -166,7 +166,7 @@ Partial Public Class Menu
             End If
             lsbox.Size = New Size(265, 38)
             rsbox.Size = New Size(258, 38)
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -174,7 +174,7 @@ Partial Public Class Menu
             End If
             lsbox.Size = New Size(265, 38)
             rsbox.Size = New Size(258, 38)
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -219,13 +219,13 @@ Partial Public Class Menu
     Private Sub DoorUnlock_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles DoorUnlock.MouseHover
         Try
             DoorUnlock.Image = My.Resources.Ph7
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "Enter"
                 rsbox.Text = "Entrar"
             End If
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "Enter"
@@ -344,7 +344,7 @@ Partial Public Class Menu
             AccessCMdia.Image = My.Resources.lock
             AccessCMdia.Enabled = False
 
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -352,7 +352,7 @@ Partial Public Class Menu
             End If
             lsbox.Size = New Size(265, 38)
             rsbox.Size = New Size(258, 38)
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -365,7 +365,7 @@ Partial Public Class Menu
             End If
             AccessCMdia.Image = My.Resources.lock
             AccessCMdia.Enabled = False
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -373,7 +373,7 @@ Partial Public Class Menu
             End If
             lsbox.Size = New Size(265, 38)
             rsbox.Size = New Size(258, 38)
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "L   O   A   D   I   N   G"
@@ -425,13 +425,13 @@ Partial Public Class Menu
     End Sub
     Private Sub AccessCMdia_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccessCMdia.MouseHover
         Try
-            If rstextInp.Text <> "" Then
+            If lsTextInp.Text <> "" Then
                 rsbox.Text = lsTextInp.Text
             Else
                 lsbox.Text = "Enter"
                 rsbox.Text = "Entrar"
             End If
-            If lsTextInp.Text <> "" Then
+            If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
             Else
                 lsbox.Text = "Enter"
