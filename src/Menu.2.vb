@@ -163,21 +163,20 @@ Partial Public Class Menu
              ByVal e As System.EventArgs) Handles CollageII.CheckedChanged
 
         Try
-            ' Clears the other collage choices so only one stays checked. Each assignment raises
-            ' that box's own CheckedChanged only when its state actually changes.
-            CollageI.CheckState = CheckState.Unchecked
-            CollageWtext.CheckState = CheckState.Unchecked
-            CollageWVideo.CheckState = CheckState.Unchecked
-            CollageWweb.CheckState = CheckState.Unchecked
-            CollageIII.CheckState = CheckState.Unchecked
-            YouCreateCol.CheckState = CheckState.Unchecked
-            SelecMusicCol.CheckState = CheckState.Unchecked
-            RdomPresentations.CheckState = CheckState.Unchecked
-            FilesCollage.CheckState = CheckState.Unchecked
-
-            ' This handler also runs when the box is unchecked. The prompt and the show start only
-            ' on a check.
+            ' This handler also runs when the box is unchecked. The clearing, the prompt and the
+            ' show run only on a check.
             If CollageII.CheckState = CheckState.Checked Then
+                ' Clears the other collage choices so only one stays checked. Each assignment raises
+                ' that box's own CheckedChanged only when its state actually changes.
+                CollageI.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
 
                 If MessageBox.Show("This automated option may take several minutes depending on the Pictures or Selections you have on your Computer." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta opción automatizada podría tardar unos minutos dependiendo de las Fotografías o Selecciones que tengas en su Computador. " & vbCr & vbCr & _
                 "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", _
@@ -328,19 +327,17 @@ Partial Public Class Menu
            ByVal e As System.EventArgs) Handles CollageI.CheckedChanged
         Try
 
-            ' Same exclusive clearing as in the CollageII handler. Each box raises its handler
-            ' only if it was checked.
-            CollageII.CheckState = CheckState.Unchecked
-            CollageWVideo.CheckState = CheckState.Unchecked
-            CollageWweb.CheckState = CheckState.Unchecked
-            CollageWtext.CheckState = CheckState.Unchecked
-            CollageIII.CheckState = CheckState.Unchecked
-            YouCreateCol.CheckState = CheckState.Unchecked
-            SelecMusicCol.CheckState = CheckState.Unchecked
-            RdomPresentations.CheckState = CheckState.Unchecked
-            FilesCollage.CheckState = CheckState.Unchecked
-
             If CollageI.CheckState = CheckState.Checked Then
+                ' Same exclusive clearing as in the CollageII handler, done only on a check.
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                CollageWtext.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
 
                 If MessageBox.Show("This automated option may take several minutes depending on the Pictures or Selections you have on your Computer." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta opción automatizada podría tardar unos minutos dependiendo de las Fotografías o Selecciones que tengas en su Computador. " & vbCr & vbCr & _
                 "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", _
@@ -472,17 +469,17 @@ Partial Public Class Menu
 
         Try
 
-            ' Same exclusive clearing as in the other collage handlers.
-            CollageI.CheckState = CheckState.Unchecked
-            CollageII.CheckState = CheckState.Unchecked
-            CollageWVideo.CheckState = CheckState.Unchecked
-            CollageWweb.CheckState = CheckState.Unchecked
-            SelecMusicCol.CheckState = CheckState.Unchecked
-            RdomPresentations.CheckState = CheckState.Unchecked
-            YouCreateCol.CheckState = CheckState.Unchecked
-            CollageIII.CheckState = CheckState.Unchecked
-            FilesCollage.CheckState = CheckState.Unchecked
             If CollageWtext.CheckState = CheckState.Checked Then
+                ' Same exclusive clearing as in the other collage handlers, done only on a check.
+                CollageI.CheckState = CheckState.Unchecked
+                CollageII.CheckState = CheckState.Unchecked
+                CollageWVideo.CheckState = CheckState.Unchecked
+                CollageWweb.CheckState = CheckState.Unchecked
+                SelecMusicCol.CheckState = CheckState.Unchecked
+                RdomPresentations.CheckState = CheckState.Unchecked
+                YouCreateCol.CheckState = CheckState.Unchecked
+                CollageIII.CheckState = CheckState.Unchecked
+                FilesCollage.CheckState = CheckState.Unchecked
 
                 If MessageBox.Show("This automated option may take several minutes depending on the Pictures or Selections you have on your Computer." & vbCr & vbCr & "Would you like to Continue?" & vbCr & vbCr & "Esta opción automatizada podría tardar unos minutos dependiendo de las Fotografías o Selecciones que tengas en su Computador. " & vbCr & vbCr & _
                 "¿Desea Continuar?", "Pelnelia Wizard / El Mago de Pelnelia", _
