@@ -396,7 +396,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList2.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre16
@@ -507,7 +507,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList3.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre17
@@ -618,7 +618,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList4.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre18
@@ -730,7 +730,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList5.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre19
@@ -843,7 +843,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList6.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre20
@@ -956,7 +956,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList7.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre21
@@ -1069,7 +1069,7 @@ Partial Public Class Menu
                 CheckState.Checked = SelectionsTiming.CheckState Then
 
                     Else
-                        contador = CPlayer.ChordsDJList1.Items.Count
+                        contador = CPlayer.ChordsDJList8.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre23

@@ -402,11 +402,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        ' The maximum here is read from ChordsDJList1, which is already complete,
-                        ' so it stays fixed for the whole pass instead of growing with
-                        ' ChordsDJList2. p1 counts only the C:\CmMusic files, which ChordsDJList1
-                        ' also holds, so Value stays within it while the folders are unchanged.
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList2.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = p1
@@ -532,7 +528,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList3.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = p2
@@ -658,7 +654,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList4.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = p6
@@ -784,7 +780,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList5.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = p4
@@ -910,7 +906,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList6.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = which7
@@ -1037,7 +1033,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList7.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = p8
@@ -1164,7 +1160,7 @@ Partial Public Class Menu
                         'do nothing
                     Else
 
-                        hcount = CPlayer.ChordsDJList1.Items.Count()
+                        hcount = CPlayer.ChordsDJList8.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
                         progressload.ProgressBar1.Value = which6

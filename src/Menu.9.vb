@@ -375,7 +375,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj2 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj2 As Integer = CPlayer.ChordsDJList2.Items.Count
                             progressload.ProgressBar1.Maximum = maxj2
                             progressload.ProgressBar1.Value = js18
                             Dim statusj2 As [String] = foundFile
@@ -502,7 +502,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj3 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj3 As Integer = CPlayer.ChordsDJList3.Items.Count
                             progressload.ProgressBar1.Maximum = maxj3
                             progressload.ProgressBar1.Value = js19
 
@@ -634,7 +634,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj4 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj4 As Integer = CPlayer.ChordsDJList4.Items.Count
                             progressload.ProgressBar1.Maximum = maxj4
                             progressload.ProgressBar1.Value = js20
 
@@ -760,7 +760,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj5 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj5 As Integer = CPlayer.ChordsDJList5.Items.Count
                             progressload.ProgressBar1.Maximum = maxj5
                             progressload.ProgressBar1.Value = js21
 
@@ -886,7 +886,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj6 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj6 As Integer = CPlayer.ChordsDJList6.Items.Count
                             progressload.ProgressBar1.Maximum = maxj6
                             progressload.ProgressBar1.Value = js23
                             Dim statusj6 As [String] = foundFile
@@ -1009,7 +1009,7 @@ Partial Public Class Menu
 
                         Else
 
-                            Dim maxj7 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj7 As Integer = CPlayer.ChordsDJList7.Items.Count
                             progressload.ProgressBar1.Maximum = maxj7
                             progressload.ProgressBar1.Value = js24
                             Dim statusj7 As [String] = foundFile
@@ -1130,7 +1130,7 @@ Partial Public Class Menu
                         If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
 
                         Else
-                            Dim maxj8 As Integer = CPlayer.ChordsDJList1.Items.Count
+                            Dim maxj8 As Integer = CPlayer.ChordsDJList8.Items.Count
                             progressload.ProgressBar1.Maximum = maxj8
                             progressload.ProgressBar1.Value = js22
 
