@@ -364,7 +364,7 @@ Partial Public Class CPlayer
 
     Private Sub RepeatCB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatCB1.CheckedChanged
         Try
-            If RepeatCB1.Checked Then
+            If Not RepeatCB1.Checked Then
                 My.Forms.Menu.RepeatCMPlayer.Enabled = True
             End If
             ' Reading My.Forms.Player1 creates the default instance if none exists. A new instance

@@ -17,15 +17,13 @@ Partial Public Class Menu
     End Sub
 
     ''' <summary>
-    ''' This handler is bound to RepeatCMPlayer.Click. It sets no repeat state and only disables the
-    ''' picture once CPlayer's RepeatCB1 is already checked.
+    ''' This handler is bound to RepeatCMPlayer.Click. It checks CPlayer's RepeatCB1 and then
+    ''' disables the picture.
     ''' </summary>
     Private Sub RemoveAllSelec_Click(sender As Object, e As EventArgs) Handles RepeatCMPlayer.Click
         Try
-
-            If CPlayer.RepeatCB1.Checked = True Then
-                RepeatCMPlayer.Enabled = False
-            End If
+            CPlayer.RepeatCB1.Checked = True
+            RepeatCMPlayer.Enabled = False
 
         Catch ex As Exception
 
@@ -115,6 +113,7 @@ Partial Public Class Menu
             ' An empty URL stops the main player. The timers are stopped first, so nothing
             ' advances the progress bar afterwards.
             CPlayer.MainMediaPlayer.URL = ""
+            Unpause2.Enabled = True
         Catch ex As Exception
 
         End Try
@@ -224,9 +223,9 @@ Partial Public Class Menu
 
             CPlayer.MainMediaPlayer.URL = ""
 
-            ' With zero or one item, this method only stops playback and resets the progress bar.
-            ' It never moves the selection.
-            If CPlayer.MainListBox1.Items.Count > 1 Then
+            ' With zero or one item, or at the last item, this method only stops playback and
+            ' resets the progress bar. It never moves the selection.
+            If CPlayer.MainListBox1.Items.Count > 1 AndAlso CPlayer.MainListBox1.SelectedIndex + 1 < CPlayer.MainListBox1.Items.Count Then
 
                 CPlayer.Timer154.Start()
                 CPlayer.Timer155.Start()
