@@ -304,11 +304,21 @@ Public Class Player1
     End Sub
 
     Private Sub MainRepeat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRepeat.Click
-
+        Try
+            MainRepeat.Visible = False
+            MainUnRepeater.Visible = True
+            CPlayer.RepeatCB1.Checked = True
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub MainUnRepeater_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainUnRepeater.Click
-
+        Try
+            MainRepeat.Visible = True
+            MainUnRepeater.Visible = False
+            CPlayer.RepeatCB1.Checked = False
+        Catch ex As Exception
+        End Try
     End Sub
 
     ''' <summary>

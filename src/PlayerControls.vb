@@ -502,10 +502,10 @@ Partial Public Class PlayerControl
 
     Private Sub RepeatCB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatCB1.CheckedChanged
         Try
-            If (CPlayer.RepeatCB1.Checked) Then
-
+            If (RepeatCB1.Checked) Then
+                CPlayer.RepeatCB1.Checked = True
             Else
-
+                CPlayer.RepeatCB1.Checked = False
             End If
         Catch
         End Try
