@@ -538,6 +538,7 @@ Partial Public Class CPlayer
             Timer155.Stop()
             ProgressBar15.Value = 0
             MainMediaPlayer.URL = ""
+            My.Forms.Menu.Unpause2.Enabled = True
         Catch
 
         End Try

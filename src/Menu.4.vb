@@ -424,7 +424,8 @@ Partial Public Class Menu
     End Sub
 
     ''' <summary>
-    ''' These are the same reset steps as the skip handlers, without loading another track.
+    ''' These are the same reset steps as the skip handlers, without loading another track. Stop
+    ''' also clears the pause flag, so the next play loads the selection.
     ''' </summary>
     Private Sub stopselec_Click(sender As System.Object, e As System.EventArgs) Handles stopselec.Click
 
@@ -436,6 +437,7 @@ Partial Public Class Menu
             CPlayer.ProgressBar1.Value = 0
             CPlayer.PicQuick1.BackgroundImage = My.Resources.photo
             CPlayer.cmplayer1.URL = ""
+            Unpause.Enabled = True
 
         Catch ex As Exception
 

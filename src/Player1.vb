@@ -158,6 +158,7 @@ Public Class Player1
             ' Clearing the URL stops playback and unloads the media. The lines above reset
             ' CPlayer's own controls to match.
             CPlayer.cmplayer1.URL = ""
+            My.Forms.Menu.Unpause.Enabled = True
         Catch
         End Try
     End Sub

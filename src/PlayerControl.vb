@@ -311,6 +311,7 @@ Partial Public Class PlayerControl
 
             ' An empty URL unloads the current media, so Play must load a track again.
             CPlayer.cmplayer1.URL = ""
+            My.Forms.Menu.Unpause.Enabled = True
             ProgressBar1.Value = 0
             Timer7.Stop()
 

@@ -269,6 +269,7 @@ Public Class STOPLAYER
                 CPlayer.ProgressBar1.Value = 0
                 ' An empty URL stops Windows Media Player and unloads the current media.
                 CPlayer.cmplayer1.URL = ""
+                My.Forms.Menu.Unpause.Enabled = True
                 ' The main player's buttons are only switched back to Play when that window is
                 ' showing.
                 If Player1.Visible Then
