@@ -673,9 +673,9 @@ Partial Public Class Screener
       ProgressBar15.Value = 0
       MainCmMediaPlayer.URL = ""
 
-      ' Skipping needs at least two items. At the last item the index assignment throws and the
-      ' Catch swallows it, after the timers have already restarted.
-      If MainListBox1.Items.Count > 1 Then
+      ' Skipping needs more than one item and a next one. With one item, or at the last item,
+      ' the timers stay stopped.
+      If MainListBox1.Items.Count > 1 AndAlso MainListBox1.SelectedIndex + 1 < MainListBox1.Items.Count Then
         Timer154.Start()
         Timer155.Start()
 
