@@ -246,9 +246,9 @@ Partial Public Class CreatePic9
             End If
             If (e.KeyCode = Keys.F6) Then
                 Try
-                    ' F6 is also matched further down. That block runs after this one in the same
-                    ' press, stops the timers and clears both player URLs.
-                    If (CPlayer.TCount.Text) > "0" Then
+                    ' F6 is also matched further down. With the player view checked, that block
+                    ' stops the timers and clears both player URLs instead.
+                    If (CPlayer.TCount.Text) > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
@@ -283,8 +283,7 @@ Partial Public Class CreatePic9
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
-                        ' This shows this form's own player control, not CPlayer's.
-                        Me.cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True
