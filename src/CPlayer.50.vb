@@ -352,7 +352,7 @@ Partial Public Class CPlayer
                     Timer7.Start()
                 End If
             End If
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
                     ' TCount.Text is whatever an earlier handler last wrote. If nothing has filled
                     ' it yet, this string test decides on that text, not the current item count.

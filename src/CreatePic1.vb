@@ -212,8 +212,8 @@ Public Class CreatePic1
 
     ''' <summary>
     ''' KeyPreview is on, so this handler sees keys before the child controls. Each If is tested in
-    ''' turn on the same press. F6 runs its start block and then its stop block, and F7 runs only
-    ''' its checked-player block, so player1 runs once per press.
+    ''' turn on the same press. F6 runs its stop block with ViewReprod1 checked and its start block
+    ''' otherwise, and F7 runs only its checked-player block, so player1 runs once per press.
     ''' </summary>
     Private Sub CreatePic1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
@@ -357,7 +357,7 @@ Public Class CreatePic1
                 Try
                     ' This is the same text comparison on TCount, so any value starting with 1 to
                     ' 9 passes.
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
@@ -409,8 +409,8 @@ Public Class CreatePic1
                     End Try
                 End If
             End If
-            ' This runs after the F6 block above on the same press. With ViewReprod1 checked,
-            ' playback is started and then stopped, with the URLs cleared.
+            ' With ViewReprod1 checked, F6 runs only this block: playback stops and the URLs are
+            ' cleared.
             If e.KeyCode = Keys.F6 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try

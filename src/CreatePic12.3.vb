@@ -150,11 +150,11 @@ Partial Public Class CreatePic12
                     End If
                 End If
             End If
-            ' A second F6 block below runs after this one. With ViewReprod1 checked it stops the
-            ' timers and clears the URLs, so that state is what remains.
+            ' This block plays only while ViewReprod1 is unchecked. While it is checked, the
+            ' second F6 block below stops the timers and clears the URLs instead.
             If e.KeyCode = Keys.F6 Then
                 Try
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
 

@@ -147,8 +147,8 @@ Public Class CreatePic13
 
     ''' <summary>
     ''' KeyPreview is on, so these hotkeys fire even while WebPage or ToLookFor has focus. The
-    ''' blocks are separate Ifs, not ElseIf, so one key can run several blocks. F6 runs Play and
-    ''' then Stop whenever ViewReprod1 is checked, and F7 runs its one block only then.
+    ''' blocks are separate Ifs, not ElseIf, so each key is tested against all. F6 runs Stop
+    ''' when ViewReprod1 is checked and Play otherwise, and F7 runs its one block only then.
     ''' </summary>
     Private Sub CreatePic13_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
@@ -303,7 +303,7 @@ Public Class CreatePic13
 
             'F6 Play
 
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
 
                 Try
                     If CPlayer.TCount.Text > "0" Then

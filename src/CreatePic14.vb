@@ -257,10 +257,10 @@ Partial Public Class CreatePic14
             '''''''''''''''''''''''''''''
             'Enable Pelnelia Shortcuts
             If e.KeyCode = Keys.F6 Then
-                ' F6 also reaches the second F6 block below, which stops playback when ViewReprod1
-                ' is checked. Both blocks run, in this order.
+                ' This block plays only while ViewReprod1 is unchecked. While it is checked, the
+                ' second F6 block below stops playback instead.
                 Try
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True

@@ -290,10 +290,11 @@ Public Class CreatePic15
                 End If
             End If
 
-            ' F6 is handled twice; this block starts playback and the later one stops it.
+            ' F6 is handled twice; this block starts playback while ViewReprod1 is unchecked and
+            ' the later one stops it while it is checked.
             If e.KeyCode = Keys.F6 Then
                 Try
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
 
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
@@ -347,8 +348,8 @@ Public Class CreatePic15
                 End If
             End If
 
-            ' Runs after the F6 block above on the same key press, so with ViewReprod1 checked the
-            ' player ends stopped, with empty URLs and a zeroed progress bar.
+            ' With ViewReprod1 checked the player ends stopped, with empty URLs and a zeroed
+            ' progress bar.
             If e.KeyCode = Keys.F6 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try

@@ -263,7 +263,7 @@ Public Class CreatePic16
                 End If
             End If
 
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
                     ' Plays only when TCount, read as text, sorts after "0"; an empty TCount also
                     ' fails.

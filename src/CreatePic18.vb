@@ -261,10 +261,10 @@ Public Class CreatePic18
 
                 End If
             End If
-            ' F6 is handled again further down. Both blocks run in this order on one press, and
-            ' when ViewReprod1 is checked the second block stops the players and clears their
-            ' URLs.
-            If e.KeyCode = Keys.F6 Then
+            ' F6 is handled again further down. This block plays while ViewReprod1 is unchecked;
+            ' while it is checked only the second block runs, stopping the players and clearing
+            ' their URLs.
+            If e.KeyCode = Keys.F6 AndAlso cplayer.ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
 
 

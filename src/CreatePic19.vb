@@ -162,7 +162,7 @@ Public Class CreatePic19
 
             End If
 
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
                     If CPlayer.TCount.Text > "0" Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
@@ -212,8 +212,8 @@ Public Class CreatePic19
                 End Try
             End If
 
-            ' The earlier F6 block runs first on the same key press. With the view checked, this
-            ' block then stops the timers and clears both player URLs.
+            ' With the view checked, F6 runs only this block, which stops the timers and clears
+            ' both player URLs.
             If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 Try
                     CPlayer.playselec1.Visible = True

@@ -381,7 +381,7 @@ Public Class CreatePic4
                 End If 'CHECK if its checked
             End If 'End f7
 
-            If e.KeyCode = Keys.F6 Then 'PAUSE 
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then 'PAUSE 
                 Try
                     If (CPlayer.TCount.Text > "0") = False Then
                     Else
@@ -435,8 +435,8 @@ Public Class CreatePic4
                 End Try
             End If
 
-            ' Both F6 blocks run on one press. When ViewReprod1 is checked this block runs after
-            ' the one above, so the stopped timers and the cleared URLs are what remain.
+            ' F6 with ViewReprod1 checked runs only this block, which stops the timers and clears
+            ' the URLs.
             If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then 'PAUSE  
                 Try
                     CPlayer.playselec1.Visible = True

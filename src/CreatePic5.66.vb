@@ -174,13 +174,13 @@ Partial Public Class CreatePic5
                 End If
 
             End If
-            ' F6 also reaches the F6 block further down in the same key press, which runs after
-            ' this one.
+            ' This block plays only while ViewReprod1 is unchecked. While it is checked, the F6
+            ' block further down stops playback instead.
             If e.KeyCode = Keys.F6 Then
 
                 Try
                     Dim A As String = CPlayer.TCount.Text
-                    If A > "0" Then
+                    If A > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True

@@ -254,7 +254,7 @@ Public Class CreatePic6
                     CPlayer.Timer7.Start()
                 End If
             End If
-            If (e.KeyCode = Keys.F6) Then
+            If (e.KeyCode = Keys.F6) AndAlso (CPlayer.ViewReprod1.CheckState <> CheckState.Checked) Then
                 Try
                     If CPlayer.TCount.Text > "0" Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
@@ -300,9 +300,7 @@ Public Class CreatePic6
                 Catch
                 End Try
             End If
-            ' This F6 block runs after the one above on the same key press. With ViewReprod1
-            ' checked, playback is started there and then stopped here, so stopped is the final
-            ' state.
+            ' F6 with ViewReprod1 checked runs only this block, so it only stops playback.
             If (e.KeyCode = Keys.F6) AndAlso (CPlayer.ViewReprod1.CheckState = CheckState.Checked) Then
                 Try
                     CPlayer.playselec1.Visible = True

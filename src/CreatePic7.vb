@@ -266,7 +266,7 @@ Public Class CreatePic7
                     CPlayer.Timer7.Start()
                 End If
             End If
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
                     If CPlayer.TCount.Text > "0" Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
@@ -310,8 +310,8 @@ Public Class CreatePic7
                     CPlayer.indexingNum1.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                 Catch : End Try
             End If
-            ' F6 also ran the start block above. When ViewReprod1 is checked this runs afterwards
-            ' and stops the timers and clears both player URLs.
+            ' F6 runs the start block above only while ViewReprod1 is unchecked. When it is
+            ' checked this runs instead, stopping the timers and clearing both player URLs.
             If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 Try
                     CPlayer.playselec1.Visible = True

@@ -283,7 +283,7 @@ Public Class InstantMessaging
                 End If
 
             End If
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                 Try
                     ' Same string test as the F7 path. An empty TCount never plays.
                     If CPlayer.TCount.Text > "0" Then
@@ -339,8 +339,8 @@ Public Class InstantMessaging
                     'Returns Nothing.
                 End Try
             End If
-            ' Both F6 blocks run on one press. With ViewReprod1 checked, this stop block runs
-            ' after the play block above, so the timers end stopped and both URLs cleared.
+            ' With ViewReprod1 checked, F6 runs only this stop block, so the timers end stopped and
+            ' both URLs cleared.
             If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                 Try
                     CPlayer.playselec1.Visible = True

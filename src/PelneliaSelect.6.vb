@@ -133,14 +133,14 @@ Partial Public Class PelneliaSelect
                     End If
                 End If
             End If
-            ' F6 has two blocks that run in order on one press. The stop block further down runs
-            ' after this start block, so when ViewReprod1 is checked the player ends up stopped
+            ' F6 has two blocks. This start block plays while ViewReprod1 is unchecked. While it
+            ' is checked only the stop block further down runs, so the player ends up stopped
             ' with its URL cleared.
             If e.KeyCode = Keys.F6 Then
                 Try
                     ' This reads TCount.Text as it was last written elsewhere, as a string
                     ' comparison, and does not recount the list.
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
@@ -191,8 +191,6 @@ Partial Public Class PelneliaSelect
                 End If
             End If
 
-            ' This block runs after the F6 start block above. Its timer stops and cleared URLs are
-            ' what remain after the key press.
             If e.KeyCode = Keys.F6 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try

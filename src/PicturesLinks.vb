@@ -193,8 +193,7 @@ Public Class PicturesLinks
     End Sub
     Private Sub PicturesLinks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
-            ' Each shortcut is tested separately, so one key event can match more than one block,
-            ' as F6 does below.
+            ' Each shortcut is tested separately, so one key event can match more than one block.
             If My.Computer.Keyboard.CtrlKeyDown = True Then
                 If e.KeyCode = Keys.T Then
                     Try
@@ -325,13 +324,13 @@ Public Class PicturesLinks
                     End If
                 End If
             End If
-            ' This F6 block and the second F6 block further down both run on one key press, in
-            ' this order.
+            ' F6 plays here while ViewReprod1 is unchecked. The second F6 block further down stops
+            ' playback while it is checked.
             If e.KeyCode = Keys.F6 Then
                 Try
                     ' Same string comparison as in the F7 block: "3" passes, "0" and an empty
                     ' count fail.
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
@@ -377,8 +376,7 @@ Public Class PicturesLinks
                     End Try
                 End If
             End If
-            ' Runs after the first F6 block on the same key press, only while ViewReprod1 is
-            ' checked.
+            ' Runs only while ViewReprod1 is checked, when the first F6 block does nothing.
             If e.KeyCode = Keys.F6 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Try

@@ -174,7 +174,7 @@ Partial Public Class Scan
                     End If
                 End If
             End If
-            If e.KeyCode = Keys.F6 Then
+            If e.KeyCode = Keys.F6 AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
 
                 Try
                     ' This is also a text comparison. "" and "0" both leave the block, and Exit

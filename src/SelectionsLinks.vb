@@ -334,11 +334,11 @@ Public Class SelectionsLinks
 
             End If
 
-            ' F6 is handled twice. When ViewReprod1 is checked, the later block runs after this
-            ' one on the same press, stopping the timers and clearing both players' URL.
+            ' F6 is handled twice. This block plays while ViewReprod1 is unchecked. While it is
+            ' checked only the later block runs, stopping the timers and clearing both players' URL.
             If e.KeyCode = Keys.F6 Then
                 Try
-                    If CPlayer.TCount.Text > "0" Then
+                    If CPlayer.TCount.Text > "0" AndAlso CPlayer.ViewReprod1.CheckState <> CheckState.Checked Then
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
