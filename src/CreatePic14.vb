@@ -296,7 +296,7 @@ Partial Public Class CreatePic14
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
-                        Me.cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True

@@ -335,7 +335,7 @@ Public Class CreatePic15
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True

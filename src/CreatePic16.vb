@@ -307,7 +307,7 @@ Public Class CreatePic16
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.player1()
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
                         CPlayer.backselec1.Enabled = True

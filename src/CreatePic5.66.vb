@@ -225,7 +225,7 @@ Partial Public Class CreatePic5
                         CPlayer.Unpause1.Enabled = True
 
                         CPlayer.player1()
-                        cmplayer1.Visible = True
+                        CPlayer.cmplayer1.Visible = True
 
                         CPlayer.Unpause1.Enabled = True
                         CPlayer.Unpause1.Visible = False
