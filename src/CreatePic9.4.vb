@@ -25,6 +25,7 @@ Partial Public Class CreatePic9
                         ' test. Fewer than two selections shows the message and exits.
                         If CPlayer.SelQty1.Text >= 2 Then
                             Dim str As Integer
+                            Dim found As Boolean = False
                             Dim g, f As String
                             ' If the prompt is cancelled or left blank, g is empty. InStr would
                             ' report a match for every item, so it ends the cue.
@@ -39,12 +40,13 @@ Partial Public Class CreatePic9
                                 ' Every matching item is selected in turn, so the last match wins.
                                 ' Item str itself is selected, so with duplicate entries the
                                 ' matching copy is selected.
-                                If InStr(f.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then CPlayer.CreateListBox1.SelectedIndex = str
+                                If InStr(f.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then CPlayer.CreateListBox1.SelectedIndex = str : found = True
 
                                 ' Holds the 1-based position of the current selection, or 0 when
                                 ' nothing is selected.
                                 CPlayer.srchnum.Text = (CPlayer.CreateListBox1.SelectedIndex + 1)
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.CreateListBox1.SelectedIndex = "0"
