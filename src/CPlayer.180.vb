@@ -822,15 +822,18 @@ Partial Public Class CPlayer
             End If
             Dim item As String
             Dim L As Integer
+            Dim found As Boolean = False
             Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Pelnelia")
             search.Text = find.ToString
             For L = 0 To ChordsDJList1.Items.Count - 1
                 item = ChordsDJList1.Items.Item(L)
                 If InStr(item.ToLower, search.Text.ToLower, CompareMethod.Text) Then
                     ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(item)
+                    found = True
                 End If
                 srchnum.Text = ChordsDJList1.SelectedIndex + 1
             Next L
+            If Not found Then Exit Sub
             Try
                 If srchnum.Text = "-1" Or srchnum.Text = "1" Then
                     ChordsDJList1.SelectedIndex = "0"

@@ -616,6 +616,7 @@ Public Class CreatePic1
                                 Dim searchword As String
                                 Dim indexnumber As Integer
                                 Dim countstart As Integer
+                                Dim found As Boolean = False
                                 cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                                 If cueword = "" Then Exit Sub
                                 CPlayer.search.Text = cueword.ToString()
@@ -634,10 +635,12 @@ Public Class CreatePic1
                                     If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         'shows player they are plying
                                         CPlayer.ChordsDJList1.SelectedIndex = countstart
+                                        found = True
                                     End If
                                     CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList1.SelectedIndex + 1)
 
                                 Next
+                                If Not found Then Exit Sub
                                 ' The selection moves back one item from the last match, or to
                                 ' item 0 when that match is the first item. For example, a last
                                 ' match at index 4 leaves srchnum at "5" and the selection at
@@ -669,6 +672,7 @@ Public Class CreatePic1
                             Dim searchword As String
                             Dim indexnumber As Integer
                             Dim countstart As Integer
+                            Dim found As Boolean = False
                             cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                             If cueword = "" Then Exit Sub
                             CPlayer.search.Text = cueword.ToString()
@@ -680,10 +684,12 @@ Public Class CreatePic1
                                 If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     'shows player they are plying
                                     CPlayer.ChordsDJList1.SelectedIndex = countstart
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList1.SelectedIndex + 1)
 
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.ChordsDJList1.SelectedIndex = "0"

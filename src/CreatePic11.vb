@@ -403,6 +403,7 @@ Public Class CreatePic11
                         If CPlayer.SelQty3.Text >= 2 Then
 
                             Dim message As String
+                            Dim found As Boolean = False
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
                             If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
@@ -417,12 +418,14 @@ Public Class CreatePic11
                                     ' Item x itself is selected, so among duplicate names the
                                     ' matching copy is selected.
                                     CPlayer.CreateListBox3.SelectedIndex = x
+                                    found = True
                                 End If
                                 ' This is rewritten on every pass, so after the loop it holds the
                                 ' final selection as a 1-based number, or 0 when nothing is
                                 ' selected.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox3.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
 
                             Try
 
@@ -572,6 +575,7 @@ Public Class CreatePic11
                         If CPlayer.SelQty3.Text >= 2 Then
 
                             Dim message As String
+                            Dim found As Boolean = False
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
                             If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
@@ -580,9 +584,11 @@ Public Class CreatePic11
 
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.CreateListBox3.SelectedIndex = x
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox3.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
 
                             Try
 
@@ -881,6 +887,7 @@ Public Class CreatePic11
                         If CPlayer.SelQty3.Text >= 2 Then
 
                             Dim message As String
+                            Dim found As Boolean = False
                             message = InputBox("Enter Selection to Cue for Play." & ControlChars.Cr & ControlChars.Cr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
                             If message = "" Then Exit Sub
                             CPlayer.search.Text = message.ToString()
@@ -889,9 +896,11 @@ Public Class CreatePic11
 
                                 If InStr(strName.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.CreateListBox3.SelectedIndex = x
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox3.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
 
 
                             Try

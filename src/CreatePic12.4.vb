@@ -21,6 +21,7 @@ Partial Public Class CreatePic12
                             CPlayer.search.Text = userInput.ToString 'cue specific selection
                             Dim totalItems As Integer = CPlayer.CreateListBox4.Items.Count - 1
                             Dim FoundItem As String
+                            Dim found As Boolean = False
                             For i As Integer = 0 To totalItems
                                 ' Items must be strings. Any other item type fails this
                                 ' assignment, and the cue stops.
@@ -33,11 +34,13 @@ Partial Public Class CreatePic12
                                     ' item is kept. Item i itself is selected, so with duplicate
                                     ' names the matching copy is selected.
                                     CPlayer.CreateListBox4.SelectedIndex = i
+                                    found = True
                                 End If
                                 ' Holds the one based position of the current selection, or 0 when
                                 ' nothing is selected.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox4.SelectedIndex + 1
                             Next i
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.CreateListBox4.SelectedIndex = "0"
@@ -136,13 +139,16 @@ Partial Public Class CreatePic12
                             CPlayer.search.Text = userInput.ToString 'cue specific selection
                             Dim totalItems As Integer = CPlayer.CreateListBox4.Items.Count - 1
                             Dim FoundItem As String
+                            Dim found As Boolean = False
                             For i As Integer = 0 To totalItems
                                 FoundItem = CPlayer.CreateListBox4.Items.Item(i)
                                 If InStr(FoundItem.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.CreateListBox4.SelectedIndex = i
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox4.SelectedIndex + 1
                             Next i
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.CreateListBox4.SelectedIndex = "0"

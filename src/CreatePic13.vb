@@ -592,6 +592,7 @@ Public Class CreatePic13
                             Dim listctBox As Integer = CPlayer.CreateListBox5.Items.Count - 1
                             Dim li As Integer
                             Dim srh As String
+                            Dim found As Boolean = False
                             For li = 0 To listctBox
                                 srh = CPlayer.CreateListBox5.Items(li)
 
@@ -602,12 +603,14 @@ Public Class CreatePic13
                                 If InStr(srh.ToLower, CPlayer.search.Text.ToLower) Then
 
                                     CPlayer.CreateListBox5.SelectedIndex = li
+                                    found = True
                                 End If
                                 ' srchnum holds the 1-based position of the current selection, or
                                 ' "0" when nothing is selected.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox5.SelectedIndex + 1
 
                             Next
+                            If Not found Then Exit Sub
                             Try
 
                                 If CPlayer.srchnum.Text = "-1" Then

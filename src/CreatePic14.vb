@@ -496,6 +496,7 @@ Partial Public Class CreatePic14
                             CPlayer.search.Text = SelName.ToString
                             Dim x As Integer = CPlayer.CreateListBox6.Items.Count - 1
                             Dim cnt4 As Integer
+                            Dim found As Boolean = False
                             For cnt4 = 0 To x
                                 Dim y As String = CPlayer.CreateListBox6.Items(cnt4)
                                 ' InStr returns 1 when the search text is empty, so an empty or
@@ -503,9 +504,11 @@ Partial Public Class CreatePic14
                                 ' selection, so the last matching item in the list wins.
                                 If InStr(y.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     CPlayer.CreateListBox6.SelectedIndex = cnt4
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox6.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.CreateListBox6.SelectedIndex = "0"
@@ -516,8 +519,7 @@ Partial Public Class CreatePic14
                                 Else
                                     ' Otherwise the selection moves one above the match. Example:
                                     ' a match at index 4 sets srchnum to "5" and leaves index 3
-                                    ' selected. If nothing was selected, the new index is -2,
-                                    ' which throws and ends in the Catch below.
+                                    ' selected.
                                     CPlayer.CreateListBox6.SelectedIndex = CPlayer.CreateListBox6.SelectedIndex - 1
                                 End If
                                 Exit Sub

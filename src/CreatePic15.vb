@@ -585,17 +585,20 @@ Public Class CreatePic15
 
                             Dim Ct1 As Integer
                             Dim strOut As String
+                            Dim found As Boolean = False
                             ' Every item is tested, so when several contain the text the last
                             ' match stays selected; both sides are lowered, so case is ignored.
                             For Ct1 = 0 To CPlayer.CreateListBox7.Items.Count - 1
                                 strOut = CPlayer.CreateListBox7.Items(Ct1)
                                 If InStr(strOut.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.CreateListBox7.SelectedIndex = Ct1
+                                    found = True
                                 End If
                                 ' srchnum is the 1-based position of the selection, 0 when nothing
                                 ' is selected.
                                 CPlayer.srchnum.Text = (CPlayer.CreateListBox7.SelectedIndex) + 1
                             Next Ct1
+                            If Not found Then Exit Sub
 
 
                             Try

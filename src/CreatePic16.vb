@@ -484,6 +484,7 @@ Public Class CreatePic16
             Dim getit As Integer
             Dim find As String
             Dim found As String
+            Dim matched As Boolean = False
 
             ' The programming action runs only with Programming and PictureCollage8 checked and
             ' TAtextOptInput8 not empty.
@@ -526,10 +527,12 @@ Public Class CreatePic16
                                 ' matching copy.
                                 If InStr(found.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.CreateListBox8.SelectedIndex = i
+                                    matched = True
                                 End If
                                 ' After the loop srchnum holds the 1-based index of the selection.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox8.SelectedIndex + 1
                             Next i
+                            If Not matched Then Exit Sub
                             Try
                                 ' Afterwards the selection moves one item up unless it is on the
                                 ' first: a match at index 4, srchnum "5", ends on index 3.

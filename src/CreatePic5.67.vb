@@ -45,6 +45,7 @@ Partial Public Class CreatePic5
                             If CPlayer.ViewReprod5.CheckState = CheckState.Checked Then
                                 Dim Response As String
                                 Dim I As Integer
+                                Dim found As Boolean = False
                                 Response = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr &
                                             "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                                 If Response = "" Then Exit Sub
@@ -56,11 +57,13 @@ Partial Public Class CreatePic5
                                     Dim Item As String = CPlayer.ChordsDJList5.Items(I)
                                     If InStr(Item.ToLower, CPlayer.search.Text.ToLower) Then
                                         CPlayer.ChordsDJList5.SelectedIndex = I
+                                        found = True
                                     End If
                                     ' After the loop this holds the 1-based position of the final
                                     ' selection. A match at index 2 gives "3".
                                     CPlayer.srchnum.Text = CPlayer.ChordsDJList5.SelectedIndex + 1
                                 Next
+                                If Not found Then Exit Sub
 
                                 ' Steps the selection back one from the match, e.g. "3" becomes
                                 ' index 1. A match at index 0 ("1") stays at 0. Any exception
@@ -88,6 +91,7 @@ Partial Public Class CreatePic5
                         If CPlayer.ViewReprod5.CheckState = CheckState.Checked Then
                             Dim Response As String
                             Dim I As Integer
+                            Dim found As Boolean = False
                             Response = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr &
                                             "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                             If Response = "" Then Exit Sub
@@ -96,9 +100,11 @@ Partial Public Class CreatePic5
                                 Dim Item As String = CPlayer.ChordsDJList5.Items(I)
                                 If InStr(Item.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.ChordsDJList5.SelectedIndex = I
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.ChordsDJList5.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
 
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then

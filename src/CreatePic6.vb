@@ -491,6 +491,7 @@ Public Class CreatePic6
                                 If searchresult = "" Then Exit Sub
                                 CPlayer.search.Text = searchresult.ToString
                                 Dim RC As Integer
+                                Dim found As Boolean = False
                                 RC = CPlayer.ChordsDJList6.Items.Count - 1
                                 For c As Integer = 0 To RC
                                     Dim T As String
@@ -502,12 +503,14 @@ Public Class CreatePic6
                                     ' ends the cue above.
                                     If InStr(T.ToLower, CPlayer.search.Text.ToLower) Then
                                         CPlayer.ChordsDJList6.SelectedIndex = c
+                                        found = True
                                     End If
                                     ' srchnum holds SelectedIndex + 1 after each row. Example:
                                     ' matches at rows 2 and 5 leave row 5 selected and srchnum
                                     ' "6".
                                     CPlayer.srchnum.Text = CPlayer.ChordsDJList6.SelectedIndex + 1
                                 Next
+                                If Not found Then Exit Sub
                                 Try
                                     If CPlayer.srchnum.Text = "-1" Then
                                         CPlayer.ChordsDJList6.SelectedIndex = "0"
@@ -536,15 +539,18 @@ Public Class CreatePic6
                             If searchresult = "" Then Exit Sub
                             CPlayer.search.Text = searchresult.ToString
                             Dim RC As Integer
+                            Dim found As Boolean = False
                             RC = CPlayer.ChordsDJList6.Items.Count - 1
                             For c As Integer = 0 To RC
                                 Dim T As String
                                 T = CPlayer.ChordsDJList6.Items(c)
                                 If InStr(T.ToLower, CPlayer.search.Text.ToLower) Then
                                     CPlayer.ChordsDJList6.SelectedIndex = c
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CPlayer.ChordsDJList6.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.ChordsDJList6.SelectedIndex = "0"

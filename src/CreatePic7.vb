@@ -493,6 +493,7 @@ Public Class CreatePic7
                             CPlayer.FadeOutInScnds.CheckState = CheckState.Unchecked
                             If CPlayer.ViewReprod7.CheckState = CheckState.Checked Then
                                 Dim srch As String
+                                Dim found As Boolean = False
                                 ' Cancel returns an empty string. InStr would find an empty string
                                 ' in every item, so it ends the cue.
                                 srch = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
@@ -505,11 +506,13 @@ Public Class CreatePic7
                                     Dim caller As String = CStr(CPlayer.ChordsDJList7.Items(i))
                                     If InStr(caller.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         CPlayer.ChordsDJList7.SelectedIndex = i
+                                        found = True
                                     End If
                                     ' Left as the 1-based position of the final selection. With no
                                     ' match it reflects whatever was selected before the search.
                                     CPlayer.srchnum.Text = (CPlayer.ChordsDJList7.SelectedIndex + 1)
                                 Next
+                                If Not found Then Exit Sub
                                 Try
                                     If CPlayer.srchnum.Text = "-1" Then
                                         CPlayer.ChordsDJList7.SelectedIndex = "0"
@@ -531,6 +534,7 @@ Public Class CreatePic7
                     Else
                         If CPlayer.ViewReprod7.CheckState = CheckState.Checked Then
                             Dim srch As String
+                            Dim found As Boolean = False
                             srch = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                             If srch = "" Then Exit Sub
                             CPlayer.search.Text = srch.ToString
@@ -538,9 +542,11 @@ Public Class CreatePic7
                                 Dim caller As String = CStr(CPlayer.ChordsDJList7.Items(i))
                                 If InStr(caller.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     CPlayer.ChordsDJList7.SelectedIndex = i
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = (CPlayer.ChordsDJList7.SelectedIndex + 1)
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.ChordsDJList7.SelectedIndex = "0"

@@ -642,6 +642,7 @@ Public Class CreatePic8
                                 Dim searchword As String
                                 Dim indexnumber As Integer
                                 Dim countstart As Integer
+                                Dim found As Boolean = False
                                 cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                                 If cueword = "" Then Exit Sub
                                 CPlayer.search.Text = cueword.ToString()
@@ -660,10 +661,12 @@ Public Class CreatePic8
                                     If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                         'shows player they are plying
                                         CPlayer.ChordsDJList8.SelectedIndex = countstart
+                                        found = True
                                     End If
                                     CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList8.SelectedIndex + 1)
 
                                 Next
+                                If Not found Then Exit Sub
                                 ' The selection moves back one item from the last match, or to
                                 ' item 0 when that match is the first item. For example, a last
                                 ' match at index 4 leaves srchnum at "5" and the selection at
@@ -695,6 +698,7 @@ Public Class CreatePic8
                             Dim searchword As String
                             Dim indexnumber As Integer
                             Dim countstart As Integer
+                            Dim found As Boolean = False
                             cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                             If cueword = "" Then Exit Sub
                             CPlayer.search.Text = cueword.ToString()
@@ -706,10 +710,12 @@ Public Class CreatePic8
                                 If InStr(searchword.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                                     'shows player they are plying
                                     CPlayer.ChordsDJList8.SelectedIndex = countstart
+                                    found = True
                                 End If
                                 CPlayer.srchnum.Text = CStr(CPlayer.ChordsDJList8.SelectedIndex + 1)
 
                             Next
+                            If Not found Then Exit Sub
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then
                                     CPlayer.ChordsDJList8.SelectedIndex = "0"

@@ -348,6 +348,7 @@ Public Class PLAYLISTCOLOR
                             CPlayer.search.Text = ss.ToString
 
                             Dim strRow As String
+                            Dim found As Boolean = False
                             upperLimit = CPlayer.CreateListBox2.Items.Count - 1
                             For i As Integer = 0 To upperLimit
                                 strRow = CStr(CPlayer.CreateListBox2.Items(i))
@@ -360,11 +361,13 @@ Public Class PLAYLISTCOLOR
                                     ' row wins. Row i itself is selected, so a duplicate entry
                                     ' resolves to the matching copy.
                                     CPlayer.CreateListBox2.SelectedIndex = i
+                                    found = True
                                 End If
                                 ' Ends holding the 1-based position of the selection, or 0 when
                                 ' nothing is selected.
                                 CPlayer.srchnum.Text = CPlayer.CreateListBox2.SelectedIndex + 1
                             Next
+                            If Not found Then Exit Sub
 
                             Try
                                 If CPlayer.srchnum.Text = "-1" Then

@@ -177,6 +177,7 @@ Partial Public Class PictureFrameSizer
 
                         Dim item As String
                         Dim L As Integer
+                        Dim found As Boolean = False
                         ' InputBox returns an empty string when cancelled, and the search still
                         ' runs with that value.
                         Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
@@ -190,12 +191,14 @@ Partial Public Class PictureFrameSizer
                                 ' the earlier copy is selected even when a later copy is being
                                 ' scanned.
                                 CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                                found = True
                             End If
                             ' This is rewritten on every pass, so after the loop it holds the
                             ' 1-based position of the last match. If nothing matched, it holds the
                             ' position of whatever was selected before.
                             CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                         Next L
+                        If Not found Then Exit Sub
                         Try
                             If CPlayer.srchnum.Text = "-1" Then
                                 CPlayer.ChordsDJList1.SelectedIndex = "0"
@@ -232,15 +235,18 @@ Partial Public Class PictureFrameSizer
 
                     Dim item As String
                     Dim L As Integer
+                    Dim found As Boolean = False
                     Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                     CPlayer.search.Text = find.ToString
                     For L = 0 To CPlayer.ChordsDJList1.Items.Count - 1
                         item = CPlayer.ChordsDJList1.Items.Item(L)
                         If InStr(item.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
                             CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                            found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                     Next L
+                    If Not found Then Exit Sub
                     Try
                         If CPlayer.srchnum.Text = "-1" Then
                             CPlayer.ChordsDJList1.SelectedIndex = "0"

@@ -54,6 +54,7 @@ Public Class Player1
                         CPlayer.search.Text = stringToSelect.ToString
                         Dim count As Integer = CInt(CPlayer.ChordsDJList1.Items.Count - 1)
                         Dim i As Integer
+                        Dim found As Boolean = False
                         For i = 0 To count
                             ' With an empty search text, as when the input box is cancelled, InStr
                             ' returns 1 for every item, so every item matches and the last one
@@ -64,12 +65,14 @@ Public Class Player1
                             If InStr(item.ToLower(), CPlayer.search.Text.ToLower()) Then
                                 ' Select the matched item.
                                 CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                                found = True
                             End If
                             ' Rewritten on every pass, so it ends up holding the final selection
                             ' plus one. It is 0 if nothing is selected, and unchanged if the list
                             ' is empty.
                             CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                         Next
+                        If Not found Then Exit Sub
                         Try
                             If CPlayer.srchnum.Text = "-1" Then
                                 CPlayer.ChordsDJList1.SelectedIndex = "0"
@@ -97,6 +100,7 @@ Public Class Player1
                     CPlayer.search.Text = stringToSelect.ToString
                     Dim count As Integer = CInt(CPlayer.ChordsDJList1.Items.Count - 1)
                     Dim i As Integer
+                    Dim found As Boolean = False
                     For i = 0 To count
                         Dim item As String = CPlayer.ChordsDJList1.Items.Item(i)
 
@@ -104,9 +108,11 @@ Public Class Player1
                         If InStr(item.ToLower(), CPlayer.search.Text.ToLower()) Then
                             ' Select the matched item.
                             CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                            found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
                     Next
+                    If Not found Then Exit Sub
                     Try
                         If CPlayer.srchnum.Text = "-1" Then
                             CPlayer.ChordsDJList1.SelectedIndex = "0"

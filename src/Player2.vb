@@ -59,6 +59,7 @@ Public Class Player2
                         CPlayer.search.Text = input.ToString
 
                         Dim item As String
+                        Dim found As Boolean = False
                         ' Every match overwrites the selection, so the last matching item wins.
                         ' With matches at indices 2 and 5, index 5 ends selected and srchnum shows
                         ' "6".
@@ -66,9 +67,11 @@ Public Class Player2
                             item = CPlayer.ChordsDJList2.Items.Item(i)
                             If InStr(item.ToLower, CPlayer.search.Text.ToLower) Then
                                 CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.Items.IndexOf(item)
+                                found = True
                             End If
                             CPlayer.srchnum.Text = CPlayer.ChordsDJList2.SelectedIndex + 1
                         Next
+                        If Not found Then Exit Sub
                         ''character before the selection
                         Try
                             ' A 1-based srchnum of "1" (first item) stays on index 0. Otherwise
@@ -97,13 +100,16 @@ Public Class Player2
                     CPlayer.search.Text = input.ToString
 
                     Dim item As String
+                    Dim found As Boolean = False
                     For i As Integer = 0 To CPlayer.ChordsDJList2.Items.Count - 1
                         item = CPlayer.ChordsDJList2.Items.Item(i)
                         If InStr(item.ToLower, CPlayer.search.Text.ToLower) Then
                             CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.Items.IndexOf(item)
+                            found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList2.SelectedIndex + 1
                     Next
+                    If Not found Then Exit Sub
                     ''character before the selection
                     Try
                         If CPlayer.srchnum.Text = "-1" Then
