@@ -178,9 +178,9 @@ Partial Public Class PictureFrameSizer
                         Dim item As String
                         Dim L As Integer
                         Dim found As Boolean = False
-                        ' InputBox returns an empty string when cancelled, and the search still
-                        ' runs with that value.
+                        ' InputBox returns an empty string when cancelled, which ends the cue.
                         Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                        If find = "" Then Exit Sub
                         CPlayer.search.Text = find.ToString
                         For L = 0 To CPlayer.ChordsDJList1.Items.Count - 1
                             item = CPlayer.ChordsDJList1.Items.Item(L)
@@ -237,6 +237,7 @@ Partial Public Class PictureFrameSizer
                     Dim L As Integer
                     Dim found As Boolean = False
                     Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                    If find = "" Then Exit Sub
                     CPlayer.search.Text = find.ToString
                     For L = 0 To CPlayer.ChordsDJList1.Items.Count - 1
                         item = CPlayer.ChordsDJList1.Items.Item(L)

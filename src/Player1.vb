@@ -51,14 +51,14 @@ Public Class Player1
                     If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                         Dim stringToSelect As String
                         stringToSelect = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                        If stringToSelect = "" Then Exit Sub
                         CPlayer.search.Text = stringToSelect.ToString
                         Dim count As Integer = CInt(CPlayer.ChordsDJList1.Items.Count - 1)
                         Dim i As Integer
                         Dim found As Boolean = False
                         For i = 0 To count
-                            ' With an empty search text, as when the input box is cancelled, InStr
-                            ' returns 1 for every item, so every item matches and the last one
-                            ' ends up selected.
+                            ' An empty search text would make InStr return 1 for every item, so a
+                            ' cancelled input box ends the cue above.
                             Dim item As String = CPlayer.ChordsDJList1.Items.Item(i)
 
                             ' Does the item contain the search text?
@@ -97,6 +97,7 @@ Public Class Player1
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     Dim stringToSelect As String
                     stringToSelect = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
+                    If stringToSelect = "" Then Exit Sub
                     CPlayer.search.Text = stringToSelect.ToString
                     Dim count As Integer = CInt(CPlayer.ChordsDJList1.Items.Count - 1)
                     Dim i As Integer

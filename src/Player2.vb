@@ -54,8 +54,9 @@ Public Class Player2
 
                     If CPlayer.ViewReprod2.CheckState = CheckState.Checked Then
                         ' InStr returns a match for an empty search string, so an empty entry
-                        ' (also what Cancel returns) matches every item.
+                        ' (also what Cancel returns) would match every item, so it ends the cue.
                         Dim input As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                        If input = "" Then Exit Sub
                         CPlayer.search.Text = input.ToString
 
                         Dim item As String
@@ -97,6 +98,7 @@ Public Class Player2
                 ' Same search as above, reached directly when no special play mode is active.
                 If CPlayer.ViewReprod2.CheckState = CheckState.Checked Then
                     Dim input As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue", "")
+                    If input = "" Then Exit Sub
                     CPlayer.search.Text = input.ToString
 
                     Dim item As String
