@@ -98,7 +98,9 @@ Partial Public Class CreatePic9
                 ' This sets the DPI metadata, not the pixel size.
                 trans.SetResolution(320.0F, 240.0F)
 
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = trans
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
