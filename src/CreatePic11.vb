@@ -339,7 +339,9 @@ Public Class CreatePic11
                 ' This sets the DPI metadata to 320 horizontal and 240 vertical. The pixel size
                 ' stays 320x240.
                 imgtoresize.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = imgtoresize
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -362,7 +364,9 @@ Public Class CreatePic11
                 Dim NewSizeimg As New Size(320, 240)
                 Dim imgtoresize As New Bitmap(CreatePictureBox1.Image, NewSizeimg)
                 imgtoresize.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = imgtoresize
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

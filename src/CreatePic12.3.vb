@@ -383,7 +383,9 @@ Partial Public Class CreatePic12
                 Dim cloneImage As New Bitmap(CreatePictureBox1.Image, OurSize)
                 ' Sets only the DPI metadata to 320x240, not the pixel size.
                 cloneImage.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = cloneImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -417,7 +419,9 @@ Partial Public Class CreatePic12
                 Dim OurSize As New Size(320, 240)
                 Dim cloneImage As New Bitmap(CreatePictureBox1.Image, OurSize)
                 cloneImage.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = cloneImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

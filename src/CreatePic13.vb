@@ -551,7 +551,9 @@ Public Class CreatePic13
                 ' pixel size comes from size1, and StretchImage scales the result to the box
                 ' anyway.
                 bmp4.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp4
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -663,7 +665,9 @@ Public Class CreatePic13
                 Dim size1 As New Size(320, 240)
                 Dim bmp4 As New Bitmap(CreatePictureBox1.Image, size1)
                 bmp4.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp4
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

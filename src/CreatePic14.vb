@@ -463,7 +463,9 @@ Partial Public Class CreatePic14
                 Dim d As New Size(320, 240)
                 Dim abmp As New Bitmap(CreatePictureBox1.Image, d)
                 abmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = abmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -549,7 +551,9 @@ Partial Public Class CreatePic14
                 Dim d As New Size(320, 240)
                 Dim abmp As New Bitmap(CreatePictureBox1.Image, d)
                 abmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = abmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -545,7 +545,9 @@ Public Class CreatePic15
                 Dim s As New Size(320, 240)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, s)
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -642,7 +644,9 @@ Public Class CreatePic15
                 Dim s As New Size(320, 240)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, s)
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -470,7 +470,9 @@ Public Class CreatePic16
                 Dim ImageS As System.Drawing.Size = New Size(320, 240)
                 Dim Decoded As New Bitmap(CreatePictureBox1.Image, ImageS)
                 Decoded.SetResolution(320.0, 240.0)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = Decoded
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -574,7 +576,9 @@ Public Class CreatePic16
                 Dim ImageS As System.Drawing.Size = New Size(320, 240)
                 Dim Decoded As New Bitmap(CreatePictureBox1.Image, ImageS)
                 Decoded.SetResolution(320.0, 240.0)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = Decoded
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -175,7 +175,9 @@ Public Class CreatePic17
                 Dim thumb As New Bitmap(CreatePictureBox1.Image, ImgSize)
                 ' This sets only the DPI metadata. The pixel size stays 320x240.
                 thumb.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = thumb
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -309,7 +309,9 @@ Public Class CreatePic19
                 Dim bmp1 = New Bitmap(CreatePictureBox1.Image, Size1)
                 ' Changes only the DPI metadata, not the pixel size.
                 bmp1.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp1
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

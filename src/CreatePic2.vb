@@ -244,7 +244,9 @@ Public Class CreatePic2
                 ' not an image throws and the Catch leaves the old picture.
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = original
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -285,7 +287,9 @@ Public Class CreatePic2
                 Dim newSize As New Size(320, 240)
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = original
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

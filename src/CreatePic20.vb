@@ -366,7 +366,9 @@ Public Class CreatePic20
                 ' SetResolution changes only the dots-per-inch metadata; the pixel size stays
                 ' 320x240.
                 objBitmap.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = objBitmap
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -904,7 +904,9 @@ Public Class CreatePic21
                 ' SetResolution sets dots per inch, 320 horizontally and 240 vertically. The pixel
                 ' size comes from the Size on the line above.
                 userImage.SetResolution(320, 240) 'picturebox resolutiion
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = userImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -346,7 +346,9 @@ Public Class CreatePic23
                 Dim newsize As New Size(320, 240)
                 Dim resized As New Bitmap(CreatePictureBox1.Image, newsize)
                 resized.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = resized
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

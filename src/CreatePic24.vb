@@ -329,7 +329,9 @@ Public Class CreatePic24
                 sz.Height = 240
                 bm = New System.Drawing.Bitmap(CreatePictureBox1.Image, sz)
                 bm.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bm
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

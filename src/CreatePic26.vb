@@ -367,7 +367,9 @@ Public Class CreatePic26
                 ' 320 x 240 pixels.
                 bm.SetResolution(320, 240)
 
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = bm
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -152,7 +152,9 @@ Public Class CreatePic3
                 Dim newSize As New Size(320, 240)
                 Dim original As Bitmap = New Bitmap(Me.CreatePictureBox1.Image, newSize)
                 original.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = original
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

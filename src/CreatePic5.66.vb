@@ -436,7 +436,9 @@ Partial Public Class CreatePic5
                 Dim newSize = New Size(320, 240)
                 Dim newBmp = New Bitmap(CreatePictureBox1.Image, newSize)
                 newBmp.SetResolution(320F, 240F)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = newBmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

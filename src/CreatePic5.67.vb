@@ -146,7 +146,9 @@ Partial Public Class CreatePic5
                 ' an image ends in the empty Catch.
                 Dim source As New Bitmap(CreatePictureBox1.Image, sz)
                 source.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = source
+                loadedImage.Dispose()
             End If
         Catch
         End Try

@@ -442,7 +442,9 @@ Public Class CreatePic6
                 ' Stretches to 320x240 whatever the source aspect ratio.
                 Dim newImageSize As New Size(320, 240)
                 resizedImage = New Bitmap(CreatePictureBox1.Image, newImageSize)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = resizedImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -587,7 +589,9 @@ Public Class CreatePic6
                 ' Changes only the DPI metadata (320 horizontal, 240 vertical). The pixel size
                 ' stays 320x240.
                 resizedImage.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = resizedImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -452,7 +452,9 @@ Public Class CreatePic7
                 ' and 240 DPI vertical.
                 Dim charge As New Bitmap(CreatePictureBox1.Image, Resizezer)
                 charge.SetResolution(320, 240) ' Sets image Resolution.
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = charge
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -578,7 +580,9 @@ Public Class CreatePic7
                 Dim Resizezer As New Size(320, 240) 'Sets image size
                 Dim charge As New Bitmap(CreatePictureBox1.Image, Resizezer)
                 charge.SetResolution(320, 240) ' Sets image Resolution.
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = charge
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -584,7 +584,9 @@ Public Class CreatePic8
                 Dim resizebit As New Size(320, 240)
                 Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
                 img.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = img
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -760,7 +762,9 @@ Public Class CreatePic8
                 Dim resizebit As New Size(320, 240)
                 Dim img As New Bitmap(CreatePictureBox1.Image, resizebit)
                 img.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = img
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -477,7 +477,9 @@ Partial Public Class CreatePic9
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, objSizeImg)
                 ' This changes only the DPI stored with the bitmap. The pixel size stays 320x240.
                 bmp.SetResolution(320.0F, 240.0F)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

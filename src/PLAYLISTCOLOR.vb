@@ -250,7 +250,9 @@ Public Class PLAYLISTCOLOR
                 ' SetResolution sets DPI metadata, 320 horizontal and 240 vertical. The pixel size
                 ' comes from sz.
                 oldbmp.SetResolution(320, 240) ' resolution you prefer
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = oldbmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
@@ -301,7 +303,9 @@ Public Class PLAYLISTCOLOR
                 Dim sz As New Size(320, 240) ' size you prefer
                 Dim oldbmp As New Bitmap(CreatePictureBox1.Image, sz)
                 oldbmp.SetResolution(320, 240) ' resolution you prefer
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = oldbmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
