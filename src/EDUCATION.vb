@@ -324,7 +324,10 @@ Public Class EDUCATION
         Catch
             ' Reached only when a fallback Process.Start inside one of the inner Catch blocks
             ' throws as well.
-            Process.Start("http://www.portal.example")
+            Try
+                Process.Start("http://www.portal.example")
+            Catch
+            End Try
         End Try
 
         ' Disabling after one tick keeps each double-click to a single opened link.
