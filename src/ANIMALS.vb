@@ -308,7 +308,10 @@ Public Class ANIMALS
         Catch ex As Exception
             ' Exceptions that escape a branch land here, such as a failing LinkWeek fallback in
             ' branches 1 to 7. The site root is opened instead.
-            System.Diagnostics.Process.Start("http://www.links.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.links.example")
+            Catch
+            End Try
         End Try
 
         ' Disabled here so one double-click opens only one link.

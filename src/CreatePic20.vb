@@ -344,7 +344,10 @@ Public Class CreatePic20
         Catch ex As Exception
 
             ' Reached when a fallback launch itself throws, making the hub page the last resort.
-            Process.Start("http://www.linkhub.example")
+            Try
+                Process.Start("http://www.linkhub.example")
+            Catch
+            End Try
 
         End Try
         ' Sits after the Try so the timer is also disabled when the hub page was opened.

@@ -350,7 +350,10 @@ Public Class CreatePic22
         Catch ex As Exception
 
             ' Last resort when a Process.Start in the branches throws outside its own Try.
-            System.Diagnostics.Process.Start("http://www.homepage.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.homepage.example")
+            Catch
+            End Try
 
 
         End Try

@@ -292,7 +292,10 @@ Public Class CreatePic23
             End If
         Catch ex2 As Exception
             ' Last resort, reached only when a fallback start inside a branch throws.
-            System.Diagnostics.Process.Start("http://www.picturelauncher.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.picturelauncher.example")
+            Catch
+            End Try
         End Try
         ' Runs on every path, so the timer fires once per double-click. The double-click handler
         ' starts it again.

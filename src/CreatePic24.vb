@@ -295,7 +295,10 @@ Public Class CreatePic24
                 End If
             End If
         Catch ex As Exception
-            System.Diagnostics.Process.Start("http://www.photoframe.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.photoframe.example")
+            Catch
+            End Try
         End Try
         ' Disabling here makes Timer1 one-shot; the double-click handler restarts it.
         Timer1.Enabled = False

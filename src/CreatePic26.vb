@@ -329,7 +329,10 @@ Public Class CreatePic26
         Catch
             ' Reached only when something outside the inner Try blocks throws, such as a fallback
             ' launch inside an inner Catch.
-            System.Diagnostics.Process.Start("http://www.homepage.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.homepage.example")
+            Catch
+            End Try
         End Try
         ' Without this, the timer would keep running and open another link every second.
         Timer1.Enabled = False

@@ -280,7 +280,10 @@ Public Class FOOD
         Catch ex As Exception
             ' Reached when a fallback launch inside an inner Catch throws itself; a fixed hub page
             ' opens instead.
-            System.Diagnostics.Process.Start("http://www.linkhub.example")
+            Try
+                System.Diagnostics.Process.Start("http://www.linkhub.example")
+            Catch
+            End Try
         End Try
         ' Placed after the Try so the timer stops even when every launch fails. One double-click
         ' gives at most one tick.

@@ -341,13 +341,14 @@ Public Class NEWS
             End If
 
         Catch ex As Exception
-            ' Reached when a fallback Process.Start inside an inner Catch throws. If this call
-            ' also throws, the exception leaves the handler before Timer1 is disabled.
-            Process.Start("http://www.homepage.example")
+            ' Reached when a fallback Process.Start inside an inner Catch throws.
+            Try
+                Process.Start("http://www.homepage.example")
+            Catch
+            End Try
         End Try
 
-        ' This sits outside the Try, so the timer stops after every tick that does not throw from
-        ' the outer Catch.
+        ' This sits outside the Try, so the timer stops after every tick.
         Timer1.Enabled = False
 
 

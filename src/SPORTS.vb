@@ -285,7 +285,10 @@ Public Class SPORTS
             End If
         Catch ex As Exception
             ' Reached when a fallback launch inside an inner Catch also throws.
-            Process.Start("http://www.launcher.example")
+            Try
+                Process.Start("http://www.launcher.example")
+            Catch
+            End Try
         End Try
         ' Runs on every path, so each double-click opens at most one page.
         Timer1.Enabled = False

@@ -364,7 +364,10 @@ noError:
         Catch ex As Exception
             ' Reached when a fallback inside an inner Catch also throws, so the portal home page
             ' is the last resort.
-            Process.Start("http://www.portal.example")
+            Try
+                Process.Start("http://www.portal.example")
+            Catch
+            End Try
 
         End Try
         ' Outside the Try so the timer stops even after an exception.
