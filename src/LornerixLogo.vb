@@ -253,7 +253,9 @@ Public Class LornerixLogo
                 Dim bmp__1 As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 ' Only the stored DPI changes here. The pixel size stays 320 by 240.
                 bmp__1.SetResolution(320.0F, 240.0F)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp__1
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
