@@ -350,7 +350,9 @@ Public Class ANIMALS
                 ' This sets the DPI metadata to 320 horizontal and 240 vertical, not the pixel
                 ' size.
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

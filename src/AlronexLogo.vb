@@ -300,7 +300,9 @@ Public Class AlronexLogo
                 objBitmap = New Bitmap(CreatePictureBox1.Image, NewScale)
                 ' Sets DPI metadata only. The pixel size stays 320×240.
                 objBitmap.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = objBitmap
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

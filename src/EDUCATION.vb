@@ -353,7 +353,9 @@ Public Class EDUCATION
                 ' frame, so the source aspect ratio is not kept.
                 Dim ResizedImage As New Bitmap(CreatePictureBox1.Image, NewSize)
                 ResizedImage.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = ResizedImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -316,7 +316,9 @@ Public Class FOOD
                 grDownSampled.SetResolution(320, 240)
                 ' Assigned last, so if loading or resampling throws, the frame keeps its current
                 ' picture.
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = grDownSampled
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -242,7 +242,9 @@ Public Class FOWARDPLAYER
                 ' SetResolution changes only the DPI metadata (320 horizontal, 240 vertical), not
                 ' the pixel size.
                 myBitmap.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = myBitmap
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

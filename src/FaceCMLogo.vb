@@ -231,7 +231,9 @@ Public Class FaceCMLogo
                 ' whatever its aspect ratio.
                 Dim originall As New Bitmap(CreatePictureBox1.Image, resizedImagee)
                 originall.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = originall
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -35,7 +35,9 @@ Public Class MediaLinksLogo
                 CreatePictureBox1.Load(path)
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -63,7 +63,9 @@ Public Class Msg
                 Dim siize As New Size(320, 240)
                 Dim pic As New Bitmap(CreatePictureBox1.Image, siize)
                 pic.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = pic
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -381,7 +381,9 @@ Public Class NEWS
                 newBM.SetResolution(320, 240)
                 ' Any exception in this block, such as from a file that cannot be read as an
                 ' image, is swallowed.
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = CType(newBM, Image)
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -354,7 +354,9 @@ Public Class PLAY
                 Dim newbmp As New Bitmap(CreatePictureBox1.Image, imgSize)
                 bm1 = newbmp
                 bm1.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bm1
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

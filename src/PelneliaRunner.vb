@@ -240,7 +240,9 @@ Public Class PelneliaRunner
                 Dim bmp As Bitmap = New Bitmap(CreatePictureBox1.Image, size2)
                 bmp.SetResolution(320.0F, 240.0F)
                 ' The scaled copy replaces the loaded image.
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

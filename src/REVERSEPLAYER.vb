@@ -232,7 +232,9 @@ Public Class REVERSEPLAYER
                 ' This sets the stored DPI metadata to 320 horizontal and 240 vertical; the pixel
                 ' size stays 320 x 240.
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -327,7 +327,9 @@ Public Class SPORTS
                 Dim SizeForPic As Size = New Size(320, 240)
                 Dim ResizeBitmap As Bitmap = New Bitmap(CreatePictureBox1.Image, SizeForPic)
                 ResizeBitmap.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = ResizeBitmap
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -230,7 +230,9 @@ Public Class STOPLAYER
                 ' Sets only the DPI metadata (320 horizontal, 240 vertical). The pixels stay
                 ' 320x240.
                 fullsizeimage.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = fullsizeimage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -418,7 +418,9 @@ noError:
                 ' the DPI values, so the pixel size stays 320x240.
                 Dim loadedimage As New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 loadedimage.SetResolution(320, 240)
+                Dim loadedPicture As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = CType(loadedimage, System.Drawing.Image)
+                loadedPicture.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

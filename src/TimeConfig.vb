@@ -44,7 +44,9 @@ Public Class TimeConfig
                 Dim myImage = New Bitmap(Me.CreatePictureBox1.Image, New Size(320, 240))
                 ' Sets only the DPI values. The pixel size stays 320 × 240.
                 myImage.SetResolution(320, 240)
+                Dim loadedImage As Image = Me.CreatePictureBox1.Image
                 Me.CreatePictureBox1.Image = myImage
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

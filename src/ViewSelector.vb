@@ -216,7 +216,9 @@ Public Class ViewSelector
                 Dim bmp As New Bitmap(CreatePictureBox1.Image, newsize)
                 ' SetResolution changes only the DPI stored in the bitmap, not its pixel size.
                 bmp.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = bmp
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot Me.CreatePictureBox1.InitialImage AndAlso oldImage IsNot Me.CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()

@@ -300,7 +300,9 @@ Public Class VoiceWidget
                 ' failure is swallowed and the picture stays as it was.
                 Dim img As New Bitmap(CreatePictureBox1.Image, imgSize)
                 img.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = img
+                loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.
                 If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
                     oldImage.Dispose()
