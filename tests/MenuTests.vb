@@ -216,6 +216,29 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    ' A collage choice checked while another one is checked stays checked, in either order: the
+    ' box being unchecked clears nothing.
+    <Fact>
+    Public Sub ACollageChoiceCanBeChosenWhileAnotherIsChecked()
+        Ui.Run(Sub()
+                   Menu.Show()
+                   Ui.Answer = DialogResult.No
+                   Menu.CollageWVideo.Checked = True
+                   Menu.CollageWweb.Checked = True
+                   Assert.True(Menu.CollageWweb.Checked)
+                   Assert.False(Menu.CollageWVideo.Checked)
+                   Menu.CollageWVideo.Checked = True
+                   Assert.True(Menu.CollageWVideo.Checked)
+                   Assert.False(Menu.CollageWweb.Checked)
+                   Menu.CollageI.Checked = True
+                   Menu.CollageII.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   Assert.True(Menu.CollageII.Checked)
+                   Assert.False(Menu.CollageI.Checked)
+                   Menu.CollageII.Checked = False
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub CollagePatternsClearsTheOtherChoicesAndFillsScreenerWithItsPicture()
         Ui.Run(Sub()
@@ -348,6 +371,29 @@ Public Class MenuTests
                    Ui.Raise(Menu.ChangelfMpicture, "Click")
                    Assert.Equal(New Size(24, 12), Menu.lsbox.BackgroundImage.Size)
                    Assert.Equal(New Size(24, 12), CPlayer.IconSimpSelect.BackgroundImage.Size)
+               End Sub)
+    End Sub
+
+    ' Each caption takes the input laid over it (lsbox the left rstextInp, rsbox the right
+    ' lsTextInp), and an empty input gives both the loading words, so one filled input leaves
+    ' no caption blank.
+    <Fact>
+    Public Sub OneFilledCaptionInputLeavesNoCaptionBlank()
+        Ui.Run(Sub()
+                   Menu.Show()
+                   Global.PELNELIA.My.MySettings.Default.LoadScreen = "Loaded"
+                   Menu.SelectionsTiming.Checked = False
+                   Menu.rstextInp.Text = ""
+                   Menu.lsTextInp.Text = "Right"
+                   Ui.Raise(Menu.DoorUnlock, "Click")
+                   Assert.NotEqual("", Menu.lsbox.Text)
+                   Assert.NotEqual("", Menu.rsbox.Text)
+                   Menu.rstextInp.Text = "Left"
+                   Menu.lsTextInp.Text = ""
+                   Ui.Raise(Menu.DoorUnlock, "Click")
+                   Assert.Equal("Left", Menu.lsbox.Text)
+                   Assert.NotEqual("", Menu.rsbox.Text)
+                   Menu.rstextInp.Text = ""
                End Sub)
     End Sub
 
