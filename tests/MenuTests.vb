@@ -314,11 +314,14 @@ Public Class MenuTests
                    CPlayer.MainListBox1.Items.Clear()
                    CPlayer.MainListBox1.Items.Add("main.mp3")
                    CPlayer.MainListBox1.SelectedIndex = 0
-                   Menu.Unpause2.Enabled = True
                    Ui.Raise(Menu.playselec2, "Click")
                    Assert.Equal("main.mp3", CPlayer.MainMediaPlayer.URL)
+                   ' Play after pause and then stop loads the selection again.
+                   Ui.Raise(Menu.Unpause2, "Click")
                    Ui.Raise(Menu.stopselec2, "Click")
                    Assert.Equal("", CPlayer.MainMediaPlayer.URL)
+                   Ui.Raise(Menu.playselec2, "Click")
+                   Assert.Equal("main.mp3", CPlayer.MainMediaPlayer.URL)
                End Sub)
     End Sub
 
