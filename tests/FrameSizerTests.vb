@@ -162,6 +162,45 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
+    Public Sub J52_AMusicCueThatFindsNothingLeavesThePlaylistSelection()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   Dim list = f.CPlayer.CreateListBox3
+                   list.Items.Clear()
+                   list.Items.AddRange({"one.mp3", "two.mp3", "three.mp3"})
+                   list.SelectedIndex = 1
+                   f.CPlayer.SelQty3.Text = "3"
+                   s.MusicCue.Checked = True
+                   ' Yes to the cue, then its text box gets a name no item holds and OK.
+                   Dim typist As New System.Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler typist.Tick, Sub()
+                                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   If Not box.Modal Then Continue For
+                                                   Dim text = box.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                                   If text Is Nothing Then
+                                                       box.DialogResult = DialogResult.Yes
+                                                   Else
+                                                       text.Text = "no such song"
+                                                       box.DialogResult = DialogResult.OK
+                                                   End If
+                                               Next
+                                           End Sub
+                   Ui.Answer = DialogResult.None              ' the typist answers, not the harness
+                   Try
+                       typist.Start()
+                       Ui.Raise(f.CreatePic11.Panel1, "MouseDoubleClick", Press)
+                   Finally
+                       typist.Dispose()
+                       Ui.Answer = DialogResult.OK
+                       s.MusicCue.Checked = False
+                   End Try
+                   Assert.Equal("no such song", f.CPlayer.search.Text)
+                   Assert.Equal(1, list.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J52_ScreenOnesAutoPlayCanPickTheLastVideoOfItsList()
         Ui.Run(Sub()
                    Start()
