@@ -139,6 +139,7 @@ Partial Public Class CreatePic5
                 Dim arrFilePaths() As String = CType(e.Data.GetData(DataFormats.FileDrop), String())
                 ' Only the first dropped file is used; the rest are ignored.
                 Dim strTempPath As String = arrFilePaths(0)
+                Dim oldImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Load(strTempPath)
                 Dim sz As New Size(320, 240)
                 ' Scales to exactly 320x240 pixels whatever the source aspect. SetResolution below
@@ -149,6 +150,10 @@ Partial Public Class CreatePic5
                 Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = source
                 loadedImage.Dispose()
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot CreatePictureBox1.InitialImage AndAlso oldImage IsNot CreatePictureBox1.ErrorImage Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch
         End Try
