@@ -239,7 +239,11 @@ Partial Public Class Menu
             DoorUnlock.Image = My.Resources.Ph7
             If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
-                rsbox.Text = lsTextInp.Text
+                If lsTextInp.Text <> "" Then
+                    rsbox.Text = lsTextInp.Text
+                Else
+                    rsbox.Text = "M   A   N   I   A"
+                End If
             Else
                 ' With no custom text, the spaced title is restored across both boxes.
                 lsbox.Text = "C   O   L   L   A   G   E"
@@ -444,7 +448,11 @@ Partial Public Class Menu
         Try
             If rstextInp.Text <> "" Then
                 lsbox.Text = rstextInp.Text
-                rsbox.Text = lsTextInp.Text
+                If lsTextInp.Text <> "" Then
+                    rsbox.Text = lsTextInp.Text
+                Else
+                    rsbox.Text = "M   A   N   I   A"
+                End If
             Else
                 lsbox.Text = "C   O   L   L   A   G   E"
                 rsbox.Text = "M   A   N   I   A"
