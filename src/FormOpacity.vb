@@ -89,13 +89,12 @@ Public Class FormOpacity
                     LabelOpacity.Text = "" & MainTrackBar.Maximum - MainTrackBar.Value + 1 & "%"
                 End If
             End If
-            ' PopOutPicsRbtn starts checked and PicOption starts empty, so CDbl throws on the
-            ' first scroll. The Catch then shows the range message, and nothing changes until a
-            ' number is typed.
+            ' PopOutPicsRbtn starts checked and PicOption starts empty, so the first scroll shows
+            ' the range message, and nothing changes until a number is typed.
             If PopOutPicsRbtn.Checked = True Then
                 ' Or evaluates both conversions. The range check admits fractions such as 2.5,
                 ' which match none of the branches below and change nothing.
-                If CDbl(PicOption.Text) < 1 Or CDbl(PicOption.Text) >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (CDbl(PicOption.Text) < 1 Or CDbl(PicOption.Text) >= 17) Then
                     ' Shown on every Scroll event while the number is outside 1 to 16.
                     MsgBox("Enter Pop Out Picture from: 1 - 16" + vbCr + "Entre el Número de la Fotografía Saltante desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
@@ -265,8 +264,8 @@ Public Class FormOpacity
             End If
             If PopOutTxtsRbtn.Checked = True Then
                 ' Same rules as the picture frames, with the range 1 to 8. Empty or non-numeric
-                ' text throws here and the Catch shows the range message.
-                If CDbl(TxtOption.Text) < 1 Or CDbl(TxtOption.Text) >= 9 Then
+                ' text also gets the range message.
+                If Not IsNumeric(TxtOption.Text) OrElse (CDbl(TxtOption.Text) < 1 Or CDbl(TxtOption.Text) >= 9) Then
                     MsgBox("Enter Pop Out Picture from: 1 - 8" + vbCr + "Entre el Número de la Fotografía Saltante desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If CDbl(TxtOption.Text) = 1 Then
@@ -350,12 +349,6 @@ Public Class FormOpacity
                         CreateText8.Opacity = Val(MainTrackBar.Maximum - MainTrackBar.Value + 1) / 100
                     End If
                 End If
-            End If
-        Catch ex As InvalidCastException
-            If PopOutPicsRbtn.Checked = True Then
-                MsgBox("Enter Pop Out Picture from: 1 - 16" + vbCr + "Entre el Número de la Fotografía Saltante desde el: 1 - 16", MsgBoxStyle.Information)
-            ElseIf PopOutTxtsRbtn.Checked = True Then
-                MsgBox("Enter Pop Out Picture from: 1 - 8" + vbCr + "Entre el Número de la Fotografía Saltante desde el: 1 - 8", MsgBoxStyle.Information)
             End If
         Catch ex As Exception : End Try
 
