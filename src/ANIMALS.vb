@@ -310,7 +310,7 @@ Public Class ANIMALS
             ' branches 1 to 7. The site root is opened instead.
             Try
                 System.Diagnostics.Process.Start("http://www.links.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
 

@@ -352,7 +352,7 @@ Public Class CreatePic22
             ' Last resort when a Process.Start in the branches throws outside its own Try.
             Try
                 System.Diagnostics.Process.Start("http://www.homepage.example")
-            Catch
+            Catch ex2 As Exception
             End Try
 
 

@@ -294,7 +294,7 @@ Public Class CreatePic23
             ' Last resort, reached only when a fallback start inside a branch throws.
             Try
                 System.Diagnostics.Process.Start("http://www.picturelauncher.example")
-            Catch
+            Catch ex As Exception
             End Try
         End Try
         ' Runs on every path, so the timer fires once per double-click. The double-click handler

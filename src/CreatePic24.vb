@@ -297,7 +297,7 @@ Public Class CreatePic24
         Catch ex As Exception
             Try
                 System.Diagnostics.Process.Start("http://www.photoframe.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
         ' Disabling here makes Timer1 one-shot; the double-click handler restarts it.

@@ -326,7 +326,7 @@ Public Class EDUCATION
             ' throws as well.
             Try
                 Process.Start("http://www.portal.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
 

@@ -282,7 +282,7 @@ Public Class FOOD
             ' opens instead.
             Try
                 System.Diagnostics.Process.Start("http://www.linkhub.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
         ' Placed after the Try so the timer stops even when every launch fails. One double-click
@@ -314,9 +314,9 @@ Public Class FOOD
                 Dim grDownSampled = New Bitmap(CreatePictureBox1.Image, New Size(320, 240))
                 ' This sets only the DPI metadata (320 x 240 dpi), not the pixel size.
                 grDownSampled.SetResolution(320, 240)
+                Dim loadedImage As Image = CreatePictureBox1.Image
                 ' Assigned last, so if loading or resampling throws, the frame keeps its current
                 ' picture.
-                Dim loadedImage As Image = CreatePictureBox1.Image
                 CreatePictureBox1.Image = grDownSampled
                 loadedImage.Dispose()
                 ' Its loading and error pictures are kept for later loads, so they are not disposed.

@@ -344,7 +344,7 @@ Public Class NEWS
             ' Reached when a fallback Process.Start inside an inner Catch throws.
             Try
                 Process.Start("http://www.homepage.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
 

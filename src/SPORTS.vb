@@ -287,7 +287,7 @@ Public Class SPORTS
             ' Reached when a fallback launch inside an inner Catch also throws.
             Try
                 Process.Start("http://www.launcher.example")
-            Catch
+            Catch ex2 As Exception
             End Try
         End Try
         ' Runs on every path, so each double-click opens at most one page.
