@@ -424,6 +424,7 @@ Partial Public Class CPlayer
                     ' Both this form's cmplayer1 and CreatePic5's cmplayer1 are cleared, so
                     ' neither keeps the stopped track loaded.
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
                 Catch
 
                 End Try

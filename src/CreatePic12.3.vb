@@ -218,6 +218,7 @@ Partial Public Class CreatePic12
                         CPlayer.ProgressBar1.Value = 0
                         CPlayer.cmplayer1.URL = ""
                         CreatePic5.cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch
                     End Try
 

@@ -375,6 +375,7 @@ Public Class CreatePic13
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
                 Catch ex As Exception
                 End Try
             End If

@@ -332,6 +332,7 @@ Public Class CreatePic16
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
                 Catch
                 End Try
             End If

@@ -346,6 +346,7 @@ Public Class CreatePic18
                         ' Clearing URL unloads the current media in both player controls.
                         cplayer.cmplayer1.URL = ""
                         CreatePic5.cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch
                     End Try
 

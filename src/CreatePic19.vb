@@ -226,6 +226,7 @@ Public Class CreatePic19
 
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
 
                 Catch
                 End Try

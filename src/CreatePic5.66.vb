@@ -259,6 +259,7 @@ Partial Public Class CreatePic5
                         CPlayer.ProgressBar1.Value = ii
                         CPlayer.cmplayer1.URL = ""
                         cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch
 
                     End Try

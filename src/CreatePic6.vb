@@ -313,6 +313,7 @@ Public Class CreatePic6
                     ' Clearing URL stops the player. The player on CreatePic5 is cleared as well.
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
                 Catch
                 End Try
             End If

@@ -309,6 +309,7 @@ Partial Public Class CreatePic9
                         ' Clearing the URL on both players stops whatever they were playing.
                         CPlayer.cmplayer1.URL() = "" 'File Enqueue
                         CreatePic5.cmplayer1.URL = "" 'Queried files
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch : End Try
                 End If
             End If

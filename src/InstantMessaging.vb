@@ -352,6 +352,7 @@ Public Class InstantMessaging
                     CPlayer.ProgressBar1.Value = 0
                     CPlayer.cmplayer1.URL = ""
                     CreatePic5.cmplayer1.URL = ""
+                    My.Forms.Menu.Unpause.Enabled = True
 
                 Catch
                     'Returns Nothing.

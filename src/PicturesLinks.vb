@@ -389,6 +389,7 @@ Public Class PicturesLinks
                         CPlayer.ProgressBar1.Value = 0
                         CPlayer.cmplayer1.URL = ""
                         CreatePic5.cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch
                     End Try
                 End If

@@ -269,6 +269,7 @@ Partial Public Class Scan
 
                         ' Both player controls are cleared so that neither keeps playing.
                         CreatePic5.cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch ex As Exception
                     End Try
 

@@ -406,6 +406,7 @@ Public Class SelectionsLinks
                         ' and clears its loaded media.
                         CPlayer.cmplayer1.URL = ""
                         CreatePic5.cmplayer1.URL = ""
+                        My.Forms.Menu.Unpause.Enabled = True
                     Catch
                     End Try
                 End If
