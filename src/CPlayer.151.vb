@@ -370,8 +370,8 @@ Partial Public Class CPlayer
             ' Reading My.Forms.Player1 creates the default instance if none exists. A new instance
             ' is not Visible, so the repeat buttons are left alone.
             If My.Forms.Player1.Visible Then
-                My.Forms.Player1.MainRepeat.Visible = True
-                My.Forms.Player1.MainUnRepeater.Visible = False
+                My.Forms.Player1.MainRepeat.Visible = Not RepeatCB1.Checked
+                My.Forms.Player1.MainUnRepeater.Visible = RepeatCB1.Checked
             End If
 
         Catch

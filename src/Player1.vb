@@ -313,9 +313,9 @@ Public Class Player1
 
     Private Sub MainRepeat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRepeat.Click
         Try
-            CPlayer.RepeatCB1.Checked = True
             MainRepeat.Visible = False
             MainUnRepeater.Visible = True
+            CPlayer.RepeatCB1.Checked = True
         Catch ex As Exception
         End Try
     End Sub
