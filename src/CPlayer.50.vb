@@ -211,7 +211,7 @@ Partial Public Class CPlayer
     Private Sub CPlayer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' CtrlKeyDown reads the live keyboard state, not e.Modifiers. Every key block below is
-            ' tested in turn, so one key press can run several blocks.
+            ' tested in turn.
             If My.Computer.Keyboard.CtrlKeyDown = True AndAlso e.KeyCode = Keys.T Then
 
 

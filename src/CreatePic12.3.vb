@@ -3,8 +3,8 @@ Partial Public Class CreatePic12
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each key test below is independent, so one press can run more than one block. Any exception
-    ''' that escapes an inner Try lands in the outer Catch and skips every later test.
+    ''' Each key test below is independent. Any exception that escapes an inner Try lands in the
+    ''' outer Catch and skips every later test.
     ''' </summary>
     Private Sub CreatePic12_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try

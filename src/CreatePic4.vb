@@ -249,8 +249,7 @@ Public Class CreatePic4
 
     ''' <summary>
     ''' KeyPreview is set in the designer, so this form sees keys before its child controls do.
-    ''' Every check is an independent If, so one key press can match more than one block, and the
-    ''' blocks run in the order written.
+    ''' Every check is an independent If, and the blocks run in the order written.
     ''' </summary>
     Private Sub CreatePic4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
