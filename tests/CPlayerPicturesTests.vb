@@ -391,6 +391,10 @@ Public Class CPlayerPicturesTests
                    cp.BackGPictureListbox.SelectedIndex = 2
                    Ui.Raise(cp.MainPicSubtr, "Click")
                    Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.BackGPictureListbox))
+                   cp.BackGPictureListbox.Items.Add(a)
+                   cp.BackGPictureListbox.SelectedIndex = 2
+                   Ui.Raise(frame.RemoveOnePic, "Click")
+                   Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.BackGPictureListbox))
                End Sub)
     End Sub
 

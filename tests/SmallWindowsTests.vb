@@ -44,7 +44,7 @@ Public Class SmallWindowsTests
                End Sub)
     End Sub
 
-    ' Pop-out frames are picked by number, 1 to 16; a number out of range is refused with a message.
+    ' Pop-out frames are picked by number, 1 to 16; a number out of range, or none, is refused with a message.
     <Fact>
     Public Sub PopOutFrameOpacityTakesOnlyFrames1To16()
         Ui.Run(Sub()
@@ -53,6 +53,10 @@ Public Class SmallWindowsTests
                    f.PopOutPicsRbtn.Checked = True
                    f.MainTrackBar.Value = 50
                    f.PicOption.Text = "17"
+                   Ui.Shown.Clear()
+                   Ui.Raise(f.MainTrackBar, "Scroll")
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Enter Pop Out Picture from: 1 - 16"))
+                   f.PicOption.Text = ""                      ' the box as the window opens
                    Ui.Shown.Clear()
                    Ui.Raise(f.MainTrackBar, "Scroll")
                    Assert.Contains(Ui.Shown, Function(s) s.Contains("Enter Pop Out Picture from: 1 - 16"))
