@@ -249,7 +249,7 @@ Partial Public Class CPlayer
 
     End Sub
 
-    Private Sub SetGroupBackground(ByVal group As Control, ByVal fileName As String)
+    Friend Sub SetGroupBackground(ByVal group As Control, ByVal fileName As String)
         Dim oldImage As Image = group.BackgroundImage
         group.BackgroundImage = System.Drawing.Image.FromFile(fileName)
         If oldImage IsNot Nothing Then oldImage.Dispose()

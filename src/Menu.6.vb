@@ -222,11 +222,11 @@ Partial Public Class Menu
 
                 ' Each FromFile call decodes the file into its own Image, so the three controls
                 ' never share one object. GDI+ keeps the file in use while these images exist.
-                lsbox.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(lsbox, OpenFileDialog1.FileName)
                 ' The left picture also goes onto CPlayer's IconSimpSelect and cmChangeSz. The
                 ' right picture goes onto cmChangeSz2 and IconProfSelect.
-                CPlayer.IconSimpSelect.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                CPlayer.cmChangeSz.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(CPlayer.IconSimpSelect, OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(CPlayer.cmChangeSz, OpenFileDialog1.FileName)
 
             End If
 
@@ -248,9 +248,9 @@ Partial Public Class Menu
 
             Else
 
-                rsbox.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                CPlayer.cmChangeSz2.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                CPlayer.IconProfSelect.BackgroundImage = Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(rsbox, OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(CPlayer.cmChangeSz2, OpenFileDialog1.FileName)
+                CPlayer.SetGroupBackground(CPlayer.IconProfSelect, OpenFileDialog1.FileName)
 
             End If
 
