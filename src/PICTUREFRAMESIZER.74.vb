@@ -11,9 +11,9 @@ Partial Public Class PictureFrameSizer
 	Private Sub PicStyle2_Click(sender As System.Object, e As System.EventArgs) Handles PicStyle2.Click
 		Try
 			' The text is converted to a number for these comparisons. Empty or non-numeric text
-			' raises an exception, and the empty Catch swallows it, so the click does nothing and
-			' shows no message. Decimals such as 2.5 pass this range test.
-			If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+			' gets the range message too, and the click changes no layout. Decimals such as 2.5
+			' pass this range test.
+			If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
 				' Chr(13) puts the Spanish text on its own line under the English text.
 				MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
 				Exit Sub
@@ -122,8 +122,8 @@ Partial Public Class PictureFrameSizer
 					CreatePic16.Panel4.BackgroundImageLayout = ImageLayout.Center
 				End If
 			Else
-				' This single-frame path repeats the range test with the same conversion rules, so
-				' empty or non-numeric text also ends here through the Catch.
+				' This single-frame path repeats the range test with the same conversion rules. Empty
+				' or non-numeric text never gets here, as the test above stops it.
 				If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
 					MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
 					Exit Sub
