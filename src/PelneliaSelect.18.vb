@@ -190,6 +190,7 @@ Partial Public Class PelneliaSelect
             Else
                 CreatePic2.AllowTransparency = False
                 CreatePic3.AllowTransparency = False
+                CreatePic4.AllowTransparency = False
                 CreatePic6.AllowTransparency = False
                 CreatePic7.AllowTransparency = False
                 CreatePic8.AllowTransparency = False
