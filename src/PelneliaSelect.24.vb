@@ -535,6 +535,7 @@ Partial Public Class PelneliaSelect
                     PLAYLISTCOLOR.Visible = True
                     CreateText16.Visible = True
 
+                    CreatePic5.Visible = True
                     CreatePic6.Visible = True
                     CreatePic7.Visible = True
                     CreatePic8.Visible = True
