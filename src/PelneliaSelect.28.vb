@@ -341,6 +341,7 @@ Partial Public Class PelneliaSelect
                 Catch ex As Exception
                 End Try
                 CreatePic18.WindowState = FormWindowState.Normal
+                CreatePic12.WindowState = FormWindowState.Normal
                 CreatePic3.WindowState = FormWindowState.Normal
                 CreatePic17.WindowState = FormWindowState.Normal
                 PLAYLISTCOLOR.WindowState = FormWindowState.Normal
@@ -365,6 +366,7 @@ Partial Public Class PelneliaSelect
                 CreatePic2.WindowState = FormWindowState.Normal
 
                 CreatePic18.Visible = True
+                CreatePic12.Visible = True
                 CreatePic3.Visible = True
                 CreatePic17.Visible = True
                 PLAYLISTCOLOR.Visible = True
