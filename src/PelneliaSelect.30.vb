@@ -108,7 +108,7 @@ Partial Public Class PelneliaSelect
                             OpenFileDialog2.Title = "Pelnelia"
                             OpenFileDialog2.Multiselect = False
 
-                            CreatePic13.CreatePictureBox1.ImageLocation = OpenFileDialog2.FileName
+                            CreatePic13.CreatePictureBox1.Load(OpenFileDialog2.FileName)
                             Dim Size1 As New Size(320, 240)
                             ' Scales to exactly 320x240 pixels without keeping the aspect ratio; a
                             ' 1920x1080 image becomes 320x240. Any failure loading or scaling the
