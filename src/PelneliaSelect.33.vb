@@ -159,10 +159,9 @@ Partial Public Class PelneliaSelect
     Private Sub TxtViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtViewer.Click
         Try
             ' Comparing the text with a number first converts it to Double. Empty or non-numeric
-            ' text throws there, the empty Catch swallows it, and the click does nothing and shows
-            ' no message. Only 1 through 15 pass; a fraction such as 2.5 passes the check but
-            ' matches no window below.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            ' text gets the message too. Only 1 through 15 pass; a fraction such as 2.5 passes the
+            ' check but matches no window below.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 ' Chr(13) is a carriage return that puts the English and Spanish prompts on
                 ' separate lines.
                 MsgBox("Enter Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
@@ -250,9 +249,9 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub TxtCloser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCloser.Click
         Try
-            ' This is the same range check as in TxtViewer_Click, with the same silent exit on
+            ' This is the same range check as in TxtViewer_Click, with the same message for
             ' non-numeric text.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 MsgBox("Enter Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
             Else
                 If TxtOption.Text = 1 Then
@@ -351,8 +350,8 @@ Partial Public Class PelneliaSelect
     Private Sub chngPopTextfnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextfnt.Click
         Try
             ' This is the same numeric range check as in the show and hide handlers, so
-            ' non-numeric text again exits silently.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            ' non-numeric text again gets the message.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
             Else
 
