@@ -128,10 +128,9 @@ Partial Public Class PictureFrameSizer
         Try
             If MainPicRbtn.Checked = True Then
                 ' PicOption.Text is converted to Double for these comparisons. Empty or
-                ' non-numeric text throws InvalidCastException, which the Catch below swallows, so
-                ' nothing hides and no message shows. Or evaluates both sides, so the text is
-                ' converted twice.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                ' non-numeric text gets the range message too, so nothing hides. Or evaluates both
+                ' sides, so the text is converted twice.
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -163,7 +162,7 @@ Partial Public Class PictureFrameSizer
             ' Each option is tested in its own If rather than ElseIf, so the checks run one after
             ' another on the same number.
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -195,7 +194,7 @@ Partial Public Class PictureFrameSizer
             ' Pop-out windows accept 1 to 16, while the main and external frames accept only 1 to
             ' 8.
             If PopOutPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     ' A value that passes the range check but is not whole, such as 2.5, matches
@@ -267,9 +266,9 @@ Partial Public Class PictureFrameSizer
     Private Sub ChngPoPoutTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChngPoPoutTxt.TextChanged
         Try
             If PopOutTxtRbtn.Checked = True Then
-                ' Empty or non-numeric TxtOption text throws on conversion and is swallowed by the
-                ' Catch, so the typed text is dropped without a message.
-                If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+                ' Empty or non-numeric TxtOption text gets the range message too, so the typed
+                ' text is dropped with a message.
+                If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                     MsgBox("Enter Text to change from: 1 - 16" & Chr(13) & "Entre el Texto a cambiar desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If TxtOption.Text = 1 Then
