@@ -77,10 +77,9 @@ Partial Public Class PictureFrameSizer
 
             If PopOutPicRbtn.Checked = True Then
                 ' The text is compared with numbers by late-bound conversion. Empty or non-numeric
-                ' text throws, and the catch below swallows it with no message. Or evaluates both
-                ' sides. A value like 2.5 passes the range check but matches no window, so nothing
-                ' opens.
-                If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+                ' text gets the range message too. Or evaluates both sides. A value like 2.5 passes
+                ' the range check but matches no window, so nothing opens.
+                If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                     MsgBox("Enter Text Number from: 1 - 16" + vbCr + "Entre el Número del Texto desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If TxtOption.Text = 1 Then
@@ -154,13 +153,13 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' Stops under the same condition as ScanPics_Click. If both boxes were cleared after scanning
-    ''' began, this click leaves Timer365 running.
+    ''' Stops Timer365 whenever it is running, even if both boxes were cleared after scanning
+    ''' began.
     ''' </summary>
     Private Sub StopScanPics_Click(sender As Object, e As EventArgs)
         Try
 
-            If CPlayer.MainPicTimmingSel.CheckState = CheckState.Checked Or CPlayer.MainPicRandomChk.CheckState = CheckState.Checked Then
+            If CPlayer.Timer365.Enabled Then
                 CPlayer.Timer365.Stop()
             End If
 
@@ -185,9 +184,9 @@ Partial Public Class PictureFrameSizer
 
             ' Each numbered option first checks its range, then every whole number in range starts
             ' the same Timer1. Here the number only gates the start. Non-numeric or empty text
-            ' throws, so nothing starts and no message appears.
+            ' gets the range message, so nothing starts.
             If MainPlayListsRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Playlist from: 1 - 8" + vbCr + "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -219,7 +218,7 @@ Partial Public Class PictureFrameSizer
 
             ' Player screens read PicOption2. Every other numbered option reads PicOption.
             If MainPlayersViewRbtn.Checked = True Then
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
                     MsgBox("Enter the Players Video Screen from: 1 - 8" + vbCr + "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -250,7 +249,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If MainPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -280,7 +279,7 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -311,7 +310,7 @@ Partial Public Class PictureFrameSizer
             End If
             ' Pop-out frames are the only target that allows 1 - 16. The others stop at 8.
             If PopOutPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -383,7 +382,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If MainPlayListsRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Playlist from: 1 - 8" + vbCr + "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -414,7 +413,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If MainPlayersViewRbtn.Checked = True Then
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
                     MsgBox("Enter Players Viewer from: 1 - 8" + vbCr + "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -445,7 +444,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If MainPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -475,7 +474,7 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -505,7 +504,7 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If PopOutPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" + vbCr + "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
