@@ -21,9 +21,8 @@ Partial Public Class PictureFrameSizer
 
             If MainPlayListsRbtn.Checked = True Then
                 ' Comparing the Text string with an Integer converts the text to Double. Empty or
-                ' non-numeric text throws, the empty Catch swallows it, and nothing happens and no
-                ' message is shown.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                ' non-numeric text gets the range message too.
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     ' Chr(13) puts the Spanish text on a second line below the English text.
                     MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -61,7 +60,7 @@ Partial Public Class PictureFrameSizer
 
             If MainPlayersViewRbtn.Checked = True Then
                 ' Same rule as the playlist, 1 to 8, but read from PicOption2.
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
                     MsgBox("Enter Players Viewer from: 1 - 8" & Chr(13) & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -92,7 +91,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If MainPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -123,7 +122,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -156,7 +155,7 @@ Partial Public Class PictureFrameSizer
             If PopOutPicRbtn.Checked = True Then
                 ' The pop-out frame allows 1 to 16. For example, 12 passes here while 9 or more is
                 ' refused for the other choices.
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" & Chr(13) & "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
