@@ -11,9 +11,8 @@ Partial Public Class PictureFrameSizer
     Private Sub ChngInnerFrmClrs_Click(sender As System.Object, e As System.EventArgs) Handles ChngInnerFrmClrs.Click
         ' Only Cancel is tested below, so any other dialog result applies ColorDialog1.Color.
         Dim result As DialogResult
-        ' The Catch at the end has no body. Any exception raised inside, such as from converting
-        ' PicOptionColor.Text to a number, ends the handler with no message. Panels already
-        ' painted before the exception keep their new colour.
+        ' The Catch at the end has no body. Any exception raised inside ends the handler with no
+        ' message. Panels already painted before the exception keep their new colour.
         Try
             If AllSimultaneousFrmClr.CheckState = CheckState.Checked Then
                 ' The dialog opens once for all windows, so every visible window gets the same
@@ -201,9 +200,8 @@ Partial Public Class PictureFrameSizer
             Else
                 ' Comparing the text with a number converts it to a number first. For example,
                 ' "0", "-3" and "17" all show the notice. Or evaluates both sides every time. Text
-                ' that is not a number fails to convert, and the empty Catch absorbs the exception
-                ' without showing the notice.
-                If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+                ' that is not a number, such as an empty box, gets the same notice.
+                If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                     ' The notice gives the English line, then the Spanish line, separated by vbCr.
                     MsgBox("Enter the Inner Frame Number from: 1 - 16" & vbCr & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
