@@ -16,7 +16,8 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Widens every checked target by 5 pixels per tick. For example, 20 ticks make a target 100
     ''' pixels wider. Nothing here shrinks a target or caps its width. The option checks are
-    ''' separate Ifs rather than ElseIf, so every checked option acts in the same tick.
+    ''' separate Ifs rather than ElseIf, so every checked option acts in the same tick. An index
+    ''' out of range stops the timer before its message, so the message shows once.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Any exception ends only the current tick, and the Catch below discards it. The timer is
@@ -35,9 +36,11 @@ Partial Public Class PictureFrameSizer
                 ' throws, and the Catch skips the rest of this tick, so no later checked option
                 ' acts either.
                 If Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -84,9 +87,11 @@ Partial Public Class PictureFrameSizer
             ' by the other options.
             If Me.MainPlayersViewRbtn.Checked = True Then
                 If Me.PicOption2.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption2.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -129,9 +134,11 @@ Partial Public Class PictureFrameSizer
             ' Main picture frames are CPlayer.DjPicbox1 to DjPicbox8, chosen by PicOption.
             If Me.MainPicRbtn.Checked = True Then
                 If Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -174,9 +181,11 @@ Partial Public Class PictureFrameSizer
             ' each window.
             If Me.ExtPicRbtn.Checked = True Then
                 If Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -217,9 +226,11 @@ Partial Public Class PictureFrameSizer
             ' Pop-out windows accept 1 to 16, so the upper check here is 17 rather than 9.
             If Me.PopOutPicRbtn.Checked = True Then
                 If Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & _
                       "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 17 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & _
                       "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
@@ -304,19 +315,19 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub FrameWidthRChange_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FrameWidthRChange.MouseMove
         Try
-            ' The offset is measured from the anchor, not from the previous move event.
+            ' The offset is measured from the anchor, which is the previous move event.
             Dim delta As Size = New Size(e.X - mPrevPos.X, e.Y - mPrevPos.Y)
 
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 Dim cmp1 As AxWMPLib.AxWindowsMediaPlayer = CPlayer.cmplayer1
-                ' The player is shifted by the full offset from the anchor on every move event
-                ' while the button is held.
+                ' The player is shifted by the offset from the anchor on every move event while
+                ' the button is held.
                 cmp1.Location = cmp1.Location + delta
-                ' e.Location - delta equals the old mPrevPos, so the anchor stays fixed for the
-                ' whole drag. For example, with the anchor at (10,10), a move to (15,12) gives
-                ' delta (5,2) and shifts the player by (5,2). A following move to (16,12) gives
-                ' delta (6,2) and shifts it by another (6,2).
-                mPrevPos = e.Location - delta
+                ' The anchor advances to the pointer, so each event shifts the player only by
+                ' the movement since the previous event. For example, with the anchor at (10,10),
+                ' a move to (15,12) shifts the player by (5,2). A following move to (16,12)
+                ' shifts it by another (1,0).
+                mPrevPos = e.Location
             Else
                 ' While no left button is down, the anchor follows the pointer. A drag therefore
                 ' measures from the last position reported before the press.
@@ -328,7 +339,7 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Stops the timer on release. For indexed options, the same range checks as the tick handler
-    ''' run again, and the timer is stopped only inside a branch for a valid index.
+    ''' run again. An index out of range or not a number shows the message and stops the timer too.
     ''' </summary>
     Private Sub FrameWidthRChange_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FrameWidthRChange.MouseUp
         Try
@@ -339,13 +350,15 @@ Partial Public Class PictureFrameSizer
             If Me.FlashPicRbtn.Checked = True Then
                 Timer1.Stop()
             End If
-            ' Non-numeric Text throws here as in the tick handler. The Catch then skips the
-            ' remaining checks, including any Stop that later options would have reached.
+            ' Non-numeric Text gets the message here and, as a number out of range does, stops
+            ' the timer.
             If Me.MainPlayListsRbtn.Checked = True Then
-                If Me.PicOption.Text < 1 Then
+                If Not IsNumeric(Me.PicOption.Text) OrElse Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -378,10 +391,12 @@ Partial Public Class PictureFrameSizer
 
             ' Player views check PicOption2 here, matching the tick handler.
             If Me.MainPlayersViewRbtn.Checked = True Then
-                If Me.PicOption2.Text < 1 Then
+                If Not IsNumeric(Me.PicOption2.Text) OrElse Me.PicOption2.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption2.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & _
                       "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -412,10 +427,12 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If Me.MainPicRbtn.Checked = True Then
-                If Me.PicOption.Text < 1 Then
+                If Not IsNumeric(Me.PicOption.Text) OrElse Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -471,10 +488,12 @@ Partial Public Class PictureFrameSizer
             End If
             ' External frames use the 1 to 8 range, matching the tick handler.
             If Me.ExtPicRbtn.Checked = True Then
-                If Me.PicOption.Text < 1 Then
+                If Not IsNumeric(Me.PicOption.Text) OrElse Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 9 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & _
                     "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
@@ -506,10 +525,12 @@ Partial Public Class PictureFrameSizer
             End If
             ' Pop-out windows use the 1 to 16 range, matching the tick handler.
             If Me.PopOutPicRbtn.Checked = True Then
-                If Me.PicOption.Text < 1 Then
+                If Not IsNumeric(Me.PicOption.Text) OrElse Me.PicOption.Text < 1 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & _
                       "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 ElseIf Me.PicOption.Text >= 17 Then
+                    Timer1.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & _
                       "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
