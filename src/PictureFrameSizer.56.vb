@@ -311,8 +311,8 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub FrameTopChange_MouseDown(sender As Object, e As MouseEventArgs) Handles FrameTopChange.MouseDown
 
-        ' Errors here are swallowed as in the tick handler. Non-numeric text therefore leaves the
-        ' timer stopped with no message.
+        ' Errors here are swallowed as in the tick handler. Non-numeric text gets the range
+        ' message and leaves the timer stopped.
         Try
 
             ' Each checked selection is tested separately. If several are checked at once, Timer2
@@ -330,7 +330,7 @@ Partial Public Class PictureFrameSizer
             If MainPlayListsRbtn.Checked Then
                 ' This check must match the one in Timer2_Tick. Otherwise the timer could start
                 ' for a number the tick rejects, showing the message on every tick.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
                 Else
                     ' Every valid number leads to the same Timer2.Start. The number matters only
@@ -375,7 +375,7 @@ Partial Public Class PictureFrameSizer
             ' The player view range is checked against PicOption2, the same box the tick handler
             ' reads for this selection.
             If MainPlayersViewRbtn.Checked = True Then
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
                     MsgBox("Enter Players Viewer from: 1 - 8" & vbCr & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", vbInformation)
                 Else
                     If PicOption2.Text = 1 Then
@@ -414,7 +414,7 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If MainPicRbtn.Checked Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -455,7 +455,7 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If ExtPicRbtn.Checked Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
                     If PicOption.Text = 1 Then
@@ -495,7 +495,7 @@ Partial Public Class PictureFrameSizer
             End If
             If PopOutPicRbtn.Checked = True Then
                 ' The 1 to 16 bound here must stay equal to the pop-out bound in Timer2_Tick.
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 16", vbInformation)
                 Else
                     If PicOption.Text = 1 Then
