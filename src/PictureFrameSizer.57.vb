@@ -3,15 +3,14 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' On release, Timer2 is stopped for the control panel, the Flash picture and every in-range
-    ''' number. An out-of-range number only shows the message and leaves Timer2 running or stopped
-    ''' as it was.
+    ''' number. An out-of-range number shows the message and stops Timer2 too.
     ''' </summary>
     Private Sub FrameTopChange_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FrameTopChange.MouseUp
 
 
         ' The box text is compared to numbers by late-bound conversion to Double. Text that is not
-        ' a number, including an empty box, throws here. The empty Catch swallows it, so the
-        ' release then does nothing and shows no message.
+        ' a number, including an empty box, fails the range test below, so it gets the message
+        ' and Timer2 stops.
         Try
 
             ' This choice reads neither number box and stops Timer2 whatever they hold.
@@ -36,8 +35,9 @@ Partial Public Class PictureFrameSizer
                 ' Or evaluates both sides before testing. The test ">= 9" makes 8 the largest
                 ' accepted number. Fractional text such as 2.5 passes this range test but matches
                 ' none of the equality tests below, so nothing is stopped.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
 
+                    Timer2.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
                 Else
 
@@ -103,10 +103,11 @@ Partial Public Class PictureFrameSizer
             If MainPlayersViewRbtn.Checked = True Then 'CPlayer-Player
 
                 ' The ranges here must match the ones in Timer4_Tick. If the tick accepts a number
-                ' that this test rejects, the release shows the message instead of stopping
+                ' that this test rejects, the release shows the message as well as stopping
                 ' Timer2.
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
 
+                    Timer2.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" & vbCr & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", vbInformation)
                 Else
 
@@ -164,8 +165,9 @@ Partial Public Class PictureFrameSizer
 
             If MainPicRbtn.Checked = True Then 'CPlayer-Picture
 
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
 
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -221,8 +223,9 @@ Partial Public Class PictureFrameSizer
             End If
             If ExtPicRbtn.Checked = True Then
 
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
 
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -279,8 +282,9 @@ Partial Public Class PictureFrameSizer
             ' Pop-out frames accept 1 to 16, so the upper test is ">= 17", not ">= 9".
             If PopOutPicRbtn.Checked = True Then
 
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
 
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 16", vbInformation)
                 Else
 
@@ -389,7 +393,8 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Each tick adds 5 pixels to the Height of the chosen element. For example, 20 ticks make it
     ''' 100 pixels taller. Nothing here sets an upper limit, so growth goes on for as long as the
-    ''' timer fires. An out-of-range number shows its message again on every tick.
+    ''' timer fires. An out-of-range number stops the timer before its message, so the message
+    ''' shows once.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         '*********New Flash Picture and Player Control Panel Display ect... Routine************************
@@ -418,6 +423,7 @@ Partial Public Class PictureFrameSizer
                 ' CPlayer.ChordsDJList n, for n from 1 to 8.
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
 
+                    Timer4.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
                 Else
 
@@ -486,6 +492,7 @@ Partial Public Class PictureFrameSizer
                 ' n.
                 If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
 
+                    Timer4.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" & vbCr & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", vbInformation)
                 Else
 
@@ -552,6 +559,7 @@ Partial Public Class PictureFrameSizer
                 ' Picture frame n maps to CPlayer.DjPicbox n, for n from 1 to 8.
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
 
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -619,6 +627,7 @@ Partial Public Class PictureFrameSizer
                 ' are Screener.Pic1 to Pic8, not CPlayer's.
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
 
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -685,6 +694,7 @@ Partial Public Class PictureFrameSizer
                 ' This accepts 1 to 16. Each number maps to a frame of its own below.
                 If PicOption.Text < 1 Or PicOption.Text >= 17 Then
 
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 16", vbInformation)
                 Else
 
