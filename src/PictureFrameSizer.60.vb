@@ -5,22 +5,22 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Applies a colour picked in ColorDialog1 as the back colour of panel CreateText1 to
-    ''' CreateText16, chosen by the number in TxtOption. Any exception ends the handler silently in
-    ''' the empty Catch.
+    ''' CreateText16, chosen by the number in TxtOption. Text that is not a number shows the range
+    ''' prompt; any exception ends the handler silently in the empty Catch.
     ''' </summary>
     Private Sub chngPopTextBckgColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextBckgColor.Click
         Try
             ' Text and Integer are compared as numbers here, so the text is converted first. Text
-            ' that is not a number, including an empty box, fails that conversion; the empty Catch
-            ' absorbs it, so the click does nothing and shows no prompt.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+            ' that is not a number, including an empty box, gets the range prompt before any
+            ' conversion.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                 MsgBox("Enter the Text Number from: 1 - 16" & vbCr & "Entre el Número del Texto desde el: 1 - 16", MsgBoxStyle.Information, Nothing)
                 Return
             End If
-            ' Each branch compares the raw text as a string, not the number checked above. "03", "
-            ' 3" or "2.5" pass the range test but match none of "1" to "16", so no dialog opens.
+            ' Each branch compares the text as a number, so "03" or " 3" selects panel 3, while a
+            ' fraction such as "2.5" passes the test above but reaches no branch.
             ' Only one branch can match, because the text does not change between tests.
-            If TxtOption.Text = "1" Then
+            If TxtOption.Text = 1 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ' On Cancel, the dialog goes back to its default settings. The next time it
                     ' opens, it starts from the default rather than the last colour picked. The
@@ -31,105 +31,105 @@ Partial Public Class PictureFrameSizer
                     CreateText1.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "2" Then
+            If TxtOption.Text = 2 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText2.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "3" Then
+            If TxtOption.Text = 3 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText3.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "4" Then
+            If TxtOption.Text = 4 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText4.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "5" Then
+            If TxtOption.Text = 5 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText5.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "6" Then
+            If TxtOption.Text = 6 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText6.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "7" Then
+            If TxtOption.Text = 7 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText7.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "8" Then
+            If TxtOption.Text = 8 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText8.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "9" Then
+            If TxtOption.Text = 9 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText9.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "10" Then
+            If TxtOption.Text = 10 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText10.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "11" Then
+            If TxtOption.Text = 11 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText11.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "12" Then
+            If TxtOption.Text = 12 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText12.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "13" Then
+            If TxtOption.Text = 13 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText13.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "14" Then
+            If TxtOption.Text = 14 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText14.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "15" Then
+            If TxtOption.Text = 15 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText15.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "16" Then
+            If TxtOption.Text = 16 Then
                 If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -147,17 +147,15 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub chngPopTextfnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextfnt.Click
         Try
-            ' Numeric comparison of the text. Non-numeric or empty input throws here and is
-            ' swallowed by the Catch without a prompt. Values from 1 up to but not including 17
-            ' pass, so 16.5 passes but matches no branch below.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+            ' Numeric comparison of the text. Non-numeric or empty input gets the range prompt.
+            ' Values from 1 up to but not including 17 pass, so 16.5 passes but matches no
+            ' branch below.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                 MsgBox("Enter the Text Number from: 1 - 16" & vbCr & "Entre el Número del Texto desde el: 1 - 16", MsgBoxStyle.Information, Nothing)
                 Return
             End If
-            ' String equality, not numeric: only the exact texts "1" to "16" select a panel.
-            ' Option Compare Text makes the comparison case-insensitive, which has no effect on
-            ' digits.
-            If TxtOption.Text = "1" Then
+            ' Numeric equality, as in the colour handler: "03" selects panel 3.
+            If TxtOption.Text = 1 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     ' Cancel resets the dialog to its default font. The next time it opens, it
                     ' shows the default rather than the previous choice. The panel's font stays
@@ -169,105 +167,105 @@ Partial Public Class PictureFrameSizer
                     CreateText1.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "2" Then
+            If TxtOption.Text = 2 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText2.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "3" Then
+            If TxtOption.Text = 3 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText3.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "4" Then
+            If TxtOption.Text = 4 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText4.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "5" Then
+            If TxtOption.Text = 5 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText5.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "6" Then
+            If TxtOption.Text = 6 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText6.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "7" Then
+            If TxtOption.Text = 7 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText7.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "8" Then
+            If TxtOption.Text = 8 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText8.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "9" Then
+            If TxtOption.Text = 9 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText9.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "10" Then
+            If TxtOption.Text = 10 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText10.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "11" Then
+            If TxtOption.Text = 11 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText11.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "12" Then
+            If TxtOption.Text = 12 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText12.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "13" Then
+            If TxtOption.Text = 13 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText13.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "14" Then
+            If TxtOption.Text = 14 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText14.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "15" Then
+            If TxtOption.Text = 15 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
                     CreateText15.Text1.Font = FontDialog1.Font
                 End If
             End If
-            If TxtOption.Text = "16" Then
+            If TxtOption.Text = 16 Then
                 If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                     FontDialog1.Reset()
                 Else
