@@ -11,12 +11,11 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub chngInnerFpic2_Click(sender As Object, e As EventArgs) Handles chngInnerFpic2.Click
         Try
-            ' CDbl throws on empty or non-numeric text, so such input skips this message and goes
-            ' straight to the Catch. The test is numeric, so text such as "16.5" or "01" passes
-            ' it, yet it matches none of the exact strings "1" to "16" below. With the box
-            ' checked, the dialog still opens and the chosen file is then not used. Unchecked,
-            ' nothing happens. Or evaluates both sides, so CDbl runs twice.
-            If CDbl(PicOptionColor.Text) < 1 Or CDbl(PicOptionColor.Text) >= 17 Then
+            ' Empty or non-numeric text gets this message before CDbl runs. The frames below are
+            ' matched as numbers, so "01" selects frame 1, while a fraction such as "16.5" passes
+            ' here but selects no frame: with the box checked, the dialog still opens and the
+            ' chosen file is then not used. Or evaluates both sides, so CDbl runs twice.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (CDbl(PicOptionColor.Text) < 1 Or CDbl(PicOptionColor.Text) >= 17) Then
                 ' vbCr puts the English and Spanish prompts on separate lines.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + vbCr + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
             Else
@@ -37,7 +36,7 @@ Partial Public Class PictureFrameSizer
                     Else
                         ' The frame is changed only while it is visible; a hidden frame keeps its
                         ' current images.
-                        If PicOptionColor.Text = "1" AndAlso CreatePic1.Visible = True Then
+                        If PicOptionColor.Text = 1 AndAlso CreatePic1.Visible = True Then
                             ' Each FromFile call reads the file again, so every panel gets its own
                             ' Image object. Image.FromFile keeps the file locked while that Image
                             ' exists. If the file cannot be loaded, this first call already
@@ -47,49 +46,49 @@ Partial Public Class PictureFrameSizer
                             CreatePic1.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic1.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "2" AndAlso CreatePic2.Visible = True Then
+                        If PicOptionColor.Text = 2 AndAlso CreatePic2.Visible = True Then
                             CreatePic2.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic2.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic2.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic2.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "3" AndAlso CreatePic3.Visible = True Then
+                        If PicOptionColor.Text = 3 AndAlso CreatePic3.Visible = True Then
                             CreatePic3.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic3.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic3.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic3.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "4" AndAlso CreatePic4.Visible = True Then
+                        If PicOptionColor.Text = 4 AndAlso CreatePic4.Visible = True Then
                             CreatePic4.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic4.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic4.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic4.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "5" AndAlso CreatePic5.Visible = True Then
+                        If PicOptionColor.Text = 5 AndAlso CreatePic5.Visible = True Then
                             CreatePic5.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic5.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic5.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic5.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "6" AndAlso CreatePic6.Visible = True Then
+                        If PicOptionColor.Text = 6 AndAlso CreatePic6.Visible = True Then
                             CreatePic6.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic6.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic6.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic6.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "7" AndAlso CreatePic7.Visible = True Then
+                        If PicOptionColor.Text = 7 AndAlso CreatePic7.Visible = True Then
                             CreatePic7.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic7.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic7.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic7.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "8" AndAlso CreatePic8.Visible = True Then
+                        If PicOptionColor.Text = 8 AndAlso CreatePic8.Visible = True Then
                             CreatePic8.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic8.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic8.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic8.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "9" AndAlso CreatePic9.Visible = True Then
+                        If PicOptionColor.Text = 9 AndAlso CreatePic9.Visible = True Then
                             CreatePic9.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic9.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic9.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -97,43 +96,43 @@ Partial Public Class PictureFrameSizer
                         End If
                         ' Frame number 10 is PLAYLISTCOLOR rather than a CreatePic control; any
                         ' change to the frame lookup has to keep this mapping.
-                        If PicOptionColor.Text = "10" AndAlso PLAYLISTCOLOR.Visible = True Then
+                        If PicOptionColor.Text = 10 AndAlso PLAYLISTCOLOR.Visible = True Then
                             PLAYLISTCOLOR.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             PLAYLISTCOLOR.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             PLAYLISTCOLOR.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             PLAYLISTCOLOR.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "11" AndAlso CreatePic11.Visible = True Then
+                        If PicOptionColor.Text = 11 AndAlso CreatePic11.Visible = True Then
                             CreatePic11.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic11.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic11.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic11.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "12" AndAlso CreatePic12.Visible = True Then
+                        If PicOptionColor.Text = 12 AndAlso CreatePic12.Visible = True Then
                             CreatePic12.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic12.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic12.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic12.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "13" AndAlso CreatePic13.Visible = True Then
+                        If PicOptionColor.Text = 13 AndAlso CreatePic13.Visible = True Then
                             CreatePic13.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic13.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic13.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic13.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "14" AndAlso CreatePic14.Visible = True Then
+                        If PicOptionColor.Text = 14 AndAlso CreatePic14.Visible = True Then
                             CreatePic14.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic14.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic14.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic14.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "15" AndAlso CreatePic15.Visible = True Then
+                        If PicOptionColor.Text = 15 AndAlso CreatePic15.Visible = True Then
                             CreatePic15.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic15.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic15.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic15.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
-                        If PicOptionColor.Text = "16" AndAlso CreatePic16.Visible = True Then
+                        If PicOptionColor.Text = 16 AndAlso CreatePic16.Visible = True Then
                             CreatePic16.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic16.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                             CreatePic16.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -145,12 +144,12 @@ Partial Public Class PictureFrameSizer
                 Else
                     ' Single-panel mode: only Panel2 of the chosen frame is set, and Visible is
                     ' not checked here, so a hidden frame still receives the image. The dialog
-                    ' opens only after the frame number has matched one of the exact strings.
-                    If PicOptionColor.Text = "1" Then
+                    ' opens only after the frame number has matched one of the numbers.
+                    If PicOptionColor.Text = 1 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
-                        ' Each frame block shows its own dialog, but the exact string matches mean
-                        ' at most one block runs per click.
+                        ' Each frame block shows its own dialog, but the number matches mean at
+                        ' most one block runs per click.
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
                             OpenFileDialog1.Reset()
                         Else
@@ -159,7 +158,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic1.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "2" Then
+                    If PicOptionColor.Text = 2 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -168,7 +167,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic2.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "3" Then
+                    If PicOptionColor.Text = 3 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -177,7 +176,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic3.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "4" Then
+                    If PicOptionColor.Text = 4 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -186,7 +185,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic4.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "5" Then
+                    If PicOptionColor.Text = 5 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -195,7 +194,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic5.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "6" Then
+                    If PicOptionColor.Text = 6 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -204,7 +203,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic6.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "7" Then
+                    If PicOptionColor.Text = 7 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -213,7 +212,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic7.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "8" Then
+                    If PicOptionColor.Text = 8 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -222,7 +221,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic8.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "9" Then
+                    If PicOptionColor.Text = 9 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -231,7 +230,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic9.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "10" Then
+                    If PicOptionColor.Text = 10 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -241,7 +240,7 @@ Partial Public Class PictureFrameSizer
                             PLAYLISTCOLOR.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "11" Then
+                    If PicOptionColor.Text = 11 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -250,7 +249,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic11.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "12" Then
+                    If PicOptionColor.Text = 12 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -259,7 +258,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic12.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "13" Then
+                    If PicOptionColor.Text = 13 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -268,7 +267,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic13.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "14" Then
+                    If PicOptionColor.Text = 14 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -277,7 +276,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic14.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "15" Then
+                    If PicOptionColor.Text = 15 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -286,7 +285,7 @@ Partial Public Class PictureFrameSizer
                             CreatePic15.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                         End If
                     End If
-                    If PicOptionColor.Text = "16" Then
+                    If PicOptionColor.Text = 16 Then
                         OpenFileDialog1.Title = "Collage Control"
                         OpenFileDialog1.Filter = "All Files |*.*"
                         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
