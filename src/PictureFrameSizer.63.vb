@@ -5,7 +5,7 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Applies a user-picked file as the background of the frame numbered in PicOptionColor.
-    ''' Non-numeric text, a missing file and a file that is not an image all end in the empty Catch.
+    ''' A missing file and a file that is not an image end in the empty Catch.
     ''' The user sees no message, and no panel changes unless an assignment before the failing one
     ''' already ran.
     ''' </summary>
@@ -15,10 +15,10 @@ Partial Public Class PictureFrameSizer
 
 
             ' Comparing Text with a number converts the text to Double, so text such as "abc"
-            ' throws into the Catch instead of showing the message. Or does not short-circuit, so
-            ' both conversions always run. The range passes 1 to 16 inclusive, but also values
-            ' like 2.5 or "03". These pass here yet match none of the exact string tests below.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            ' gets the message before any conversion. Or does not short-circuit, so both
+            ' conversions in the parentheses run. The range passes 1 to 16 inclusive, but also
+            ' values like 2.5, which match none of the number tests below; "03" matches 3.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) moves the Spanish text to a second line of the message box.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", vbInformation)
                 Return
@@ -42,9 +42,9 @@ Partial Public Class PictureFrameSizer
                 Else
 
                     ' In this path the frame must also be Visible. A hidden frame is skipped
-                    ' silently after the user has already picked a file. The text is compared
-                    ' exactly, so at most one of the sixteen tests can match.
-                    If PicOptionColor.Text = "1" AndAlso CreatePic1.Visible = True Then
+                    ' silently after the user has already picked a file. The text is compared as
+                    ' a number, so at most one of the sixteen tests can match.
+                    If PicOptionColor.Text = 1 AndAlso CreatePic1.Visible = True Then
                         ' Each panel gets its own Image from a separate FromFile call, so the same
                         ' file is decoded four times. GDI+ keeps the file open for as long as
                         ' those images live. If the file is not a readable image, this first call
@@ -58,14 +58,14 @@ Partial Public Class PictureFrameSizer
                         CreatePic1.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "2" AndAlso CreatePic2.Visible = True Then
+                    If PicOptionColor.Text = 2 AndAlso CreatePic2.Visible = True Then
                         CreatePic2.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic2.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic2.Panel2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic2.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "3" AndAlso CreatePic3.Visible = True Then
+                    If PicOptionColor.Text = 3 AndAlso CreatePic3.Visible = True Then
                         CreatePic3.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic3.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic3.Panel2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -73,7 +73,7 @@ Partial Public Class PictureFrameSizer
 
 
                     End If
-                    If PicOptionColor.Text = "4" AndAlso CreatePic4.Visible = True Then
+                    If PicOptionColor.Text = 4 AndAlso CreatePic4.Visible = True Then
                         CreatePic4.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic4.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic4.Panel2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -82,7 +82,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
 
-                    If PicOptionColor.Text = "5" AndAlso CreatePic5.Visible = True Then
+                    If PicOptionColor.Text = 5 AndAlso CreatePic5.Visible = True Then
 
                         CreatePic5.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic5.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -91,7 +91,7 @@ Partial Public Class PictureFrameSizer
 
 
                     End If
-                    If PicOptionColor.Text = "6" AndAlso CreatePic6.Visible = True Then
+                    If PicOptionColor.Text = 6 AndAlso CreatePic6.Visible = True Then
                         CreatePic6.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic6.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic6.Panel2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -100,7 +100,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
 
-                    If PicOptionColor.Text = "7" AndAlso CreatePic7.Visible = True Then
+                    If PicOptionColor.Text = 7 AndAlso CreatePic7.Visible = True Then
 
                         CreatePic7.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic7.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -110,7 +110,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
 
-                    If PicOptionColor.Text = "8" AndAlso CreatePic8.Visible = True Then
+                    If PicOptionColor.Text = 8 AndAlso CreatePic8.Visible = True Then
 
                         CreatePic8.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic8.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -118,7 +118,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic8.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "9" AndAlso CreatePic9.Visible = True Then
+                    If PicOptionColor.Text = 9 AndAlso CreatePic9.Visible = True Then
 
                         CreatePic9.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic9.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -128,14 +128,14 @@ Partial Public Class PictureFrameSizer
                     End If
                     ' Frame number 10 maps to PLAYLISTCOLOR rather than a CreatePic10. The
                     ' single-panel path below uses the same mapping.
-                    If PicOptionColor.Text = "10" AndAlso PLAYLISTCOLOR.Visible = True Then
+                    If PicOptionColor.Text = 10 AndAlso PLAYLISTCOLOR.Visible = True Then
                         PLAYLISTCOLOR.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         PLAYLISTCOLOR.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         PLAYLISTCOLOR.Panel2.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         PLAYLISTCOLOR.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "11" AndAlso CreatePic11.Visible = True Then
+                    If PicOptionColor.Text = 11 AndAlso CreatePic11.Visible = True Then
 
                         CreatePic11.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic11.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -143,7 +143,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic11.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "12" AndAlso CreatePic12.Visible = True Then
+                    If PicOptionColor.Text = 12 AndAlso CreatePic12.Visible = True Then
 
                         CreatePic12.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic12.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -151,7 +151,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic12.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "13" AndAlso CreatePic13.Visible = True Then
+                    If PicOptionColor.Text = 13 AndAlso CreatePic13.Visible = True Then
 
 
                         CreatePic13.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -160,7 +160,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic13.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "14" AndAlso CreatePic14.Visible = True Then
+                    If PicOptionColor.Text = 14 AndAlso CreatePic14.Visible = True Then
 
                         CreatePic14.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic14.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -169,7 +169,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
 
-                    If PicOptionColor.Text = "15" AndAlso CreatePic15.Visible = True Then
+                    If PicOptionColor.Text = 15 AndAlso CreatePic15.Visible = True Then
 
                         CreatePic15.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic15.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -177,7 +177,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic15.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
 
                     End If
-                    If PicOptionColor.Text = "16" AndAlso CreatePic16.Visible = True Then
+                    If PicOptionColor.Text = 16 AndAlso CreatePic16.Visible = True Then
 
                         CreatePic16.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                         CreatePic16.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -194,8 +194,8 @@ Partial Public Class PictureFrameSizer
             Else
                 ' Unlike the all-layers path, this path does not test Visible, and the dialog
                 ' opens only after a frame number matches. A value that passed the range check but
-                ' matches no exact text, such as "03", shows no dialog at all.
-                If PicOptionColor.Text = "1" Then
+                ' matches no number, such as 2.5, shows no dialog at all.
+                If PicOptionColor.Text = 1 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     ' Each frame's block opens its own dialog, but only one block can match, so
@@ -211,7 +211,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "2" Then
+                If PicOptionColor.Text = 2 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -223,7 +223,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "3" Then
+                If PicOptionColor.Text = 3 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -235,7 +235,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "4" Then
+                If PicOptionColor.Text = 4 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -248,7 +248,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If PicOptionColor.Text = "5" Then
+                If PicOptionColor.Text = 5 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -260,7 +260,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "6" Then
+                If PicOptionColor.Text = 6 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -273,7 +273,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If PicOptionColor.Text = "7" Then
+                If PicOptionColor.Text = 7 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -286,7 +286,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If PicOptionColor.Text = "8" Then
+                If PicOptionColor.Text = 8 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -298,7 +298,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "9" Then
+                If PicOptionColor.Text = 9 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -310,7 +310,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "10" Then
+                If PicOptionColor.Text = 10 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -323,7 +323,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "11" Then
+                If PicOptionColor.Text = 11 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -335,7 +335,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "12" Then
+                If PicOptionColor.Text = 12 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -347,7 +347,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "13" Then
+                If PicOptionColor.Text = 13 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -359,7 +359,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "14" Then
+                If PicOptionColor.Text = 14 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -372,7 +372,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If PicOptionColor.Text = "15" Then
+                If PicOptionColor.Text = 15 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -384,7 +384,7 @@ Partial Public Class PictureFrameSizer
 
                     End If
                 End If
-                If PicOptionColor.Text = "16" Then
+                If PicOptionColor.Text = 16 Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
                     If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
