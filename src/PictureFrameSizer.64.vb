@@ -13,14 +13,14 @@ Partial Public Class PictureFrameSizer
         Try
 
             ' Comparing the Text string with an Integer converts the text to Double. Empty or
-            ' non-numeric text throws here and ends up in the empty Catch, so nothing happens.
-            ' Only values from 1 up to but not including 17 get past this check.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            ' non-numeric text gets the message before any conversion. Only values from 1 up to
+            ' but not including 17 get past this check.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
             Else
                 ' In this branch the file dialog opens once, before the frame number is matched.
-                ' Text such as "2.5" or "03" passes the range check but matches none of the "1" to
-                ' "16" strings below, so a file can be picked and then nothing is set.
+                ' Text such as "2.5" passes the range check but matches none of the numbers 1 to
+                ' 16 below, so a file can be picked and then nothing is set; "03" matches 3.
                 If AllSimultaneousFrmClr.CheckState = CheckState.Checked Then
                     OpenFileDialog1.Title = "Collage Control"
                     OpenFileDialog1.Filter = "All Files |*.*"
@@ -29,10 +29,8 @@ Partial Public Class PictureFrameSizer
                     If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
                         OpenFileDialog1.Reset()
                     Else
-                        ' Frame numbers are matched as exact strings. Option Compare Text makes
-                        ' the comparison case-insensitive, but it does not make " 1" or "01" equal
-                        ' to "1".
-                        If PicOptionColor.Text = "1" Then
+                        ' Frame numbers are matched as numbers, so " 1" or "01" selects frame 1.
+                        If PicOptionColor.Text = 1 Then
                             ' The all-panels branch changes a frame only while it is visible. A
                             ' hidden frame is skipped silently.
                             If CreatePic1.Visible = True Then
@@ -47,7 +45,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic1.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "2" Then
+                        If PicOptionColor.Text = 2 Then
                             If CreatePic2.Visible = True Then
                                 CreatePic2.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic2.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -55,7 +53,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic2.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "3" Then
+                        If PicOptionColor.Text = 3 Then
                             If CreatePic3.Visible = True Then
                                 CreatePic3.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic3.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -63,7 +61,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic3.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "4" Then
+                        If PicOptionColor.Text = 4 Then
                             If CreatePic4.Visible = True Then
                                 CreatePic4.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic4.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -71,7 +69,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic4.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "5" Then
+                        If PicOptionColor.Text = 5 Then
                             If CreatePic5.Visible = True Then
                                 CreatePic5.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic5.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -79,7 +77,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic5.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "6" Then
+                        If PicOptionColor.Text = 6 Then
                             If CreatePic6.Visible = True Then
                                 CreatePic6.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic6.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -87,7 +85,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic6.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "7" Then
+                        If PicOptionColor.Text = 7 Then
                             If CreatePic7.Visible = True Then
                                 CreatePic7.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic7.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -95,7 +93,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic7.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "8" Then
+                        If PicOptionColor.Text = 8 Then
                             If CreatePic8.Visible = True Then
                                 CreatePic8.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic8.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -103,7 +101,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic8.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "9" Then
+                        If PicOptionColor.Text = 9 Then
                             If CreatePic9.Visible = True Then
                                 CreatePic9.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic9.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -111,7 +109,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic9.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "10" Then
+                        If PicOptionColor.Text = 10 Then
                             ' Frame number 10 is mapped to PLAYLISTCOLOR, and both branches of
                             ' this method use that mapping.
                             If PLAYLISTCOLOR.Visible = True Then
@@ -121,7 +119,7 @@ Partial Public Class PictureFrameSizer
                                 PLAYLISTCOLOR.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "11" Then
+                        If PicOptionColor.Text = 11 Then
                             If CreatePic11.Visible = True Then
                                 CreatePic11.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic11.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -129,7 +127,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic11.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "12" Then
+                        If PicOptionColor.Text = 12 Then
                             If CreatePic12.Visible = True Then
                                 CreatePic12.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic12.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -137,7 +135,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic12.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "13" Then
+                        If PicOptionColor.Text = 13 Then
                             If CreatePic13.Visible = True Then
                                 CreatePic13.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic13.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -145,7 +143,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic13.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "14" Then
+                        If PicOptionColor.Text = 14 Then
                             If CreatePic14.Visible = True Then
                                 CreatePic14.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic14.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -153,7 +151,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic14.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "15" Then
+                        If PicOptionColor.Text = 15 Then
                             If CreatePic15.Visible = True Then
                                 CreatePic15.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic15.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -161,7 +159,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic15.Panel1.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "16" Then
+                        If PicOptionColor.Text = 16 Then
                             If CreatePic16.Visible = True Then
                                 CreatePic16.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                                 CreatePic16.Panel3.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
@@ -177,9 +175,9 @@ Partial Public Class PictureFrameSizer
                     Else
 
                         ' In the single-panel branch the dialog opens only inside the branch that
-                        ' matches the frame number. In-range text that matches no frame string
+                        ' matches the frame number. In-range text that matches no frame number
                         ' therefore shows no dialog at all.
-                        If PicOptionColor.Text = "1" Then
+                        If PicOptionColor.Text = 1 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -190,7 +188,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic1.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "2" Then
+                        If PicOptionColor.Text = 2 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -199,7 +197,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic2.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "3" Then
+                        If PicOptionColor.Text = 3 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -208,7 +206,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic3.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "4" Then
+                        If PicOptionColor.Text = 4 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -217,7 +215,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic4.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "5" Then
+                        If PicOptionColor.Text = 5 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -226,7 +224,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic5.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "6" Then
+                        If PicOptionColor.Text = 6 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -235,7 +233,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic6.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "7" Then
+                        If PicOptionColor.Text = 7 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -244,7 +242,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic7.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "8" Then
+                        If PicOptionColor.Text = 8 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -253,7 +251,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic8.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "9" Then
+                        If PicOptionColor.Text = 9 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -262,7 +260,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic9.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "10" Then
+                        If PicOptionColor.Text = 10 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -273,7 +271,7 @@ Partial Public Class PictureFrameSizer
                                 PLAYLISTCOLOR.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "11" Then
+                        If PicOptionColor.Text = 11 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -282,7 +280,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic11.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "12" Then
+                        If PicOptionColor.Text = 12 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -291,7 +289,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic12.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "13" Then
+                        If PicOptionColor.Text = 13 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -300,7 +298,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic13.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "14" Then
+                        If PicOptionColor.Text = 14 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -309,7 +307,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic14.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "15" Then
+                        If PicOptionColor.Text = 15 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -318,7 +316,7 @@ Partial Public Class PictureFrameSizer
                                 CreatePic15.Panel4.BackgroundImage = Image.FromFile(OpenFileDialog1.FileName)
                             End If
                         End If
-                        If PicOptionColor.Text = "16" Then
+                        If PicOptionColor.Text = 16 Then
                             OpenFileDialog1.Title = "Collage Control"
                             OpenFileDialog1.Filter = "All Files |*.*"
                             If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
