@@ -189,9 +189,9 @@ Partial Public Class PictureFrameSizer
     Private Sub PictureBoxCloser_Click(sender As Object, e As EventArgs) Handles PictureBoxViewing.Click
         Try
             ' PicClos.Text is turned into a number for each comparison, so Option Compare Text has
-            ' no effect here. Text that is not a number throws, and the empty Catch then ends the
-            ' click with no prompt and no panel shown.
-            If PicClos.Text < 1 Or PicClos.Text >= 51 Then
+            ' no effect here. Text that is not a number gets the same prompt as an out-of-range
+            ' number.
+            If Not IsNumeric(PicClos.Text) OrElse (PicClos.Text < 1 Or PicClos.Text >= 51) Then
                 MsgBox("Enter Picture in Picture Number from: 1 - 50" + vbCr + "Entre el número del Cuadro de Fotografía en Fotografía desde el: 1 - 50", MsgBoxStyle.Information)
             Else
                 ' Only whole numbers from 1 to 50 match a branch. A value such as 2.5 or 50.5
