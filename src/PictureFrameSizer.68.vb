@@ -5,19 +5,17 @@ Partial Public Class PictureFrameSizer
     ''' <summary>
     ''' Colours the four border panels of one inner frame in the preview. PicClos.Text is read again
     ''' for every test. Each If below stands alone, so at most one block matches a given number and
-    ''' at most one colour dialog opens per click. Text that is not a number throws when it is
-    ''' converted for the range check. The empty Catch at the end swallows that, so the click then
-    ''' does nothing and shows no message.
+    ''' at most one colour dialog opens per click. Text that is not a number gets the range notice.
     ''' </summary>
     Private Sub PicInPicFrmColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicInPicFrmColors.Click
         'Chandeliers Error handeling
         Try
 
             ' The text is converted to a number here, so the range is 1 to 50 with fractions
-            ' allowed: 0.9 and 51 are rejected, but 50.9 is accepted. A fractional value passes
-            ' this check but equals none of the frame tests below, so nothing is coloured. Or
-            ' evaluates both sides, so the text is converted twice.
-            If PicClos.Text < 1 Or PicClos.Text >= 51 Then
+            ' allowed: 0.9, 51 and text that is not a number are rejected, but 50.9 is accepted. A
+            ' fractional value passes this check but equals none of the frame tests below, so
+            ' nothing is coloured. Or evaluates both sides, so the text is converted twice.
+            If Not IsNumeric(PicClos.Text) OrElse (PicClos.Text < 1 Or PicClos.Text >= 51) Then
                 ' Chr(13) separates the English and Spanish lines of the notice. Exit Sub keeps
                 ' the colour dialog from opening for an out-of-range number.
                 MsgBox("Enter The Inner Frame Number from: 1 - 50" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 50", MsgBoxStyle.Information)
@@ -25,9 +23,8 @@ Partial Public Class PictureFrameSizer
             End If
 
             ' Comparing with the number 1 converts the text to a number, so "1", "01" and "1.0"
-            ' all select frame 1. Frames 2 to 50, apart from 9, are compared as strings instead,
-            ' so only the exact digits select them. For example, "02" passes the range check but
-            ' colours nothing.
+            ' all select frame 1. Frames 2 to 50 are compared with numbers too, so "02" selects
+            ' frame 2.
             If PicClos.Text = 1 Then
 
                 ' Cancel leaves every panel of this frame as it was.
@@ -49,7 +46,7 @@ Partial Public Class PictureFrameSizer
             End If
             ' From here on, each frame has its own copy of the dialog-and-assign steps. A change
             ' to how the colour is picked has to be repeated in all fifty blocks.
-            If PicClos.Text = "2" Then
+            If PicClos.Text = 2 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -61,7 +58,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel13.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "3" Then
+            If PicClos.Text = 3 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -73,7 +70,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel17.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "4" Then
+            If PicClos.Text = 4 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -84,7 +81,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel22.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "5" Then
+            If PicClos.Text = 5 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -96,7 +93,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel27.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "6" Then
+            If PicClos.Text = 6 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -108,7 +105,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel32.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "7" Then
+            If PicClos.Text = 7 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -119,7 +116,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel37.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "8" Then
+            If PicClos.Text = 8 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -149,7 +146,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "10" Then
+            If PicClos.Text = 10 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -162,7 +159,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "11" Then
+            If PicClos.Text = 11 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -175,7 +172,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "12" Then
+            If PicClos.Text = 12 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -190,7 +187,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "13" Then
+            If PicClos.Text = 13 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -203,7 +200,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel211.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "14" Then
+            If PicClos.Text = 14 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -214,7 +211,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel76.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "15" Then
+            If PicClos.Text = 15 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -226,7 +223,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel71.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "16" Then
+            If PicClos.Text = 16 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -238,7 +235,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel66.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "17" Then
+            If PicClos.Text = 17 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -251,7 +248,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "18" Then
+            If PicClos.Text = 18 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -262,7 +259,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel206.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "19" Then
+            If PicClos.Text = 19 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -274,7 +271,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel116.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "20" Then
+            If PicClos.Text = 20 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -286,7 +283,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel111.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "21" Then
+            If PicClos.Text = 21 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -298,7 +295,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel106.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "22" Then
+            If PicClos.Text = 22 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -310,7 +307,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel101.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "23" Then
+            If PicClos.Text = 23 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -322,7 +319,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel96.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "24" Then
+            If PicClos.Text = 24 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -334,7 +331,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel91.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "25" Then
+            If PicClos.Text = 25 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -346,7 +343,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel86.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "26" Then
+            If PicClos.Text = 26 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -358,7 +355,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel81.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "27" Then
+            If PicClos.Text = 27 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -370,7 +367,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel156.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "28" Then
+            If PicClos.Text = 28 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -381,7 +378,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel151.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "29" Then
+            If PicClos.Text = 29 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -392,7 +389,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel146.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "30" Then
+            If PicClos.Text = 30 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -402,7 +399,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel141.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "31" Then
+            If PicClos.Text = 31 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -414,7 +411,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel136.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "32" Then
+            If PicClos.Text = 32 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -426,7 +423,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel131.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "33" Then
+            If PicClos.Text = 33 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -439,7 +436,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "34" Then
+            If PicClos.Text = 34 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -452,7 +449,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "35" Then
+            If PicClos.Text = 35 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -465,7 +462,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "36" Then
+            If PicClos.Text = 36 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -476,7 +473,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel171.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "37" Then
+            If PicClos.Text = 37 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -488,7 +485,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "38" Then
+            If PicClos.Text = 38 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -501,7 +498,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "39" Then
+            If PicClos.Text = 39 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -514,7 +511,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "40" Then
+            If PicClos.Text = 40 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -527,7 +524,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "41" Then
+            If PicClos.Text = 41 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -540,7 +537,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "42" Then
+            If PicClos.Text = 42 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -553,7 +550,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "43" Then
+            If PicClos.Text = 43 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -566,7 +563,7 @@ Partial Public Class PictureFrameSizer
 
                 End If
             End If
-            If PicClos.Text = "44" Then
+            If PicClos.Text = 44 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -577,7 +574,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel221.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "45" Then
+            If PicClos.Text = 45 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -588,7 +585,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel216.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "46" Then
+            If PicClos.Text = 46 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -600,7 +597,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel201.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "47" Then
+            If PicClos.Text = 47 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -612,7 +609,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel196.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "48" Then
+            If PicClos.Text = 48 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -624,7 +621,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.Panel181.BackColor = ColorDialog1.Color
                 End If
             End If
-            If PicClos.Text = "49" Then
+            If PicClos.Text = 49 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -639,7 +636,7 @@ Partial Public Class PictureFrameSizer
             ' 50 is the last frame handled, matching the upper bound of the range check. Adding a
             ' frame would need both a new block here and a wider range in that check and its
             ' notice.
-            If PicClos.Text = "50" Then
+            If PicClos.Text = 50 Then
 
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
