@@ -9,12 +9,11 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub PicStyle3_Click(sender As Object, e As EventArgs) Handles PicStyle3.Click
         Try
-            ' Text is converted to Double for this numeric comparison, so empty or non-numeric
-            ' text throws and the Catch below ends the click with no message and no change. Or
-            ' does not short-circuit, but the first conversion already throws on such text.
+            ' Text is converted to Double for this numeric comparison. Empty or non-numeric text
+            ' gets the same notice and changes nothing; OrElse skips the conversions for it.
             ' Fractions pass the check: "16.5" is below 17, yet it matches no frame below, so
             ' nothing changes.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) puts the English and Spanish text on separate lines of the same notice.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
             Else
