@@ -155,7 +155,7 @@ Partial Public Class PictureFrameSizer
                 ' CreatePic16, except that 10 maps to PLAYLISTCOLOR. Adding a window means
                 ' extending both this list and the all-windows list above, plus the 16 in both
                 ' range checks and their messages.
-                If PicOptionColor.Text = "2" Then
+                If PicOptionColor.Text = 2 Then
                     If CreatePic2.Visible = True Then
                         CreatePic2.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic2.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -163,7 +163,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic2.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "3" Then
+                If PicOptionColor.Text = 3 Then
                     If CreatePic3.Visible = True Then
                         CreatePic3.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic3.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -171,7 +171,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic3.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "4" Then
+                If PicOptionColor.Text = 4 Then
                     If CreatePic4.Visible = True Then
                         CreatePic4.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic4.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -179,7 +179,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic4.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "5" Then
+                If PicOptionColor.Text = 5 Then
                     If CreatePic5.Visible = True Then
                         CreatePic5.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic5.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -187,7 +187,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic5.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "6" Then
+                If PicOptionColor.Text = 6 Then
                     If CreatePic6.Visible = True Then
                         CreatePic6.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic6.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -195,7 +195,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic6.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "7" Then
+                If PicOptionColor.Text = 7 Then
                     If CreatePic7.Visible = True Then
                         CreatePic7.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic7.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -203,7 +203,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic7.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "8" Then
+                If PicOptionColor.Text = 8 Then
                     If CreatePic8.Visible = True Then
                         CreatePic8.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic8.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -223,7 +223,7 @@ Partial Public Class PictureFrameSizer
                 End If
                 ' Frame number 10 selects PLAYLISTCOLOR, not a window following the CreatePic
                 ' naming.
-                If PicOptionColor.Text = "10" Then
+                If PicOptionColor.Text = 10 Then
                     If PLAYLISTCOLOR.Visible = True Then
                         PLAYLISTCOLOR.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         PLAYLISTCOLOR.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -231,7 +231,7 @@ Partial Public Class PictureFrameSizer
                         PLAYLISTCOLOR.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "11" Then
+                If PicOptionColor.Text = 11 Then
                     If CreatePic11.Visible = True Then
                         CreatePic11.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic11.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -239,7 +239,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic11.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "12" Then
+                If PicOptionColor.Text = 12 Then
                     If CreatePic12.Visible = True Then
                         CreatePic12.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic12.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -247,7 +247,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic12.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "13" Then
+                If PicOptionColor.Text = 13 Then
                     If CreatePic13.Visible = True Then
                         CreatePic13.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic13.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -255,7 +255,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic13.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "14" Then
+                If PicOptionColor.Text = 14 Then
                     If CreatePic14.Visible = True Then
                         CreatePic14.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic14.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -263,7 +263,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic14.Panel4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                     End If
                 End If
-                If PicOptionColor.Text = "15" Then
+                If PicOptionColor.Text = 15 Then
                     If CreatePic15.Visible = True Then
                         CreatePic15.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic15.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
@@ -273,7 +273,7 @@ Partial Public Class PictureFrameSizer
                 End If
                 ' Sixteen is the highest frame number the range checks accept, and this is the
                 ' last window that can be selected by number.
-                If PicOptionColor.Text = "16" Then
+                If PicOptionColor.Text = 16 Then
                     If CreatePic16.Visible = True Then
                         CreatePic16.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
                         CreatePic16.Panel2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Tile
