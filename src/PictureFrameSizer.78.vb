@@ -4,16 +4,15 @@ Partial Public Class PictureFrameSizer
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Applies FixedSingle borders on click. Any exception, such as empty or non-numeric text
-    ''' failing CDbl, falls into the empty Catch, so the click then does nothing and shows no
-    ''' notice.
+    ''' Applies FixedSingle borders on click. Empty or non-numeric text gets the range notice. Any
+    ''' exception falls into the empty Catch, so the click then does nothing and shows no notice.
     ''' </summary>
     Private Sub BorderStyle2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BorderStyle2.Click
         Try
-            ' Any value from 1 up to just below 17 passes, so 16 passes while 0 or 17 shows the
-            ' notice and ends the click. Or evaluates both sides, so CDbl runs twice on the same
-            ' text.
-            If CDbl(PicOptionColor.Text) < 1 Or CDbl(PicOptionColor.Text) >= 17 Then
+            ' Any value from 1 up to just below 17 passes, so 16 passes while 0, 17 or text that
+            ' is not a number shows the notice and ends the click. Or evaluates both sides, so
+            ' CDbl runs twice on the same text.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (CDbl(PicOptionColor.Text) < 1 Or CDbl(PicOptionColor.Text) >= 17) Then
                 ' Chr(13) puts the English and Spanish sentences of the notice on separate lines.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Exit Sub
