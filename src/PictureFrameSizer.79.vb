@@ -10,11 +10,10 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles BorderStyleNone.Click
         Try
-            ' Comparing Text with a number converts the text to Double. Non-numeric text throws,
-            ' and the empty Catch below swallows it, so the click does nothing and shows no
-            ' message. The accepted range is 1 up to but not including 17, so 16.5 passes here yet
-            ' matches no frame below.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            ' Comparing Text with a number converts the text to Double. Non-numeric text gets the
+            ' message too, and the click changes nothing. The accepted range is 1 up to but not
+            ' including 17, so 16.5 passes here yet matches no frame below.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Else
 
@@ -345,11 +344,10 @@ Partial Public Class PictureFrameSizer
     Private Sub TxtViewer_Click(sender As System.Object, e As System.EventArgs) Handles TxtViewer.Click
         Try
             If PopOutPicRbtn.Checked = True Then
-                ' The same conversion rule applies as for the frame number. Non-numeric text
-                ' throws into the empty Catch. A valid number outside 1 to 16 shows the message,
-                ' and Exit Sub stops before anything is hidden. Fractions such as 3.5 pass this
-                ' check but match no window.
-                If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+                ' The same conversion rule applies as for the frame number. Non-numeric text or a
+                ' valid number outside 1 to 16 shows the message, and Exit Sub stops before
+                ' anything is hidden. Fractions such as 3.5 pass this check but match no window.
+                If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                     MsgBox("Enter Text Number from: 1 - 16" + Chr(13) + "Entre el Número del Texto desde el: 1 - 16", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
