@@ -8,10 +8,9 @@ Partial Public Class PictureFrameSizer
     Private Sub PictureBoxViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxHider.Click
         Try
             ' The text is converted to a number for each comparison. Text that is not numeric
-            ' throws, and the empty Catch then ends the handler with no message and nothing
-            ' hidden. A value such as 2.5 passes this range check but equals none of the whole
-            ' numbers below, so it also hides nothing.
-            If PicClos.Text < 1 Or PicClos.Text >= 51 Then
+            ' gets the message too, and nothing is hidden. A value such as 2.5 passes this range
+            ' check but equals none of the whole numbers below, so it also hides nothing.
+            If Not IsNumeric(PicClos.Text) OrElse (PicClos.Text < 1 Or PicClos.Text >= 51) Then
                 ' Chr(13) puts the Spanish text on its own line under the English.
                 MsgBox("Enter Picture in Picture Number from: 1 - 50" & Chr(13) & "Entre el número del Cuadro de Fotografía en Fotografía desde el: 1 - 50", MsgBoxStyle.Information)
             Else
@@ -193,12 +192,12 @@ Partial Public Class PictureFrameSizer
     'CLOSE TEXT BOXES
     Private Sub InsideTxtCloser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsideTxtCloser.Click
         ' Hides one of sixty text items on CreatePic1. Numbers 1 to 50 are moving text boxes and
-        ' 51 to 60 are rich text boxes. Any error, such as text that is not numeric, is swallowed
-        ' by the empty Catch.
+        ' 51 to 60 are rich text boxes. Text that is not numeric gets the range message, and the
+        ' comparisons below then throw into the empty Catch, which swallows any error.
         Try
             ' There is no Else here, so the message does not stop the handler and the comparisons
             ' below still run. A number outside 1 to 60 equals none of them, so nothing is hidden.
-            If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
+            If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
                 MsgBox("Enter Text Number from: 1 - 60" & Chr(13) & "Entre el Número del Texto desde el: 1 - 60", MsgBoxStyle.Information)
             End If
             If TxtOption2.Text = 1 Then
