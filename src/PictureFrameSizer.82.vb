@@ -8,17 +8,15 @@ Partial Public Class PictureFrameSizer
 
     'Procedures to choose the Font for Texts
     Private Sub chngPopTextfnt2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles chngPopTextfnt2.Click
-        ' Every failure in this handler ends in the empty Catch, whether it comes from the number
-        ' conversion, the dialog or the font assignment. The user then sees no notice and no
-        ' caption changes.
+        ' Every failure in this handler ends in the empty Catch, whether it comes from the dialog
+        ' or the font assignment. The user then sees no notice and no caption changes.
         Try
-            ' The range check reads the text as a number, but each block below matches the exact
-            ' text. Input such as "07", " 7" or "12.0" passes this check, equals no slot string
-            ' and opens no dialog. Values below 1 or from 61 up, such as 0, -3 or 61, get the
-            ' notice instead. 60.5 is under 61, so it also passes without matching a slot. Text
-            ' that CDbl cannot convert, including an empty box, throws before any message and ends
-            ' in the silent Catch.
-            If CDbl(TxtOption2.Text) < 1 Or CDbl(TxtOption2.Text) >= 61 Then
+            ' The range check reads the text as a number, and so does each block below. Input
+            ' such as "07", " 7" or "12.0" passes this check and opens slot 7's or 12's dialog.
+            ' Values below 1 or from 61 up, such as 0, -3 or 61, get the notice instead, and so
+            ' does text that CDbl cannot convert, including an empty box. 60.5 is under 61, so it
+            ' passes without matching a slot.
+            If Not IsNumeric(TxtOption2.Text) OrElse (CDbl(TxtOption2.Text) < 1 Or CDbl(TxtOption2.Text) >= 61) Then
                 ' Chr(13) puts the Spanish text on its own line below the English in the message
                 ' box.
                 MsgBox("Enter the Text Number from: 1 - 60" & Chr(13) & "Entre el Número del Texto desde el: 1 - 60",
@@ -26,9 +24,9 @@ Partial Public Class PictureFrameSizer
             Else
 
                 ' These blocks are separate Ifs rather than ElseIf, but the text can equal only
-                ' one slot string, so one click opens at most one dialog. Each block must keep the
+                ' one slot number, so one click opens at most one dialog. Each block must keep the
                 ' same Cancel/OK shape so that a cancel never touches a caption.
-                If TxtOption2.Text = "1" Then
+                If TxtOption2.Text = 1 Then
                     ' ShowDialog waits until the user closes the dialog. Any result other than
                     ' Cancel counts as a choice, and the dialog's font is applied.
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
@@ -43,7 +41,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "2" Then
+                If TxtOption2.Text = 2 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -51,7 +49,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "3" Then
+                If TxtOption2.Text = 3 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -62,7 +60,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "4" Then
+                If TxtOption2.Text = 4 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -70,7 +68,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "5" Then
+                If TxtOption2.Text = 5 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -78,7 +76,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "6" Then
+                If TxtOption2.Text = 6 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -88,7 +86,7 @@ Partial Public Class PictureFrameSizer
 
                 '*********************************************************************
 
-                If TxtOption2.Text = "7" Then
+                If TxtOption2.Text = 7 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -96,7 +94,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "8" Then
+                If TxtOption2.Text = 8 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -104,7 +102,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "9" Then
+                If TxtOption2.Text = 9 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -114,7 +112,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "10" Then
+                If TxtOption2.Text = 10 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -122,7 +120,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "11" Then
+                If TxtOption2.Text = 11 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -130,7 +128,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "12" Then
+                If TxtOption2.Text = 12 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -140,7 +138,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "13" Then
+                If TxtOption2.Text = 13 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -148,7 +146,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "14" Then
+                If TxtOption2.Text = 14 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -156,7 +154,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "15" Then
+                If TxtOption2.Text = 15 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -166,7 +164,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "16" Then
+                If TxtOption2.Text = 16 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -174,7 +172,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "17" Then
+                If TxtOption2.Text = 17 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -182,7 +180,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "18" Then
+                If TxtOption2.Text = 18 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -192,7 +190,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "19" Then
+                If TxtOption2.Text = 19 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -200,7 +198,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "20" Then
+                If TxtOption2.Text = 20 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -208,7 +206,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "21" Then
+                If TxtOption2.Text = 21 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -218,7 +216,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "22" Then
+                If TxtOption2.Text = 22 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -226,7 +224,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "23" Then
+                If TxtOption2.Text = 23 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -234,7 +232,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "24" Then
+                If TxtOption2.Text = 24 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -244,7 +242,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "25" Then
+                If TxtOption2.Text = 25 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -252,7 +250,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "26" Then
+                If TxtOption2.Text = 26 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -260,7 +258,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "27" Then
+                If TxtOption2.Text = 27 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -270,7 +268,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "28" Then
+                If TxtOption2.Text = 28 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -278,7 +276,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "29" Then
+                If TxtOption2.Text = 29 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -286,7 +284,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "30" Then
+                If TxtOption2.Text = 30 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -296,7 +294,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "31" Then
+                If TxtOption2.Text = 31 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -304,7 +302,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "32" Then
+                If TxtOption2.Text = 32 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -312,7 +310,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "33" Then
+                If TxtOption2.Text = 33 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -322,7 +320,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "34" Then
+                If TxtOption2.Text = 34 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -330,7 +328,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "35" Then
+                If TxtOption2.Text = 35 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -338,7 +336,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "36" Then
+                If TxtOption2.Text = 36 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -348,7 +346,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "37" Then
+                If TxtOption2.Text = 37 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -356,7 +354,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "38" Then
+                If TxtOption2.Text = 38 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -364,7 +362,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "39" Then
+                If TxtOption2.Text = 39 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -374,7 +372,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "40" Then
+                If TxtOption2.Text = 40 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -382,7 +380,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "41" Then
+                If TxtOption2.Text = 41 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -390,7 +388,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "42" Then
+                If TxtOption2.Text = 42 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -400,7 +398,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "43" Then
+                If TxtOption2.Text = 43 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -408,7 +406,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "44" Then
+                If TxtOption2.Text = 44 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -416,7 +414,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "45" Then
+                If TxtOption2.Text = 45 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -426,7 +424,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "46" Then
+                If TxtOption2.Text = 46 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -434,7 +432,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "47" Then
+                If TxtOption2.Text = 47 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -442,7 +440,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "48" Then
+                If TxtOption2.Text = 48 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -452,7 +450,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "49" Then
+                If TxtOption2.Text = 49 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -460,7 +458,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "50" Then
+                If TxtOption2.Text = 50 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -474,7 +472,7 @@ Partial Public Class PictureFrameSizer
 
                 'PROCESS FOR THE RICHTEXTBOXES
 
-                If TxtOption2.Text = "51" Then
+                If TxtOption2.Text = 51 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -484,7 +482,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "52" Then
+                If TxtOption2.Text = 52 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -492,7 +490,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "53" Then
+                If TxtOption2.Text = 53 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -502,7 +500,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "54" Then
+                If TxtOption2.Text = 54 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -510,7 +508,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "55" Then
+                If TxtOption2.Text = 55 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -518,7 +516,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "56" Then
+                If TxtOption2.Text = 56 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -528,7 +526,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "57" Then
+                If TxtOption2.Text = 57 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -536,7 +534,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "58" Then
+                If TxtOption2.Text = 58 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -544,7 +542,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
 
-                If TxtOption2.Text = "59" Then
+                If TxtOption2.Text = 59 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -554,7 +552,7 @@ Partial Public Class PictureFrameSizer
 
                 '**********************************************************************
 
-                If TxtOption2.Text = "60" Then
+                If TxtOption2.Text = 60 Then
                     If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
