@@ -68,6 +68,10 @@ Partial Public Class PictureFrameSizer
                 PLAYLISTCOLOR.Panel2.Visible = True
                 PLAYLISTCOLOR.Panel3.Visible = True
                 PLAYLISTCOLOR.Panel4.Visible = True
+                CreatePic11.Panel1.Visible = True
+                CreatePic11.Panel2.Visible = True
+                CreatePic11.Panel3.Visible = True
+                CreatePic11.Panel4.Visible = True
 
                 CreatePic12.Panel1.Visible = True
                 CreatePic12.Panel2.Visible = True
