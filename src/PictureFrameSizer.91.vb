@@ -3,8 +3,9 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Hides the four border panels of open inner frames, either every frame or the one numbered in
-    ''' PicOptionColor. It only hides panels and never shows them again. The empty Catch swallows
-    ''' every error, so a failure part way leaves the earlier panels hidden and gives no notice.
+    ''' PicOptionColor. It only hides panels and never shows them again. Text that is not a number
+    ''' gets the range notice. The empty Catch swallows every error, so a failure part way leaves
+    ''' the earlier panels hidden and gives no notice.
     ''' </summary>
     Private Sub CPanelsOFF_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CPanelsOFF.Click
         Try
@@ -113,11 +114,10 @@ Partial Public Class PictureFrameSizer
                 End If
             Else
                 ' The text is converted to a number at each comparison. Text that is not numeric
-                ' throws, the Catch ends the handler, and no notice appears. Because Or evaluates
-                ' both sides, the text is converted twice here. A value such as 2.5 passes this
-                ' check but equals none of the numbers below, so nothing is hidden and no notice
-                ' is shown.
-                If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+                ' gets the notice too. Because Or evaluates both sides, the text is converted twice
+                ' here. A value such as 2.5 passes this check but equals none of the numbers
+                ' below, so nothing is hidden and no notice is shown.
+                If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                     ' Chr(13) puts the Spanish line under the English one in the same box.
                     MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
