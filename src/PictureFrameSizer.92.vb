@@ -294,11 +294,10 @@ Partial Public Class PictureFrameSizer
                 End If
 
 
-            ElseIf PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            ElseIf Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
 
-                ' Accepted range is 1 to 16 inclusive. For example, 0 and 17 both land here. Text
-                ' that is empty or not a number fails the conversion before this check. The empty
-                ' Catch then ends the click with no message.
+                ' Accepted range is 1 to 16 inclusive. For example, 0 and 17 both land here, and so
+                ' does text that is empty or not a number.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" _
                 & vbCr & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
 
