@@ -32,13 +32,12 @@ Public Class Player4
 
     Private Sub RaiseVolume_MouseDown(sender As Object, e As MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            CPlayer.cmplayer4.settings.volume = MainTrackBar.Value
-            ' With the bar at 50, the player gets 50, this bar 51, TrackBar4 52 and the label
-            ' "52%". At 100 the assignment throws past Maximum and the empty Catch skips the rest,
-            ' after the volume is already set.
+            ' With the bar at 50, the player, this bar, TrackBar4 and the label all get 51. At 100
+            ' the assignment throws past Maximum and the empty Catch skips the rest.
             MainTrackBar.Value = MainTrackBar.Value + 1
-            CPlayer.TrackBar4.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text() = MainTrackBar.Value + 1 & "%"
+            CPlayer.cmplayer4.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar4.Value = MainTrackBar.Value
+            LabelOpacity.Text() = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
@@ -221,7 +220,7 @@ Public Class Player4
             ' On a stopped deck only this window's icons change and the player is not paused.
             If CPlayer.cmplayer4.playState = WMPPlayState.wmppsStopped Then Exit Sub
 
-            CPlayer.Unpause1.Visible = True
+            CPlayer.Unpause4.Visible = True
             CPlayer.cmplayer4.Ctlcontrols.pause()
         Catch
         End Try
@@ -277,12 +276,12 @@ Public Class Player4
 
     Private Sub LowerVolume_MouseDown(sender As Object, e As MouseEventArgs) Handles LowerVolume.MouseDown
         Try
-            CPlayer.cmplayer4.settings.volume = MainTrackBar.Value
-            ' With the bar at 50, the player gets 50, this bar 49, TrackBar4 48 and the label
-            ' "48%". At 0 the assignment throws and the rest is skipped.
+            ' With the bar at 50, the player, this bar, TrackBar4 and the label all get 49. At 0
+            ' the assignment throws and the rest is skipped.
             MainTrackBar.Value = MainTrackBar.Value - 1
-            CPlayer.TrackBar4.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text() = MainTrackBar.Value - 1 & "%"
+            CPlayer.cmplayer4.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar4.Value = MainTrackBar.Value
+            LabelOpacity.Text() = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
