@@ -236,6 +236,7 @@ CreatePic9.Show()
 ' CreatePic9 lands exactly on CreatePic1. In template 8 it covers CreatePic5, and in template 9 it
 ' covers CreatePic3.
 CreatePic9.Location = New Point(0, 25)
+CreatePic9.Size = CreatePic1.Size
 
 ElseIf My.Forms.Menu.rlab1.Text = "8" Then
 CreatePic1.Size = New Size(239, 222)
@@ -262,6 +263,7 @@ End If
 
 CreatePic9.Show()
 CreatePic9.Location = New Point(0, 246)
+CreatePic9.Size = CreatePic5.Size
 
 ElseIf My.Forms.Menu.rlab1.Text = "9" Then
 CreatePic1.Size = New Size(239, 222)
@@ -285,6 +287,7 @@ CreatePic8.Location = New Point(685, 289)
 If CPlayer.CreateListBox1.SelectedIndex >= 0 Then
     CreatePic9.Show()
     CreatePic9.Location = New Point(476, 25)
+    CreatePic9.Size = CreatePic3.Size
 End If
 
 End If
@@ -338,8 +341,15 @@ Try
 
     Me.TransparencyKey = Color.Black
 
-    ' Opacity climbs in steps of 0.1, sleeping 100 ms each time, so the form takes about 1.1 s to
-    ' appear and the UI thread is blocked meanwhile.
+    Me.Opacity = 0.0
+Catch
+End Try
+End Sub
+
+Private Sub RandomCreate_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+Try
+    ' Opacity climbs in steps of 0.1, sleeping 100 ms each time, so the form fades in over about
+    ' 1.1 s once shown and the UI thread is blocked meanwhile.
     Dim opac As Double = 0.0
 
     Do
