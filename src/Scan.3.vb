@@ -28,6 +28,7 @@ Partial Public Class Scan
                 MsgBox("Please Select the Players for the Music Scan." & vbCr & vbCr & "Favor de Seleccionar los Reproductores para el Rastreo de Música.", MsgBoxStyle.Information, "Pelnelia")
                 ScanBtn.Visible = True
                 StopScanBtn.Visible = False
+                Exit Sub
 
             End If
 
