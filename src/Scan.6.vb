@@ -100,7 +100,7 @@ Partial Public Class Scan
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -242,9 +242,11 @@ Partial Public Class Scan
                 Else
                     My.Settings.LoadList = ""
                     My.Settings.Save()
-                    ' Unchecking here raises CheckedChanged again, which then runs the outer Else
-                    ' branch.
+                    ' The handler is detached while unchecking so CheckedChanged does not run
+                    ' this code a second time.
+                    RemoveHandler DefaultLoadList.CheckedChanged, AddressOf DefaultLoadList_CheckedChanged
                     DefaultLoadList.CheckState = CheckState.Unchecked
+                    AddHandler DefaultLoadList.CheckedChanged, AddressOf DefaultLoadList_CheckedChanged
                     MsgBox("Done" & vbCr & "Listo", MsgBoxStyle.Information, "Pelnelia")
                 End If
             Else
