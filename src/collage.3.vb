@@ -1592,22 +1592,23 @@ Partial Public Class collage
     Private Sub SaveFileDialog10_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog10.FileOk
         Try
             ' This constructor creates the file or overwrites it, writing UTF-8 text.
-            Dim mysave As New StreamWriter(SaveFileDialog10.FileName)
-            For i = 0 To (PictureListBox1.Items.Count - 1)
+            Using mysave As New StreamWriter(SaveFileDialog10.FileName)
+                For i = 0 To (PictureListBox1.Items.Count - 1)
 
-                ' Writes one line per entry, in list order, using each item's text form.
-                mysave.WriteLine(PictureListBox1.Items(i))
+                    ' Writes one line per entry, in list order, using each item's text form.
+                    mysave.WriteLine(PictureListBox1.Items(i))
 
-            Next
-            mysave.Close()
-            mysave.Dispose()
+                Next
+                ' End Using closes the file, which flushes the lines to disk. If a write throws,
+                ' it still closes the file and the Catch says it was not saved.
+            End Using
 
             ' The confirmation shows in English and Spanish on separate lines. It appears only
-            ' when every line was written, since any failure above jumps to the empty Catch.
+            ' when every line was written, since any failure above jumps to the Catch.
             MsgBox("Saved" + vbCr + "Guardado", vbInformation)
 
-        Catch
-
+        Catch ex As Exception
+            MsgBox("Not saved" + vbCr + "No guardado" + vbCr + vbCr + ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -1727,19 +1728,18 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog11_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog11.FileOk
         Try
-            Dim mysave As New StreamWriter(SaveFileDialog11.FileName)
-            For i = 0 To (PictureListBox2.Items.Count - 1)
+            Using mysave As New StreamWriter(SaveFileDialog11.FileName)
+                For i = 0 To (PictureListBox2.Items.Count - 1)
 
-                mysave.WriteLine(PictureListBox2.Items(i))
+                    mysave.WriteLine(PictureListBox2.Items(i))
 
-            Next
-            mysave.Close()
-            mysave.Dispose()
+                Next
+            End Using
 
             MsgBox("Saved" + vbCr + "Guardado", vbInformation)
 
-        Catch
-
+        Catch ex As Exception
+            MsgBox("Not saved" + vbCr + "No guardado" + vbCr + vbCr + ex.Message, vbCritical)
         End Try
     End Sub
 
