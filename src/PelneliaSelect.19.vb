@@ -260,14 +260,14 @@ Partial Public Class PelneliaSelect
         Catch ex As Exception
             ' On any failure above, playback is retried without docking the player, colouring the
             ' panels or starting Timer5. An exception thrown here is not caught. With an empty
-            ' list the random branch sets SelectedIndex to 0, which throws.
+            ' list the random branch is skipped.
             If RepeatVid.CheckState = CheckState.Checked Then
                 CreatePic2.cmplayer1.URL = PlayerControl.ListBox1.SelectedItem
                 CreatePic2.cmplayer1.settings.volume = TrackBar1.Value
                 CreatePic2.cmplayer1.Update()
                 CreatePic2.cmplayer1.Refresh()
                 CreatePic2.cmplayer1.Focus()
-            Else
+            ElseIf PlayerControl.ListBox1.Items.Count > 0 Then
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim limit = CStr(PlayerControl.ListBox1.Items.Count)
                 Dim integr = CInt(limit)
@@ -385,7 +385,7 @@ Partial Public Class PelneliaSelect
                 CreatePic3.cmplayer1.Update()
                 CreatePic3.cmplayer1.Refresh()
                 CreatePic3.cmplayer1.Focus()
-            Else
+            ElseIf PlayerControl.ListBox2.Items.Count > 0 Then
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim limit = CStr(PlayerControl.ListBox2.Items.Count)
                 Dim integr = CInt(limit)
