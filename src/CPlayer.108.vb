@@ -294,8 +294,8 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Polls the player and advances the playlist when it reports wmppsStopped. Repeat takes
-    ''' priority over random, and random over moving to the next item. Both timers stop only when
-    ''' the list runs out in plain order.
+    ''' priority over random, and random over moving to the next item. Both timers stop when the
+    ''' list runs out in plain order, or when it is empty.
     ''' </summary>
     Public Sub Timer154_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer154.Tick
 
@@ -366,7 +366,7 @@ Partial Public Class CPlayer
                 Timer154.Start()
                 Timer155.Start()
 
-            ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
+            ElseIf RandmMPSelChk.CheckState = CheckState.Checked AndAlso MainListBox1.Items.Count > 0 Then
 
                 Dim random As New Random(Guid.NewGuid().GetHashCode())
                 Dim mynum As Integer
