@@ -1145,7 +1145,7 @@ Public Class CreatePic13
                             ' opening.
                             OpenFileDialog2.Title = "Pelnelia"
                             OpenFileDialog2.Multiselect = False
-                            CreatePictureBox1.ImageLocation = OpenFileDialog2.FileName
+                            CreatePictureBox1.Load(OpenFileDialog2.FileName)
 
                             Dim size1 As New Size(320, 240)
                             Dim bmp4 As New Bitmap(CreatePictureBox1.Image, size1)
