@@ -200,4 +200,39 @@ Public Class SelectTests
                    Assert.Contains(1, seen)
                End Sub)
     End Sub
+
+    ' Screen one's play after the remote that held its list was closed (the count still says 2)
+    ' plays nothing and stops quietly.
+    <Fact>
+    Public Sub ScreenOnePlayAfterItsListWasClosedStopsQuietly()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   Ui.Raise(f.CPlayer.CollageSenderOn, "Click")
+                   f.PlayerControl.ListBox1.Items.Clear()
+                   f.PlayerControl.ListBox1.Items.AddRange(New Object() {Ui.MakeFile("j58c/a.avi"), Ui.MakeFile("j58c/b.avi")})
+                   p.VideosQty.Text = "2"                        ' as AddVideosArt's file dialog shows it
+                   p.RepeatVid.Checked = False
+                   Ui.Raise(f.PlayerControl.poweroff, "Click")
+                   Ui.Raise(p.VidPlay, "Click")
+                   Ui.Raise(p.VidStop, "Click")
+                   Assert.Equal(0, f.PlayerControl.ListBox1.Items.Count)
+               End Sub)
+    End Sub
+
+    ' Picture Solo hides CreatePic5 with the other windows; ending it shows CreatePic5 again.
+    <Fact>
+    Public Sub PictureSoloGivesBackTheWindowsItHid()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim p = Panel()
+                   f.CreatePic5.Show()
+                   p.PictureSolo.Checked = True
+                   Assert.False(f.CreatePic5.Visible)
+                   p.PictureSolo.Checked = False
+                   Assert.False(p.Timer8.Enabled)
+                   Assert.True(f.CreatePic5.Visible)
+                   Assert.True(f.CreatePic4.Visible)
+               End Sub)
+    End Sub
 End Class
