@@ -843,24 +843,18 @@ Public Class ANIMALS
     End Sub
 
     ''' <summary>
-    ''' Timer3 and Timer4 are stopped only while the option that started them is still checked.
+    ''' Timer3 and Timer4 are stopped whatever option is checked now.
     ''' </summary>
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
 
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
 
             End Try
@@ -907,13 +901,7 @@ Public Class ANIMALS
             sync()
 
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch ex As Exception
 

@@ -591,20 +591,14 @@ Public Class AlronexLogo
 
     Private Sub Panel2_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 ' One final sample on release, so the stored position matches where the drag
                 ' ended.
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch
@@ -642,13 +636,7 @@ Public Class AlronexLogo
             Timer2.Stop()
             sync()
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
     End Sub

@@ -155,9 +155,9 @@ Public Class ChordsDJList1
             Timer2.Stop()
             sync()
 
+            Timer4.Stop()
             If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
 
-                Timer4.Stop()
                 sync()
 
 
@@ -165,7 +165,6 @@ Public Class ChordsDJList1
 
             If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 
-                Timer4.Stop()
                 sync()
 
 
@@ -235,16 +234,16 @@ Public Class ChordsDJList1
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
 
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
 
             Try
 
+                Timer4.Stop()
                 If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
 
-                    Timer4.Stop()
                     sync2()
 
 
@@ -252,7 +251,6 @@ Public Class ChordsDJList1
 
                 If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
 
-                    Timer4.Stop()
                     sync2()
 
 

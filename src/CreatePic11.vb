@@ -497,12 +497,7 @@ Public Class CreatePic11
             ' even if the option changed mid-drag.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try
@@ -646,18 +641,13 @@ Public Class CreatePic11
 
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 is stopped only while PopOutPicRbtn is still checked.
+            ' Timer3 is stopped whatever PopOutPicRbtn shows, as Timer2 is in Panel1_MouseUp.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch ex As Exception

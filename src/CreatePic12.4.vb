@@ -88,12 +88,7 @@ Partial Public Class CreatePic12
         Try
             Timer2.Stop()
             sync() 'resize pic and frame using mouse
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
-            End If
+            Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
         Catch
         End Try
     End Sub
@@ -193,17 +188,12 @@ Partial Public Class CreatePic12
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
-                End If
+                Timer4.Stop()       'add,subtract from screen width from CreatePicture5!
             Catch
             End Try
         Catch

@@ -710,8 +710,8 @@ Public Class CreatePic13
             End If
 
             If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                ' Timer4 starts here even when PopOutPicRbtn is off. MouseUp stops it only if the
-                ' same resize checkbox is still checked.
+                ' Timer4 starts here even when PopOutPicRbtn is off. MouseUp stops it whatever is
+                ' checked.
                 Timer4.Start()
             End If
 
@@ -731,13 +731,7 @@ Public Class CreatePic13
             Timer2.Stop()
             sync()
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch ex As Exception
 
@@ -860,19 +854,13 @@ Public Class CreatePic13
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
 
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
 
             End Try

@@ -598,12 +598,7 @@ Partial Public Class CreatePic14
             ' tracking the cursor.
             Timer2.Stop()
             Call sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
     End Sub
@@ -687,17 +682,12 @@ Partial Public Class CreatePic14
     End Sub
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 Call sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch

@@ -707,13 +707,7 @@ Public Class CreatePic15
             Timer2.Stop() : sync()
 
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch
         End Try
@@ -814,19 +808,13 @@ Public Class CreatePic15
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
 
         Try
-            ' Timer3 stops here only if PopOutPicRbtn is still checked at release.
-            If PictureFrameSizer.PopOutPicRbtn.Checked = True Then : Timer3.Stop() : sync2()
+            Timer3.Stop()
+            If PictureFrameSizer.PopOutPicRbtn.Checked = True Then : sync2()
             End If
 
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 

@@ -331,13 +331,7 @@ Public Class CreatePic2
             ' the release point.
             Timer2.Stop()
             sync() 'Add it also here
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch ex As Exception
         End Try
@@ -396,18 +390,12 @@ Public Class CreatePic2
     End Sub
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                ' Timer3 is stopped only when PopOutPicRbtn is still checked at release.
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 

@@ -716,19 +716,13 @@ Public Class CreatePic20
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
 
+            Me.Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Me.Timer3.Stop()
                 sync2()
             End If
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Me.Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Me.Timer4.Stop()
-                End If
+                Me.Timer4.Stop()
             Catch
             End Try
 
@@ -768,15 +762,7 @@ Public Class CreatePic20
             ' Refreshes the captured position so a later drag starts from the current edge.
             sync()
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-
-                Me.Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-
-                Me.Timer4.Stop()
-            End If
+            Me.Timer4.Stop()
 
         Catch
         End Try

@@ -629,19 +629,14 @@ Public Class CreatePic23
 
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 is stopped only while PopOutPicRbtn is still checked. The final sync2 records
+            ' Timer3 is stopped whatever options are checked. The final sync2 records
             ' where the drag ended.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
             End Try
         Catch ex2 As Exception
@@ -673,12 +668,7 @@ Public Class CreatePic23
             ' position.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

@@ -669,27 +669,14 @@ Public Class CreatePic24
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 is stopped only if PopOutPicRbtn is still checked at release, unlike
-            ' Panel1_MouseUp, which stops Timer2 whatever is checked.
+            ' Timer3 is stopped whatever is checked at release, as Panel1_MouseUp stops Timer2.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 Call sync2()
 
             End If
             Try
-                ' Timer4 is stopped only while one of the two options is still checked at release.
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-
-                    Timer4.Stop()
-
-                End If
-
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-
-                    Timer4.Stop()
-
-                End If
+                Timer4.Stop()
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -722,18 +709,7 @@ Public Class CreatePic24
         Try
             Timer2.Stop()
             Call sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-
-                Timer4.Stop()
-
-            End If
-
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-
-                Timer4.Stop()
-
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

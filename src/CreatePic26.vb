@@ -684,18 +684,13 @@ Public Class CreatePic26
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
         Try
 
-            ' Timer3 is stopped only in pop-out mode, matching where MouseDown started it.
+            ' Timer3 is stopped whatever mode is checked, as Timer2 is in Panel1_MouseUp.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 Sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 
@@ -729,12 +724,7 @@ Public Class CreatePic26
             ' position.
             Timer2.Stop()
             Sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
 

@@ -735,13 +735,7 @@ Public Class CreatePic4
             ' during the drag.
             Timer2.Stop()
             Sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub
@@ -810,22 +804,16 @@ Public Class CreatePic4
 
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 stops only if PopOutPicRbtn is still checked at release. If the option
-            ' changed mid-drag, the height keeps following the cursor.
+            ' Timer3 stops whatever option is checked now, so an option change made during the
+            ' drag does not leave the height following the cursor.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 Sync2()
             End If
             Try
 
 
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 

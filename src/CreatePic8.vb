@@ -821,12 +821,7 @@ Public Class CreatePic8
 
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
     End Sub
@@ -903,24 +898,18 @@ Public Class CreatePic8
         End Try
     End Sub
     ''' <summary>
-    ''' Timer3 is stopped only while PopOutPicRbtn is checked, which matches how Panel2_MouseDown
-    ''' starts it.
+    ''' Timer3 and Timer4 are stopped whichever option is set, so they never outlive the press.
     ''' </summary>
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
 
 
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 

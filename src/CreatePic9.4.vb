@@ -162,13 +162,7 @@ Partial Public Class CreatePic9
             ' Stopped whatever option is chosen. sync() leaves the anchor at the release point.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
     End Sub
@@ -264,24 +258,16 @@ Partial Public Class CreatePic9
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Unlike Panel1, the timer is stopped only while the pop-out option is checked.
+            ' As in Panel1, the timer is stopped whatever option is chosen.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
 
                 sync2()
             End If
 
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
+                Timer4.Stop()
             Catch : End Try
         Catch
         End Try

@@ -686,19 +686,13 @@ Public Class EDUCATION
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 is stopped only if PopOutPicRbtn is still checked on release.
+            ' Timer3 is stopped whatever PopOutPicRbtn shows on release.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch ex As Exception
@@ -734,13 +728,7 @@ Public Class EDUCATION
             ' Timer2 is stopped regardless of the radio buttons.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-
-            End If
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

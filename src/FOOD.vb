@@ -700,23 +700,17 @@ Public Class FOOD
         End Try
     End Sub
     ''' <summary>
-    ''' Stops only the timers whose option is checked now. The Timer3 stop depends on PopOutPicRbtn
-    ''' being checked at release.
+    ''' Stops both timers whatever option is checked now.
     ''' </summary>
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 ' Stores the final positions so the next press starts from the current geometry.
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -748,12 +742,7 @@ Public Class FOOD
             ' Stopped whatever the mode; stopping a timer that is not running has no effect.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

@@ -614,18 +614,13 @@ Public Class FOWARDPLAYER
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Timer3 is stopped only while the pop-out option is checked.
+            ' Timer3 is stopped whatever option is checked.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 Call sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch
@@ -654,16 +649,11 @@ Public Class FOWARDPLAYER
     Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
         Try
 
-            ' Stopped regardless of the options, unlike Timer3 in Panel2_MouseUp.
+            ' Stopped regardless of the options, as Timer3 is in Panel2_MouseUp.
             Timer2.Stop()
             ' Leaves alx/clx at the release position; the next press samples them again.
             Call sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch
         End Try
     End Sub

@@ -608,23 +608,18 @@ Public Class LornerixLogo
         End Try
     End Sub
     ''' <summary>
-    ''' The inner Try keeps a failure in the Timer4 checks from being reported any differently than
+    ''' The inner Try keeps a failure in the Timer4 stop from being reported any differently than
     ''' one in the outer block. Both are swallowed.
     ''' </summary>
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
         Try
             'stop Timer resizer
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -664,12 +659,7 @@ Public Class LornerixLogo
             'stop Timer resizing image
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

@@ -382,27 +382,17 @@ Public Class Msg
         End Try
     End Sub
     ''' <summary>
-    ''' Timer4 stops here only if one of the two resize options is still checked.
+    ''' Timer3 and Timer4 stop here whatever option is checked.
     ''' </summary>
     Private Sub Panel2_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-
-                Timer3.Stop()
                 sync2()
             Else
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-
-                Else
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-
-                Else
-                End If
+                Timer4.Stop()
 
             Catch ex As Exception
             End Try
@@ -431,17 +421,10 @@ Public Class Msg
     End Sub
     Private Sub Panel1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
         Try
-            ' Unlike Panel2, Timer2 stops whatever option is checked.
+            ' As Timer3 in Panel2, Timer2 stops whatever option is checked.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            Else
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            Else
-            End If
+            Timer4.Stop()
 
         Catch ex As Exception
         End Try

@@ -705,8 +705,7 @@ Public Class NEWS
 
 
             If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                ' Timer4 starts if either mode is checked and stops on MouseUp under the same
-                ' checks. Changing the checks mid-drag can leave it running.
+                ' Timer4 starts if either mode is checked and stops on MouseUp whatever is checked.
                 Timer4.Start()
             End If
             If PictureFrameSizer.ResizeIFrameReduc.Checked Then
@@ -719,18 +718,13 @@ Public Class NEWS
 
     Private Sub Panel2_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 sync2()
             End If
 
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
 
             End Try
@@ -767,12 +761,7 @@ Public Class NEWS
             Timer2.Stop()
             sync()
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

@@ -704,8 +704,8 @@ Public Class PLAY
         Try
             'IFrame Dimensions
 
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
 
             End If
@@ -713,18 +713,7 @@ Public Class PLAY
             'Incremental width and Height
 
             Try
-                ' Timer4 is stopped only if Inc or Reduc is still checked at release. Unchecking
-                ' both while holding leaves it running.
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
-
-                'Minimizing width and Height
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
 
             Catch
 
@@ -763,22 +752,13 @@ Public Class PLAY
 
     Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
         Try
-            ' Stopped unconditionally, unlike Timer3 in Panel2_MouseUp, which is stopped only when
-            ' PopOutPicRbtn is checked.
+            ' Stopped unconditionally, as Timer3 is in Panel2_MouseUp.
             Timer2.Stop()
             sync()
 
             'Incremental width and Height
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-
-            'Minimizing width and Height
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch
 

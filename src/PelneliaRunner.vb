@@ -560,19 +560,14 @@ Public Class PelneliaRunner
     End Sub
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
         Try
+            ' Stops the timer before the last sync2, so no tick applies the final captured
+            ' values.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                ' Stops the timer before the last sync2, so no tick applies the final captured
-                ' values.
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch : End Try
         Catch ex As Exception
 
@@ -596,15 +591,10 @@ Public Class PelneliaRunner
     End Sub
     Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel1.MouseUp
         Try
-            ' Stopped whatever the option state, unlike Timer3 in the Panel2 handler.
+            ' Stopped whatever the option state, as Timer3 is in the Panel2 handler.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

@@ -672,23 +672,17 @@ Public Class REVERSEPLAYER
     Private Sub Panel2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
 
+            Me.Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
 
                 ' One last sample after stopping keeps alxH and clxh matched to where the drag
                 ' ended.
-                Me.Timer3.Stop()
                 Me.sync2()
             End If
 
             Try
 
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
 
             End Try
@@ -734,14 +728,7 @@ Public Class REVERSEPLAYER
             Me.Timer2.Stop()
             Me.sync()
 
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-
-            End If
+            Timer4.Stop()
         Catch
         End Try
 

@@ -772,8 +772,8 @@ noError:
                 Timer3.Start()
                 sync2()
             End If
-            ' Timer4 runs only while one of the thickness options is checked. MouseUp stops it
-            ' under the same checks.
+            ' Timer4 starts only while one of the thickness options is checked. MouseUp stops it
+            ' whatever is checked.
             If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
                 Timer4.Start()
 
@@ -788,19 +788,12 @@ noError:
 
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch
@@ -837,14 +830,7 @@ noError:
             ' not running has no effect.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-
-            End If
+            Timer4.Stop()
         Catch
         End Try
 

@@ -383,21 +383,16 @@ Public Class TimeConfig
 
 
     ''' <summary>
-    ''' Timer3 is stopped only if PopOutPicRbtn is still checked at release.
+    ''' Timer3 and Timer4 are stopped whatever option is checked at release.
     ''' </summary>
     Private Sub Panel2_MouseUp(sender As Object, e As MouseEventArgs) Handles Panel2.MouseUp
         Try
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
         Catch ex As Exception
@@ -430,12 +425,7 @@ Public Class TimeConfig
             ' Timer2 is stopped whatever option is checked.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

@@ -622,19 +622,13 @@ Public Class VoiceWidget
         Try
 
 
-            ' Timer3 is stopped only while the pop-out option is still checked, matching how
-            ' MouseDown started it.
+            ' Timer3 is stopped whatever option is checked now.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch
             End Try
 
@@ -671,12 +665,7 @@ Public Class VoiceWidget
             ' Timer2 is stopped on every release, whichever option is checked.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked = True Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked = True Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
 
         Catch ex As Exception
