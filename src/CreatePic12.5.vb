@@ -315,6 +315,7 @@ Partial Public Class CreatePic12
                 ' The next line reads FrontRightPic.Image, so it depends on this call having
                 ' loaded the file. A file that is not a readable image throws, the Catch swallows
                 ' it, and the scaled copy is skipped.
+                Dim oldImage As Image = FrontRightPic.Image
                 FrontRightPic.Load(FileToAdd)
                 ' The image is stretched to exactly 320 × 240 pixels, whatever its aspect ratio;
                 ' for example, a 1000 × 1000 picture is squashed.
@@ -322,7 +323,13 @@ Partial Public Class CreatePic12
                 Dim NewImage As New Bitmap(FrontRightPic.Image, NewSize)
                 ' SetResolution changes only the dpi metadata, not the 320 × 240 pixel size.
                 NewImage.SetResolution(320.0F, 240.0F)
+                Dim loadedImage As Image = FrontRightPic.Image
                 Me.FrontRightPic.Image = NewImage
+                loadedImage.Dispose()
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot FrontRightPic.InitialImage AndAlso oldImage IsNot FrontRightPic.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
 

@@ -204,6 +204,7 @@ Partial Public Class CreatePic12
                 ' not a readable image throws, and the empty Catch shows no message.
                 init = MyFiles(0)
 
+                Dim oldImage As Image = FrontLeftPic.Image
                 FrontLeftPic.Load(init)
 
                 ' Scales to exactly 320x240 without keeping the aspect ratio. A 1920x1080 picture
@@ -213,7 +214,13 @@ Partial Public Class CreatePic12
                 ' SetResolution only changes the DPI metadata, 320 horizontal and 240 vertical.
                 ' The pixel size stays 320x240.
                 img.SetResolution(320, 240)
+                Dim loadedImage As Image = FrontLeftPic.Image
                 FrontLeftPic.Image = img
+                loadedImage.Dispose()
+                ' Its loading and error pictures are kept for later loads, so they are not disposed.
+                If oldImage IsNot Nothing AndAlso oldImage IsNot FrontLeftPic.InitialImage AndAlso oldImage IsNot FrontLeftPic.ErrorImage Then
+                    oldImage.Dispose()
+                End If
 
             End If
         Catch ex As Exception
