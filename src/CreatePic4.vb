@@ -175,9 +175,10 @@ Public Class CreatePic4
                     ' empty, the picture is fetched from a fixed address. Any failure in this
                     ' block leaves the background image as it was.
                     Dim request As HttpWebRequest = HttpWebRequest.Create("https://promo.example/news/PromoPic.txt")
-                    Dim response As HttpWebResponse = request.GetResponse
-                    Dim reader As New StreamReader(response.GetResponseStream)
-                    BACKGROUNDPICS = reader.ReadToEnd
+                    Using response As HttpWebResponse = request.GetResponse
+                        Dim reader As New StreamReader(response.GetResponseStream)
+                        BACKGROUNDPICS = reader.ReadToEnd
+                    End Using
 
                     If BACKGROUNDPICS.ToString = "" Then
                         Me.CreatePictureBox1.BackgroundImage = My.Resources.Border6
