@@ -67,6 +67,44 @@ Public Class SmallWindowsTests
                End Sub)
     End Sub
 
+    ' A frame strip held while the frame options change (pop-out to main pictures, grow to stop)
+    ' still stops its height and thickness timers when it is released.
+    <Fact>
+    Public Sub ReleasingAFrameStripStopsItsTimersAfterTheOptionsChanged()
+        Ui.Run(Sub()
+                   Dim s = Forms.PictureFrameSizer
+                   Dim w = Forms.ViewSelector
+                   w.Show()
+                   Dim press As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+                   Try
+                       s.PopOutPicRbtn.Checked = True
+                       s.ResizeIFrameInc.Checked = True
+                       Ui.Raise(w.Panel2, "MouseDown", press)
+                       Assert.True(w.Timer3.Enabled)
+                       Assert.True(w.Timer4.Enabled)
+                       s.MainPicRbtn.Checked = True
+                       s.StopFrmResizing.Checked = True
+                       Assert.False(s.PopOutPicRbtn.Checked)
+                       Assert.False(s.ResizeIFrameInc.Checked)
+                       Ui.Raise(w.Panel2, "MouseUp", press)
+                       Assert.False(w.Timer3.Enabled)
+                       Assert.False(w.Timer4.Enabled)
+                       s.ResizeIFrameReduc.Checked = True
+                       Ui.Raise(w.Panel1, "MouseDown", press)
+                       Assert.True(w.Timer4.Enabled)
+                       s.StopFrmResizing.Checked = True
+                       Ui.Raise(w.Panel1, "MouseUp", press)
+                       Assert.False(w.Timer4.Enabled)
+                   Finally
+                       w.Timer3.Stop() : w.Timer4.Stop()
+                       s.StopFrmResizing.Checked = False
+                       s.ResizeIFrameInc.Checked = False
+                       s.ResizeIFrameReduc.Checked = False
+                       s.PopOutPicRbtn.Checked = True
+                   End Try
+               End Sub)
+    End Sub
+
     ' Stop lays CPlayer out in its compact row and stops the icon movement; Start sets it moving.
     <Fact>
     Public Sub J74_ControlResetStopsAndStartsTheCompactCollage()
