@@ -187,10 +187,9 @@ Partial Public Class PictureFrameSizer
                             ' InStr returns 0 when there is no match and a position of 1 or more
                             ' when there is one. Only nonzero counts as true, and case is ignored.
                             If InStr(item.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
-                                ' IndexOf returns the first equal entry, so with duplicate names
-                                ' the earlier copy is selected even when a later copy is being
-                                ' scanned.
-                                CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                                ' The loop index is selected, so with duplicate names the copy
+                                ' being scanned is selected, not the first equal entry.
+                                CPlayer.ChordsDJList1.SelectedIndex = L
                                 found = True
                             End If
                             ' This is rewritten on every pass, so after the loop it holds the
@@ -242,7 +241,7 @@ Partial Public Class PictureFrameSizer
                     For L = 0 To CPlayer.ChordsDJList1.Items.Count - 1
                         item = CPlayer.ChordsDJList1.Items.Item(L)
                         If InStr(item.ToLower, CPlayer.search.Text.ToLower, CompareMethod.Text) Then
-                            CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                            CPlayer.ChordsDJList1.SelectedIndex = L
                             found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
@@ -278,13 +277,13 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub chngPopTextColor_Click(sender As Object, e As EventArgs) Handles chngPopTextColor.Click
         Try
-            ' The range check converts the text to a number, but the branches below match the
-            ' exact string. For example, "01" or " 3" passes the check yet matches no branch, so
-            ' no dialog opens. Non-numeric text throws into the empty Catch.
+            ' The range check converts the text to a number, and so do the branches below. For
+            ' example, "01" or " 3" opens the dialog for text 1 or 3. Non-numeric text throws into
+            ' the empty Catch.
             If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
                 MsgBox("Enter the Text Number from: 1 - 16" & vbCr & "Entre el Número del Texto desde el: 1 - 16", vbInformation + vbOKOnly)
             Else
-                If TxtOption.Text = "1" Then
+                If TxtOption.Text = 1 Then
                     ' Cancelling calls Reset, which returns the dialog's colour and options to
                     ' their defaults. The next opening then starts from those defaults instead of
                     ' the last pick.
@@ -296,105 +295,105 @@ Partial Public Class PictureFrameSizer
                         CreateText1.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "2" Then
+                If TxtOption.Text = 2 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText2.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "3" Then
+                If TxtOption.Text = 3 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText3.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "4" Then
+                If TxtOption.Text = 4 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText4.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "5" Then
+                If TxtOption.Text = 5 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText5.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "6" Then
+                If TxtOption.Text = 6 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText6.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "7" Then
+                If TxtOption.Text = 7 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText7.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "8" Then
+                If TxtOption.Text = 8 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText8.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "9" Then
+                If TxtOption.Text = 9 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText9.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "10" Then
+                If TxtOption.Text = 10 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText10.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "11" Then
+                If TxtOption.Text = 11 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText11.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "12" Then
+                If TxtOption.Text = 12 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText12.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "13" Then
+                If TxtOption.Text = 13 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText13.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "14" Then
+                If TxtOption.Text = 14 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText14.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "15" Then
+                If TxtOption.Text = 15 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
                         CreateText15.Text1.ForeColor = ColorDialog1.Color
                     End If
                 End If
-                If TxtOption.Text = "16" Then
+                If TxtOption.Text = 16 Then
                     If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                         ColorDialog1.Reset()
                     Else
