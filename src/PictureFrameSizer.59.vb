@@ -278,9 +278,9 @@ Partial Public Class PictureFrameSizer
     Private Sub chngPopTextColor_Click(sender As Object, e As EventArgs) Handles chngPopTextColor.Click
         Try
             ' The range check converts the text to a number, and so do the branches below. For
-            ' example, "01" or " 3" opens the dialog for text 1 or 3. Non-numeric text throws into
-            ' the empty Catch.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 17 Then
+            ' example, "01" or " 3" opens the dialog for text 1 or 3. Non-numeric text gets the
+            ' message too.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 17) Then
                 MsgBox("Enter the Text Number from: 1 - 16" & vbCr & "Entre el Número del Texto desde el: 1 - 16", vbInformation + vbOKOnly)
             Else
                 If TxtOption.Text = 1 Then

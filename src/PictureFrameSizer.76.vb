@@ -12,11 +12,10 @@ Partial Public Class PictureFrameSizer
         ' before the failure stay tiled, the rest are skipped, and nothing is rolled back or
         ' reported.
         Try
-            ' Text is converted to a number for these comparisons, so text that is empty or not a
-            ' number throws and is swallowed by the Catch below, and the click then does nothing
-            ' and shows no message. The range check runs before either mode, so even the
+            ' Text is converted to a number for these comparisons; text that is empty or not a
+            ' number gets the message too. The range check runs before either mode, so even the
             ' all-windows mode needs a valid number first.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) is a carriage return that puts the English and Spanish prompts on
                 ' separate lines of the message box. The sub exits without changing any panel.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)

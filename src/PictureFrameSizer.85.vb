@@ -446,7 +446,7 @@ Partial Public Class PictureFrameSizer
             End If
 
             If AutomfrmColor.CheckState = CheckState.Checked Then
-                If PicOptionColor.Text = "" Or PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+                If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                     MsgBox("Enter a Frame Number from: 1 - 16" & vbCr & "Entre un Número de Cuadro desde el: 1 - 16", vbInformation)
                 Else
                     Timer5.Start()
