@@ -128,9 +128,7 @@ Partial Public Class PictureFrameSizer
 					MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
 					Exit Sub
 				End If
-				' Frames 1 and 9 compare the text as a number, so " 1" or "01" selects frame 1.
-				' The other frames compare exact text, so "02" passes the range check yet matches
-				' no frame.
+				' Every frame compares the text as a number, so " 1" or "01" selects frame 1.
 				If PicOptionColor.Text = 1 Then
 					If CreatePic1.Visible Then
 						CreatePic1.Panel1.BackgroundImageLayout = ImageLayout.Center
@@ -141,7 +139,7 @@ Partial Public Class PictureFrameSizer
 				End If
 				' Each frame has its own If rather than ElseIf. Since the text holds one value, at
 				' most one frame is changed per click.
-				If PicOptionColor.Text = "2" Then
+				If PicOptionColor.Text = 2 Then
 					If CreatePic2.Visible Then
 						CreatePic2.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic2.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -149,7 +147,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic2.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "3" Then
+				If PicOptionColor.Text = 3 Then
 					If CreatePic3.Visible Then
 						CreatePic3.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic3.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -157,7 +155,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic3.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "4" Then
+				If PicOptionColor.Text = 4 Then
 					If CreatePic4.Visible Then
 						CreatePic4.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic4.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -165,7 +163,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic4.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "5" Then
+				If PicOptionColor.Text = 5 Then
 					If CreatePic5.Visible Then
 						CreatePic5.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic5.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -173,7 +171,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic5.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "6" Then
+				If PicOptionColor.Text = 6 Then
 					If CreatePic6.Visible Then
 						CreatePic6.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic6.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -181,7 +179,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic6.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "7" Then
+				If PicOptionColor.Text = 7 Then
 					If CreatePic7.Visible Then
 						CreatePic7.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic7.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -189,7 +187,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic7.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "8" Then
+				If PicOptionColor.Text = 8 Then
 					If CreatePic8.Visible Then
 						CreatePic8.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic8.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -207,7 +205,7 @@ Partial Public Class PictureFrameSizer
 				End If
 				' This branch must target the same window as slot 10 in the all-frames block
 				' above.
-				If PicOptionColor.Text = "10" Then
+				If PicOptionColor.Text = 10 Then
 					If PLAYLISTCOLOR.Visible Then
 						PLAYLISTCOLOR.Panel1.BackgroundImageLayout = ImageLayout.Center
 						PLAYLISTCOLOR.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -215,7 +213,7 @@ Partial Public Class PictureFrameSizer
 						PLAYLISTCOLOR.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "11" Then
+				If PicOptionColor.Text = 11 Then
 					If CreatePic11.Visible Then
 						CreatePic11.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic11.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -223,7 +221,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic11.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "12" Then
+				If PicOptionColor.Text = 12 Then
 					If CreatePic12.Visible Then
 						CreatePic12.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic12.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -231,7 +229,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic12.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "13" Then
+				If PicOptionColor.Text = 13 Then
 					If CreatePic13.Visible Then
 						CreatePic13.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic13.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -239,7 +237,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic13.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "14" Then
+				If PicOptionColor.Text = 14 Then
 					If CreatePic14.Visible Then
 						CreatePic14.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic14.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -247,7 +245,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic14.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "15" Then
+				If PicOptionColor.Text = 15 Then
 					If CreatePic15.Visible Then
 						CreatePic15.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic15.Panel2.BackgroundImageLayout = ImageLayout.Center
@@ -255,7 +253,7 @@ Partial Public Class PictureFrameSizer
 						CreatePic15.Panel4.BackgroundImageLayout = ImageLayout.Center
 					End If
 				End If
-				If PicOptionColor.Text = "16" Then
+				If PicOptionColor.Text = 16 Then
 					If CreatePic16.Visible Then
 						CreatePic16.Panel1.BackgroundImageLayout = ImageLayout.Center
 						CreatePic16.Panel2.BackgroundImageLayout = ImageLayout.Center

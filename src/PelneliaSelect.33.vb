@@ -355,9 +355,8 @@ Partial Public Class PelneliaSelect
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
             Else
 
-                ' This handler matches on text, not on numbers, so "07" passes the range check
-                ' above but opens no dialog.
-                If TxtOption.Text = "1" Then
+                ' These tests compare as numbers too, so "07" opens the dialog for window 7.
+                If TxtOption.Text = 1 Then
                     ' The dialog opens only after a number has matched, so one window's font
                     ' changes per click.
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
@@ -370,14 +369,14 @@ Partial Public Class PelneliaSelect
                     End If
 
                 End If
-                If TxtOption.Text = "2" Then
+                If TxtOption.Text = 2 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText2.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "3" Then
+                If TxtOption.Text = 3 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -385,7 +384,7 @@ Partial Public Class PelneliaSelect
                     End If
                 End If
 
-                If TxtOption.Text = "4" Then
+                If TxtOption.Text = 4 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
@@ -393,77 +392,77 @@ Partial Public Class PelneliaSelect
                     End If
                 End If
 
-                If TxtOption.Text = "5" Then
+                If TxtOption.Text = 5 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText5.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "6" Then
+                If TxtOption.Text = 6 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText6.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "7" Then
+                If TxtOption.Text = 7 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText7.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "8" Then
+                If TxtOption.Text = 8 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText8.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "9" Then
+                If TxtOption.Text = 9 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText9.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "10" Then
+                If TxtOption.Text = 10 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText10.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "11" Then
+                If TxtOption.Text = 11 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText11.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "12" Then
+                If TxtOption.Text = 12 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText12.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "13" Then
+                If TxtOption.Text = 13 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText13.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "14" Then
+                If TxtOption.Text = 14 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else
                         CreateText14.Text1.Font = FontDialog1.Font
                     End If
                 End If
-                If TxtOption.Text = "15" Then
+                If TxtOption.Text = 15 Then
                     If FontDialog1.ShowDialog() = DialogResult.Cancel Then
                         FontDialog1.Reset()
                     Else

@@ -12,16 +12,15 @@ Partial Public Class PelneliaSelect
         Try
             ' This compares a string with a number, so the text is converted to Double first.
             ' Empty or non-numeric text throws here, and the empty Catch swallows it, so nothing
-            ' changes and no message appears. Text such as "01" passes this check but matches none
-            ' of the "1".."15" branches below.
+            ' changes and no message appears. Text such as "01" passes this check and selects
+            ' window 1 below.
             If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If
 
-            ' This is a string-to-string comparison, so only the exact digits "1" to "15" select a
-            ' window. Option Compare Text has no effect on digits.
-            If TxtOption.Text = "1" Then
+            ' These compare as numbers too, so "01" or " 1" selects window 1.
+            If TxtOption.Text = 1 Then
                 ' Reset after Cancel means the next opening starts from the dialog's default
                 ' colour. After OK, the dialog keeps the last pick, so the next opening starts
                 ' from it.
@@ -32,98 +31,98 @@ Partial Public Class PelneliaSelect
                     CreateText1.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "2" Then
+            If TxtOption.Text = 2 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText2.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "3" Then
+            If TxtOption.Text = 3 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText3.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "4" Then
+            If TxtOption.Text = 4 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText4.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "5" Then
+            If TxtOption.Text = 5 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText5.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "6" Then
+            If TxtOption.Text = 6 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText6.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "7" Then
+            If TxtOption.Text = 7 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText7.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "8" Then
+            If TxtOption.Text = 8 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText8.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "9" Then
+            If TxtOption.Text = 9 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText9.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "10" Then
+            If TxtOption.Text = 10 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText10.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "11" Then
+            If TxtOption.Text = 11 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText11.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "12" Then
+            If TxtOption.Text = 12 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText12.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "13" Then
+            If TxtOption.Text = 13 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText13.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "14" Then
+            If TxtOption.Text = 14 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText14.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "15" Then
+            If TxtOption.Text = 15 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -142,13 +141,13 @@ Partial Public Class PelneliaSelect
     Private Sub chngPopTextBckgColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextBckgColor.Click
         Try
             ' Same numeric check as the text colour handler. Empty or non-numeric input is
-            ' silently ignored through the Catch, and "01" passes but matches no branch.
+            ' silently ignored through the Catch, and "01" selects window 1.
             If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If
 
-            If TxtOption.Text = "1" Then
+            If TxtOption.Text = 1 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -157,35 +156,35 @@ Partial Public Class PelneliaSelect
                     CreateText1.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "2" Then
+            If TxtOption.Text = 2 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText2.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "3" Then
+            If TxtOption.Text = 3 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText3.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "4" Then
+            If TxtOption.Text = 4 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText4.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "5" Then
+            If TxtOption.Text = 5 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText5.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "6" Then
+            If TxtOption.Text = 6 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -193,28 +192,28 @@ Partial Public Class PelneliaSelect
                 End If
             End If
 
-            If TxtOption.Text = "7" Then
+            If TxtOption.Text = 7 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText7.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "8" Then
+            If TxtOption.Text = 8 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText8.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "9" Then
+            If TxtOption.Text = 9 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText9.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "10" Then
+            If TxtOption.Text = 10 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -222,28 +221,28 @@ Partial Public Class PelneliaSelect
                 End If
             End If
 
-            If TxtOption.Text = "11" Then
+            If TxtOption.Text = 11 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText11.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "12" Then
+            If TxtOption.Text = 12 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText12.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "13" Then
+            If TxtOption.Text = 13 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
                     CreateText13.BackColor = ColorDialog1.Color
                 End If
             End If
-            If TxtOption.Text = "14" Then
+            If TxtOption.Text = 14 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -251,7 +250,7 @@ Partial Public Class PelneliaSelect
                 End If
             End If
 
-            If TxtOption.Text = "15" Then
+            If TxtOption.Text = 15 Then
                 If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                     ColorDialog1.Reset()
                 Else
@@ -291,9 +290,8 @@ Partial Public Class PelneliaSelect
                 MsgBox("Enter Text to change from: 1 - 15" & Chr(13) & "Entre el Texto a cambiar desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            ' Unlike the colour handlers, these comparisons are numeric. For example, "01"
-            ' converts to 1 and updates window 1 here, while the colour buttons do nothing for
-            ' "01".
+            ' As in the colour handlers, these comparisons are numeric. For example, "01"
+            ' converts to 1 and updates window 1.
             If TxtOption.Text = 1 Then
                 CreateText1.Text1.Text = ChngPoPoutTxt.Text
             End If

@@ -33,10 +33,10 @@ Partial Public Class PictureFrameSizer
                     OpenFileDialog1.Reset()
                     Return
                 End If
-                ' The branches below match the exact text, so input that passed the numeric check,
-                ' such as "01" or "3.0", selects no frame. A frame whose Visible is False is also
+                ' The branches below compare as numbers, so "01" or "3.0" selects frame 1 or 3, but
+                ' a fraction such as "2.5" selects no frame. A frame whose Visible is False is also
                 ' skipped. In both cases the user has already picked a file, and it goes unused.
-                If PicOptionColor.Text = "1" AndAlso CreatePic1.Visible = True Then
+                If PicOptionColor.Text = 1 AndAlso CreatePic1.Visible = True Then
                     ' Each panel gets its own Image from a separate FromFile call, and GDI+ keeps
                     ' the file locked while any of these images is alive. Panel4 loads first. A
                     ' file FromFile cannot read, for which it throws OutOfMemoryException on
@@ -48,7 +48,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "2" AndAlso CreatePic2.Visible = True Then
+                If PicOptionColor.Text = 2 AndAlso CreatePic2.Visible = True Then
                     CreatePic2.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic2.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic2.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -56,7 +56,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "3" AndAlso CreatePic3.Visible = True Then
+                If PicOptionColor.Text = 3 AndAlso CreatePic3.Visible = True Then
                     CreatePic3.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic3.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic3.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -64,7 +64,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "4" AndAlso CreatePic4.Visible = True Then
+                If PicOptionColor.Text = 4 AndAlso CreatePic4.Visible = True Then
                     CreatePic4.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic4.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic4.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -72,21 +72,21 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "5" AndAlso CreatePic5.Visible = True Then
+                If PicOptionColor.Text = 5 AndAlso CreatePic5.Visible = True Then
                     CreatePic5.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic5.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic5.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic5.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
                 End If
-                If PicOptionColor.Text = "6" AndAlso CreatePic6.Visible = True Then
+                If PicOptionColor.Text = 6 AndAlso CreatePic6.Visible = True Then
                     CreatePic6.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic6.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic6.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic6.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
                 End If
-                If PicOptionColor.Text = "7" AndAlso CreatePic7.Visible = True Then
+                If PicOptionColor.Text = 7 AndAlso CreatePic7.Visible = True Then
                     CreatePic7.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic7.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic7.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -94,7 +94,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "8" AndAlso CreatePic8.Visible = True Then
+                If PicOptionColor.Text = 8 AndAlso CreatePic8.Visible = True Then
                     CreatePic8.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic8.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic8.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -102,7 +102,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "9" AndAlso CreatePic9.Visible = True Then
+                If PicOptionColor.Text = 9 AndAlso CreatePic9.Visible = True Then
                     CreatePic9.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic9.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic9.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -112,14 +112,14 @@ Partial Public Class PictureFrameSizer
                 End If
                 ' Number 10 maps to PLAYLISTCOLOR instead of a CreatePic control. The single-panel
                 ' path uses the same mapping.
-                If PicOptionColor.Text = "10" AndAlso PLAYLISTCOLOR.Visible = True Then
+                If PicOptionColor.Text = 10 AndAlso PLAYLISTCOLOR.Visible = True Then
                     PLAYLISTCOLOR.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     PLAYLISTCOLOR.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     PLAYLISTCOLOR.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     PLAYLISTCOLOR.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
                 End If
-                If PicOptionColor.Text = "11" AndAlso CreatePic11.Visible = True Then
+                If PicOptionColor.Text = 11 AndAlso CreatePic11.Visible = True Then
                     CreatePic11.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic11.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic11.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -127,7 +127,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "12" AndAlso CreatePic12.Visible = True Then
+                If PicOptionColor.Text = 12 AndAlso CreatePic12.Visible = True Then
                     CreatePic12.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic12.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic12.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -135,7 +135,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "13" AndAlso CreatePic13.Visible = True Then
+                If PicOptionColor.Text = 13 AndAlso CreatePic13.Visible = True Then
                     CreatePic13.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic13.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic13.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -143,7 +143,7 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "14" AndAlso CreatePic14.Visible = True Then
+                If PicOptionColor.Text = 14 AndAlso CreatePic14.Visible = True Then
                     CreatePic14.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic14.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic14.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -151,14 +151,14 @@ Partial Public Class PictureFrameSizer
 
 
                 End If
-                If PicOptionColor.Text = "15" AndAlso CreatePic15.Visible = True Then
+                If PicOptionColor.Text = 15 AndAlso CreatePic15.Visible = True Then
                     CreatePic15.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic15.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic15.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic15.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
                 End If
-                If PicOptionColor.Text = "16" AndAlso CreatePic16.Visible = True Then
+                If PicOptionColor.Text = 16 AndAlso CreatePic16.Visible = True Then
                     CreatePic16.Panel4.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic16.Panel3.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
                     CreatePic16.Panel2.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
@@ -177,9 +177,9 @@ Partial Public Class PictureFrameSizer
             End If
 
             ' In the single-panel path only Panel1 changes, and Visible is not checked, so a
-            ' hidden frame can still receive the image. The dialog opens only after the text
-            ' matches, so unmatched text such as "01" opens nothing here.
-            If PicOptionColor.Text = "1" Then
+            ' hidden frame can still receive the image. The dialog opens only after the number
+            ' matches, so a fraction such as "2.5" opens nothing here.
+            If PicOptionColor.Text = 1 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -196,7 +196,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic1.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "2" Then
+            If PicOptionColor.Text = 2 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -209,7 +209,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic2.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "3" Then
+            If PicOptionColor.Text = 3 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -222,7 +222,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic3.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "4" Then
+            If PicOptionColor.Text = 4 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -235,7 +235,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic4.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "5" Then
+            If PicOptionColor.Text = 5 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -248,7 +248,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic5.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "6" Then
+            If PicOptionColor.Text = 6 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -261,7 +261,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic6.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "7" Then
+            If PicOptionColor.Text = 7 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -274,7 +274,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic7.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "8" Then
+            If PicOptionColor.Text = 8 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -287,7 +287,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic8.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "9" Then
+            If PicOptionColor.Text = 9 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -300,7 +300,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic9.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "10" Then
+            If PicOptionColor.Text = 10 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -314,7 +314,7 @@ Partial Public Class PictureFrameSizer
 
             End If
 
-            If PicOptionColor.Text = "11" Then
+            If PicOptionColor.Text = 11 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -327,7 +327,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic11.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "12" Then
+            If PicOptionColor.Text = 12 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -340,7 +340,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic12.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "13" Then
+            If PicOptionColor.Text = 13 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -353,7 +353,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic13.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "14" Then
+            If PicOptionColor.Text = 14 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -366,7 +366,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic14.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "15" Then
+            If PicOptionColor.Text = 15 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"
@@ -379,7 +379,7 @@ Partial Public Class PictureFrameSizer
                 CreatePic15.Panel1.BackgroundImage = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
 
             End If
-            If PicOptionColor.Text = "16" Then
+            If PicOptionColor.Text = 16 Then
 
 
                 OpenFileDialog1.Title = "Collage Control"

@@ -279,9 +279,8 @@ Partial Public Class PictureFrameSizer
                            "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                     Exit Sub
                 End If
-                ' Windows 1 and 9 compare the text as a number, while the others compare it as a
-                ' string. So "01" and "1.0" select window 1 and "09" selects window 9, but "02" or
-                ' "2.0" pass the range check and select no window.
+                ' Every window compares the text as a number. So "01" and "1.0" select window 1
+                ' and "09" selects window 9.
                 If PicOptionColor.Text = 1 Then
                     If CreatePic1.Visible Then
                         CreatePic1.Panel1.BackgroundImageLayout = ImageLayout.Stretch
@@ -290,9 +289,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic1.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                ' String comparison, so only the exact text "2" matches. Option Compare Text only
-                ' folds letter case, which does not affect digits.
-                If PicOptionColor.Text = "2" Then
+                If PicOptionColor.Text = 2 Then
                     If CreatePic2.Visible Then
                         CreatePic2.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic2.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -300,7 +297,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic2.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "3" Then
+                If PicOptionColor.Text = 3 Then
                     If CreatePic3.Visible Then
                         CreatePic3.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic3.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -308,7 +305,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic3.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "4" Then
+                If PicOptionColor.Text = 4 Then
                     If CreatePic4.Visible Then
                         CreatePic4.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic4.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -316,7 +313,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic4.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "5" Then
+                If PicOptionColor.Text = 5 Then
                     If CreatePic5.Visible Then
                         CreatePic5.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic5.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -324,7 +321,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic5.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "6" Then
+                If PicOptionColor.Text = 6 Then
                     If CreatePic6.Visible Then
                         CreatePic6.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic6.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -332,7 +329,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic6.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "7" Then
+                If PicOptionColor.Text = 7 Then
                     If CreatePic7.Visible Then
                         CreatePic7.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic7.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -340,7 +337,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic7.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "8" Then
+                If PicOptionColor.Text = 8 Then
                     If CreatePic8.Visible Then
                         CreatePic8.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic8.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -357,7 +354,7 @@ Partial Public Class PictureFrameSizer
                     End If
                 End If
                 ' Number 10 maps to PLAYLISTCOLOR, as in the all-windows branch.
-                If PicOptionColor.Text = "10" Then
+                If PicOptionColor.Text = 10 Then
                     If PLAYLISTCOLOR.Visible Then
                         PLAYLISTCOLOR.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         PLAYLISTCOLOR.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -365,7 +362,7 @@ Partial Public Class PictureFrameSizer
                         PLAYLISTCOLOR.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "11" Then
+                If PicOptionColor.Text = 11 Then
                     If CreatePic11.Visible Then
                         CreatePic11.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic11.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -373,7 +370,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic11.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "12" Then
+                If PicOptionColor.Text = 12 Then
                     If CreatePic12.Visible Then
                         CreatePic12.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic12.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -381,7 +378,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic12.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "13" Then
+                If PicOptionColor.Text = 13 Then
                     If CreatePic13.Visible Then
                         CreatePic13.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic13.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -389,7 +386,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic13.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "14" Then
+                If PicOptionColor.Text = 14 Then
                     If CreatePic14.Visible Then
                         CreatePic14.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic14.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -397,7 +394,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic14.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "15" Then
+                If PicOptionColor.Text = 15 Then
                     If CreatePic15.Visible Then
                         CreatePic15.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic15.Panel2.BackgroundImageLayout = ImageLayout.Stretch
@@ -405,7 +402,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic15.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                     End If
                 End If
-                If PicOptionColor.Text = "16" Then
+                If PicOptionColor.Text = 16 Then
                     If CreatePic16.Visible Then
                         CreatePic16.Panel1.BackgroundImageLayout = ImageLayout.Stretch
                         CreatePic16.Panel2.BackgroundImageLayout = ImageLayout.Stretch

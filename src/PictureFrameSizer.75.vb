@@ -156,10 +156,9 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        ' This compares as text, so only the exact string "2" selects frame 2, and
-                        ' "02" or " 2" selects nothing. Frames 3 to 8 and 10 to 16 follow the same
-                        ' rule.
-                        If PicOptionColor.Text = "2" Then
+                        ' Like frame 1, this compares as a number, so "02" or " 2" also selects
+                        ' frame 2. Frames 3 to 16 follow the same rule.
+                        If PicOptionColor.Text = 2 Then
                             If CreatePic2.Visible = True Then
                                 CreatePic2.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic2.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -168,7 +167,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "3" Then
+                        If PicOptionColor.Text = 3 Then
                             If CreatePic3.Visible = True Then
                                 CreatePic3.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic3.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -177,7 +176,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "4" Then
+                        If PicOptionColor.Text = 4 Then
                             If CreatePic4.Visible = True Then
                                 CreatePic4.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic4.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -186,7 +185,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "5" Then
+                        If PicOptionColor.Text = 5 Then
                             If CreatePic5.Visible = True Then
                                 CreatePic5.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic5.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -195,7 +194,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "6" Then
+                        If PicOptionColor.Text = 6 Then
                             If CreatePic6.Visible = True Then
                                 CreatePic6.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic6.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -204,7 +203,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "7" Then
+                        If PicOptionColor.Text = 7 Then
                             If CreatePic7.Visible = True Then
                                 CreatePic7.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic7.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -213,7 +212,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "8" Then
+                        If PicOptionColor.Text = 8 Then
                             If CreatePic8.Visible = True Then
                                 CreatePic8.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic8.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -234,7 +233,7 @@ Partial Public Class PictureFrameSizer
                         End If
 
                         ' Frame 10 again maps to PLAYLISTCOLOR here.
-                        If PicOptionColor.Text = "10" Then
+                        If PicOptionColor.Text = 10 Then
                             If PLAYLISTCOLOR.Visible = True Then
                                 PLAYLISTCOLOR.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 PLAYLISTCOLOR.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -243,7 +242,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "11" Then
+                        If PicOptionColor.Text = 11 Then
                             If CreatePic11.Visible = True Then
                                 CreatePic11.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic11.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -252,7 +251,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "12" Then
+                        If PicOptionColor.Text = 12 Then
                             If CreatePic12.Visible = True Then
                                 CreatePic12.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic12.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -261,7 +260,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "13" Then
+                        If PicOptionColor.Text = 13 Then
                             If CreatePic13.Visible = True Then
                                 CreatePic13.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic13.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -270,7 +269,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "14" Then
+                        If PicOptionColor.Text = 14 Then
                             If CreatePic14.Visible = True Then
                                 CreatePic14.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic14.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -279,7 +278,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "15" Then
+                        If PicOptionColor.Text = 15 Then
                             If CreatePic15.Visible = True Then
                                 CreatePic15.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic15.Panel2.BackgroundImageLayout = ImageLayout.Zoom
@@ -288,7 +287,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
 
-                        If PicOptionColor.Text = "16" Then
+                        If PicOptionColor.Text = 16 Then
                             If CreatePic16.Visible = True Then
                                 CreatePic16.Panel1.BackgroundImageLayout = ImageLayout.Zoom
                                 CreatePic16.Panel2.BackgroundImageLayout = ImageLayout.Zoom

@@ -144,9 +144,8 @@ Partial Public Class PictureFrameSizer
                         CreatePic1.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                ' This and the other quoted slots compare text to text under Option Compare Text,
-                ' so "02" does not match "2". Only the exact digits select the window.
-                If PicOptionColor.Text = "2" Then
+                ' This and the other slots compare against numbers too, so "02" matches 2.
+                If PicOptionColor.Text = 2 Then
                     If CreatePic2.Visible = True Then
                         CreatePic2.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic2.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -154,7 +153,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic2.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "3" Then
+                If PicOptionColor.Text = 3 Then
                     If CreatePic3.Visible = True Then
                         CreatePic3.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic3.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -162,7 +161,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic3.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "4" Then
+                If PicOptionColor.Text = 4 Then
                     If CreatePic4.Visible = True Then
                         CreatePic4.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic4.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -170,7 +169,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic4.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "5" Then
+                If PicOptionColor.Text = 5 Then
                     If CreatePic5.Visible = True Then
                         CreatePic5.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic5.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -178,7 +177,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic5.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "6" Then
+                If PicOptionColor.Text = 6 Then
                     If CreatePic6.Visible = True Then
                         CreatePic6.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic6.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -186,7 +185,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic6.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "7" Then
+                If PicOptionColor.Text = 7 Then
                     If CreatePic7.Visible = True Then
                         CreatePic7.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic7.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -194,7 +193,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic7.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "8" Then
+                If PicOptionColor.Text = 8 Then
                     If CreatePic8.Visible = True Then
                         CreatePic8.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic8.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -213,7 +212,7 @@ Partial Public Class PictureFrameSizer
                 End If
                 ' Typing 10 selects the PLAYLISTCOLOR window, matching slot 10 in the all-windows
                 ' branch.
-                If PicOptionColor.Text = "10" Then
+                If PicOptionColor.Text = 10 Then
                     If PLAYLISTCOLOR.Visible = True Then
                         PLAYLISTCOLOR.Panel1.BorderStyle = BorderStyle.Fixed3D
                         PLAYLISTCOLOR.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -221,7 +220,7 @@ Partial Public Class PictureFrameSizer
                         PLAYLISTCOLOR.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "11" Then
+                If PicOptionColor.Text = 11 Then
                     If CreatePic11.Visible = True Then
                         CreatePic11.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic11.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -229,7 +228,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic11.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "12" Then
+                If PicOptionColor.Text = 12 Then
                     If CreatePic12.Visible = True Then
                         CreatePic12.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic12.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -237,7 +236,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic12.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "13" Then
+                If PicOptionColor.Text = 13 Then
                     If CreatePic13.Visible = True Then
                         CreatePic13.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic13.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -245,7 +244,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic13.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "14" Then
+                If PicOptionColor.Text = 14 Then
                     If CreatePic14.Visible = True Then
                         CreatePic14.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic14.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -253,7 +252,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic14.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "15" Then
+                If PicOptionColor.Text = 15 Then
                     If CreatePic15.Visible = True Then
                         CreatePic15.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic15.Panel2.BorderStyle = BorderStyle.Fixed3D
@@ -261,7 +260,7 @@ Partial Public Class PictureFrameSizer
                         CreatePic15.Panel4.BorderStyle = BorderStyle.Fixed3D
                     End If
                 End If
-                If PicOptionColor.Text = "16" Then
+                If PicOptionColor.Text = 16 Then
                     If CreatePic16.Visible = True Then
                         CreatePic16.Panel1.BorderStyle = BorderStyle.Fixed3D
                         CreatePic16.Panel2.BorderStyle = BorderStyle.Fixed3D

@@ -148,10 +148,9 @@ Partial Public Class PictureFrameSizer
 
                 'INNER FRAME NUMBER 1 (SELECTION)
                 If CDbl(PicOptionColor.Text) = 1 AndAlso CreatePic1.Visible = True Then
-                    ' Frames 1 and 9 compare the converted number, so "01" also selects frame 1.
-                    ' The other frames need the exact text. Each frame has its own If rather than
-                    ' ElseIf, so every test runs, but the texts differ and at most one frame
-                    ' matches.
+                    ' Every frame compares the converted number, so "01" also selects frame 1.
+                    ' Each frame has its own If rather than ElseIf, so every test runs, but the
+                    ' numbers differ and at most one frame matches.
                     CreatePic1.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic1.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic1.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -159,10 +158,8 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 2 (SELECTION)
-                If PicOptionColor.Text = "2" AndAlso CreatePic2.Visible = True Then
-                    ' This is an exact text match, so "2" selects this frame, while "02" passes
-                    ' the range check but selects no frame. Option Compare Text makes the
-                    ' comparison case-insensitive, which has no effect on digits.
+                If CDbl(PicOptionColor.Text) = 2 AndAlso CreatePic2.Visible = True Then
+                    ' This compares the converted number too, so "2" or "02" selects this frame.
                     CreatePic2.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic2.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic2.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -170,7 +167,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 3 (SELECTION)
-                If PicOptionColor.Text = "3" AndAlso CreatePic3.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 3 AndAlso CreatePic3.Visible = True Then
                     CreatePic3.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic3.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic3.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -178,7 +175,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 4 (SELECTION)
-                If PicOptionColor.Text = "4" AndAlso CreatePic4.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 4 AndAlso CreatePic4.Visible = True Then
                     CreatePic4.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic4.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic4.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -186,7 +183,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 5 (SELECTION)
-                If PicOptionColor.Text = "5" AndAlso CreatePic5.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 5 AndAlso CreatePic5.Visible = True Then
                     CreatePic5.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic5.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic5.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -194,7 +191,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 6 (SELECTION)
-                If PicOptionColor.Text = "6" AndAlso CreatePic6.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 6 AndAlso CreatePic6.Visible = True Then
                     CreatePic6.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic6.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic6.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -202,7 +199,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 7 (SELECTION)
-                If PicOptionColor.Text = "7" AndAlso CreatePic7.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 7 AndAlso CreatePic7.Visible = True Then
                     CreatePic7.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic7.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic7.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -210,7 +207,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 8 (SELECTION)
-                If PicOptionColor.Text = "8" AndAlso CreatePic8.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 8 AndAlso CreatePic8.Visible = True Then
                     CreatePic8.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic8.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic8.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -227,7 +224,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 10 (SELECTION)
-                If PicOptionColor.Text = "10" AndAlso PLAYLISTCOLOR.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 10 AndAlso PLAYLISTCOLOR.Visible = True Then
                     ' The text "10" selects PLAYLISTCOLOR, which is the frame numbered 10.
                     PLAYLISTCOLOR.Panel1.BorderStyle = BorderStyle.FixedSingle
                     PLAYLISTCOLOR.Panel2.BorderStyle = BorderStyle.FixedSingle
@@ -236,7 +233,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 11 (SELECTION)
-                If PicOptionColor.Text = "11" AndAlso CreatePic11.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 11 AndAlso CreatePic11.Visible = True Then
                     CreatePic11.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic11.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic11.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -244,7 +241,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 12 (SELECTION)
-                If PicOptionColor.Text = "12" AndAlso CreatePic12.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 12 AndAlso CreatePic12.Visible = True Then
                     CreatePic12.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic12.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic12.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -252,7 +249,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 13 (SELECTION)
-                If PicOptionColor.Text = "13" AndAlso CreatePic13.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 13 AndAlso CreatePic13.Visible = True Then
                     CreatePic13.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic13.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic13.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -260,7 +257,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 14 (SELECTION)
-                If PicOptionColor.Text = "14" AndAlso CreatePic14.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 14 AndAlso CreatePic14.Visible = True Then
                     CreatePic14.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic14.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic14.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -268,7 +265,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 15 (SELECTION)
-                If PicOptionColor.Text = "15" AndAlso CreatePic15.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 15 AndAlso CreatePic15.Visible = True Then
                     CreatePic15.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic15.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic15.Panel3.BorderStyle = BorderStyle.FixedSingle
@@ -276,7 +273,7 @@ Partial Public Class PictureFrameSizer
                 End If
 
                 'INNER FRAME NUMBER 16 (SELECTION)
-                If PicOptionColor.Text = "16" AndAlso CreatePic16.Visible = True Then
+                If CDbl(PicOptionColor.Text) = 16 AndAlso CreatePic16.Visible = True Then
                     CreatePic16.Panel1.BorderStyle = BorderStyle.FixedSingle
                     CreatePic16.Panel2.BorderStyle = BorderStyle.FixedSingle
                     CreatePic16.Panel3.BorderStyle = BorderStyle.FixedSingle

@@ -136,10 +136,8 @@ Partial Public Class PictureFrameSizer
                         MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     Else
 
-                        ' This test and the one for 9 compare numerically, so text such as "01" or
-                        ' "9.0" selects frames 1 and 9. The other slots compare text, so only the
-                        ' plain digits match them. For example, "02" passes the range check but
-                        ' changes nothing.
+                        ' Every slot compares numerically, so text such as "01" or "9.0" selects
+                        ' frames 1 and 9.
                         If PicOptionColor.Text = 1 Then
 
 
@@ -153,7 +151,7 @@ Partial Public Class PictureFrameSizer
                         End If
                         ' Each slot is its own If rather than ElseIf. At most one can match,
                         ' because the values differ.
-                        If PicOptionColor.Text = "2" Then
+                        If PicOptionColor.Text = 2 Then
 
 
                             If My.Forms.CreatePic2.Visible = True Then
@@ -163,7 +161,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic2.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "3" Then
+                        If PicOptionColor.Text = 3 Then
                             If My.Forms.CreatePic3.Visible = True Then
                                 My.Forms.CreatePic3.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic3.Panel2.BorderStyle = BorderStyle.None
@@ -171,7 +169,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic3.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "4" Then
+                        If PicOptionColor.Text = 4 Then
                             If My.Forms.CreatePic4.Visible = True Then
                                 My.Forms.CreatePic4.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic4.Panel2.BorderStyle = BorderStyle.None
@@ -179,7 +177,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic4.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "5" Then
+                        If PicOptionColor.Text = 5 Then
                             If My.Forms.CreatePic5.Visible = True Then
                                 My.Forms.CreatePic5.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic5.Panel2.BorderStyle = BorderStyle.None
@@ -187,7 +185,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic5.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "6" Then
+                        If PicOptionColor.Text = 6 Then
                             If My.Forms.CreatePic6.Visible = True Then
                                 My.Forms.CreatePic6.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic6.Panel2.BorderStyle = BorderStyle.None
@@ -195,7 +193,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic6.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "7" Then
+                        If PicOptionColor.Text = 7 Then
                             If My.Forms.CreatePic7.Visible = True Then
                                 My.Forms.CreatePic7.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic7.Panel2.BorderStyle = BorderStyle.None
@@ -203,7 +201,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic7.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "8" Then
+                        If PicOptionColor.Text = 8 Then
                             If My.Forms.CreatePic8.Visible = True Then
                                 My.Forms.CreatePic8.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic8.Panel2.BorderStyle = BorderStyle.None
@@ -220,7 +218,7 @@ Partial Public Class PictureFrameSizer
                             End If
                         End If
                         ' Slot 10 maps to PLAYLISTCOLOR, the same form the all-frames branch uses.
-                        If PicOptionColor.Text = "10" Then
+                        If PicOptionColor.Text = 10 Then
                             If My.Forms.PLAYLISTCOLOR.Visible = True Then
                                 My.Forms.PLAYLISTCOLOR.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.PLAYLISTCOLOR.Panel2.BorderStyle = BorderStyle.None
@@ -228,7 +226,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.PLAYLISTCOLOR.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "11" Then
+                        If PicOptionColor.Text = 11 Then
                             If My.Forms.CreatePic11.Visible = True Then
                                 My.Forms.CreatePic11.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic11.Panel2.BorderStyle = BorderStyle.None
@@ -236,7 +234,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic11.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "12" Then
+                        If PicOptionColor.Text = 12 Then
                             If My.Forms.CreatePic12.Visible = True Then
                                 My.Forms.CreatePic12.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic12.Panel2.BorderStyle = BorderStyle.None
@@ -244,7 +242,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic12.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "13" Then
+                        If PicOptionColor.Text = 13 Then
                             If My.Forms.CreatePic13.Visible = True Then
                                 My.Forms.CreatePic13.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic13.Panel2.BorderStyle = BorderStyle.None
@@ -252,7 +250,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic13.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "14" Then
+                        If PicOptionColor.Text = 14 Then
                             If My.Forms.CreatePic14.Visible = True Then
                                 My.Forms.CreatePic14.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic14.Panel2.BorderStyle = BorderStyle.None
@@ -260,7 +258,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic14.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "15" Then
+                        If PicOptionColor.Text = 15 Then
                             If My.Forms.CreatePic15.Visible = True Then
                                 My.Forms.CreatePic15.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic15.Panel2.BorderStyle = BorderStyle.None
@@ -268,7 +266,7 @@ Partial Public Class PictureFrameSizer
                                 My.Forms.CreatePic15.Panel4.BorderStyle = BorderStyle.None
                             End If
                         End If
-                        If PicOptionColor.Text = "16" Then
+                        If PicOptionColor.Text = 16 Then
                             If My.Forms.CreatePic16.Visible = True Then
                                 My.Forms.CreatePic16.Panel1.BorderStyle = BorderStyle.None
                                 My.Forms.CreatePic16.Panel2.BorderStyle = BorderStyle.None

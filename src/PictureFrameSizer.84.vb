@@ -17,9 +17,9 @@ Partial Public Class PictureFrameSizer
 
             ' Comparing Text with a number makes VB convert the text to Double for both
             ' comparisons, and Or evaluates both. For example, "0" and "61" show the notice, while
-            ' "60" passes. Text inside the range that is not written exactly like one of the
-            ' branch strings below, such as "07", "7.0", " 7" or "60.5", passes this check but
-            ' matches no branch, so nothing happens. To add elements, raise this bound and add a
+            ' "60" passes. The branches below compare numbers too, so "07", "7.0" or " 7" select
+            ' 7, while a fraction such as "60.5" passes this check but matches no branch, so
+            ' nothing happens. To add elements, raise this bound and add a
             ' matching branch together.
             If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
 
@@ -28,7 +28,7 @@ Partial Public Class PictureFrameSizer
                        "Entre el Número del Texto desde el: 1 - 60", _
                        MsgBoxStyle.Information, Nothing)
 
-            ElseIf TxtOption2.Text = "1" Then
+            ElseIf TxtOption2.Text = 1 Then
 
                 ' The same pattern repeats in every branch below. The dialog is shown only after
                 ' the number has matched a branch. On Cancel no element changes. Reset returns the
@@ -43,7 +43,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText1.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "2" Then
+            ElseIf TxtOption2.Text = 2 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -51,7 +51,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText2.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "3" Then
+            ElseIf TxtOption2.Text = 3 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -59,7 +59,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText3.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "4" Then
+            ElseIf TxtOption2.Text = 4 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -67,7 +67,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText4.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "5" Then
+            ElseIf TxtOption2.Text = 5 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -75,7 +75,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText5.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "6" Then
+            ElseIf TxtOption2.Text = 6 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -83,7 +83,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText6.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "7" Then
+            ElseIf TxtOption2.Text = 7 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -91,7 +91,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText7.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "8" Then
+            ElseIf TxtOption2.Text = 8 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -99,7 +99,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText8.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "9" Then
+            ElseIf TxtOption2.Text = 9 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -107,7 +107,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText9.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "10" Then
+            ElseIf TxtOption2.Text = 10 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -115,7 +115,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText10.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "11" Then
+            ElseIf TxtOption2.Text = 11 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -123,7 +123,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText11.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "12" Then
+            ElseIf TxtOption2.Text = 12 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -131,7 +131,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText12.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "13" Then
+            ElseIf TxtOption2.Text = 13 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -139,7 +139,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText13.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "14" Then
+            ElseIf TxtOption2.Text = 14 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -147,7 +147,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText14.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "15" Then
+            ElseIf TxtOption2.Text = 15 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -155,7 +155,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText15.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "16" Then
+            ElseIf TxtOption2.Text = 16 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -163,7 +163,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText16.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "17" Then
+            ElseIf TxtOption2.Text = 17 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -171,7 +171,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText17.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "18" Then
+            ElseIf TxtOption2.Text = 18 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -179,7 +179,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText18.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "19" Then
+            ElseIf TxtOption2.Text = 19 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -187,7 +187,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText19.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "20" Then
+            ElseIf TxtOption2.Text = 20 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -195,7 +195,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText20.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "21" Then
+            ElseIf TxtOption2.Text = 21 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -203,7 +203,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText21.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "22" Then
+            ElseIf TxtOption2.Text = 22 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -211,7 +211,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText22.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "23" Then
+            ElseIf TxtOption2.Text = 23 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -219,7 +219,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText23.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "24" Then
+            ElseIf TxtOption2.Text = 24 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -227,7 +227,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText24.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "25" Then
+            ElseIf TxtOption2.Text = 25 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -235,7 +235,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText25.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "26" Then
+            ElseIf TxtOption2.Text = 26 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -243,7 +243,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText26.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "27" Then
+            ElseIf TxtOption2.Text = 27 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -251,7 +251,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText27.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "28" Then
+            ElseIf TxtOption2.Text = 28 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -259,7 +259,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText28.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "29" Then
+            ElseIf TxtOption2.Text = 29 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -267,7 +267,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText29.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "30" Then
+            ElseIf TxtOption2.Text = 30 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -275,7 +275,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText30.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "31" Then
+            ElseIf TxtOption2.Text = 31 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -283,7 +283,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText31.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "32" Then
+            ElseIf TxtOption2.Text = 32 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -291,7 +291,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText32.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "33" Then
+            ElseIf TxtOption2.Text = 33 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -299,7 +299,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText33.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "34" Then
+            ElseIf TxtOption2.Text = 34 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -307,7 +307,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText34.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "35" Then
+            ElseIf TxtOption2.Text = 35 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -315,7 +315,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText35.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "36" Then
+            ElseIf TxtOption2.Text = 36 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -323,7 +323,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText36.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "37" Then
+            ElseIf TxtOption2.Text = 37 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -331,7 +331,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText37.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "38" Then
+            ElseIf TxtOption2.Text = 38 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -339,7 +339,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText38.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "39" Then
+            ElseIf TxtOption2.Text = 39 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -347,7 +347,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText39.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "40" Then
+            ElseIf TxtOption2.Text = 40 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -355,7 +355,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText40.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "41" Then
+            ElseIf TxtOption2.Text = 41 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -363,7 +363,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText41.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "42" Then
+            ElseIf TxtOption2.Text = 42 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -371,7 +371,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText42.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "43" Then
+            ElseIf TxtOption2.Text = 43 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -379,7 +379,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText43.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "44" Then
+            ElseIf TxtOption2.Text = 44 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -387,7 +387,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText44.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "45" Then
+            ElseIf TxtOption2.Text = 45 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -395,7 +395,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText45.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "46" Then
+            ElseIf TxtOption2.Text = 46 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -403,7 +403,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText46.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "47" Then
+            ElseIf TxtOption2.Text = 47 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -411,7 +411,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText47.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "48" Then
+            ElseIf TxtOption2.Text = 48 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -419,7 +419,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText48.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "49" Then
+            ElseIf TxtOption2.Text = 49 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -427,7 +427,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText49.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "50" Then
+            ElseIf TxtOption2.Text = 50 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -435,7 +435,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.MovingText50.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "51" Then
+            ElseIf TxtOption2.Text = 51 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -446,7 +446,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox1.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "52" Then
+            ElseIf TxtOption2.Text = 52 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -454,7 +454,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox2.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "53" Then
+            ElseIf TxtOption2.Text = 53 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -462,7 +462,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox3.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "54" Then
+            ElseIf TxtOption2.Text = 54 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -470,7 +470,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox4.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "55" Then
+            ElseIf TxtOption2.Text = 55 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -478,7 +478,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox5.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "56" Then
+            ElseIf TxtOption2.Text = 56 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -486,7 +486,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox6.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "57" Then
+            ElseIf TxtOption2.Text = 57 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -494,7 +494,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox7.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "58" Then
+            ElseIf TxtOption2.Text = 58 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -502,7 +502,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox8.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "59" Then
+            ElseIf TxtOption2.Text = 59 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
@@ -510,7 +510,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic1.CreateRichTextBox9.BackColor = ColorDialog1.Color
                 End If
 
-            ElseIf TxtOption2.Text = "60" Then
+            ElseIf TxtOption2.Text = 60 Then
 
                 If ColorDialog1.ShowDialog() = DialogResult.Cancel Then
                     ColorDialog1.Reset()
