@@ -23,9 +23,9 @@ Partial Public Class CPlayer
                     ' InStr returns the 1-based match position or 0, and a nonzero Integer reads
                     ' as True here.
                     If InStr(myv.ToLower, search.Text.ToLower) Then
-                        ' IndexOf returns the first entry equal to myv, so with duplicate names
-                        ' the earliest copy is selected, not necessarily entry i.
-                        ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(myv)
+                        ' Entry i is selected, so with duplicate names the copy being scanned is
+                        ' selected, not the earliest equal entry.
+                        ChordsDJList1.SelectedIndex = i
                     End If
                     ' The shown number is 1-based and reads 0 while nothing is selected
                     ' (SelectedIndex -1). It is rewritten on every pass, so it ends on the final
@@ -67,7 +67,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList2.Items(i))
 
                     If InStr(myv.ToLower, search2.Text.ToLower) Then
-                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(myv)
+                        ChordsDJList2.SelectedIndex = i
                     End If
 
                     srchnum2.Text = CStr(ChordsDJList2.SelectedIndex + 1)
@@ -104,7 +104,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList3.Items(i))
 
                     If InStr(myv.ToLower, search3.Text.ToLower) Then
-                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(myv)
+                        ChordsDJList3.SelectedIndex = i
                     End If
 
                     srchnum3.Text = CStr(ChordsDJList3.SelectedIndex + 1)
@@ -140,7 +140,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList4.Items(i))
 
                     If InStr(myv.ToLower, search4.Text.ToLower) Then
-                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(myv)
+                        ChordsDJList4.SelectedIndex = i
                     End If
                     srchnum4.Text = CStr(ChordsDJList4.SelectedIndex + 1)
                 Next
@@ -174,7 +174,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList5.Items(i))
 
                     If InStr(myv.ToLower, search5.Text.ToLower) Then
-                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(myv)
+                        ChordsDJList5.SelectedIndex = i
                     End If
 
                     srchnum5.Text = CStr(ChordsDJList5.SelectedIndex + 1)
@@ -209,7 +209,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList6.Items(i))
 
                     If InStr(myv.ToLower, search6.Text.ToLower) Then
-                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(myv)
+                        ChordsDJList6.SelectedIndex = i
                     End If
 
                     srchnum6.Text = CStr(ChordsDJList6.SelectedIndex + 1)
@@ -244,7 +244,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList7.Items(i))
 
                     If InStr(myv.ToLower, search7.Text.ToLower) Then
-                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(myv)
+                        ChordsDJList7.SelectedIndex = i
                     End If
                     srchnum7.Text = CStr(ChordsDJList7.SelectedIndex + 1)
                 Next
@@ -278,7 +278,7 @@ Partial Public Class CPlayer
                     myv = CStr(ChordsDJList8.Items(i))
 
                     If InStr(myv.ToLower, search8.Text.ToLower) Then
-                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(myv)
+                        ChordsDJList8.SelectedIndex = i
                     End If
 
                     srchnum8.Text = CStr(ChordsDJList8.SelectedIndex + 1)

@@ -829,7 +829,7 @@ Partial Public Class CPlayer
             For L = 0 To ChordsDJList1.Items.Count - 1
                 item = ChordsDJList1.Items.Item(L)
                 If InStr(item.ToLower, search.Text.ToLower, CompareMethod.Text) Then
-                    ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(item)
+                    ChordsDJList1.SelectedIndex = L
                     found = True
                 End If
                 srchnum.Text = ChordsDJList1.SelectedIndex + 1

@@ -31,9 +31,9 @@ Public Sub subsearchsave()
                         ' there is no match. Every item is then saved in turn, and the last one
                         ' stays selected.
                         If InStr(rt.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ' IndexOf returns the first equal item. With duplicate titles the
-                            ' selection lands on the first copy, not on position ew.
-                            ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(rt)
+                            ' Position ew is selected, so with duplicate titles the copy being
+                            ' scanned is selected, not the first equal item.
+                            ChordsDJList1.SelectedIndex = ew
                             ' Settings are saved once per match, not once per search. With three
                             ' matches the settings are written three times and keep the last
                             ' title.
@@ -58,7 +58,7 @@ Public Sub subsearchsave()
                     For ez = 0 To ChordsDJList2.Items.Count - 1
                         yh = ChordsDJList2.Items.Item(ez)
                         If InStr(yh.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(yh)
+                            ChordsDJList2.SelectedIndex = ez
                             My.Settings.searchSaver2 = ChordsDJList2.SelectedItem
                             My.Settings.Save()
                             search.Text = yh
@@ -74,7 +74,7 @@ Public Sub subsearchsave()
                     For ac = 0 To ChordsDJList3.Items.Count - 1
                         de = ChordsDJList3.Items.Item(ac)
                         If InStr(de.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(de)
+                            ChordsDJList3.SelectedIndex = ac
                             My.Settings.searchSaver3 = ChordsDJList3.SelectedItem
                             My.Settings.Save()
                             search.Text = de
@@ -90,7 +90,7 @@ Public Sub subsearchsave()
                     For ce = 0 To ChordsDJList4.Items.Count - 1
                         ff = ChordsDJList4.Items.Item(ce)
                         If InStr(ff.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(ff)
+                            ChordsDJList4.SelectedIndex = ce
                             My.Settings.searchSaver4 = ChordsDJList4.SelectedItem
                             My.Settings.Save()
                             search.Text = ff
@@ -106,7 +106,7 @@ Public Sub subsearchsave()
                     For eg = 0 To ChordsDJList5.Items.Count - 1
                         fg = ChordsDJList5.Items.Item(eg)
                         If InStr(fg.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(fg)
+                            ChordsDJList5.SelectedIndex = eg
                             My.Settings.searchSaver5 = ChordsDJList5.SelectedItem
                             My.Settings.Save()
                             search.Text = fg
@@ -122,7 +122,7 @@ Public Sub subsearchsave()
                     For ei = 0 To ChordsDJList6.Items.Count - 1
                         gh = ChordsDJList6.Items.Item(ei)
                         If InStr(gh.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(gh)
+                            ChordsDJList6.SelectedIndex = ei
                             My.Settings.searchSaver6 = ChordsDJList6.SelectedItem
                             My.Settings.Save()
                             search.Text = gh
@@ -138,7 +138,7 @@ Public Sub subsearchsave()
                     For ek = 0 To ChordsDJList7.Items.Count - 1
                         hi = ChordsDJList7.Items.Item(ek)
                         If InStr(hi.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(hi)
+                            ChordsDJList7.SelectedIndex = ek
                             My.Settings.searchSaver7 = ChordsDJList7.SelectedItem
                             My.Settings.Save()
                             search.Text = hi
@@ -154,7 +154,7 @@ Public Sub subsearchsave()
                     For el = 0 To ChordsDJList8.Items.Count - 1
                         ij = ChordsDJList8.Items.Item(el)
                         If InStr(ij.ToLower, SongBox1.Text.ToLower) <> 0 Then
-                            ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(ij)
+                            ChordsDJList8.SelectedIndex = el
                             My.Settings.searchSaver8 = ChordsDJList8.SelectedItem
                             My.Settings.Save()
                             search.Text = ij
@@ -187,7 +187,7 @@ Public Sub subsearchsave()
                     For ew = 0 To ChordsDJList1.Items.Count - 1
                         rt = ChordsDJList1.Items.Item(ew)
                         If InStr(rt.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(rt)
+                            ChordsDJList1.SelectedIndex = ew
                             ' The b keys keep the second box's choice apart from searchSaver1 to
                             ' searchSaver8, so both searches are remembered at the same time.
                             My.Settings.searchSaver1b = ChordsDJList1.SelectedItem
@@ -207,7 +207,7 @@ Public Sub subsearchsave()
                     For ez = 0 To ChordsDJList2.Items.Count - 1
                         yh = ChordsDJList2.Items.Item(ez)
                         If InStr(yh.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(yh)
+                            ChordsDJList2.SelectedIndex = ez
                             My.Settings.searchSaver2b = ChordsDJList2.SelectedItem
                             My.Settings.Save()
                             search.Text = yh
@@ -223,7 +223,7 @@ Public Sub subsearchsave()
                     For ac = 0 To ChordsDJList3.Items.Count - 1
                         de = ChordsDJList3.Items.Item(ac)
                         If InStr(de.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(de)
+                            ChordsDJList3.SelectedIndex = ac
                             My.Settings.searchSaver3b = ChordsDJList3.SelectedItem
                             My.Settings.Save()
                             search.Text = de
@@ -239,7 +239,7 @@ Public Sub subsearchsave()
                     For ce = 0 To ChordsDJList4.Items.Count - 1
                         ff = ChordsDJList4.Items.Item(ce)
                         If InStr(ff.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(ff)
+                            ChordsDJList4.SelectedIndex = ce
                             My.Settings.searchSaver4b = ChordsDJList4.SelectedItem
                             My.Settings.Save()
                             search.Text = ff
@@ -255,7 +255,7 @@ Public Sub subsearchsave()
                     For eg = 0 To ChordsDJList5.Items.Count - 1
                         fg = ChordsDJList5.Items.Item(eg)
                         If InStr(fg.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(fg)
+                            ChordsDJList5.SelectedIndex = eg
                             My.Settings.searchSaver5b = ChordsDJList5.SelectedItem
                             My.Settings.Save()
                             search.Text = fg
@@ -271,7 +271,7 @@ Public Sub subsearchsave()
                     For ei = 0 To ChordsDJList6.Items.Count - 1
                         gh = ChordsDJList6.Items.Item(ei)
                         If InStr(gh.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(gh)
+                            ChordsDJList6.SelectedIndex = ei
                             My.Settings.searchSaver6b = ChordsDJList6.SelectedItem
                             My.Settings.Save()
                             search.Text = gh
@@ -287,7 +287,7 @@ Public Sub subsearchsave()
                     For ek = 0 To ChordsDJList7.Items.Count - 1
                         hi = ChordsDJList7.Items.Item(ek)
                         If InStr(hi.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(hi)
+                            ChordsDJList7.SelectedIndex = ek
                             My.Settings.searchSaver7b = ChordsDJList7.SelectedItem
                             My.Settings.Save()
                             search.Text = hi
@@ -303,7 +303,7 @@ Public Sub subsearchsave()
                     For el = 0 To ChordsDJList8.Items.Count - 1
                         ij = ChordsDJList8.Items.Item(el)
                         If InStr(ij.ToLower, SongBox2.Text.ToLower) <> 0 Then
-                            ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(ij)
+                            ChordsDJList8.SelectedIndex = el
                             My.Settings.searchSaver8b = ChordsDJList8.SelectedItem
                             My.Settings.Save()
                             search.Text = ij

@@ -24,15 +24,14 @@ Partial Public Class CPlayer
             For i = 0 To (PictureListBox10.Items.Count) - 1
 
                 ' An item that cannot convert to String throws and ends in the Catch message. With
-                ' duplicate names, IndexOf below returns the first equal entry, not necessarily
-                ' position i.
+                ' duplicate names, position i below is the copy being scanned.
                 Dim Tempsongtitle2 As String = PictureListBox10.Items(i)
                 ' InStr returns the 1-based position of the search text, or 0 when it is absent,
                 ' and If treats any nonzero value as True. An empty search text matches at
                 ' position 1, so every item matches and the last item is selected.
                 If InStr(Tempsongtitle2.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox10.SelectedIndex = PictureListBox10.Items.IndexOf((Tempsongtitle2))
+                    PictureListBox10.SelectedIndex = i
 
                 End If
                 ' These assignments run on every pass, so after the loop they hold the final
@@ -77,7 +76,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle3 As String = PictureListBox11.Items(i)
                 If InStr(Tempsongtitle3.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox11.SelectedIndex = PictureListBox11.Items.IndexOf((Tempsongtitle3))
+                    PictureListBox11.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox11.SelectedItem
@@ -118,7 +117,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle4 As String = PictureListBox12.Items(i)
                 If InStr(Tempsongtitle4.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox12.SelectedIndex = PictureListBox12.Items.IndexOf((Tempsongtitle4))
+                    PictureListBox12.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox12.SelectedItem
@@ -159,7 +158,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle5 As String = PictureListBox13.Items(i)
                 If InStr(Tempsongtitle5.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox13.SelectedIndex = PictureListBox13.Items.IndexOf((Tempsongtitle5))
+                    PictureListBox13.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox13.SelectedItem
@@ -200,7 +199,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle6 As String = PictureListBox14.Items(i)
                 If InStr(Tempsongtitle6.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox14.SelectedIndex = PictureListBox14.Items.IndexOf((Tempsongtitle6))
+                    PictureListBox14.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox14.SelectedItem
@@ -241,7 +240,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle7 As String = PictureListBox15.Items(i)
                 If InStr(Tempsongtitle7.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox15.SelectedIndex = PictureListBox15.Items.IndexOf((Tempsongtitle7))
+                    PictureListBox15.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox15.SelectedItem
@@ -282,7 +281,7 @@ Partial Public Class CPlayer
                 Dim Tempsongtitle8 As String = PictureListBox16.Items(i)
                 If InStr(Tempsongtitle8.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) Then
                     ' added ... here lowercase and compare
-                    PictureListBox16.SelectedIndex = PictureListBox16.Items.IndexOf((Tempsongtitle8))
+                    PictureListBox16.SelectedIndex = i
 
                 End If
                 PictureFound.Text = PictureListBox16.SelectedItem
