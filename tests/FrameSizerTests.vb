@@ -200,6 +200,48 @@ Public Class FrameSizerTests
                End Sub)
     End Sub
 
+    ' The sizer's own cue (SelCue) on player 1's list, with the song listed twice: the cue goes
+    ' one before the last copy it matched, not before the first one.
+    <Fact>
+    Public Sub J52_ACueOfASongListedTwiceGoesBeforeItsLastCopy()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   Dim cp = f.CPlayer
+                   Dim list = cp.ChordsDJList1
+                   Dim kept = list.Items.Cast(Of Object)().ToArray()
+                   list.Items.Clear()
+                   list.Items.AddRange({"a.mp3", "song.mp3", "b.mp3", "song.mp3", "c.mp3"})
+                   cp.randomItems.Checked = False : cp.randomplayers.Checked = False : cp.FadeOutInScnds.Checked = False
+                   cp.ViewReprod1.Checked = True
+                   Dim typist As New System.Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler typist.Tick, Sub()
+                                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   If Not box.Modal Then Continue For
+                                                   Dim text = box.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                                   If text IsNot Nothing Then
+                                                       text.Text = "song"
+                                                       box.DialogResult = DialogResult.OK
+                                                   End If
+                                               Next
+                                           End Sub
+                   Ui.Answer = DialogResult.None
+                   Dim cued As Integer
+                   Try
+                       typist.Start()
+                       Ui.Raise(s.SelCue, "Click")
+                       cued = list.SelectedIndex
+                   Finally
+                       typist.Dispose()
+                       Ui.Answer = DialogResult.OK
+                       list.Items.Clear()
+                       list.Items.AddRange(kept)
+                   End Try
+                   Assert.Equal("song", cp.search.Text)
+                   Assert.Equal(3, cued)                      ' the list sorts: a, b, c, song, song
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J52_ScreenOnesAutoPlayCanPickTheLastVideoOfItsList()
         Ui.Run(Sub()
@@ -243,6 +285,35 @@ Public Class FrameSizerTests
                    Assert.Equal(BorderStyle.Fixed3D, f.CreatePic2.Panel3.BorderStyle)
                    Ui.Raise(s.BorderStyleNone, "Click")
                    Assert.Equal(BorderStyle.None, f.CreatePic2.Panel3.BorderStyle)
+               End Sub)
+    End Sub
+
+    ' A frame number typed as "02" passes the range check and so reaches frame 2, and a box that
+    ' is not a number gets the range message.
+    <Fact>
+    Public Sub J53_AFrameNumberTypedWithALeadingZeroStylesThatFrame()
+        Ui.Run(Sub()
+                   Dim f = Global.PELNELIA.My.MyProject.Forms
+                   Dim s = Sizer()
+                   s.AllSimultaneousFrmClr.Checked = False
+                   s.PicOptionColor.Text = "02"
+                   f.CreatePic2.Panel1.BackgroundImageLayout = ImageLayout.None
+                   Ui.Raise(s.PicStyle2, "Click")
+                   Assert.Equal(ImageLayout.Center, f.CreatePic2.Panel1.BackgroundImageLayout)
+                   Ui.Raise(s.PicStyle3, "Click")
+                   Assert.Equal(ImageLayout.Zoom, f.CreatePic2.Panel1.BackgroundImageLayout)
+                   Ui.Raise(s.PicStyle4, "Click")
+                   Assert.Equal(ImageLayout.Tile, f.CreatePic2.Panel1.BackgroundImageLayout)
+                   f.CreatePic2.Panel3.BorderStyle = BorderStyle.None
+                   Ui.Raise(s.BorderStyle2, "Click")
+                   Assert.Equal(BorderStyle.FixedSingle, f.CreatePic2.Panel3.BorderStyle)
+                   For Each button In {s.PicStyle3, s.BorderStyle2}
+                       s.PicOptionColor.Text = ""
+                       Ui.Shown.Clear()
+                       Ui.Raise(button, "Click")
+                       Assert.Contains(Ui.Shown, Function(m) m.Contains("Enter The Inner Frame Number from: 1 - 16"))
+                   Next
+                   s.PicOptionColor.Text = "2"
                End Sub)
     End Sub
 
