@@ -17,14 +17,14 @@ Public Class Player3
 
     ''' <summary>
     ''' MainTrackBar runs 0 to 100. At 100 the step to 101 throws, the Catch swallows it, and the
-    ''' label is not updated; the volume was already sent from the value before the step.
+    ''' volume, the main window's slider and the label are not updated.
     ''' </summary>
     Private Sub RaiseVolume_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            CPlayer.cmplayer3.settings.volume = (MainTrackBar.Value)
             MainTrackBar.Value = MainTrackBar.Value + 1
-            CPlayer.TrackBar3.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text = (MainTrackBar.Value + 1) & "%"
+            CPlayer.cmplayer3.settings.volume = (MainTrackBar.Value)
+            CPlayer.TrackBar3.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
@@ -308,10 +308,10 @@ Public Class Player3
     Private Sub LowerVolume_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles LowerVolume.MouseDown
         Try
 
-            CPlayer.cmplayer3.settings.volume = (MainTrackBar.Value)
             MainTrackBar.Value = MainTrackBar.Value - 1
-            CPlayer.TrackBar3.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text = (MainTrackBar.Value - 1) & "%"
+            CPlayer.cmplayer3.settings.volume = (MainTrackBar.Value)
+            CPlayer.TrackBar3.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
 
         Catch
         End Try
