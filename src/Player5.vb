@@ -25,13 +25,13 @@ Public Class Player5
 
     Private Sub RaiseVolume_MouseDown(sender As Object, e As MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            ' The player takes the slider value from before the step, so it trails by one. From 40
-            ' the player gets 40, the slider 41, TrackBar5 42 and the label "42%". At 100 the
-            ' increment throws, so only the player volume changes.
-            CPlayer.cmplayer5.settings.volume = MainTrackBar.Value
+            ' The slider steps first and the player, TrackBar5 and the label take its new value.
+            ' From 40 all of them get 41 and the label "41%". At 100 the increment throws, so
+            ' nothing changes.
             MainTrackBar.Value = MainTrackBar.Value + 1
-            CPlayer.TrackBar5.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text = (MainTrackBar.Value + 1 & "%")
+            CPlayer.cmplayer5.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar5.Value = MainTrackBar.Value
+            LabelOpacity.Text = (MainTrackBar.Value & "%")
         Catch
         End Try
     End Sub
@@ -312,12 +312,12 @@ Public Class Player5
 
     Private Sub LowerVolume_MouseDown(sender As Object, e As MouseEventArgs) Handles LowerVolume.MouseDown
         Try
-            CPlayer.cmplayer5.settings.volume = MainTrackBar.Value
-            ' At 0 the decrement falls below the minimum and throws. From 40 the player gets 40,
-            ' the slider 39, TrackBar5 38 and the label "38%".
+            ' At 0 the decrement falls below the minimum and throws. From 40 the player, the
+            ' slider and TrackBar5 get 39 and the label "39%".
             MainTrackBar.Value = MainTrackBar.Value - 1
-            CPlayer.TrackBar5.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text = (MainTrackBar.Value - 1 & "%")
+            CPlayer.cmplayer5.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar5.Value = MainTrackBar.Value
+            LabelOpacity.Text = (MainTrackBar.Value & "%")
         Catch
         End Try
     End Sub
