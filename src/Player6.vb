@@ -31,13 +31,12 @@ Public Class Player6
 
     Private Sub RaiseVolume_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            CPlayer.cmplayer6.settings.volume = MainTrackBar.Value
-
             ' At Maximum (100) this throws ArgumentOutOfRangeException. The empty Catch then skips
-            ' the deck trackbar and label, but the volume set above has already been applied.
+            ' the player volume, the deck trackbar and label.
             MainTrackBar.Value += 1
-            CPlayer.TrackBar6.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text = MainTrackBar.Value + 1 & "%"
+            CPlayer.cmplayer6.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar6.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
@@ -291,12 +290,11 @@ Public Class Player6
 
     Private Sub LowerVolume_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LowerVolume.MouseDown
         Try
-            CPlayer.cmplayer6.settings.volume = MainTrackBar.Value
-
-            ' At 0 the decrement throws, and the deck trackbar and label are left unchanged.
+            ' At 0 the decrement throws, and the volume, deck trackbar and label are left unchanged.
             MainTrackBar.Value -= 1
-            CPlayer.TrackBar6.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text = MainTrackBar.Value - 1 & "%"
+            CPlayer.cmplayer6.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar6.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
