@@ -26,12 +26,12 @@ Public Class Player7
 
     Private Sub RaiseVolume_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            CPlayer.cmplayer7.settings.volume = MainTrackBar.Value
             ' At the Maximum of 100 this increment throws, and the empty Catch skips the
-            ' CPlayer.TrackBar7 and label updates. The volume line above has already run.
+            ' volume, CPlayer.TrackBar7 and label updates.
             MainTrackBar.Value += 1
-            CPlayer.TrackBar7.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text = MainTrackBar.Value + 1 & "%"
+            CPlayer.cmplayer7.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar7.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
@@ -178,10 +178,12 @@ Public Class Player7
                 MainUnpause.Visible = False
             End If
 
-            ' MainRepeat is hidden when repeat is already on.
+            ' With repeat already on, MainUnRepeater is shown in place of MainRepeat.
             If CPlayer.RepeatCB7.CheckState = CheckState.Checked Then
                 MainRepeat.Visible = False
+                MainUnRepeater.Visible = True
             Else : MainRepeat.Visible = True
+                MainUnRepeater.Visible = False
             End If
 
 
@@ -297,11 +299,11 @@ Public Class Player7
 
     Private Sub LowerVolume_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LowerVolume.MouseDown
         Try
-            CPlayer.cmplayer7.settings.volume = MainTrackBar.Value
             ' At 0 this decrement throws, and the Catch leaves the remaining lines undone.
             MainTrackBar.Value -= 1
-            CPlayer.TrackBar7.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text = MainTrackBar.Value - 1 & "%"
+            CPlayer.cmplayer7.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar7.Value = MainTrackBar.Value
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
