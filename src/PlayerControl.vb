@@ -16,9 +16,9 @@ Partial Public Class PlayerControl
 
     Sub pelnelia() Handles Timer365.Tick, SenderListBox.SelectedIndexChanged, SenderGroupBoxA.SelectedIndexChanged, SenderGroupBoxb.SelectedIndexChanged, SenderGroupBoxc.SelectedIndexChanged, SenderGroupBoxd.SelectedIndexChanged, SenderGroupBoxE.SelectedIndexChanged, SenderGroupBoxF.SelectedIndexChanged, SenderGroupBoxG.SelectedIndexChanged, SenderGroupBoxH.SelectedIndexChanged, SenderGroupBoxi.SelectedIndexChanged
       Try
-        ' Random.Next excludes its upper bound, so tv is always 1 to 20. A new Random is seeded from
+        ' Random.Next excludes its upper bound, so tv is always 1 to 21. A new Random is seeded from
         ' a Guid, so calls made in quick succession draw independently.
-        Dim tv As Integer : Dim obj As New Random(Guid.NewGuid().GetHashCode()) : tv = obj.Next(1, 21)
+        Dim tv As Integer : Dim obj As New Random(Guid.NewGuid().GetHashCode()) : tv = obj.Next(1, 22)
         If tv = 1 Then
             Try
                 ' Each branch copies one list's selection into a CreateText form and mirrors that
