@@ -164,13 +164,13 @@ Partial Public Class PlayerControl
 
 
     ''' <summary>
-    ''' Volume fade-in. The Interval value doubles as the step size, so each tick adds 1. The timer
-    ''' stops only when the value lands exactly on 100.
+    ''' Volume fade-in. The Interval value doubles as the step size, so each tick adds 1, up to 100.
+    ''' The timer stops when the value reaches 100, also when it was started at 100.
     ''' </summary>
     Private Sub Timer33_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer33.Tick
         Try
             Me.Timer33.Interval = 1
-            Me.TrackBar1.Value = Me.TrackBar1.Value + Me.Timer33.Interval
+            Me.TrackBar1.Value = Math.Min(100, Me.TrackBar1.Value + Me.Timer33.Interval)
 
             If Me.TrackBar1.Value = 100 Then
                 Me.Timer33.Stop()
@@ -182,13 +182,13 @@ Partial Public Class PlayerControl
     End Sub
 
     ''' <summary>
-    ''' Volume fade-out, the mirror of Timer33: 1 is subtracted per tick until the value is exactly
-    ''' 0.
+    ''' Volume fade-out, the mirror of Timer33: 1 is subtracted per tick until the value reaches 0,
+    ''' also when it was started at 0.
     ''' </summary>
     Private Sub Timer25_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer25.Tick
         Try
             Me.Timer25.Interval = 1
-            Me.TrackBar1.Value = Me.TrackBar1.Value - Me.Timer25.Interval
+            Me.TrackBar1.Value = Math.Max(0, Me.TrackBar1.Value - Me.Timer25.Interval)
             If Me.TrackBar1.Value = 0 Then
                 Me.Timer25.Stop()
 
@@ -504,13 +504,12 @@ Partial Public Class PlayerControl
     End Sub
 
     ''' <summary>
-    ''' TransparencyKey is only applied while AllowTransparency is True, so the White key has no
-    ''' effect in this state.
+    ''' The key is cleared first, since setting TransparencyKey turns AllowTransparency back on.
     ''' </summary>
     Private Sub TranspOff_Click(sender As System.Object, e As System.EventArgs) Handles TranspOff.Click
         Try
+            Me.TransparencyKey = Color.Empty
             Me.AllowTransparency = False
-            Me.TransparencyKey = Color.White
 
         Catch ex As Exception
 
