@@ -8,17 +8,21 @@ Partial Public Class PlayerControl
 
 
 
-            ' One Try covers all three folder scans, so an exception in an earlier folder skips
-            ' the later ones. Files are appended to the list without clearing it, so each click
-            ' adds them again.
+            ' Each folder scan has its own Try, so an exception in an earlier folder does not skip
+            ' the later ones. The list is cleared first, so each click lists the files once.
+            CPlayer.ChordsDJList1.Items.Clear()
             For Each Picfiles1 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyPictures, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles1)
             Next
-
+        Catch ex As Exception
+        End Try
+        Try
             For Each Picfiles2 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles2)
             Next
-
+        Catch ex As Exception
+        End Try
+        Try
             For Each Picfiles3 As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.txt", "*.pdf", "*.doc", "*.avi", "*.mpeg", "*.wmv", "*.vid", "*.bmp", "*.dib", "*.jpeg", "*.jpg", "*.jpe", "*.tiff", "*.tif", "*.gif", "*.bmp", "*.png")
                 CPlayer.ChordsDJList1.Items.Add(Picfiles3)
             Next
@@ -148,11 +152,13 @@ Partial Public Class PlayerControl
 
             If playergrpcontrls.Height <> 38 Then
                 songsearcherup.Visible = False
+                Timer81.Enabled = False
                 Timer89.Enabled = True
                 songsearch.Visible = True
             End If
             GroupUp.Visible = False
 
+            Timer50.Enabled = False
             Timer51.Enabled = True
 
             Groupdown.Visible = True
@@ -179,7 +185,7 @@ Partial Public Class PlayerControl
             progressbarinstance = CInt(CPlayer.cmplayer1.Ctlcontrols.currentPosition)
             CPlayer.ProgressBar1.Maximum = lengthsong
             CPlayer.ProgressBar1.Value = progressbarinstance
-            If CPlayer.ProgressBar1.Value = 100 Then
+            If CPlayer.ProgressBar1.Value = CPlayer.ProgressBar1.Maximum Then
                 CPlayer.ProgressBar1.Value = 0
             End If
             fintimetxt.Text = CPlayer.fintimetxt.Text
