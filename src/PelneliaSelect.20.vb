@@ -79,8 +79,9 @@ Partial Public Class PelneliaSelect
             Else
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox3.Items.Count
-                Dim aa = rnd.Next(1, gg)
-                PlayerControl.ListBox3.SelectedIndex = aa
+                If gg = 0 Then Exit Sub
+                Dim aa = rnd.Next(1, gg + 1)
+                PlayerControl.ListBox3.SelectedIndex = aa - 1
                 CreatePic17.cmplayer1.URL = PlayerControl.ListBox3.SelectedItem
                 CreatePic17.cmplayer1.settings.volume = TrackBar3.Value
                 CreatePic17.cmplayer1.Update()
@@ -152,6 +153,7 @@ Partial Public Class PelneliaSelect
             Else
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox4.Items.Count
+                If gg = 0 Then Exit Sub
                 Dim aa = rnd.Next(1, gg + 1)
                 PlayerControl.ListBox4.SelectedIndex = aa - 1
                 PLAYLISTCOLOR.cmplayer1.URL = PlayerControl.ListBox4.SelectedItem
@@ -278,7 +280,7 @@ Partial Public Class PelneliaSelect
     Private Sub RepeatVid2_Click(sender As System.Object, e As System.EventArgs) Handles RepeatVid2.Click
 
         Try
-            If RepeatVid.CheckState = CheckState.Checked Then
+            If RepeatVid2.CheckState = CheckState.Checked Then
                 CreatePic3.Timer5.Enabled = True
                 CreatePic3.cmplayer1.Visible = True
             Else
