@@ -23,26 +23,25 @@ Public Class PlayerOcho
     End Sub
     Private Sub RaiseVolume_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles RaiseVolume.MouseDown
         Try
-            ' The player gets the bar's value before the step, and the CPlayer bar and label get
-            ' one more than the new bar value. At 50 the volume is 50, this bar 51, TrackBar8 52
-            ' and the label "52%". At 100 the step throws and the Catch leaves everything after
-            ' the volume unchanged.
-            CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
+            ' The bar steps first, and the player, the CPlayer bar and the label take its new
+            ' value. At 50 the volume, this bar and TrackBar8 get 51 and the label "51%". At 100
+            ' the step throws and the Catch leaves everything unchanged.
             MainTrackBar.Value = MainTrackBar.Value + 1
-            CPlayer.TrackBar8.Value = MainTrackBar.Value + 1
-            LabelOpacity.Text = CInt(MainTrackBar.Value + 1) & "%"
+            CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar8.Value = MainTrackBar.Value
+            LabelOpacity.Text = CInt(MainTrackBar.Value) & "%"
         Catch
         End Try
     End Sub
 
     Private Sub LowerVolume_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles LowerVolume.MouseDown
         Try
-            ' Mirror of RaiseVolume_MouseDown going down. At 50 the volume is 50, this bar 49,
-            ' TrackBar8 48 and the label "48%". At 0 the step throws after the volume is set.
-            CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
+            ' Mirror of RaiseVolume_MouseDown going down. At 50 the volume, this bar and
+            ' TrackBar8 get 49 and the label "49%". At 0 the step throws and nothing changes.
             MainTrackBar.Value = MainTrackBar.Value - 1
-            CPlayer.TrackBar8.Value = MainTrackBar.Value - 1
-            LabelOpacity.Text = CInt(MainTrackBar.Value - 1) & "%"
+            CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
+            CPlayer.TrackBar8.Value = MainTrackBar.Value
+            LabelOpacity.Text = CInt(MainTrackBar.Value) & "%"
         Catch
         End Try
     End Sub
