@@ -172,6 +172,7 @@ Public Class Player5
 
             If CPlayer.RepeatCB5.CheckState = CheckState.Checked Then
                 MainRepeat.Visible = False
+                MainUnRepeater.Visible = True
             Else
                 MainRepeat.Visible = True
             End If

@@ -165,9 +165,10 @@ Public Class Player6
             Else
                 MainUnpause.Visible = False
             End If
-            ' A checked RepeatCB6 means repeat is on, so the Repeat button is hidden.
+            ' A checked RepeatCB6 means repeat is on, so UnRepeat is shown in place of Repeat.
             If CPlayer.RepeatCB6.CheckState = CheckState.Checked Then
                 MainRepeat.Visible = False
+                MainUnRepeater.Visible = True
             Else
                 MainRepeat.Visible = True
             End If

@@ -173,6 +173,7 @@ Public Class PlayerOcho
             End If
             If CPlayer.RepeatCB8.CheckState = CheckState.Checked Then
                 MainRepeat.Visible = False
+                MainUnRepeater.Visible = True
             Else
                 MainRepeat.Visible = True
             End If
