@@ -164,6 +164,31 @@ Public Class PlayerControlTests
                End Sub)
     End Sub
 
+    ' Collapsing the remote while its group and controls still open stops the opening, so both
+    ' settle closed.
+    <Fact>
+    Public Sub J48_RemoteCollapsedWhileOpeningSettlesClosed()
+        Ui.Run(Sub()
+                   Open()
+                   PC.PlayerGroup1.Height = 45
+                   PC.playergrpcontrls.Height = 38
+                   Ui.Raise(PC.songsearch, "Click")
+                   Ui.Raise(PC.Timer50, "Tick")
+                   Ui.Raise(PC.Timer81, "Tick")
+                   Ui.Raise(PC.GroupUp, "Click")
+                   Assert.False(PC.Timer50.Enabled)
+                   Assert.False(PC.Timer81.Enabled)
+                   While PC.Timer51.Enabled
+                       Ui.Raise(PC.Timer51, "Tick")
+                   End While
+                   While PC.Timer89.Enabled
+                       Ui.Raise(PC.Timer89, "Tick")
+                   End While
+                   Assert.Equal(45, PC.PlayerGroup1.Height)
+                   Assert.Equal(38, PC.playergrpcontrls.Height)
+               End Sub)
+    End Sub
+
     ' The moving texts follow AddMovToTxtPopOuts, as the other windows that start them expect.
     <Fact>
     Public Sub MovingTextsFollowTheirBox()

@@ -480,6 +480,29 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' A deck window's volume buttons step its slider by one, and the player, the deck's slider on
+    ' CPlayer and the label all take that level.
+    <Fact>
+    Public Sub J19_DeckWindowVolumeButtonsGiveThePlayerTheSteppedLevel()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.TrackBar5.Value = 40
+                   Ui.Raise(cp.LoadPlayerAplc5, "Click")
+                   Dim p5 = Global.PELNELIA.My.MyProject.Forms.Player5
+                   Assert.Equal(40, p5.MainTrackBar.Value)
+                   Ui.Raise(p5.RaiseVolume, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+                   Assert.Equal(41, p5.MainTrackBar.Value)
+                   Assert.Equal(41, cp.cmplayer5.settings.volume)
+                   Assert.Equal(41, cp.TrackBar5.Value)
+                   Assert.Equal("41%", p5.LabelOpacity.Text)
+                   Ui.Raise(p5.LowerVolume, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+                   Assert.Equal(40, cp.cmplayer5.settings.volume)
+                   Assert.Equal(40, cp.TrackBar5.Value)
+                   Assert.Equal("40%", p5.LabelOpacity.Text)
+                   Ui.Raise(cp.ClosePlayerAppl5, "Click")
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub J20_MainPlayerPlaysStepsAndStopsItsList()
         Ui.Run(Sub()
