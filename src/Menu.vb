@@ -309,10 +309,12 @@ Partial Public Class Menu
     End Sub
     Private Sub ShowInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowInfo.Click
         Try
-            ' The chosen font is applied to both caption boxes so the two languages always match.
-            FontDialog1.ShowDialog()
-            rsbox.Font = FontDialog1.Font
-            lsbox.Font = FontDialog1.Font
+            ' On OK the chosen font is applied to both caption boxes, so the two languages always
+            ' match. Cancel leaves them as they were.
+            If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                rsbox.Font = FontDialog1.Font
+                lsbox.Font = FontDialog1.Font
+            End If
         Catch ex As Exception
 
         End Try
