@@ -119,8 +119,9 @@ Partial Public Class Menu
                 ' progress maximum.
                 Dim hcount As Integer
 
-                ' There is one counter per folder pass, 24 in all, each starting at 1. The names
-                ' do not follow list or folder order, so check which pass uses which counter
+                ' There is one counter per folder pass, 24 in all, each starting at 1. A list's
+                ' desktop and C:\CmMusic passes set theirs one past the files already in it. The
+                ' names do not follow list or folder order, so check which pass uses which counter
                 ' before changing one.
                 Dim p1list As Integer = 1
                 Dim p2list As Integer = 1
@@ -204,6 +205,7 @@ Partial Public Class Menu
 
                 End If
 
+                which9 = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -218,10 +220,9 @@ Partial Public Class Menu
                         hcount = CPlayer.ChordsDJList1.Items.Count()
                         'Updates the Total Ammount of Songs / Actualiza la Cantidad Total de Canciones
                         progressload.ProgressBar1.Maximum = hcount
-                        ' which9 starts at 1 for this pass, but the maximum includes the files
-                        ' already added from My Music, so the display restarts. After 40 music
-                        ' files, the first desktop file reads "Adding 1 of 41" and the bar sits
-                        ' near the start.
+                        ' which9 starts one past the files already added from My Music, so the
+                        ' count goes on across passes. After 40 music files, the first desktop
+                        ' file reads "Adding 41 of 41".
                         progressload.ProgressBar1.Value = which9
 
 
@@ -255,6 +256,7 @@ Partial Public Class Menu
                 ' of the three roots still makes GetFiles throw, and the exception lands in the
                 ' empty Catch and leaves the remaining lists unfilled.
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                which1 = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -354,6 +356,7 @@ Partial Public Class Menu
 
                 End If
 
+                p3list = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -393,6 +396,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                p1 = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -480,6 +484,7 @@ Partial Public Class Menu
 
                 End If
 
+                p5list = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -519,6 +524,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                p2 = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -606,6 +612,7 @@ Partial Public Class Menu
 
                 End If
 
+                p8list = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -645,6 +652,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                p6 = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -732,6 +740,7 @@ Partial Public Class Menu
 
                 End If
 
+                p6list = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -771,6 +780,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                p4 = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -858,6 +868,7 @@ Partial Public Class Menu
 
                 End If
 
+                p5 = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -897,6 +908,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                which7 = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -985,6 +997,7 @@ Partial Public Class Menu
 
                 End If
 
+                which4 = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1024,6 +1037,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                p8 = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
@@ -1112,6 +1126,7 @@ Partial Public Class Menu
 
                 End If
 
+                which3 = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                                 Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1151,6 +1166,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(pathpat) Then
+                which6 = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each FileName As String In My.Computer.FileSystem.GetFiles(
                                 pathpat, Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
