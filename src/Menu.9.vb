@@ -110,7 +110,8 @@ Partial Public Class Menu
                 End If
 
 
-                ' Each list and source has its own counter, used once and never reset: list 1 uses
+                ' Each list and source has its own counter. The Desktop and fixed-folder counters
+                ' are set one past the files already in the list before their scan: list 1 uses
                 ' js1/js15/js17, list 2 js2/js5/js18, list 3 js3/js9/js19, list 4 js13/js14/js20,
                 ' list 5 js4/js16/js21, list 6 js6/js7/js23, list 7 js8/js10/js24, list 8
                 ' js11/js12/js22. The order is Music, Desktop, then the fixed folder.
@@ -191,6 +192,7 @@ Partial Public Class Menu
                 End If
 
                 Try
+                    js15 = CPlayer.ChordsDJList1.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         My.Computer.FileSystem.SpecialDirectories.Desktop,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -202,9 +204,8 @@ Partial Public Class Menu
                             Dim maxj1 As Integer
                             maxj1 = CPlayer.ChordsDJList1.Items.Count
                             progressload.ProgressBar1.Maximum = maxj1
-                            ' js15 starts again at 1, but Maximum still includes the Music files.
-                            ' With 40 Music files, the first Desktop file shows "Adding 1 of 41"
-                            ' and the bar sits at 1/41.
+                            ' js15 starts one past the Music files already in the list, so with
+                            ' 40 Music files the first Desktop file shows "Adding 41 of 41".
                             progressload.ProgressBar1.Value = js15
                             Dim statusj1 As [String] = foundFile
 
@@ -235,6 +236,7 @@ Partial Public Class Menu
 
                 Try
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js17 = CPlayer.ChordsDJList1.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -328,6 +330,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js5 = CPlayer.ChordsDJList2.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         My.Computer.FileSystem.SpecialDirectories.Desktop,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -366,6 +369,7 @@ Partial Public Class Menu
                 Try
 
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js18 = CPlayer.ChordsDJList2.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -459,6 +463,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js9 = CPlayer.ChordsDJList3.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                    My.Computer.FileSystem.SpecialDirectories.Desktop,
                    FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -493,6 +498,7 @@ Partial Public Class Menu
 
                 Try
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js19 = CPlayer.ChordsDJList3.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -590,6 +596,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js14 = CPlayer.ChordsDJList4.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                    My.Computer.FileSystem.SpecialDirectories.Desktop,
                    FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -625,6 +632,7 @@ Partial Public Class Menu
 
                 Try
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js20 = CPlayer.ChordsDJList4.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -714,6 +722,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js16 = CPlayer.ChordsDJList5.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                    My.Computer.FileSystem.SpecialDirectories.Desktop,
                    FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -751,6 +760,7 @@ Partial Public Class Menu
                 Try
 
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js21 = CPlayer.ChordsDJList5.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -840,6 +850,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js7 = CPlayer.ChordsDJList6.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                    My.Computer.FileSystem.SpecialDirectories.Desktop,
                    FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -877,6 +888,7 @@ Partial Public Class Menu
                 Try
 
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js23 = CPlayer.ChordsDJList6.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -962,6 +974,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js10 = CPlayer.ChordsDJList7.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 My.Computer.FileSystem.SpecialDirectories.Desktop,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -999,6 +1012,7 @@ Partial Public Class Menu
                 Try
 
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js24 = CPlayer.ChordsDJList7.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         anotherpath1,
                         FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1085,6 +1099,7 @@ Partial Public Class Menu
 
                 Try
 
+                    js12 = CPlayer.ChordsDJList8.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                My.Computer.FileSystem.SpecialDirectories.Desktop,
                FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1121,6 +1136,7 @@ Partial Public Class Menu
                 Try
 
                     If My.Computer.FileSystem.DirectoryExists(anotherpath1) Then
+                    js22 = CPlayer.ChordsDJList8.Items.Count + 1
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                 anotherpath1,
                 FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
