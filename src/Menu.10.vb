@@ -96,8 +96,9 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
-                ' One counter per folder pass, 24 in all (8 lists by 3 roots). Each starts at 1 so
-                ' that the first file of a pass reads "1 of N".
+                ' One counter per folder pass, 24 in all (8 lists by 3 roots). Each later pass of a
+                ' list sets its counter one past the files already in the list, so the count goes
+                ' on across the passes.
                 Dim progresstot As Integer = 1
                 Dim progresstot2 As Integer = 1
                 Dim progresstot3 As Integer = 1
@@ -137,10 +138,9 @@ Partial Public Class Menu
                         ' count and grows with each Add, so raising it first keeps Value in range;
                         ' a ProgressBar throws if Value goes above Maximum.
                         progressload.ProgressBar1.Maximum = Total
-                        ' The counter restarts at 1 for each folder pass, while Total counts the
-                        ' whole list. With 40 files from Music and 10 from the Desktop, the
-                        ' Desktop pass shows "1 of 41" up to "10 of 50", and its bar starts near
-                        ' full.
+                        ' Total counts the whole list, and each pass's counter goes on from the
+                        ' files already in it. With 40 files from Music and 10 from the Desktop,
+                        ' the Desktop pass shows "41 of 41" up to "50 of 50".
                         progressload.ProgressBar1.Value = progresstot
                         Dim lastfoundfile As String = foundFile
                         progressload.EstadoContenido.Text = lastfoundfile
@@ -161,6 +161,7 @@ Partial Public Class Menu
                 End If
                 ' The Desktop is searched recursively as well, so every folder placed on it is
                 ' walked.
+                progresstot2 = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList1.Items.Add(foundFile)
@@ -170,9 +171,8 @@ Partial Public Class Menu
                         Dim Total As Integer = 0
                         Total = CPlayer.ChordsDJList1.Items.Count
                         progressload.ProgressBar1.Maximum = Total
-                        ' Same rule as the Music pass: Maximum first, with a counter that restarts
-                        ' at 1 for this folder while Total keeps growing from the list's earlier
-                        ' entries.
+                        ' Same rule as the Music pass: Maximum first, with a counter that goes on
+                        ' from the list's earlier entries while Total keeps growing.
                         progressload.ProgressBar1.Value = progresstot2
                         Dim lastfoundfile As String = foundFile
                         progressload.EstadoContenido.Text = lastfoundfile
@@ -190,6 +190,7 @@ Partial Public Class Menu
                 ' it exists, so without it the remaining lists and the player setup still follow.
                 Dim StrRutaT2 As String = "C:\CmMusic"
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotF = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList1.Items.Add(foundFile)
@@ -200,7 +201,7 @@ Partial Public Class Menu
                         Total = CPlayer.ChordsDJList1.Items.Count
                         progressload.ProgressBar1.Maximum = Total
                         ' For list 1 the fixed-folder pass continues the same count, so with 50
-                        ' entries already loaded its first file shows "1 of 51".
+                        ' entries already loaded its first file shows "51 of 51".
                         progressload.ProgressBar1.Value = progresstotF
                         Dim lastfoundfile As String = foundFile
                         progressload.EstadoContenido.Text = lastfoundfile
@@ -257,6 +258,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstot4 = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList2.Items.Add(foundFile)
@@ -280,6 +282,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotG = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList2.Items.Add(foundFile)
@@ -335,6 +338,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstot6 = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList3.Items.Add(foundFile)
@@ -358,6 +362,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotI = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList3.Items.Add(foundFile)
@@ -413,6 +418,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstot8 = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList4.Items.Add(foundFile)
@@ -436,6 +442,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotK = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList4.Items.Add(foundFile)
@@ -491,6 +498,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstotB = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList5.Items.Add(foundFile)
@@ -514,6 +522,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotM = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList5.Items.Add(foundFile)
@@ -569,6 +578,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstotD = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList6.Items.Add(foundFile)
@@ -592,6 +602,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotO = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList6.Items.Add(foundFile)
@@ -647,6 +658,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstotJ = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList7.Items.Add(foundFile)
@@ -670,6 +682,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotQ = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList7.Items.Add(foundFile)
@@ -725,6 +738,7 @@ Partial Public Class Menu
                 If FadeOutOpt.CheckState = CheckState.Checked Or SelectionsTiming.CheckState = CheckState.Checked Then
                 Else : progressload.Show()
                 End If
+                progresstotL = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            My.Computer.FileSystem.SpecialDirectories.Desktop, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList8.Items.Add(foundFile)
@@ -747,6 +761,7 @@ Partial Public Class Menu
                 Else : progressload.Show()
                 End If
                 If My.Computer.FileSystem.DirectoryExists(StrRutaT2) Then
+                progresstotN = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
            StrRutaT2, FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
                     CPlayer.ChordsDJList8.Items.Add(foundFile)

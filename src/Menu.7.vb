@@ -138,13 +138,15 @@ Partial Public Class Menu
                 ' contador holds the running item count used as the bar maximum.
                 Dim contad As String
                 Dim contador As Integer
-                ' There is one counter per scan, 24 in all, each starting at 1 so the first label
-                ' reads "1 of N". List 1 uses progre, progre2 and progre15. List 2 uses progre3,
-                ' progre4 and progre16. List 3 uses progre5, progre6 and progre17. List 4 uses
-                ' progre7, progre8 and progre18. List 5 uses progre9, progre24 and progre19. List
-                ' 6 uses progre10, progre11 and progre20. List 7 uses progre12, progre13 and
-                ' progre21. List 8 uses progre14, progre22 and progre23. Reusing one of them
-                ' across scans would start that scan's label at the wrong number.
+                ' There is one counter per scan, 24 in all. Each starts at 1, and a list's desktop
+                ' and C:\CmMusic scans set theirs one past the files already in the list, so the
+                ' count goes on from the earlier scans. List 1 uses progre, progre2 and progre15.
+                ' List 2 uses progre3, progre4 and progre16. List 3 uses progre5, progre6 and
+                ' progre17. List 4 uses progre7, progre8 and progre18. List 5 uses progre9,
+                ' progre24 and progre19. List 6 uses progre10, progre11 and progre20. List 7 uses
+                ' progre12, progre13 and progre21. List 8 uses progre14, progre22 and progre23.
+                ' Reusing one of them across scans would start that scan's label at the wrong
+                ' number.
                 Dim progre As Integer = 1
                 Dim progre2 As Integer = 1
                 Dim progre3 As Integer = 1
@@ -190,9 +192,9 @@ Partial Public Class Menu
 
                         ' Maximum is set before Value so Value never exceeds Maximum, which would
                         ' throw. In the music-folder scan the list was just cleared, so after the
-                        ' 40th file both are 40 and the bar stays full. In the later scans of the
-                        ' same list, Maximum counts earlier files too. For example, with 120 music
-                        ' files, the first desktop file gives Maximum 121 and Value 1.
+                        ' 40th file both are 40 and the bar stays full. Each later scan of the
+                        ' same list starts its counter one past the files already in it, so with
+                        ' 120 music files the first desktop file gives Maximum 121 and Value 121.
                         progressload.ProgressBar1.Maximum = contador
                         progressload.ProgressBar1.Value = progre
 
@@ -220,6 +222,7 @@ Partial Public Class Menu
                 Else
                     progressload.Show()
                 End If
+                progre2 = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each foundfile4 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -232,9 +235,9 @@ Partial Public Class Menu
                         contador = CPlayer.ChordsDJList1.Items.Count
 
                         progressload.ProgressBar1.Maximum = contador
-                        ' The list already holds the music-folder files, so Maximum is the running
-                        ' total while progre2 restarts at 1. With 120 music files and 30 desktop
-                        ' files, the bar ends at 30 of 150.
+                        ' The list already holds the music-folder files, and progre2 went on from
+                        ' them, so with 120 music files and 30 desktop files the bar ends at 150
+                        ' of 150.
                         progressload.ProgressBar1.Value = progre2
 
                         Dim contador11 = foundfile4
@@ -265,6 +268,7 @@ Partial Public Class Menu
                 ' list 1 keeps only the music and desktop files and no player is started. The menu
                 ' also stays minimized and faded.
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre15 = CPlayer.ChordsDJList1.Items.Count + 1
                 For Each foundfile5 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -352,6 +356,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                progre4 = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each foundfile7 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -386,6 +391,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre16 = CPlayer.ChordsDJList2.Items.Count + 1
                 For Each foundfile8 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -465,6 +471,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                progre6 = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each foundfile10 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -498,6 +505,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre17 = CPlayer.ChordsDJList3.Items.Count + 1
                 For Each foundfile11 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -576,6 +584,7 @@ Partial Public Class Menu
                     progressload.Show()
                 End If
 
+                progre8 = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each foundfile13 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -609,6 +618,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre18 = CPlayer.ChordsDJList4.Items.Count + 1
                 For Each foundfile14 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -687,6 +697,7 @@ Partial Public Class Menu
                 Else
                     progressload.Show()
                 End If
+                progre24 = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each foundfile16 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -721,6 +732,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre19 = CPlayer.ChordsDJList5.Items.Count + 1
                 For Each foundfile17 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -799,6 +811,7 @@ Partial Public Class Menu
                 Else
                     progressload.Show()
                 End If
+                progre11 = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each foundfile19 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -834,6 +847,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre20 = CPlayer.ChordsDJList6.Items.Count + 1
                 For Each foundfile20 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -912,6 +926,7 @@ Partial Public Class Menu
                 Else
                     progressload.Show()
                 End If
+                progre13 = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each foundfile22 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -947,6 +962,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre21 = CPlayer.ChordsDJList7.Items.Count + 1
                 For Each foundfile23 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1025,6 +1041,7 @@ Partial Public Class Menu
                 Else
                     progressload.Show()
                 End If
+                progre22 = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each foundfile25 As String In My.Computer.FileSystem.GetFiles _
                    (My.Computer.FileSystem.SpecialDirectories.Desktop, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -1060,6 +1077,7 @@ Partial Public Class Menu
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(contad) Then
+                progre23 = CPlayer.ChordsDJList8.Items.Count + 1
                 For Each foundfile26 As String In My.Computer.FileSystem.GetFiles _
                    (contad, _
                     FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
