@@ -920,12 +920,11 @@ Partial Public Class CPlayer
     Private Sub SaveFileDialog44_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog44.FileOk
 
         Try
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog44.FileName)
-            For i As Integer = (0) To (TextListBox1.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox1.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog44.FileName)
+                For i As Integer = (0) To (TextListBox1.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox1.Items.Item(i))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
         End Try
@@ -943,13 +942,12 @@ Partial Public Class CPlayer
 
             ' Reloading this file through the open handlers splits on whitespace. An entry holding
             ' a space therefore comes back as two entries, and the count grows.
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog45.FileName)
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog45.FileName)
 
-            For i As Integer = (0) To (TextListBox2.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox2.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+                For i As Integer = (0) To (TextListBox2.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox2.Items.Item(i))
+                Next
+            End Using
 
             ' Shown only when every line was written and the file closed. Any exception skips it
             ' silently.
@@ -965,13 +963,12 @@ Partial Public Class CPlayer
 
         Try
 
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog46.FileName)
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog46.FileName)
 
-            For i As Integer = (0) To (TextListBox3.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox3.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+                For i As Integer = (0) To (TextListBox3.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox3.Items.Item(i))
+                Next
+            End Using
 
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -985,13 +982,12 @@ Partial Public Class CPlayer
 
         Try
 
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog47.FileName)
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog47.FileName)
 
-            For i As Integer = (0) To (TextListBox4.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox4.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+                For i As Integer = (0) To (TextListBox4.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox4.Items.Item(i))
+                Next
+            End Using
 
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -1005,13 +1001,12 @@ Partial Public Class CPlayer
 
         Try
 
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog48.FileName)
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog48.FileName)
 
-            For i As Integer = (0) To (TextListBox5.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox5.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+                For i As Integer = (0) To (TextListBox5.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox5.Items.Item(i))
+                Next
+            End Using
 
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -1025,13 +1020,12 @@ Partial Public Class CPlayer
 
         Try
 
-            Dim _Writefile As New System.IO.StreamWriter(SaveFileDialog49.FileName)
+            Using _Writefile As New System.IO.StreamWriter(SaveFileDialog49.FileName)
 
-            For i As Integer = (0) To (TextListBox6.Items.Count - 1)
-                _Writefile.WriteLine(TextListBox6.Items.Item(i))
-            Next
-            _Writefile.Close()
-            _Writefile.Dispose()
+                For i As Integer = (0) To (TextListBox6.Items.Count - 1)
+                    _Writefile.WriteLine(TextListBox6.Items.Item(i))
+                Next
+            End Using
 
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 

@@ -230,13 +230,12 @@ Partial Public Class CPlayer
     ''' </summary>
     Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Try
-            Dim b As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList1.Items.Count - 1
-                b.WriteLine(ChordsDJList1.Items(i))
-            Next
-            b.Close()
-            b.Dispose()
+            Using b As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList1.Items.Count - 1
+                    b.WriteLine(ChordsDJList1.Items(i))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch
         End Try
@@ -333,13 +332,12 @@ Partial Public Class CPlayer
     End Sub
     Sub SaveFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
         Try
-            Dim b As New System.IO.StreamWriter(SaveFileDialog2.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList2.Items.Count - 1
-                b.WriteLine(ChordsDJList2.Items(i))
-            Next
-            b.Close()
-            b.Dispose()
+            Using b As New System.IO.StreamWriter(SaveFileDialog2.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList2.Items.Count - 1
+                    b.WriteLine(ChordsDJList2.Items(i))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch
         End Try
@@ -385,64 +383,58 @@ Partial Public Class CPlayer
     End Sub
 
     Sub SaveFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
-        Dim b As New System.IO.StreamWriter(SaveFileDialog3.FileName)
-        Dim i As Integer
-        For i = 0 To ChordsDJList3.Items.Count - 1
-            b.WriteLine(ChordsDJList3.Items(i))
-        Next
-        b.Close()
-        b.Dispose()
+        Using b As New System.IO.StreamWriter(SaveFileDialog3.FileName)
+            Dim i As Integer
+            For i = 0 To ChordsDJList3.Items.Count - 1
+                b.WriteLine(ChordsDJList3.Items(i))
+            Next
+        End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
     End Sub
     Sub SaveFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
-        Dim b As New System.IO.StreamWriter(SaveFileDialog4.FileName)
-        Dim i As Integer
-        For i = 0 To ChordsDJList4.Items.Count - 1
-            b.WriteLine(ChordsDJList4.Items(i))
-        Next
-        b.Close()
-        b.Dispose()
+        Using b As New System.IO.StreamWriter(SaveFileDialog4.FileName)
+            Dim i As Integer
+            For i = 0 To ChordsDJList4.Items.Count - 1
+                b.WriteLine(ChordsDJList4.Items(i))
+            Next
+        End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
     End Sub
     Sub SaveFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog5.FileOk
-        Dim b As New System.IO.StreamWriter(SaveFileDialog5.FileName)
-        Dim i As Integer
-        For i = 0 To ChordsDJList5.Items.Count - 1
-            b.WriteLine(ChordsDJList5.Items(i))
-        Next
-        b.Close()
-        b.Dispose()
+        Using b As New System.IO.StreamWriter(SaveFileDialog5.FileName)
+            Dim i As Integer
+            For i = 0 To ChordsDJList5.Items.Count - 1
+                b.WriteLine(ChordsDJList5.Items(i))
+            Next
+        End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
     End Sub
     Sub SaveFileDialog6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog6.FileOk
-        Dim b As New System.IO.StreamWriter(SaveFileDialog6.FileName)
-        Dim i As Integer
-        For i = 0 To ChordsDJList6.Items.Count - 1
-            b.WriteLine(ChordsDJList6.Items(i))
-        Next
-        b.Close()
-        b.Dispose()
+        Using b As New System.IO.StreamWriter(SaveFileDialog6.FileName)
+            Dim i As Integer
+            For i = 0 To ChordsDJList6.Items.Count - 1
+                b.WriteLine(ChordsDJList6.Items(i))
+            Next
+        End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
     End Sub
     Sub SaveFileDialog7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog7.FileOk
-        Dim b As New System.IO.StreamWriter(SaveFileDialog7.FileName)
-        Dim i As Integer
-        For i = 0 To ChordsDJList7.Items.Count - 1
-            b.WriteLine(ChordsDJList7.Items(i))
-        Next
-        b.Close()
-        b.Dispose()
+        Using b As New System.IO.StreamWriter(SaveFileDialog7.FileName)
+            Dim i As Integer
+            For i = 0 To ChordsDJList7.Items.Count - 1
+                b.WriteLine(ChordsDJList7.Items(i))
+            Next
+        End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
     End Sub
     Sub SaveFileDialog8_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog8.FileOk
         Try
-            Dim b As New System.IO.StreamWriter(SaveFileDialog8.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList8.Items.Count - 1
-                b.WriteLine(ChordsDJList8.Items(i))
-            Next
-            b.Close()
-            b.Dispose()
+            Using b As New System.IO.StreamWriter(SaveFileDialog8.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList8.Items.Count - 1
+                    b.WriteLine(ChordsDJList8.Items(i))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch
         End Try

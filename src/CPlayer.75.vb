@@ -281,13 +281,12 @@ Partial Public Class CPlayer
         Try
             ' The file at this path is overwritten. Each item is written with ToString on its own
             ' line, which is the format the open handler expects.
-            Dim sw As New System.IO.StreamWriter(SaveFileDialog10.FileName)
-            Dim i As Integer
-            For i = 0 To PictureListBox1.Items.Count - 1
-                sw.WriteLine(PictureListBox1.Items.Item(i))
-            Next i
-            sw.Close()
-            sw.Dispose()
+            Using sw As New System.IO.StreamWriter(SaveFileDialog10.FileName)
+                Dim i As Integer
+                For i = 0 To PictureListBox1.Items.Count - 1
+                    sw.WriteLine(PictureListBox1.Items.Item(i))
+                Next i
+            End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
         End Try

@@ -287,15 +287,14 @@ Partial Public Class CPlayer
     ''' </summary>
     Sub SaveFileDialog18_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog18.FileOk
         Try
-            Dim swA2 As New System.IO.StreamWriter(SaveFileDialog18.FileName)
-            Dim inta1 As Integer
-            ' One line per item, in list order, with each item written through its ToString
-            ' text.
-            For inta1 = 0 To SoundAssignListBox.Items.Count - 1
-                swA2.WriteLine(SoundAssignListBox.Items(inta1))
-            Next
-            swA2.Close()
-            swA2.Dispose()
+            Using swA2 As New System.IO.StreamWriter(SaveFileDialog18.FileName)
+                Dim inta1 As Integer
+                ' One line per item, in list order, with each item written through its ToString
+                ' text.
+                For inta1 = 0 To SoundAssignListBox.Items.Count - 1
+                    swA2.WriteLine(SoundAssignListBox.Items(inta1))
+                Next
+            End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch
             Exit Try

@@ -139,13 +139,12 @@ Public Class PicturesLinks
         Try
             ' Writes one path per line in list order, the format SelectionsLinks_Load reads back.
             ' An existing file of the same name is overwritten.
-            Dim w As New StreamWriter(SaveFileDialog1.FileName)
-            Dim index As Integer
-            For index = 0 To CPlayer.PictureListBox9.Items.Count - 1
-                w.WriteLine(CPlayer.PictureListBox9.Items(index))
-            Next
-            w.Close()   ' close the file
-            w.Dispose() ' dispose resources
+            Using w As New StreamWriter(SaveFileDialog1.FileName)
+                Dim index As Integer
+                For index = 0 To CPlayer.PictureListBox9.Items.Count - 1
+                    w.WriteLine(CPlayer.PictureListBox9.Items(index))
+                Next
+            End Using
             SavedLinks.Text = SaveFileDialog1.FileName
             ' Checking the box makes the file just written the startup list through
             ' DefaultLoadList_CheckedChanged. That handler reads the path from SavedLinks.Text, so
@@ -940,13 +939,12 @@ Public Class PicturesLinks
     ''' </summary>
     Private Sub SaveFileDialog2_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
         Try
-            Dim w As New StreamWriter(SaveFileDialog2.FileName)
-            Dim index As Integer
-            For index = 0 To CPlayer.PictureListBox14.Items.Count - 1
-                w.WriteLine(CPlayer.PictureListBox14.Items(index))
-            Next
-            w.Close()   ' close the file
-            w.Dispose() ' dispose resources
+            Using w As New StreamWriter(SaveFileDialog2.FileName)
+                Dim index As Integer
+                For index = 0 To CPlayer.PictureListBox14.Items.Count - 1
+                    w.WriteLine(CPlayer.PictureListBox14.Items(index))
+                Next
+            End Using
             SavedLinks2.Text = SaveFileDialog2.FileName
             DefaultLoadList2.CheckState = CheckState.Checked
             MsgBox("Saved." & vbCr & vbCr &
@@ -957,13 +955,12 @@ Public Class PicturesLinks
     End Sub
     Private Sub SaveFileDialog3_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
         Try
-            Dim w As New StreamWriter(SaveFileDialog3.FileName)
-            Dim index As Integer
-            For index = 0 To CPlayer.PictureListBox15.Items.Count - 1
-                w.WriteLine(CPlayer.PictureListBox15.Items(index))
-            Next
-            w.Close()   ' close the file
-            w.Dispose() ' dispose resources
+            Using w As New StreamWriter(SaveFileDialog3.FileName)
+                Dim index As Integer
+                For index = 0 To CPlayer.PictureListBox15.Items.Count - 1
+                    w.WriteLine(CPlayer.PictureListBox15.Items(index))
+                Next
+            End Using
             SavedLinks3.Text = SaveFileDialog3.FileName
             DefaultLoadList3.CheckState = CheckState.Checked
             MsgBox("Saved." & vbCr & vbCr &
@@ -974,13 +971,12 @@ Public Class PicturesLinks
     End Sub
     Private Sub SaveFileDialog4_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
         Try
-            Dim w As New StreamWriter(SaveFileDialog4.FileName)
-            Dim index As Integer
-            For index = 0 To CPlayer.PictureListBox16.Items.Count - 1
-                w.WriteLine(CPlayer.PictureListBox16.Items(index))
-            Next
-            w.Close()   ' close the file
-            w.Dispose() ' dispose resources
+            Using w As New StreamWriter(SaveFileDialog4.FileName)
+                Dim index As Integer
+                For index = 0 To CPlayer.PictureListBox16.Items.Count - 1
+                    w.WriteLine(CPlayer.PictureListBox16.Items(index))
+                Next
+            End Using
             SavedLinks4.Text = SaveFileDialog4.FileName
             DefaultLoadList4.CheckState = CheckState.Checked
             MsgBox("Saved." & vbCr & vbCr &

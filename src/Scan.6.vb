@@ -88,13 +88,12 @@ Partial Public Class Scan
 
     Private Sub SaveFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
         Try
-            Dim sw As New IO.StreamWriter(SaveFileDialog2.FileName)
-            Dim i As Integer
-            For i = 0 To TransferGroupBox.Items.Count - 1
-                sw.WriteLine(TransferGroupBox.Items(i))
-            Next
-            sw.Close()
-            sw.Dispose()
+            Using sw As New IO.StreamWriter(SaveFileDialog2.FileName)
+                Dim i As Integer
+                For i = 0 To TransferGroupBox.Items.Count - 1
+                    sw.WriteLine(TransferGroupBox.Items(i))
+                Next
+            End Using
             ' SavedLinks must hold a path before DefaultLoadList can store a startup list.
             SavedLinks.Text = SaveFileDialog2.FileName
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")

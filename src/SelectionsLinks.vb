@@ -131,12 +131,11 @@ Public Class SelectionsLinks
     ''' </summary>
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Try
-            Dim z As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-            For i As Integer = 0 To SenderListBox.Items.Count - 1
-                z.WriteLine(SenderListBox.Items.Item(i))
-            Next
-            z.Close()
-            z.Dispose()
+            Using z As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+                For i As Integer = 0 To SenderListBox.Items.Count - 1
+                    z.WriteLine(SenderListBox.Items.Item(i))
+                Next
+            End Using
             SavedLinks.Text = SaveFileDialog1.FileName
             ' The path must be in SavedLinks before the box is checked, because checking fires
             ' DefaultLoadList_CheckedChanged, which reads SavedLinks.Text and stores it as the
@@ -949,12 +948,11 @@ Public Class SelectionsLinks
     ''' </summary>
     Private Sub SaveFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
         Try
-            Dim z As New System.IO.StreamWriter(SaveFileDialog2.FileName)
-            For i As Integer = 0 To SenderGroupBoxA.Items.Count - 1
-                z.WriteLine(SenderGroupBoxA.Items.Item(i))
-            Next
-            z.Close()
-            z.Dispose()
+            Using z As New System.IO.StreamWriter(SaveFileDialog2.FileName)
+                For i As Integer = 0 To SenderGroupBoxA.Items.Count - 1
+                    z.WriteLine(SenderGroupBoxA.Items.Item(i))
+                Next
+            End Using
             SavedLinks2.Text = SaveFileDialog2.FileName
             DefaultLoadList2.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
@@ -964,12 +962,11 @@ Public Class SelectionsLinks
 
     Private Sub SaveFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
         Try
-            Dim z As New System.IO.StreamWriter(SaveFileDialog3.FileName)
-            For i As Integer = 0 To SenderGroupBoxb.Items.Count - 1
-                z.WriteLine(SenderGroupBoxb.Items.Item(i))
-            Next
-            z.Close()
-            z.Dispose()
+            Using z As New System.IO.StreamWriter(SaveFileDialog3.FileName)
+                For i As Integer = 0 To SenderGroupBoxb.Items.Count - 1
+                    z.WriteLine(SenderGroupBoxb.Items.Item(i))
+                Next
+            End Using
             SavedLinks3.Text = SaveFileDialog3.FileName
             DefaultLoadList3.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
@@ -979,12 +976,11 @@ Public Class SelectionsLinks
 
     Private Sub SaveFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
         Try
-            Dim z As New System.IO.StreamWriter(SaveFileDialog4.FileName)
-            For i As Integer = 0 To SenderGroupBoxc.Items.Count - 1
-                z.WriteLine(SenderGroupBoxc.Items.Item(i))
-            Next
-            z.Close()
-            z.Dispose()
+            Using z As New System.IO.StreamWriter(SaveFileDialog4.FileName)
+                For i As Integer = 0 To SenderGroupBoxc.Items.Count - 1
+                    z.WriteLine(SenderGroupBoxc.Items.Item(i))
+                Next
+            End Using
             SavedLinks4.Text = SaveFileDialog4.FileName
             DefaultLoadList4.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")

@@ -14,19 +14,18 @@ Partial Public Class collage
         Try
             ' This constructor overwrites an existing file rather than appending, and writes
             ' UTF-8.
-            Dim writer13 As New System.IO.StreamWriter(SaveFileDialog12.FileName)
-            Dim j As Integer
+            Using writer13 As New System.IO.StreamWriter(SaveFileDialog12.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox3.Items.Count - 1
-                ' WriteLine(Object) writes the item's ToString followed by the platform newline,
-                ' one item per line in list order. An empty list gives an empty file.
-                writer13.WriteLine(PictureListBox3.Items(j))
-            Next
+                For j = 0 To PictureListBox3.Items.Count - 1
+                    ' WriteLine(Object) writes the item's ToString followed by the platform
+                    ' newline, one item per line in list order. An empty list gives an empty file.
+                    writer13.WriteLine(PictureListBox3.Items(j))
+                Next
 
-            ' Close flushes buffered text to disk. Without it the file can come out short. Dispose
-            ' after Close has no further effect.
-            writer13.Close()
-            writer13.Dispose()
+                ' End Using closes the file, which flushes buffered text to disk. Without it the
+                ' file can come out short. If a write throws, it still closes the file.
+            End Using
             ' Reached only when every line was written. A failure to open or write goes to the
             ' empty Catch and no message appears. vbCr puts the Spanish text on its own line.
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
@@ -39,15 +38,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog13_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog13.FileOk
         Try
-            Dim writer14 As New System.IO.StreamWriter(SaveFileDialog13.FileName)
-            Dim j As Integer
+            Using writer14 As New System.IO.StreamWriter(SaveFileDialog13.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox4.Items.Count - 1
-                writer14.WriteLine(PictureListBox4.Items(j))
-            Next
+                For j = 0 To PictureListBox4.Items.Count - 1
+                    writer14.WriteLine(PictureListBox4.Items(j))
+                Next
 
-            writer14.Close()
-            writer14.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -58,15 +56,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog14_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog14.FileOk
         Try
-            Dim writer15 As New System.IO.StreamWriter(SaveFileDialog14.FileName)
-            Dim j As Integer
+            Using writer15 As New System.IO.StreamWriter(SaveFileDialog14.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox5.Items.Count - 1
-                writer15.WriteLine(PictureListBox5.Items(j))
-            Next
+                For j = 0 To PictureListBox5.Items.Count - 1
+                    writer15.WriteLine(PictureListBox5.Items(j))
+                Next
 
-            writer15.Close()
-            writer15.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -79,15 +76,14 @@ Partial Public Class collage
         Try
             ' The name writer22 also appears in the SaveFileDialog22 handler. Each is local to its
             ' own handler.
-            Dim writer22 As New System.IO.StreamWriter(SaveFileDialog15.FileName)
-            Dim j As Integer
+            Using writer22 As New System.IO.StreamWriter(SaveFileDialog15.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox6.Items.Count - 1
-                writer22.WriteLine(PictureListBox6.Items(j))
-            Next
+                For j = 0 To PictureListBox6.Items.Count - 1
+                    writer22.WriteLine(PictureListBox6.Items(j))
+                Next
 
-            writer22.Close()
-            writer22.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -98,15 +94,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog16_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog16.FileOk
         Try
-            Dim writer17 As New System.IO.StreamWriter(SaveFileDialog16.FileName)
-            Dim j As Integer
+            Using writer17 As New System.IO.StreamWriter(SaveFileDialog16.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox7.Items.Count - 1
-                writer17.WriteLine(PictureListBox7.Items(j))
-            Next
+                For j = 0 To PictureListBox7.Items.Count - 1
+                    writer17.WriteLine(PictureListBox7.Items(j))
+                Next
 
-            writer17.Close()
-            writer17.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -117,15 +112,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog17_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog17.FileOk
         Try
-            Dim writer18 As New System.IO.StreamWriter(SaveFileDialog17.FileName)
-            Dim j As Integer
+            Using writer18 As New System.IO.StreamWriter(SaveFileDialog17.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox8.Items.Count - 1
-                writer18.WriteLine(PictureListBox8.Items(j))
-            Next
+                For j = 0 To PictureListBox8.Items.Count - 1
+                    writer18.WriteLine(PictureListBox8.Items(j))
+                Next
 
-            writer18.Close()
-            writer18.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -136,15 +130,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog20_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog20.FileOk
         Try
-            Dim writer20 As New System.IO.StreamWriter(SaveFileDialog20.FileName)
-            Dim j As Integer
+            Using writer20 As New System.IO.StreamWriter(SaveFileDialog20.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox9.Items.Count - 1
-                writer20.WriteLine(PictureListBox9.Items(j))
-            Next
+                For j = 0 To PictureListBox9.Items.Count - 1
+                    writer20.WriteLine(PictureListBox9.Items(j))
+                Next
 
-            writer20.Close()
-            writer20.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -155,15 +148,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog21_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog21.FileOk
         Try
-            Dim writer21 As New System.IO.StreamWriter(SaveFileDialog21.FileName)
-            Dim j As Integer
+            Using writer21 As New System.IO.StreamWriter(SaveFileDialog21.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox10.Items.Count - 1
-                writer21.WriteLine(PictureListBox10.Items(j))
-            Next
+                For j = 0 To PictureListBox10.Items.Count - 1
+                    writer21.WriteLine(PictureListBox10.Items(j))
+                Next
 
-            writer21.Close()
-            writer21.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -174,15 +166,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog22_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog22.FileOk
         Try
-            Dim writer22 As New System.IO.StreamWriter(SaveFileDialog22.FileName)
-            Dim j As Integer
+            Using writer22 As New System.IO.StreamWriter(SaveFileDialog22.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox11.Items.Count - 1
-                writer22.WriteLine(PictureListBox11.Items(j))
-            Next
+                For j = 0 To PictureListBox11.Items.Count - 1
+                    writer22.WriteLine(PictureListBox11.Items(j))
+                Next
 
-            writer22.Close()
-            writer22.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -193,15 +184,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog23_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog23.FileOk
         Try
-            Dim writer23 As New System.IO.StreamWriter(SaveFileDialog23.FileName)
-            Dim j As Integer
+            Using writer23 As New System.IO.StreamWriter(SaveFileDialog23.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox12.Items.Count - 1
-                writer23.WriteLine(PictureListBox12.Items(j))
-            Next
+                For j = 0 To PictureListBox12.Items.Count - 1
+                    writer23.WriteLine(PictureListBox12.Items(j))
+                Next
 
-            writer23.Close()
-            writer23.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -213,15 +203,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog24_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog24.FileOk
         Try
-            Dim writer24 As New System.IO.StreamWriter(SaveFileDialog24.FileName)
-            Dim j As Integer
+            Using writer24 As New System.IO.StreamWriter(SaveFileDialog24.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox13.Items.Count - 1
-                writer24.WriteLine(PictureListBox13.Items(j))
-            Next
+                For j = 0 To PictureListBox13.Items.Count - 1
+                    writer24.WriteLine(PictureListBox13.Items(j))
+                Next
 
-            writer24.Close()
-            writer24.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -232,15 +221,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog25_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog25.FileOk
         Try
-            Dim writer25 As New System.IO.StreamWriter(SaveFileDialog25.FileName)
-            Dim j As Integer
+            Using writer25 As New System.IO.StreamWriter(SaveFileDialog25.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox14.Items.Count - 1
-                writer25.WriteLine(PictureListBox14.Items(j))
-            Next
+                For j = 0 To PictureListBox14.Items.Count - 1
+                    writer25.WriteLine(PictureListBox14.Items(j))
+                Next
 
-            writer25.Close()
-            writer25.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -251,15 +239,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog26_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog26.FileOk
         Try
-            Dim writer26 As New System.IO.StreamWriter(SaveFileDialog26.FileName)
-            Dim j As Integer
+            Using writer26 As New System.IO.StreamWriter(SaveFileDialog26.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox15.Items.Count - 1
-                writer26.WriteLine(PictureListBox15.Items(j))
-            Next
+                For j = 0 To PictureListBox15.Items.Count - 1
+                    writer26.WriteLine(PictureListBox15.Items(j))
+                Next
 
-            writer26.Close()
-            writer26.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
@@ -270,15 +257,14 @@ Partial Public Class collage
     ''' </summary>
     Private Sub SaveFileDialog27_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog27.FileOk
         Try
-            Dim writer27 As New System.IO.StreamWriter(SaveFileDialog27.FileName)
-            Dim j As Integer
+            Using writer27 As New System.IO.StreamWriter(SaveFileDialog27.FileName)
+                Dim j As Integer
 
-            For j = 0 To PictureListBox16.Items.Count - 1
-                writer27.WriteLine(PictureListBox16.Items(j))
-            Next
+                For j = 0 To PictureListBox16.Items.Count - 1
+                    writer27.WriteLine(PictureListBox16.Items(j))
+                Next
 
-            writer27.Close()
-            writer27.Dispose()
+            End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
         Catch
         End Try
