@@ -27,9 +27,10 @@ Partial Public Class collage
                 ' file can come out short. If a write throws, it still closes the file.
             End Using
             ' Reached only when every line was written. A failure to open or write goes to the
-            ' empty Catch and no message appears. vbCr puts the Spanish text on its own line.
+            ' Catch, which says it was not saved. vbCr puts the Spanish text on its own line.
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -47,7 +48,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -65,7 +67,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -85,7 +88,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -103,7 +107,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -121,7 +126,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -139,7 +145,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -157,7 +164,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -175,7 +183,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -193,7 +202,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -212,7 +222,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -230,7 +241,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -248,7 +260,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -266,7 +279,8 @@ Partial Public Class collage
 
             End Using
             MsgBox("Saved" & vbCr & "Guardado", vbInformation)
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved" & vbCr & "No guardado" & vbCr & vbCr & ex.Message, vbCritical)
         End Try
     End Sub
 
