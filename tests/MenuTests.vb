@@ -377,6 +377,26 @@ Public Class MenuTests
                End Sub)
     End Sub
 
+    ' J8 rule: cancelling the caption font dialog leaves both captions' font as it was.
+    <Fact>
+    Public Sub ACancelledCaptionFontLeavesTheCaptions()
+        Ui.Run(Sub()
+                   OpenCPlayer()
+                   Dim chosen As New Font(FontFamily.GenericMonospace, 30)
+                   Menu.lsbox.Font = chosen
+                   Menu.rsbox.Font = chosen
+                   Menu.FontDialog1.Font = New Font(FontFamily.GenericSerif, 15)
+                   Ui.Answer = DialogResult.Cancel
+                   Try
+                       Ui.Raise(Menu.ShowInfo, "Click")
+                   Finally
+                       Ui.Answer = DialogResult.OK
+                   End Try
+                   Assert.Same(chosen, Menu.lsbox.Font)
+                   Assert.Same(chosen, Menu.rsbox.Font)
+               End Sub)
+    End Sub
+
     ' Each caption takes the input laid over it (lsbox the left rstextInp, rsbox the right
     ' lsTextInp), and an empty input gives both the loading words, so one filled input leaves
     ' no caption blank.

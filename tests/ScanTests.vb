@@ -114,10 +114,18 @@ Public Class ScanTests
                    cp.VolumeSlidTwoP.Checked = False
                    cp.VolumeSlidEightP.Checked = False
                    cp.VolumeSlidMainP.Checked = False
+                   ' Player 1's slider off 100 would start its fade-up if the scan went on.
+                   Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   slider.Value = 60
+                   cp.Timer33.Stop()
                    Ui.Shown.Clear()
                    Ui.Raise(f.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+                   Dim started = cp.Timer33.Enabled
+                   cp.Timer33.Stop()
+                   slider.Value = 100
                    Assert.Contains(Ui.Shown, Function(s) s.Contains("Select the Players"))
                    Assert.True(f.ScanBtn.Visible)
+                   Assert.False(started)
                End Sub)
     End Sub
 
