@@ -470,7 +470,7 @@ Partial Public Class CPlayer
                             Dim buscalo As String
                             buscalo = PictureListBox1.Items(Indexing)
                             If InStr(buscalo.ToLower(), PicBox1.Text.ToLower()) Then
-                                PictureListBox1.SelectedIndex = (PictureListBox1.Items.IndexOf(buscalo)) 'It will try to find and play the item in the reproduction list with the word or group of words written
+                                PictureListBox1.SelectedIndex = Indexing 'It will try to find and play the item in the reproduction list with the word or group of words written
                             End If
                         Next
                     Catch
@@ -519,11 +519,11 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = Me.ChordsDJList1.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        Me.ChordsDJList1.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver1 = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver1 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -556,11 +556,11 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList2.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(buscalo)
+                                        ChordsDJList2.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver2 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -591,11 +591,11 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList3.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(buscalo)
+                                        ChordsDJList3.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver3 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -626,12 +626,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList4.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(buscalo)
+                                        ChordsDJList4.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver4 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -661,12 +661,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList5.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(buscalo)
+                                        ChordsDJList5.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver5 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -697,12 +697,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList6.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(buscalo)
+                                        ChordsDJList6.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver6 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -733,12 +733,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList7.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(buscalo)
+                                        ChordsDJList7.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver7 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -768,10 +768,10 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList8.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(buscalo)
+                                        ChordsDJList8.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver8 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1209,7 +1209,7 @@ Partial Public Class CPlayer
                             Dim buscalo As String
                             buscalo = PictureListBox1.Items(Indexing)
                             If InStr(buscalo.ToLower(), PicBox1.Text.ToLower()) Then
-                                PictureListBox1.SelectedIndex = (PictureListBox1.Items.IndexOf(buscalo)) 'It will try to find and play the item in the reproduction list with the word or group of words written
+                                PictureListBox1.SelectedIndex = Indexing 'It will try to find and play the item in the reproduction list with the word or group of words written
                             End If
                         Next
                     Catch
@@ -1262,12 +1262,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = Me.ChordsDJList1.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        Me.ChordsDJList1.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver1 = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver1 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1300,12 +1300,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList2.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(buscalo)
+                                        ChordsDJList2.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver2 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1336,12 +1336,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList3.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(buscalo)
+                                        ChordsDJList3.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver3 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1372,13 +1372,13 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList4.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(buscalo)
+                                        ChordsDJList4.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver4 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1409,12 +1409,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList5.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(buscalo)
+                                        ChordsDJList5.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver5 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1445,12 +1445,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList6.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(buscalo)
+                                        ChordsDJList6.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver6 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1480,12 +1480,12 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList7.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(buscalo)
+                                        ChordsDJList7.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver7 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1515,11 +1515,11 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList8.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(buscalo)
+                                        ChordsDJList8.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
 
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver8 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1555,9 +1555,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = Me.ChordsDJList1.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        Me.ChordsDJList1.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver1 = Me.ChordsDJList1.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver1 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1588,9 +1588,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList2.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(buscalo)
+                                        ChordsDJList2.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver2 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1621,9 +1621,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList3.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(buscalo)
+                                        ChordsDJList3.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver3 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1654,9 +1654,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList4.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(buscalo)
+                                        ChordsDJList4.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver4 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1687,9 +1687,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList5.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(buscalo)
+                                        ChordsDJList5.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver5 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1720,9 +1720,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList6.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(buscalo)
+                                        ChordsDJList6.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver6 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1752,9 +1752,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList7.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(buscalo)
+                                        ChordsDJList7.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver7 = Indexing
                                         My.Settings.Save()
 
                                     End If
@@ -1782,9 +1782,9 @@ Partial Public Class CPlayer
                                     Dim buscalo As String
                                     buscalo = ChordsDJList8.Items(Indexing)
                                     If InStr(buscalo.ToLower(), SoundFind1.Text.ToLower()) Then
-                                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(buscalo)
+                                        ChordsDJList8.SelectedIndex = Indexing
                                         'It will try to find and play the item in the reproduction list with the word or group of words written
-                                        My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(buscalo)
+                                        My.Settings.searchSaver8 = Indexing
                                         My.Settings.Save()
 
                                     End If

@@ -594,10 +594,9 @@ Messageboard.show()
                             ' returns 1, so an empty picAccess1 matches every item and selects the
                             ' last one.
                             If InStr(x9Mstuff.ToLower, Me.picAccess1.Text.ToLower) Then
-                                ' IndexOf returns the first item equal to the match. With
-                                ' duplicate names the first duplicate is selected, not the one at
-                                ' position a.
-                                Me.PictureListBox9.SelectedIndex = Me.PictureListBox9.Items.IndexOf(x9Mstuff)
+                                ' Position a is selected, so with duplicate names the copy
+                                ' being scanned is selected, not the first equal item.
+                                Me.PictureListBox9.SelectedIndex = a
 
                             End If
                         Next
@@ -649,11 +648,11 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To Me.ChordsDJList1.Items.Count - 1
                                     sname = Me.ChordsDJList1.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.Items.IndexOf(sname)
+                                        Me.ChordsDJList1.SelectedIndex = a
                                         ' searchSaver1 is not reset before this search, so a
                                         ' search with no match keeps the index from an earlier
                                         ' search.
-                                        My.Settings.searchSaver1 = Me.ChordsDJList1.Items.IndexOf(sname)
+                                        My.Settings.searchSaver1 = a
                                         My.Settings.Save()
                                     End If
                                     ' Updated on every pass, so after the loop srchnum holds the
@@ -709,11 +708,11 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                         ' SelectedIndexChanged is raised whenever the index
                                         ' actually changes, so a handler on this list runs for
                                         ' each match and for each restore on the next line.
-                                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(sname)
+                                        ChordsDJList2.SelectedIndex = a
                                         ' The last matching index lives only in this setting,
                                         ' because the next line puts the earlier selection back on
                                         ' the list.
-                                        My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(sname)
+                                        My.Settings.searchSaver2 = a
                                         My.Settings.Save()
                                     End If
                                     ' Runs on every pass, so the visible selection ends where it
@@ -751,8 +750,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList3.Items.Count - 1
                                     sname = ChordsDJList3.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(sname)
-                                        My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(sname)
+                                        ChordsDJList3.SelectedIndex = a
+                                        My.Settings.searchSaver3 = a
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList3.SelectedIndex = My.Settings.searchSavePrev3
@@ -784,8 +783,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList4.Items.Count - 1
                                     sname = ChordsDJList4.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(sname)
-                                        My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(sname)
+                                        ChordsDJList4.SelectedIndex = a
+                                        My.Settings.searchSaver4 = a
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList4.SelectedIndex = My.Settings.searchSavePrev4
@@ -817,8 +816,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList5.Items.Count - 1
                                     sname = ChordsDJList5.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(sname)
-                                        My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(sname)
+                                        ChordsDJList5.SelectedIndex = a
+                                        My.Settings.searchSaver5 = a
                                         My.Settings.Save()
                                     End If
 
@@ -852,8 +851,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList6.Items.Count - 1
                                     sname = ChordsDJList6.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(sname)
-                                        My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(sname)
+                                        ChordsDJList6.SelectedIndex = a
+                                        My.Settings.searchSaver6 = a
                                         My.Settings.Save()
                                     End If
 
@@ -888,8 +887,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList7.Items.Count - 1
                                     sname = ChordsDJList7.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(sname)
-                                        My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(sname)
+                                        ChordsDJList7.SelectedIndex = a
+                                        My.Settings.searchSaver7 = a
                                         My.Settings.Save()
                                     End If
 
@@ -924,8 +923,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                                 For a = 0 To ChordsDJList8.Items.Count - 1
                                     sname = ChordsDJList8.Items(a)
                                     If InStr(sname.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(sname)
-                                        My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(sname)
+                                        ChordsDJList8.SelectedIndex = a
+                                        My.Settings.searchSaver8 = a
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList8.SelectedIndex = My.Settings.searchSavePrev8
@@ -1687,8 +1686,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
 
                 ' Code 9 here searches PictureListBox1 with the text in PicBox1. The first block's
                 ' code 10 searches PictureListBox9 with picAccess1. The same rules apply: the last
-                ' match wins, duplicates resolve to the first equal item, and an empty search box
-                ' selects the last item.
+                ' match wins, a duplicate name selects the copy being scanned, and an empty search
+                ' box selects the last item.
                 Try
                     Me.PictureListBox1.SelectedIndex = "-1"
                     Dim b As Integer
@@ -1696,7 +1695,7 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                     For b = 0 To PictureListBox1.Items.Count - 1
                         x1Mstuff = PictureListBox1.Items(b)
                         If InStr(x1Mstuff.ToLower, Me.PicBox1.Text.ToLower) Then
-                            Me.PictureListBox1.SelectedIndex = Me.PictureListBox1.Items.IndexOf(x1Mstuff)
+                            Me.PictureListBox1.SelectedIndex = b
                         End If
                     Next
 
@@ -1760,8 +1759,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To Me.ChordsDJList1.Items.Count - 1
                                 sname1 = Me.ChordsDJList1.Items(a)
                                 If InStr(sname1.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList1.SelectedIndex = Me.ChordsDJList1.Items.IndexOf(sname1)
-                                    My.Settings.searchSaver1 = Me.ChordsDJList1.Items.IndexOf(sname1)
+                                    Me.ChordsDJList1.SelectedIndex = a
+                                    My.Settings.searchSaver1 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1793,8 +1792,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList2.Items.Count - 1
                                 sname2 = Me.ChordsDJList2.Items(a)
                                 If InStr(sname2.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList2.SelectedIndex = Me.ChordsDJList2.Items.IndexOf(sname2)
-                                    My.Settings.searchSaver2 = Me.ChordsDJList2.Items.IndexOf(sname2)
+                                    Me.ChordsDJList2.SelectedIndex = a
+                                    My.Settings.searchSaver2 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1828,8 +1827,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList3.Items.Count - 1
                                 sname3 = Me.ChordsDJList3.Items(a)
                                 If InStr(sname3.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList3.SelectedIndex = Me.ChordsDJList3.Items.IndexOf(sname3)
-                                    My.Settings.searchSaver3 = Me.ChordsDJList3.Items.IndexOf(sname3)
+                                    Me.ChordsDJList3.SelectedIndex = a
+                                    My.Settings.searchSaver3 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1863,8 +1862,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList4.Items.Count - 1
                                 sname4 = Me.ChordsDJList4.Items(a)
                                 If InStr(sname4.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList4.SelectedIndex = Me.ChordsDJList4.Items.IndexOf(sname4)
-                                    My.Settings.searchSaver4 = Me.ChordsDJList4.Items.IndexOf(sname4)
+                                    Me.ChordsDJList4.SelectedIndex = a
+                                    My.Settings.searchSaver4 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1898,8 +1897,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList5.Items.Count - 1
                                 sname5 = Me.ChordsDJList5.Items(a)
                                 If InStr(sname5.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList5.SelectedIndex = Me.ChordsDJList5.Items.IndexOf(sname5)
-                                    My.Settings.searchSaver5 = Me.ChordsDJList5.Items.IndexOf(sname5)
+                                    Me.ChordsDJList5.SelectedIndex = a
+                                    My.Settings.searchSaver5 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1933,8 +1932,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList6.Items.Count - 1
                                 sname6 = Me.ChordsDJList6.Items(a)
                                 If InStr(sname6.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList6.SelectedIndex = Me.ChordsDJList6.Items.IndexOf(sname6)
-                                    My.Settings.searchSaver6 = Me.ChordsDJList6.Items.IndexOf(sname6)
+                                    Me.ChordsDJList6.SelectedIndex = a
+                                    My.Settings.searchSaver6 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1967,8 +1966,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList7.Items.Count - 1
                                 sname7 = Me.ChordsDJList7.Items(a)
                                 If InStr(sname7.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList7.SelectedIndex = Me.ChordsDJList7.Items.IndexOf(sname7)
-                                    My.Settings.searchSaver7 = Me.ChordsDJList7.Items.IndexOf(sname7)
+                                    Me.ChordsDJList7.SelectedIndex = a
+                                    My.Settings.searchSaver7 = a
                                     My.Settings.Save()
                                 End If
 
@@ -1999,8 +1998,8 @@ MsgBoxStyle.Critical, "Try Again." + vbCr + vbCr +
                             For a = 0 To ChordsDJList8.Items.Count - 1
                                 sname8 = Me.ChordsDJList8.Items(a)
                                 If InStr(sname8.ToLower, Me.SoundFind1.Text.ToLower) Then
-                                    Me.ChordsDJList8.SelectedIndex = Me.ChordsDJList8.Items.IndexOf(sname8)
-                                    My.Settings.searchSaver8 = Me.ChordsDJList8.Items.IndexOf(sname8)
+                                    Me.ChordsDJList8.SelectedIndex = a
+                                    My.Settings.searchSaver8 = a
                                     My.Settings.Save()
                                 End If
 

@@ -505,9 +505,9 @@ Partial Public Class CPlayer
 
 
                             If InStr(strResult.ToLower, PicBox1.Text.ToLower) Then
-                                ' IndexOf finds the first item equal to the name. With duplicate
-                                ' names, the first copy is selected, not the one at Recur1.
-                                PictureListBox1.SelectedIndex = PictureListBox1.Items.IndexOf(strResult)
+                                ' Position Recur1 is selected, so with duplicate names the copy
+                                ' being scanned is selected, not the first equal item.
+                                PictureListBox1.SelectedIndex = Recur1
 
                             End If
                         Next
@@ -560,8 +560,8 @@ Partial Public Class CPlayer
                                     ' text. An empty SoundFind1 matches every item, because InStr
                                     ' returns 1 for an empty search string.
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver1 = ChordsDJList1.Items.IndexOf(strResult)
+                                        ChordsDJList1.SelectedIndex = Recur1
+                                        My.Settings.searchSaver1 = Recur1
                                         ' Save writes the settings on every match, so a search
                                         ' text found in many items writes them that many times
                                         ' during one search.
@@ -591,8 +591,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList2.Items.Count - 1
                                     Dim strResult As String = ChordsDJList2.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(strResult)
+                                        ChordsDJList2.SelectedIndex = Recur1
+                                        My.Settings.searchSaver2 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList2.SelectedIndex = My.Settings.searchSavePrev2
@@ -616,8 +616,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList3.Items.Count - 1
                                     Dim strResult As String = ChordsDJList3.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(strResult)
+                                        ChordsDJList3.SelectedIndex = Recur1
+                                        My.Settings.searchSaver3 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList3.SelectedIndex = My.Settings.searchSavePrev3
@@ -641,8 +641,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList4.Items.Count - 1
                                     Dim strResult As String = ChordsDJList4.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(strResult)
+                                        ChordsDJList4.SelectedIndex = Recur1
+                                        My.Settings.searchSaver4 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList4.SelectedIndex = My.Settings.searchSavePrev4
@@ -666,8 +666,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList5.Items.Count - 1
                                     Dim strResult As String = ChordsDJList5.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(strResult)
+                                        ChordsDJList5.SelectedIndex = Recur1
+                                        My.Settings.searchSaver5 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList5.SelectedIndex = My.Settings.searchSavePrev5
@@ -691,8 +691,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList6.Items.Count - 1
                                     Dim strResult As String = ChordsDJList6.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(strResult)
+                                        ChordsDJList6.SelectedIndex = Recur1
+                                        My.Settings.searchSaver6 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList6.SelectedIndex = My.Settings.searchSavePrev6
@@ -716,8 +716,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList7.Items.Count - 1
                                     Dim strResult As String = ChordsDJList7.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(strResult)
+                                        ChordsDJList7.SelectedIndex = Recur1
+                                        My.Settings.searchSaver7 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList7.SelectedIndex = My.Settings.searchSavePrev7
@@ -741,8 +741,8 @@ Partial Public Class CPlayer
                                 For Recur1 = 0 To ChordsDJList8.Items.Count - 1
                                     Dim strResult As String = ChordsDJList8.Items(Recur1)
                                     If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                        ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(strResult)
-                                        My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(strResult)
+                                        ChordsDJList8.SelectedIndex = Recur1
+                                        My.Settings.searchSaver8 = Recur1
                                         My.Settings.Save()
                                     End If
                                     ChordsDJList8.SelectedIndex = My.Settings.searchSavePrev8
@@ -1221,7 +1221,7 @@ Partial Public Class CPlayer
 
 
                         If InStr(strResult.ToLower, PicBox1.Text.ToLower) Then
-                            PictureListBox1.SelectedIndex = PictureListBox1.Items.IndexOf(strResult)
+                            PictureListBox1.SelectedIndex = Recur1
 
                         End If
                     Next
@@ -1265,8 +1265,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList1.Items.Count - 1
                                 Dim strResult As String = ChordsDJList1.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList1.SelectedIndex = ChordsDJList1.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver1 = ChordsDJList1.Items.IndexOf(strResult)
+                                    ChordsDJList1.SelectedIndex = Recur1
+                                    My.Settings.searchSaver1 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList1.SelectedIndex = My.Settings.searchSavePrev1
@@ -1291,8 +1291,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList2.Items.Count - 1
                                 Dim strResult As String = ChordsDJList2.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList2.SelectedIndex = ChordsDJList2.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver2 = ChordsDJList2.Items.IndexOf(strResult)
+                                    ChordsDJList2.SelectedIndex = Recur1
+                                    My.Settings.searchSaver2 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList2.SelectedIndex = My.Settings.searchSavePrev2
@@ -1317,8 +1317,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList3.Items.Count - 1
                                 Dim strResult As String = ChordsDJList3.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList3.SelectedIndex = ChordsDJList3.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver3 = ChordsDJList3.Items.IndexOf(strResult)
+                                    ChordsDJList3.SelectedIndex = Recur1
+                                    My.Settings.searchSaver3 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList3.SelectedIndex = My.Settings.searchSavePrev3
@@ -1343,8 +1343,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList4.Items.Count - 1
                                 Dim strResult As String = ChordsDJList4.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList4.SelectedIndex = ChordsDJList4.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver4 = ChordsDJList4.Items.IndexOf(strResult)
+                                    ChordsDJList4.SelectedIndex = Recur1
+                                    My.Settings.searchSaver4 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList4.SelectedIndex = My.Settings.searchSavePrev4
@@ -1369,8 +1369,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList5.Items.Count - 1
                                 Dim strResult As String = ChordsDJList5.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList5.SelectedIndex = ChordsDJList5.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver5 = ChordsDJList5.Items.IndexOf(strResult)
+                                    ChordsDJList5.SelectedIndex = Recur1
+                                    My.Settings.searchSaver5 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList5.SelectedIndex = My.Settings.searchSavePrev5
@@ -1395,8 +1395,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList6.Items.Count - 1
                                 Dim strResult As String = ChordsDJList6.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList6.SelectedIndex = ChordsDJList6.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver6 = ChordsDJList6.Items.IndexOf(strResult)
+                                    ChordsDJList6.SelectedIndex = Recur1
+                                    My.Settings.searchSaver6 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList6.SelectedIndex = My.Settings.searchSavePrev6
@@ -1421,8 +1421,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList7.Items.Count - 1
                                 Dim strResult As String = ChordsDJList7.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList7.SelectedIndex = ChordsDJList7.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver7 = ChordsDJList7.Items.IndexOf(strResult)
+                                    ChordsDJList7.SelectedIndex = Recur1
+                                    My.Settings.searchSaver7 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList7.SelectedIndex = My.Settings.searchSavePrev7
@@ -1447,8 +1447,8 @@ Partial Public Class CPlayer
                             For Recur1 = 0 To ChordsDJList8.Items.Count - 1
                                 Dim strResult As String = ChordsDJList8.Items(Recur1)
                                 If InStr(strResult.ToLower, SoundFind1.Text.ToLower) Then
-                                    ChordsDJList8.SelectedIndex = ChordsDJList8.Items.IndexOf(strResult)
-                                    My.Settings.searchSaver8 = ChordsDJList8.Items.IndexOf(strResult)
+                                    ChordsDJList8.SelectedIndex = Recur1
+                                    My.Settings.searchSaver8 = Recur1
                                     My.Settings.Save()
                                 End If
                                 ChordsDJList8.SelectedIndex = My.Settings.searchSavePrev8

@@ -194,7 +194,7 @@ Partial Public Class CPlayer
 				' and leaves the last item selected. Because Option Compare Text and
 				' CompareMethod.Text apply, the ToLower calls do not change which items match.
 				If InStr(iName.ToLower, InstPictBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					PictureListBox9.SelectedIndex = (PictureListBox9.Items.IndexOf(iName))
+					PictureListBox9.SelectedIndex = i
 				End If
 				PictureFound.Text = PictureListBox9.SelectedItem
 				CreatePic1.CreatePictureBox1.ImageLocation = PictureListBox9.SelectedItem
@@ -359,7 +359,7 @@ Partial Public Class CPlayer
 				' Here, too, an empty InstSongBox matches every item, so the last song ends up
 				' selected.
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList2.SelectedIndex = (ChordsDJList2.Items.IndexOf(iName))
+					ChordsDJList2.SelectedIndex = i
 				End If
 				' This shows the 1-based position of the current selection. A match at index 2
 				' shows "3", and no match so far shows "0".
@@ -382,7 +382,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList3.Items.Count - 1
 				iName = ChordsDJList3.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList3.SelectedIndex = (ChordsDJList3.Items.IndexOf(iName))
+					ChordsDJList3.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList3.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
@@ -403,7 +403,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList4.Items.Count - 1
 				iName = ChordsDJList4.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList4.SelectedIndex = (ChordsDJList4.Items.IndexOf(iName))
+					ChordsDJList4.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList4.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
@@ -424,7 +424,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList5.Items.Count - 1
 				iName = ChordsDJList5.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList5.SelectedIndex = (ChordsDJList5.Items.IndexOf(iName))
+					ChordsDJList5.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList5.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
@@ -445,7 +445,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList6.Items.Count - 1
 				iName = ChordsDJList6.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList6.SelectedIndex = (ChordsDJList6.Items.IndexOf(iName))
+					ChordsDJList6.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList6.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
@@ -466,7 +466,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList7.Items.Count - 1
 				iName = ChordsDJList7.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList7.SelectedIndex = (ChordsDJList7.Items.IndexOf(iName))
+					ChordsDJList7.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList7.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text
@@ -487,7 +487,7 @@ Partial Public Class CPlayer
 			For i = 0 To ChordsDJList8.Items.Count - 1
 				iName = ChordsDJList8.Items(i)
 				If InStr(iName.ToLower, InstSongBox.Text.ToLower, CompareMethod.Text) <> 0 Then
-					ChordsDJList8.SelectedIndex = (ChordsDJList8.Items.IndexOf(iName))
+					ChordsDJList8.SelectedIndex = i
 				End If
 				srchnum.Text = ChordsDJList8.SelectedIndex + 1
 				SongTransits.Text = srchnum.Text

@@ -64,7 +64,7 @@ Public Class Player1
                             ' Does the item contain the search text?
                             If InStr(item.ToLower(), CPlayer.search.Text.ToLower()) Then
                                 ' Select the matched item.
-                                CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                                CPlayer.ChordsDJList1.SelectedIndex = i
                                 found = True
                             End If
                             ' Rewritten on every pass, so it ends up holding the final selection
@@ -108,7 +108,7 @@ Public Class Player1
                         ' Does the item contain the search text?
                         If InStr(item.ToLower(), CPlayer.search.Text.ToLower()) Then
                             ' Select the matched item.
-                            CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                            CPlayer.ChordsDJList1.SelectedIndex = i
                             found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
@@ -512,7 +512,7 @@ Public Class Player1
                 ' Does the item contain the search text?
                 If InStr(item.ToLower(), CPlayer.search.Text.ToLower()) Then
                     ' Select the matched item.
-                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(item)
+                    CPlayer.ChordsDJList1.SelectedIndex = i
                 End If
                 CPlayer.srchnum.Text = CPlayer.ChordsDJList1.SelectedIndex + 1
             Next

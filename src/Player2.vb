@@ -67,7 +67,7 @@ Public Class Player2
                         For i As Integer = 0 To CPlayer.ChordsDJList2.Items.Count - 1
                             item = CPlayer.ChordsDJList2.Items.Item(i)
                             If InStr(item.ToLower, CPlayer.search.Text.ToLower) Then
-                                CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.Items.IndexOf(item)
+                                CPlayer.ChordsDJList2.SelectedIndex = i
                                 found = True
                             End If
                             CPlayer.srchnum.Text = CPlayer.ChordsDJList2.SelectedIndex + 1
@@ -106,7 +106,7 @@ Public Class Player2
                     For i As Integer = 0 To CPlayer.ChordsDJList2.Items.Count - 1
                         item = CPlayer.ChordsDJList2.Items.Item(i)
                         If InStr(item.ToLower, CPlayer.search.Text.ToLower) Then
-                            CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.Items.IndexOf(item)
+                            CPlayer.ChordsDJList2.SelectedIndex = i
                             found = True
                         End If
                         CPlayer.srchnum.Text = CPlayer.ChordsDJList2.SelectedIndex + 1
@@ -492,7 +492,7 @@ Public Class Player2
             For i As Integer = 0 To CPlayer.ChordsDJList2.Items.Count - 1
                 item = CPlayer.ChordsDJList2.Items.Item(i)
                 If InStr(item.ToLower, CPlayer.search.Text.ToLower) Then
-                    CPlayer.ChordsDJList2.SelectedIndex = CPlayer.ChordsDJList2.Items.IndexOf(item)
+                    CPlayer.ChordsDJList2.SelectedIndex = i
                 End If
                 CPlayer.srchnum2.Text = CPlayer.ChordsDJList2.SelectedIndex + 1
             Next

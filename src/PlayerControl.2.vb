@@ -10,8 +10,8 @@ Partial Public Class PlayerControl
 
     ''' <summary>
     ''' Each matching item overwrites the selection, so after the loop the last match in list order
-    ''' stays selected. IndexOf returns the first item with equal text, so duplicate titles always
-    ''' select the earliest copy.
+    ''' stays selected. Position i is selected, so with duplicate titles the later copy is
+    ''' selected, not the earliest one.
     ''' </summary>
     Private Sub Go_Click(sender As System.Object, e As System.EventArgs) Handles Go.Click
         Try
@@ -26,7 +26,7 @@ Partial Public Class PlayerControl
 
                 If InStr(MatchFound.ToLower, search.Text.ToLower) Then
 
-                    CPlayer.ChordsDJList1.SelectedIndex = CPlayer.ChordsDJList1.Items.IndexOf(MatchFound)
+                    CPlayer.ChordsDJList1.SelectedIndex = i
 
                 End If
 
