@@ -515,8 +515,8 @@ Partial Public Class Screener
       End If
     Catch
 
-      ' If anything above fails, a random index is chosen and the timers are restarted, leaving
-      ' Timer154 to decide what plays next.
+      ' If anything above fails while the list has items, a random index is chosen and the timers
+      ' are restarted, leaving Timer154 to decide what plays next.
       Dim AutoPlayNext1 As Integer
       Dim rbidx1 As New Random(Guid.NewGuid().GetHashCode())
 
@@ -525,10 +525,12 @@ Partial Public Class Screener
 
       MainCmMediaPlayer.Dock = DockStyle.Fill
       MainCmMediaPlayer.Visible = True
-      AutoPlayNext1 = rbidx1.Next(0, MainListBoxQty.Text)
-      MainListBox1.SelectedIndex = AutoPlayNext1
-      Timer154.Start()
-      Timer155.Start()
+      If MainListBox1.Items.Count > 0 Then
+        AutoPlayNext1 = rbidx1.Next(0, MainListBoxQty.Text)
+        MainListBox1.SelectedIndex = AutoPlayNext1
+        Timer154.Start()
+        Timer155.Start()
+      End If
 
 
     End Try
@@ -578,7 +580,8 @@ Partial Public Class Screener
     Catch
 
       ' On any exception in the Try, this repeats the same branch choice without the stopped-state
-      ' check, so a failure still moves the playlist on.
+      ' check, so a failure still moves the playlist on. With an empty list the random branch is
+      ' skipped.
       Dim TCidx As Integer
       TCidx = MainListBox1.SelectedIndex
 
@@ -588,7 +591,7 @@ Partial Public Class Screener
         MainCmMediaPlayer.URL = MainListBox1.SelectedItem
         MainListBoxQty.Text = MainListBox1.Items.Count
         Timer155.Start()
-      ElseIf RandmMPSelChk.CheckState = CheckState.Checked Then
+      ElseIf RandmMPSelChk.CheckState = CheckState.Checked AndAlso MainListBox1.Items.Count > 0 Then
 
         Dim rand As New Random(Guid.NewGuid().GetHashCode())
         Dim randselectm As Integer = rand.Next(0, MainListBoxQty.Text)
