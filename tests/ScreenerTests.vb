@@ -155,6 +155,36 @@ Public Class ScreenerTests
                End Sub)
     End Sub
 
+    ' With random play on and the list emptied by removing its last track, the list's timer and
+    ' Play find nothing to play and stop quietly.
+    <Fact>
+    Public Sub RandomPlayOnAnEmptiedListStopsQuietly()
+        Ui.Run(Sub()
+                   FreshScreen()
+                   Dim a = Ui.MakeFile("screen/r.mp3")
+                   Screener.MainListBox1.Items.Add(a)
+                   Screener.MainListBox1.SelectedIndex = 0
+                   Screener.MainCmMediaPlayer.URL = a
+                   Screener.RandmMPSelChk.Checked = True
+                   Try
+                       Ui.Raise(Screener.MainRemoveSelect, "Click")
+                       Assert.Equal("0", Screener.MainListBoxQty.Text)
+                       Screener.MainCmMediaPlayer.Ctlcontrols.stop()
+                       Screener.Timer154.Start()
+                       Screener.Timer155.Start()
+                       Ui.Raise(Screener.Timer154, "Tick")
+                       Assert.False(Screener.Timer154.Enabled)
+                       Assert.False(Screener.Timer155.Enabled)
+                       Ui.Raise(Screener.MainPlay, "Click")
+                       Assert.False(Screener.Timer154.Enabled)
+                   Finally
+                       Screener.Timer154.Stop()
+                       Screener.Timer155.Stop()
+                       Screener.RandmMPSelChk.Checked = False
+                   End Try
+               End Sub)
+    End Sub
+
     ' CPlayer's "Enlarge / Reduce Screen's Extended Picture" boxes act on hover only on the picture
     ' numbered in PicMonEnlrgSel; a number outside 1-8 is refused with a message.
     <Fact>
