@@ -427,12 +427,7 @@ Public Class PLAYLISTCOLOR
             ' Stops Timer2 whatever option is checked, then syncs the final values.
             Timer2.Stop()
             sync()
-            If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                Timer4.Stop()
-            End If
-            If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                Timer4.Stop()
-            End If
+            Timer4.Stop()
 
         Catch ex As Exception
         End Try
@@ -508,18 +503,13 @@ Public Class PLAYLISTCOLOR
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
 
-            ' Timer3 is stopped only while PopOutPicRbtn is still checked.
+            ' Timer3 and Timer4 are stopped whatever option is checked now.
+            Timer3.Stop()
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
-                Timer3.Stop()
                 sync2()
             End If
             Try
-                If PictureFrameSizer.ResizeIFrameInc.Checked Then
-                    Timer4.Stop()
-                End If
-                If PictureFrameSizer.ResizeIFrameReduc.Checked Then
-                    Timer4.Stop()
-                End If
+                Timer4.Stop()
             Catch ex As Exception
 
             End Try
