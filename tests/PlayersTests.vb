@@ -333,6 +333,22 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' A song search with the same title listed twice selects the later copy, the last match.
+    <Fact>
+    Public Sub J14_SearchOfATitleListedTwiceSelectsTheLastCopy()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("j14d-", 2)
+                   cp.ChordsDJList2.Items.Clear()
+                   cp.ChordsDJList2.Items.AddRange({t(0), t(1), t(0)})
+                   cp.InstSongBox.Text = "j14d-1"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.searchButton2, "Click")
+                   Assert.Equal(2, cp.ChordsDJList2.SelectedIndex)
+                   Assert.Equal("3", cp.srchnum.Text)
+               End Sub)
+    End Sub
+
     ' Closing a deck's search controls while they still open stops the opening, so the panel
     ' settles closed.
     <Fact>
