@@ -36,6 +36,7 @@ Partial Public Class PictureFrameSizer
                 ' first. With "3" the check passes. An empty or non-numeric entry throws during
                 ' that conversion, so no message box appears and the Catch takes over.
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                    Timer2.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
 
                 Else
@@ -84,9 +85,9 @@ Partial Public Class PictureFrameSizer
             ' Both boxes must hold a valid number when these selections are switched during one
             ' press.
             If MainPlayersViewRbtn.Checked = True Then
-                ' An out-of-range entry shows this message on every tick for as long as the timer
-                ' runs, not just once.
+                ' An out-of-range entry stops the timer before this message, so it shows once.
                 If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                    Timer2.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" & vbCr & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", vbInformation)
                 Else
 
@@ -129,6 +130,7 @@ Partial Public Class PictureFrameSizer
             End If
             If MainPicRbtn.Checked = True Then
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -174,6 +176,7 @@ Partial Public Class PictureFrameSizer
             ' use PicOption and the same 1 to 8 range.
             If ExtPicRbtn.Checked = True Then
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
 
@@ -220,6 +223,7 @@ Partial Public Class PictureFrameSizer
                 ' Keep this bound in step with the branches below and with the matching check in
                 ' the MouseDown handler.
                 If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                    Timer2.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 16", vbInformation)
                 Else
 
@@ -329,7 +333,7 @@ Partial Public Class PictureFrameSizer
 
             If MainPlayListsRbtn.Checked Then
                 ' This check must match the one in Timer2_Tick. Otherwise the timer could start
-                ' for a number the tick rejects, showing the message on every tick.
+                ' for a number the tick rejects, which would show the message and stop it at once.
                 If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
                 Else

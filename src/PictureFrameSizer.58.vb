@@ -19,9 +19,9 @@ Partial Public Class PictureFrameSizer
                 ' or non-numeric text throws. The empty Catch below swallows it and ends the whole
                 ' tick, so no block after the failing one runs.
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
-                    ' The timer keeps ticking while this box is open, so an out-of-range number
-                    ' can raise the message again on each tick. This lasts until the number or the
-                    ' option changes.
+                    ' The timer stops before the message, so an out-of-range number shows it once
+                    ' rather than again on each tick while the box is open.
+                    Timer3.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" + Chr(13) + "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -53,6 +53,7 @@ Partial Public Class PictureFrameSizer
             If MainPlayersViewRbtn.Checked = True Then
                 ' Same conversion and range rules as PicOption, but applied to PicOption2.
                 If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                    Timer3.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" + Chr(13) + "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -86,6 +87,7 @@ Partial Public Class PictureFrameSizer
             ' picture box instead of a list.
             If MainPicRbtn.Checked = True Then
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -118,6 +120,7 @@ Partial Public Class PictureFrameSizer
             ' controls.
             If ExtPicRbtn.Checked = True Then
                 If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -150,6 +153,7 @@ Partial Public Class PictureFrameSizer
             ' the highest branch below.
             If PopOutPicRbtn.Checked = True Then
                 If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
