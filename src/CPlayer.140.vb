@@ -107,31 +107,30 @@ Partial Public Class CPlayer
             ' appears per checked box. Only the value 1 acts on this frame.
             If PicsFrmsEnlWidth1.CheckState = CheckState.Checked Then
                 ' Under Option Strict Off the text is converted to a number for these comparisons.
-                ' Non-numeric or empty text throws, and the Catch skips every later step of this
-                ' hover. Text such as "1.5" passes the range check but matches no frame, so
-                ' nothing changes.
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                ' Non-numeric or empty text gets the message before any conversion. Text such as
+                ' "1.5" passes the range check but matches no frame, so nothing changes.
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 1 Then
                     DjPicbox1.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 1 Then
                     DjPicbox1.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 1 Then
                     DjPicbox1.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 1 Then
                     DjPicbox1.Height -= 5
@@ -162,28 +161,28 @@ Partial Public Class CPlayer
                 DjPicbox2.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 2 Then
                     DjPicbox2.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 2 Then
                     DjPicbox2.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 2 Then
                     DjPicbox2.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 2 Then
                     DjPicbox2.Height -= 5
@@ -246,28 +245,28 @@ Partial Public Class CPlayer
                 DjPicbox3.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 3 Then
                     DjPicbox3.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 3 Then
                     DjPicbox3.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 3 Then
                     DjPicbox3.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 3 Then
                     DjPicbox3.Height -= 5
@@ -317,28 +316,28 @@ Partial Public Class CPlayer
                 DjPicbox4.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 4 Then
                     DjPicbox4.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 4 Then
                     DjPicbox4.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 4 Then
                     DjPicbox4.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 4 Then
                     DjPicbox4.Height -= 5

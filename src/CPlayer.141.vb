@@ -30,33 +30,31 @@ Partial Public Class CPlayer
             ' message appears once per checked option, whichever frame is hovered.
             If PicsFrmsEnlWidth1.CheckState = Windows.Forms.CheckState.Checked Then
                 ' Text is compared with numbers, so VB converts it to a number for each
-                ' comparison, and Or evaluates both sides. Non-numeric text throws, and the empty
-                ' Catch swallows it. Every check after this one in the handler is then skipped,
-                ' while size changes already made above it stay. Values from 1 up to but not
-                ' including 9 pass, so 8.5 passes this test yet matches no frame, while 5.0 counts
-                ' as frame 5.
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                ' comparison, and Or evaluates both sides. Non-numeric text gets the message
+                ' before any conversion. Values from 1 up to but not including 9 pass, so 8.5
+                ' passes this test yet matches no frame, while 5.0 counts as frame 5.
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 5 Then
                     DjPicbox5.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 5 Then
                     DjPicbox5.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 5 Then
                     DjPicbox5.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 5 Then
                     DjPicbox5.Height -= 5
@@ -135,28 +133,28 @@ Partial Public Class CPlayer
                 DjPicbox6.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 6 Then
                     DjPicbox6.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 6 Then
                     DjPicbox6.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 6 Then
                     DjPicbox6.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 6 Then
                     DjPicbox6.Height -= 5
@@ -219,28 +217,28 @@ Partial Public Class CPlayer
                 DjPicbox7.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 7 Then
                     DjPicbox7.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 7 Then
                     DjPicbox7.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 7 Then
                     DjPicbox7.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 7 Then
                     DjPicbox7.Height -= 5
@@ -303,28 +301,28 @@ Partial Public Class CPlayer
                 DjPicbox8.Height -= 5
             End If
             If PicsFrmsEnlWidth1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 8 Then
                     DjPicbox8.Width += 5
                 End If
             End If
             If PicsFrmsRdWidth2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 8 Then
                     DjPicbox8.Width -= 5
                 End If
             End If
             If PicsFrmsEnlHeight1.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 8 Then
                     DjPicbox8.Height += 5
                 End If
             End If
             If PicsFrmsRdHeight2.CheckState = Windows.Forms.CheckState.Checked Then
-                If PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9 Then
+                If Not IsNumeric(PicEnlrgSel.Text) OrElse (PicEnlrgSel.Text < 1 Or PicEnlrgSel.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                 ElseIf PicEnlrgSel.Text = 8 Then
                     DjPicbox8.Height -= 5

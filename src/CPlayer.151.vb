@@ -479,9 +479,9 @@ Partial Public Class CPlayer
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
                     ' PrszSel.Text is converted to a number for this test. Text that is not
-                    ' numeric throws, and the inner Catch skips this block with no message. Valid
-                    ' playlists are 1 to 8, and only playlist 2 is resized here.
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    ' numeric gets the message before any conversion. Valid playlists are 1 to 8,
+                    ' and only playlist 2 is resized here.
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         ' Chr(13) puts the English and Spanish texts on separate lines.
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", vbInformation, "Pelnelia")
 
@@ -505,7 +505,7 @@ Partial Public Class CPlayer
 
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", vbInformation, "Pelnelia")
 
                     Else
@@ -524,7 +524,7 @@ Partial Public Class CPlayer
 
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", vbInformation, "Pelnelia")
 
                     Else
@@ -541,7 +541,7 @@ Partial Public Class CPlayer
 
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", vbInformation, "Pelnelia")
 
                     Else

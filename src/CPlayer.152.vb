@@ -37,9 +37,9 @@ Partial Public Class CPlayer
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
                     ' PrszSel.Text is converted to a number for these comparisons. Anything
-                    ' outside 1 to under 9 shows the prompt. Text that isn't a number throws, and
-                    ' the empty Catch skips this step without a message.
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    ' outside 1 to under 9 shows the prompt, and so does text that isn't a
+                    ' number.
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         ' Leaves only this step. The next checked box repeats the check, so a bad
                         ' entry can show the prompt once per checked box.
@@ -58,7 +58,7 @@ Partial Public Class CPlayer
 L0:
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L1
                     End If
@@ -71,7 +71,7 @@ L0:
 L1:
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L2
                     End If
@@ -84,7 +84,7 @@ L1:
 L2:
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L3
                     End If
@@ -177,7 +177,7 @@ L3:
         Try
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L0
                     End If
@@ -190,7 +190,7 @@ L3:
 L0:
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L1
                     End If
@@ -203,7 +203,7 @@ L0:
 L1:
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L2
                     End If
@@ -216,7 +216,7 @@ L1:
 L2:
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L3
                     End If
@@ -293,7 +293,7 @@ L3:
         Try
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L0
                     End If
@@ -306,7 +306,7 @@ L3:
 L0:
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L1
                     End If
@@ -319,7 +319,7 @@ L0:
 L1:
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L2
                     End If
@@ -332,7 +332,7 @@ L1:
 L2:
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L3
                     End If
@@ -409,7 +409,7 @@ L3:
         Try
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L0
                     End If
@@ -423,7 +423,7 @@ L3:
 L0:
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L1
                     End If
@@ -436,7 +436,7 @@ L0:
 L1:
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L2
                     End If
@@ -449,7 +449,7 @@ L1:
 L2:
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & Chr(13) & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         GoTo L3
                     End If

@@ -23,10 +23,10 @@ Partial Public Class CPlayer
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
                     ' PrszSel.Text is converted to a number for each comparison. Text that is not
-                    ' numeric, empty text included, throws, and the inner Catch swallows it, so
-                    ' that block does nothing and shows no message. Values 1 to 8 pass. A fraction
-                    ' such as 7.5 passes the range check but matches no playlist.
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    ' numeric, empty text included, gets the message before any conversion, and
+                    ' that block does nothing else. Values 1 to 8 pass. A fraction such as 7.5
+                    ' passes the range check but matches no playlist.
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         ' Exit Try leaves only this inner block. The later checkbox blocks still
                         ' run, so one hover can show the message once per checked box.
@@ -44,7 +44,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -58,7 +58,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -72,7 +72,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -171,7 +171,7 @@ Partial Public Class CPlayer
         Try
             If RszPlayersListsWidth1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -187,7 +187,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsWidth2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -202,7 +202,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsHeight1.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else
@@ -216,7 +216,7 @@ Partial Public Class CPlayer
             End If
             If RszPlayersListsHeight2.CheckState = CheckState.Checked Then
                 Try
-                    If PrszSel.Text < 1 Or PrszSel.Text >= 9 Then
+                    If Not IsNumeric(PrszSel.Text) OrElse (PrszSel.Text < 1 Or PrszSel.Text >= 9) Then
                         MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre Listado de Selecciones desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
                         Exit Try
                     Else

@@ -232,9 +232,8 @@ Partial Public Class PictureFrameSizer
             ' the number is a whole value in range. A fractional or out-of-range number leaves the
             ' timer running.
             If MainPlayListsRbtn.Checked = True Then
-                ' Empty or non-numeric text throws on conversion. The Catch below swallows it, and
-                ' the blocks after this one are skipped for this release.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                ' Empty or non-numeric text gets the message before any conversion.
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Playlist from: 1 - 8" + Chr(13) + "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -266,7 +265,7 @@ Partial Public Class PictureFrameSizer
             ' Validated against PicOption2, as in the tick handler. The two range tests must stay
             ' equal, or a number could be resized but never stopped.
             If MainPlayersViewRbtn.Checked = True Then
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
                     MsgBox("Enter Players Viewer from: 1 - 8" + Chr(13) + "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -298,7 +297,7 @@ Partial Public Class PictureFrameSizer
             ' The range must match the main picture block in the tick handler. Otherwise a number
             ' accepted there would never stop the timer here.
             If MainPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -329,7 +328,7 @@ Partial Public Class PictureFrameSizer
             End If
             ' The range must match the external picture block in the tick handler.
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -361,7 +360,7 @@ Partial Public Class PictureFrameSizer
             ' The 1 to 16 range must match the pop-out block in the tick handler. Number 10 stops
             ' the timer here, just like the other numbers.
             If PopOutPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
                     MsgBox("Enter Picture Frame from: 1 - 16" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then

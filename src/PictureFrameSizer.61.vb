@@ -5,16 +5,16 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Loads a user-picked image into the frame whose number is typed in PicOptionColor. The empty
-    ''' Catch swallows every exception, including bad input and unreadable files, so a failure shows
-    ''' no message and stops at the panel where it happened.
+    ''' Catch swallows every exception, such as from an unreadable file, so a failure shows no
+    ''' message and stops at the panel where it happened.
     ''' </summary>
     Private Sub chngInnerFpic1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chngInnerFpic1.Click
         Try
             ' Comparing String to a number converts the text to Double. Empty or non-numeric text
-            ' therefore throws InvalidCastException, and the click ends silently with no prompt.
+            ' gets the prompt before any conversion.
             ' Fractional values such as "2.5" or "16.9" pass this test, because the upper bound is
             ' >= 17 rather than > 16.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) puts the Spanish prompt on its own line below the English one.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Return
@@ -171,7 +171,7 @@ Partial Public Class PictureFrameSizer
                 Return
             End If
 
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" + Chr(13) + "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Return
             End If

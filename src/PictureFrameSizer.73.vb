@@ -161,10 +161,9 @@ Partial Public Class PictureFrameSizer
     Private Sub PicStyle1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PicStyle1.Click
         Try
             ' The text is converted to Double here, so fractions pass the check: 0.5 fails, but
-            ' 16.5 passes and then matches no window. Non-numeric text throws, and the empty Catch
-            ' ends the click with no message. Or evaluates both sides, so both conversions always
-            ' run.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            ' 16.5 passes and then matches no window. Non-numeric text gets the message before
+            ' any conversion. Or evaluates both sides, so both conversions in the parentheses run.
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) splits the message into an English line and a Spanish line.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & _
                        "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
@@ -274,7 +273,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic16.Panel4.BackgroundImageLayout = ImageLayout.Stretch
                 End If
             Else
-                If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+                If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                     MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & _
                            "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                     Exit Sub

@@ -16,7 +16,7 @@ Partial Public Class PictureFrameSizer
             ' The text is compared with numeric literals, so it is converted to a number here.
             ' "Or" evaluates both sides. Values from 1 up to but not including 17 pass, so 16.5
             ' passes this check but matches no window below and changes nothing.
-            If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+            If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                 ' Chr(13) puts the Spanish text on its own line under the English text.
                 MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                 Exit Sub
@@ -130,7 +130,7 @@ Partial Public Class PictureFrameSizer
                     CreatePic16.Panel4.BorderStyle = BorderStyle.Fixed3D
                 End If
             Else
-                If PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17 Then
+                If Not IsNumeric(PicOptionColor.Text) OrElse (PicOptionColor.Text < 1 Or PicOptionColor.Text >= 17) Then
                     MsgBox("Enter The Inner Frame Number from: 1 - 16" & Chr(13) & "Entre el Número del Cuadro Interno desde el: 1 - 16", MsgBoxStyle.Information)
                     Exit Sub
                 End If

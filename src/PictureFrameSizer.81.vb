@@ -9,14 +9,14 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub InsideTxtViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsideTxtViewer.Click
         ' TxtOption2.Text is compared with numbers, so Visual Basic converts the string to a
-        ' number on each comparison. Empty or non-numeric text makes that conversion throw, and
-        ' the Catch below ends the click with no message and nothing shown.
+        ' number on each comparison. Empty or non-numeric text gets the notice before any
+        ' conversion, and nothing is shown.
         Try
             ' Keeps the number in 1 to 60, the only values the checks below look for. Both sides
-            ' run because of Or, and they convert the same text, so either both throw or neither
-            ' does. A fraction in range, such as 7.5, passes this check but equals no whole number
+            ' run because of Or, and they convert the same text, which IsNumeric has checked. A
+            ' fraction in range, such as 7.5, passes this check but equals no whole number
             ' below, so nothing is shown.
-            If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
+            If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
                 ' vbCr splits the notice into an English line and a Spanish line. The bounds
                 ' written here must change together with the check above and the last branch
                 ' below.
@@ -280,13 +280,13 @@ Partial Public Class PictureFrameSizer
     ''' and nothing is copied back the other way.
     ''' </summary>
     Private Sub ChngPoPoutTxt2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChngPoPoutTxt2.TextChanged
-        ' As in the click handler, empty or non-numeric text in TxtOption2 throws on conversion,
-        ' and the Catch below drops that keystroke's copy with no message.
+        ' As in the click handler, empty or non-numeric text in TxtOption2 gets the notice, and
+        ' that keystroke's copy is dropped.
         Try
             ' Uses the same 1 to 60 range as the click handler, so the two checks and their
             ' notices must be kept in step. Because this runs per keystroke, an out-of-range
             ' number brings the notice up again on every character typed.
-            If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
+            If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
                 ' The wording differs from the click notice because this one asks for the text to
                 ' change rather than the text to show.
                 MsgBox("Enter Text To Change from: 1 - 60" & vbCr & "Entre el Texto A Cambiar desde el: 1 - 60", MsgBoxStyle.Information)

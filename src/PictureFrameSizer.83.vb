@@ -10,15 +10,14 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub chngPopTextColor2_Click(sender As Object, e As EventArgs) Handles chngPopTextColor2.Click
         ' The empty Catch ends the handler quietly on any exception. Text that cannot be read as a
-        ' number, such as "abc", therefore shows neither the notice nor the dialog. Without it,
-        ' that conversion error would reach the user as an unhandled exception.
+        ' number, such as "abc", gets the notice before any conversion.
         Try
             ' Comparing the text with a number makes Visual Basic convert it to a number at run
             ' time. Or evaluates both sides, so both conversions run. The test accepts any value
             ' from 1 up to but not including 61. So a fraction such as 60.5 written in the
             ' current culture's format passes here yet matches none of the numbers below, and
             ' nothing happens.
-            If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
+            If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
                 ' Chr(13) puts the Spanish line under the English one. ApplicationModal keeps the
                 ' rest of the program blocked until the notice is closed.
                 MsgBox("Enter the Text Number from: 1 - 60" & Chr(13) & "Entre el Número del Texto desde el: 1 - 60", MsgBoxStyle.Information + MsgBoxStyle.ApplicationModal)

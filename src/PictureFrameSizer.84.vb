@@ -10,9 +10,9 @@ Partial Public Class PictureFrameSizer
     ''' </summary>
     Private Sub chngPopTextBckgColor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextBckgColor2.Click
 
-        ' The empty Catch swallows every exception without any message. That covers text that
-        ' cannot be read as a number, such as "abc" or an empty box, which fails in the range
-        ' check below. Such input changes nothing and shows no notice.
+        ' The empty Catch swallows every exception without any message. Text that cannot be read
+        ' as a number, such as "abc" or an empty box, gets the notice of the range check below
+        ' and changes nothing.
         Try
 
             ' Comparing Text with a number makes VB convert the text to Double for both
@@ -21,7 +21,7 @@ Partial Public Class PictureFrameSizer
             ' 7, while a fraction such as "60.5" passes this check but matches no branch, so
             ' nothing happens. To add elements, raise this bound and add a
             ' matching branch together.
-            If TxtOption2.Text < 1 Or TxtOption2.Text >= 61 Then
+            If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
 
                 ' Chr(13) puts the Spanish line below the English one in the same message box.
                 MsgBox("Enter the Text Number from: 1 - 60" & Chr(13) & _
