@@ -215,8 +215,8 @@ Partial Public Class PictureFrameSizer
 
 
     ''' <summary>
-    ''' Releasing the mouse ends the step-by-step resize. The timer is stopped only when the checked
-    ''' option's number passes its range test and matches a branch.
+    ''' Releasing the mouse ends the step-by-step resize. The timer is stopped when the checked
+    ''' option's number matches a branch, or fails its range test.
     ''' </summary>
     Private Sub FrameBottomChange_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FrameBottomChange.MouseUp
         Try
@@ -229,11 +229,12 @@ Partial Public Class PictureFrameSizer
                 Timer4.Stop()
             End If
             ' Every branch in range does the same Stop. The per-number tests only decide whether
-            ' the number is a whole value in range. A fractional or out-of-range number leaves the
-            ' timer running.
+            ' the number is a whole value in range. An out-of-range number stops the timer before
+            ' its message; a fractional one leaves it running.
             If MainPlayListsRbtn.Checked = True Then
                 ' Empty or non-numeric text gets the message before any conversion.
                 If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer4.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" + Chr(13) + "Entre el número del Listado desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -266,6 +267,7 @@ Partial Public Class PictureFrameSizer
             ' equal, or a number could be resized but never stopped.
             If MainPlayersViewRbtn.Checked = True Then
                 If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
+                    Timer4.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" + Chr(13) + "Entre el número del Visualizador del Reproductor desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption2.Text = 1 Then
@@ -298,6 +300,7 @@ Partial Public Class PictureFrameSizer
             ' accepted there would never stop the timer here.
             If MainPicRbtn.Checked = True Then
                 If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -329,6 +332,7 @@ Partial Public Class PictureFrameSizer
             ' The range must match the external picture block in the tick handler.
             If ExtPicRbtn.Checked = True Then
                 If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
@@ -361,6 +365,7 @@ Partial Public Class PictureFrameSizer
             ' the timer here, just like the other numbers.
             If PopOutPicRbtn.Checked = True Then
                 If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
+                    Timer4.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" + Chr(13) + "Entre el Cuadro de la Fotografía desde el: 1 - 16", MsgBoxStyle.Information)
                 Else
                     If PicOption.Text = 1 Then
