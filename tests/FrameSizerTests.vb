@@ -66,6 +66,55 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
+    Public Sub J52_AnEmptyNumberShowsTheRangeAndStartsNoResize()
+        Ui.Run(Sub()
+                   Dim s = Sizer()
+                   s.PopOutPicRbtn.Checked = True
+                   s.PicOption.Text = ""
+                   Ui.Shown.Clear()
+                   Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
+                   Assert.False(s.Timer1.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 16"))
+                   s.MainPicRbtn.Checked = True
+                   s.PicOption.Text = "abc"
+                   Ui.Shown.Clear()
+                   Ui.Raise(s.FrameBottomChange, "MouseDown", Press)
+                   Assert.False(s.Timer4.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 8"))
+                   s.PopOutPicRbtn.Checked = True
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J52_ANumberOutOfRangeDuringAResizeStopsItAndSaysSoOnce()
+        Ui.Run(Sub()
+                   Dim s = Sizer()
+                   Dim interval = s.Timer2.Interval
+                   s.PopOutPicRbtn.Checked = True
+                   s.PicOption.Text = "3"
+                   Try
+                       s.Timer2.Interval = 60000                  ' only the raised tick runs
+                       Ui.Raise(s.FrameTopChange, "MouseDown", Press)
+                       Assert.True(s.Timer2.Enabled)
+                       s.PicOption.Text = "17"
+                       Ui.Shown.Clear()
+                       Ui.Raise(s.Timer2, "Tick")
+                       Assert.False(s.Timer2.Enabled)
+                       Assert.Single(Ui.Shown)
+                   Finally
+                       s.Timer2.Stop()
+                       s.Timer2.Interval = interval
+                   End Try
+                   s.PicOption.Text = "3"
+                   Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
+                   Assert.True(s.Timer1.Enabled)
+                   s.PicOption.Text = ""
+                   Ui.Raise(s.FrameWidthRChange, "MouseUp", Press)
+                   Assert.False(s.Timer1.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J52_TheTargetButtonDecidesWhichFrameMoves()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
