@@ -310,9 +310,10 @@ Partial Public Class CPlayer
     Sub TAOpTtimeBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox1.TextChanged
         Try
             ' With Option Strict off, the box text is converted to a number for these comparisons.
-            ' Text that doesn't parse throws, and the empty Catch then hides both messages. Valid
-            ' actions are 0 to 15, so 15 passes while 16 or -1 shows the notice.
-            If TAOpTtimeBox1.Text < 0 Or TAOpTtimeBox1.Text >= 16 Then
+            ' Text that isn't a number gets the notice before any conversion, as the action boxes
+            ' of CPlayer.93 do; an emptied box still throws, and the empty Catch hides both
+            ' messages. Valid actions are 0 to 15, so 15 passes while 16 or -1 shows the notice.
+            If (TAOpTtimeBox1.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox1.Text)) OrElse (TAOpTtimeBox1.Text < 0 Or TAOpTtimeBox1.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -332,7 +333,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox9.TextChanged
         Try
-            If TAOpTtimeBox9.Text < 0 Or TAOpTtimeBox9.Text >= 16 Then
+            If (TAOpTtimeBox9.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox9.Text)) OrElse (TAOpTtimeBox9.Text < 0 Or TAOpTtimeBox9.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -350,7 +351,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox2.TextChanged
         Try
-            If TAOpTtimeBox2.Text < 0 Or TAOpTtimeBox2.Text >= 16 Then
+            If (TAOpTtimeBox2.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox2.Text)) OrElse (TAOpTtimeBox2.Text < 0 Or TAOpTtimeBox2.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -368,7 +369,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox3.TextChanged
         Try
-            If TAOpTtimeBox3.Text < 0 Or TAOpTtimeBox3.Text >= 16 Then
+            If (TAOpTtimeBox3.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox3.Text)) OrElse (TAOpTtimeBox3.Text < 0 Or TAOpTtimeBox3.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -386,7 +387,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox4.TextChanged
         Try
-            If TAOpTtimeBox4.Text < 0 Or TAOpTtimeBox4.Text >= 16 Then
+            If (TAOpTtimeBox4.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox4.Text)) OrElse (TAOpTtimeBox4.Text < 0 Or TAOpTtimeBox4.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -403,7 +404,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox5.TextChanged
         Try
-            If TAOpTtimeBox5.Text < 0 Or TAOpTtimeBox5.Text >= 16 Then
+            If (TAOpTtimeBox5.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox5.Text)) OrElse (TAOpTtimeBox5.Text < 0 Or TAOpTtimeBox5.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -420,7 +421,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox6.TextChanged
         Try
-            If TAOpTtimeBox6.Text < 0 Or TAOpTtimeBox6.Text >= 16 Then
+            If (TAOpTtimeBox6.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox6.Text)) OrElse (TAOpTtimeBox6.Text < 0 Or TAOpTtimeBox6.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -437,7 +438,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox7.TextChanged
         Try
-            If TAOpTtimeBox7.Text < 0 Or TAOpTtimeBox7.Text >= 16 Then
+            If (TAOpTtimeBox7.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox7.Text)) OrElse (TAOpTtimeBox7.Text < 0 Or TAOpTtimeBox7.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -455,7 +456,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox8.TextChanged
         Try
-            If TAOpTtimeBox8.Text < 0 Or TAOpTtimeBox8.Text >= 16 Then
+            If (TAOpTtimeBox8.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox8.Text)) OrElse (TAOpTtimeBox8.Text < 0 Or TAOpTtimeBox8.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -473,7 +474,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox10.TextChanged
         Try
-            If TAOpTtimeBox10.Text < 0 Or TAOpTtimeBox10.Text >= 16 Then
+            If (TAOpTtimeBox10.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox10.Text)) OrElse (TAOpTtimeBox10.Text < 0 Or TAOpTtimeBox10.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -490,7 +491,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox11.TextChanged
         Try
-            If TAOpTtimeBox11.Text < 0 Or TAOpTtimeBox11.Text >= 16 Then
+            If (TAOpTtimeBox11.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox11.Text)) OrElse (TAOpTtimeBox11.Text < 0 Or TAOpTtimeBox11.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 
@@ -507,7 +508,7 @@ Partial Public Class CPlayer
     End Sub
     Sub TAOpTtimeBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TAOpTtimeBox12.TextChanged
         Try
-            If TAOpTtimeBox12.Text < 0 Or TAOpTtimeBox12.Text >= 16 Then
+            If (TAOpTtimeBox12.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox12.Text)) OrElse (TAOpTtimeBox12.Text < 0 Or TAOpTtimeBox12.Text >= 16) Then
 
                 MsgBox("Enter an Action from: 0 - 15." & vbCr & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
 

@@ -239,10 +239,11 @@ Partial Public Class CPlayer
     Public Sub OPTTimeBox1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OPTTimeBox1.TextChanged
         Try
             ' With Option Compare Text and loose typing, the text is converted to a number here.
-            ' Empty or non-numeric text throws, and the outer Catch then skips the mode reset
-            ' below. Out-of-range values only warn, so "16" still resets the modes. "15" and "3.5"
-            ' pass silently.
-            If OPTTimeBox1.Text < 0 Or OPTTimeBox1.Text >= 16 Then
+            ' Non-numeric text gets the warning first, as the action boxes of CPlayer.93 do. Empty
+            ' text throws, and the outer Catch then skips the mode reset below. Out-of-range and
+            ' non-numeric values only warn, so "16" still resets the modes. "15" and "3.5" pass
+            ' silently.
+            If (OPTTimeBox1.Text.Trim() <> "" And Not IsNumeric(OPTTimeBox1.Text)) OrElse (OPTTimeBox1.Text < 0 Or OPTTimeBox1.Text >= 16) Then
                 MsgBox("Enter an Action from: 0 - 15." & Chr(13) & "Entre una Acción entre el: 0 - 15.", MsgBoxStyle.Information, "Pelnelia")
             End If
             Try

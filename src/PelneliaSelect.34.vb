@@ -11,10 +11,9 @@ Partial Public Class PelneliaSelect
     Private Sub chngPopTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextColor.Click
         Try
             ' This compares a string with a number, so the text is converted to Double first.
-            ' Empty or non-numeric text throws here, and the empty Catch swallows it, so nothing
-            ' changes and no message appears. Text such as "01" passes this check and selects
-            ' window 1 below.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            ' Empty or non-numeric text gets the message too, before any conversion. Text such as
+            ' "01" passes this check and selects window 1 below.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If
@@ -140,9 +139,9 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub chngPopTextBckgColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chngPopTextBckgColor.Click
         Try
-            ' Same numeric check as the text colour handler. Empty or non-numeric input is
-            ' silently ignored through the Catch, and "01" selects window 1.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            ' Same numeric check as the text colour handler. Empty or non-numeric input gets the
+            ' message too, and "01" selects window 1.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 MsgBox("Enter the Text Number from: 1 - 15" & Chr(13) & "Entre el Número del Texto desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If
@@ -283,10 +282,9 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub ChngPoPoutTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChngPoPoutTxt.TextChanged
         Try
-            ' If TxtOption is out of range, this message box appears again on each keystroke. If
-            ' TxtOption is empty or non-numeric, the conversion throws and the edit is dropped
-            ' without a message.
-            If TxtOption.Text < 1 Or TxtOption.Text >= 16 Then
+            ' If TxtOption is out of range, empty or non-numeric, this message box appears again
+            ' on each keystroke and the edit is dropped.
+            If Not IsNumeric(TxtOption.Text) OrElse (TxtOption.Text < 1 Or TxtOption.Text >= 16) Then
                 MsgBox("Enter Text to change from: 1 - 15" & Chr(13) & "Entre el Texto a cambiar desde el: 1 - 15", MsgBoxStyle.Information)
                 Exit Sub
             End If

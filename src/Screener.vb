@@ -1129,28 +1129,28 @@ Partial Public Class Screener
       Dim ExtPic As PictureBox = sender
       Dim PicNo As Integer = ExtPic.Name.Substring(3)
       If CPlayer.RszPicsMnFrmWth1.CheckState = CheckState.Checked Then
-        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+        If Not IsNumeric(CPlayer.PicMonEnlrgSel.Text) OrElse (CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9) Then
           MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
           ExtPic.Width += 5
         End If
       End If
       If CPlayer.RszPicsMnFrmRdWth2.CheckState = CheckState.Checked Then
-        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+        If Not IsNumeric(CPlayer.PicMonEnlrgSel.Text) OrElse (CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9) Then
           MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
           ExtPic.Width -= 5
         End If
       End If
       If CPlayer.RszPicsMnFrmEnlHht1.CheckState = CheckState.Checked Then
-        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+        If Not IsNumeric(CPlayer.PicMonEnlrgSel.Text) OrElse (CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9) Then
           MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
           ExtPic.Height += 5
         End If
       End If
       If CPlayer.RszPMnFrmRedHght2.CheckState = CheckState.Checked Then
-        If CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9 Then
+        If Not IsNumeric(CPlayer.PicMonEnlrgSel.Text) OrElse (CPlayer.PicMonEnlrgSel.Text < 1 Or CPlayer.PicMonEnlrgSel.Text >= 9) Then
           MsgBox("Enter Picture Frame from: 1 - 8" + Chr(13) + "Entre el Marco de la Fotografía desde el: 1 - 8", MsgBoxStyle.Information, "Pelnelia")
         ElseIf CPlayer.PicMonEnlrgSel.Text = PicNo Then
           ExtPic.Height -= 5
