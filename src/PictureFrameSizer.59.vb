@@ -5,7 +5,8 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Stops Timer3 when the mouse is released on FrameWidthLChange, after checking the number
-    ''' entered for the chosen element type. Each radio button is tested on its own, so every
+    ''' entered for the chosen element type. A number out of range, or text that is not a number,
+    ''' shows the message and stops Timer3 too. Each radio button is tested on its own, so every
     ''' checked one is handled in turn.
     ''' </summary>
     Private Sub FrameWidthLChange_MouseUp(sender As Object, e As MouseEventArgs) Handles FrameWidthLChange.MouseUp
@@ -20,9 +21,9 @@ Partial Public Class PictureFrameSizer
             End If
             If MainPlayListsRbtn.Checked = True Then
                 ' Comparing Text with a number converts the text to Double. Empty or non-numeric
-                ' text throws, and the outer Catch ends the handler silently, leaving the timer
-                ' running.
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                ' text gets the message before any conversion.
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer3.Stop()
                     MsgBox("Enter Playlist from: 1 - 8" & vbCr & "Entre el número del Listado desde el: 1 - 8", vbInformation)
                 Else
                     ' Every whole number from 1 to 8 stops the same Timer3. A fraction such as 2.5
@@ -48,7 +49,8 @@ Partial Public Class PictureFrameSizer
             If MainPlayersViewRbtn.Checked = True Then
                 ' The players viewer reads its number from PicOption2, not PicOption. Typing in
                 ' PicOption has no effect on this branch.
-                If PicOption2.Text < 1 Or PicOption2.Text >= 9 Then
+                If Not IsNumeric(PicOption2.Text) OrElse (PicOption2.Text < 1 Or PicOption2.Text >= 9) Then
+                    Timer3.Stop()
                     MsgBox("Enter Players Viewer from: 1 - 8" & vbCr & "Entre el número del Visualizador del Reproductor desde el: 1 - 8", vbInformation)
                 Else
                     If PicOption2.Text = 1 Then : Timer3.Stop()
@@ -70,7 +72,8 @@ Partial Public Class PictureFrameSizer
                 End If
             End If
             If MainPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
                     If PicOption.Text = 1 Then : Timer3.Stop()
@@ -93,7 +96,8 @@ Partial Public Class PictureFrameSizer
             End If
 
             If ExtPicRbtn.Checked = True Then
-                If PicOption.Text < 1 Or PicOption.Text >= 9 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 9) Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 8" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 8", vbInformation)
                 Else
                     If PicOption.Text = 1 Then : Timer3.Stop()
@@ -117,7 +121,8 @@ Partial Public Class PictureFrameSizer
 
             If PopOutPicRbtn.Checked = True Then
                 ' Pop-out pictures accept 1 to 16, while the other frame types accept 1 to 8.
-                If PicOption.Text < 1 Or PicOption.Text >= 17 Then
+                If Not IsNumeric(PicOption.Text) OrElse (PicOption.Text < 1 Or PicOption.Text >= 17) Then
+                    Timer3.Stop()
                     MsgBox("Enter Picture Frame from: 1 - 16" & vbCr & "Entre el Cuadro de la Fotografía desde el: 1 - 16", vbInformation)
                 Else
                     If PicOption.Text = 1 Then : Timer3.Stop()
