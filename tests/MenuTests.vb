@@ -62,8 +62,12 @@ Public Class MenuTests
     Public Sub J1_AccessCMdiaShowsLoadScreenAndCPlayerAndLocksTheLayoutButtons()
         Ui.Run(Sub()
                    Menu.Show()
-                   Ui.Raise(Menu.AccessCMdia, "Click")
+                   ' The load screen's own 500 ms timer closes it at any message pumped while the
+                   ' click runs, once an earlier test has marked the setting "Loaded"; the test
+                   ' raises that tick itself below.
                    Dim load = Global.PELNELIA.My.MyProject.Forms.LoadScreen
+                   load.Timer1.Enabled = False
+                   Ui.Raise(Menu.AccessCMdia, "Click")
                    Assert.True(load.Visible)
                    Assert.True(CPlayer.Visible)
                    Assert.Equal(1.0, Menu.Opacity)
