@@ -853,11 +853,7 @@ Public Class ANIMALS
             End If
 
 
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-
-            End Try
+            Timer4.Stop()
 
         Catch ex As Exception
 

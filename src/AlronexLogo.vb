@@ -597,10 +597,7 @@ Public Class AlronexLogo
                 ' ended.
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch
 
         End Try

@@ -839,10 +839,7 @@ Public Class CreatePic1
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch
         End Try

@@ -646,10 +646,7 @@ Public Class CreatePic11
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

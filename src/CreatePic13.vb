@@ -859,11 +859,7 @@ Public Class CreatePic13
                 sync2()
             End If
 
-            Try
-                Timer4.Stop()
-            Catch
-
-            End Try
+            Timer4.Stop()
 
         Catch ex As Exception
 

@@ -686,10 +686,7 @@ Partial Public Class CreatePic14
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 Call sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch
         End Try
     End Sub

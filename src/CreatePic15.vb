@@ -813,10 +813,7 @@ Public Class CreatePic15
             End If
 
 
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch
         End Try

@@ -735,10 +735,7 @@ Public Class CreatePic16
                 sync2()
             Else
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch
 
         End Try

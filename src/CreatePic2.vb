@@ -394,10 +394,7 @@ Public Class CreatePic2
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch ex As Exception
         End Try

@@ -1244,10 +1244,7 @@ Public Class CreatePic21
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch
         End Try
     End Sub

@@ -763,11 +763,7 @@ Public Class CreatePic22
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

@@ -635,10 +635,7 @@ Public Class CreatePic23
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-            End Try
+            Timer4.Stop()
         Catch ex2 As Exception
         End Try
     End Sub

@@ -675,10 +675,7 @@ Public Class CreatePic24
                 Call sync2()
 
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

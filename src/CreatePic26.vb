@@ -689,10 +689,7 @@ Public Class CreatePic26
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 Sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch
         End Try

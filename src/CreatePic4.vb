@@ -811,12 +811,7 @@ Public Class CreatePic4
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 Sync2()
             End If
-            Try
-
-
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch
         End Try

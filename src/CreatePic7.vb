@@ -688,9 +688,7 @@ Public Class CreatePic7
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch : End Try
+            Timer4.Stop()
         Catch : End Try
     End Sub
     ''' <summary>

@@ -908,10 +908,7 @@ Public Class CreatePic8
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
 
         Catch
         End Try

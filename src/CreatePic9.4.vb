@@ -266,9 +266,7 @@ Partial Public Class CreatePic9
             End If
 
 
-            Try
-                Timer4.Stop()
-            Catch : End Try
+            Timer4.Stop()
         Catch
         End Try
     End Sub

@@ -691,10 +691,7 @@ Public Class EDUCATION
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
 
         End Try

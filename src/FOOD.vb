@@ -709,10 +709,7 @@ Public Class FOOD
                 ' Stores the final positions so the next press starts from the current geometry.
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

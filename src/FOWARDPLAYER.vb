@@ -619,10 +619,7 @@ Public Class FOWARDPLAYER
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 Call sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-            End Try
+            Timer4.Stop()
         Catch
         End Try
     End Sub

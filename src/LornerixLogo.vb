@@ -618,10 +618,7 @@ Public Class LornerixLogo
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

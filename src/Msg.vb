@@ -391,11 +391,7 @@ Public Class Msg
                 sync2()
             Else
             End If
-            Try
-                Timer4.Stop()
-
-            Catch ex As Exception
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

@@ -723,11 +723,7 @@ Public Class NEWS
                 sync2()
             End If
 
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
         End Try
     End Sub

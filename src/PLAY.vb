@@ -712,12 +712,7 @@ Public Class PLAY
 
             'Incremental width and Height
 
-            Try
-                Timer4.Stop()
-
-            Catch
-
-            End Try
+            Timer4.Stop()
 
         Catch
 

@@ -508,11 +508,7 @@ Public Class PLAYLISTCOLOR
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-
-            End Try
+            Timer4.Stop()
 
 
         Catch ex As Exception

@@ -680,12 +680,7 @@ Public Class REVERSEPLAYER
                 Me.sync2()
             End If
 
-            Try
-
-                Timer4.Stop()
-            Catch
-
-            End Try
+            Timer4.Stop()
         Catch
         End Try
 

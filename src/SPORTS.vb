@@ -667,11 +667,7 @@ Public Class SPORTS
                 ' Records the final edge and cursor so the next drag starts from current values.
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch ex As Exception
-
-            End Try
+            Timer4.Stop()
 
         Catch ex As Exception
 

@@ -570,11 +570,7 @@ Public Class STOPLAYER
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-
-            End Try
+            Timer4.Stop()
         Catch ex As Exception
             ' Do nothing
         End Try

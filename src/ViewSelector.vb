@@ -800,11 +800,7 @@ Public Class ViewSelector
             If PictureFrameSizer.PopOutPicRbtn.Checked = True Then
                 sync2()
             End If
-            Try
-                Timer4.Stop()
-            Catch
-
-            End Try
+            Timer4.Stop()
         Catch
         End Try
     End Sub
