@@ -479,8 +479,8 @@ Partial Public Class CPlayer
             End If
             If PictureFrameSizer.MainPlayersViewRbtn.Checked = True Then
                 ' PicOption2.Text is converted to a number for these comparisons. Empty or
-                ' non-numeric text gets the message, then throws in the next test, and the Catch
-                ' ends the handler with nothing set. Only 1 to 8 pass, and a value such as 2.5
+                ' non-numeric text gets the message and ends the handler with nothing set. Only 1
+                ' to 8 pass, and a value such as 2.5
                 ' passes this check but matches no screen below.
                 If Not IsNumeric(PictureFrameSizer.PicOption2.Text) OrElse (PictureFrameSizer.PicOption2.Text < 1 Or PictureFrameSizer.PicOption2.Text >= 9) Then MsgBox("Enter the Players Video Screen from: 1 - 8." & Chr(13) & "Entre el Número del Visualizador del Reproductor desde el: 1 - 8.", MsgBoxStyle.Information, "Pelnelia") : Exit Sub
                 If PictureFrameSizer.PicOption2.Text = 1 And PictureFrameSizer.MainPlayersViewRbtn.Checked = True Then

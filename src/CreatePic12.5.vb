@@ -312,10 +312,10 @@ Partial Public Class CreatePic12
                 FileToAdd = TheListOfFiles(0)
 
 
+                Dim oldImage As Image = FrontRightPic.Image
                 ' The next line reads FrontRightPic.Image, so it depends on this call having
                 ' loaded the file. A file that is not a readable image throws, the Catch swallows
                 ' it, and the scaled copy is skipped.
-                Dim oldImage As Image = FrontRightPic.Image
                 FrontRightPic.Load(FileToAdd)
                 ' The image is stretched to exactly 320 × 240 pixels, whatever its aspect ratio;
                 ' for example, a 1000 × 1000 picture is squashed.

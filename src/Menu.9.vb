@@ -110,11 +110,11 @@ Partial Public Class Menu
                 End If
 
 
-                ' Each list and source has its own counter. The Desktop and fixed-folder counters
-                ' are set one past the files already in the list before their scan: list 1 uses
-                ' js1/js15/js17, list 2 js2/js5/js18, list 3 js3/js9/js19, list 4 js13/js14/js20,
-                ' list 5 js4/js16/js21, list 6 js6/js7/js23, list 7 js8/js10/js24, list 8
-                ' js11/js12/js22. The order is Music, Desktop, then the fixed folder.
+                ' Each list and source has its own counter: list 1 uses js1/js15/js17, list 2
+                ' js2/js5/js18, list 3 js3/js9/js19, list 4 js13/js14/js20, list 5 js4/js16/js21,
+                ' list 6 js6/js7/js23, list 7 js8/js10/js24, list 8 js11/js12/js22. The order is
+                ' Music, Desktop, then the fixed folder. The Desktop and fixed-folder counters are
+                ' set one past the files already in the list before their scan.
                 Dim js1 As Integer = 1
                 Dim js2 As Integer = 1
                 Dim js3 As Integer = 1

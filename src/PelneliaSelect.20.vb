@@ -76,10 +76,9 @@ Partial Public Class PelneliaSelect
                 CreatePic17.cmplayer1.Update()
                 CreatePic17.cmplayer1.Refresh()
                 CreatePic17.cmplayer1.Focus()
-            Else
+            ElseIf PlayerControl.ListBox3.Items.Count > 0 Then
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox3.Items.Count
-                If gg = 0 Then Exit Sub
                 Dim aa = rnd.Next(1, gg + 1)
                 PlayerControl.ListBox3.SelectedIndex = aa - 1
                 CreatePic17.cmplayer1.URL = PlayerControl.ListBox3.SelectedItem
@@ -150,10 +149,9 @@ Partial Public Class PelneliaSelect
                 PLAYLISTCOLOR.cmplayer1.Update()
                 PLAYLISTCOLOR.cmplayer1.Refresh()
                 PLAYLISTCOLOR.cmplayer1.Focus()
-            Else
+            ElseIf PlayerControl.ListBox4.Items.Count > 0 Then
                 Dim rnd = New Random(Guid.NewGuid().GetHashCode())
                 Dim gg = PlayerControl.ListBox4.Items.Count
-                If gg = 0 Then Exit Sub
                 Dim aa = rnd.Next(1, gg + 1)
                 PlayerControl.ListBox4.SelectedIndex = aa - 1
                 PLAYLISTCOLOR.cmplayer1.URL = PlayerControl.ListBox4.SelectedItem

@@ -153,13 +153,13 @@ Partial Public Class PictureFrameSizer
     End Sub
 
     ''' <summary>
-    ''' Stops Timer365 whenever it is running, even if both boxes were cleared after scanning
-    ''' began.
+    ''' Stops under the same condition as ScanPics_Click. If both boxes were cleared after scanning
+    ''' began, this click leaves Timer365 running.
     ''' </summary>
     Private Sub StopScanPics_Click(sender As Object, e As EventArgs)
         Try
 
-            If CPlayer.Timer365.Enabled Then
+            If CPlayer.MainPicTimmingSel.CheckState = CheckState.Checked Or CPlayer.MainPicRandomChk.CheckState = CheckState.Checked Then
                 CPlayer.Timer365.Stop()
             End If
 

@@ -7,8 +7,8 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Handles the 3D border button. The frame number is checked first, so even when only the main
-    ''' player window is wanted, the text box must hold a number from 1 to 16. Any exception, for
-    ''' example from text that cannot convert to a number, is caught and ignored, so the click then
+    ''' player window is wanted, the text box must hold a number from 1 to 16. Text that is not a
+    ''' number gets the range message; any other exception is caught and ignored, so the click then
     ''' changes nothing.
     ''' </summary>
     Private Sub BorderStyle1_Click(sender As Object, e As EventArgs) Handles BorderStyle1.Click

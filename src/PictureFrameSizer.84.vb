@@ -19,8 +19,7 @@ Partial Public Class PictureFrameSizer
             ' comparisons, and Or evaluates both. For example, "0" and "61" show the notice, while
             ' "60" passes. The branches below compare numbers too, so "07", "7.0" or " 7" select
             ' 7, while a fraction such as "60.5" passes this check but matches no branch, so
-            ' nothing happens. To add elements, raise this bound and add a
-            ' matching branch together.
+            ' nothing happens. To add elements, raise this bound and add a matching branch together.
             If Not IsNumeric(TxtOption2.Text) OrElse (TxtOption2.Text < 1 Or TxtOption2.Text >= 61) Then
 
                 ' Chr(13) puts the Spanish line below the English one in the same message box.

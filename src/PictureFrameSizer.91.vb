@@ -3,8 +3,8 @@ Partial Public Class PictureFrameSizer
 
     ''' <summary>
     ''' Hides the four border panels of open inner frames, either every frame or the one numbered in
-    ''' PicOptionColor. It only hides panels and never shows them again. Text that is not a number
-    ''' gets the range notice. The empty Catch swallows every error, so a failure part way leaves
+    ''' PicOptionColor. It only hides panels and never shows them again. In single-frame mode, text
+    ''' that is not a number gets the range notice. The empty Catch swallows every error, so a failure part way leaves
     ''' the earlier panels hidden and gives no notice.
     ''' </summary>
     Private Sub CPanelsOFF_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CPanelsOFF.Click

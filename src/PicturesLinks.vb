@@ -192,7 +192,7 @@ Public Class PicturesLinks
     End Sub
     Private Sub PicturesLinks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
-            ' Each shortcut is tested separately, so one key event can match more than one block.
+            ' Each shortcut is tested separately.
             If My.Computer.Keyboard.CtrlKeyDown = True Then
                 If e.KeyCode = Keys.T Then
                     Try

@@ -565,8 +565,8 @@ Public Class STOPLAYER
     End Sub
     Private Sub Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseUp
         Try
-            ' Takes a last reading on release so the stored positions match where the drag ended.
             Timer3.Stop()
+            ' Takes a last reading on release so the stored positions match where the drag ended.
             If PictureFrameSizer.PopOutPicRbtn.Checked Then
                 sync2()
             End If
