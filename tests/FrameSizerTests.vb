@@ -13,6 +13,25 @@ Public Class FrameSizerTests
         Ui.Raise(f.Menu.DoorUnlock, "Click")
     End Sub
 
+    ' Answers the modal windows of an InputBox cue: a text box gets the text and OK, any other
+    ' modal window Yes.
+    Private Shared Function TypeIntoInputBox(ByVal text As String) As System.Windows.Forms.Timer
+        Dim typing As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler typing.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If Not box.Modal Then Continue For
+                                        Dim input = box.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                        If input Is Nothing Then
+                                            box.DialogResult = DialogResult.Yes
+                                        Else
+                                            input.Text = text
+                                            box.DialogResult = DialogResult.OK
+                                        End If
+                                    Next
+                                End Sub
+        Return typing
+    End Function
+
     ' Opens the frame control window as CPlayer does (a new one when fresh) with no resize running.
     Private Shared Function Sizer(Optional ByVal fresh As Boolean = False) As PictureFrameSizer
         Start()
@@ -52,6 +71,11 @@ Public Class FrameSizerTests
                    Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
                    Assert.False(s.Timer1.Enabled)
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 16"))
+                   s.PicOption.Text = ""
+                   Ui.Shown.Clear()
+                   Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
+                   Assert.False(s.Timer1.Enabled)
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 16"))
                    s.PicOption.Text = "16"
                    Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
                    Assert.True(s.Timer1.Enabled)
@@ -62,20 +86,6 @@ Public Class FrameSizerTests
                    Ui.Raise(s.FrameBottomChange, "MouseDown", Press)
                    Assert.False(s.Timer4.Enabled)
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 8"))
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub J52_AnEmptyNumberShowsTheRangeAndStartsNoResize()
-        Ui.Run(Sub()
-                   Dim s = Sizer()
-                   s.PopOutPicRbtn.Checked = True
-                   s.PicOption.Text = ""
-                   Ui.Shown.Clear()
-                   Ui.Raise(s.FrameWidthRChange, "MouseDown", Press)
-                   Assert.False(s.Timer1.Enabled)
-                   Assert.Contains(Ui.Shown, Function(t) t.Contains("1 - 16"))
-                   s.MainPicRbtn.Checked = True
                    s.PicOption.Text = "abc"
                    Ui.Shown.Clear()
                    Ui.Raise(s.FrameBottomChange, "MouseDown", Press)
@@ -222,19 +232,7 @@ Public Class FrameSizerTests
                    f.CPlayer.SelQty3.Text = "3"
                    s.MusicCue.Checked = True
                    ' Yes to the cue, then its text box gets a name no item holds and OK.
-                   Dim typist As New System.Windows.Forms.Timer With {.Interval = 50}
-                   AddHandler typist.Tick, Sub()
-                                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                   If Not box.Modal Then Continue For
-                                                   Dim text = box.Controls.OfType(Of TextBox)().FirstOrDefault()
-                                                   If text Is Nothing Then
-                                                       box.DialogResult = DialogResult.Yes
-                                                   Else
-                                                       text.Text = "no such song"
-                                                       box.DialogResult = DialogResult.OK
-                                                   End If
-                                               Next
-                                           End Sub
+                   Dim typist = TypeIntoInputBox("no such song")
                    Ui.Answer = DialogResult.None              ' the typist answers, not the harness
                    Try
                        typist.Start()
@@ -263,17 +261,7 @@ Public Class FrameSizerTests
                    list.Items.AddRange({"a.mp3", "song.mp3", "b.mp3", "song.mp3", "c.mp3"})
                    cp.randomItems.Checked = False : cp.randomplayers.Checked = False : cp.FadeOutInScnds.Checked = False
                    cp.ViewReprod1.Checked = True
-                   Dim typist As New System.Windows.Forms.Timer With {.Interval = 50}
-                   AddHandler typist.Tick, Sub()
-                                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                   If Not box.Modal Then Continue For
-                                                   Dim text = box.Controls.OfType(Of TextBox)().FirstOrDefault()
-                                                   If text IsNot Nothing Then
-                                                       text.Text = "song"
-                                                       box.DialogResult = DialogResult.OK
-                                                   End If
-                                               Next
-                                           End Sub
+                   Dim typist = TypeIntoInputBox("song")
                    Ui.Answer = DialogResult.None
                    Dim cued As Integer
                    Try

@@ -342,7 +342,6 @@ Public Class PlayersTests
                    cp.ChordsDJList2.Items.Clear()
                    cp.ChordsDJList2.Items.AddRange({t(0), t(1), t(0)})
                    cp.InstSongBox.Text = "j14d-1"
-                   Ui.Shown.Clear()
                    Ui.Raise(cp.searchButton2, "Click")
                    Assert.Equal(2, cp.ChordsDJList2.SelectedIndex)
                    Assert.Equal("3", cp.srchnum.Text)

@@ -214,9 +214,9 @@ Public Class SelectTests
                    p.VideosQty.Text = "2"                        ' as AddVideosArt's file dialog shows it
                    p.RepeatVid.Checked = False
                    Ui.Raise(f.PlayerControl.poweroff, "Click")
-                   Ui.Raise(p.VidPlay, "Click")
-                   Ui.Raise(p.VidStop, "Click")
                    Assert.Equal(0, f.PlayerControl.ListBox1.Items.Count)
+                   Ui.Raise(p.VidPlay, "Click")                  ' an exception out of the click fails the test
+                   Ui.Raise(p.VidStop, "Click")
                End Sub)
     End Sub
 

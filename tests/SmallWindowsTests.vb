@@ -44,7 +44,8 @@ Public Class SmallWindowsTests
                End Sub)
     End Sub
 
-    ' Pop-out frames are picked by number, 1 to 16; a number out of range, or none, is refused with a message.
+    ' Pop-out frames are picked by number, 1 to 16; a number out of range, or none,
+    ' is refused with a message.
     <Fact>
     Public Sub PopOutFrameOpacityTakesOnlyFrames1To16()
         Ui.Run(Sub()
