@@ -1,4 +1,0 @@
-Partial Class CollagesSavedTexts
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class Screener
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,6 +1,0 @@
-Option Compare Text
-
-Partial Class Screener
-    Inherits System.Windows.Forms.Form
-
-End Class
