@@ -311,7 +311,7 @@ Partial Public Class CPlayer
         Try
             ' With Option Strict off, the box text is converted to a number for these comparisons.
             ' Text that isn't a number gets the notice before any conversion, as the action boxes
-            ' of CPlayer.93 do; an emptied box still throws, and the empty Catch hides both
+            ' such as OPTPicBox1 do; an emptied box still throws, and the empty Catch hides both
             ' messages. Valid actions are 0 to 15, so 15 passes while 16 or -1 shows the notice.
             If (TAOpTtimeBox1.Text.Trim() <> "" And Not IsNumeric(TAOpTtimeBox1.Text)) OrElse (TAOpTtimeBox1.Text < 0 Or TAOpTtimeBox1.Text >= 16) Then
 

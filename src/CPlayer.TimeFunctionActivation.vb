@@ -239,7 +239,7 @@ Partial Public Class CPlayer
     Public Sub OPTTimeBox1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OPTTimeBox1.TextChanged
         Try
             ' With Option Compare Text and loose typing, the text is converted to a number here.
-            ' Non-numeric text gets the warning first, as the action boxes of CPlayer.93 do. Empty
+            ' Non-numeric text gets the warning first, as the action boxes such as OPTPicBox1 do. Empty
             ' text throws, and the outer Catch then skips the mode reset below. Out-of-range and
             ' non-numeric values only warn, so "16" still resets the modes. "15" and "3.5" pass
             ' silently.
