@@ -825,7 +825,7 @@ Partial Public Class CPlayer
             Dim found As Boolean = False
             Dim find As String = InputBox("Enter Selection to Cue for Play." & vbCr & vbCr & "Entrar Selección a Programar para Escuchar.", "Pelnelia")
             If find = "" Then Exit Sub
-            search.Text = find.ToString
+            search.Text = find
             For L = 0 To ChordsDJList1.Items.Count - 1
                 item = ChordsDJList1.Items.Item(L)
                 If InStr(item.ToLower, search.Text.ToLower, CompareMethod.Text) Then

@@ -293,7 +293,7 @@ Public Class CreatePic1
                         ' the index 0 to Count - 1. With one item, Next(1, 2) returns 1 and index
                         ' 0 is selected. An empty list throws, and the outer handler skips the
                         ' rest of the key handling.
-                        CPlayer.randomnum.Text = randPl.Next(1, CStr(CPlayer.ChordsDJList1.Items.Count + 1))
+                        CPlayer.randomnum.Text = randPl.Next(1, CPlayer.ChordsDJList1.Items.Count + 1)
                         CPlayer.ChordsDJList1.SelectedIndex = CInt(CPlayer.randomnum.Text) - 1
                         REVERSEPLAYER.CreatePictureBox1.Enabled = True
                         FOWARDPLAYER.CreatePictureBox1.Enabled = True
@@ -622,7 +622,7 @@ Public Class CreatePic1
                                 Dim found As Boolean = False
                                 cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                                 If cueword = "" Then Exit Sub
-                                CPlayer.search.Text = cueword.ToString()
+                                CPlayer.search.Text = cueword
                                 indexnumber = CPlayer.ChordsDJList1.Items.Count - 1
 
                                 ' Each match overwrites the selection, so after the loop the last
@@ -678,7 +678,7 @@ Public Class CreatePic1
                             Dim found As Boolean = False
                             cueword = InputBox("Enter Selection to Cue for Play." & Chr(13) & Chr(13) & "Entrar Selección a Programar para Escuchar.", "Collage Music Cue")
                             If cueword = "" Then Exit Sub
-                            CPlayer.search.Text = cueword.ToString()
+                            CPlayer.search.Text = cueword
                             indexnumber = CPlayer.ChordsDJList1.Items.Count - 1
 
                             For countstart = 0 To indexnumber

@@ -188,8 +188,8 @@ Public Class CreatePic3
         Try
             ' A media error picks another entry of the second selection list and loads it.
             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
-            Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
+            Dim DataBB As Integer = PlayerControl.ListBox2.Items.Count
+            Dim value As Integer = generator.Next(1, DataBB + 1)
             PlayerControl.ListBox2.SelectedIndex = value - 1
             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
             cmplayer1.Visible = True
@@ -211,16 +211,16 @@ Public Class CreatePic3
                         cmplayer1.Refresh()
                         Try
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
-                            Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
+                            Dim DataBB As Integer = PlayerControl.ListBox2.Items.Count
+                            Dim value As Integer = generator.Next(1, DataBB + 1)
                             PlayerControl.ListBox2.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
                             cmplayer1.Visible = True
                         Catch
                             cmplayer1.Refresh()
                             Dim generator As New System.Random(Guid.NewGuid().GetHashCode())
-                            Dim DataBB As Integer = CInt(PlayerControl.ListBox2.Items.Count)
-                            Dim value As Integer = CInt(generator.Next(1, (DataBB + 1)))
+                            Dim DataBB As Integer = PlayerControl.ListBox2.Items.Count
+                            Dim value As Integer = generator.Next(1, DataBB + 1)
                             PlayerControl.ListBox2.SelectedIndex = value - 1
                             cmplayer1.URL = PlayerControl.ListBox2.SelectedItem
                             cmplayer1.Visible = True

@@ -29,7 +29,7 @@ Public Class PlayerOcho
             MainTrackBar.Value = MainTrackBar.Value + 1
             CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
             CPlayer.TrackBar8.Value = MainTrackBar.Value
-            LabelOpacity.Text = CInt(MainTrackBar.Value) & "%"
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub
@@ -41,7 +41,7 @@ Public Class PlayerOcho
             MainTrackBar.Value = MainTrackBar.Value - 1
             CPlayer.cmplayer8.settings.volume = MainTrackBar.Value
             CPlayer.TrackBar8.Value = MainTrackBar.Value
-            LabelOpacity.Text = CInt(MainTrackBar.Value) & "%"
+            LabelOpacity.Text = MainTrackBar.Value & "%"
         Catch
         End Try
     End Sub

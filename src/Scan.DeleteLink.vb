@@ -90,7 +90,7 @@ Partial Public Class Scan
                     ' value counts as True. Typing "abc" matches "xABCx" at position 2.
                     ' CompareMethod.Text already ignores case, so lowering the item does not
                     ' change the result.
-                    If InStr(strxcount.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(TransferGroupBox.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strxcount.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(TransferGroupBox.SelectedItem) <> anadirUnEnlace.Text Then
                         ' IndexOf returns the first entry equal to this one, so with duplicates
                         ' the first copy is selected rather than row rowr6. Each later match
                         ' overwrites SelectedIndex unless an entry equal to the typed text is
@@ -111,7 +111,7 @@ Partial Public Class Scan
                     strWrite = PlayerControl.SenderListBox.Items.Item(rowr0)
 
 
-                    If InStr(strWrite.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderListBox.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strWrite.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderListBox.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderListBox.SelectedIndex = PlayerControl.SenderListBox.Items.IndexOf(strWrite)
                     End If
 
@@ -126,7 +126,7 @@ Partial Public Class Scan
                     strLoadr = PlayerControl.SenderGroupBoxA.Items.Item(rowr)
 
 
-                    If InStr(strLoadr.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxA.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strLoadr.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxA.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxA.SelectedIndex = PlayerControl.SenderGroupBoxA.Items.IndexOf(strLoadr)
                     End If
 
@@ -139,7 +139,7 @@ Partial Public Class Scan
                 For rowr1 = 0 To databasecount
 
                     strDatabase = PlayerControl.SenderGroupBoxb.Items.Item(rowr1)
-                    If InStr(strDatabase.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxb.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strDatabase.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxb.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxb.SelectedIndex = PlayerControl.SenderGroupBoxb.Items.IndexOf(strDatabase)
                     End If
 
@@ -150,7 +150,7 @@ Partial Public Class Scan
                 For rowr3 = 0 To visitedcount
 
                     strVisited = PlayerControl.SenderGroupBoxc.Items.Item(rowr3)
-                    If InStr(strVisited.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxc.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strVisited.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxc.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxc.SelectedIndex = PlayerControl.SenderGroupBoxc.Items.IndexOf(strVisited)
                     End If
 
@@ -162,7 +162,7 @@ Partial Public Class Scan
                 For rowr4 = 0 To accesscount
 
                     strAccess = PlayerControl.SenderGroupBoxd.Items.Item(rowr4)
-                    If InStr(strAccess.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxd.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strAccess.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxd.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxd.SelectedIndex = PlayerControl.SenderGroupBoxd.Items.IndexOf(strAccess)
                     End If
 
@@ -174,7 +174,7 @@ Partial Public Class Scan
                 For rowr7 = 0 To sendAcount
 
                     strsendA = PlayerControl.SenderGroupBoxE.Items.Item(rowr7)
-                    If InStr(strsendA.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxE.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendA.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxE.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxE.SelectedIndex = PlayerControl.SenderGroupBoxE.Items.IndexOf(strsendA)
                     End If
 
@@ -186,7 +186,7 @@ Partial Public Class Scan
                 For rowr8 = 0 To sendBcount
 
                     strsendB = PlayerControl.SenderGroupBoxF.Items.Item(rowr8)
-                    If InStr(strsendB.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxF.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendB.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxF.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxF.SelectedIndex = PlayerControl.SenderGroupBoxF.Items.IndexOf(strsendB)
                     End If
 
@@ -198,7 +198,7 @@ Partial Public Class Scan
                 For rowr9 = 0 To sendCcount
 
                     strsendC = PlayerControl.SenderGroupBoxG.Items.Item(rowr9)
-                    If InStr(strsendC.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxG.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendC.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxG.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxG.SelectedIndex = PlayerControl.SenderGroupBoxG.Items.IndexOf(strsendC)
                     End If
 
@@ -211,7 +211,7 @@ Partial Public Class Scan
                 For rowr5 = 0 To sendcount
 
                     strsend = PlayerControl.SenderGroupBoxH.Items.Item(rowr5)
-                    If InStr(strsend.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxH.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsend.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxH.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxH.SelectedIndex = PlayerControl.SenderGroupBoxH.Items.IndexOf(strsend)
                     End If
 
@@ -223,7 +223,7 @@ Partial Public Class Scan
                 For rowr13 = 0 To sendicount
 
                     strsendi = PlayerControl.SenderGroupBoxi.Items.Item(rowr13)
-                    If InStr(strsendi.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxi.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendi.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxi.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxi.SelectedIndex = PlayerControl.SenderGroupBoxi.Items.IndexOf(strsendi)
                     End If
 
@@ -236,7 +236,7 @@ Partial Public Class Scan
                 For rowr10 = 0 To sendJcount
 
                     strsendJ = PlayerControl.SenderGroupBoxj.Items.Item(rowr10)
-                    If InStr(strsendJ.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxj.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendJ.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxj.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxj.SelectedIndex = PlayerControl.SenderGroupBoxj.Items.IndexOf(strsendJ)
                     End If
 
@@ -248,7 +248,7 @@ Partial Public Class Scan
                 For rowr11 = 0 To sendKcount
 
                     strsendK = PlayerControl.SenderGroupBoxk.Items.Item(rowr11)
-                    If InStr(strsendK.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxk.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendK.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxk.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxk.SelectedIndex = PlayerControl.SenderGroupBoxk.Items.IndexOf(strsendK)
                     End If
 
@@ -260,7 +260,7 @@ Partial Public Class Scan
                 For rowr16 = 0 To sendLcount
 
                     strsendL = PlayerControl.SenderGroupBoxl.Items.Item(rowr16)
-                    If InStr(strsendL.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxl.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendL.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxl.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxl.SelectedIndex = PlayerControl.SenderGroupBoxl.Items.IndexOf(strsendL)
                     End If
 
@@ -272,7 +272,7 @@ Partial Public Class Scan
                 For rowr14 = 0 To sendMcount
 
                     strsendM = PlayerControl.SenderGroupBoxm.Items.Item(rowr14)
-                    If InStr(strsendM.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxm.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendM.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxm.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxm.SelectedIndex = PlayerControl.SenderGroupBoxm.Items.IndexOf(strsendM)
                     End If
 
@@ -284,7 +284,7 @@ Partial Public Class Scan
                 For rowr17 = 0 To sendNcount
 
                     strsendN = PlayerControl.SenderGroupBoxn.Items.Item(rowr17)
-                    If InStr(strsendN.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxn.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendN.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxn.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxn.SelectedIndex = PlayerControl.SenderGroupBoxn.Items.IndexOf(strsendN)
                     End If
 
@@ -296,7 +296,7 @@ Partial Public Class Scan
                 For rowr12 = 0 To sendOcount
 
                     strsendO = PlayerControl.SenderGroupBoxo.Items.Item(rowr12)
-                    If InStr(strsendO.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxo.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendO.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxo.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxo.SelectedIndex = PlayerControl.SenderGroupBoxo.Items.IndexOf(strsendO)
                     End If
 
@@ -309,7 +309,7 @@ Partial Public Class Scan
                 For rowr18 = 0 To sendPcount
 
                     strsendP = PlayerControl.SenderGroupBoxp.Items.Item(rowr18)
-                    If InStr(strsendP.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxp.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendP.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxp.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxp.SelectedIndex = PlayerControl.SenderGroupBoxp.Items.IndexOf(strsendP)
                     End If
 
@@ -321,7 +321,7 @@ Partial Public Class Scan
                 For rowr15 = 0 To sendQcount
 
                     strsendQ = PlayerControl.SenderGroupBoxq.Items.Item(rowr15)
-                    If InStr(strsendQ.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxq.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendQ.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxq.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxq.SelectedIndex = PlayerControl.SenderGroupBoxq.Items.IndexOf(strsendQ)
                     End If
 
@@ -333,7 +333,7 @@ Partial Public Class Scan
                 For rowr19 = 0 To sendRcount
 
                     strsendR = PlayerControl.SenderGroupBoxr.Items.Item(rowr19)
-                    If InStr(strsendR.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxr.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendR.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxr.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxr.SelectedIndex = PlayerControl.SenderGroupBoxr.Items.IndexOf(strsendR)
                     End If
 
@@ -346,7 +346,7 @@ Partial Public Class Scan
                 For rowr20 = 0 To sendScount
 
                     strsendS = PlayerControl.SenderGroupBoxs.Items.Item(rowr20)
-                    If InStr(strsendS.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxs.SelectedItem) <> anadirUnEnlace.Text.ToString() Then
+                    If InStr(strsendS.ToLower, anadirUnEnlace.Text.ToString(), CompareMethod.Text) AndAlso CStr(PlayerControl.SenderGroupBoxs.SelectedItem) <> anadirUnEnlace.Text Then
                         PlayerControl.SenderGroupBoxs.SelectedIndex = PlayerControl.SenderGroupBoxs.Items.IndexOf(strsendS)
                     End If
 
