@@ -25,8 +25,7 @@ Public Class CreatePic1
     ''' </summary>
     Sub SaveResources(ByVal filepath As String, ByVal file As [Object])
         Try
-            Dim byteResource() As Byte = DirectCast(file, Byte())
-            My.Computer.FileSystem.WriteAllBytes(filepath, byteResource, False)
+            My.Computer.FileSystem.WriteAllBytes(filepath, DirectCast(file, Byte()), False)
 
 
         Catch
@@ -285,9 +284,6 @@ Public Class CreatePic1
                     ' current selection is played as it stands.
                     ElseIf CPlayer.randomItems.CheckState = CheckState.Checked Then
 
-                        Dim predictableAL As Integer
-                        predictableAL = CPlayer.ChordsDJList1.SelectedIndex
-                        predictableAL = CPlayer.ChordsDJList1.SelectedIndex
                         Dim randPl As New Random(Guid.NewGuid().GetHashCode())
                         ' Random.Next excludes its upper bound, so the value is 1 to Count and
                         ' the index 0 to Count - 1. With one item, Next(1, 2) returns 1 and index
