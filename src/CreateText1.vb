@@ -224,8 +224,8 @@ Public Class CreateText1
                 Try
                     ' Timer2 keeps the default 100 ms interval, so this is about 70 pixels a
                     ' second.
-                    Dim ScreenWidth As Integer = 7
-                    Me.Left -= ScreenWidth
+                    Dim scrollStep As Integer = 7
+                    Me.Left -= scrollStep
                     ' Once the form is a full working-area width off the left edge, it wraps to
                     ' the right edge. For a 1920-wide area that is Left <= -1920, then Left =
                     ' 1920.
