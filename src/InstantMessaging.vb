@@ -129,8 +129,8 @@ Public Class InstantMessaging
         Try
             ' This is a starting opacity in percent. 90 down to 10 in steps of 10 gives 9 frames
             ' of 50 ms, about 0.45 s, on the UI thread before the form closes.
-            Const fadeOutSeconds As Integer = 90
-            For opacityValue As Integer = fadeOutSeconds To 10 Step -10
+            Const startOpacityPercent As Integer = 90
+            For opacityValue As Integer = startOpacityPercent To 10 Step -10
                 Me.Opacity = opacityValue / 100
                 Me.Refresh()
                 Thread.Sleep(50)
