@@ -261,7 +261,7 @@ Public Class CreatePic1
             If e.KeyCode = Keys.F7 Then
                 If CPlayer.ViewReprod1.CheckState = CheckState.Checked Then
                     If CPlayer.RepeatCB1.Checked Then
-                        CPlayer.TCount.Text = FormatNumber(CStr(CPlayer.ChordsDJList1.Items.Count), 0)
+                        CPlayer.TCount.Text = FormatNumber(CPlayer.ChordsDJList1.Items.Count, 0)
                         ' Under Option Compare Text this is a text comparison, not a numeric one.
                         ' "0" fails, and any count starting with 1 to 9 passes, including a
                         ' grouped value such as "1,234" from FormatNumber.
@@ -330,7 +330,7 @@ Public Class CreatePic1
                         My.Forms.Menu.Unpause.Enabled = True
                         CPlayer.SelectionRunning.Text = CStr(CPlayer.ChordsDJList1.SelectedItem)
                         CPlayer.indexingNum1.Text = CStr(CPlayer.ChordsDJList1.SelectedIndex + 1)
-                        CPlayer.TCount.Text = FormatNumber(CStr(CPlayer.ChordsDJList1.Items.Count), 0)
+                        CPlayer.TCount.Text = FormatNumber(CPlayer.ChordsDJList1.Items.Count, 0)
                         CPlayer.trackPlayer1Notplay.Text = CStr(CPlayer.ChordsDJList1.Items.Count)
                         If CPlayer.PlayerGroup1.Height <> 195 Then
                             If CPlayer.AutoOpenPlayers.Checked Then
