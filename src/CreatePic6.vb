@@ -420,8 +420,8 @@ Public Class CreatePic6
             End If
             If CPlayer.PopOutsHeight.CheckState = CheckState.Checked Then
                 Dim rw As Random = New Random(Guid.NewGuid().GetHashCode())
-                Dim width2 As Integer = rw.Next(0, 1024)
-                Me.Height = width2
+                Dim height1 As Integer = rw.Next(0, 1024)
+                Me.Height = height1
             End If
             If CPlayer.PopOutAutoMoveRsize.CheckState = CheckState.Checked Then
                 ' Width ranges from 0 to 74 and height from 0 to 1023.
