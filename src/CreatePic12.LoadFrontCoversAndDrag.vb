@@ -58,16 +58,16 @@ Partial Public Class CreatePic12
         Try
 
             My.Forms.CPlayer.VideoScreen4.CheckState = CheckState.Unchecked
-            Dim CharText As Integer = 90
-            Dim Free As Integer
+            Dim startPercent As Integer = 90
+            Dim opacityPercent As Integer
 
             ' Fades from 0.9 down to 0.1 in nine 50 ms steps, about 450 ms on the UI thread,
             ' before the form closes.
-            For Free = CharText To 10 Step -10
-                Opacity = Free / 100
+            For opacityPercent = startPercent To 10 Step -10
+                Opacity = opacityPercent / 100
                 Refresh()
                 Thread.Sleep(50)
-            Next Free
+            Next opacityPercent
         Catch ex As Exception
         End Try
 
@@ -133,18 +133,18 @@ Partial Public Class CreatePic12
             Me.FrontLeftPic.AllowDrop = True
             Me.FrontRightPic.AllowDrop = True
 
-            Dim CharText As Double = 0
+            Dim startLevel As Double = 0
 
 
-            Dim Free As Double = 0
+            Dim opacityLevel As Double = 0
 
             ' Steps opacity by 0.1 with a 50 ms pause each, blocking the UI thread for about 0.6
             ' s. Form.Opacity caps any value above 1 at 1.
-            For Free = CharText To 1.1 Step 0.1
-                Opacity = Free
+            For opacityLevel = startLevel To 1.1 Step 0.1
+                Opacity = opacityLevel
                 Refresh()
                 Thread.Sleep(50)
-            Next Free
+            Next opacityLevel
 
             Panel1.BackgroundImage = Nothing
             Panel2.BackgroundImage = Nothing
