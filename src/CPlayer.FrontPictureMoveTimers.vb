@@ -329,13 +329,13 @@ Partial Public Class CPlayer
 
             If FrntPicZoom3.CheckState = CheckState.Checked Then
 
-                Dim axxy As Integer = CInt(FrontPicW3.Text)
+                Dim zwd As Integer = CInt(FrontPicW3.Text)
 
-                Dim yzxa As Integer = CInt(FrontPicH3.Text)
+                Dim zhd As Integer = CInt(FrontPicH3.Text)
 
                 DjPicbox3.Visible = True
 
-                DjPicbox3.Size = New Size(axxy, yzxa)
+                DjPicbox3.Size = New Size(zwd, zhd)
 
                 My.Settings.FrontPicZa3 = FrontPicW3.Text
                 My.Settings.FrontPicZb3 = FrontPicH3.Text
@@ -442,13 +442,13 @@ Partial Public Class CPlayer
 
             If FrntPicZoom7.CheckState = CheckState.Checked Then
 
-                Dim zwdx As Integer = CInt(FrontPicW7.Text)
+                Dim zwd As Integer = CInt(FrontPicW7.Text)
 
-                Dim zhdx As Integer = CInt(FrontPicH7.Text)
+                Dim zhd As Integer = CInt(FrontPicH7.Text)
 
                 DjPicbox7.Visible = True
 
-                DjPicbox7.Size = New Size(zwdx, zhdx)
+                DjPicbox7.Size = New Size(zwd, zhd)
 
                 My.Settings.FrontPicZa7 = FrontPicW7.Text
                 My.Settings.FrontPicZb7 = FrontPicH7.Text
@@ -470,13 +470,13 @@ Partial Public Class CPlayer
 
             If FrntPicZoom8.CheckState = CheckState.Checked Then
 
-                Dim zwdy As Integer = CInt(FrontPicW8.Text)
+                Dim zwd As Integer = CInt(FrontPicW8.Text)
 
-                Dim zhde As Integer = CInt(FrontPicH8.Text)
+                Dim zhd As Integer = CInt(FrontPicH8.Text)
 
                 DjPicbox8.Visible = True
 
-                DjPicbox8.Size = New Size(zwdy, zhde)
+                DjPicbox8.Size = New Size(zwd, zhd)
 
                 My.Settings.FrontPicZa8 = FrontPicW8.Text
                 My.Settings.FrontPicZb8 = FrontPicH8.Text
