@@ -37,13 +37,13 @@ Partial Public Class CPlayer
 
                 Next myDir
 
-                Dim JANTIArmy As String = "C:\CmMusic"
+                Dim musicFolder As String = "C:\CmMusic"
 
                 ' This fixed folder is searched only when it exists. Without it the list holds
                 ' the music-folder and desktop entries, and playlists 2 to 8 still follow.
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder) Then
                 For Each myJDir In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList1.Items.Add(myJDir)
 
@@ -89,11 +89,11 @@ Partial Public Class CPlayer
 
                 Next myDir2
 
-                Dim JANTIArmy2 As String = "C:\CmMusic"
+                Dim musicFolder2 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy2) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder2) Then
                 For Each myJDir2 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy2, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder2, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList2.Items.Add(myJDir2)
 
@@ -135,11 +135,11 @@ Partial Public Class CPlayer
 
                 Next myDir3
 
-                Dim JANTIArmy3 As String = "C:\CmMusic"
+                Dim musicFolder3 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy3) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder3) Then
                 For Each myJDir3 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy3, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder3, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList3.Items.Add(myJDir3)
 
@@ -179,11 +179,11 @@ Partial Public Class CPlayer
 
                 Next myDir4
 
-                Dim JANTIArmy4 As String = "C:\CmMusic"
+                Dim musicFolder4 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy4) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder4) Then
                 For Each myJDir4 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy4, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder4, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList4.Items.Add(myJDir4)
 
@@ -222,11 +222,11 @@ Partial Public Class CPlayer
 
                 Next myDir5
 
-                Dim JANTIArmy5 As String = "C:\CmMusic"
+                Dim musicFolder5 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy5) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder5) Then
                 For Each myJDir5 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy5, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder5, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList5.Items.Add(myJDir5)
 
@@ -265,11 +265,11 @@ Partial Public Class CPlayer
 
                 Next myDir6
 
-                Dim JANTIArmy6 As String = "C:\CmMusic"
+                Dim musicFolder6 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy6) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder6) Then
                 For Each myJDir6 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy6, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder6, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList6.Items.Add(myJDir6)
 
@@ -309,11 +309,11 @@ Partial Public Class CPlayer
 
                 Next myDir7
 
-                Dim JANTIArmy7 As String = "C:\CmMusic"
+                Dim musicFolder7 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy7) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder7) Then
                 For Each myJDir7 In My.Computer.FileSystem.GetFiles _
-    (JANTIArmy7, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+    (musicFolder7, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList7.Items.Add(myJDir7)
 
@@ -353,11 +353,11 @@ Partial Public Class CPlayer
 
                 Next myDir8
 
-                Dim JANTIArmy8 As String = "C:\CmMusic"
+                Dim musicFolder8 As String = "C:\CmMusic"
 
-                If My.Computer.FileSystem.DirectoryExists(JANTIArmy8) Then
+                If My.Computer.FileSystem.DirectoryExists(musicFolder8) Then
                 For Each myJDir8 In My.Computer.FileSystem.GetFiles _
-(JANTIArmy8, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+(musicFolder8, 3, "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
 
                     ChordsDJList8.Items.Add(myJDir8)
 
