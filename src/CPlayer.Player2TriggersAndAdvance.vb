@@ -350,8 +350,7 @@ Partial Public Class CPlayer
                 playselec2.Visible = True
                 Pause2.Visible = False
                 Try
-                    ' A CheckState of 1 is Checked.
-                    If randomItems.CheckState = 1 Then
+                    If randomItems.CheckState = CheckState.Checked Then
                         ' Both timers stop before the hand-over to player2, so later ticks do not
                         ' repeat this stop handling until a timer is restarted.
                         Timer2.Stop()
@@ -370,9 +369,9 @@ Partial Public Class CPlayer
                 Catch ex As Exception
 
                 End Try
-                If randomplayers.CheckState = 1 Then
+                If randomplayers.CheckState = CheckState.Checked Then
 
-                    If RepeatCB2.CheckState = 1 Then
+                    If RepeatCB2.CheckState = CheckState.Checked Then
                         TCount2.Text = ChordsDJList2.Items.Count
                         ' This is a string comparison. "0" is not greater than "0", while any
                         ' other count, such as "12", starts with a higher digit and passes. An
@@ -489,7 +488,7 @@ Partial Public Class CPlayer
 
                             ' With photo functions off, the stopped item either repeats or the
                             ' list advances by one.
-                            If RepeatCB2.CheckState = 1 Then
+                            If RepeatCB2.CheckState = CheckState.Checked Then
                                 TCount2.Text = ChordsDJList2.Items.Count
                                 ' Same string comparison as above: only a count of "0" blocks
                                 ' playback.

@@ -161,9 +161,7 @@ Partial Public Class CPlayer
     Public Sub ActivarSelectores2_CheckedChanged(sender As Object, e As EventArgs) Handles ActivarSelectores2.CheckedChanged
         Try
             If ActivarSelectores2.CheckState = CheckState.Checked Then
-                ' With Option Strict Off the integer converts to the CheckState enum, where 1 is
-                ' Checked and 0 is Unchecked.
-                ExtendPicsToPopOuts.CheckState = 1
+                ExtendPicsToPopOuts.CheckState = CheckState.Checked
                 PicChngeSel9.Enabled = True
                 PicChngeSel10.Enabled = True
                 PicChngeSel11.Enabled = True
@@ -173,17 +171,17 @@ Partial Public Class CPlayer
                 PicChngeSel15.Enabled = True
                 PicChngeSel16.Enabled = True
             Else
-                ExtendPicsToPopOuts.CheckState = 0
+                ExtendPicsToPopOuts.CheckState = CheckState.Unchecked
                 ' The checks are cleared before the boxes are disabled, so the selectors are
                 ' unchecked when they are enabled again.
-                PicChngeSel9.CheckState = 0
-                PicChngeSel10.CheckState = 0
-                PicChngeSel11.CheckState = 0
-                PicChngeSel12.CheckState = 0
-                PicChngeSel13.CheckState = 0
-                PicChngeSel14.CheckState = 0
-                PicChngeSel15.CheckState = 0
-                PicChngeSel16.CheckState = 0
+                PicChngeSel9.CheckState = CheckState.Unchecked
+                PicChngeSel10.CheckState = CheckState.Unchecked
+                PicChngeSel11.CheckState = CheckState.Unchecked
+                PicChngeSel12.CheckState = CheckState.Unchecked
+                PicChngeSel13.CheckState = CheckState.Unchecked
+                PicChngeSel14.CheckState = CheckState.Unchecked
+                PicChngeSel15.CheckState = CheckState.Unchecked
+                PicChngeSel16.CheckState = CheckState.Unchecked
                 PicChngeSel9.Enabled = False
                 PicChngeSel10.Enabled = False
                 PicChngeSel11.Enabled = False
@@ -225,11 +223,11 @@ Partial Public Class CPlayer
                 Timer283.Stop()
                 Timer284.Stop()
 
-                FotoScrollingChk2.CheckState = 0
+                FotoScrollingChk2.CheckState = CheckState.Unchecked
 
-                PictureGroSizingChk2.CheckState = 0
-                PicShrinkSizeChk2.CheckState = 0
-                PicShrGroSizeMixChk2.CheckState = 0
+                PictureGroSizingChk2.CheckState = CheckState.Unchecked
+                PicShrinkSizeChk2.CheckState = CheckState.Unchecked
+                PicShrGroSizeMixChk2.CheckState = CheckState.Unchecked
             End If
         Catch ex As Exception
         End Try
@@ -322,7 +320,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub TextAddBox1_Click(sender As Object, e As EventArgs) Handles TextAddBox1.Click
         Try
-            TextSelectBox1.CheckState = 0
+            TextSelectBox1.CheckState = CheckState.Unchecked
             TextListBox1.Items.Add(TextInputBox1.Text)
             TextInputBox1.Text = ""
             TextQtyBox1.Text = TextListBox1.Items.Count
@@ -353,7 +351,7 @@ Partial Public Class CPlayer
             Else
                 MovingText1.Font = FontDialog1.Font
                 ' The pop-out text takes only a picked font; Cancel leaves it as it is.
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     CreateText1.Text1.Font = FontDialog1.Font
                 End If
             End If
@@ -369,7 +367,7 @@ Partial Public Class CPlayer
             Else
                 MovingText1.ForeColor = ColorDialog1.Color
                 ' The pop-out text takes only a picked colour; Cancel leaves it as it is.
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     CreateText1.Text1.ForeColor = ColorDialog1.Color
                 End If
             End If
@@ -491,7 +489,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub PictureListBox10_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox10.SelectedIndexChanged
         Try
-            If ExtendPicsToPopOuts.CheckState = 1 Then
+            If ExtendPicsToPopOuts.CheckState = CheckState.Checked Then
                 Dim previousImage10 As System.Drawing.Image = CreatePic2.CreatePictureBox1.Image
                 CreatePic2.CreatePictureBox1.ImageLocation = PictureListBox10.SelectedItem
                 ' Image.FromFile keeps the file locked until the image is disposed, so the file
@@ -529,7 +527,7 @@ Partial Public Class CPlayer
 
     Public Sub PictureListBox11_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox11.SelectedIndexChanged
         Try
-            If ExtendPicsToPopOuts.CheckState = 1 Then
+            If ExtendPicsToPopOuts.CheckState = CheckState.Checked Then
                 Dim previousImage11 As System.Drawing.Image = CreatePic3.CreatePictureBox1.Image
                 CreatePic3.CreatePictureBox1.ImageLocation = PictureListBox11.SelectedItem
                 ' Same as list 10. The file stays locked while shown.
@@ -565,7 +563,7 @@ Partial Public Class CPlayer
 
     Public Sub PictureListBox12_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PictureListBox12.SelectedIndexChanged
         Try
-            If ExtendPicsToPopOuts.CheckState = 1 Then
+            If ExtendPicsToPopOuts.CheckState = CheckState.Checked Then
                 Dim previousImage12 As System.Drawing.Image = CreatePic4.CreatePictureBox1.Image
                 CreatePic4.CreatePictureBox1.ImageLocation = PictureListBox12.SelectedItem
                 ' Same as list 10. The file stays locked while shown.

@@ -5,10 +5,10 @@ Partial Public Class CPlayer
     Public Sub CheckBox2_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewHidePlayers.CheckedChanged 'CheckBox2 VIEW AND HIDE PLAYERS
         ' Any exception is discarded. Visibility already set before the failure stays as it is.
         Try
-            ' CheckState 1 is Checked, and here a check means hide. The menu form's box is set to
+            ' Here a check means hide. The menu form's box is set to
             ' the same state so both stay in step.
-            If ViewHidePlayers.CheckState = 1 Then
-                My.Forms.Menu.ViewHidePlayers.CheckState = 1
+            If ViewHidePlayers.CheckState = CheckState.Checked Then
+                My.Forms.Menu.ViewHidePlayers.CheckState = CheckState.Checked
                 cmplayer1.Visible = False
                 cmplayer2.Visible = False
                 cmplayer3.Visible = False
@@ -18,31 +18,31 @@ Partial Public Class CPlayer
                 cmplayer7.Visible = False
                 cmplayer8.Visible = False
             Else
-                My.Forms.Menu.ViewHidePlayers.CheckState = 0
+                My.Forms.Menu.ViewHidePlayers.CheckState = CheckState.Unchecked
                 ' On unhide, a player returns only when its ViewReprodN box is checked, so a
                 ' player switched off there stays hidden.
-                If ViewReprod1.CheckState = 1 Then
+                If ViewReprod1.CheckState = CheckState.Checked Then
                     cmplayer1.Visible = True
                 End If
-                If ViewReprod2.CheckState = 1 Then
+                If ViewReprod2.CheckState = CheckState.Checked Then
                     cmplayer2.Visible = True
                 End If
-                If ViewReprod3.CheckState = 1 Then
+                If ViewReprod3.CheckState = CheckState.Checked Then
                     cmplayer3.Visible = True
                 End If
-                If ViewReprod4.CheckState = 1 Then
+                If ViewReprod4.CheckState = CheckState.Checked Then
                     cmplayer4.Visible = True
                 End If
-                If ViewReprod5.CheckState = 1 Then
+                If ViewReprod5.CheckState = CheckState.Checked Then
                     cmplayer5.Visible = True
                 End If
-                If ViewReprod6.CheckState = 1 Then
+                If ViewReprod6.CheckState = CheckState.Checked Then
                     cmplayer6.Visible = True
                 End If
-                If ViewReprod7.CheckState = 1 Then
+                If ViewReprod7.CheckState = CheckState.Checked Then
                     cmplayer7.Visible = True
                 End If
-                If ViewReprod8.CheckState = 1 Then
+                If ViewReprod8.CheckState = CheckState.Checked Then
                     cmplayer8.Visible = True
                 End If
             End If
@@ -53,8 +53,8 @@ Partial Public Class CPlayer
     Public Sub ViewHideLists_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewHideLists.CheckedChanged 'VIEW AND HIDE LISTS
         Try
             ' A check hides all eight lists. The menu form's box is set to match.
-            If ViewHideLists.CheckState = 1 Then
-                My.Forms.Menu.ViewHideLists.CheckState = 1
+            If ViewHideLists.CheckState = CheckState.Checked Then
+                My.Forms.Menu.ViewHideLists.CheckState = CheckState.Checked
                 ChordsDJList1.Visible = False
                 ChordsDJList2.Visible = False
                 ChordsDJList3.Visible = False
@@ -64,32 +64,32 @@ Partial Public Class CPlayer
                 ChordsDJList7.Visible = False
                 ChordsDJList8.Visible = False
             Else
-                My.Forms.Menu.ViewHideLists.CheckState = 0
+                My.Forms.Menu.ViewHideLists.CheckState = CheckState.Unchecked
 
                 ' Lists follow the same ViewReprodN boxes as the players, so a player and its list
                 ' are shown together.
-                If ViewReprod1.CheckState = 1 Then
+                If ViewReprod1.CheckState = CheckState.Checked Then
                     ChordsDJList1.Visible = True
                 End If
-                If ViewReprod2.CheckState = 1 Then
+                If ViewReprod2.CheckState = CheckState.Checked Then
                     ChordsDJList2.Visible = True
                 End If
-                If ViewReprod3.CheckState = 1 Then
+                If ViewReprod3.CheckState = CheckState.Checked Then
                     ChordsDJList3.Visible = True
                 End If
-                If ViewReprod4.CheckState = 1 Then
+                If ViewReprod4.CheckState = CheckState.Checked Then
                     ChordsDJList4.Visible = True
                 End If
-                If ViewReprod5.CheckState = 1 Then
+                If ViewReprod5.CheckState = CheckState.Checked Then
                     ChordsDJList5.Visible = True
                 End If
-                If ViewReprod6.CheckState = 1 Then
+                If ViewReprod6.CheckState = CheckState.Checked Then
                     ChordsDJList6.Visible = True
                 End If
-                If ViewReprod7.CheckState = 1 Then
+                If ViewReprod7.CheckState = CheckState.Checked Then
                     ChordsDJList7.Visible = True
                 End If
-                If ViewReprod8.CheckState = 1 Then
+                If ViewReprod8.CheckState = CheckState.Checked Then
                     ChordsDJList8.Visible = True
                 End If
             End If
@@ -105,7 +105,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub MutePlayer2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer2.CheckedChanged
         Try
-            If MutePlayer2.CheckState = 1 Then
+            If MutePlayer2.CheckState = CheckState.Checked Then
                 PLAYLISTCOLOR.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 PLAYLISTCOLOR.AxWindowsMediaPlayer1.settings.mute = False
@@ -115,7 +115,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub MutePlayer3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer3.CheckedChanged
         Try
-            If MutePlayer3.CheckState = 1 Then
+            If MutePlayer3.CheckState = CheckState.Checked Then
                 CreatePic11.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 CreatePic11.AxWindowsMediaPlayer1.settings.mute = False
@@ -125,7 +125,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub MutePlayer4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer4.CheckedChanged
         Try
-            If MutePlayer4.CheckState = 1 Then
+            If MutePlayer4.CheckState = CheckState.Checked Then
                 CreatePic12.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 CreatePic12.AxWindowsMediaPlayer1.settings.mute = False
@@ -135,7 +135,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub MutePlayer5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer5.CheckedChanged
         Try
-            If MutePlayer5.CheckState = 1 Then
+            If MutePlayer5.CheckState = CheckState.Checked Then
                 CreatePic13.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 CreatePic13.AxWindowsMediaPlayer1.settings.mute = False
@@ -145,7 +145,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub MutePlayer6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer6.CheckedChanged
         Try
-            If MutePlayer6.CheckState = 1 Then
+            If MutePlayer6.CheckState = CheckState.Checked Then
                 CreatePic14.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 CreatePic14.AxWindowsMediaPlayer1.settings.mute = False
@@ -155,7 +155,7 @@ Partial Public Class CPlayer
     End Sub
     Public Sub MutePlayer7_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer7.CheckedChanged
         Try
-            If MutePlayer7.CheckState = 1 Then
+            If MutePlayer7.CheckState = CheckState.Checked Then
                 CreatePic15.AxWindowsMediaPlayer1.settings.mute = True
             Else
                 CreatePic15.AxWindowsMediaPlayer1.settings.mute = False
@@ -169,7 +169,7 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub MutePlayer8_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MutePlayer8.CheckedChanged
         Try
-            If MutePlayer8.CheckState = 1 Then
+            If MutePlayer8.CheckState = CheckState.Checked Then
                 CreatePic16.cmplayer1.settings.mute = True
             Else
                 CreatePic16.cmplayer1.settings.mute = False
@@ -266,8 +266,8 @@ Partial Public Class CPlayer
             End If
             ' If the mute box was checked, clearing it raises MutePlayer2_CheckedChanged, which
             ' unmutes this player before the new item loads.
-            MutePlayer2.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer2.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 ' Next excludes its upper bound, so SelQty2 at "5" gives an index from 0 to 4, and
@@ -320,8 +320,8 @@ Partial Public Class CPlayer
             If CreateListBox3.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer3.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer3.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty3.Text) ' Generates random number within the range of 'X'
@@ -356,8 +356,8 @@ Partial Public Class CPlayer
             If CreateListBox4.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer4.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer4.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty4.Text) ' Generates random number within the range of 'X'
@@ -391,8 +391,8 @@ Partial Public Class CPlayer
             If CreateListBox5.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer5.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer5.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty5.Text) ' Generates random number within the range of 'X'
@@ -426,8 +426,8 @@ Partial Public Class CPlayer
             If CreateListBox6.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer6.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer6.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty6.Text) ' Generates random number within the range of 'X'
@@ -461,8 +461,8 @@ Partial Public Class CPlayer
             If CreateListBox7.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer7.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer7.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty7.Text) ' Generates random number within the range of 'X'
@@ -496,8 +496,8 @@ Partial Public Class CPlayer
             If CreateListBox8.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            MutePlayer8.CheckState = 0
-            If PlayInRndmMode.CheckState = 1 Then
+            MutePlayer8.CheckState = CheckState.Unchecked
+            If PlayInRndmMode.CheckState = CheckState.Checked Then
                 Dim i As Integer
                 Dim rndm As New Random(Guid.NewGuid().GetHashCode()) 'New instance of the random class
                 i = rndm.Next(0, SelQty8.Text) ' Generates random number within the range of 'X'

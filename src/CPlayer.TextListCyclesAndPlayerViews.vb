@@ -63,10 +63,10 @@ Partial Public Class CPlayer
     Public Sub Timer206_Tick(sender As Object, e As EventArgs) Handles Timer206.Tick
 
         Try
-            ' CheckState 1 is Checked. An Indeterminate box (2) leaves the list still, though the
+            ' An Indeterminate box leaves the list still, though the
             ' timer keeps ticking.
-            If TextSelectBox2.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox2.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     ' The interval is read again on every tick, in seconds: "6" gives 6000 ms. A
                     ' new value takes effect from the next tick, so the first tick after Start
                     ' uses the interval the timer already had.
@@ -117,8 +117,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer207_Tick(sender As Object, e As EventArgs) Handles Timer207.Tick
         Try
-            If TextSelectBox3.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox3.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer207.Interval = CInt(TextTimingox3.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -153,8 +153,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer208_Tick(sender As Object, e As EventArgs) Handles Timer208.Tick
         Try
-            If TextSelectBox4.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox4.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer208.Interval = CInt(TextTimingox4.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -189,8 +189,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer209_Tick(sender As Object, e As EventArgs) Handles Timer209.Tick
         Try
-            If TextSelectBox5.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox5.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer209.Interval = CInt(TextTimingox5.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -225,8 +225,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer210_Tick(sender As Object, e As EventArgs) Handles Timer210.Tick
         Try
-            If TextSelectBox6.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox6.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer210.Interval = CInt(TextTimingox6.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -261,8 +261,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer211_Tick(sender As Object, e As EventArgs) Handles Timer211.Tick
         Try
-            If TextSelectBox7.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox7.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer211.Interval = CInt(TextTimingox7.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -297,8 +297,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub Timer212_Tick(sender As Object, e As EventArgs) Handles Timer212.Tick
         Try
-            If TextSelectBox8.CheckState = 1 Then
-                If TextRandomChk1.CheckState = 1 Then
+            If TextSelectBox8.CheckState = CheckState.Checked Then
+                If TextRandomChk1.CheckState = CheckState.Checked Then
                     Timer212.Interval = CInt(TextTimingox8.Text) * 1000
                     Dim r As Integer
                     Dim rng As New Random(Guid.NewGuid().GetHashCode())
@@ -359,8 +359,8 @@ Partial Public Class CPlayer
     ''' </summary>
     Public Sub TextScrollingChk1_CheckedChanged(sender As Object, e As EventArgs) Handles TextScrollingChk1.CheckedChanged
         Try
-            If TextSelectBox1.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox1.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer221.Start()
                 Else
                     Timer221.Stop()
@@ -369,56 +369,56 @@ Partial Public Class CPlayer
 
             ' TextSelectBox1 and TextSelectBox2 both drive Timer221. From list 3 on, list n drives
             ' the timer numbered 219 + n, so list 3 uses Timer222 and list 8 uses Timer227.
-            If TextSelectBox2.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox2.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer221.Start()
                 Else
                     Timer221.Stop()
                 End If
             End If
 
-            If TextSelectBox3.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox3.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer222.Start()
                 Else
                     Timer222.Stop()
                 End If
             End If
 
-            If TextSelectBox4.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox4.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer223.Start()
                 Else
                     Timer223.Stop()
                 End If
             End If
 
-            If TextSelectBox5.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox5.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer224.Start()
                 Else
                     Timer224.Stop()
                 End If
             End If
 
-            If TextSelectBox6.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox6.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer225.Start()
                 Else
                     Timer225.Stop()
                 End If
             End If
 
-            If TextSelectBox7.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox7.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer226.Start()
                 Else
                     Timer226.Stop()
                 End If
             End If
 
-            If TextSelectBox8.CheckState = 1 Then
-                If TextScrollingChk1.CheckState = 1 Then
+            If TextSelectBox8.CheckState = CheckState.Checked Then
+                If TextScrollingChk1.CheckState = CheckState.Checked Then
                     Timer227.Start()
                 Else
                     Timer227.Stop()
@@ -553,7 +553,7 @@ Partial Public Class CPlayer
             Else
                 MovingText1.BackColor = ColorDialog1.Color
                 ' This step runs only when a colour was picked.
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     ' Reading My.Forms.CreateText1 creates its default instance if none exists,
                     ' without showing it.
                     My.Forms.CreateText1.Text1.BackColor = ColorDialog1.Color
@@ -572,7 +572,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText2.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText2.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -589,7 +589,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText3.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText3.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -606,7 +606,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText4.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText4.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -623,7 +623,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText5.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText5.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -640,7 +640,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText6.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText6.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -657,7 +657,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText7.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText7.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -674,7 +674,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText8.BackColor = ColorDialog1.Color
-                If ExtendTextsToPopOuts.CheckState = 1 Then
+                If ExtendTextsToPopOuts.CheckState = CheckState.Checked Then
                     My.Forms.CreateText8.Text1.BackColor = ColorDialog1.Color
                 End If
             End If
@@ -691,13 +691,13 @@ Partial Public Class CPlayer
             ' read.
             If TextTimingox2.Text = "" Then
                 TextTimingox2.Text = "6"
-                If TextSelectBox2.CheckState = 1 Then
+                If TextSelectBox2.CheckState = CheckState.Checked Then
                     Timer206.Start()
                 Else
                     Timer206.Stop()
                 End If
             Else
-                If TextSelectBox2.CheckState = 1 Then
+                If TextSelectBox2.CheckState = CheckState.Checked Then
                     Timer206.Start()
                 Else
                     Timer206.Stop()

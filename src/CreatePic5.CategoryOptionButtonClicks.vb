@@ -562,19 +562,18 @@ Partial Public Class CreatePic5
 
     Private Sub Panel2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel2.MouseDoubleClick
         Try
-            ' CheckState 0 is CheckState.Unchecked.
-            PelneliaSelect.AudioMix.CheckState = 0
+            PelneliaSelect.AudioMix.CheckState = CheckState.Unchecked
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' CheckState 1 is CheckState.Checked, which maximizes the preview. A double click elsewhere
-    ''' restores it through CheckState 0.
+    ''' CheckState.Checked maximizes the preview. A double click elsewhere restores it through
+    ''' CheckState.Unchecked.
     ''' </summary>
     Private Sub WebPreviewDisplay_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles WebPreviewDisplay.MouseDoubleClick
         Try
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 1
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Checked
         Catch ex As Exception
         End Try
     End Sub
@@ -585,7 +584,7 @@ Partial Public Class CreatePic5
     ''' </summary>
     Private Sub MyPicturesDisplay_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyPicturesDisplay.MouseDoubleClick
         Try
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 1
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Checked
         Catch ex As Exception
         End Try
     End Sub
@@ -600,7 +599,7 @@ Partial Public Class CreatePic5
             PelneliaSelect.VideoMix.Checked Or PelneliaSelect.MultipleVideoView.Checked Or
             PelneliaSelect.MultipleVideoView.Checked Or PelneliaSelect.DeskMix.Checked = True Then Exit Sub
             ' With no mix mode active, a single click restores the preview from maximized.
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 0
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Unchecked
         Catch ex As Exception
         End Try
     End Sub
@@ -613,7 +612,7 @@ Partial Public Class CreatePic5
             If PelneliaSelect.VideoDeskMix.Checked Or PelneliaSelect.VideoWeb.Checked Or
             PelneliaSelect.VideoMix.Checked Or PelneliaSelect.MultipleVideoView.Checked Or
             PelneliaSelect.MultipleVideoView.Checked Or PelneliaSelect.DeskMix.Checked = True Then Exit Sub
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 0
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Unchecked
         Catch ex As Exception
         End Try
 
@@ -628,7 +627,7 @@ Partial Public Class CreatePic5
             If PelneliaSelect.VideoDeskMix.Checked Or PelneliaSelect.VideoWeb.Checked Or
             PelneliaSelect.VideoMix.Checked Or PelneliaSelect.MultipleVideoView.Checked Or
             PelneliaSelect.MultipleVideoView.Checked Or PelneliaSelect.DeskMix.Checked = True Then Exit Sub
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 0
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Unchecked
         Catch ex As Exception
         End Try
     End Sub
@@ -638,7 +637,7 @@ Partial Public Class CreatePic5
     ''' </summary>
     Private Sub CategorySelection2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 1
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Checked
         Catch ex As Exception
         End Try
     End Sub
@@ -675,7 +674,7 @@ Partial Public Class CreatePic5
     ''' </summary>
     Private Sub PelneliaFileExplorer_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PelneliaFileExplorer.MouseDoubleClick
         Try
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 1
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Checked
         Catch ex As Exception
         End Try
     End Sub
@@ -689,7 +688,7 @@ Partial Public Class CreatePic5
             If PelneliaSelect.VideoDeskMix.Checked Or PelneliaSelect.VideoWeb.Checked Or
             PelneliaSelect.VideoMix.Checked Or PelneliaSelect.MultipleVideoView.Checked Or
             PelneliaSelect.MultipleVideoView.Checked Or PelneliaSelect.DeskMix.Checked = True Then Exit Sub
-            PelneliaSelect.MaxWebPreviewSrn.CheckState = 0
+            PelneliaSelect.MaxWebPreviewSrn.CheckState = CheckState.Unchecked
         Catch ex As Exception
         End Try
     End Sub
