@@ -61,7 +61,7 @@ Partial Public Class CPlayer
         My.Settings.Save()
         ' Style 64 shows the Information icon; the box is modal, so the handler returns only after
         ' the user dismisses it.
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -118,7 +118,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1Z)
         My.Settings.soundsel26 = MrgV1Z
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1Z)
         My.Settings.soundsel27 = MrgV1Z
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1B)
         My.Settings.soundsel28 = MrgV1B
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1C)
         My.Settings.soundsel29 = MrgV1C
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -288,7 +288,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1D)
         My.Settings.soundsel30 = MrgV1D
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -331,7 +331,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1E)
         My.Settings.soundsel31 = MrgV1E
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1F)
         My.Settings.soundsel32 = MrgV1F
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -416,7 +416,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1G)
         My.Settings.soundsel33 = MrgV1G
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -459,7 +459,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1H)
         My.Settings.soundsel34 = MrgV1H
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -502,7 +502,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1I)
         My.Settings.soundsel35 = MrgV1I
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -545,7 +545,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1J)
         My.Settings.soundsel36 = MrgV1J
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -588,7 +588,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1K)
         My.Settings.soundsel37 = MrgV1K
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -631,7 +631,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1L)
         My.Settings.soundsel38 = MrgV1L
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -674,7 +674,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1M)
         My.Settings.soundsel39 = MrgV1M
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -717,7 +717,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1N)
         My.Settings.soundsel40 = MrgV1N
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -760,7 +760,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1O)
         My.Settings.soundsel41 = MrgV1O
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -803,7 +803,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1P)
         My.Settings.soundsel42 = MrgV1P
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 
@@ -846,7 +846,7 @@ Partial Public Class CPlayer
         SoundAssignListBox.Items.Add(MrgV1Q)
         My.Settings.soundsel43 = MrgV1Q
         My.Settings.Save()
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", 64, "Pelnelia")
+        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub
 

@@ -124,7 +124,7 @@ Partial Public Class PlayerControl
                     Process.Start(sender.SelectedItem)
                 Catch ex As Exception
                     ' 64 is MsgBoxStyle.Information, an OK box with the information icon.
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", MsgBoxStyle.Information, "Pelnelia")
                 End Try
             End If
 
@@ -235,7 +235,7 @@ skip:
                 Try
                     Process.Start(SenderGroupBoxH.SelectedItem)
                 Catch ex As Exception
-                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", 64, "Pelnelia")
+                    MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", MsgBoxStyle.Information, "Pelnelia")
                 End Try
             End If
 
@@ -430,7 +430,7 @@ skip:
             ' Navigate only starts the load. The page keeps loading while the modal box below is
             ' open.
             CPlayer.MainWebrowser.Navigate(LoadPage.Text)
-            MsgBox("This may take several minutes, please wait..." & vbCr & "Esto podría tardar unos minutos, favor de esperar...", 64, "Pelnelia")
+            MsgBox("This may take several minutes, please wait..." & vbCr & "Esto podría tardar unos minutos, favor de esperar...", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
 
         End Try
