@@ -216,17 +216,16 @@ Partial Public Class CPlayer
                 ''''''''''NEW BUTTONS TIMERS
                 Try
                     ' Option Compare Text makes this a text comparison, not a numeric one: "2" and
-                    ' "10" pass, while "1", "0" and an empty label do not. playState 3 is the
-                    ' Windows Media Player playing state, so nothing starts while the main player
-                    ' is paused or stopped.
-                    If MainListBoxQty.Text > "1" And MainMediaPlayer.playState = 3 Then
+                    ' "10" pass, while "1", "0" and an empty label do not. Nothing starts while the
+                    ' main player is paused or stopped.
+                    If MainListBoxQty.Text > "1" And MainMediaPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then
                         ''''''This is timmer used for updating the modes
                         If MainTrackBar.Value < 100 Then
                             ' Timer25 can also be started by the second player's branch. Starting
                             ' an already running Windows Forms timer changes nothing.
                             Timer25.Start()
                         End If
-                        If Me.MainMediaPlayer.playState = 3 Then
+                        If Me.MainMediaPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then
 
                             Timer368.Start()
 
@@ -241,12 +240,12 @@ Partial Public Class CPlayer
                 Try
                     ' This is the same text comparison, applied to TCount2 and cmplayer2: "3"
                     ' passes and "1" does not.
-                    If TCount2.Text > "1" And cmplayer2.playState = 3 Then
+                    If TCount2.Text > "1" And cmplayer2.playState = WMPLib.WMPPlayState.wmppsPlaying Then
                         ''''''This is timmer used for updating the modes
                         If TrackBar2.Value < 100 Then
                             Timer25.Start()
                         End If
-                        If Me.cmplayer2.playState = 3 Then
+                        If Me.cmplayer2.playState = WMPLib.WMPPlayState.wmppsPlaying Then
                             Timer34.Start()
                         End If
                     End If

@@ -302,9 +302,9 @@ Partial Public Class CPlayer
         Try
             'this will repeat the playlist especially the one currently being viewed
             Dim getIndex7 = ChordsDJList7.SelectedIndex
-            ' WMPLib reports 1 (wmppsStopped) once the current track has finished or been stopped,
+            ' WMPLib reports wmppsStopped once the current track has finished or been stopped,
             ' so everything below runs only between tracks.
-            If cmplayer7.playState = 1 Then
+            If cmplayer7.playState = WMPLib.WMPPlayState.wmppsStopped Then
                 Dim itemcnt As Integer = ChordsDJList7.Items.Count
                 ' This count is what the Catch compares against when deciding whether another item
                 ' remains.

@@ -13,12 +13,12 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub Timer10_Tick(sender As System.Object, e As System.EventArgs) Handles Timer10.Tick
         Try
-            ' In WMPLib, playState 3 is Playing, so only a playing video is left alone. Every
+            ' Only a playing video is left alone. Every
             ' other state reaches one of the identical pick blocks below.
-            If PLAYLISTCOLOR.cmplayer1.playState = 3 Then Exit Sub
+            If PLAYLISTCOLOR.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
 
 
-            If PLAYLISTCOLOR.cmplayer1.playState = 2 Then
+            If PLAYLISTCOLOR.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPaused Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
                 PLAYLISTCOLOR.cmplayer1.Refresh()
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -38,7 +38,7 @@ Partial Public Class PelneliaSelect
                 Exit Sub
             End If
 
-            If PLAYLISTCOLOR.cmplayer1.playState = 7 Then
+            If PLAYLISTCOLOR.cmplayer1.playState = WMPLib.WMPPlayState.wmppsWaiting Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -51,7 +51,7 @@ Partial Public Class PelneliaSelect
                 Exit Sub
             End If
 
-            If PLAYLISTCOLOR.cmplayer1.playState = 0 Then
+            If PLAYLISTCOLOR.cmplayer1.playState = WMPLib.WMPPlayState.wmppsUndefined Then
                 PLAYLISTCOLOR.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -82,10 +82,10 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub Timer11_Tick(sender As System.Object, e As System.EventArgs) Handles Timer11.Tick
         Try
-            If CreatePic17.cmplayer1.playState = 3 Then Exit Sub
+            If CreatePic17.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
 
 
-            If CreatePic17.cmplayer1.playState = 2 Then
+            If CreatePic17.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPaused Then
                 CreatePic17.cmplayer1.URL = Nothing
                 CreatePic17.cmplayer1.Refresh()
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -98,7 +98,7 @@ Partial Public Class PelneliaSelect
                 Exit Sub
             End If
 
-            If CreatePic17.cmplayer1.playState = 7 Then
+            If CreatePic17.cmplayer1.playState = WMPLib.WMPPlayState.wmppsWaiting Then
                 CreatePic17.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -111,7 +111,7 @@ Partial Public Class PelneliaSelect
                 Exit Sub
             End If
 
-            If CreatePic17.cmplayer1.playState = 0 Then
+            If CreatePic17.cmplayer1.playState = WMPLib.WMPPlayState.wmppsUndefined Then
                 CreatePic17.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -136,15 +136,15 @@ Partial Public Class PelneliaSelect
         End Try
     End Sub
     ''' <summary>
-    ''' Same pick cycle for CreatePic3 with ListBox2, but this one also tests playState 8
-    ''' (MediaEnded).
+    ''' Same pick cycle for CreatePic3 with ListBox2, but this one also tests
+    ''' wmppsMediaEnded.
     ''' </summary>
     Private Sub Timer12_Tick(sender As System.Object, e As System.EventArgs) Handles Timer12.Tick
         Try
-            If CreatePic3.cmplayer1.playState = 3 Then Exit Sub
+            If CreatePic3.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
 
 
-            If CreatePic3.cmplayer1.playState = 8 Then
+            If CreatePic3.cmplayer1.playState = WMPLib.WMPPlayState.wmppsMediaEnded Then
                 CreatePic3.cmplayer1.URL = Nothing
                 CreatePic3.cmplayer1.Refresh()
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -157,7 +157,7 @@ Partial Public Class PelneliaSelect
                 Exit Sub
             End If
 
-            If CreatePic3.cmplayer1.playState = 2 Then
+            If CreatePic3.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPaused Then
                 CreatePic3.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -169,7 +169,7 @@ Partial Public Class PelneliaSelect
 
                 Exit Sub
             End If
-            If CreatePic3.cmplayer1.playState = 7 Then
+            If CreatePic3.cmplayer1.playState = WMPLib.WMPPlayState.wmppsWaiting Then
                 CreatePic3.cmplayer1.URL = Nothing
 
                 Dim RandomGenerator4 As New Random(Guid.NewGuid().GetHashCode())
@@ -181,7 +181,7 @@ Partial Public Class PelneliaSelect
 
                 Exit Sub
             End If
-            If CreatePic3.cmplayer1.playState = 0 Then
+            If CreatePic3.cmplayer1.playState = WMPLib.WMPPlayState.wmppsUndefined Then
                 CreatePic3.cmplayer1.URL = Nothing
 
 

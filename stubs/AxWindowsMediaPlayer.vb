@@ -11,6 +11,7 @@ Namespace WMPLib
         wmppsPaused = 2
         wmppsPlaying = 3
         wmppsWaiting = 7
+        wmppsMediaEnded = 8
     End Enum
 
     Public Class IWMPSettings
