@@ -409,7 +409,7 @@ Public Class CreatePic18
             Me.CreatePictureBox1.AllowDrop = True
             Me.Size = New Size(39, 36)
             ' The integer 1 converts to True.
-            Me.TopMost = 1
+            Me.TopMost = True
         Catch ex As Exception
         End Try
     End Sub
@@ -588,7 +588,7 @@ Public Class CreatePic18
         End Try
         ' Timer5 disables itself after one tick, so each time it is enabled it opens at most one
         ' link, one second later.
-        Timer5.Enabled = 0
+        Timer5.Enabled = False
     End Sub
 
     Private Sub CreatePictureBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles CreatePictureBox1.DragDrop
@@ -668,7 +668,7 @@ Public Class CreatePic18
             ' kept for when they are restored.
             cplayer.WindowState = FormWindowState.Minimized
 
-            CreatePic4.Visible = 0
+            CreatePic4.Visible = False
             CreatePic1.WindowState = FormWindowState.Minimized
             CreatePic5.WindowState = FormWindowState.Minimized
             CreatePic12.WindowState = FormWindowState.Minimized

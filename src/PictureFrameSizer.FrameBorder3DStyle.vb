@@ -24,7 +24,7 @@ Partial Public Class PictureFrameSizer
             ' This runs before the frame branches, so the main window's border is set whether or
             ' not a frame window is also changed.
             If MainControlRbtn.Checked = True Then
-                CPlayer.FormBorderStyle = 2 'FIXED 3D
+                CPlayer.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
             End If
             ' All-windows mode applies the border to slots 1 to 16 and ignores which number was
             ' typed.

@@ -260,12 +260,12 @@ Public Class STOPLAYER
             ' without touching the outer handler.
             Try
                 ' The integers convert to Boolean here: 1 is True and 0 is False.
-                CPlayer.Unpause1.Visible = 1
-                CPlayer.Unpause1.Enabled = 0
-                CPlayer.RepeatCB1.Checked = 0
-                CPlayer.ModeBtn.Checked = 0
-                CPlayer.backselec1.Enabled = 1
-                CPlayer.fowardselec1.Enabled = 1
+                CPlayer.Unpause1.Visible = True
+                CPlayer.Unpause1.Enabled = False
+                CPlayer.RepeatCB1.Checked = False
+                CPlayer.ModeBtn.Checked = False
+                CPlayer.backselec1.Enabled = True
+                CPlayer.fowardselec1.Enabled = True
                 CPlayer.Timer1.Stop()
                 CPlayer.Timer7.Stop()
                 CPlayer.ProgressBar1.Value = 0
@@ -275,9 +275,9 @@ Public Class STOPLAYER
                 ' The main player's buttons are only switched back to Play when that window is
                 ' showing.
                 If Player1.Visible Then
-                    Player1.MainUnpause.Visible = 0
-                    Player1.MainPause.Visible = 0
-                    Player1.MainPlay.Visible = 1
+                    Player1.MainUnpause.Visible = False
+                    Player1.MainPause.Visible = False
+                    Player1.MainPlay.Visible = True
                 End If
             Catch
 
