@@ -390,6 +390,8 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j16-", 1)
+                   ' Players that earlier tests left playing are stopped first.
+                   Ui.Raise(cp.StopAllPlayers, "Click")
                    Dim lists = New ListBox() {cp.ChordsDJList1, cp.ChordsDJList2, cp.ChordsDJList3, cp.ChordsDJList4, cp.ChordsDJList5, cp.ChordsDJList6, cp.ChordsDJList7, cp.ChordsDJList8}
                    Dim players = New AxWMPLib.AxWindowsMediaPlayer() {cp.cmplayer1, cp.cmplayer2, cp.cmplayer3, cp.cmplayer4, cp.cmplayer5, cp.cmplayer6, cp.cmplayer7, cp.cmplayer8}
                    Dim active = New CheckBox() {cp.ViewReprod1, cp.ViewReprod2, cp.ViewReprod3, cp.ViewReprod4, cp.ViewReprod5, cp.ViewReprod6, cp.ViewReprod7, cp.ViewReprod8}
@@ -470,6 +472,10 @@ Public Class PlayersTests
                    ' Player 1's level is OPTIONS MENU I's slider (CreatePic15.TrackBar1), not
                    ' CPlayer's hidden TrackBar1: the window opens at it, plays at it and moves it.
                    Dim level = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   ' A fade of player 1 that an earlier test left running (Timer25 down, Timer33 up)
+                   ' would move its slider while this test reads it.
+                   cp.Timer25.Stop()
+                   cp.Timer33.Stop()
                    level.Value = 37
                    Ui.Raise(cp.LoadPlayerAplc1, "Click")
                    Dim p1 = Global.PELNELIA.My.MyProject.Forms.Player1
@@ -793,6 +799,10 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim slider = Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1
+                   ' A fade of player 1 that an earlier test left running (Timer25 down, Timer33 up)
+                   ' would move its slider while this test reads it.
+                   cp.Timer25.Stop()
+                   cp.Timer33.Stop()
                    slider.Value = 100
                    cp.VolumeSlidTwoP.Checked = True
                    Ui.Raise(Global.PELNELIA.My.MyProject.Forms.Scan.ScanBtn, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
