@@ -88,7 +88,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J63_CategoryTitlesAndLinksComeFromTheServerAndASiteIsOpened()
+    Public Sub CategoryTitlesAndLinksComeFromTheServerAndASiteIsOpened()
         Content.Serve("files.example/NewsPelnelia/PelneliaNewsWeekLink.txt", "www.weekpick.example")
         Content.Serve("files.example/PelneliaBrowse/CATEGORIES/CATL1/CATL1.txt", "Music sites")
         Content.Serve("links.example/browse/CATEGORIES/CATL1/CATLINKS1.txt",
@@ -117,7 +117,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J63_MissingFilesGiveTheStartPageAndEmptyTitles()
+    Public Sub MissingFilesGiveTheStartPageAndEmptyTitles()
         Content.Remove("files.example/NewsPelnelia/PelneliaNewsWeekLink.txt")
         Content.Serve("files.example/PelneliaBrowse/CATEGORIES/CAT1/CAT1.txt", "")
         Content.Remove("files.example/PelneliaBrowse/CATEGORIES/CATB1/CATB1.txt")
@@ -134,7 +134,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J63_TheSecondCategoryPageLoadsItsOwnLinks()
+    Public Sub TheSecondCategoryPageLoadsItsOwnLinks()
         Content.Serve("files.example/browse/CATEGORIES/CATB1/CATB1LINKS.txt", "www.b-one.example")
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
@@ -153,7 +153,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J63_ALinkListThatArrivesInPiecesIsLoadedWhole()
+    Public Sub ALinkListThatArrivesInPiecesIsLoadedWhole()
         Dim links = Enumerable.Range(1, 150).Select(Function(i) "www.site" & i.ToString("000") & ".example").ToArray()
         Content.Serve("files.example/browser/CATEGORIES/CATB18/CATB18LINKS.txt", String.Join(vbLf, links))
         Ui.Run(Sub()
@@ -169,7 +169,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J64_APdfFileIsShownInTheReader()
+    Public Sub APdfFileIsShownInTheReader()
         Dim pdf = Ui.MakeFile("docs/letter.PDF", "%PDF-1.4")
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
@@ -184,7 +184,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J65_TheNewsCoversAndMessageAreDownloaded()
+    Public Sub TheNewsCoversAndMessageAreDownloaded()
         Dim png = Function(w As Integer)
                       Using b As New System.Drawing.Bitmap(w, 20), m As New MemoryStream()
                           b.Save(m, System.Drawing.Imaging.ImageFormat.Png)
@@ -205,7 +205,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J66_TheBrowseMenuOpensTheFileExplorerAndTheVideoScreen()
+    Public Sub TheBrowseMenuOpensTheFileExplorerAndTheVideoScreen()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
                    Dim menu = Global.PELNELIA.My.MyProject.Forms.CreatePic12
@@ -219,7 +219,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J66_PicturesChosenAfterACancelAreAllAddedAndTheCategoriesReplaceThem()
+    Public Sub PicturesChosenAfterACancelAreAllAddedAndTheCategoriesReplaceThem()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
                    Dim menu = Global.PELNELIA.My.MyProject.Forms.CreatePic12
@@ -247,7 +247,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J67_ATypedTextIsReadAloudAndCleared()
+    Public Sub ATypedTextIsReadAloudAndCleared()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
                    f.Show()
@@ -265,7 +265,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J67_AnEmptyReaderOrANoSpeaksNothing()
+    Public Sub AnEmptyReaderOrANoSpeaksNothing()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic5
                    Voice.Listen()
@@ -283,7 +283,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J68_TheSearchedPageIsSpokenOnlyWithTheVoiceOn()
+    Public Sub TheSearchedPageIsSpokenOnlyWithTheVoiceOn()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic16
                    Dim voiceMan = Global.PELNELIA.My.MyProject.Forms.CreatePic9.ActivateVoiceMan
@@ -301,7 +301,7 @@ Public Class BrowseTests
     End Sub
 
     <Fact>
-    Public Sub J69_TheLinkWallOperationsStartAndStop()
+    Public Sub TheLinkWallOperationsStartAndStop()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.CreatePic9
                    f.Show()

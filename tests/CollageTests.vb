@@ -44,7 +44,7 @@ Public Class CollageTests
     End Function
 
     <Fact>
-    Public Sub J49_PictureListTimesItsPicturesIntoTheFrameAndIsSavedAsText()
+    Public Sub PictureListTimesItsPicturesIntoTheFrameAndIsSavedAsText()
         Ui.Run(Sub()
                    Dim c = OpenCollage()
                    Assert.True(c.Visible)
@@ -103,7 +103,7 @@ Public Class CollageTests
     End Sub
 
     <Fact>
-    Public Sub J50_CollageLayoutSlotIsSavedAndRestored()
+    Public Sub CollageLayoutSlotIsSavedAndRestored()
         Ui.Run(Sub()
                    StartCPlayer()
                    Ui.Raise(Forms.CPlayer.CollageScenesOn, "Click")
@@ -168,7 +168,7 @@ Public Class CollageTests
     End Sub
 
     <Fact>
-    Public Sub J51_OverlayTextsSlotIsSavedAndRestored()
+    Public Sub OverlayTextsSlotIsSavedAndRestored()
         Ui.Run(Sub()
                    StartCPlayer()
                    Ui.Raise(Forms.CPlayer.TextsScenesOn, "Click")

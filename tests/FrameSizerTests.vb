@@ -44,7 +44,7 @@ Public Class FrameSizerTests
     End Function
 
     <Fact>
-    Public Sub J52_RightHandleWidensTheNumberedPopOutFrameWhileHeld()
+    Public Sub RightHandleWidensTheNumberedPopOutFrameWhileHeld()
         Ui.Run(Sub()
                    Dim s = Sizer(fresh:=True)
                    Assert.True(s.Visible)
@@ -62,7 +62,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_NumbersOutsideTheTargetsRangeOnlyShowTheRange()
+    Public Sub NumbersOutsideTheTargetsRangeOnlyShowTheRange()
         Ui.Run(Sub()
                    Dim s = Sizer()
                    s.PopOutPicRbtn.Checked = True
@@ -96,7 +96,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_ANumberOutOfRangeDuringAResizeStopsItAndSaysSoOnce()
+    Public Sub ANumberOutOfRangeDuringAResizeStopsItAndSaysSoOnce()
         Ui.Run(Sub()
                    Dim s = Sizer()
                    Dim interval = s.Timer2.Interval
@@ -125,7 +125,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_TheTargetButtonDecidesWhichFrameMoves()
+    Public Sub TheTargetButtonDecidesWhichFrameMoves()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -147,7 +147,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_OneClickPicksATargetOfEitherGroup()
+    Public Sub OneClickPicksATargetOfEitherGroup()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -166,7 +166,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_ReleasingTheTopOrBottomHandleStopsTheFlashResize()
+    Public Sub ReleasingTheTopOrBottomHandleStopsTheFlashResize()
         Ui.Run(Sub()
                    Dim s = Sizer()
                    s.FlashPicRbtn.Checked = True
@@ -183,7 +183,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_APictureDroppedOnAPopOutFrameIsShownScaled()
+    Public Sub APictureDroppedOnAPopOutFrameIsShownScaled()
         Ui.Run(Sub()
                    Start()
                    Dim frame = Global.PELNELIA.My.MyProject.Forms.CreatePic11
@@ -202,7 +202,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_ACancelledMusicCueLeavesThePlaylistSelection()
+    Public Sub ACancelledMusicCueLeavesThePlaylistSelection()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -221,7 +221,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_AMusicCueThatFindsNothingLeavesThePlaylistSelection()
+    Public Sub AMusicCueThatFindsNothingLeavesThePlaylistSelection()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -250,7 +250,7 @@ Public Class FrameSizerTests
     ' The sizer's own cue (SelCue) on player 1's list, with the song listed twice: the cue goes
     ' one before the last copy it matched, not before the first one.
     <Fact>
-    Public Sub J52_ACueOfASongListedTwiceGoesBeforeItsLastCopy()
+    Public Sub ACueOfASongListedTwiceGoesBeforeItsLastCopy()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -280,7 +280,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J52_ScreenOnesAutoPlayCanPickTheLastVideoOfItsList()
+    Public Sub ScreenOnesAutoPlayCanPickTheLastVideoOfItsList()
         Ui.Run(Sub()
                    Start()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
@@ -303,7 +303,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J53_ColourStyleAndBorderGoToTheNumberedFramesPanels()
+    Public Sub ColourStyleAndBorderGoToTheNumberedFramesPanels()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -328,7 +328,7 @@ Public Class FrameSizerTests
     ' A frame number typed as "02" passes the range check and so reaches frame 2, and a box that
     ' is not a number gets the range message.
     <Fact>
-    Public Sub J53_AFrameNumberTypedWithALeadingZeroStylesThatFrame()
+    Public Sub AFrameNumberTypedWithALeadingZeroStylesThatFrame()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -355,7 +355,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J53_AutomaticFrameColourRecoloursTheDrawnFrameEveryTenTicks()
+    Public Sub AutomaticFrameColourRecoloursTheDrawnFrameEveryTenTicks()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -376,7 +376,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J54_RandomCreateTemplatePlacesTheFrames()
+    Public Sub RandomCreateTemplatePlacesTheFrames()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -393,7 +393,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J55_PopOutTextIsShownWrittenColouredAndHidden()
+    Public Sub PopOutTextIsShownWrittenColouredAndHidden()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -418,7 +418,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J55_InsideTextsAndPicturesOfTheMainFrameAreShownAndHidden()
+    Public Sub InsideTextsAndPicturesOfTheMainFrameAreShownAndHidden()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()
@@ -437,7 +437,7 @@ Public Class FrameSizerTests
     End Sub
 
     <Fact>
-    Public Sub J56_FadeOutKeepsTheShownFramesSizesAndPutsThemBack()
+    Public Sub FadeOutKeepsTheShownFramesSizesAndPutsThemBack()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim s = Sizer()

@@ -59,7 +59,7 @@ Public Class MenuTests
     End Function
 
     <Fact>
-    Public Sub J1_AccessCMdiaShowsLoadScreenAndCPlayerAndLocksTheLayoutButtons()
+    Public Sub AccessCMdiaShowsLoadScreenAndCPlayerAndLocksTheLayoutButtons()
         Ui.Run(Sub()
                    Menu.Show()
                    ' The load screen's own 500 ms timer closes it at any message pumped while the
@@ -84,7 +84,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J2_EightPlayersFillsAllEightListsFromTheThreeFoldersAndStartsPlayer1()
+    Public Sub EightPlayersFillsAllEightListsFromTheThreeFoldersAndStartsPlayer1()
         Ui.Run(Sub()
                    Ui.UserFolders()
                    Directory.CreateDirectory("C:\CmMusic")
@@ -118,7 +118,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J3_CollageIIShowsCPlayerWithTheSelectionsTimerRunning()
+    Public Sub CollageIIShowsCPlayerWithTheSelectionsTimerRunning()
         Ui.Run(Sub()
                    Dim putBack = KeepCPlayerLayout()
                    Menu.SelectionsTiming.Checked = True
@@ -262,7 +262,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J4_OpenFrontPresentationShowsThePictureOnABorderlessScreener()
+    Public Sub OpenFrontPresentationShowsThePictureOnABorderlessScreener()
         Ui.Run(Sub()
                    Dim pic = MakePicture("front.pic", 40, 30)
                    Menu.Show()
@@ -278,7 +278,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J5_TheMenuRemotePlaysSkipsPausesAndStopsCPlayersPlayers()
+    Public Sub TheMenuRemotePlaysSkipsPausesAndStopsCPlayersPlayers()
         Ui.Run(Sub()
                    OpenCPlayer()
                    CPlayer.randomplayers.Checked = False
@@ -330,7 +330,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J6_TheMenuHidesShowsAndResetsCPlayerParts()
+    Public Sub TheMenuHidesShowsAndResetsCPlayerParts()
         Ui.Run(Sub()
                    OpenCPlayer()
                    Ui.Raise(Menu.HideAllControls, "Click")
@@ -347,7 +347,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J7_GotoWebPageOpensTheAddressInCPlayersMainBrowser()
+    Public Sub GotoWebPageOpensTheAddressInCPlayersMainBrowser()
         Ui.Run(Sub()
                    Dim page = Ui.MakeFile("page.html", "<html><body>Pelnelia</body></html>")
                    OpenCPlayer()
@@ -360,7 +360,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub J8_TheMenuCaptionsAndPicturesTakeTheChosenFontColourAndImage()
+    Public Sub TheMenuCaptionsAndPicturesTakeTheChosenFontColourAndImage()
         Ui.Run(Sub()
                    Dim pic = MakePicture("left.pic", 24, 12)
                    OpenCPlayer()

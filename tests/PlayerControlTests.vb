@@ -45,7 +45,7 @@ Public Class PlayerControlTests
     End Function
 
     <Fact>
-    Public Sub J47_FilesDroppedOnAListAreSentToTheChosenPlayers()
+    Public Sub FilesDroppedOnAListAreSentToTheChosenPlayers()
         Ui.Run(Sub()
                    Open()
                    Assert.True(PC.Visible)
@@ -137,7 +137,7 @@ Public Class PlayerControlTests
     End Sub
 
     <Fact>
-    Public Sub J48_CompactRemoteStepsPlayer1ThroughItsList()
+    Public Sub CompactRemoteStepsPlayer1ThroughItsList()
         Ui.Run(Sub()
                    Open()
                    Dim a = Ui.MakeFile("remote/a.mp3")
@@ -167,7 +167,7 @@ Public Class PlayerControlTests
     ' Collapsing the remote while its group and controls still open stops the opening, so both
     ' settle closed.
     <Fact>
-    Public Sub J48_RemoteCollapsedWhileOpeningSettlesClosed()
+    Public Sub RemoteCollapsedWhileOpeningSettlesClosed()
         Ui.Run(Sub()
                    Open()
                    PC.PlayerGroup1.Height = 45

@@ -40,7 +40,7 @@ Public Class PlayersTests
     ' ---------------------------------------------------------------- one test a job
 
     <Fact>
-    Public Sub J09_PlaysTheListOnItsPlayer()
+    Public Sub PlaysTheListOnItsPlayer()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j9-", 2)
@@ -61,7 +61,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J10_PauseResumeSkipAndStopPlayer1()
+    Public Sub PauseResumeSkipAndStopPlayer1()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j10-", 3)
@@ -83,7 +83,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J11_DroppedFilesBuildTheListAndRemoveTakesTheSelection()
+    Public Sub DroppedFilesBuildTheListAndRemoveTakesTheSelection()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j11-", 3)
@@ -103,7 +103,7 @@ Public Class PlayersTests
 
     ' A track queued twice: Remove takes the copy that is selected, not the earlier one.
     <Fact>
-    Public Sub J11_RemoveTakesTheSelectedCopyOfARepeatedTrack()
+    Public Sub RemoveTakesTheSelectedCopyOfARepeatedTrack()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j11dup-", 2)
@@ -116,7 +116,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J12_SavedPlaylistLoadsBackAppended()
+    Public Sub SavedPlaylistLoadsBackAppended()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j12-", 3)
@@ -137,7 +137,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_SoundSearchFillsTheChosenLists()
+    Public Sub SoundSearchFillsTheChosenLists()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.UserFolders()
@@ -167,7 +167,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_PictureSearchListsEachPictureOnceOnASecondClick()
+    Public Sub PictureSearchListsEachPictureOnceOnASecondClick()
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
@@ -183,7 +183,7 @@ Public Class PlayersTests
 
     ' Each deck's picture search, clicked twice, lists each picture once, tiff files too.
     <Fact>
-    Public Sub J13_DeckPictureSearchListsEachPictureOnceOnASecondClick()
+    Public Sub DeckPictureSearchListsEachPictureOnceOnASecondClick()
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
@@ -200,7 +200,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_StartListHoldsADesktopFileOnce()
+    Public Sub StartListHoldsADesktopFileOnce()
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
@@ -214,7 +214,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_ARefilledListPlaysWhenItsSavedPlaceIsGone()
+    Public Sub ARefilledListPlaysWhenItsSavedPlaceIsGone()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.UserFolders()
@@ -235,7 +235,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_SearchAutoplayAnsweredNoStaysOff()
+    Public Sub SearchAutoplayAnsweredNoStaysOff()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.SrchAutoPlay.Checked = False
@@ -250,7 +250,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J13_ListSearchWithNothingSelectedSelectsTheFirstFile()
+    Public Sub ListSearchWithNothingSelectedSelectsTheFirstFile()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.UserFolders()
@@ -269,7 +269,7 @@ Public Class PlayersTests
     ' With no C:\CmMusic folder and nothing found in Music or on the desktop, each chosen list
     ' is emptied and counted, and the search goes on to the next deck.
     <Fact>
-    Public Sub J13_SoundSearchWithoutCmMusicOrFindsStillCountsEachDeck()
+    Public Sub SoundSearchWithoutCmMusicOrFindsStillCountsEachDeck()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim music = Environment.GetEnvironmentVariable("XDG_MUSIC_DIR"), desk = Environment.GetEnvironmentVariable("XDG_DESKTOP_DIR")
@@ -296,7 +296,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J14_SearchByNameAndJumpByNumber()
+    Public Sub SearchByNameAndJumpByNumber()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j14-", 3)
@@ -314,7 +314,7 @@ Public Class PlayersTests
 
     ' J14 rule: a name or a number that finds no track says so, and never that it was found.
     <Fact>
-    Public Sub J14_SearchThatFindsNothingSaysNoMatch()
+    Public Sub SearchThatFindsNothingSaysNoMatch()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ChordsDJList2.Items.Clear()
@@ -335,7 +335,7 @@ Public Class PlayersTests
 
     ' A song search with the same title listed twice selects the later copy, the last match.
     <Fact>
-    Public Sub J14_SearchOfATitleListedTwiceSelectsTheLastCopy()
+    Public Sub SearchOfATitleListedTwiceSelectsTheLastCopy()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j14d-", 2)
@@ -351,7 +351,7 @@ Public Class PlayersTests
     ' Closing a deck's search controls while they still open stops the opening, so the panel
     ' settles closed.
     <Fact>
-    Public Sub J14_SearchControlsClosedWhileOpeningSettleClosed()
+    Public Sub SearchControlsClosedWhileOpeningSettleClosed()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.Raise(cp.songsearch2, "Click")
@@ -367,7 +367,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J15_SliderMuteAndFadeSetTheVolume()
+    Public Sub SliderMuteAndFadeSetTheVolume()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ViewReprod6.Checked = True
@@ -386,7 +386,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J16_PlayAllStartsEveryActivePlayerAndStopAllStopsThem()
+    Public Sub PlayAllStartsEveryActivePlayerAndStopAllStopsThem()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j16-", 1)
@@ -410,7 +410,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J17_EightPlayerViewPutsTheActivePlayersInAGrid()
+    Public Sub EightPlayerViewPutsTheActivePlayersInAGrid()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim active = New CheckBox() {cp.ViewReprod1, cp.ViewReprod2, cp.ViewReprod3, cp.ViewReprod4, cp.ViewReprod5, cp.ViewReprod6, cp.ViewReprod7, cp.ViewReprod8}
@@ -435,7 +435,7 @@ Public Class PlayersTests
 
     ' A player's view button gives it the size of the picture view ticked (here view 1).
     <Fact>
-    Public Sub J17_PlayerViewTakesTheTickedPictureViewSize()
+    Public Sub PlayerViewTakesTheTickedPictureViewSize()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ViewReprod5.Checked = True
@@ -447,7 +447,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J18_ListColourIsRememberedInSettings()
+    Public Sub ListColourIsRememberedInSettings()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ViewReprod2.Checked = True
@@ -463,7 +463,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J19_DetachedPlayerWindowDrivesItsPlayer()
+    Public Sub DetachedPlayerWindowDrivesItsPlayer()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j19-", 2)
@@ -504,7 +504,7 @@ Public Class PlayersTests
     ' A deck window's volume buttons step its slider by one, and the player, the deck's slider on
     ' CPlayer and the label all take that level.
     <Fact>
-    Public Sub J19_DeckWindowVolumeButtonsGiveThePlayerTheSteppedLevel()
+    Public Sub DeckWindowVolumeButtonsGiveThePlayerTheSteppedLevel()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.TrackBar5.Value = 40
@@ -525,7 +525,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J20_MainPlayerPlaysStepsAndStopsItsList()
+    Public Sub MainPlayerPlaysStepsAndStopsItsList()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim t = Tracks("j20-", 2)
@@ -560,7 +560,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J21_BouncingPlayerMovesAndCaptionIsSaved()
+    Public Sub BouncingPlayerMovesAndCaptionIsSaved()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ViewReprod3.Checked = True
@@ -579,7 +579,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J22_WebAddressIsSavedAndThePlayerMakesWay()
+    Public Sub WebAddressIsSavedAndThePlayerMakesWay()
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.PlayerWebPg2.Text = "www.example.com"
@@ -593,7 +593,7 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
-    Public Sub J23_DroppedFrontPictureIsShownAndItsSizeSaved()
+    Public Sub DroppedFrontPictureIsShownAndItsSizeSaved()
         Ui.Run(Sub()
                    Dim cp = Open()
                    Dim img = Path.Combine(Directory.CreateDirectory(Path.Combine(Ui.Scratch, "j23")).FullName, "front.png")

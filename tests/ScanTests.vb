@@ -2,7 +2,7 @@
 Public Class ScanTests
 
     <Fact>
-    Public Sub J70_TheLinksAreSavedToATextFileAndLoadedBack()
+    Public Sub TheLinksAreSavedToATextFileAndLoadedBack()
         Dim file = Path.Combine(Ui.Scratch, "links/mylinks.txt")
         Directory.CreateDirectory(Path.GetDirectoryName(file))
         Ui.Run(Sub()
@@ -24,7 +24,7 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub J70_TheSavedFileIsKeptForStartupOnlyWithAYes()
+    Public Sub TheSavedFileIsKeptForStartupOnlyWithAYes()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
                    f.DefaultLoadList.Checked = False
@@ -44,7 +44,7 @@ Public Class ScanTests
     ' The file kept for startup is empty: CPlayer's start still runs to its end, where it marks
     ' the screen loaded (a close clears the mark).
     <Fact>
-    Public Sub J70_AnEmptySavedFileStillLetsThePlayerStart()
+    Public Sub AnEmptySavedFileStillLetsThePlayerStart()
         Ui.Run(Sub()
                    Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
                    Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
@@ -63,7 +63,7 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub J70_ThePaidVersionButtonsOnlyShowTheirNotice()
+    Public Sub ThePaidVersionButtonsOnlyShowTheirNotice()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
                    f.TransferGroupBox.Items.Clear()
@@ -78,7 +78,7 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub J71_ScanFadesTheChosenPlayersAndStopScanEndsIt()
+    Public Sub ScanFadesTheChosenPlayersAndStopScanEndsIt()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
                    Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
@@ -107,7 +107,7 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub J71_WithNoPlayersChosenTheScanAsksForThem()
+    Public Sub WithNoPlayersChosenTheScanAsksForThem()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
                    Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer

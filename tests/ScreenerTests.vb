@@ -43,7 +43,7 @@ Public Class ScreenerTests
     End Sub
 
     <Fact>
-    Public Sub J31_MainListFromTheDialogPlaysOnTheScreen()
+    Public Sub MainListFromTheDialogPlaysOnTheScreen()
         Ui.Run(Sub()
                    FreshScreen()
                    Ui.Raise(Screener.ScreenPic, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
@@ -64,7 +64,7 @@ Public Class ScreenerTests
     End Sub
 
     <Fact>
-    Public Sub J31_PicturesAreDroppedOnAndDraggedAcrossTheScreen()
+    Public Sub PicturesAreDroppedOnAndDraggedAcrossTheScreen()
         Ui.Run(Sub()
                    FreshScreen()
                    Screener.Pic3.Visible = True
@@ -80,7 +80,7 @@ Public Class ScreenerTests
     End Sub
 
     <Fact>
-    Public Sub J31_GadgetDoubleClickSwapsPicturesAndVideo()
+    Public Sub GadgetDoubleClickSwapsPicturesAndVideo()
         Ui.Run(Sub()
                    FreshScreen()
                    Dim click = New MouseEventArgs(MouseButtons.Left, 2, 3, 3, 0)

@@ -23,7 +23,7 @@ Public Class SelectTests
     End Function
 
     <Fact>
-    Public Sub J57_LinksViewArrangesTheFramesAndMaxiModeFramesTheMainPicture()
+    Public Sub LinksViewArrangesTheFramesAndMaxiModeFramesTheMainPicture()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -44,7 +44,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J57_TimedViewTogglesBetweenLinksAndFacelinks()
+    Public Sub TimedViewTogglesBetweenLinksAndFacelinks()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -66,7 +66,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J58_ScreenOnePlaysItsListAndStops()
+    Public Sub ScreenOnePlaysItsListAndStops()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -97,7 +97,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J59_OneColourAndBorderGoToAllWindows()
+    Public Sub OneColourAndBorderGoToAllWindows()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -122,7 +122,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J60_TextWindowIsShownWrittenAndHidden()
+    Public Sub TextWindowIsShownWrittenAndHidden()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -141,7 +141,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J61_FacelinksShowTheWidgetsAndHideTheMediaCentreUntilLinksView()
+    Public Sub FacelinksShowTheWidgetsAndHideTheMediaCentreUntilLinksView()
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
@@ -163,7 +163,7 @@ Public Class SelectTests
     End Sub
 
     <Fact>
-    Public Sub J62_DecliningTheShutdownCancelsItWithShutdownSlashA()
+    Public Sub DecliningTheShutdownCancelsItWithShutdownSlashA()
         Ui.Run(Sub()
                    Dim p = Panel()
                    p.UserTime.Text = "90"

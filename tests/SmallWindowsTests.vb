@@ -11,7 +11,7 @@ Public Class SmallWindowsTests
     ' Timer1 is stopped here: under Mono a shell-opened link raises Win32Exception, so it is not
     ' let tick in the test's message loop.
     <Fact>
-    Public Sub J72_WidgetDoubleClickFadesAndQueuesItsLink()
+    Public Sub WidgetDoubleClickFadesAndQueuesItsLink()
         Ui.Run(Sub()
                    Dim w = Forms.ANIMALS
                    w.Show()
@@ -28,7 +28,7 @@ Public Class SmallWindowsTests
 
     ' Opacity = (Maximum - Value + 1) / 100 on the window chosen by the radio buttons.
     <Fact>
-    Public Sub J73_SliderSetsTheChosenWindowsOpacity()
+    Public Sub SliderSetsTheChosenWindowsOpacity()
         Ui.Run(Sub()
                    Dim f = Forms.FormOpacity
                    f.Show()
@@ -108,7 +108,7 @@ Public Class SmallWindowsTests
 
     ' Stop lays CPlayer out in its compact row and stops the icon movement; Start sets it moving.
     <Fact>
-    Public Sub J74_ControlResetStopsAndStartsTheCompactCollage()
+    Public Sub ControlResetStopsAndStartsTheCompactCollage()
         Ui.Run(Sub()
                    Dim c = Forms.ControlReset
                    Dim p = Forms.CPlayer
@@ -131,7 +131,7 @@ Public Class SmallWindowsTests
     ' A saved selection list is written one path per line, marked as the startup list, and read
     ' into CPlayer's list 1 when the window opens again.
     <Fact>
-    Public Sub J75_SavedSelectionListIsLoadedAtTheNextOpening()
+    Public Sub SavedSelectionListIsLoadedAtTheNextOpening()
         Ui.Run(Sub()
                    Dim s = Forms.SelectionsLinks
                    s.Show()
