@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Net.Sockets
 
-' CPlayer's automation (jobs 33 to 45): action codes, the date and time tasks of Timer98,
+' CPlayer's automation: action codes, the date and time tasks of Timer98,
 ' e-mail, shutdown, reminders, mouse programs, recording, sounds and the user guide.
 Public Class AutomationTests
     ' The harmless `shutdown` of tests/run.sh logs its arguments here; Shell() does not wait.
@@ -23,7 +23,7 @@ Public Class AutomationTests
         cp.TaTmeChckBox1.Checked = True
     End Sub
 
-    ' J33: when the chosen song comes up on player 1, its action runs once (code 6: reminder).
+    ' When the chosen song comes up on player 1, its action runs once (code 6: reminder).
     <Fact>
     Public Sub SongActionRunsWhenTheChosenSongComesUp()
         Ui.Run(Sub()
@@ -49,7 +49,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J33: the second song trigger runs its own action (code 5: start the player typed in the
+    ' The second song trigger runs its own action (code 5: start the player typed in the
     ' player box) when its song comes up.
     <Fact>
     Public Sub SecondSongActionStartsTheTypedPlayer()
@@ -80,7 +80,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J33 rule: the find-and-play player box takes player 8 without a notice, warns on letters,
+    ' The find-and-play player box takes player 8 without a notice, warns on letters,
     ' and can be emptied to type another number.
     <Fact>
     Public Sub PlayerBoxTakesPlayer8AndWarnsOnLetters()
@@ -97,7 +97,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J33 rule: each group of player boxes (song b, picture, picture b, index, index b) holds one
+    ' Each group of player boxes (song b, picture, picture b, index, index b) holds one
     ' choice; ticking another box of the group moves the tick to it.
     <Fact>
     Public Sub TickingAnotherPlayerBoxMovesTheChoiceToIt()
@@ -116,7 +116,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J34: a task set a moment ahead runs its action when Timer98 ticks after that moment
+    ' A task set a moment ahead runs its action when Timer98 ticks after that moment
     ' (code 1: shutdown in 60 s), once.
     <Fact>
     Public Sub DateTimeTaskRunsItsActionWhenItsMomentComes()
@@ -137,7 +137,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J34 rule: a task falls due when its date and time are not later than now, whatever the
+    ' A task falls due when its date and time are not later than now, whatever the
     ' date's day; text that is no date or time never falls due.
     <Fact>
     Public Sub TasksFallDueOnlyOnceTheirDateAndTimeHaveCome()
@@ -168,7 +168,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J33/J34 rule: the shutdown codes run only with their option ticked (code 2: restart).
+    ' The shutdown codes run only with their option ticked (code 2: restart).
     <Fact>
     Public Sub ShutdownCodesRunOnlyWithTheirOptionTicked()
         Ui.Run(Sub()
@@ -186,7 +186,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J34 rule: an action code outside 0-15 typed into a task is refused with a notice.
+    ' An action code outside 0-15 typed into a task is refused with a notice.
     <Fact>
     Public Sub TaskActionCodeOutsideTheTableIsRefused()
         Ui.Run(Sub()
@@ -201,7 +201,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J35: a task with code 3 sends the e-mail through the server the user typed, with STARTTLS
+    ' A task with code 3 sends the e-mail through the server the user typed, with STARTTLS
     ' and the user's login. The server is Debian's python3-aiosmtpd on this machine, started and
     ' stopped here, with a certificate made here and trusted by Mono for this test's user.
     <Fact>
@@ -248,7 +248,7 @@ Public Class AutomationTests
         End Try
     End Sub
 
-    ' J35: an address typed wrong sends nothing and says so.
+    ' An address typed wrong sends nothing and says so.
     <Fact>
     Public Sub EmailTaskWithAWrongAddressSaysItWasNotSent()
         Ui.Run(Sub()
@@ -276,7 +276,7 @@ Public Class AutomationTests
         End Using
     End Sub
 
-    ' J36: the cancel button aborts a pending shutdown through `shutdown -a`.
+    ' The cancel button aborts a pending shutdown through `shutdown -a`.
     <Fact>
     Public Sub CancelShutdownRunsShutdownAbort()
         Ui.Run(Sub()
@@ -286,7 +286,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J37: the typed reminder is shown on the message board.
+    ' The typed reminder is shown on the message board.
     <Fact>
     Public Sub ReminderIsShownOnTheMessageBoard()
         Ui.Run(Sub()
@@ -300,7 +300,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J38: the mouse is sent to X,Y (the click itself is a Windows call, absent here), and the
+    ' The mouse is sent to X,Y (the click itself is a Windows call, absent here), and the
     ' live readout shows the pointer beside the buttons.
     <Fact>
     Public Sub MouseGoesToTheTypedPositionAndTheReadoutFollows()
@@ -321,7 +321,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J38: "Activate all" ticks the five steps of page II and "Execute" runs each once (code 1:
+    ' "Activate all" ticks the five steps of page II and "Execute" runs each once (code 1:
     ' move the mouse to the step's X,Y).
     <Fact>
     Public Sub MouseProgramStepsRunOnceWhenExecuted()
@@ -342,7 +342,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J39: recording swaps the buttons (the Windows recorder is absent here) and playing back a
+    ' Recording swaps the buttons (the Windows recorder is absent here) and playing back a
     ' missing recording tells where it is looked for.
     <Fact>
     Public Sub RecorderButtonsSwapAndPlaybackTellsTheFile()
@@ -357,7 +357,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J40 and J41: a sound dropped on letter A becomes favourite 1, which a double-click adds to
+    ' A sound dropped on letter A becomes favourite 1, which a double-click adds to
     ' the chosen player; the assignment list is saved to a text file.
     <Fact>
     Public Sub SoundOnLetterABecomesAFavouriteAndTheListIsSaved()
@@ -383,7 +383,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J40: the first sound picked for a letter through its browse button reaches the
+    ' The first sound picked for a letter through its browse button reaches the
     ' assignment list and the saved list; on a later letters page (B3) it reaches the assignment
     ' list too.
     <Fact>
@@ -414,7 +414,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J42: a programmed picture runs its text action on double-click (code 9: the running
+    ' A programmed picture runs its text action on double-click (code 9: the running
     ' selection into caption 1).
     <Fact>
     Public Sub ProgrammedPictureRunsItsActionOnDoubleClick()
@@ -453,7 +453,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J42: an action code typed in picture 8's code box becomes its action, as for pictures 1-7.
+    ' An action code typed in picture 8's code box becomes its action, as for pictures 1-7.
     <Fact>
     Public Sub ActionCodeTypedForPicture8BecomesItsAction()
         Ui.Run(Sub()
@@ -465,7 +465,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J43: transparency on and off, borders off and on.
+    ' Transparency on and off, borders off and on.
     <Fact>
     Public Sub TransparencyAndBordersOfCPlayerToggle()
         Ui.Run(Sub()
@@ -484,7 +484,7 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
-    ' J45: F1 writes the user guide to C:\CmFiles and tries to open it (no viewer here); a
+    ' F1 writes the user guide to C:\CmFiles and tries to open it (no viewer here); a
     ' second F1 writes it over, so the file holds the guide once.
     <Fact>
     Public Sub F1WritesTheUserGuide()

@@ -76,7 +76,7 @@ Public Module Voice
     End Function
 End Module
 
-' Jobs 63-69: browse link categories, PDF, news covers, file explorer and video screen, reading
+' Browse link categories, PDF, news covers, file explorer and video screen, reading
 ' aloud, voice-echoed search, the link wall (CreatePic5, CreatePic9, CreatePic12, CreatePic16).
 Public Class BrowseTests
     Implements IClassFixture(Of ContentServerFixture)

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-' CPlayer's pictures, texts and windows (jobs 24 to 32), from the program's start: Menu's
+' CPlayer's pictures, texts and windows, from the program's start: Menu's
 ' DoorUnlock opens CPlayer, then each test drives CPlayer's own handlers.
 Friend Module CPlayerStart
     Private Opened As Boolean
@@ -45,7 +45,7 @@ Friend Module CPlayerStart
 End Module
 
 Public Class CPlayerPicturesTests
-    ' J24: pictures dropped on list 1 are shown in DjPicbox1, and the timed change moves on.
+    ' Pictures dropped on list 1 are shown in DjPicbox1, and the timed change moves on.
     <Fact>
     Public Sub PictureListSlideshowShowsTheNextPictureOnEachTick()
         Ui.Run(Sub()
@@ -67,7 +67,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J24 rule: past the last picture the list starts over only with repeat on; else it stops.
+    ' Past the last picture the list starts over only with repeat on; else it stops.
     <Fact>
     Public Sub SlideshowPastTheLastPictureWrapsOnlyWithRepeat()
         Ui.Run(Sub()
@@ -91,7 +91,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J24 rule: a faded step past the end of list 10 leaves its frame fully shown.
+    ' A faded step past the end of list 10 leaves its frame fully shown.
     <Fact>
     Public Sub FadedStepPastTheListEndLeavesTheFrameShown()
         Ui.Run(Sub()
@@ -113,7 +113,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J24 rule: the ring's random pick on list 14 can land on the last picture and always leaves
+    ' The ring's random pick on list 14 can land on the last picture and always leaves
     ' one selected.
     <Fact>
     Public Sub RingPickOnList14ReachesTheLastPicture()
@@ -132,7 +132,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J24 rule: a time that is not a number, typed while the show runs, does not send the show back
+    ' A time that is not a number, typed while the show runs, does not send the show back
     ' to the first picture.
     <Fact>
     Public Sub SlideshowWithATimeThatIsNotANumberStillMovesOn()
@@ -154,7 +154,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J24 rule: the picture search of list 14 shows the picture it finds on list 14's own frame,
+    ' The picture search of list 14 shows the picture it finds on list 14's own frame,
     ' CreatePic6.
     <Fact>
     Public Sub PictureSearchOnList14ShowsOnItsOwnFrame()
@@ -170,7 +170,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J25: a picture list written through the save dialog's FileOk and read back through the
+    ' A picture list written through the save dialog's FileOk and read back through the
     ' open dialog's FileOk.
     <Fact>
     Public Sub PictureListIsSavedToATextFileAndLoadedBack()
@@ -191,7 +191,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J25 rule: a list written on Windows (CR LF) or here (LF) loads one clean path a line.
+    ' A list written on Windows (CR LF) or here (LF) loads one clean path a line.
     <Fact>
     Public Sub PictureListLoadsCrLfAndLfFilesOneItemALine()
         Ui.Run(Sub()
@@ -209,7 +209,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J25 rule: a list that cannot be written, here into a folder that is not there, is reported.
+    ' A list that cannot be written, here into a folder that is not there, is reported.
     <Fact>
     Public Sub PictureListThatCannotBeWrittenSaysSo()
         Ui.Run(Sub()
@@ -224,7 +224,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26: text list 1 saved through saveTxtList's dialog, loaded through its open dialog, and the
+    ' Text list 1 saved through saveTxtList's dialog, loaded through its open dialog, and the
     ' chosen text shown on pop-out text frame 1.
     <Fact>
     Public Sub TextListIsSavedLoadedAndShownOnTheTextFrame()
@@ -253,7 +253,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26 rule: removing a text takes the selected entry, even where an earlier one holds the
+    ' Removing a text takes the selected entry, even where an earlier one holds the
     ' same text.
     <Fact>
     Public Sub RemovingATextTakesTheSelectedCopy()
@@ -267,7 +267,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26 rule: ticking text list 5 with an empty timing box fills in the default and starts its
+    ' Ticking text list 5 with an empty timing box fills in the default and starts its
     ' timer.
     <Fact>
     Public Sub TextList5StartsWithAnEmptyTimingBox()
@@ -283,7 +283,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26 rule: a time that is not a number, typed while text list 2 runs, stops its timer with a
+    ' A time that is not a number, typed while text list 2 runs, stops its timer with a
     ' notice and keeps the text shown; only the end of the list starts it over.
     <Fact>
     Public Sub TextListWithATimeThatIsNotANumberStopsAndSaysSo()
@@ -315,7 +315,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26 rule: cancelling the background colour dialog of text 1 leaves the pop-out text's
+    ' Cancelling the background colour dialog of text 1 leaves the pop-out text's
     ' background as it was.
     <Fact>
     Public Sub CancelledBackColourLeavesThePopOutText()
@@ -334,7 +334,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J26 rule: cancelling the font dialog of text 1 leaves the pop-out text's font as it was.
+    ' Cancelling the font dialog of text 1 leaves the pop-out text's font as it was.
     <Fact>
     Public Sub CancelledFontLeavesThePopOutText()
         Ui.Run(Sub()
@@ -353,7 +353,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J27: the background list's timed change moves to the next picture on web preview frame 5.
+    ' The background list's timed change moves to the next picture on web preview frame 5.
     <Fact>
     Public Sub BackgroundGalleryShowsTheNextPictureOnEachTick()
         Ui.Run(Sub()
@@ -372,7 +372,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J27 rule: the preview frame's arrows step one picture and stop at the first, and removing
+    ' The preview frame's arrows step one picture and stop at the first, and removing
     ' takes out the highlighted row even when the same picture is listed twice.
     <Fact>
     Public Sub BackgroundListStepsOneAndRemovesTheHighlightedRow()
@@ -398,7 +398,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J28: widget list 1 loaded through WidgPicAdd1's dialog, one item removed, one saved.
+    ' Widget list 1 loaded through WidgPicAdd1's dialog, one item removed, one saved.
     <Fact>
     Public Sub WidgetListIsLoadedTrimmedAndItsPictureSaved()
         Ui.Run(Sub()
@@ -420,7 +420,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J28 rule: a blank widget time stops the cycle with a notice and keeps the picture; only the
+    ' A blank widget time stops the cycle with a notice and keeps the picture; only the
     ' end of the list starts it over (with repeat).
     <Fact>
     Public Sub WidgetCycleWithABlankTimeStopsAndKeepsItsPicture()
@@ -449,7 +449,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J29: pop-out picture and text frames open from CPlayer; frame 8's list plays on its player;
+    ' Pop-out picture and text frames open from CPlayer; frame 8's list plays on its player;
     ' a text frame takes the transparency colour.
     <Fact>
     Public Sub PopOutFramesOpenPlayAndTurnTransparent()
@@ -475,7 +475,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J29: a pop-out frame set to move on its own still moves while its list's time box reads 0.
+    ' A pop-out frame set to move on its own still moves while its list's time box reads 0.
     <Fact>
     Public Sub AutoMovingFrameStillMovesWithATimeOfZero()
         Ui.Run(Sub()
@@ -492,7 +492,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J29: Play in random mode before the list's count is shown (quantity label still empty)
+    ' Play in random mode before the list's count is shown (quantity label still empty)
     ' plays nothing and stops the player's timers, on players 1 and 2.
     <Fact>
     Public Sub RandomPlayBeforeTheCountIsShownStopsQuietly()
@@ -516,7 +516,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J29: the same on list 6 through a double-click on its only entry: nothing plays, the
+    ' The same on list 6 through a double-click on its only entry: nothing plays, the
     ' player's timers stop, and no error escapes.
     <Fact>
     Public Sub RandomDoubleClickBeforeTheCountIsShownStopsQuietly()
@@ -533,7 +533,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J30 and J44: the collage windows open from CPlayer.
+    ' The collage windows open from CPlayer.
     <Fact>
     Public Sub CollageWindowsOpenFromCPlayer()
         Ui.Run(Sub()
@@ -550,7 +550,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J31: the external screen window shows its picture full size.
+    ' The external screen window shows its picture full size.
     <Fact>
     Public Sub ExternalScreenOpensWithItsPicture()
         Ui.Run(Sub()
@@ -593,7 +593,7 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' J32: movies dropped on the flash list are counted and one is removed again.
+    ' Movies dropped on the flash list are counted and one is removed again.
     <Fact>
     Public Sub FlashListTakesDroppedMoviesAndRemovesOne()
         Ui.Run(Sub()

@@ -1,7 +1,7 @@
 Imports System.Drawing
 
 ' collage (opened from CPlayer's AccessExtCollageI) and the saved scenes CollagesSaved and
-' CollagesSavedTexts (opened from CPlayer's CollageScenesOn / TextsScenesOn): jobs J49-J51.
+' CollagesSavedTexts (opened from CPlayer's CollageScenesOn / TextsScenesOn).
 Public Class CollageTests
     Private Shared ReadOnly Property Forms As Global.PELNELIA.My.MyProject.MyForms
         Get

@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports PELNELIA
 
-' PictureFrameSizer (opened from CPlayer's PicFrameLoad) and RandomCreate: jobs 52-56.
+' PictureFrameSizer (opened from CPlayer's PicFrameLoad) and RandomCreate.
 Public Class FrameSizerTests
     Private Shared ReadOnly Press As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
 

@@ -1,7 +1,6 @@
 Imports System.Drawing
 
-' Menu, the program's opening screen: its jobs J1-J8 (shared/JOBS.md section 1) through
-' Menu's own handlers, as the program joins them.
+' Menu, the program's opening screen, through Menu's own handlers, as the program joins them.
 Public Class MenuTests
     Private Shared ReadOnly Property Menu As Global.PELNELIA.Menu
         Get
@@ -143,7 +142,7 @@ Public Class MenuTests
                End Sub)
     End Sub
 
-    ' J3 rule: Collage II turns on the timed change of each picture list that holds pictures,
+    ' Collage II turns on the timed change of each picture list that holds pictures,
     ' list 12 among them.
     <Fact>
     Public Sub CollageIITurnsOnTheChangeOfPictureList12()
@@ -381,7 +380,7 @@ Public Class MenuTests
                End Sub)
     End Sub
 
-    ' J8 rule: cancelling the caption font dialog leaves both captions' font as it was.
+    ' Cancelling the caption font dialog leaves both captions' font as it was.
     <Fact>
     Public Sub ACancelledCaptionFontLeavesTheCaptions()
         Ui.Run(Sub()

@@ -1,5 +1,5 @@
-' PlayerControl, the selections sender opened from CPlayer's SelectPlayerToSend: its jobs J47
-' (send a file list to chosen players / open files) and J48 (compact remote for player 1).
+' PlayerControl, the selections sender opened from CPlayer's SelectPlayerToSend: it sends a
+' file list to chosen players or opens the files, and holds the compact remote for player 1.
 Public Class PlayerControlTests
     Private Shared ReadOnly Property PC As Global.PELNELIA.PlayerControl
         Get

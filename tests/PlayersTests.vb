@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-' CPlayer's players and playlists (jobs 9-23 of section 2), driven from the program's start
+' CPlayer's players and playlists, driven from the program's start
 ' (Menu, DoorUnlock) through CPlayer's own handlers, on the media-player stand-in.
 Public Class PlayersTests
 
@@ -37,7 +37,7 @@ Public Class PlayersTests
         Return Global.PELNELIA.My.MySettings.Default
     End Function
 
-    ' ---------------------------------------------------------------- one test a job
+    ' ---------------------------------------------------------------- one test a feature
 
     <Fact>
     Public Sub PlaysTheListOnItsPlayer()
@@ -312,7 +312,7 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
-    ' J14 rule: a name or a number that finds no track says so, and never that it was found.
+    ' A name or a number that finds no track says so, and never that it was found.
     <Fact>
     Public Sub SearchThatFindsNothingSaysNoMatch()
         Ui.Run(Sub()
@@ -612,7 +612,7 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
-    ' ---------------------------------------------------------------- rules the jobs rest on
+    ' ---------------------------------------------------------------- rules the features rest on
 
     <Fact>
     Public Sub SkippingStaysInsideTheList()
@@ -654,7 +654,7 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
-    ' J10/J33 rule: with photo functions on and the sound search ticked but empty, a stopped
+    ' With photo functions on and the sound search ticked but empty, a stopped
     ' track still moves on to the next.
     <Fact>
     Public Sub EmptySoundSearchStillMovesOnToTheNext()

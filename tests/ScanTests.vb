@@ -1,4 +1,4 @@
-' Jobs 70-71: Scan keeps a list of web links as a text file and fades the chosen players.
+' Scan keeps a list of web links as a text file and fades the chosen players.
 Public Class ScanTests
 
     <Fact>

@@ -1,8 +1,8 @@
 Imports System.Drawing
 
-' Screener, the external screen: J31's parts on the screen itself (its main player list, the
+' Screener, the external screen: the parts on the screen itself (its main player list, the
 ' pictures Pic1-8, the moving picture gadget), through the handlers of the program's own forms.
-' The front presentation (J4) is MenuTests' test.
+' The front presentation is MenuTests' test.
 Public Class ScreenerTests
     Private Shared ReadOnly Property Screener As Global.PELNELIA.Screener
         Get

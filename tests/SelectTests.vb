@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports PELNELIA
 
-' PelneliaSelect, the control panel CPlayer opens with Ctrl+T: jobs 57-62.
+' PelneliaSelect, the control panel CPlayer opens with Ctrl+T.
 Public Class SelectTests
     ' Shows the control panel as CPlayer's Ctrl+T does, after the program's start.
     Private Shared Function Panel() As PelneliaSelect

@@ -1,5 +1,5 @@
-' The small windows: widgets (J72), FormOpacity (J73), ControlReset's compact collage (J74) and
-' the selection lists of SelectionsLinks (J75), through the program's own handlers.
+' The small windows: widgets, FormOpacity, ControlReset's compact collage and the selection
+' lists of SelectionsLinks, through the program's own handlers.
 Public Class SmallWindowsTests
     Private Shared ReadOnly Property Forms As Global.PELNELIA.My.MyProject.MyForms
         Get
