@@ -295,8 +295,7 @@ Public Class BrowseTests
                    f.LinkToLookFor.Text = "www.looked-for.example"
                    Ui.Raise(f.LinkToLookFor, "KeyPress", New KeyPressEventArgs("x"c))
                    Ui.Raise(f.LinkToLookFor, "KeyPress", New KeyPressEventArgs(ChrW(13)))
-                   Dim said = Voice.Spoken("www.looked-for.example")
-                   Assert.Equal("www.looked-for.example", said.Trim())
+                   Assert.Equal("www.looked-for.example", Voice.Spoken("www.looked-for.example").Trim())
                End Sub)
     End Sub
 

@@ -363,9 +363,8 @@ Public Class FrameSizerTests
                    Assert.True(s.Timer6.Enabled)
                    s.PicOptionColor.Text = "7"
                    f.CreatePic7.Panel2.BackColor = Color.Empty
-                   Dim stage = s.Timer6
                    For i = 1 To 10
-                       Ui.Raise(stage, "Tick")
+                       Ui.Raise(s.Timer6, "Tick")
                    Next
                    Assert.NotEqual(Color.Empty, f.CreatePic7.Panel2.BackColor)
                    Assert.False(s.Timer6.Enabled)

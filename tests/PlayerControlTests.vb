@@ -36,8 +36,7 @@ Public Class PlayerControlTests
     End Sub
 
     Private Shared Function Drop(ParamArray files() As String) As DragEventArgs
-        Dim data As New DataObject(DataFormats.FileDrop, files)
-        Return New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
     End Function
 
     Private Shared Function DoubleClick() As MouseEventArgs
