@@ -69,9 +69,9 @@ Public Class ScreenerTests
                    FreshScreen()
                    Screener.Pic3.Visible = True
                    Screener.Pic3.Bounds = New Rectangle(10, 10, 120, 90)
-                   Dim red = Picture("pic3.png")
-                   Ui.Raise(Screener.Pic3, "DragDrop", FileDrop(red, Picture("other.png")))
-                   Assert.Equal(red, Screener.Pic3.ImageLocation)
+                   Dim first = Picture("pic3.png")
+                   Ui.Raise(Screener.Pic3, "DragDrop", FileDrop(first, Picture("other.png")))
+                   Assert.Equal(first, Screener.Pic3.ImageLocation)
                    Ui.Raise(Screener.Pic3, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 20, 20, 0))
                    Ui.Raise(Screener.Pic3, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 50, 35, 0))
                    Assert.Equal(New Point(40, 25), Screener.Pic3.Location)
