@@ -3,20 +3,20 @@ Public Class ScanTests
 
     <Fact>
     Public Sub TheLinksAreSavedToATextFileAndLoadedBack()
-        Dim file = Path.Combine(Ui.Scratch, "links/mylinks.txt")
-        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        Dim list = Path.Combine(Ui.Scratch, "links/mylinks.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(list))
         Ui.Run(Sub()
                    Dim f = Global.PELNELIA.My.MyProject.Forms.Scan
                    f.TransferGroupBox.Items.Clear()
                    f.TransferGroupBox.Items.AddRange({"news-one.example", "news-two.example"})
-                   f.SaveFileDialog2.FileName = file
+                   f.SaveFileDialog2.FileName = list
                    Ui.Raise(f.SaveFileDialog2, "FileOk", New ComponentModel.CancelEventArgs())
-                   Assert.Equal({"news-one.example", "news-two.example"}, IO.File.ReadAllLines(file))
-                   Assert.Equal(file, f.SavedLinks.Text)
+                   Assert.Equal({"news-one.example", "news-two.example"}, File.ReadAllLines(list))
+                   Assert.Equal(list, f.SavedLinks.Text)
 
-                   IO.File.AppendAllText(file, vbCrLf & "   " & vbCrLf & "news-three.example")
+                   File.AppendAllText(list, vbCrLf & "   " & vbCrLf & "news-three.example")
                    f.TransferGroupBox.Items.Clear()
-                   f.OpenFileDialog10.FileName = file
+                   f.OpenFileDialog10.FileName = list
                    Ui.Raise(f.OpenFileDialog10, "FileOk", New ComponentModel.CancelEventArgs())
                    Assert.Equal({"news-one.example", "news-two.example", "news-three.example"}, f.TransferGroupBox.Items.Cast(Of String)())
                    Assert.Equal("3", f.TransferPiclistboxLbQty.Text)
