@@ -28,7 +28,7 @@ Public Class AutomationTests
     Public Sub SongActionRunsWhenTheChosenSongComesUp()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim song = Ui.MakeFile("j33/song.mp3")
+                   Dim song = Ui.MakeFile("songtrigger/song.mp3")
                    cp.ChordsDJList1.Items.Clear()
                    cp.ChordsDJList1.Items.Add(song)
                    cp.ChordsDJList1.SelectedIndex = 0
@@ -55,8 +55,8 @@ Public Class AutomationTests
     Public Sub SecondSongActionStartsTheTypedPlayer()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim song = Ui.MakeFile("j33/second.mp3")
-                   Dim other = Ui.MakeFile("j33/player2.mp3")
+                   Dim song = Ui.MakeFile("songtrigger/second.mp3")
+                   Dim other = Ui.MakeFile("songtrigger/player2.mp3")
                    cp.ChordsDJList1.Items.Clear()
                    cp.ChordsDJList1.Items.Add(song)
                    cp.ChordsDJList1.SelectedIndex = 0
@@ -206,7 +206,7 @@ Public Class AutomationTests
     ' stopped here, with a certificate made here and trusted by Mono for this test's user.
     <Fact>
     Public Sub EmailTaskSendsTheMessageThroughTheTypedServer()
-        Dim dir = Path.Combine(Ui.Scratch, "j35")
+        Dim dir = Path.Combine(Ui.Scratch, "smtp")
         Directory.CreateDirectory(dir)
         Assert.False(String.IsNullOrEmpty(Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")))
         Dim cert = Path.Combine(dir, "cert.pem"), key = Path.Combine(dir, "key.pem")
@@ -363,7 +363,7 @@ Public Class AutomationTests
     Public Sub SoundOnLetterABecomesAFavouriteAndTheListIsSaved()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim song = Ui.MakeFile("j40/a.mp3")
+                   Dim song = Ui.MakeFile("letterdrop/a.mp3")
                    cp.SoundAssignListBox.Items.Clear()
                    Ui.Raise(cp.ListBoxA, "DragDrop", CPlayerStart.Drop(song))
                    Assert.Equal(song, Global.PELNELIA.My.MySettings.Default.soundsel1)
@@ -376,7 +376,7 @@ Public Class AutomationTests
                    Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.ChordsDJList2))
                    pc.SelectPlayer2.Checked = False
                    cp.SelectionsCollageChk.Checked = False
-                   Dim list = Path.Combine(Ui.Scratch, "j40", "sounds.txt")
+                   Dim list = Path.Combine(Ui.Scratch, "letterdrop", "sounds.txt")
                    cp.SaveFileDialog18.FileName = list
                    Ui.Raise(cp.SaveFileDialog18, "FileOk", New CancelEventArgs())
                    Assert.Equal(New String() {song}, File.ReadAllLines(list))
@@ -390,7 +390,7 @@ Public Class AutomationTests
     Public Sub FirstSoundPickedForALetterIsAssignedAndSaved()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim song = Ui.MakeFile("j40b/a.mp3")
+                   Dim song = Ui.MakeFile("letterpick/a.mp3")
                    cp.ListBoxA.Items.Clear()
                    cp.SoundAssignListBox.Items.Clear()
                    Ui.Shown.Clear()
@@ -399,11 +399,11 @@ Public Class AutomationTests
                    Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.ListBoxA))
                    Assert.Equal(New Object() {song}, CPlayerStart.Items(cp.SoundAssignListBox))
                    Assert.Contains(Ui.Shown, Function(s) s.Contains("Saved."))
-                   Dim list = Path.Combine(Ui.Scratch, "j40b", "sounds.txt")
+                   Dim list = Path.Combine(Ui.Scratch, "letterpick", "sounds.txt")
                    cp.SaveFileDialog18.FileName = list
                    Ui.Raise(cp.SaveFileDialog18, "FileOk", New CancelEventArgs())
                    Assert.Equal(New String() {song}, File.ReadAllLines(list))
-                   Dim beta = Ui.MakeFile("j40b/beta.wav")
+                   Dim beta = Ui.MakeFile("letterpick/beta.wav")
                    cp.ListBoxB3.Items.Clear()
                    Ui.Shown.Clear()
                    Ui.Files.Enqueue(beta)
@@ -437,7 +437,7 @@ Public Class AutomationTests
     Public Sub ProgrammedStepBackOnTheFirstTrackKeepsIt()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = Ui.MakeFile("j42/a.mp3"), b = Ui.MakeFile("j42/b.mp3")
+                   Dim a = Ui.MakeFile("stepback/a.mp3"), b = Ui.MakeFile("stepback/b.mp3")
                    cp.ChordsDJList1.Items.Clear()
                    cp.ChordsDJList1.Items.AddRange(New Object() {a, b})
                    cp.ChordsDJList1.SelectedIndex = 0

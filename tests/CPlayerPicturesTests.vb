@@ -50,7 +50,7 @@ Public Class CPlayerPicturesTests
     Public Sub PictureListSlideshowShowsTheNextPictureOnEachTick()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j24/a.png"), b = CPlayerStart.MakePng("j24/b.png")
+                   Dim a = CPlayerStart.MakePng("slideshow/a.png"), b = CPlayerStart.MakePng("slideshow/b.png")
                    cp.PictureListBox1.Items.Clear()
                    Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b))
                    CPlayerStart.Settle()
@@ -72,7 +72,7 @@ Public Class CPlayerPicturesTests
     Public Sub SlideshowPastTheLastPictureWrapsOnlyWithRepeat()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j24r/a.png"), b = CPlayerStart.MakePng("j24r/b.png")
+                   Dim a = CPlayerStart.MakePng("slidewrap/a.png"), b = CPlayerStart.MakePng("slidewrap/b.png")
                    cp.PictureListBox1.Items.Clear()
                    Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b))
                    cp.PicListTime1.Text = "5"
@@ -97,7 +97,7 @@ Public Class CPlayerPicturesTests
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
                    cp.PictureListBox10.Items.Clear()
-                   cp.PictureListBox10.Items.Add(CPlayerStart.MakePng("j24f/a.png"))
+                   cp.PictureListBox10.Items.Add(CPlayerStart.MakePng("fadestep/a.png"))
                    cp.PictureListBox10.SelectedIndex = 0
                    cp.PicListTime10.Text = "5"
                    cp.RandomPicMvmnts2.Checked = False
@@ -120,7 +120,7 @@ Public Class CPlayerPicturesTests
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
                    cp.PictureListBox14.Items.Clear()
-                   cp.PictureListBox14.Items.AddRange(New Object() {CPlayerStart.MakePng("j24g/a.png"), CPlayerStart.MakePng("j24g/b.png")})
+                   cp.PictureListBox14.Items.AddRange(New Object() {CPlayerStart.MakePng("ringpick/a.png"), CPlayerStart.MakePng("ringpick/b.png")})
                    Dim seen As New HashSet(Of Integer)
                    For i = 1 To 40
                        Ui.Raise(cp.Timer202, "Tick")
@@ -138,7 +138,7 @@ Public Class CPlayerPicturesTests
     Public Sub SlideshowWithATimeThatIsNotANumberStillMovesOn()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j24t/a.png"), b = CPlayerStart.MakePng("j24t/b.png"), c = CPlayerStart.MakePng("j24t/c.png")
+                   Dim a = CPlayerStart.MakePng("slidetime/a.png"), b = CPlayerStart.MakePng("slidetime/b.png"), c = CPlayerStart.MakePng("slidetime/c.png")
                    cp.PictureListBox1.Items.Clear()
                    Ui.Raise(cp.PictureListBox1, "DragDrop", CPlayerStart.Drop(a, b, c))
                    cp.PicListTime1.Text = "5"
@@ -160,7 +160,7 @@ Public Class CPlayerPicturesTests
     Public Sub PictureSearchOnList14ShowsOnItsOwnFrame()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j24s/sea.png"), b = CPlayerStart.MakePng("j24s/hill.png")
+                   Dim a = CPlayerStart.MakePng("picfind/sea.png"), b = CPlayerStart.MakePng("picfind/hill.png")
                    cp.ExtendPicsToPopOuts.Checked = False
                    cp.PictureListBox14.Items.Clear()
                    cp.PictureListBox14.Items.AddRange({a, b})
@@ -176,8 +176,8 @@ Public Class CPlayerPicturesTests
     Public Sub PictureListIsSavedToATextFileAndLoadedBack()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j25/a.png"), b = CPlayerStart.MakePng("j25/b.png")
-                   Dim list = Path.Combine(Ui.Scratch, "j25", "list2.txt")
+                   Dim a = CPlayerStart.MakePng("piclist/a.png"), b = CPlayerStart.MakePng("piclist/b.png")
+                   Dim list = Path.Combine(Ui.Scratch, "piclist", "list2.txt")
                    cp.PictureListBox2.Items.Clear()
                    cp.PictureListBox2.Items.AddRange(New Object() {a, b})
                    cp.SaveFileDialog11.FileName = list
@@ -196,8 +196,8 @@ Public Class CPlayerPicturesTests
     Public Sub PictureListLoadsCrLfAndLfFilesOneItemALine()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim crlf = Ui.MakeFile("j25r/crlf.txt", "p1.png" & vbCrLf & "p2.png" & vbCrLf & vbCrLf)
-                   Dim lf = Ui.MakeFile("j25r/lf.txt", "p3.png" & vbLf & "p4.png" & vbLf)
+                   Dim crlf = Ui.MakeFile("piclist-lines/crlf.txt", "p1.png" & vbCrLf & "p2.png" & vbCrLf & vbCrLf)
+                   Dim lf = Ui.MakeFile("piclist-lines/lf.txt", "p3.png" & vbLf & "p4.png" & vbLf)
                    cp.PictureListBox1.Items.Clear()
                    cp.OpenFileDialog30.FileName = crlf
                    Ui.Raise(cp.OpenFileDialog30, "FileOk", New CancelEventArgs())
@@ -215,8 +215,8 @@ Public Class CPlayerPicturesTests
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
                    cp.PictureListBox2.Items.Clear()
-                   cp.PictureListBox2.Items.Add(CPlayerStart.MakePng("j25n/a.png"))
-                   cp.SaveFileDialog11.FileName = Path.Combine(Ui.Scratch, "j25n", "gone", "list2.txt")
+                   cp.PictureListBox2.Items.Add(CPlayerStart.MakePng("piclist-nosave/a.png"))
+                   cp.SaveFileDialog11.FileName = Path.Combine(Ui.Scratch, "piclist-nosave", "gone", "list2.txt")
                    Ui.Shown.Clear()
                    Ui.Raise(cp.SaveFileDialog11, "FileOk", New CancelEventArgs())
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("Not saved."))
@@ -230,7 +230,7 @@ Public Class CPlayerPicturesTests
     Public Sub TextListIsSavedLoadedAndShownOnTheTextFrame()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim list = Path.Combine(Ui.Scratch, "j26", "texts1.txt")
+                   Dim list = Path.Combine(Ui.Scratch, "textlist", "texts1.txt")
                    Directory.CreateDirectory(Path.GetDirectoryName(list))
                    cp.TextListBox1.Items.Clear()
                    cp.TextInputBox1.Text = "Hello"
@@ -358,7 +358,7 @@ Public Class CPlayerPicturesTests
     Public Sub BackgroundGalleryShowsTheNextPictureOnEachTick()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j27/a.png"), b = CPlayerStart.MakePng("j27/b.png")
+                   Dim a = CPlayerStart.MakePng("gallery/a.png"), b = CPlayerStart.MakePng("gallery/b.png")
                    cp.BackGPictureListbox.Items.Clear()
                    Ui.Raise(cp.BackGPictureListbox, "DragDrop", CPlayerStart.Drop(a, b))
                    CPlayerStart.Settle()
@@ -379,7 +379,7 @@ Public Class CPlayerPicturesTests
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
                    Dim frame = Global.PELNELIA.My.MyProject.Forms.CreatePic5
-                   Dim a = CPlayerStart.MakePng("j27s/a.png"), b = CPlayerStart.MakePng("j27s/b.png")
+                   Dim a = CPlayerStart.MakePng("gallery-step/a.png"), b = CPlayerStart.MakePng("gallery-step/b.png")
                    cp.BackGPictureListbox.Items.Clear()
                    cp.BackGPictureListbox.Items.AddRange(New Object() {a, b, a})
                    cp.BackGPictureListbox.SelectedIndex = 0
@@ -403,8 +403,8 @@ Public Class CPlayerPicturesTests
     Public Sub WidgetListIsLoadedTrimmedAndItsPictureSaved()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = CPlayerStart.MakePng("j28/a.png"), b = CPlayerStart.MakePng("j28/b.png")
-                   Dim list = Ui.MakeFile("j28/widgets.txt", a & vbLf & b & vbLf)
+                   Dim a = CPlayerStart.MakePng("widgets/a.png"), b = CPlayerStart.MakePng("widgets/b.png")
+                   Dim list = Ui.MakeFile("widgets/widgets.txt", a & vbLf & b & vbLf)
                    cp.WidgListBox1.Items.Clear()
                    cp.OpenFileDialog54.FileName = list
                    Ui.Raise(cp.OpenFileDialog54, "FileOk", New CancelEventArgs())
@@ -460,7 +460,7 @@ Public Class CPlayerPicturesTests
                    Assert.True(forms.CreatePic1.Visible)
                    Ui.Raise(cp.CollageTxtFrame2, "Click")
                    Assert.True(forms.CreateText2.Visible)
-                   Dim song = Ui.MakeFile("j29/song.mp3")
+                   Dim song = Ui.MakeFile("popout-sounds/song.mp3")
                    cp.CreateListBox8.Items.Clear()
                    cp.CreateListBox8.Items.Add(song)
                    cp.CreateListBox8.SelectedIndex = 0
@@ -498,7 +498,7 @@ Public Class CPlayerPicturesTests
     Public Sub RandomPlayBeforeTheCountIsShownStopsQuietly()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim song = Ui.MakeFile("j29/random.mp3")
+                   Dim song = Ui.MakeFile("popout-sounds/random.mp3")
                    cp.PlayInRndmMode.Checked = True
                    cp.CreateListBox1.Items.Clear()
                    cp.CreateListBox1.Items.Add(song)
@@ -524,7 +524,7 @@ Public Class CPlayerPicturesTests
                    Dim cp = CPlayerStart.Open()
                    cp.PlayInRndmMode.Checked = True
                    cp.CreateListBox6.Items.Clear()
-                   cp.CreateListBox6.Items.Add(Ui.MakeFile("j29/random6.mp3"))
+                   cp.CreateListBox6.Items.Add(Ui.MakeFile("popout-sounds/random6.mp3"))
                    cp.CreateListBox6.SelectedIndex = 0
                    cp.SelQty6.Text = ""
                    Ui.Raise(cp.CreateListBox6, "DoubleClick")
@@ -598,7 +598,7 @@ Public Class CPlayerPicturesTests
     Public Sub FlashListTakesDroppedMoviesAndRemovesOne()
         Ui.Run(Sub()
                    Dim cp = CPlayerStart.Open()
-                   Dim a = Ui.MakeFile("j32/a.swf"), b = Ui.MakeFile("j32/b.swf")
+                   Dim a = Ui.MakeFile("flash/a.swf"), b = Ui.MakeFile("flash/b.swf")
                    cp.FlashListBox.Items.Clear()
                    Ui.Raise(cp.FlashListBox, "DragDrop", CPlayerStart.Drop(a, b))
                    Assert.Equal("2", cp.FlsQty.Text)

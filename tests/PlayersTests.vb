@@ -43,7 +43,7 @@ Public Class PlayersTests
     Public Sub PlaysTheListOnItsPlayer()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j9-", 2)
+                   Dim t = Tracks("play-", 2)
                    cp.ChordsDJList1.Items.Clear()
                    Drop(cp.ChordsDJList1, t)
                    Click(cp.playselec1)
@@ -64,7 +64,7 @@ Public Class PlayersTests
     Public Sub PauseResumeSkipAndStopPlayer1()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j10-", 3)
+                   Dim t = Tracks("pause-", 3)
                    cp.ChordsDJList1.Items.Clear()
                    Drop(cp.ChordsDJList1, t)
                    Click(cp.playselec1)
@@ -86,7 +86,7 @@ Public Class PlayersTests
     Public Sub DroppedFilesBuildTheListAndRemoveTakesTheSelection()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j11-", 3)
+                   Dim t = Tracks("drop-", 3)
                    cp.ChordsDJList5.Items.Clear()
                    Drop(cp.ChordsDJList5, t)
                    Assert.Equal("3", cp.TCount5.Text)
@@ -106,7 +106,7 @@ Public Class PlayersTests
     Public Sub RemoveTakesTheSelectedCopyOfARepeatedTrack()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j11dup-", 2)
+                   Dim t = Tracks("dup-", 2)
                    cp.ChordsDJList3.Items.Clear()
                    cp.ChordsDJList3.Items.AddRange(New Object() {t(0), t(1), t(0)})
                    cp.ChordsDJList3.SelectedIndex = 2
@@ -119,10 +119,10 @@ Public Class PlayersTests
     Public Sub SavedPlaylistLoadsBackAppended()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j12-", 3)
+                   Dim t = Tracks("saved-", 3)
                    cp.ChordsDJList3.Items.Clear()
                    cp.ChordsDJList3.Items.AddRange(t)
-                   Dim listFile = Path.Combine(Ui.Scratch, "j12.txt")
+                   Dim listFile = Path.Combine(Ui.Scratch, "savedlist.txt")
                    cp.SaveFileDialog3.FileName = listFile
                    Ui.Raise(cp.SaveFileDialog3, "FileOk", New CancelEventArgs())
                    Assert.Equal(t, File.ReadAllLines(listFile))
@@ -171,7 +171,7 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
-                   Dim pic = Ui.MakeFile(Path.Combine("Pictures", "j13.png"))
+                   Dim pic = Ui.MakeFile(Path.Combine("Pictures", "searched.png"))
                    cp.SoptionP1.Checked = True
                    Ui.Raise(cp.photosearch, "Click")
                    Ui.Raise(cp.photosearch, "Click")
@@ -187,7 +187,7 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
-                   Dim pics = {Ui.MakeFile(Path.Combine("Pictures", "j13-deck.tiff")), Ui.MakeFile(Path.Combine("Desktop", "j13-deck.png"))}
+                   Dim pics = {Ui.MakeFile(Path.Combine("Pictures", "deck.tiff")), Ui.MakeFile(Path.Combine("Desktop", "deck.png"))}
                    For Each deck In {Tuple.Create(cp.SearchPicfiles1, cp.ChordsDJList1), Tuple.Create(cp.SearchPicfiles4, cp.ChordsDJList4)}
                        Ui.Raise(deck.Item1, "Click")
                        Ui.Raise(deck.Item1, "Click")
@@ -204,11 +204,11 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    UserFoldersWithPictures()
-                   Ui.MakeFile(Path.Combine("Desktop", "j13-once.mp3"))
+                   Ui.MakeFile(Path.Combine("Desktop", "desktop-once.mp3"))
                    cp.TCount.Text = ""
                    Ui.Raise(cp.BackgArt, "Click")
                    Dim names = cp.ChordsDJList1.Items.Cast(Of Object)().Select(Function(x) Path.GetFileName(CStr(x))).ToList()
-                   Assert.Single(names.Where(Function(x) x = "j13-once.mp3"))
+                   Assert.Single(names.Where(Function(x) x = "desktop-once.mp3"))
                    Assert.Equal(FormatNumber(names.Count, 0), cp.TCount.Text)
                End Sub)
     End Sub
@@ -218,7 +218,7 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    Ui.UserFolders()
-                   Ui.MakeFile(Path.Combine("Desktop", "j13-refill.mp3"))
+                   Ui.MakeFile(Path.Combine("Desktop", "refilled.mp3"))
                    cp.ViewReprod2.Checked = True
                    cp.playchk2.Checked = True
                    cp.AutoTimSearchPlay.Checked = True
@@ -299,10 +299,10 @@ Public Class PlayersTests
     Public Sub SearchByNameAndJumpByNumber()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j14-", 3)
+                   Dim t = Tracks("byname-", 3)
                    cp.ChordsDJList4.Items.Clear()
                    cp.ChordsDJList4.Items.AddRange(t)
-                   cp.search4.Text = "J14-2"
+                   cp.search4.Text = "Byname-2"
                    Ui.Raise(cp.search4, "KeyPress", New KeyPressEventArgs(ChrW(13)))
                    Assert.Equal(1, cp.ChordsDJList4.SelectedIndex)
                    Assert.Equal("2", cp.srchnum4.Text)
@@ -318,14 +318,14 @@ Public Class PlayersTests
         Ui.Run(Sub()
                    Dim cp = Open()
                    cp.ChordsDJList2.Items.Clear()
-                   cp.ChordsDJList2.Items.AddRange(Tracks("j14n-", 2))
+                   cp.ChordsDJList2.Items.AddRange(Tracks("nomatch-", 2))
                    cp.InstSongBox.Text = "nowhere"
                    Ui.Shown.Clear()
                    Ui.Raise(cp.searchButton2, "Click")
                    Assert.Equal(-1, cp.ChordsDJList2.SelectedIndex)
                    Assert.Equal({"Pelnelia: No Match Found"}, Ui.Shown.Select(Function(t) t.Split("."c)(0)))
                    cp.ChordsDJList1.Items.Clear()
-                   cp.ChordsDJList1.Items.AddRange(Tracks("j14n-", 2))
+                   cp.ChordsDJList1.Items.AddRange(Tracks("nomatch-", 2))
                    cp.InstIndexBox.Text = "9"
                    Ui.Shown.Clear()
                    Ui.Raise(cp.indexsearchbtn1, "Click")
@@ -338,10 +338,10 @@ Public Class PlayersTests
     Public Sub SearchOfATitleListedTwiceSelectsTheLastCopy()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j14d-", 2)
+                   Dim t = Tracks("twice-", 2)
                    cp.ChordsDJList2.Items.Clear()
                    cp.ChordsDJList2.Items.AddRange({t(0), t(1), t(0)})
-                   cp.InstSongBox.Text = "j14d-1"
+                   cp.InstSongBox.Text = "twice-1"
                    Ui.Raise(cp.searchButton2, "Click")
                    Assert.Equal(2, cp.ChordsDJList2.SelectedIndex)
                    Assert.Equal("3", cp.srchnum.Text)
@@ -389,7 +389,7 @@ Public Class PlayersTests
     Public Sub PlayAllStartsEveryActivePlayerAndStopAllStopsThem()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j16-", 1)
+                   Dim t = Tracks("playall-", 1)
                    ' Players that earlier tests left playing are stopped first.
                    Ui.Raise(cp.StopAllPlayers, "Click")
                    Dim lists = New ListBox() {cp.ChordsDJList1, cp.ChordsDJList2, cp.ChordsDJList3, cp.ChordsDJList4, cp.ChordsDJList5, cp.ChordsDJList6, cp.ChordsDJList7, cp.ChordsDJList8}
@@ -466,7 +466,7 @@ Public Class PlayersTests
     Public Sub DetachedPlayerWindowDrivesItsPlayer()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j19-", 2)
+                   Dim t = Tracks("detached-", 2)
                    cp.ChordsDJList1.Items.Clear()
                    Drop(cp.ChordsDJList1, t)
                    ' Player 1's level is OPTIONS MENU I's slider (CreatePic15.TrackBar1), not
@@ -528,7 +528,7 @@ Public Class PlayersTests
     Public Sub MainPlayerPlaysStepsAndStopsItsList()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j20-", 2)
+                   Dim t = Tracks("mainlist-", 2)
                    cp.MainListBox1.Items.Clear()
                    Drop(cp.MainListBox1, t)
                    Ui.Raise(cp.MainPlay, "Click")
@@ -548,7 +548,7 @@ Public Class PlayersTests
     Public Sub MainPlayerBackOnTheFirstTrackReplaysIt()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim t = Tracks("j20b-", 2)
+                   Dim t = Tracks("mainback-", 2)
                    cp.MainListBox1.Items.Clear()
                    Drop(cp.MainListBox1, t)
                    Ui.Raise(cp.MainPlay, "Click")
@@ -596,7 +596,7 @@ Public Class PlayersTests
     Public Sub DroppedFrontPictureIsShownAndItsSizeSaved()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim img = Path.Combine(Directory.CreateDirectory(Path.Combine(Ui.Scratch, "j23")).FullName, "front.png")
+                   Dim img = Path.Combine(Directory.CreateDirectory(Path.Combine(Ui.Scratch, "frontpic")).FullName, "front.png")
                    Using b As New Drawing.Bitmap(4, 4) : b.Save(img, Drawing.Imaging.ImageFormat.Png) : End Using
                    Drop(cp.DjPicbox4, New String() {img})
                    Assert.Equal(img, cp.DjPicbox4.ImageLocation)

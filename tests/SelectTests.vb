@@ -76,7 +76,7 @@ Public Class SelectTests
                    Ui.Shown.Clear()
                    Ui.Raise(p.VidPlay, "Click")
                    Assert.Contains(Ui.Shown, Function(t) t.Contains("Add Selections to the Playlist"))
-                   Dim video = Ui.MakeFile("j58\clip.avi")
+                   Dim video = Ui.MakeFile("vidplay\clip.avi")
                    f.PlayerControl.ListBox1.Items.Add(video)     ' as AddVideosArt's file dialog adds it
                    p.VideosQty.Text = "1"
                    p.RepeatVid.Checked = False
@@ -188,7 +188,7 @@ Public Class SelectTests
                    Dim f = Global.PELNELIA.My.MyProject.Forms
                    Dim p = Panel()
                    f.PlayerControl.ListBox3.Items.Clear()
-                   f.PlayerControl.ListBox3.Items.AddRange(New Object() {Ui.MakeFile("j29s/a.avi"), Ui.MakeFile("j29s/b.avi")})
+                   f.PlayerControl.ListBox3.Items.AddRange(New Object() {Ui.MakeFile("randomvideos/a.avi"), Ui.MakeFile("randomvideos/b.avi")})
                    p.VideosQty3.Text = "2"
                    p.RepeatVid3.Checked = False
                    Dim seen As New HashSet(Of Integer)
@@ -210,7 +210,7 @@ Public Class SelectTests
                    Dim p = Panel()
                    Ui.Raise(f.CPlayer.CollageSenderOn, "Click")
                    f.PlayerControl.ListBox1.Items.Clear()
-                   f.PlayerControl.ListBox1.Items.AddRange(New Object() {Ui.MakeFile("j58c/a.avi"), Ui.MakeFile("j58c/b.avi")})
+                   f.PlayerControl.ListBox1.Items.AddRange(New Object() {Ui.MakeFile("vidclosed/a.avi"), Ui.MakeFile("vidclosed/b.avi")})
                    p.VideosQty.Text = "2"                        ' as AddVideosArt's file dialog shows it
                    p.RepeatVid.Checked = False
                    Ui.Raise(f.PlayerControl.poweroff, "Click")
