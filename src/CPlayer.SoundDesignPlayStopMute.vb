@@ -5,8 +5,8 @@ Partial Public Class CPlayer
     Public Sub CheckBox2_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewHidePlayers.CheckedChanged 'CheckBox2 VIEW AND HIDE PLAYERS
         ' Any exception is discarded. Visibility already set before the failure stays as it is.
         Try
-            ' Here a check means hide. The menu form's box is set to
-            ' the same state so both stay in step.
+            ' Here a check means hide. The menu form's box is set to the same state so both stay
+            ' in step.
             If ViewHidePlayers.CheckState = CheckState.Checked Then
                 My.Forms.Menu.ViewHidePlayers.CheckState = CheckState.Checked
                 cmplayer1.Visible = False

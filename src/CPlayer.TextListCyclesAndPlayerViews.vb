@@ -63,8 +63,7 @@ Partial Public Class CPlayer
     Public Sub Timer206_Tick(sender As Object, e As EventArgs) Handles Timer206.Tick
 
         Try
-            ' An Indeterminate box leaves the list still, though the
-            ' timer keeps ticking.
+            ' An Indeterminate box leaves the list still, though the timer keeps ticking.
             If TextSelectBox2.CheckState = CheckState.Checked Then
                 If TextRandomChk1.CheckState = CheckState.Checked Then
                     ' The interval is read again on every tick, in seconds: "6" gives 6000 ms. A
