@@ -150,12 +150,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText1.BackColor = ColorDialog1.Color
+                My.Settings.BtextColor1 = ColorDialog1.Color
+                My.Settings.Save()
             End If
-            ' This save runs after Cancel as well, so the value stored is then the dialog's
-            ' default colour while the label keeps its current one. Captions 5 to 8 save only on
-            ' OK.
-            My.Settings.BtextColor1 = ColorDialog1.Color
-            My.Settings.Save()
         Catch : End Try
     End Sub
 
@@ -166,10 +163,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText2.BackColor = ColorDialog1.Color
+                My.Settings.BtextColor2 = ColorDialog1.Color
+                My.Settings.Save()
             End If
-            ' Runs after Cancel too, as for caption 1.
-            My.Settings.BtextColor2 = ColorDialog1.Color
-            My.Settings.Save()
         Catch : End Try
     End Sub
 
@@ -180,10 +176,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText3.BackColor = ColorDialog1.Color
+                My.Settings.BtextColor3 = ColorDialog1.Color
+                My.Settings.Save()
             End If
-            ' Runs after Cancel too, as for caption 1.
-            My.Settings.BtextColor3 = ColorDialog1.Color
-            My.Settings.Save()
         Catch : End Try
     End Sub
 
@@ -194,10 +189,9 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText4.BackColor = ColorDialog1.Color
+                My.Settings.BtextColor4 = ColorDialog1.Color
+                My.Settings.Save()
             End If
-            ' Runs after Cancel too, as for caption 1.
-            My.Settings.BtextColor4 = ColorDialog1.Color
-            My.Settings.Save()
         Catch : End Try
     End Sub
 

@@ -578,6 +578,26 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' Cancelling a caption's back colour dialog keeps the colour stored for that caption.
+    <Fact>
+    Public Sub CancelledCaptionBackColourKeepsTheStoredColour()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim buttons = {cp.sMtFBackColor1, cp.sMtFBackColor2, cp.sMtFBackColor3, cp.sMtFBackColor4}
+                   For n = 1 To 4
+                       Settings()("BtextColor" & n) = Drawing.Color.Teal
+                       cp.ColorDialog1.Color = Drawing.Color.Gold
+                       Ui.Answer = DialogResult.Cancel
+                       Try
+                           Ui.Raise(buttons(n - 1), "Click")
+                       Finally
+                           Ui.Answer = DialogResult.OK
+                       End Try
+                       Assert.Equal(Drawing.Color.Teal.ToArgb(), CType(Settings()("BtextColor" & n), Drawing.Color).ToArgb())
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub WebAddressIsSavedAndThePlayerMakesWay()
         Ui.Run(Sub()
