@@ -35,7 +35,9 @@ Partial Public Class CPlayer
                     ' TextBox1 receives the zero-based index of the entry that was found, one less
                     ' than the typed position.
                     TextBox1.Text = ChordsDJList1.SelectedIndex
-                    ChordsDJList1.SelectedIndex = My.Settings.IndexSaver1
+                    ' The saved position is one-based, so one is taken off to set the list back on
+                    ' the entry it was on (none when nothing was selected).
+                    ChordsDJList1.SelectedIndex = My.Settings.IndexSaver1 - 1
                     ' Shows the one-based position of the list after it has been set back from the
                     ' saved setting.
                     indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
@@ -49,7 +51,7 @@ Partial Public Class CPlayer
                     ChordsDJList2.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList2.SelectedItem
                     TextBox1.Text = ChordsDJList2.SelectedIndex
-                    ChordsDJList2.SelectedIndex = My.Settings.IndexSaver2
+                    ChordsDJList2.SelectedIndex = My.Settings.IndexSaver2 - 1
                     indexingNum1.Text = ChordsDJList2.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS3.CheckState = Windows.Forms.CheckState.Checked Then
@@ -59,7 +61,7 @@ Partial Public Class CPlayer
                     ChordsDJList3.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList3.SelectedItem
                     TextBox1.Text = ChordsDJList3.SelectedIndex
-                    ChordsDJList3.SelectedIndex = My.Settings.IndexSaver3
+                    ChordsDJList3.SelectedIndex = My.Settings.IndexSaver3 - 1
                     indexingNum1.Text = ChordsDJList3.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS4.CheckState = Windows.Forms.CheckState.Checked Then
@@ -69,7 +71,7 @@ Partial Public Class CPlayer
                     ChordsDJList4.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList4.SelectedItem
                     TextBox1.Text = ChordsDJList4.SelectedIndex
-                    ChordsDJList4.SelectedIndex = My.Settings.IndexSaver4
+                    ChordsDJList4.SelectedIndex = My.Settings.IndexSaver4 - 1
                     indexingNum1.Text = ChordsDJList4.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS5.CheckState = Windows.Forms.CheckState.Checked Then
@@ -79,7 +81,7 @@ Partial Public Class CPlayer
                     ChordsDJList5.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList5.SelectedItem
                     TextBox1.Text = ChordsDJList5.SelectedIndex
-                    ChordsDJList5.SelectedIndex = My.Settings.IndexSaver5
+                    ChordsDJList5.SelectedIndex = My.Settings.IndexSaver5 - 1
                     indexingNum1.Text = ChordsDJList5.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS6.CheckState = Windows.Forms.CheckState.Checked Then
@@ -89,7 +91,7 @@ Partial Public Class CPlayer
                     ChordsDJList6.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList6.SelectedItem
                     TextBox1.Text = ChordsDJList6.SelectedIndex
-                    ChordsDJList6.SelectedIndex = My.Settings.IndexSaver6
+                    ChordsDJList6.SelectedIndex = My.Settings.IndexSaver6 - 1
                     indexingNum1.Text = ChordsDJList6.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS7.CheckState = Windows.Forms.CheckState.Checked Then
@@ -99,7 +101,7 @@ Partial Public Class CPlayer
                     ChordsDJList7.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList7.SelectedItem
                     TextBox1.Text = ChordsDJList7.SelectedIndex
-                    ChordsDJList7.SelectedIndex = My.Settings.IndexSaver7
+                    ChordsDJList7.SelectedIndex = My.Settings.IndexSaver7 - 1
                     indexingNum1.Text = ChordsDJList7.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 ElseIf PlayerIS8.CheckState = Windows.Forms.CheckState.Checked Then
@@ -109,7 +111,7 @@ Partial Public Class CPlayer
                     ChordsDJList8.SelectedIndex += CInt(indexBox1.Text) - 1
                     IndexTransitSaver.Text = ChordsDJList8.SelectedItem
                     TextBox1.Text = ChordsDJList8.SelectedIndex
-                    ChordsDJList8.SelectedIndex = My.Settings.IndexSaver8
+                    ChordsDJList8.SelectedIndex = My.Settings.IndexSaver8 - 1
                     indexingNum1.Text = ChordsDJList8.SelectedIndex + 1
                     CurrentIndex1.Text = indexingNum1.Text
                 End If
@@ -141,7 +143,7 @@ Partial Public Class CPlayer
                     ChordsDJList1.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList1.SelectedItem
                     TextBox1.Text = ChordsDJList1.SelectedIndex
-                    ChordsDJList1.SelectedIndex = My.Settings.IndexSaver1
+                    ChordsDJList1.SelectedIndex = My.Settings.IndexSaver1b - 1
                     indexingNum1.Text = ChordsDJList1.SelectedIndex + 1
                     ' Only CurrentIndex2 belongs to this slot, while the indexingNum1 value it
                     ' copies is shared with the first slot.
@@ -153,7 +155,7 @@ Partial Public Class CPlayer
                     ChordsDJList2.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList2.SelectedItem
                     TextBox1.Text = ChordsDJList2.SelectedIndex
-                    ChordsDJList2.SelectedIndex = My.Settings.IndexSaver2
+                    ChordsDJList2.SelectedIndex = My.Settings.IndexSaver2b - 1
                     indexingNum1.Text = ChordsDJList2.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS3b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -163,7 +165,7 @@ Partial Public Class CPlayer
                     ChordsDJList3.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList3.SelectedItem
                     TextBox1.Text = ChordsDJList3.SelectedIndex
-                    ChordsDJList3.SelectedIndex = My.Settings.IndexSaver3
+                    ChordsDJList3.SelectedIndex = My.Settings.IndexSaver3b - 1
                     indexingNum1.Text = ChordsDJList3.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS4b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -173,7 +175,7 @@ Partial Public Class CPlayer
                     ChordsDJList4.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList4.SelectedItem
                     TextBox1.Text = ChordsDJList4.SelectedIndex
-                    ChordsDJList4.SelectedIndex = My.Settings.IndexSaver4
+                    ChordsDJList4.SelectedIndex = My.Settings.IndexSaver4b - 1
                     indexingNum1.Text = ChordsDJList4.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS5b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -183,7 +185,7 @@ Partial Public Class CPlayer
                     ChordsDJList5.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList5.SelectedItem
                     TextBox1.Text = ChordsDJList5.SelectedIndex
-                    ChordsDJList5.SelectedIndex = My.Settings.IndexSaver5
+                    ChordsDJList5.SelectedIndex = My.Settings.IndexSaver5b - 1
                     indexingNum1.Text = ChordsDJList5.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS6b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -193,7 +195,7 @@ Partial Public Class CPlayer
                     ChordsDJList6.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList6.SelectedItem
                     TextBox1.Text = ChordsDJList6.SelectedIndex
-                    ChordsDJList6.SelectedIndex = My.Settings.IndexSaver6
+                    ChordsDJList6.SelectedIndex = My.Settings.IndexSaver6b - 1
                     indexingNum1.Text = ChordsDJList6.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS7b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -203,7 +205,7 @@ Partial Public Class CPlayer
                     ChordsDJList7.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList7.SelectedItem
                     TextBox1.Text = ChordsDJList7.SelectedIndex
-                    ChordsDJList7.SelectedIndex = My.Settings.IndexSaver7
+                    ChordsDJList7.SelectedIndex = My.Settings.IndexSaver7b - 1
                     indexingNum1.Text = ChordsDJList7.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 ElseIf PlayerIS8b.CheckState = Windows.Forms.CheckState.Checked Then
@@ -213,7 +215,7 @@ Partial Public Class CPlayer
                     ChordsDJList8.SelectedIndex += CInt(indexBox2.Text) - 1
                     IndexTransitSaver2.Text = ChordsDJList8.SelectedItem
                     TextBox1.Text = ChordsDJList8.SelectedIndex
-                    ChordsDJList8.SelectedIndex = My.Settings.IndexSaver8
+                    ChordsDJList8.SelectedIndex = My.Settings.IndexSaver8b - 1
                     indexingNum1.Text = ChordsDJList8.SelectedIndex + 1
                     CurrentIndex2.Text = indexingNum1.Text
                 End If

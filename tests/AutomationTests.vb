@@ -80,6 +80,32 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' The second index slot finds the typed position in the list and then shows the position
+    ' the list was on, read back from its own saved setting.
+    <Fact>
+    Public Sub SecondIndexSlotShowsThePositionTheListWasOn()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.ChordsDJList1.Items.AddRange({"index1.mp3", "index2.mp3", "index3.mp3", "index4.mp3", "index5.mp3"})
+                   cp.ChordsDJList1.SelectedIndex = 1
+                   Global.PELNELIA.My.MySettings.Default.IndexSaver1 = "4"    ' left by the first slot
+                   cp.StartPlayer.Checked = False
+                   cp.indexBox2.Text = "4"
+                   cp.IndexChkActivateBox1.Checked = True
+                   cp.IndexChkActivateBox2.Checked = True
+                   cp.PlayerIS1b.Checked = True
+                   Ui.Raise(cp.IndexReprogramBtn2, "Click")
+                   cp.PlayerIS1b.Checked = False
+                   cp.IndexChkActivateBox2.Checked = False
+                   cp.IndexChkActivateBox1.Checked = False
+                   cp.IndexSongFunctionsCheckbox.Checked = False
+                   Assert.Equal("index4.mp3", cp.IndexTransitSaver2.Text)
+                   Assert.Equal("2", cp.CurrentIndex2.Text)
+                   Assert.Equal(1, cp.ChordsDJList1.SelectedIndex)
+               End Sub)
+    End Sub
+
     ' The find-and-play player box takes player 8 without a notice, warns on letters,
     ' and can be emptied to type another number.
     <Fact>
