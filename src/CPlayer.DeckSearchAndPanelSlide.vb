@@ -627,8 +627,9 @@ Partial Public Class CPlayer
         End Try
     End Sub
     ''' <summary>
-    ''' The panel is made visible before the saved mail settings are loaded. If one setting fails to
-    ''' load, the fields after it stay unfilled and Timer98 is not started.
+    ''' The panel is made visible before the saved mail settings are loaded. A saved password that
+    ''' does not unprotect is put in the box as it is stored. If another setting fails to load, the
+    ''' fields after it stay unfilled and Timer98 is not started.
     ''' </summary>
     Sub PictureBox1_Click_7(sender As Object, e As EventArgs) Handles SongFunctionAccessMnu.Click
         Try
@@ -637,7 +638,12 @@ Partial Public Class CPlayer
             SongFunctionPanel.Location = New Point(0, 25)
             SongFunctionPanel.Visible = True
             txtFrom.Text = My.Settings.CemailSaver
-            txtPassword.Text = My.Settings.CpassWsaver
+            Try
+                txtPassword.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.CpassWsaver), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+            Catch
+                ' Empty, or saved as plain text by an earlier version: used as it is.
+                txtPassword.Text = My.Settings.CpassWsaver
+            End Try
             txtServer.Text = My.Settings.CsmtpSaver
             puerto.Text = My.Settings.CportSaver
             Timer98.Start()

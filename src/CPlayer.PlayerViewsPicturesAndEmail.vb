@@ -230,7 +230,8 @@ Partial Public Class CPlayer
     End Sub
     Sub passwsaver_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles passwsaver.Click
         Try
-            My.Settings.CpassWsaver = txtPassword.Text
+            ' Kept protected for the current user (Base64 text), not as the password's text.
+            My.Settings.CpassWsaver = Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
             My.Settings.Save()
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch

@@ -293,6 +293,32 @@ Public Class AutomationTests
                End Sub)
     End Sub
 
+    ' The saved mail password is kept in the user settings file (Mono writes user.config under
+    ' XDG_DATA_HOME) protected for this user, not as its text, and opening the mail panel again
+    ' fills the password box with it; a password box saved empty comes back empty.
+    <Fact>
+    Public Sub SavedMailPasswordIsNotKeptAsTextAndComesBack()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.txtPassword.Text = "Nine o'clock"
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.passwsaver, "Click")
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("Saved."))
+                   Dim saved = Directory.GetFiles(Environment.GetEnvironmentVariable("XDG_DATA_HOME"), "user.config", SearchOption.AllDirectories)
+                   Assert.NotEmpty(saved)
+                   Assert.DoesNotContain(saved, Function(f) File.ReadAllText(f).Contains("Nine o"))
+                   cp.txtPassword.Text = ""
+                   Ui.Raise(cp.SongFunctionAccessMnu, "Click")
+                   Assert.Equal("Nine o'clock", cp.txtPassword.Text)
+                   cp.txtPassword.Text = ""
+                   Ui.Raise(cp.passwsaver, "Click")
+                   cp.txtPassword.Text = "typed"
+                   Ui.Raise(cp.SongFunctionAccessMnu, "Click")
+                   Assert.Equal("", cp.txtPassword.Text)
+                   Ui.Raise(cp.SongFPanelClosebtn, "Click")
+               End Sub)
+    End Sub
+
     Private Shared Sub RunTool(ByVal tool As String, ByVal args As String)
         Using p = Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             p.StandardOutput.ReadToEnd()
