@@ -81,9 +81,10 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Deck 3 follows the same flow as deck 2. This body must stay identical to
-    ''' cmplayer3_MediaError, since both events are handled; change the two together.
+    ''' cmplayer3_MediaError. It is not wired to ErrorEvent: a file that cannot be played raises
+    ''' MediaError too, and cmplayer3_MediaError alone moves the list on, once.
     ''' </summary>
-    Private Sub cmplayer3_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer3.ErrorEvent
+    Private Sub cmplayer3_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
             If RepeatCB3.Checked = True Then
@@ -188,8 +189,9 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Deck 4 follows the same flow. It must stay identical to cmplayer4_MediaError.
+    ''' Not wired to ErrorEvent, as deck 3's: cmplayer4_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub cmplayer4_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer4.ErrorEvent
+    Private Sub cmplayer4_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
             If RepeatCB4.Checked = True Then
@@ -291,8 +293,9 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Deck 5 follows the same flow. It must stay identical to cmplayer5_MediaError.
+    ''' Not wired to ErrorEvent, as deck 3's: cmplayer5_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub cmplayer5_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer5.ErrorEvent
+    Private Sub cmplayer5_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
             If RepeatCB5.Checked = True Then
@@ -394,8 +397,9 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Deck 6 follows the same flow. It must stay identical to cmplayer6_MediaError.
+    ''' Not wired to ErrorEvent, as deck 3's: cmplayer6_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub cmplayer6_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer6.ErrorEvent
+    Private Sub cmplayer6_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
             If RepeatCB6.Checked = True Then
@@ -498,8 +502,9 @@ Partial Public Class CPlayer
     ''' <summary>
     ''' Deck 7 follows the same flow with Timer13 and Timer19. It must stay identical to
     ''' cmplayer7_MediaError.
+    ''' Not wired to ErrorEvent, as deck 3's: cmplayer7_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub cmplayer7_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer7.ErrorEvent
+    Private Sub cmplayer7_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
             If RepeatCB7.Checked = True Then
@@ -601,8 +606,9 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Deck 8 is the last deck. It must stay identical to cmplayer8_MediaError.
+    ''' Not wired to ErrorEvent, as deck 3's: cmplayer8_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub cmplayer8_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer8.ErrorEvent
+    Private Sub cmplayer8_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             If RepeatCB8.Checked = True Then
                 TCount8.Text = ChordsDJList8.Items.Count
@@ -705,9 +711,10 @@ Partial Public Class CPlayer
 
     ''' <summary>
     ''' Main player failure handler. Repeat wins, then a random pick, then the next item. There are
-    ''' no deck hand-over modes here.
+    ''' no deck hand-over modes here. Not wired to ErrorEvent, as deck 3's:
+    ''' MainMediaPlayer_MediaError alone answers a bad file.
     ''' </summary>
-    Private Sub MainMediaPlayer_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainMediaPlayer.ErrorEvent
+    Private Sub MainMediaPlayer_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' The index is read before any branch changes the selection. If it is -1, the advance
             ' picks item 0.

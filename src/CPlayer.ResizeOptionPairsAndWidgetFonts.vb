@@ -653,9 +653,10 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' Same precedence as player 1, but volume comes from TrackBar2, only Timer8 is restarted, and
-    ''' no second form is mirrored. Exceptions are dropped.
+    ''' no second form is mirrored. Exceptions are dropped. Not wired to ErrorEvent: a file that
+    ''' cannot be played raises MediaError too, and cmplayer2_MediaError alone moves the list on.
     ''' </summary>
-    Private Sub cmplayer2_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmplayer2.ErrorEvent
+    Private Sub cmplayer2_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             If RepeatCB2.Checked = True Then
                 TCount2.Text = ChordsDJList2.Items.Count

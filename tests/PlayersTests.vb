@@ -900,6 +900,30 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' The player reports a missing file twice (MediaError and ErrorEvent); the list moves on once.
+    <Fact>
+    Public Sub DecksAndMainPlayerMoveOnPastAMissingFileToTheNextTrack()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim t = Tracks("miss-deck-", 2)
+                   Dim files = New String() {Path.Combine(Ui.Scratch, "m", "gone.mp3"), t(0), t(1)}
+                   Dim lists = New ListBox() {cp.ChordsDJList2, cp.ChordsDJList3, cp.ChordsDJList4, cp.ChordsDJList5, cp.ChordsDJList6, cp.ChordsDJList7, cp.ChordsDJList8, cp.MainListBox1}
+                   Dim players = New AxWMPLib.AxWindowsMediaPlayer() {cp.cmplayer2, cp.cmplayer3, cp.cmplayer4, cp.cmplayer5, cp.cmplayer6, cp.cmplayer7, cp.cmplayer8, cp.MainMediaPlayer}
+                   Dim plays = New Control() {cp.playselec2, cp.playselec3, cp.playselec4, cp.playselec5, cp.playselec6, cp.playselec7, cp.playselec8, cp.MainPlay}
+                   Dim repeats = New CheckBox() {cp.RepeatCB2, cp.RepeatCB3, cp.RepeatCB4, cp.RepeatCB5, cp.RepeatCB6, cp.RepeatCB7, cp.RepeatCB8, cp.MainListRepeat}
+                   For i = 0 To 7
+                       repeats(i).Checked = False
+                       lists(i).Items.Clear()
+                       Drop(lists(i), files)
+                       lists(i).SelectedIndex = 0
+                       Ui.Raise(plays(i), "Click")
+                       Assert.Equal(t(0), players(i).URL)
+                       Assert.Equal(1, lists(i).SelectedIndex)
+                       Assert.True(Playing(players(i)))
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub PlaylistWithWindowsLineEndsLoadsOnePathPerItem()
         Ui.Run(Sub()
