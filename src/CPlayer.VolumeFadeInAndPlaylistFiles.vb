@@ -243,7 +243,7 @@ Partial Public Class CPlayer
 
     Sub OpenFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog2.FileOk
         Try
-            Dim z As New System.IO.StreamReader(OpenFileDialog9.FileName)
+            Dim z As New System.IO.StreamReader(OpenFileDialog2.FileName)
             Dim zz As String = z.ReadToEnd
             Dim carac As Char() = New Char() {vbCr}
             ' Splitting on CR alone leaves the LF of each CR LF pair at the start of the next

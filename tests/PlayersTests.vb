@@ -937,6 +937,19 @@ Public Class PlayersTests
     End Sub
 
     <Fact>
+    Public Sub SecondPlaylistDialogLoadsTheFileChosenInIt()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   Dim listFile = Ui.MakeFile("second-dialog.txt", "C:\CmMusic\second.mp3")
+                   cp.ChordsDJList1.Items.Clear()
+                   cp.OpenFileDialog9.FileName = Ui.MakeFile("first-dialog.txt", "C:\CmMusic\first.mp3")
+                   cp.OpenFileDialog2.FileName = listFile
+                   Ui.Raise(cp.OpenFileDialog2, "FileOk", New CancelEventArgs())
+                   Assert.Equal(New Object() {"C:\CmMusic\second.mp3"}, cp.ChordsDJList1.Items.Cast(Of Object)().ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickInAListPlaysOnlyItsOwnPlayer()
         Ui.Run(Sub()
                    Dim cp = Open()
