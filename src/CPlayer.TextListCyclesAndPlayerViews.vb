@@ -366,13 +366,14 @@ Partial Public Class CPlayer
                 End If
             End If
 
-            ' TextSelectBox1 and TextSelectBox2 both drive Timer221. From list 3 on, list n drives
-            ' the timer numbered 219 + n, so list 3 uses Timer222 and list 8 uses Timer227.
+            ' List 2 drives Timer220. From list 3 on, list n drives the timer numbered 219 + n, so
+            ' list 3 uses Timer222 and list 8 uses Timer227. Only list 1's Timer221 has a Tick
+            ' that moves its banner (MovingText1); the other lists' timers move nothing.
             If TextSelectBox2.CheckState = CheckState.Checked Then
                 If TextScrollingChk1.CheckState = CheckState.Checked Then
-                    Timer221.Start()
+                    Timer220.Start()
                 Else
-                    Timer221.Stop()
+                    Timer220.Stop()
                 End If
             End If
 

@@ -315,6 +315,22 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' Scrolling turned on and off with only text list 2 ticked leaves banner 1's scroll timer alone.
+    <Fact>
+    Public Sub ScrollingWithTextList2LeavesBanner1Still()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TextScrollingChk1.Checked = False
+                   cp.TextSelectBox1.Checked = False
+                   cp.Timer221.Stop()
+                   cp.TextSelectBox2.Checked = True
+                   cp.TextScrollingChk1.Checked = True
+                   Assert.False(cp.Timer221.Enabled)
+                   cp.TextScrollingChk1.Checked = False
+                   cp.TextSelectBox2.Checked = False
+               End Sub)
+    End Sub
+
     ' Cancelling the background colour dialog of text 1 leaves the pop-out text's
     ' background as it was.
     <Fact>
