@@ -902,10 +902,11 @@ Partial Public Class Screener
     End Try
   End Sub
 
-  Private Sub MainCmMediaPlayer_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainCmMediaPlayer.ErrorEvent
+  Private Sub MainCmMediaPlayer_ErrorEvent(ByVal sender As Object, ByVal e As System.EventArgs)
     Try
       ' A selection that fails to play moves the list on as Timer154 does: repeat wins, then a
-      ' random pick, then the next item.
+      ' random pick, then the next item. The player raises MediaError and ErrorEvent for it, so
+      ' only MainCmMediaPlayer_MediaError calls this, and the list moves on once.
       Dim CmpIndex As Integer = MainListBox1.SelectedIndex
       If MainListRepeat.Checked = True Then
         MainCmMediaPlayer.settings.volume = MainTrackBar.Value

@@ -138,13 +138,13 @@ Public Class ScreenerTests
                End Sub)
     End Sub
 
-    ' A selection that fails to play moves the list on to the next one.
+    ' A selection that fails to play moves the list on to the next one, not past it.
     <Fact>
     Public Sub FailedSelectionMovesOnToTheNext()
         Ui.Run(Sub()
                    FreshScreen()
                    Dim good = Ui.MakeFile("screen/good.mp3")
-                   Ui.Raise(Screener.MainListBox1, "DragDrop", FileDrop(Path.Combine(Ui.Scratch, "screen/missing.mp3"), good))
+                   Ui.Raise(Screener.MainListBox1, "DragDrop", FileDrop(Path.Combine(Ui.Scratch, "screen/missing.mp3"), good, Ui.MakeFile("screen/after.mp3")))
                    Assert.Equal(0, Screener.MainListBox1.SelectedIndex)
                    Ui.Raise(Screener.MainListBox1, "DoubleClick")
                    Assert.Equal(1, Screener.MainListBox1.SelectedIndex)
