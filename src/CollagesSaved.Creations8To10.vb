@@ -250,29 +250,61 @@ Partial Public Class CollagesSaved
     End Sub
 
     ''' <summary>
-    ''' Restores slot nine with no checks. A slot that was reset or never saved applies (0,0)
-    ''' locations and 0 by 0 sizes.
+    ''' Restores slot nine with the checks of slot eight, so a reset slot leaves the pictures as
+    ''' they are.
     ''' </summary>
     Private Sub LoadCreationRbtn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadCreationRbtn9.Click
         Try
             If CreationRbtn9.Checked = True Then
-                CreatePic1.Location = My.Settings.CollageC9P1
-                CreatePic2.Location = My.Settings.CollageC9P2
-                CreatePic3.Location = My.Settings.CollageC9P3
-                CreatePic4.Location = My.Settings.CollageC9P4
-                CreatePic5.Location = My.Settings.CollageC9P5
-                CreatePic6.Location = My.Settings.CollageC9P6
-                CreatePic7.Location = My.Settings.CollageC9P7
-                CreatePic8.Location = My.Settings.CollageC9P8
+                If My.Settings.CollageC9P1.X >= 0 Or My.Settings.CollageC9P1.Y >= 0 Then
+                    CreatePic1.Location = My.Settings.CollageC9P1
+                End If
+                If My.Settings.CollageC9P2.X >= 0 Or My.Settings.CollageC9P2.Y >= 0 Then
+                    CreatePic2.Location = My.Settings.CollageC9P2
+                End If
+                If My.Settings.CollageC9P3.X >= 0 Or My.Settings.CollageC9P3.Y >= 0 Then
+                    CreatePic3.Location = My.Settings.CollageC9P3
+                End If
+                If My.Settings.CollageC9P4.X >= 0 Or My.Settings.CollageC9P4.Y >= 0 Then
+                    CreatePic4.Location = My.Settings.CollageC9P4
+                End If
+                If My.Settings.CollageC9P5.X >= 0 Or My.Settings.CollageC9P5.Y >= 0 Then
+                    CreatePic5.Location = My.Settings.CollageC9P5
+                End If
+                If My.Settings.CollageC9P6.X >= 0 Or My.Settings.CollageC9P6.Y >= 0 Then
+                    CreatePic6.Location = My.Settings.CollageC9P6
+                End If
+                If My.Settings.CollageC9P7.X >= 0 Or My.Settings.CollageC9P7.Y >= 0 Then
+                    CreatePic7.Location = My.Settings.CollageC9P7
+                End If
+                If My.Settings.CollageC9P8.X >= 0 Or My.Settings.CollageC9P8.Y >= 0 Then
+                    CreatePic8.Location = My.Settings.CollageC9P8
+                End If
 
-                CreatePic1.Size = My.Settings.CollageC9SP1
-                CreatePic2.Size = My.Settings.CollageC9SP2
-                CreatePic3.Size = My.Settings.CollageC9SP3
-                CreatePic4.Size = My.Settings.CollageC9SP4
-                CreatePic5.Size = My.Settings.CollageC9SP5
-                CreatePic6.Size = My.Settings.CollageC9SP6
-                CreatePic7.Size = My.Settings.CollageC9SP7
-                CreatePic8.Size = My.Settings.CollageC9SP8
+                If My.Settings.CollageC9SP1.Width > 0 Or My.Settings.CollageC9SP1.Height > 0 Then
+                    CreatePic1.Size = My.Settings.CollageC9SP1
+                End If
+                If My.Settings.CollageC9SP2.Width > 0 Or My.Settings.CollageC9SP2.Height > 0 Then
+                    CreatePic2.Size = My.Settings.CollageC9SP2
+                End If
+                If My.Settings.CollageC9SP3.Width > 0 Or My.Settings.CollageC9SP3.Height > 0 Then
+                    CreatePic3.Size = My.Settings.CollageC9SP3
+                End If
+                If My.Settings.CollageC9SP4.Width > 0 Or My.Settings.CollageC9SP4.Height > 0 Then
+                    CreatePic4.Size = My.Settings.CollageC9SP4
+                End If
+                If My.Settings.CollageC9SP5.Width > 0 Or My.Settings.CollageC9SP5.Height > 0 Then
+                    CreatePic5.Size = My.Settings.CollageC9SP5
+                End If
+                If My.Settings.CollageC9SP6.Width > 0 Or My.Settings.CollageC9SP6.Height > 0 Then
+                    CreatePic6.Size = My.Settings.CollageC9SP6
+                End If
+                If My.Settings.CollageC9SP7.Width > 0 Or My.Settings.CollageC9SP7.Height > 0 Then
+                    CreatePic7.Size = My.Settings.CollageC9SP7
+                End If
+                If My.Settings.CollageC9SP8.Width > 0 Or My.Settings.CollageC9SP8.Height > 0 Then
+                    CreatePic8.Size = My.Settings.CollageC9SP8
+                End If
             End If
         Catch
 
@@ -286,14 +318,14 @@ Partial Public Class CollagesSaved
         Try
             If CreationRbtn9.Checked = True Then
 
-                My.Settings.CollageC9P1 = New Point
-                My.Settings.CollageC9P2 = New Point
-                My.Settings.CollageC9P3 = New Point
-                My.Settings.CollageC9P4 = New Point
-                My.Settings.CollageC9P5 = New Point
-                My.Settings.CollageC9P6 = New Point
-                My.Settings.CollageC9P7 = New Point
-                My.Settings.CollageC9P8 = New Point
+                My.Settings.CollageC9P1 = New Point(-1, -1)
+                My.Settings.CollageC9P2 = New Point(-1, -1)
+                My.Settings.CollageC9P3 = New Point(-1, -1)
+                My.Settings.CollageC9P4 = New Point(-1, -1)
+                My.Settings.CollageC9P5 = New Point(-1, -1)
+                My.Settings.CollageC9P6 = New Point(-1, -1)
+                My.Settings.CollageC9P7 = New Point(-1, -1)
+                My.Settings.CollageC9P8 = New Point(-1, -1)
 
                 My.Settings.CollageC9SP1 = New Size
                 My.Settings.CollageC9SP2 = New Size
@@ -362,29 +394,61 @@ Partial Public Class CollagesSaved
     End Sub
 
     ''' <summary>
-    ''' Restores slot ten with no checks, exactly like slot nine. A cleared slot puts every picture
-    ''' at (0,0) with a 0 by 0 size.
+    ''' Restores slot ten with the checks of slot eight, so a reset slot leaves the pictures as they
+    ''' are.
     ''' </summary>
     Private Sub LoadCreationRbtn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadCreationRbtn10.Click
         Try
             If CreationRbtn10.Checked = True Then
-                CreatePic1.Location = My.Settings.CollageC10P1
-                CreatePic2.Location = My.Settings.CollageC10P2
-                CreatePic3.Location = My.Settings.CollageC10P3
-                CreatePic4.Location = My.Settings.CollageC10P4
-                CreatePic5.Location = My.Settings.CollageC10P5
-                CreatePic6.Location = My.Settings.CollageC10P6
-                CreatePic7.Location = My.Settings.CollageC10P7
-                CreatePic8.Location = My.Settings.CollageC10P8
+                If My.Settings.CollageC10P1.X >= 0 Or My.Settings.CollageC10P1.Y >= 0 Then
+                    CreatePic1.Location = My.Settings.CollageC10P1
+                End If
+                If My.Settings.CollageC10P2.X >= 0 Or My.Settings.CollageC10P2.Y >= 0 Then
+                    CreatePic2.Location = My.Settings.CollageC10P2
+                End If
+                If My.Settings.CollageC10P3.X >= 0 Or My.Settings.CollageC10P3.Y >= 0 Then
+                    CreatePic3.Location = My.Settings.CollageC10P3
+                End If
+                If My.Settings.CollageC10P4.X >= 0 Or My.Settings.CollageC10P4.Y >= 0 Then
+                    CreatePic4.Location = My.Settings.CollageC10P4
+                End If
+                If My.Settings.CollageC10P5.X >= 0 Or My.Settings.CollageC10P5.Y >= 0 Then
+                    CreatePic5.Location = My.Settings.CollageC10P5
+                End If
+                If My.Settings.CollageC10P6.X >= 0 Or My.Settings.CollageC10P6.Y >= 0 Then
+                    CreatePic6.Location = My.Settings.CollageC10P6
+                End If
+                If My.Settings.CollageC10P7.X >= 0 Or My.Settings.CollageC10P7.Y >= 0 Then
+                    CreatePic7.Location = My.Settings.CollageC10P7
+                End If
+                If My.Settings.CollageC10P8.X >= 0 Or My.Settings.CollageC10P8.Y >= 0 Then
+                    CreatePic8.Location = My.Settings.CollageC10P8
+                End If
 
-                CreatePic1.Size = My.Settings.CollageC10SP1
-                CreatePic2.Size = My.Settings.CollageC10SP2
-                CreatePic3.Size = My.Settings.CollageC10SP3
-                CreatePic4.Size = My.Settings.CollageC10SP4
-                CreatePic5.Size = My.Settings.CollageC10SP5
-                CreatePic6.Size = My.Settings.CollageC10SP6
-                CreatePic7.Size = My.Settings.CollageC10SP7
-                CreatePic8.Size = My.Settings.CollageC10SP8
+                If My.Settings.CollageC10SP1.Width > 0 Or My.Settings.CollageC10SP1.Height > 0 Then
+                    CreatePic1.Size = My.Settings.CollageC10SP1
+                End If
+                If My.Settings.CollageC10SP2.Width > 0 Or My.Settings.CollageC10SP2.Height > 0 Then
+                    CreatePic2.Size = My.Settings.CollageC10SP2
+                End If
+                If My.Settings.CollageC10SP3.Width > 0 Or My.Settings.CollageC10SP3.Height > 0 Then
+                    CreatePic3.Size = My.Settings.CollageC10SP3
+                End If
+                If My.Settings.CollageC10SP4.Width > 0 Or My.Settings.CollageC10SP4.Height > 0 Then
+                    CreatePic4.Size = My.Settings.CollageC10SP4
+                End If
+                If My.Settings.CollageC10SP5.Width > 0 Or My.Settings.CollageC10SP5.Height > 0 Then
+                    CreatePic5.Size = My.Settings.CollageC10SP5
+                End If
+                If My.Settings.CollageC10SP6.Width > 0 Or My.Settings.CollageC10SP6.Height > 0 Then
+                    CreatePic6.Size = My.Settings.CollageC10SP6
+                End If
+                If My.Settings.CollageC10SP7.Width > 0 Or My.Settings.CollageC10SP7.Height > 0 Then
+                    CreatePic7.Size = My.Settings.CollageC10SP7
+                End If
+                If My.Settings.CollageC10SP8.Width > 0 Or My.Settings.CollageC10SP8.Height > 0 Then
+                    CreatePic8.Size = My.Settings.CollageC10SP8
+                End If
             End If
         Catch
 
@@ -398,14 +462,14 @@ Partial Public Class CollagesSaved
         Try
             If CreationRbtn10.Checked = True Then
 
-                My.Settings.CollageC10P1 = New Point
-                My.Settings.CollageC10P2 = New Point
-                My.Settings.CollageC10P3 = New Point
-                My.Settings.CollageC10P4 = New Point
-                My.Settings.CollageC10P5 = New Point
-                My.Settings.CollageC10P6 = New Point
-                My.Settings.CollageC10P7 = New Point
-                My.Settings.CollageC10P8 = New Point
+                My.Settings.CollageC10P1 = New Point(-1, -1)
+                My.Settings.CollageC10P2 = New Point(-1, -1)
+                My.Settings.CollageC10P3 = New Point(-1, -1)
+                My.Settings.CollageC10P4 = New Point(-1, -1)
+                My.Settings.CollageC10P5 = New Point(-1, -1)
+                My.Settings.CollageC10P6 = New Point(-1, -1)
+                My.Settings.CollageC10P7 = New Point(-1, -1)
+                My.Settings.CollageC10P8 = New Point(-1, -1)
 
                 My.Settings.CollageC10SP1 = New Size
                 My.Settings.CollageC10SP2 = New Size

@@ -188,54 +188,54 @@ Partial Public Class CollagesSaved
                     CreatePic16.Location = My.Settings.CollageCP16
                 End If
 
-                ' Sizes are restored after locations, with the same rule: skipped only when width
-                ' and height are both negative.
-                If My.Settings.CollageCSP1.Width >= 0 Or My.Settings.CollageCSP1.Height >= 0 Then
+                ' Sizes are restored after locations. A size is applied when its width or its
+                ' height is above zero, so a 0 by 0 size of a slot never saved is skipped.
+                If My.Settings.CollageCSP1.Width > 0 Or My.Settings.CollageCSP1.Height > 0 Then
                     CreatePic1.Size = My.Settings.CollageCSP1
                 End If
-                If My.Settings.CollageCSP2.Width >= 0 Or My.Settings.CollageCSP2.Height >= 0 Then
+                If My.Settings.CollageCSP2.Width > 0 Or My.Settings.CollageCSP2.Height > 0 Then
                     CreatePic2.Size = My.Settings.CollageCSP2
                 End If
-                If My.Settings.CollageCSP3.Width >= 0 Or My.Settings.CollageCSP3.Height >= 0 Then
+                If My.Settings.CollageCSP3.Width > 0 Or My.Settings.CollageCSP3.Height > 0 Then
                     CreatePic3.Size = My.Settings.CollageCSP3
                 End If
-                If My.Settings.CollageCSP4.Width >= 0 Or My.Settings.CollageCSP4.Height >= 0 Then
+                If My.Settings.CollageCSP4.Width > 0 Or My.Settings.CollageCSP4.Height > 0 Then
                     CreatePic4.Size = My.Settings.CollageCSP4
                 End If
-                If My.Settings.CollageCSP5.Width >= 0 Or My.Settings.CollageCSP5.Height >= 0 Then
+                If My.Settings.CollageCSP5.Width > 0 Or My.Settings.CollageCSP5.Height > 0 Then
                     CreatePic5.Size = My.Settings.CollageCSP5
                 End If
-                If My.Settings.CollageCSP6.Width >= 0 Or My.Settings.CollageCSP6.Height >= 0 Then
+                If My.Settings.CollageCSP6.Width > 0 Or My.Settings.CollageCSP6.Height > 0 Then
                     CreatePic6.Size = My.Settings.CollageCSP6
                 End If
-                If My.Settings.CollageCSP7.Width >= 0 Or My.Settings.CollageCSP7.Height >= 0 Then
+                If My.Settings.CollageCSP7.Width > 0 Or My.Settings.CollageCSP7.Height > 0 Then
                     CreatePic7.Size = My.Settings.CollageCSP7
                 End If
-                If My.Settings.CollageCSP8.Width >= 0 Or My.Settings.CollageCSP8.Height >= 0 Then
+                If My.Settings.CollageCSP8.Width > 0 Or My.Settings.CollageCSP8.Height > 0 Then
                     CreatePic8.Size = My.Settings.CollageCSP8
                 End If
-                If My.Settings.CollageCSP9.Width >= 0 Or My.Settings.CollageCSP9.Height >= 0 Then
+                If My.Settings.CollageCSP9.Width > 0 Or My.Settings.CollageCSP9.Height > 0 Then
                     CreatePic9.Size = My.Settings.CollageCSP9
                 End If
-                If My.Settings.CollageCSP10.Width >= 0 Or My.Settings.CollageCSP10.Height >= 0 Then
+                If My.Settings.CollageCSP10.Width > 0 Or My.Settings.CollageCSP10.Height > 0 Then
                     PLAYLISTCOLOR.Size = My.Settings.CollageCSP10
                 End If
-                If My.Settings.CollageCSP11.Width >= 0 Or My.Settings.CollageCSP11.Height >= 0 Then
+                If My.Settings.CollageCSP11.Width > 0 Or My.Settings.CollageCSP11.Height > 0 Then
                     CreatePic11.Size = My.Settings.CollageCSP11
                 End If
-                If My.Settings.CollageCSP12.Width >= 0 Or My.Settings.CollageCSP12.Height >= 0 Then
+                If My.Settings.CollageCSP12.Width > 0 Or My.Settings.CollageCSP12.Height > 0 Then
                     CreatePic12.Size = My.Settings.CollageCSP12
                 End If
-                If My.Settings.CollageCSP13.Width >= 0 Or My.Settings.CollageCSP13.Height >= 0 Then
+                If My.Settings.CollageCSP13.Width > 0 Or My.Settings.CollageCSP13.Height > 0 Then
                     CreatePic13.Size = My.Settings.CollageCSP13
                 End If
-                If My.Settings.CollageCSP14.Width >= 0 Or My.Settings.CollageCSP14.Height >= 0 Then
+                If My.Settings.CollageCSP14.Width > 0 Or My.Settings.CollageCSP14.Height > 0 Then
                     CreatePic14.Size = My.Settings.CollageCSP14
                 End If
-                If My.Settings.CollageCSP15.Width >= 0 Or My.Settings.CollageCSP15.Height >= 0 Then
+                If My.Settings.CollageCSP15.Width > 0 Or My.Settings.CollageCSP15.Height > 0 Then
                     CreatePic15.Size = My.Settings.CollageCSP15
                 End If
-                If My.Settings.CollageCSP16.Width >= 0 Or My.Settings.CollageCSP16.Height >= 0 Then
+                If My.Settings.CollageCSP16.Width > 0 Or My.Settings.CollageCSP16.Height > 0 Then
                     CreatePic16.Size = My.Settings.CollageCSP16
                 End If
             End If

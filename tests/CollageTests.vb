@@ -167,6 +167,45 @@ Public Class CollageTests
                End Sub)
     End Sub
 
+    ' Slots 9 and 10 reset hold no layout either, and slot 1 never saved holds 0 by 0 sizes:
+    ' loading it leaves the frames at their size.
+    <Fact>
+    Public Sub LastCollageSlotsResetAndFirstSlotUnsavedLoadNoLayout()
+        Ui.Run(Sub()
+                   StartCPlayer()
+                   Ui.Raise(Forms.CPlayer.CollageScenesOn, "Click")
+                   Dim s = Forms.CollagesSaved
+                   Dim frames As Form() = {Forms.CreatePic1, Forms.CreatePic2, Forms.CreatePic3, Forms.CreatePic4,
+                                           Forms.CreatePic5, Forms.CreatePic6, Forms.CreatePic7, Forms.CreatePic8}
+                   For i = 0 To 7
+                       frames(i).Location = New Point(60 + 10 * i, 80)
+                       frames(i).Size = New Size(240, 140 + i)
+                   Next
+                   Dim slots = {s.CreationRbtn9, s.CreationRbtn10}
+                   Dim resets = {s.ResetCreationRbtn9, s.ResetCreationRbtn10}
+                   Dim loads = {s.LoadCreationRbtn9, s.LoadCreationRbtn10}
+                   For n = 0 To 1
+                       slots(n).Checked = True
+                       Ui.Raise(resets(n), "Click")
+                       Global.PELNELIA.My.MySettings.Default.Reload()
+                       Ui.Raise(loads(n), "Click")
+                       For i = 0 To 7
+                           Assert.Equal(New Point(60 + 10 * i, 80), frames(i).Location)
+                           Assert.Equal(New Size(240, 140 + i), frames(i).Size)
+                       Next
+                   Next
+                   For i = 1 To 16
+                       Global.PELNELIA.My.MySettings.Default("CollageCP" & i) = New Point()
+                       Global.PELNELIA.My.MySettings.Default("CollageCSP" & i) = New Size()
+                   Next
+                   s.CreationRbtn1.Checked = True
+                   Ui.Raise(s.LoadCreationRbtn1, "Click")
+                   For i = 0 To 7
+                       Assert.Equal(New Size(240, 140 + i), frames(i).Size)
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub OverlayTextsSlotIsSavedAndRestored()
         Ui.Run(Sub()
