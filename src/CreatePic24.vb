@@ -121,8 +121,8 @@ Public Class CreatePic24
                 ' GetIsNetworkAvailable only reports that some interface is up; the request below
                 ' can still fail.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
-                    ' If the download or a launch below throws, the Catch falls back to the same
-                    ' CreateText/LinkWeek choice.
+                    ' The downloaded link is opened. An empty file, or a download that throws (the
+                    ' Catch), falls back to the same CreateText/LinkWeek choice.
                     Try
 
                         Dim HttpWebRequest1 As System.Net.HttpWebRequest
@@ -148,11 +148,7 @@ Public Class CreatePic24
 
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & text)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -206,11 +202,7 @@ Public Class CreatePic24
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & text2)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -261,11 +253,7 @@ Public Class CreatePic24
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & text3)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

@@ -1,6 +1,14 @@
 ' The small windows: widgets, FormOpacity, ControlReset's compact collage and the selection
 ' lists of SelectionsLinks, through the program's own handlers.
 Public Class SmallWindowsTests
+    Implements IClassFixture(Of ContentServerFixture)
+
+    Private ReadOnly Content As ContentServerFixture
+
+    Public Sub New(ByVal content As ContentServerFixture)
+        Me.Content = content
+    End Sub
+
     Private Shared ReadOnly Property Forms As Global.PELNELIA.My.MyProject.MyForms
         Get
             Return Global.PELNELIA.My.MyProject.Forms
@@ -24,6 +32,39 @@ Public Class SmallWindowsTests
                        w.Timer1.Stop()
                    End Try
                End Sub)
+    End Sub
+
+    ' A link roll of 8 to 10 opens the link the server gives in NewsPageLink.txt (2, 3). Under
+    ' Mono a shell-opened "www...." name is run from the PATH, so a stand-in of that name on the
+    ' PATH writes down which link was opened.
+    <Fact>
+    Public Sub WidgetOpensTheDownloadedLink()
+        Dim bin = Path.Combine(Ui.Scratch, "links-bin")
+        Dim opened = Path.Combine(bin, "opened.log")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(opened, "")
+        For Each n In {"", "2", "3"}
+            Content.Serve("files.example/frames/NewsPageLink" & n & ".txt", "served" & n & ".example")
+            Dim site = Path.Combine(bin, "www.served" & n & ".example")
+            File.WriteAllText(site, "#!/bin/sh" & vbLf & "basename ""$0"" >> """ & opened & """" & vbLf)
+            Process.Start("chmod", "+x """ & site & """").WaitForExit()
+        Next
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Ui.Run(Sub()
+                   ' The roll is random: ticked until one of 8 to 10 (three in ten) has come.
+                   For i = 1 To 100
+                       Ui.Raise(Forms.CreatePic24.Timer1, "Tick")
+                       If File.ReadAllText(opened) <> "" Then Exit For
+                       Threading.Thread.Sleep(20)
+                   Next
+               End Sub)
+        For i = 1 To 50
+            If File.ReadAllText(opened) <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Dim links = File.ReadAllLines(opened)
+        Assert.NotEmpty(links)
+        Assert.All(links, Sub(l) Assert.Matches("^www\.served[23]?\.example$", l))
     End Sub
 
     ' Opacity = (Maximum - Value + 1) / 100 on the window chosen by the radio buttons.
