@@ -150,11 +150,7 @@ Public Class ANIMALS
                         Else
 
                             Try
-                                If CreateText1.Text1.Text = ("") Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & result)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -211,11 +207,7 @@ Public Class ANIMALS
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = ("") Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & result)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -271,11 +263,7 @@ Public Class ANIMALS
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = ("") Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & result)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

@@ -176,12 +176,7 @@ Public Class CreatePic20
                             End Try
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-                                End If
-
+                                System.Diagnostics.Process.Start("www." & newstext)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -220,7 +215,7 @@ Public Class CreatePic20
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink2.txt"), HttpWebRequest)
                         Dim newstext2 As String
                         ' Same request and blocking behaviour as value 8, using slot 2 for the
-                        ' launch.
+                        ' fallback.
                         Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                             Dim sr As New StreamReader(response.GetResponseStream())
                             newstext2 = sr.ReadToEnd()
@@ -241,12 +236,7 @@ Public Class CreatePic20
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-                                End If
-
+                                System.Diagnostics.Process.Start("www." & newstext2)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -283,7 +273,7 @@ Public Class CreatePic20
                         Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://files.example/links/NewsPageLink3.txt"), HttpWebRequest)
                         Dim newstext3 As String
                         ' Same request and blocking behaviour as value 8, using slot 3 for the
-                        ' launch.
+                        ' fallback.
                         Using response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
                             Dim sr As New StreamReader(response.GetResponseStream())
                             newstext3 = sr.ReadToEnd()
@@ -304,12 +294,7 @@ Public Class CreatePic20
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-                                End If
-
+                                System.Diagnostics.Process.Start("www." & newstext3)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

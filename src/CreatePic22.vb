@@ -6,7 +6,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Always-on-top frame form. Black areas are see-through, the edges are four border panels, and a
-''' double-click opens one saved link.
+''' double-click opens one link.
 ''' </summary>
 Public Class CreatePic22
     ''' <summary>
@@ -152,9 +152,9 @@ Public Class CreatePic22
                 ' directly.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable Then
                     Try
-                        ' Any response, empty or not, leads to CreateText1's link. If the request
-                        ' or read throws, the Catch falls back to the same CreateText/LinkWeek
-                        ' choice.
+                        ' The downloaded link is opened; an empty response leads to CreateText1's
+                        ' link. If the request or read throws, the Catch falls back to the same
+                        ' CreateText/LinkWeek choice.
                         Dim hwr As HttpWebRequest = HttpWebRequest.Create("https://files.example/links/NewsPageLink.txt")
                         Dim HTMLCODE As String
                         Using hwr2 As HttpWebResponse = hwr.GetResponse()
@@ -178,12 +178,7 @@ Public Class CreatePic22
                         Else
 
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-
-                                End If
+                                System.Diagnostics.Process.Start("www." & HTMLCODE)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -243,12 +238,7 @@ Public Class CreatePic22
                         Else
 
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-
-                                End If
+                                System.Diagnostics.Process.Start("www." & HTMLCODE)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -308,12 +298,7 @@ Public Class CreatePic22
                         Else
 
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-
-                                End If
+                                System.Diagnostics.Process.Start("www." & HTMLCODE)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

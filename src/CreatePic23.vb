@@ -120,8 +120,9 @@ Public Class CreatePic23
                     System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
                 End Try
             ElseIf RandomNumber = 8 Then
-                ' Branches 8 to 10 open saved link 1, 2 or 3 respectively. If the request or the
-                ' read throws, the inner catch falls back to the same CreateText/LinkWeek choice.
+                ' Branches 8 to 10 open the downloaded link, or saved link 1, 2 or 3 respectively
+                ' when the file is empty. If the request or the read throws, the inner catch falls
+                ' back to the same CreateText/LinkWeek choice.
                 If System.Net.NetworkInformation.NetworkInterface.GetIsNetworkAvailable() Then
                     Try
                         Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://files.example/newslinks/NewsPageLink.txt")
@@ -145,11 +146,7 @@ Public Class CreatePic23
                             End Try
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." + CreateText1.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." + newspageText)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
@@ -202,11 +199,7 @@ Public Class CreatePic23
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." + CreateText2.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." + newspageText)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
@@ -258,11 +251,7 @@ Public Class CreatePic23
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." + CreateText3.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." + newspageText)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try

@@ -165,11 +165,7 @@ Public Class CreatePic26
 
 
                             Try
-                                If PELNELIA.CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & LocalString)
                             Catch
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -228,11 +224,7 @@ Public Class CreatePic26
 
 
                             Try
-                                If PELNELIA.CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & LocalString2)
                             Catch
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -292,11 +284,7 @@ Public Class CreatePic26
                         Else
 
                             Try
-                                If PELNELIA.CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & LocalString3)
                             Catch
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

@@ -169,11 +169,7 @@ Public Class EDUCATION
                             End Try
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    Process.Start("www." & CreateText1.Text1.Text)
-                                End If
+                                Process.Start("www." & txt3)
                             Catch ex As Exception
                                 Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -227,11 +223,7 @@ Public Class EDUCATION
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    Process.Start("www." & CreateText2.Text1.Text)
-                                End If
+                                Process.Start("www." & txt3)
                             Catch ex As Exception
                                 Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -284,11 +276,7 @@ Public Class EDUCATION
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    Process.Start("www." & CreateText3.Text1.Text)
-                                End If
+                                Process.Start("www." & txt3)
                             Catch ex As Exception
                                 Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

@@ -132,11 +132,7 @@ Public Class FOOD
                             End Try
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText1.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & t)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -188,11 +184,7 @@ Public Class FOOD
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText2.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & t)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try
@@ -245,11 +237,7 @@ Public Class FOOD
 
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
-                                Else
-                                    System.Diagnostics.Process.Start("www." & CreateText3.Text1.Text)
-                                End If
+                                System.Diagnostics.Process.Start("www." & t)
                             Catch ex As Exception
                                 System.Diagnostics.Process.Start("www." & CreatePic14.LinkWeek.Text)
                             End Try

@@ -165,8 +165,8 @@ Public Class NEWS
                             objstreamreader = New StreamReader(objresponse.GetResponseStream)
                             result = objstreamreader.ReadToEnd()
                         End Using
-                        ' Both branches open the same CreateText1 link, so the downloaded text
-                        ' does not change which page opens.
+                        ' The downloaded link is opened; an empty reply opens the CreateText1
+                        ' link.
                         If result.ToString = "" Then
                             Try
                                 If CreateText1.Text1.Text = "" Then
@@ -179,11 +179,7 @@ Public Class NEWS
                             End Try
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    Exit Try
-                                End If
-                                Process.Start("www." + CreateText1.Text1.Text)
+                                Process.Start("www." + result)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
@@ -243,17 +239,13 @@ Public Class NEWS
                             End Try
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    Exit Try
-                                End If
-                                Process.Start("www." + CreateText2.Text1.Text)
+                                Process.Start("www." + result2)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try
                         End If
                         ' Same pattern as branch 8: a failed download falls back to the same choice,
-                        ' and an empty or non-empty reply both open CreateText2's link.
+                        ' and an empty reply opens CreateText2's link.
                         Exit Try
                     Catch ex As Exception
                         Try
@@ -304,11 +296,7 @@ Public Class NEWS
                             End Try
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    Exit Try
-                                End If
-                                Process.Start("www." + CreateText3.Text1.Text)
+                                Process.Start("www." + result3)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
                             End Try

@@ -4,7 +4,7 @@ Imports System.Net
 
 ''' <summary>
 ''' Borderless icon window. The picture and the left and top bars drag it. The right and bottom bars
-''' resize it through timers. A double-click on the picture fades it and then opens one stored link.
+''' resize it through timers. A double-click on the picture fades it and then opens one link.
 ''' </summary>
 Public Class SocialMedias
     ''' <summary>
@@ -31,9 +31,8 @@ Public Class SocialMedias
         Try
             Dim num As Integer
             Dim rnd As New Random(Guid.NewGuid().GetHashCode())
-            ' Next(1, 11) yields 1 to 10. Values 8, 9 and 10 end up at Text1, Text2 and Text3, so
-            ' each of those three can be reached from two values, and Text4 to Text7 from one
-            ' each.
+            ' Next(1, 11) yields 1 to 10. Values 8, 9 and 10 open a downloaded link, or Text1,
+            ' Text2 and Text3 when none comes.
             num = rnd.Next(1, 11)
             If num = 1 Then
                 Try
@@ -174,13 +173,7 @@ Public Class SocialMedias
                             GoTo noError
                         Else
                             Try
-                                If CreateText1.Text1.Text = "" Then
-                                    'Confence Text1 Null
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    GoTo noError
-                                End If
-                                Process.Start("www." + CreateText1.Text1.Text)
-
+                                Process.Start("www." + res)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
 
@@ -245,13 +238,7 @@ Public Class SocialMedias
                             GoTo noError
                         Else
                             Try
-                                If CreateText2.Text1.Text = "" Then
-                                    'Confence Text1 Null
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    GoTo noError
-                                End If
-                                Process.Start("www." + CreateText2.Text1.Text)
-
+                                Process.Start("www." + res)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
 
@@ -316,13 +303,7 @@ Public Class SocialMedias
                             GoTo noError
                         Else
                             Try
-                                If CreateText3.Text1.Text = "" Then
-                                    'Confence Text1 Null
-                                    Process.Start("www." + CreatePic14.LinkWeek.Text)
-                                    GoTo noError
-                                End If
-                                Process.Start("www." + CreateText3.Text1.Text)
-
+                                Process.Start("www." + res)
                             Catch ex As Exception
                                 Process.Start("www." + CreatePic14.LinkWeek.Text)
 

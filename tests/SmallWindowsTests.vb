@@ -34,37 +34,45 @@ Public Class SmallWindowsTests
                End Sub)
     End Sub
 
-    ' A link roll of 8 to 10 opens the link the server gives in NewsPageLink.txt (2, 3). Under
-    ' Mono a shell-opened "www...." name is run from the PATH, so a stand-in of that name on the
-    ' PATH writes down which link was opened.
+    ' A link roll of 8 to 10 opens the link the server gives in the widget's NewsPageLink.txt (2, 3),
+    ' a link of its own for each widget. Under Mono a shell-opened "www...." name is run from the
+    ' PATH, so a stand-in of that name on the PATH writes down which link was opened.
     <Fact>
     Public Sub WidgetOpensTheDownloadedLink()
         Dim bin = Path.Combine(Ui.Scratch, "links-bin")
         Dim opened = Path.Combine(bin, "opened.log")
         Directory.CreateDirectory(bin)
         File.WriteAllText(opened, "")
-        For Each n In {"", "2", "3"}
-            Content.Serve("files.example/frames/NewsPageLink" & n & ".txt", "served" & n & ".example")
-            Dim site = Path.Combine(bin, "www.served" & n & ".example")
-            File.WriteAllText(site, "#!/bin/sh" & vbLf & "basename ""$0"" >> """ & opened & """" & vbLf)
-            Process.Start("chmod", "+x """ & site & """").WaitForExit()
-        Next
         Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim widgets As New List(Of String), seen As New List(Of String)
         Ui.Run(Sub()
-                   ' The roll is random: ticked until one of 8 to 10 (three in ten) has come.
-                   For i = 1 To 100
-                       Ui.Raise(Forms.CreatePic24.Timer1, "Tick")
-                       If File.ReadAllText(opened) <> "" Then Exit For
-                       Threading.Thread.Sleep(20)
+                   For Each w In {(Forms.CreatePic24.Timer1, "createpic24", "files.example/frames/NewsPageLink"),
+                                  (Forms.CreatePic20.Timer1, "createpic20", "files.example/links/NewsPageLink"),
+                                  (Forms.CreatePic22.Timer1, "createpic22", "files.example/links/NewsPageLink"),
+                                  (Forms.CreatePic23.Timer1, "createpic23", "files.example/newslinks/NewsPageLink"),
+                                  (Forms.CreatePic26.Timer1, "createpic26", "downloads.example/links/NewsPageLink"),
+                                  (Forms.ANIMALS.Timer1, "animals", "links.example/news/PageLink"),
+                                  (Forms.NEWS.Timer1, "news", "downloads.example/feeds/NewsPageLink"),
+                                  (Forms.FOOD.Timer1, "food", "files.example/links/NewsPageLink"),
+                                  (Forms.EDUCATION.Timer1, "education", "files.example/links/NewsPageLink"),
+                                  (Forms.SocialMedias.Timer1, "socialmedias", "files.portal.example/NewsPageLink")}
+                       Dim site = "." & w.Item2 & ".example"
+                       widgets.Add(w.Item2)
+                       For Each n In {"", "2", "3"}
+                           Content.Serve(w.Item3 & n & ".txt", "page" & n & site)
+                           Dim script = Path.Combine(bin, "www.page" & n & site)
+                           File.WriteAllText(script, "#!/bin/sh" & vbLf & "basename ""$0"" >> """ & opened & """" & vbLf)
+                           Process.Start("chmod", "+x """ & script & """").WaitForExit()
+                       Next
+                       ' The roll is random: ticked until one of 8 to 10 (three in ten) has come.
+                       For i = 1 To 100
+                           Ui.Raise(w.Item1, "Tick")
+                           Threading.Thread.Sleep(50)
+                           If File.ReadAllLines(opened).Any(Function(l) l.EndsWith(site)) Then seen.Add(w.Item2) : Exit For
+                       Next
                    Next
                End Sub)
-        For i = 1 To 50
-            If File.ReadAllText(opened) <> "" Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Dim links = File.ReadAllLines(opened)
-        Assert.NotEmpty(links)
-        Assert.All(links, Sub(l) Assert.Matches("^www\.served[23]?\.example$", l))
+        Assert.Equal(widgets, seen)
     End Sub
 
     ' Opacity = (Maximum - Value + 1) / 100 on the window chosen by the radio buttons.
