@@ -378,7 +378,7 @@ Public Class FOOD
 
     Private down As Boolean = False
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick, Timer1.Tick
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
 
             ' The right edge follows the cursor: form at X=100, cursor at X=420 gives width 320.

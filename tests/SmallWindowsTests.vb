@@ -46,6 +46,7 @@ Public Class SmallWindowsTests
         Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim widgets As New List(Of String), seen As New List(Of String)
         Ui.Run(Sub()
+                   Dim foodSize = Forms.FOOD.Size
                    For Each w In {(Forms.CreatePic24.Timer1, "createpic24", "files.example/frames/NewsPageLink"),
                                   (Forms.CreatePic20.Timer1, "createpic20", "files.example/links/NewsPageLink"),
                                   (Forms.CreatePic22.Timer1, "createpic22", "files.example/links/NewsPageLink"),
@@ -71,6 +72,8 @@ Public Class SmallWindowsTests
                            If File.ReadAllLines(opened).Any(Function(l) l.EndsWith(site)) Then seen.Add(w.Item2) : Exit For
                        Next
                    Next
+                   ' A link tick leaves the widget's size alone.
+                   Assert.Equal(foodSize, Forms.FOOD.Size)
                End Sub)
         Assert.Equal(widgets, seen)
     End Sub
