@@ -272,8 +272,9 @@ Public Class MenuTests
                    Assert.Equal(FormBorderStyle.None, screener.FormBorderStyle)
                    Assert.True(screener.ScreenPic.Visible)
                    Assert.Equal(New Size(40, 30), screener.ScreenPic.Image.Size)
-                   ' The window's next message pump lays the picture out; the test pumps none.
+                   ' The window's message pump lays the picture out; the test pumps it once.
                    screener.PerformLayout()
+                   Application.DoEvents()
                    Assert.Equal(screener.ClientRectangle, screener.ScreenPic.Bounds)
                End Sub)
     End Sub
