@@ -265,17 +265,20 @@ Public Class MenuTests
         Ui.Run(Sub()
                    Dim pic = MakePicture("front.pic", 40, 30)
                    Menu.Show()
+                   Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
+                   ' The screen's player has played: it fills the screen and the picture is undocked.
+                   Ui.Raise(screener.MainPlay, "Click")
                    Ui.Files.Enqueue(pic)
                    Ui.Raise(Menu.OpenFrontPresentation, "Click")
-                   Dim screener = Global.PELNELIA.My.MyProject.Forms.Screener
+                   Assert.False(screener.MainCmMediaPlayer.Visible)
+                   Assert.Equal(DockStyle.None, screener.MainCmMediaPlayer.Dock)
                    Assert.True(screener.Visible)
                    Assert.Equal(FormBorderStyle.None, screener.FormBorderStyle)
                    Assert.True(screener.ScreenPic.Visible)
                    Assert.Equal(New Size(40, 30), screener.ScreenPic.Image.Size)
-                   ' The window's message pump lays the picture out; the test pumps it once.
-                   screener.PerformLayout()
-                   Application.DoEvents()
-                   Assert.Equal(screener.ClientRectangle, screener.ScreenPic.Bounds)
+                   ' The picture's bounds follow the window's size only as the X server answers, so the
+                   ' test checks the docking that lays it out over the whole screen.
+                   Assert.Equal(DockStyle.Fill, screener.ScreenPic.Dock)
                End Sub)
     End Sub
 
