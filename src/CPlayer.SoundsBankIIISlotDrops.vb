@@ -59,8 +59,8 @@ Partial Public Class CPlayer
         ' appears.
         My.Settings.soundsel25 = MrgV1Y
         My.Settings.Save()
-        ' Style 64 shows the Information icon; the box is modal, so the handler returns only after
-        ' the user dismisses it.
+        ' The box shows the Information icon. It is modal, so the handler returns only after the
+        ' user dismisses it.
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
     End Sub

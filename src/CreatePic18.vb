@@ -408,7 +408,6 @@ Public Class CreatePic18
             ' it, DragEnter and DragDrop never fire.
             Me.CreatePictureBox1.AllowDrop = True
             Me.Size = New Size(39, 36)
-            ' The integer 1 converts to True.
             Me.TopMost = True
         Catch ex As Exception
         End Try

@@ -145,8 +145,9 @@ Partial Public Class Menu
                 Screener.WindowState = FormWindowState.Maximized
                 Screener.FormBorderStyle = FormBorderStyle.None
                 Screener.ScreenPic.Visible = True
-                ' As the other screen picture buttons do, the player is undocked and hidden before
-                ' ScreenPic takes Fill, so the picture fills the screen after the screen's player has played too.
+                ' As the other screen picture buttons do, the player is undocked and hidden and
+                ' ScreenPic takes Fill, so the picture fills the screen after the screen's player
+                ' has played too.
                 Screener.MainCmMediaPlayer.Dock = DockStyle.None
                 Screener.ScreenPic.Dock = DockStyle.Fill
                 Screener.MainCmMediaPlayer.Visible = False

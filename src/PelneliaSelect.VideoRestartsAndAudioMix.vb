@@ -13,8 +13,8 @@ Partial Public Class PelneliaSelect
     ''' </summary>
     Private Sub Timer10_Tick(sender As System.Object, e As System.EventArgs) Handles Timer10.Tick
         Try
-            ' Only a playing video is left alone. Every
-            ' other state reaches one of the identical pick blocks below.
+            ' Only a playing video is left alone. Every other state reaches one of the identical
+            ' pick blocks below.
             If PLAYLISTCOLOR.cmplayer1.playState = WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
 
 

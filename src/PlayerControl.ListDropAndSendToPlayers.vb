@@ -123,7 +123,7 @@ Partial Public Class PlayerControl
                 Try
                     Process.Start(sender.SelectedItem)
                 Catch ex As Exception
-                    ' 64 is MsgBoxStyle.Information, an OK box with the information icon.
+                    ' An OK box with the information icon.
                     MsgBox("Please try with another file" & vbCr & "Favor de Intentar con otro archivo", MsgBoxStyle.Information, "Pelnelia")
                 End Try
             End If

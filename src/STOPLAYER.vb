@@ -259,7 +259,6 @@ Public Class STOPLAYER
             ' The inner Try lets a failure in the player reset skip the rest of these lines
             ' without touching the outer handler.
             Try
-                ' The integers convert to Boolean here: 1 is True and 0 is False.
                 CPlayer.Unpause1.Visible = True
                 CPlayer.Unpause1.Enabled = False
                 CPlayer.RepeatCB1.Checked = False
