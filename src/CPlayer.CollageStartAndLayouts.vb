@@ -24,9 +24,9 @@ Partial Public Class CPlayer
 
       Try
 
-        ' A missing folder makes GetFiles throw. The inner Catch then skips the remaining folders
-        ' and all of the selection and count updates below, but the checkboxes after it are still
-        ' set.
+        ' A missing music or desktop folder makes GetFiles throw. The inner Catch then skips the
+        ' remaining folders and all of the selection and count updates below, but the checkboxes
+        ' after it are still set.
         Dim someFiles = My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.SpecialDirectories.MyMusic,
                                                    FileIO.SearchOption.SearchAllSubDirectories,
                                                    "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -62,9 +62,10 @@ Partial Public Class CPlayer
         Next
 
         Dim UserProfiled As String
-        ' This folder is fixed rather than taken from the user profile. If it does not exist, the
-        ' inner Catch is reached.
+        ' This folder is fixed rather than taken from the user profile. It is searched only when it
+        ' exists.
         UserProfiled = ("C:\CmMusic")
+        If My.Computer.FileSystem.DirectoryExists(UserProfiled) Then
         Dim someFilez = My.Computer.FileSystem.GetFiles(UserProfiled,
                                                   FileIO.SearchOption.SearchAllSubDirectories,
                                                   "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
@@ -80,48 +81,49 @@ Partial Public Class CPlayer
           PlayerControl.SenderGroupBoxH.Items.Add(somelFile)
           PlayerControl.SenderGroupBoxi.Items.Add(somelFile)
         Next
+        End If
 
-        ' Under Option Strict Off, "-1" and "0" are converted to Integer. Setting index 0 on an
-        ' empty list throws, and then no count label is updated.
-        If PlayerControl.SenderListBox.SelectedIndex = "-1" Then
+        ' Under Option Strict Off, "-1" and "0" are converted to Integer. An empty list is left
+        ' with no selection and its label shows "0".
+        If PlayerControl.SenderListBox.SelectedIndex = "-1" AndAlso PlayerControl.SenderListBox.Items.Count > 0 Then
           PlayerControl.SenderListBox.SelectedIndex = "0"
         End If
         ' The label shows the item count as text, for example 12 files gives "12".
         PlayerControl.PiclistboxLbQty1.Text = PlayerControl.SenderListBox.Items.Count
 
-        If PlayerControl.SenderGroupBoxA.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxA.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxA.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxA.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyA.Text = PlayerControl.SenderGroupBoxA.Items.Count
-        If PlayerControl.SenderGroupBoxb.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxb.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxb.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxb.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyb.Text = PlayerControl.SenderGroupBoxb.Items.Count
-        If PlayerControl.SenderGroupBoxc.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxc.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxc.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxc.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyc.Text = PlayerControl.SenderGroupBoxc.Items.Count
-        If PlayerControl.SenderGroupBoxd.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxd.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxd.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxd.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyd.Text = PlayerControl.SenderGroupBoxd.Items.Count
-        If PlayerControl.SenderGroupBoxE.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxE.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxE.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxE.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtye.Text = PlayerControl.SenderGroupBoxE.Items.Count
-        If PlayerControl.SenderGroupBoxF.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxF.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxF.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxF.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyf.Text = PlayerControl.SenderGroupBoxF.Items.Count
-        If PlayerControl.SenderGroupBoxG.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxG.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxG.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxG.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyg.Text = PlayerControl.SenderGroupBoxG.Items.Count
-        If PlayerControl.SenderGroupBoxH.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxH.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxH.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxH.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyh.Text = PlayerControl.SenderGroupBoxH.Items.Count
-        If PlayerControl.SenderGroupBoxi.SelectedIndex = "-1" Then
+        If PlayerControl.SenderGroupBoxi.SelectedIndex = "-1" AndAlso PlayerControl.SenderGroupBoxi.Items.Count > 0 Then
           PlayerControl.SenderGroupBoxi.SelectedIndex = "0"
         End If
         PlayerControl.PiclistboxLbQtyi.Text = PlayerControl.SenderGroupBoxi.Items.Count

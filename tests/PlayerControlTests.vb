@@ -135,6 +135,34 @@ Public Class PlayerControlTests
                End Sub)
     End Sub
 
+    ' CPlayer's selections collage fills the sender's lists from Music even with no C:\CmMusic
+    ' folder, selects each list's first file and shows its count.
+    <Fact>
+    Public Sub SelectionsCollageWithoutCmMusicCountsAndSelectsTheLists()
+        Ui.Run(Sub()
+                   Open()
+                   Ui.UserFolders()
+                   Dim song = Ui.MakeFile("Music/collage.mp3")
+                   Dim away = Directory.Exists("C:\CmMusic")
+                   If away Then Directory.Move("C:\CmMusic", "C:\CmMusic-away")
+                   PC.PiclistboxLbQty1.Text = "" : PC.PiclistboxLbQtyi.Text = ""
+                   Dim state = CPlayer.WindowState
+                   Try
+                       Ui.Raise(CPlayer.SelectionsCollage, "Click")
+                       Assert.Contains(song, PC.SenderListBox.Items.Cast(Of String)())
+                       Assert.Equal(0, PC.SenderListBox.SelectedIndex)
+                       Assert.Equal(CStr(PC.SenderListBox.Items.Count), PC.PiclistboxLbQty1.Text)
+                       Assert.Equal(CStr(PC.SenderGroupBoxi.Items.Count), PC.PiclistboxLbQtyi.Text)
+                   Finally
+                       File.Delete(song)
+                       If away Then Directory.Move("C:\CmMusic-away", "C:\CmMusic")
+                       Ui.Raise(CPlayer.SelectionsCollageOff, "Click")
+                       PC.StartSelectionsRoutine.Checked = False
+                       CPlayer.WindowState = state
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub CompactRemoteStepsPlayer1ThroughItsList()
         Ui.Run(Sub()
