@@ -191,6 +191,7 @@ Partial Public Class CPlayer
 
             Dim reader2 As New System.IO.StreamReader(OpenFileDialog19.FileName)
             Dim content2 As String = reader2.ReadToEnd()
+            reader2.Close()
             Dim contentLines2() As String = content2.Split(CChar(vbCr), CChar(vbLf))
             Dim playText2 As String
             Dim i2 As Integer

@@ -9,6 +9,7 @@ Partial Public Class CPlayer
         Try
             Dim LoadTheFile As New System.IO.StreamReader(OpenFileDialog61.FileName)
             Dim srclist As String = LoadTheFile.ReadToEnd()
+            LoadTheFile.Close()
             ' Lines are split on CR and on LF, so CR LF and LF files both give one item a line.
             Dim words As String() = srclist.Split(New [Char]() {ControlChars.Cr, ControlChars.Lf})
             ' The new items are appended to any items already in the list. The list is not cleared

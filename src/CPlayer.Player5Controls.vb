@@ -265,6 +265,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog12.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList4.Items.AddRange(y)
             Dim filterExt As String = ""
@@ -289,6 +290,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog11.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList3.Items.AddRange(y)
             Dim filterExt As String = ""
@@ -318,6 +320,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog13.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList5.Items.AddRange(y)
             Dim filterExt As String = ""
@@ -344,6 +347,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog14.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList6.Items.AddRange(y)
             Dim filterExt As String = ""
@@ -368,6 +372,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog15.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList7.Items.AddRange(y)
             Dim filterExt As String = ""
@@ -393,6 +398,7 @@ Partial Public Class CPlayer
         Try
             Dim s As New StreamReader(OpenFileDialog16.FileName)
             Dim x As String = s.ReadToEnd
+            s.Close()
             Dim y As String() = x.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
             ChordsDJList8.Items.AddRange(y)
             Dim filterExt As String = ""

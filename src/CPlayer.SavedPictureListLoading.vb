@@ -287,6 +287,7 @@ Partial Public Class CPlayer
             ' count label stay as they were.
             Dim sr As New StreamReader(OpenFileDialog31.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             ' Splits on carriage return and on line feed. For the CRLF text "a.jpg", CR, LF,
@@ -324,6 +325,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog32.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -353,6 +355,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog33.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -382,6 +385,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog34.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -411,6 +415,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog35.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -440,6 +445,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog36.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -469,6 +475,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog37.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -498,6 +505,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog38.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -527,6 +535,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog39.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -556,6 +565,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog40.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -585,6 +595,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog41.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -614,6 +625,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog42.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -643,6 +655,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog43.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -672,6 +685,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog44.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}
@@ -701,6 +715,7 @@ Partial Public Class CPlayer
             Dim itemarray() As String
             Dim sr As New StreamReader(OpenFileDialog45.FileName)
             Dim gg As String = sr.ReadToEnd()
+            sr.Close()
             Dim spl As String
             Dim f As Integer
             Dim BIt() As Char = {Chr(13), Chr(10)}

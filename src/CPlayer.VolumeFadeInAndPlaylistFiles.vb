@@ -245,6 +245,7 @@ Partial Public Class CPlayer
         Try
             Dim z As New System.IO.StreamReader(OpenFileDialog2.FileName)
             Dim zz As String = z.ReadToEnd
+            z.Close()
             Dim carac As Char() = New Char() {vbCr}
             ' Splitting on CR alone leaves the LF of each CR LF pair at the start of the next
             ' piece. A file that ends in a line break gives one empty last piece.
@@ -290,6 +291,7 @@ Partial Public Class CPlayer
         Try
             Dim z As New System.IO.StreamReader(OpenFileDialog9.FileName)
             Dim zz As String = z.ReadToEnd
+            z.Close()
             Dim carac As Char() = New Char() {vbCr, vbLf}
             Dim hola() As String = zz.Split(carac)
             ChordsDJList1.Items.AddRange(hola)
@@ -314,6 +316,7 @@ Partial Public Class CPlayer
         Try
             Dim z As New System.IO.StreamReader(OpenFileDialog10.FileName)
             Dim zz As String = z.ReadToEnd
+            z.Close()
             Dim carac As Char() = New Char() {vbCr, vbLf}
             Dim hola() As String = zz.Split(carac)
             ChordsDJList2.Items.AddRange(hola)

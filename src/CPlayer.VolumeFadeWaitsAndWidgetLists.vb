@@ -525,6 +525,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog54.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -565,6 +566,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog55.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -595,6 +597,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog56.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -625,6 +628,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog57.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -655,6 +659,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog58.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -685,6 +690,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog59.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String
@@ -715,6 +721,7 @@ Partial Public Class CPlayer
 		Try
 			Dim SR As New System.IO.StreamReader(Me.OpenFileDialog60.FileName)
 			Dim line As String = SR.ReadToEnd()
+			SR.Close()
 			Dim Delimeter4() As Char = {CChar(vbCr), CChar(vbLf)}
 			Dim itemsArray4() As String
 			Dim CleanMainSearch4 As String

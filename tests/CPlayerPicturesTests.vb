@@ -171,7 +171,7 @@ Public Class CPlayerPicturesTests
     End Sub
 
     ' A picture list written through the save dialog's FileOk and read back through the
-    ' open dialog's FileOk.
+    ' open dialog's FileOk, which leaves the file free for others to open.
     <Fact>
     Public Sub PictureListIsSavedToATextFileAndLoadedBack()
         Ui.Run(Sub()
@@ -188,6 +188,7 @@ Public Class CPlayerPicturesTests
                    Ui.Raise(cp.OpenFileDialog31, "FileOk", New CancelEventArgs())
                    Assert.Equal(New Object() {a, b}, CPlayerStart.Items(cp.PictureListBox2))
                    Assert.Equal("2", cp.PiclistboxLbQty2.Text)
+                   File.Open(list, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
                End Sub)
     End Sub
 
