@@ -150,7 +150,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText1.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor1 = ColorDialog1.Color
+                My.Settings.BtextBkColor1 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -163,7 +163,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText2.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor2 = ColorDialog1.Color
+                My.Settings.BtextBkColor2 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -176,7 +176,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText3.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor3 = ColorDialog1.Color
+                My.Settings.BtextBkColor3 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -189,7 +189,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText4.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor4 = ColorDialog1.Color
+                My.Settings.BtextBkColor4 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -216,8 +216,6 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText5.ForeColor = ColorDialog1.Color
-                ' BtextColor5 is also written by sMtFBackColor5_Click, so whichever colour was
-                ' picked last is the one stored.
                 My.Settings.BtextColor5 = ColorDialog1.Color
                 My.Settings.Save()
             End If
@@ -231,7 +229,6 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText6.ForeColor = ColorDialog1.Color
-                ' BtextColor6 is also written by sMtFBackColor6_Click; the last pick wins.
                 My.Settings.BtextColor6 = ColorDialog1.Color
                 My.Settings.Save()
             End If
@@ -245,7 +242,6 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText7.ForeColor = ColorDialog1.Color
-                ' BtextColor7 is also written by sMtFBackColor7_Click; the last pick wins.
                 My.Settings.BtextColor7 = ColorDialog1.Color
                 My.Settings.Save()
             End If
@@ -259,7 +255,6 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText8.ForeColor = ColorDialog1.Color
-                ' BtextColor8 is also written by sMtFBackColor8_Click; the last pick wins.
                 My.Settings.BtextColor8 = ColorDialog1.Color
                 My.Settings.Save()
             End If
@@ -273,9 +268,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText5.BackColor = ColorDialog1.Color
-                ' Same setting as the font colour for caption 5, so the last pick of either is
-                ' what is kept.
-                My.Settings.BtextColor5 = ColorDialog1.Color
+                My.Settings.BtextBkColor5 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -288,7 +281,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText6.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor6 = ColorDialog1.Color
+                My.Settings.BtextBkColor6 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -301,7 +294,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText7.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor7 = ColorDialog1.Color
+                My.Settings.BtextBkColor7 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try
@@ -314,7 +307,7 @@ Partial Public Class CPlayer
                 ColorDialog1.Reset()
             Else
                 MovingText8.BackColor = ColorDialog1.Color
-                My.Settings.BtextColor8 = ColorDialog1.Color
+                My.Settings.BtextBkColor8 = ColorDialog1.Color
                 My.Settings.Save()
             End If
         Catch : End Try

@@ -578,14 +578,17 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
-    ' Cancelling a caption's back colour dialog keeps the colour stored for that caption.
+    ' A caption's back colour has its own setting: Cancel keeps it, OK stores the pick there and
+    ' leaves the text colour alone, and the start's restore gives it back to the caption.
     <Fact>
-    Public Sub CancelledCaptionBackColourKeepsTheStoredColour()
+    Public Sub CaptionBackColourIsKeptInItsOwnSetting()
         Ui.Run(Sub()
                    Dim cp = Open()
-                   Dim buttons = {cp.sMtFBackColor1, cp.sMtFBackColor2, cp.sMtFBackColor3, cp.sMtFBackColor4}
-                   For n = 1 To 4
-                       Settings()("BtextColor" & n) = Drawing.Color.Teal
+                   Dim buttons = {cp.sMtFBackColor1, cp.sMtFBackColor2, cp.sMtFBackColor3, cp.sMtFBackColor4, cp.sMtFBackColor5, cp.sMtFBackColor6, cp.sMtFBackColor7, cp.sMtFBackColor8}
+                   Dim captions = {cp.MovingText1, cp.MovingText2, cp.MovingText3, cp.MovingText4, cp.MovingText5, cp.MovingText6, cp.MovingText7, cp.MovingText8}
+                   For n = 1 To 8
+                       Settings()("BtextBkColor" & n) = Drawing.Color.Teal
+                       Settings()("BtextColor" & n) = Drawing.Color.Navy
                        cp.ColorDialog1.Color = Drawing.Color.Gold
                        Ui.Answer = DialogResult.Cancel
                        Try
@@ -593,8 +596,15 @@ Public Class PlayersTests
                        Finally
                            Ui.Answer = DialogResult.OK
                        End Try
-                       Assert.Equal(Drawing.Color.Teal.ToArgb(), CType(Settings()("BtextColor" & n), Drawing.Color).ToArgb())
+                       Assert.Equal(Drawing.Color.Teal.ToArgb(), CType(Settings()("BtextBkColor" & n), Drawing.Color).ToArgb())
+                       cp.ColorDialog1.Color = Drawing.Color.Gold
+                       Ui.Raise(buttons(n - 1), "Click")
+                       Assert.Equal(Drawing.Color.Gold.ToArgb(), CType(Settings()("BtextBkColor" & n), Drawing.Color).ToArgb())
+                       Assert.Equal(Drawing.Color.Navy.ToArgb(), CType(Settings()("BtextColor" & n), Drawing.Color).ToArgb())
+                       captions(n - 1).BackColor = Drawing.Color.White
                    Next
+                   cp.SetTextsLocationsAndSettings()
+                   Assert.All(captions, Sub(c) Assert.Equal(Drawing.Color.Gold.ToArgb(), c.BackColor.ToArgb()))
                End Sub)
     End Sub
 
