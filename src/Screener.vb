@@ -363,7 +363,9 @@ Partial Public Class Screener
           If CPlayer.CreateListBox8.SelectedIndex < 0 Then
             Exit Sub
           End If
-          ' Unlike Widgets 5 to 7, no URL or volume is set here; only the timers start.
+          ' CreatePic16 exposes its player as cmplayer1, not AxWindowsMediaPlayer1.
+          CreatePic16.cmplayer1.settings.volume = CPlayer.SoundMediaTrackBar8.Value
+          CreatePic16.cmplayer1.URL = CPlayer.CreateListBox8.SelectedItem
           CPlayer.Timer117.Start()
           CPlayer.Timer125.Start()
 

@@ -213,6 +213,32 @@ Public Class ScreenerTests
                End Sub)
     End Sub
 
+    ' With CPlayer's "Design Sound" on, double-clicking widget 8 plays the sound chosen in list 8
+    ' on CreatePic16's player, at list 8's volume.
+    <Fact>
+    Public Sub Widget8DoubleClickPlaysListEightsSound()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   FreshScreen()
+                   Dim song = Ui.MakeFile("screen/widget8.mp3")
+                   cp.CreateListBox8.Items.Clear()
+                   cp.CreateListBox8.Items.Add(song)
+                   cp.CreateListBox8.SelectedIndex = 0
+                   cp.SoundMediaTrackBar8.Value = 30
+                   cp.ActivateDSound.Checked = True
+                   Try
+                       Ui.Raise(Screener.Widget8, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 3, 3, 0))
+                       Dim player = Global.PELNELIA.My.MyProject.Forms.CreatePic16.cmplayer1
+                       Assert.Equal(song, player.URL)
+                       Assert.Equal(30, player.settings.volume)
+                   Finally
+                       cp.ActivateDSound.Checked = False
+                       cp.Timer117.Stop()
+                       cp.Timer125.Stop()
+                   End Try
+               End Sub)
+    End Sub
+
     ' Repeat and random play exclude each other; removing all selections also turns random off.
     <Fact>
     Public Sub RepeatAndRandomExcludeEachOther()
