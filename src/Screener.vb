@@ -429,6 +429,17 @@ Partial Public Class Screener
     End Try
   End Sub
 
+  Private Sub Widget5_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Widget5.MouseUp, _
+    Widget6.MouseUp, Widget7.MouseUp, Widget8.MouseUp
+    Try
+      If PictureFrameSizer.WidgetPicRbtn.Checked = True Then
+        _mouseDown = False
+      End If
+    Catch
+
+    End Try
+  End Sub
+
   Private Sub ConfigPanel_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ConfigPanel.MouseMove
     Try
 

@@ -96,7 +96,8 @@ Public Class ScreenerTests
     End Sub
 
     ' With PictureFrameSizer's "External Pictures" chosen, a press and move resize the picture to
-    ' the pointer; once released, moving does not resize or move it.
+    ' the pointer; once released, moving does not resize or move it. "Widgets - Apps" does the
+    ' same for a widget.
     <Fact>
     Public Sub PictureIsResizedOnlyWhileExternalPicturesIsChosenAndPressed()
         Ui.Run(Sub()
@@ -112,8 +113,18 @@ Public Class ScreenerTests
                        Ui.Raise(pic, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 150, 120, 0))
                        Ui.Raise(pic, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 60, 60, 0))
                        Assert.Equal(New Rectangle(30, 30, 150, 120), pic.Bounds)
+                       Dim widget = Screener.Widget5
+                       widget.Bounds = New Rectangle(30, 30, 100, 80)
+                       Global.PELNELIA.My.MyProject.Forms.PictureFrameSizer.WidgetPicRbtn.Checked = True
+                       Ui.Raise(widget, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 98, 78, 0))
+                       Ui.Raise(widget, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 150, 120, 0))
+                       Assert.Equal(New Rectangle(30, 30, 150, 120), widget.Bounds)
+                       Ui.Raise(widget, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 150, 120, 0))
+                       Ui.Raise(widget, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 60, 0))
+                       Assert.Equal(New Rectangle(30, 30, 150, 120), widget.Bounds)
                    Finally
                        Global.PELNELIA.My.MyProject.Forms.PictureFrameSizer.ExtPicRbtn.Checked = False
+                       Global.PELNELIA.My.MyProject.Forms.PictureFrameSizer.WidgetPicRbtn.Checked = False
                    End Try
                End Sub)
     End Sub
