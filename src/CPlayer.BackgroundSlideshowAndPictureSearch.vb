@@ -112,7 +112,7 @@ Partial Public Class CPlayer
         Catch
             ' This recovery also runs when the quantity label does not parse. It moves to the
             ' first picture, refreshes the quantity from the real item count, keeps one mode
-            ' checked and starts Timer196.
+            ' checked and starts Timer365 again.
             Try
                 BackGPictureListbox.SelectedIndex = CInt("0")
                 BAckGMainPicLbQty.Text = BackGPictureListbox.Items.Count
@@ -121,7 +121,7 @@ Partial Public Class CPlayer
                 Else
                     MainPicTimmingSel.CheckState = CheckState.Checked
                 End If
-                Timer196.Start()
+                Timer365.Start()
             Catch
             End Try
         End Try

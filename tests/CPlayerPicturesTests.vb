@@ -370,7 +370,8 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
-    ' The background list's timed change moves to the next picture on web preview frame 5.
+    ' The background list's timed change moves to the next picture on web preview frame 5, and
+    ' past the last one wraps to the first with no second timer stepping the list.
     <Fact>
     Public Sub BackgroundGalleryShowsTheNextPictureOnEachTick()
         Ui.Run(Sub()
@@ -385,6 +386,9 @@ Public Class CPlayerPicturesTests
                    Ui.Raise(cp.Timer365, "Tick")
                    Assert.Equal(1, cp.BackGPictureListbox.SelectedIndex)
                    Assert.Equal(b, Global.PELNELIA.My.MyProject.Forms.CreatePic5.CreatePictureBox1.ImageLocation)
+                   Ui.Raise(cp.Timer365, "Tick")
+                   Assert.Equal(0, cp.BackGPictureListbox.SelectedIndex)
+                   Assert.False(cp.Timer196.Enabled)
                    cp.MainPicTimmingSel.Checked = False
                End Sub)
     End Sub
