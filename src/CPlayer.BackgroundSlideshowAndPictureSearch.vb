@@ -200,9 +200,10 @@ Partial Public Class CPlayer
                         PicChngeSel16.CheckState = CheckState.Checked
                     Else
                         ' Unchecking the box here runs this handler again, and that pass takes the
-                        ' outer Else branch.
+                        ' outer Else branch. The pop-out picture boxes below are then left alone.
                         Timer366.Stop()
                         AutmSearchPicChk.CheckState = CheckState.Unchecked
+                        Exit Sub
                     End If
                 Else
                     Timer366.Start()

@@ -393,6 +393,24 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' Declining the one-hour default of the automatic picture search starts no pop-out picture
+    ' change.
+    <Fact>
+    Public Sub DeclinedAutoPictureSearchLeavesThePopOutPicturesOff()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   Dim time = cp.AutmSrchTimeSync.Text
+                   cp.AutmSrchTimeSync.Text = ""
+                   cp.PicChngeSel9.Checked = False
+                   Ui.Answer = DialogResult.No
+                   cp.AutmSearchPicChk.Checked = True
+                   Ui.Answer = DialogResult.OK
+                   cp.AutmSrchTimeSync.Text = time
+                   Assert.False(cp.AutmSearchPicChk.Checked)
+                   Assert.False(cp.PicChngeSel9.Checked)
+               End Sub)
+    End Sub
+
     ' The preview frame's arrows step one picture and stop at the first, and removing
     ' takes out the highlighted row even when the same picture is listed twice.
     <Fact>
