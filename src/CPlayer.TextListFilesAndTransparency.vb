@@ -927,6 +927,7 @@ Partial Public Class CPlayer
             End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -949,12 +950,12 @@ Partial Public Class CPlayer
                 Next
             End Using
 
-            ' Shown only when every line was written and the file closed. Any exception skips it
-            ' silently.
+            ' Shown only when every line was written and the file closed. Any exception skips it,
+            ' and the Catch says the list was not saved.
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -973,7 +974,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -992,7 +993,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -1011,7 +1012,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub
@@ -1030,7 +1031,7 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
         Catch ex As Exception
-
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub

@@ -254,6 +254,21 @@ Public Class CPlayerPicturesTests
                End Sub)
     End Sub
 
+    ' Text list 2 saved into a folder that is not there says it was not saved.
+    <Fact>
+    Public Sub TextListThatCannotBeWrittenSaysSo()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   cp.TextListBox2.Items.Clear()
+                   cp.TextListBox2.Items.Add("Hello")
+                   cp.SaveFileDialog45.FileName = Path.Combine(Ui.Scratch, "textlist-nosave", "gone", "texts2.txt")
+                   Ui.Shown.Clear()
+                   Ui.Raise(cp.SaveFileDialog45, "FileOk", New CancelEventArgs())
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Not saved."))
+                   Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("Guardado."))
+               End Sub)
+    End Sub
+
     ' Removing a text takes the selected entry, even where an earlier one holds the
     ' same text.
     <Fact>
