@@ -385,7 +385,8 @@ Partial Public Class CPlayer
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
 
 
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
 
     End Sub

@@ -276,7 +276,7 @@ Partial Public Class CPlayer
     End Sub
     ''' <summary>
     ''' FileOk runs before the dialog closes. e.Cancel is left unset, so the dialog closes even when
-    ''' writing fails silently.
+    ''' writing fails; the Catch then says the list was not saved.
     ''' </summary>
     Public Sub SaveFileDialog10_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog10.FileOk
         Try
@@ -290,6 +290,7 @@ Partial Public Class CPlayer
             End Using
             MsgBox("Saved." & Chr(13) & Chr(13) & "Guardado.", MsgBoxStyle.Information, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Public Sub OpenFileDialog20_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog20.FileOk

@@ -237,7 +237,8 @@ Partial Public Class CPlayer
                 Next
             End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -342,7 +343,8 @@ Partial Public Class CPlayer
                 Next
             End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -439,7 +441,8 @@ Partial Public Class CPlayer
                 Next
             End Using
             MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 

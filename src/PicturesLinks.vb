@@ -153,7 +153,8 @@ Public Class PicturesLinks
             MsgBox("Saved." & vbCr & vbCr &
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub MinimizePC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePC.Click
@@ -950,7 +951,8 @@ Public Class PicturesLinks
             MsgBox("Saved." & vbCr & vbCr &
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub SaveFileDialog3_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
@@ -966,7 +968,8 @@ Public Class PicturesLinks
             MsgBox("Saved." & vbCr & vbCr &
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub SaveFileDialog4_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
@@ -982,7 +985,8 @@ Public Class PicturesLinks
             MsgBox("Saved." & vbCr & vbCr &
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     ''' <summary>

@@ -144,7 +144,8 @@ Public Class SelectionsLinks
             ' path stays the earlier one.
             DefaultLoadList.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
-        Catch
+        Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -957,6 +958,7 @@ Public Class SelectionsLinks
             DefaultLoadList2.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -971,6 +973,7 @@ Public Class SelectionsLinks
             DefaultLoadList3.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
@@ -985,6 +988,7 @@ Public Class SelectionsLinks
             DefaultLoadList4.CheckState = CheckState.Checked
             MsgBox("Saved." + Chr(13) + Chr(13) + "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
+            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 

@@ -202,4 +202,21 @@ Public Class SmallWindowsTests
                    Forms.SelectionsLinks.Close()
                End Sub)
     End Sub
+
+    ' A selection list saved into a folder that is not there says it was not saved.
+    <Fact>
+    Public Sub SelectionListThatCannotBeWrittenSaysSo()
+        Ui.Run(Sub()
+                   Dim s = Forms.SelectionsLinks
+                   s.Show()
+                   s.SenderListBox.Items.Clear()
+                   s.SenderListBox.Items.Add("C:\CmMusic\a.mp3")
+                   s.SaveFileDialog1.FileName = Path.Combine(Ui.Scratch, "selections-nosave", "gone", "selections1.txt")
+                   Ui.Shown.Clear()
+                   Ui.Raise(s.SaveFileDialog1, "FileOk", New ComponentModel.CancelEventArgs())
+                   Assert.Contains(Ui.Shown, Function(t) t.Contains("Not saved."))
+                   Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("Guardado."))
+                   s.Close()
+               End Sub)
+    End Sub
 End Class
