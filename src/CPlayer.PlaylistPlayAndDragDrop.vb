@@ -104,10 +104,10 @@ Partial Public Class CPlayer
                 Try
                     Me.trackPlayer1Notplay.Text = Me.ChordsDJList1.Items.Count
                     Me.trackPlayer2Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer3Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer4Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer5Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
+                    Me.trackPlayer3Notplay.Text = ChordsDJList3.Items.Count
+                    Me.trackPlayer4Notplay.Text = ChordsDJList4.Items.Count
+                    Me.trackPlayer5Notplay.Text = ChordsDJList5.Items.Count
+                    Me.trackPlayer6Notplay.Text = ChordsDJList6.Items.Count
                     Me.cmplayer2.URL = Me.ChordsDJList2.SelectedItem
                     ' Start and Enabled = True have the same effect on a Forms Timer.
                     Me.Timer2.Start()
@@ -174,10 +174,10 @@ Partial Public Class CPlayer
                 Try
                     Me.trackPlayer1Notplay.Text = Me.ChordsDJList1.Items.Count
                     Me.trackPlayer2Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer3Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer4Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer5Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
+                    Me.trackPlayer3Notplay.Text = ChordsDJList3.Items.Count
+                    Me.trackPlayer4Notplay.Text = ChordsDJList4.Items.Count
+                    Me.trackPlayer5Notplay.Text = ChordsDJList5.Items.Count
+                    Me.trackPlayer6Notplay.Text = ChordsDJList6.Items.Count
                     ' Volume is set before the URL so the new track starts at the trackbar level.
                     ' The player's volume accepts 0 to 100, so TrackBar3 has to stay in that
                     ' range.
@@ -243,10 +243,10 @@ Partial Public Class CPlayer
                 Try
                     Me.trackPlayer1Notplay.Text = Me.ChordsDJList1.Items.Count
                     Me.trackPlayer2Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer3Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer4Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer5Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
+                    Me.trackPlayer3Notplay.Text = ChordsDJList3.Items.Count
+                    Me.trackPlayer4Notplay.Text = ChordsDJList4.Items.Count
+                    Me.trackPlayer5Notplay.Text = ChordsDJList5.Items.Count
+                    Me.trackPlayer6Notplay.Text = ChordsDJList6.Items.Count
                     Me.cmplayer5.URL = Me.ChordsDJList5.SelectedItem
                     Me.Timer5.Start()
                     Timer11.Enabled = True
@@ -310,10 +310,10 @@ Partial Public Class CPlayer
                 Try
                     Me.trackPlayer1Notplay.Text = Me.ChordsDJList1.Items.Count
                     Me.trackPlayer2Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer3Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer4Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer5Notplay.Text = ChordsDJList2.Items.Count
-                    Me.trackPlayer6Notplay.Text = ChordsDJList2.Items.Count
+                    Me.trackPlayer3Notplay.Text = ChordsDJList3.Items.Count
+                    Me.trackPlayer4Notplay.Text = ChordsDJList4.Items.Count
+                    Me.trackPlayer5Notplay.Text = ChordsDJList5.Items.Count
+                    Me.trackPlayer6Notplay.Text = ChordsDJList6.Items.Count
 
                     Me.cmplayer6.URL = Me.ChordsDJList6.SelectedItem
                     Me.Timer6.Start()

@@ -965,11 +965,13 @@ Public Class PlayersTests
                    Dim cp = Open()
                    Dim t = Tracks("dbl-", 1)
                    cp.cmplayer4.URL = ""
+                   cp.ChordsDJList2.Items.Clear()
                    cp.ChordsDJList5.Items.Clear()
                    Drop(cp.ChordsDJList5, t)
                    Ui.Raise(cp.ChordsDJList5, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 2, 2, 0))
                    Assert.Equal(t(0), cp.cmplayer5.URL)
                    Assert.Equal("", cp.cmplayer4.URL)
+                   Assert.Equal("1", cp.trackPlayer5Notplay.Text)    ' its own list's count, not list 2's
                End Sub)
     End Sub
 
