@@ -494,10 +494,12 @@ Partial Public Class CPlayer
         Try
             ' If the selection is cleared, SelectedItem is Nothing and the load throws. The label
             ' below then keeps the previous name.
+            Dim oldImage As Image = DjPicbox1.Image
             DjPicbox1.ImageLocation = PictureListBox1.SelectedItem
             ' Image.FromFile keeps the file open while the image is in use, so the file cannot be
             ' moved or deleted during that time.
             DjPicbox1.Image = Image.FromFile(PictureListBox1.SelectedItem)
+            If oldImage IsNot Nothing AndAlso oldImage IsNot DjPicbox1.InitialImage AndAlso oldImage IsNot DjPicbox1.ErrorImage Then oldImage.Dispose()
 
             ' This is reached only after the picture loaded, so the label names the picture
             ' actually shown.

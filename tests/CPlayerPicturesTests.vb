@@ -56,13 +56,16 @@ Public Class CPlayerPicturesTests
                    CPlayerStart.Settle()
                    Assert.Equal("2", cp.PiclistboxLbQty1.Text)
                    Assert.Equal(a, cp.CurrentFotoDisplaying.Text)
-                   Assert.NotNull(cp.DjPicbox1.Image)
+                   Dim first = cp.DjPicbox1.Image
+                   Assert.NotNull(first)
                    cp.PicListTime1.Text = "5"
                    cp.PicChngeSel1.Checked = True
                    Assert.True(cp.Timer188.Enabled)
                    Ui.Raise(cp.Timer188, "Tick")
                    Assert.Equal(1, cp.PictureListBox1.SelectedIndex)
                    Assert.Equal(b, cp.CurrentFotoDisplaying.Text)
+                   ' The picture shown before is released, so each change does not keep one more.
+                   Assert.Throws(Of ArgumentException)(Function() first.Width)
                    cp.PicChngeSel1.Checked = False
                End Sub)
     End Sub
