@@ -450,7 +450,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog62.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox1.Items.AddRange(_Lines)
 
@@ -486,10 +486,9 @@ Partial Public Class CPlayer
         Try
 
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog63.FileName)
-            ' Split with no arguments breaks on every whitespace character, so each word becomes
-            ' an entry, not each line. A run of separators such as CR LF yields empty strings. For
-            ' example, "red blue" CR LF "green" gives "red", "blue", "", "green".
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            ' Each line becomes an entry. CR LF yields an empty string between the two, for
+            ' example "red blue" CR LF "green" gives "red blue", "", "green".
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             ' The reader is closed before the list is touched, so the file is released even if a
             ' later step throws.
             _File1.Close()
@@ -524,7 +523,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog64.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox3.Items.AddRange(_Lines)
 
@@ -554,7 +553,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog65.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox4.Items.AddRange(_Lines)
 
@@ -584,7 +583,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog66.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox5.Items.AddRange(_Lines)
 
@@ -614,7 +613,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog67.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox6.Items.AddRange(_Lines)
 
@@ -644,7 +643,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog68.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox7.Items.AddRange(_Lines)
 
@@ -674,7 +673,7 @@ Partial Public Class CPlayer
 
         Try
             Dim _File1 As New System.IO.StreamReader(OpenFileDialog69.FileName)
-            Dim _Lines() As String = _File1.ReadToEnd.Split
+            Dim _Lines() As String = _File1.ReadToEnd.Split(ControlChars.Cr, ControlChars.Lf)
             _File1.Close()
             TextListBox8.Items.AddRange(_Lines)
 
@@ -941,8 +940,7 @@ Partial Public Class CPlayer
 
         Try
 
-            ' Reloading this file through the open handlers splits on whitespace. An entry holding
-            ' a space therefore comes back as two entries, and the count grows.
+            ' The open handlers read the file back one entry per line.
             Using _Writefile As New System.IO.StreamWriter(SaveFileDialog45.FileName)
 
                 For i As Integer = (0) To (TextListBox2.Items.Count - 1)

@@ -239,21 +239,21 @@ Public Class CPlayerPicturesTests
                    cp.TextListBox1.Items.Clear()
                    cp.TextInputBox1.Text = "Hello"
                    Ui.Raise(cp.TextAddBox1, "Click")
-                   cp.TextInputBox1.Text = "World"
+                   cp.TextInputBox1.Text = "Good day"
                    Ui.Raise(cp.TextAddBox1, "Click")
                    cp.SaveFileDialog44.FileName = list
                    Ui.Raise(cp.SaveFileDialog44, "FileOk", New CancelEventArgs())
-                   Assert.Equal(New String() {"Hello", "World"}, File.ReadAllLines(list))
+                   Assert.Equal(New String() {"Hello", "Good day"}, File.ReadAllLines(list))
                    cp.TextListBox1.Items.Clear()
                    cp.OpenFileDialog62.FileName = list
                    Ui.Raise(cp.OpenFileDialog62, "FileOk", New CancelEventArgs())
-                   Assert.Equal(New Object() {"Hello", "World"}, CPlayerStart.Items(cp.TextListBox1))
+                   Assert.Equal(New Object() {"Hello", "Good day"}, CPlayerStart.Items(cp.TextListBox1))
                    Assert.Equal("2", cp.TextQtyBox1.Text)
                    cp.ExtendTextsToPopOuts.CheckState = CheckState.Unchecked
                    cp.ExtendTextsToPopOuts.CheckState = CheckState.Checked
                    cp.TextListBox1.SelectedIndex = 1
                    Assert.True(Global.PELNELIA.My.MyProject.Forms.CreateText1.Visible)
-                   Assert.Equal("World", Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1.Text)
+                   Assert.Equal("Good day", Global.PELNELIA.My.MyProject.Forms.CreateText1.Text1.Text)
                End Sub)
     End Sub
 
