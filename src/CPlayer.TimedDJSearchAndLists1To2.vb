@@ -280,7 +280,7 @@ FileIO.SearchOption.SearchAllSubDirectories, "*.mp3", "*.wma", "*.wav", "*.mpeg1
                     If ChordsDJList2.SelectedIndex = "-1" AndAlso ChordsDJList2.Items.Count > 0 Then ChordsDJList2.SelectedIndex = "0"
                     TCount2.Text = ChordsDJList2.Items.Count
                     If ChordsDJList2.Items.Count > 0 Then
-                        If (My.Settings.AutTimS2 = Nothing) OrElse My.Settings.AutTimS2 >= ChordsDJList2.Items.Count Then
+                        If (My.Settings.AutTimS2 = Nothing) OrElse My.Settings.AutTimS2 < 0 OrElse My.Settings.AutTimS2 >= ChordsDJList2.Items.Count Then
                             ChordsDJList2.SelectedIndex = "0"
                         Else
                             ChordsDJList2.SelectedIndex = My.Settings.AutTimS2

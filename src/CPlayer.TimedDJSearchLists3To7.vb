@@ -70,13 +70,13 @@ Partial Public Class CPlayer
                     End If
                     TCount3.Text = CStr(ChordsDJList3.Items.Count)
                     If ChordsDJList3.Items.Count > 0 Then
-                        If My.Settings.AutTimS3 = Nothing OrElse My.Settings.AutTimS3 >= ChordsDJList3.Items.Count Then
+                        If My.Settings.AutTimS3 = Nothing OrElse My.Settings.AutTimS3 < 0 OrElse My.Settings.AutTimS3 >= ChordsDJList3.Items.Count Then
                             ChordsDJList3.SelectedIndex = "0"
                         Else
                             ' The saved value is a position, not a file name, so it selects
                             ' whatever file now sits there after the rescan. A position past the
-                            ' end, for example "5" with 3 files, selects the first file instead.
-                            ' A saved "-1" leaves nothing selected.
+                            ' end, for example "5" with 3 files, selects the first file instead,
+                            ' and so does a saved "-1" (nothing was selected).
                             ChordsDJList3.SelectedIndex = My.Settings.AutTimS3
                         End If
                         TCount3.Text = CStr(ChordsDJList3.Items.Count)
@@ -160,7 +160,7 @@ Partial Public Class CPlayer
                     End If
                     TCount4.Text = CStr(ChordsDJList4.Items.Count)
                     If ChordsDJList4.Items.Count > 0 Then
-                        If My.Settings.AutTimS4 = Nothing OrElse My.Settings.AutTimS4 >= ChordsDJList4.Items.Count Then
+                        If My.Settings.AutTimS4 = Nothing OrElse My.Settings.AutTimS4 < 0 OrElse My.Settings.AutTimS4 >= ChordsDJList4.Items.Count Then
                             ChordsDJList4.SelectedIndex = "0"
                         Else
                             ChordsDJList4.SelectedIndex = My.Settings.AutTimS4
@@ -241,7 +241,7 @@ Partial Public Class CPlayer
                     End If
                     TCount5.Text = CStr(ChordsDJList5.Items.Count)
                     If ChordsDJList5.Items.Count > 0 Then
-                        If My.Settings.AutTimS5 = Nothing OrElse My.Settings.AutTimS5 >= ChordsDJList5.Items.Count Then
+                        If My.Settings.AutTimS5 = Nothing OrElse My.Settings.AutTimS5 < 0 OrElse My.Settings.AutTimS5 >= ChordsDJList5.Items.Count Then
                             ChordsDJList5.SelectedIndex = "0"
                         Else
                             ChordsDJList5.SelectedIndex = My.Settings.AutTimS5
@@ -322,7 +322,7 @@ Partial Public Class CPlayer
                     End If
                     TCount6.Text = CStr(ChordsDJList6.Items.Count)
                     If ChordsDJList6.Items.Count > 0 Then
-                        If My.Settings.AutTimS6 = Nothing OrElse My.Settings.AutTimS6 >= ChordsDJList6.Items.Count Then
+                        If My.Settings.AutTimS6 = Nothing OrElse My.Settings.AutTimS6 < 0 OrElse My.Settings.AutTimS6 >= ChordsDJList6.Items.Count Then
                             ChordsDJList6.SelectedIndex = "0"
                         Else
                             ChordsDJList6.SelectedIndex = My.Settings.AutTimS6
@@ -403,7 +403,7 @@ Partial Public Class CPlayer
                     End If
                     TCount7.Text = CStr(ChordsDJList7.Items.Count)
                     If ChordsDJList7.Items.Count > 0 Then
-                        If My.Settings.AutTimS7 = Nothing OrElse My.Settings.AutTimS7 >= ChordsDJList7.Items.Count Then
+                        If My.Settings.AutTimS7 = Nothing OrElse My.Settings.AutTimS7 < 0 OrElse My.Settings.AutTimS7 >= ChordsDJList7.Items.Count Then
                             ChordsDJList7.SelectedIndex = "0"
                         Else
                             ChordsDJList7.SelectedIndex = My.Settings.AutTimS7

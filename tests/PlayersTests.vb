@@ -263,6 +263,11 @@ Public Class PlayersTests
                    Ui.Raise(cp.playPicCh8, "Click")
                    Assert.Equal(0, cp.ChordsDJList8.SelectedIndex)
                    Assert.Equal(CStr(cp.ChordsDJList8.Items.Count), cp.TCount8.Text)
+                   cp.ViewReprod3.Checked = True
+                   cp.playchk3.Checked = True
+                   cp.ChordsDJList3.Items.Clear()
+                   Ui.Raise(cp.playPicCh3, "Click")
+                   Assert.Equal(0, cp.ChordsDJList3.SelectedIndex)
                End Sub)
     End Sub
 
