@@ -203,8 +203,8 @@ Partial Public Class CPlayer
         End Try
     End Sub
     ''' <summary>
-    ''' Applies the saved caption colours and fonts to MovingText1 to 8. Setting n always goes to
-    ''' label n. No location is changed here.
+    ''' Applies the saved caption colours, fonts and texts to MovingText1 to 8. Setting n always
+    ''' goes to label n. No location is changed here.
     ''' </summary>
     Public Sub SetTextsLocationsAndSettings()
         ' As in SetPlayerGroups, the empty Catch means an exception stops the remaining labels
@@ -381,6 +381,17 @@ Partial Public Class CPlayer
                 MovingText8.Font = My.Settings.BTextFont8
 
             End If
+
+            ' The texts saved with MtSave1 to 8 go back into their input boxes, which show them
+            ' on their captions. A caption never saved keeps its text.
+            If My.Settings.BmovText1 <> "" Then mTextInput1.Text = My.Settings.BmovText1
+            If My.Settings.BmovText2 <> "" Then mTextInput2.Text = My.Settings.BmovText2
+            If My.Settings.BmovText3 <> "" Then mTextInput3.Text = My.Settings.BmovText3
+            If My.Settings.BmovText4 <> "" Then mTextInput4.Text = My.Settings.BmovText4
+            If My.Settings.BmovText5 <> "" Then mTextInput5.Text = My.Settings.BmovText5
+            If My.Settings.BmovText6 <> "" Then mTextInput6.Text = My.Settings.BmovText6
+            If My.Settings.BmovText7 <> "" Then mTextInput7.Text = My.Settings.BmovText7
+            If My.Settings.BmovText8 <> "" Then mTextInput8.Text = My.Settings.BmovText8
 
         Catch ex As Exception
 

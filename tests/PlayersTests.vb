@@ -613,6 +613,24 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' A caption's saved text is shown again when the start restores the captions.
+    <Fact>
+    Public Sub CaptionTextIsSavedAndRestoredAtStart()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   cp.mTextInput5.Text = "Good evening"
+                   Ui.Raise(cp.MtSave5, "Click")
+                   cp.mTextInput5.Text = ""
+                   Try
+                       cp.SetTextsLocationsAndSettings()
+                       Assert.Equal("Good evening", cp.MovingText5.Text)
+                   Finally
+                       Settings().BmovText5 = ""
+                       cp.mTextInput5.Text = ""
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub WebAddressIsSavedAndThePlayerMakesWay()
         Ui.Run(Sub()
