@@ -133,9 +133,9 @@ Partial Public Class CPlayer
 
                 Dim loadl As String
                 Dim myStreamReaderi As System.IO.StreamReader
-                ' The path comes straight from the saved setting. If the file is missing or
-                ' unreadable, the exception lands in the outer Catch and the rest of startup is
-                ' skipped.
+                ' The path comes straight from the saved setting. A file deleted or moved since
+                ' it was saved reads as an empty list, so the rest of startup still runs.
+                If My.Computer.FileSystem.FileExists(sFile) Then
                 myStreamReaderi = New System.IO.StreamReader(sFile)
 
                 loadl = myStreamReaderi.ReadLine()
@@ -151,6 +151,7 @@ Partial Public Class CPlayer
                     loadl = myStreamReaderi.ReadLine()
                 Loop
                 myStreamReaderi.Close()
+                End If
                 ' This must stay after the read loop because every list is copied from
                 ' TransferGroupBox. Only TransferGroupBox was cleared, so these lists get the
                 ' saved lines appended to anything they already hold. Each list gets the same

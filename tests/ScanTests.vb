@@ -41,10 +41,11 @@ Public Class ScanTests
                End Sub)
     End Sub
 
-    ' The file kept for startup is empty: CPlayer's start still runs to its end, where it marks
-    ' the screen loaded (a close clears the mark).
+    ' The file kept for startup is empty, or deleted since: CPlayer's start still runs to its
+    ' end, where it marks the screen loaded (a close clears the mark) and restores the window
+    ' from the minimized state it starts in.
     <Fact>
-    Public Sub AnEmptySavedFileStillLetsThePlayerStart()
+    Public Sub AnEmptyOrDeletedSavedFileStillLetsThePlayerStart()
         Ui.Run(Sub()
                    Dim menu = Global.PELNELIA.My.MyProject.Forms.Menu
                    Dim cp = Global.PELNELIA.My.MyProject.Forms.CPlayer
@@ -57,8 +58,16 @@ Public Class ScanTests
                    ' Run on a window already shown, the start hides it (Show does not follow as
                    ' on a first opening), and the later tests need it shown.
                    cp.Show()
+                   Assert.Equal("Loaded", settings.LoadScreen)
+                   settings.LoadList = Ui.MakeFile("deleted-links.txt", "news-one.example")
+                   File.Delete(settings.LoadList)
+                   settings.LoadScreen = Nothing
+                   cp.WindowState = FormWindowState.Minimized
+                   cp.CPlayer_Load(cp, EventArgs.Empty)
+                   cp.Show()
                    settings.LoadList = ""
                    Assert.Equal("Loaded", settings.LoadScreen)
+                   Assert.Equal(FormWindowState.Normal, cp.WindowState)
                End Sub)
     End Sub
 
