@@ -154,7 +154,7 @@ Public Class PicturesLinks
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
-            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub MinimizePC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePC.Click
@@ -952,7 +952,7 @@ Public Class PicturesLinks
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
-            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub SaveFileDialog3_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
@@ -969,7 +969,7 @@ Public Class PicturesLinks
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
-            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Private Sub SaveFileDialog4_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
@@ -986,7 +986,7 @@ Public Class PicturesLinks
                    "Guardado.",
                    MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
-            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     ''' <summary>

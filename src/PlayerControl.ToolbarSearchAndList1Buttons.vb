@@ -780,7 +780,7 @@ Partial Public Class PlayerControl
             MsgBox("Saved" + vbCr + "Guardado", vbInformation, "Pelnelia")
 
         Catch ex As Exception
-            MsgBox("Not saved." & Chr(13) & Chr(13) & "No guardado." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
 
