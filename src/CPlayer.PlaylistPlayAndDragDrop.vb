@@ -394,15 +394,19 @@ Partial Public Class CPlayer
             PlayButton.Enabled = True
             ' Save must come before close, because closing a new waveaudio device first drops the
             ' recorded audio. If writing to the root of drive C is refused, that shows only in
-            ' datasrec, so the message below appears either way.
+            ' datasrec, which keeps the save's code, so the message below says whether it was saved.
             Dim mciText1 As String = ("save recsound c:\recsound.wav")
             Dim mciText2 As String = ""
             Dim datasrec As Integer
             datasrec = mciSendString(mciText1, mciText2, 0, 0)
             mciText2 = ("close recsound")
             mciText1 = ""
-            datasrec = mciSendString(mciText2, mciText1, 0, 0)
-            MsgBox("File created- Archivo creado: c:\recsound.wav")
+            mciSendString(mciText2, mciText1, 0, 0)
+            If datasrec = 0 Then
+                MsgBox("File created- Archivo creado: c:\recsound.wav")
+            Else
+                MsgBox("Not saved." & vbCr & vbCr & "No guardado.", MsgBoxStyle.Critical, "Pelnelia")
+            End If
             ' This stops only sound started by My.Computer.Audio.Play, that is, playback begun
             ' with PlayButton, not the media players.
             My.Computer.Audio.Stop()
