@@ -82,8 +82,9 @@ Public Class SelectionsLinks
             ' The strings are converted to numbers for the comparison and the assignment, so this
             ' picks the first item only when nothing is selected.
             If SenderListBox.SelectedIndex = "-1" Then SenderListBox.SelectedIndex = "0"
-            ' If PelneliaSelections is already checked, no CheckedChanged event fires and the player
-            ' list keeps what it copied before.
+            ' If PelneliaSelections is already checked, setting it raises no CheckedChanged, so its
+            ' handler is called here to copy the added files to the player list.
+            If PelneliaSelections.Checked Then PelneliaSelections_CheckedChanged(sender, e)
             PelneliaSelections.Checked = True
         Catch
         End Try
@@ -817,6 +818,7 @@ Public Class SelectionsLinks
                 SenderGroupBoxA.Items.Add(sFile)
             Next
             If SenderGroupBoxA.SelectedIndex = "-1" Then SenderGroupBoxA.SelectedIndex = "0"
+            If PelneliaSelections2.Checked Then PelneliaSelections2_CheckedChanged(sender, e)
             PelneliaSelections2.Checked = True
         Catch
         End Try
@@ -833,6 +835,7 @@ Public Class SelectionsLinks
                 SenderGroupBoxb.Items.Add(sFile)
             Next
             If SenderGroupBoxb.SelectedIndex = "-1" Then SenderGroupBoxb.SelectedIndex = "0"
+            If PelneliaSelections3.Checked Then PelneliaSelections3_CheckedChanged(sender, e)
             PelneliaSelections3.Checked = True
         Catch
         End Try
@@ -849,6 +852,7 @@ Public Class SelectionsLinks
                 SenderGroupBoxc.Items.Add(sFile)
             Next
             If SenderGroupBoxc.SelectedIndex = "-1" Then SenderGroupBoxc.SelectedIndex = "0"
+            If PelneliaSelections4.Checked Then PelneliaSelections4_CheckedChanged(sender, e)
             PelneliaSelections4.Checked = True
         Catch
         End Try

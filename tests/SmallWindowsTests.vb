@@ -219,4 +219,32 @@ Public Class SmallWindowsTests
                    s.Close()
                End Sub)
     End Sub
+
+    ' Files loaded into selection list 1 to 4 are copied to CPlayer's list 1 and counted, also
+    ' when more are loaded while that list's button is already checked.
+    <Fact>
+    Public Sub FilesLoadedIntoACheckedSelectionListReachThePlayerList()
+        Ui.Run(Sub()
+                   Dim s = Forms.SelectionsLinks
+                   Dim player = Forms.CPlayer
+                   s.Show()
+                   For Each l In {(s.LoadSelecFiles, s.SenderListBox, s.PelneliaSelections),
+                                  (s.LoadSelecFiles2, s.SenderGroupBoxA, s.PelneliaSelections2),
+                                  (s.LoadSelecFiles3, s.SenderGroupBoxb, s.PelneliaSelections3),
+                                  (s.LoadSelecFiles4, s.SenderGroupBoxc, s.PelneliaSelections4)}
+                       Dim a = Ui.MakeFile("selections-load/" & l.Item1.Name & "a.mp3")
+                       Dim b = Ui.MakeFile("selections-load/" & l.Item1.Name & "b.mp3")
+                       l.Item2.Items.Clear()
+                       Ui.Files.Enqueue(a)
+                       Ui.Raise(l.Item1, "Click")
+                       Assert.True(l.Item3.Checked)
+                       Assert.Equal(New Object() {a}, player.ChordsDJList1.Items.Cast(Of Object).ToArray())
+                       Ui.Files.Enqueue(b)
+                       Ui.Raise(l.Item1, "Click")
+                       Assert.Equal(New Object() {a, b}, player.ChordsDJList1.Items.Cast(Of Object).ToArray())
+                       Assert.Equal("2", player.TCount.Text)
+                   Next
+                   s.Close()
+               End Sub)
+    End Sub
 End Class
