@@ -245,10 +245,9 @@ Partial Public Class CPlayer
             ' A Forms timer cannot tick every millisecond, so the fade lasts much longer than
             ' Value milliseconds.
             Timer375.Interval = 1
-            ' This relies on TrackBar1.Minimum being 0 or lower. Assigning a value below Minimum
-            ' throws, the exception is swallowed, and the timer keeps ticking without reaching the
-            ' check below.
-            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer375.Interval
+            ' This relies on TrackBar1.Minimum being 0 or lower. The value is held at 0, so a fade
+            ' started with the slider already at 0 still reaches the check below.
+            CreatePic15.TrackBar1.Value = Math.Max(0, CreatePic15.TrackBar1.Value - Timer375.Interval)
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             ' Reaching zero hands over to Timer376, which waits VolumeSliderTime seconds before
             ' the main player is faded.
@@ -280,7 +279,7 @@ Partial Public Class CPlayer
             Timer377.Interval = 1
             ' This uses the same one-unit step as Timer375 and the same need for a Minimum of 0.
             ' MainTrackBar drives MainMediaPlayer's volume directly.
-            MainTrackBar.Value = MainTrackBar.Value - Timer377.Interval
+            MainTrackBar.Value = Math.Max(0, MainTrackBar.Value - Timer377.Interval)
             MainMediaPlayer.settings.volume = MainTrackBar.Value
             ' At zero the cycle closes by restarting Timer374, so the sequence 374, 375, 376, 377
             ' repeats for as long as the timers run.

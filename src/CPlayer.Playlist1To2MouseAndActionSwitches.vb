@@ -287,7 +287,7 @@ Partial Public Class CPlayer
             ' The step equals Interval, which the line above forces to 1, so the volume rises one
             ' unit per tick: from 40 it takes 60 ticks to reach 100. Changing the interval also
             ' changes the step.
-            MainTrackBar.Value = MainTrackBar.Value + Timer368.Interval
+            MainTrackBar.Value = Math.Min(100, MainTrackBar.Value + Timer368.Interval)
             MainMediaPlayer.settings.volume = MainTrackBar.Value
             ' The Windows Media Player volume runs 0 to 100, so the fade stops at the top of that
             ' range.
@@ -313,7 +313,7 @@ Partial Public Class CPlayer
 
             Timer369.Interval = 1
             ' Same step rule as Timer368, downward: from 40 it takes 40 ticks to reach 0.
-            MainTrackBar.Value = MainTrackBar.Value - Timer369.Interval
+            MainTrackBar.Value = Math.Max(0, MainTrackBar.Value - Timer369.Interval)
             MainMediaPlayer.settings.volume = MainTrackBar.Value
             If MainTrackBar.Value <= 0 Then
                 Timer369.Stop()

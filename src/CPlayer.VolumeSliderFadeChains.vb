@@ -380,8 +380,8 @@ Partial Public Class CPlayer
         Try
             Timer341.Interval = 1
             ' Value is lowered by Interval, which is fixed at 1 above, so each tick subtracts
-            ' exactly one. Going below the TrackBar minimum throws, and the Catch swallows it.
-            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer341.Interval
+            ' exactly one, down to the TrackBar minimum of 0; a bar already at 0 stops at once.
+            CreatePic15.TrackBar1.Value = Math.Max(0, CreatePic15.TrackBar1.Value - Timer341.Interval)
 
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             If My.Forms.Player1.Visible = True Then
@@ -409,7 +409,7 @@ Partial Public Class CPlayer
     Private Sub Timer342_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer342.Tick
         Try
             Timer342.Interval = 1
-            TrackBar2.Value = TrackBar2.Value - Timer342.Interval
+            TrackBar2.Value = Math.Max(0, TrackBar2.Value - Timer342.Interval)
 
             cmplayer2.settings.volume = TrackBar2.Value
             If My.Forms.Player2.Visible = True Then
@@ -430,7 +430,7 @@ Partial Public Class CPlayer
     Private Sub Timer343_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer343.Tick
         Try
             Timer343.Interval = 1
-            TrackBar3.Value = TrackBar3.Value - Timer343.Interval
+            TrackBar3.Value = Math.Max(0, TrackBar3.Value - Timer343.Interval)
 
             cmplayer3.settings.volume = TrackBar3.Value
             If My.Forms.Player3.Visible = True Then
@@ -451,7 +451,7 @@ Partial Public Class CPlayer
     Private Sub Timer344_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer344.Tick
         Try
             Timer344.Interval = 1
-            TrackBar4.Value = TrackBar4.Value - Timer344.Interval
+            TrackBar4.Value = Math.Max(0, TrackBar4.Value - Timer344.Interval)
 
             cmplayer4.settings.volume = TrackBar4.Value
             If My.Forms.Player4.Visible = True Then
@@ -472,7 +472,7 @@ Partial Public Class CPlayer
     Private Sub Timer345_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer345.Tick
         Try
             Timer345.Interval = 1
-            TrackBar5.Value = TrackBar5.Value - Timer345.Interval
+            TrackBar5.Value = Math.Max(0, TrackBar5.Value - Timer345.Interval)
 
             cmplayer5.settings.volume = TrackBar5.Value
             If My.Forms.Player5.Visible = True Then
@@ -494,7 +494,7 @@ Partial Public Class CPlayer
     Private Sub Timer346_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer346.Tick
         Try
             Timer346.Interval = 1
-            TrackBar6.Value = TrackBar6.Value - Timer346.Interval
+            TrackBar6.Value = Math.Max(0, TrackBar6.Value - Timer346.Interval)
 
             cmplayer6.settings.volume = TrackBar6.Value
             If My.Forms.Player6.Visible = True Then
@@ -515,7 +515,7 @@ Partial Public Class CPlayer
     Private Sub Timer347_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer347.Tick
         Try
             Timer347.Interval = 1
-            TrackBar7.Value = TrackBar7.Value - Timer347.Interval
+            TrackBar7.Value = Math.Max(0, TrackBar7.Value - Timer347.Interval)
 
             cmplayer7.settings.volume = TrackBar7.Value
             If My.Forms.Player7.Visible = True Then
@@ -536,7 +536,7 @@ Partial Public Class CPlayer
     Private Sub Timer348_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer348.Tick
         Try
             Timer348.Interval = 1
-            TrackBar8.Value = TrackBar8.Value - Timer348.Interval
+            TrackBar8.Value = Math.Max(0, TrackBar8.Value - Timer348.Interval)
 
             cmplayer8.settings.volume = TrackBar8.Value
             If PlayerOcho.Visible = True Then
@@ -571,7 +571,7 @@ Partial Public Class CPlayer
     Private Sub Timer349_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer349.Tick
         Try
             Timer349.Interval = 1
-            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value - Timer349.Interval
+            CreatePic15.TrackBar1.Value = Math.Max(0, CreatePic15.TrackBar1.Value - Timer349.Interval)
 
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
             If My.Forms.Player1.Visible = True Then
@@ -597,7 +597,7 @@ Partial Public Class CPlayer
     Private Sub Timer350_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer350.Tick
         Try
             Timer350.Interval = 1
-            TrackBar2.Value = TrackBar2.Value - Timer350.Interval
+            TrackBar2.Value = Math.Max(0, TrackBar2.Value - Timer350.Interval)
 
             cmplayer2.settings.volume = TrackBar2.Value
             If My.Forms.Player2.Visible = True Then

@@ -865,7 +865,15 @@ Public Class PlayersTests
                    Assert.Equal(0, cp.cmplayer1.settings.volume)
                    Assert.False(cp.Timer349.Enabled)
                    Assert.True(cp.Timer361.Enabled)
+                   ' Player 2 muted during the wait: its fade down (Timer350) starts at 0 and still
+                   ' hands over to Timer360.
+                   cp.Timer34.Stop()
+                   cp.TrackBar2.Value = 0
                    Ui.Raise(cp.Timer361, "Tick")
+                   Ui.Raise(cp.Timer350, "Tick")
+                   Assert.False(cp.Timer350.Enabled)
+                   Assert.True(cp.Timer360.Enabled)
+                   cp.Timer360.Stop()
                    For i = 1 To 120 : Ui.Raise(cp.Timer33, "Tick") : Next
                    cp.VolumeSlidTwoP.Checked = False
                    Assert.Equal(100, slider.Value)
