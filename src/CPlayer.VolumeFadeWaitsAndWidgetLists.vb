@@ -198,7 +198,7 @@ Partial Public Class CPlayer
 			' The interval doubles as the step, so each tick lowers the volume by 1. A fade from
 			' 100 to 0 takes 100 ticks. The player volume is copied from the track bar, so the two
 			' stay equal.
-			MainTrackBar.Value = MainTrackBar.Value - Timer363.Interval
+			MainTrackBar.Value = Math.Max(0, MainTrackBar.Value - Timer363.Interval)
 			MainMediaPlayer.settings.volume = MainTrackBar.Value
 			If MainTrackBar.Value <= 0 Then
 				Timer364.Start()
@@ -214,7 +214,7 @@ Partial Public Class CPlayer
 		Try
 			Timer364.Interval = 1
 			' Also steps by the interval, 1 per tick, and ends only when the value reaches 100.
-			MainTrackBar.Value = MainTrackBar.Value + Timer364.Interval
+			MainTrackBar.Value = Math.Min(100, MainTrackBar.Value + Timer364.Interval)
 			MainMediaPlayer.settings.volume = MainTrackBar.Value
 			If MainTrackBar.Value >= 100 Then
 				Timer364.Stop()

@@ -844,6 +844,17 @@ Public Class PlayersTests
                    For i = 1 To 120 : Ui.Raise(cp.Timer35, "Tick") : Next
                    Assert.Equal(100, cp.cmplayer3.settings.volume)
                    Assert.False(cp.Timer35.Enabled)
+                   ' The main player's fade down (Timer363) started with its slider already at 0
+                   ' hands over to the fade up (Timer364), which stops at 100 even started there.
+                   cp.MainTrackBar.Value = 0
+                   cp.Timer363.Start()
+                   Ui.Raise(cp.Timer363, "Tick")
+                   cp.Timer362.Stop()
+                   Assert.False(cp.Timer363.Enabled)
+                   Assert.True(cp.Timer364.Enabled)
+                   cp.MainTrackBar.Value = 100
+                   Ui.Raise(cp.Timer364, "Tick")
+                   Assert.False(cp.Timer364.Enabled)
                End Sub)
     End Sub
 
