@@ -507,9 +507,10 @@ Partial Public Class CPlayer
                 My.Forms.Menu.ScreenPlayerCall.CheckState = CheckState.Unchecked
             End If
 
-            ' This is a text comparison, not a numeric one, so an empty box or "0" stops here
-            ' while "5" or "12" go on; "-1" also stops because "-" sorts before "0".
-            If MainListBoxQty.Text <= "0" Then
+            ' Only checking needs a playlist; unchecking always goes on. This is a text comparison,
+            ' not a numeric one, so an empty box or "0" stops here while "5" or "12" go on; "-1"
+            ' also stops because "-" sorts before "0".
+            If MainListBoxQty.Text <= "0" And ScreenPlayerCall.CheckState = CheckState.Checked Then
                 MsgBox("Add Selections to The Main Player Playlist" + vbCr + vbCr + "Añadir Selecciones al listado del Reproductor Principal", vbInformation, "Pelnelia")
             Else
 

@@ -224,6 +224,35 @@ Public Class ScreenerTests
                End Sub)
     End Sub
 
+    ' CPlayer's "Extend to the External Player Screen" disables the picture and browser calls
+    ' while it is on; unticked after the main playlist was emptied, it enables them again.
+    <Fact>
+    Public Sub ScreenPlayerUntickedOnAnEmptiedListEnablesTheOtherCalls()
+        Ui.Run(Sub()
+                   Dim cp = CPlayerStart.Open()
+                   FreshScreen()
+                   cp.ScreenPlayerCall.Checked = False
+                   cp.MainListBox1.Items.Clear()
+                   Ui.Raise(cp.MainListBox1, "DragDrop", FileDrop(Ui.MakeFile("screen/main.mp3")))
+                   Try
+                       cp.ScreenPlayerCall.Checked = True
+                       Assert.False(cp.ScreenPictureCall.Enabled)
+                       Assert.False(cp.ScreenBrowserCall.Enabled)
+                       Ui.Raise(cp.MainRemoveSelect, "Click")
+                       Assert.Equal("0", cp.MainListBoxQty.Text)
+                       Ui.Shown.Clear()
+                       cp.ScreenPlayerCall.Checked = False
+                       Assert.True(cp.ScreenPictureCall.Enabled)
+                       Assert.True(cp.ScreenBrowserCall.Enabled)
+                       Assert.Empty(Ui.Shown)
+                   Finally
+                       cp.ScreenPlayerCall.Checked = False
+                       cp.ScreenPictureCall.Enabled = True
+                       cp.ScreenBrowserCall.Enabled = True
+                   End Try
+               End Sub)
+    End Sub
+
     ' With CPlayer's "Design Sound" on, double-clicking widget 8 plays the sound chosen in list 8
     ' on CreatePic16's player, at list 8's volume.
     <Fact>
