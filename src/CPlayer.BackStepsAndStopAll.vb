@@ -556,10 +556,9 @@ Partial Public Class CPlayer
 
         Try
             Timer33.Interval = 1
-            ' The trackbar's Maximum must be at least 100 for the stop check to be reached.
-            ' Assigning a value past Maximum throws, the Catch swallows it, and the timer keeps
-            ' ticking.
-            CreatePic15.TrackBar1.Value = CreatePic15.TrackBar1.Value + Timer33.Interval
+            ' The value is held at 100, the trackbar's Maximum, so a fade started at 100 still
+            ' reaches the stop check below.
+            CreatePic15.TrackBar1.Value = Math.Min(100, CreatePic15.TrackBar1.Value + Timer33.Interval)
             ' Windows Media Player takes settings.volume in the range 0 to 100, so the trackbar
             ' value is passed on unscaled.
             cmplayer1.settings.volume = CreatePic15.TrackBar1.Value
@@ -590,7 +589,7 @@ Partial Public Class CPlayer
 
         Try
             Timer34.Interval = 1
-            Me.TrackBar2.Value = Me.TrackBar2.Value + Timer34.Interval
+            Me.TrackBar2.Value = Math.Min(100, Me.TrackBar2.Value + Timer34.Interval)
             cmplayer2.settings.volume = Me.TrackBar2.Value
 
             If My.Forms.Player2.Visible = True Then
@@ -612,7 +611,7 @@ Partial Public Class CPlayer
     Public Sub Timer35_Tick(sender As Object, e As EventArgs) Handles Timer35.Tick
         Try
             Timer35.Interval = 1
-            TrackBar3.Value = TrackBar3.Value + Timer35.Interval
+            TrackBar3.Value = Math.Min(100, TrackBar3.Value + Timer35.Interval)
             cmplayer3.settings.volume = TrackBar3.Value
 
             If My.Forms.Player3.Visible = True Then

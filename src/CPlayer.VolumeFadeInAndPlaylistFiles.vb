@@ -13,7 +13,7 @@ Partial Public Class CPlayer
             ' 1 the fade moves one volume point per tick and takes 100 ticks to go from 0 to 100.
             ' Changing this value changes both the speed and the step.
             Timer36.Interval = 1
-            TrackBar4.Value += Timer36.Interval
+            TrackBar4.Value = Math.Min(100, TrackBar4.Value + Timer36.Interval)
             cmplayer4.settings.volume = TrackBar4.Value
             If My.Forms.Player4.Visible = True Then
                 ' Player4 follows the deck only while it is visible. A hidden window keeps its old
@@ -37,7 +37,7 @@ Partial Public Class CPlayer
     Sub Timer37_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer37.Tick
         Try
             Timer37.Interval = 1
-            TrackBar5.Value += Timer37.Interval
+            TrackBar5.Value = Math.Min(100, TrackBar5.Value + Timer37.Interval)
             cmplayer5.settings.volume = TrackBar5.Value
             If My.Forms.Player5.Visible = True Then
                 My.Forms.Player5.MainTrackBar.Value = TrackBar5.Value
@@ -55,7 +55,7 @@ Partial Public Class CPlayer
     Sub Timer38_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer38.Tick
         Try
             Timer38.Interval = 1
-            TrackBar6.Value += Timer38.Interval
+            TrackBar6.Value = Math.Min(100, TrackBar6.Value + Timer38.Interval)
             cmplayer6.settings.volume = TrackBar6.Value
             If My.Forms.Player6.Visible = True Then
                 My.Forms.Player6.MainTrackBar.Value = TrackBar6.Value
@@ -73,7 +73,7 @@ Partial Public Class CPlayer
     Sub Timer39_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer39.Tick
         Try
             Timer39.Interval = 1
-            TrackBar7.Value += Timer39.Interval
+            TrackBar7.Value = Math.Min(100, TrackBar7.Value + Timer39.Interval)
             cmplayer7.settings.volume = TrackBar7.Value
             If My.Forms.Player7.Visible = True Then
                 My.Forms.Player7.MainTrackBar.Value = TrackBar7.Value
@@ -91,7 +91,7 @@ Partial Public Class CPlayer
     Sub Timer40_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer40.Tick
         Try
             Timer40.Interval = 1
-            TrackBar8.Value += Timer40.Interval
+            TrackBar8.Value = Math.Min(100, TrackBar8.Value + Timer40.Interval)
             cmplayer8.settings.volume = TrackBar8.Value
             If PlayerOcho.Visible = True Then
                 PlayerOcho.MainTrackBar.Value = TrackBar8.Value
@@ -388,6 +388,7 @@ Partial Public Class CPlayer
     End Sub
 
     Sub SaveFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
+        Try
         Using b As New System.IO.StreamWriter(SaveFileDialog3.FileName)
             Dim i As Integer
             For i = 0 To ChordsDJList3.Items.Count - 1
@@ -395,8 +396,12 @@ Partial Public Class CPlayer
             Next
         End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
     End Sub
     Sub SaveFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
+        Try
         Using b As New System.IO.StreamWriter(SaveFileDialog4.FileName)
             Dim i As Integer
             For i = 0 To ChordsDJList4.Items.Count - 1
@@ -404,8 +409,12 @@ Partial Public Class CPlayer
             Next
         End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
     End Sub
     Sub SaveFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog5.FileOk
+        Try
         Using b As New System.IO.StreamWriter(SaveFileDialog5.FileName)
             Dim i As Integer
             For i = 0 To ChordsDJList5.Items.Count - 1
@@ -413,8 +422,12 @@ Partial Public Class CPlayer
             Next
         End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
     End Sub
     Sub SaveFileDialog6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog6.FileOk
+        Try
         Using b As New System.IO.StreamWriter(SaveFileDialog6.FileName)
             Dim i As Integer
             For i = 0 To ChordsDJList6.Items.Count - 1
@@ -422,8 +435,12 @@ Partial Public Class CPlayer
             Next
         End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
     End Sub
     Sub SaveFileDialog7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog7.FileOk
+        Try
         Using b As New System.IO.StreamWriter(SaveFileDialog7.FileName)
             Dim i As Integer
             For i = 0 To ChordsDJList7.Items.Count - 1
@@ -431,6 +448,9 @@ Partial Public Class CPlayer
             Next
         End Using
         MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+        Catch ex As Exception
+            MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
+        End Try
     End Sub
     Sub SaveFileDialog8_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog8.FileOk
         Try

@@ -212,7 +212,7 @@ Partial Public Class PelneliaSelect
             ' The Interval doubles as the step size, so each tick adds 1 to the volume. A ramp
             ' from 0 to 100 takes 100 ticks.
             Timer33.Interval = 1
-            TrackBar1.Value += Timer33.Interval
+            TrackBar1.Value = Math.Min(100, TrackBar1.Value + Timer33.Interval)
             CreatePic2.cmplayer1.settings.volume = TrackBar1.Value
             ' With a step of 1 from a whole number below 100, the value meets 100 exactly and the
             ' ramp stops there.
@@ -224,7 +224,7 @@ Partial Public Class PelneliaSelect
     Private Sub Timer341_Tick(sender As System.Object, e As System.EventArgs) Handles Timer341.Tick
         Try
             Timer341.Interval = 1
-            TrackBar1.Value -= Timer341.Interval
+            TrackBar1.Value = Math.Max(0, TrackBar1.Value - Timer341.Interval)
             CreatePic2.cmplayer1.settings.volume = TrackBar1.Value
             ' In a single-line If, both statements after Then are conditional. The next hold timer
             ' starts only when this fade reaches 0.
@@ -235,7 +235,7 @@ Partial Public Class PelneliaSelect
     Private Sub Timer342_Tick(sender As System.Object, e As System.EventArgs) Handles Timer342.Tick
         Try
             Timer342.Interval = 1
-            TrackBar2.Value -= Timer342.Interval
+            TrackBar2.Value = Math.Max(0, TrackBar2.Value - Timer342.Interval)
             CreatePic3.cmplayer1.settings.volume = TrackBar2.Value
             If TrackBar2.Value <= 0 Then Timer354.Start() : Timer342.Stop()
         Catch
@@ -244,7 +244,7 @@ Partial Public Class PelneliaSelect
     Private Sub Timer343_Tick(sender As System.Object, e As System.EventArgs) Handles Timer343.Tick
         Try
             Timer343.Interval = 1
-            TrackBar3.Value -= Timer343.Interval
+            TrackBar3.Value = Math.Max(0, TrackBar3.Value - Timer343.Interval)
             CreatePic17.cmplayer1.settings.volume = TrackBar3.Value
             If TrackBar3.Value <= 0 Then Timer355.Start() : Timer343.Stop()
         Catch
@@ -253,7 +253,7 @@ Partial Public Class PelneliaSelect
     Private Sub Timer344_Tick(sender As System.Object, e As System.EventArgs) Handles Timer344.Tick
         Try
             Timer344.Interval = 1
-            TrackBar4.Value -= Timer344.Interval
+            TrackBar4.Value = Math.Max(0, TrackBar4.Value - Timer344.Interval)
             PLAYLISTCOLOR.cmplayer1.settings.volume = TrackBar4.Value
             If TrackBar4.Value <= 0 Then Timer352.Start() : Timer344.Stop()
         Catch
@@ -388,7 +388,7 @@ Partial Public Class PelneliaSelect
     Public Sub Timer34_Tick(ByVal sender As [Object], ByVal e As EventArgs) Handles Timer34.Tick
         Try
             Timer34.Interval = 1
-            TrackBar2.Value += Timer34.Interval
+            TrackBar2.Value = Math.Min(100, TrackBar2.Value + Timer34.Interval)
             CreatePic3.cmplayer1.settings.volume = TrackBar2.Value
             If TrackBar2.Value >= 100 Then Timer34.Stop()
         Catch
@@ -397,7 +397,7 @@ Partial Public Class PelneliaSelect
     Public Sub Timer35_Tick(ByVal sender As [Object], ByVal e As EventArgs) Handles Timer35.Tick
         Try
             Timer35.Interval = 1
-            TrackBar3.Value += Timer35.Interval
+            TrackBar3.Value = Math.Min(100, TrackBar3.Value + Timer35.Interval)
             CreatePic17.cmplayer1.settings.volume = TrackBar3.Value
             If TrackBar3.Value >= 100 Then Timer35.Stop()
         Catch
@@ -406,7 +406,7 @@ Partial Public Class PelneliaSelect
     Public Sub Timer36_Tick(ByVal sender As [Object], ByVal e As EventArgs) Handles Timer36.Tick
         Try
             Timer36.Interval = 1
-            TrackBar4.Value += Timer36.Interval
+            TrackBar4.Value = Math.Min(100, TrackBar4.Value + Timer36.Interval)
             PLAYLISTCOLOR.cmplayer1.settings.volume = TrackBar4.Value
             If TrackBar4.Value >= 100 Then Timer36.Stop()
         Catch

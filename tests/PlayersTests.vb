@@ -136,6 +136,21 @@ Public Class PlayersTests
                End Sub)
     End Sub
 
+    ' Lists 3 to 7 saved into a folder that cannot be written say so, as lists 1, 2 and 8 do.
+    <Fact>
+    Public Sub PlaylistThatCannotBeWrittenSaysSo()
+        Ui.Run(Sub()
+                   Dim cp = Open()
+                   For Each d In {cp.SaveFileDialog3, cp.SaveFileDialog4, cp.SaveFileDialog5, cp.SaveFileDialog6, cp.SaveFileDialog7}
+                       d.FileName = Path.Combine(Ui.Scratch, "playlist-nosave", "gone", "list.txt")
+                       Ui.Shown.Clear()
+                       Ui.Raise(d, "FileOk", New CancelEventArgs())
+                       Assert.Contains(Ui.Shown, Function(t) t.Contains("Not saved."))
+                       Assert.DoesNotContain(Ui.Shown, Function(t) t.Contains("Guardado."))
+                   Next
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub SoundSearchFillsTheChosenLists()
         Ui.Run(Sub()
@@ -855,6 +870,18 @@ Public Class PlayersTests
                    cp.MainTrackBar.Value = 100
                    Ui.Raise(cp.Timer364, "Tick")
                    Assert.False(cp.Timer364.Enabled)
+                   ' A deck's fade up (Timer33 to Timer40, started by its "+") stops when its slider
+                   ' is already at 100.
+                   For Each d In {(Global.PELNELIA.My.MyProject.Forms.CreatePic15.TrackBar1, cp.volumeminzer1raiser, cp.Timer33),
+                                  (cp.TrackBar2, cp.volumeminzer2raiser, cp.Timer34), (cp.TrackBar3, cp.volumeminzer3raiser, cp.Timer35),
+                                  (cp.TrackBar4, cp.volumeminzer4raiser, cp.Timer36), (cp.TrackBar5, cp.volumeminzer5raiser, cp.Timer37),
+                                  (cp.TrackBar6, cp.volumeminzer6raiser, cp.Timer38), (cp.TrackBar7, cp.volumeminzer7raiser, cp.Timer39),
+                                  (cp.TrackBar8, cp.volumeminzer8raiser, cp.Timer40)}
+                       d.Item1.Value = 100
+                       Ui.Raise(d.Item2, "Click")
+                       Ui.Raise(d.Item3, "Tick")
+                       Assert.False(d.Item3.Enabled, d.Item2.Name)
+                   Next
                End Sub)
     End Sub
 

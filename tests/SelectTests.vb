@@ -121,6 +121,31 @@ Public Class SelectTests
                End Sub)
     End Sub
 
+    ' The audio mix loop's fades stop at 0 and at 100 also when they start there: screen one muted
+    ' and screen two raised during a hold, and screen one's fade up that AudioMix starts below 100
+    ' and then sets to 100 itself.
+    <Fact>
+    Public Sub AudioMixFadesStopAtSilenceAndAtFullVolume()
+        Ui.Run(Sub()
+                   Dim p = Panel()
+                   p.AudioMix.Checked = False
+                   p.TrackBar1.Value = 0
+                   p.TrackBar2.Value = 100
+                   Ui.Raise(p.Timer352, "Tick")
+                   Ui.Raise(p.Timer341, "Tick")
+                   Ui.Raise(p.Timer34, "Tick")
+                   Assert.False(p.Timer341.Enabled)
+                   Assert.True(p.Timer353.Enabled)
+                   Assert.False(p.Timer34.Enabled)
+                   p.Timer353.Stop()
+                   p.TrackBar1.Value = 40
+                   p.AudioMix.Checked = True
+                   Ui.Raise(p.Timer33, "Tick")
+                   Assert.False(p.Timer33.Enabled)
+                   p.AudioMix.Checked = False
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub TextWindowIsShownWrittenAndHidden()
         Ui.Run(Sub()
