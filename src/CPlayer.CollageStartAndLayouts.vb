@@ -66,21 +66,21 @@ Partial Public Class CPlayer
         ' exists.
         UserProfiled = ("C:\CmMusic")
         If My.Computer.FileSystem.DirectoryExists(UserProfiled) Then
-        Dim someFilez = My.Computer.FileSystem.GetFiles(UserProfiled,
-                                                  FileIO.SearchOption.SearchAllSubDirectories,
-                                                  "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
-        For Each somelFile As String In someFilez
-          PlayerControl.SenderListBox.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxA.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxb.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxc.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxd.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxE.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxF.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxG.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxH.Items.Add(somelFile)
-          PlayerControl.SenderGroupBoxi.Items.Add(somelFile)
-        Next
+          Dim someFilez = My.Computer.FileSystem.GetFiles(UserProfiled,
+                                                    FileIO.SearchOption.SearchAllSubDirectories,
+                                                    "*.mp3", "*.wma", "*.wav", "*.mpeg1", "*.mpg", "*.avi", "*.mpeg", "*.wmv")
+          For Each somelFile As String In someFilez
+            PlayerControl.SenderListBox.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxA.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxb.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxc.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxd.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxE.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxF.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxG.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxH.Items.Add(somelFile)
+            PlayerControl.SenderGroupBoxi.Items.Add(somelFile)
+          Next
         End If
 
         ' Under Option Strict Off, "-1" and "0" are converted to Integer. An empty list is left

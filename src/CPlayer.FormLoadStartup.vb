@@ -136,21 +136,22 @@ Partial Public Class CPlayer
                 ' The path comes straight from the saved setting. A file deleted or moved since
                 ' it was saved reads as an empty list, so the rest of startup still runs.
                 If My.Computer.FileSystem.FileExists(sFile) Then
-                myStreamReaderi = New System.IO.StreamReader(sFile)
-
-                loadl = myStreamReaderi.ReadLine()
-
-                Do Until loadl Is Nothing
-                    ' Lines are trimmed, and blank or whitespace-only lines are dropped. Duplicate
-                    ' lines are kept, so the same entry can appear more than once in every list.
-                    loadl = loadl.Trim()
-                    If (loadl.Length > 0) Then
-                        Scan.TransferGroupBox.Items.Add(loadl)
-                    End If
+                    myStreamReaderi = New System.IO.StreamReader(sFile)
 
                     loadl = myStreamReaderi.ReadLine()
-                Loop
-                myStreamReaderi.Close()
+
+                    Do Until loadl Is Nothing
+                        ' Lines are trimmed, and blank or whitespace-only lines are dropped.
+                        ' Duplicate lines are kept, so the same entry can appear more than once in
+                        ' every list.
+                        loadl = loadl.Trim()
+                        If (loadl.Length > 0) Then
+                            Scan.TransferGroupBox.Items.Add(loadl)
+                        End If
+
+                        loadl = myStreamReaderi.ReadLine()
+                    Loop
+                    myStreamReaderi.Close()
                 End If
                 ' This must stay after the read loop because every list is copied from
                 ' TransferGroupBox. Only TransferGroupBox was cleared, so these lists get the

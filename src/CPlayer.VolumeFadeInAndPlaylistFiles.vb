@@ -389,65 +389,65 @@ Partial Public Class CPlayer
 
     Sub SaveFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog3.FileOk
         Try
-        Using b As New System.IO.StreamWriter(SaveFileDialog3.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList3.Items.Count - 1
-                b.WriteLine(ChordsDJList3.Items(i))
-            Next
-        End Using
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+            Using b As New System.IO.StreamWriter(SaveFileDialog3.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList3.Items.Count - 1
+                    b.WriteLine(ChordsDJList3.Items(i))
+                Next
+            End Using
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
             MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Sub SaveFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog4.FileOk
         Try
-        Using b As New System.IO.StreamWriter(SaveFileDialog4.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList4.Items.Count - 1
-                b.WriteLine(ChordsDJList4.Items(i))
-            Next
-        End Using
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+            Using b As New System.IO.StreamWriter(SaveFileDialog4.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList4.Items.Count - 1
+                    b.WriteLine(ChordsDJList4.Items(i))
+                Next
+            End Using
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
             MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Sub SaveFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog5.FileOk
         Try
-        Using b As New System.IO.StreamWriter(SaveFileDialog5.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList5.Items.Count - 1
-                b.WriteLine(ChordsDJList5.Items(i))
-            Next
-        End Using
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+            Using b As New System.IO.StreamWriter(SaveFileDialog5.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList5.Items.Count - 1
+                    b.WriteLine(ChordsDJList5.Items(i))
+                Next
+            End Using
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
             MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Sub SaveFileDialog6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog6.FileOk
         Try
-        Using b As New System.IO.StreamWriter(SaveFileDialog6.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList6.Items.Count - 1
-                b.WriteLine(ChordsDJList6.Items(i))
-            Next
-        End Using
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+            Using b As New System.IO.StreamWriter(SaveFileDialog6.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList6.Items.Count - 1
+                    b.WriteLine(ChordsDJList6.Items(i))
+                Next
+            End Using
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
             MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
     End Sub
     Sub SaveFileDialog7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog7.FileOk
         Try
-        Using b As New System.IO.StreamWriter(SaveFileDialog7.FileName)
-            Dim i As Integer
-            For i = 0 To ChordsDJList7.Items.Count - 1
-                b.WriteLine(ChordsDJList7.Items(i))
-            Next
-        End Using
-        MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
+            Using b As New System.IO.StreamWriter(SaveFileDialog7.FileName)
+                Dim i As Integer
+                For i = 0 To ChordsDJList7.Items.Count - 1
+                    b.WriteLine(ChordsDJList7.Items(i))
+                Next
+            End Using
+            MsgBox("Saved." & vbCr & vbCr & "Guardado.", MsgBoxStyle.Exclamation, "Pelnelia")
         Catch ex As Exception
             MsgBox("Not saved." & vbCr & vbCr & "No guardado." & vbCr & vbCr & ex.Message, MsgBoxStyle.Critical, "Pelnelia")
         End Try
